@@ -1,0 +1,56 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContextMenuStrip10 As ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Resizer1 As Softgroup.NetResize.NetResize
+    Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
+    Friend WithEvents PrintPreviewDialog2 As PrintPreviewDialog
+    Friend WithEvents PrintPreviewDialog3 As PrintPreviewDialog
+    Friend WithEvents PrintPreviewDialog4 As PrintPreviewDialog
+    Friend WithEvents NotesInsImg As Button
+    Friend WithEvents OpenNotesImg As OpenFileDialog
+    Friend WithEvents AsRecipeCardWithIngredientFlavoringChartToolStripMenuItem As ToolStripMenuItem
+    Private WithEvents PrintPreviewDialog5 As PrintPreviewDialog
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents PrintPreviewDialog6 As PrintPreviewDialog
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents InventoryToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents IngredientsInventoryTableAdapter1 As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
+    Friend WithEvents InvDBDataset1 As JuiceGrinder.InvDBDataset
+    Friend WithEvents btnF8 As Button
+    Friend WithEvents btnF7 As Button
+    Friend WithEvents btnF6 As Button
+    Friend WithEvents btnF5 As Button
+    Friend WithEvents btnF4 As Button
+    Friend WithEvents btnF3 As Button
+    Friend WithEvents btnF2 As Button
+    Friend WithEvents btnF1 As Button
+    Friend WithEvents btnF20 As Button
+    Friend WithEvents btnF19 As Button
+    Friend WithEvents btnF18 As Button
+    Friend WithEvents btnF17 As Button
+    Friend WithEvents btnF16 As Button
+    Friend WithEvents btnF15 As Button
+    Friend WithEvents btnF14 As Button
+    Friend WithEvents btnF13 As Button
+    Friend WithEvents btnF12 As Button
+    Friend WithEvents btnF11 As Button
+    Friend WithEvents btnF10 As Button
+    Friend WithEvents btnF9 As Button
+    Friend WithEvents AddonRegistrationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetTrialToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetDeactivationRecordToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ShoppingListToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SendFeedbackToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextFiletxtToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveFileDialog3 As SaveFileDialog
+    Friend WithEvents PrintDymoBottleLabelToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents rIngMl As Label
+    Friend WithEvents SplitGlobalDefaults As ComponentOwl.BetterSplitButton.BetterSplitButton
+    Friend WithEvents chkAutoInv As CheckBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents lblNicotine As Label
+    Friend WithEvents DetermineNicotineAndPGVGLevelsAfterMixingSeveralLiquidsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VapingConsumptionCalculatorToolStripMenuItem As ToolStripMenuItem
+End Class

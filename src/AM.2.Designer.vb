@@ -1,0 +1,65 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MgToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+
+    Friend WithEvents MLToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MLToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip4 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents PGToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG20VGToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG30VGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG40VGToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG60VGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG80VGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PG90VGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ShowTooltipsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GraphicalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AsSeenOnScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommaSeperatedValuescsvToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicrosoftExcelWorkbookxlsxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LcompSheetForWindows95ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VapingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoilWattageCalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VapingCostByMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsNotepadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PortableDocumentFormatpdfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblPctTotal As System.Windows.Forms.Label
+    Friend WithEvents lblDropsTitle As System.Windows.Forms.Label
+    Friend WithEvents lblMlTitle As System.Windows.Forms.Label
+    Friend WithEvents ImportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecipeFromERecipesWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecipeFrom99JuicesWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AsSimpleTextListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintJuiceBottleLabelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExistingJuiceToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddAdditionalFlavorCalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Partial Public NotInheritable Class AM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents flav9Check As System.Windows.Forms.CheckBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents flav9Pct As System.Windows.Forms.TextBox
+    Friend WithEvents flav8PGPct As System.Windows.Forms.TextBox
+    Friend WithEvents flav8Check As System.Windows.Forms.CheckBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents flav8Pct As System.Windows.Forms.TextBox
+    Friend WithEvents flav8Name As System.Windows.Forms.TextBox
+    Friend WithEvents ExitSaveMsg As C1.Win.C1Win7Pack.C1TaskDialog
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents flav10Check As System.Windows.Forms.CheckBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents flav10PGPct As System.Windows.Forms.TextBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents flav10Pct As System.Windows.Forms.TextBox
+    Friend WithEvents flav10Name As System.Windows.Forms.TextBox
+    Friend WithEvents flav10VGPct As System.Windows.Forms.TextBox
+    Friend WithEvents totG As System.Windows.Forms.Label
+    Friend WithEvents ProgramOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConvertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Excel2007WorkbookxlsxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenDocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormattedXMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoilVoltageWattageSafeVapingRangesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NicotineExplainedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PortableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportExportSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyRecipeFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecentFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents C1SuperErrorProvider1 As C1.Win.C1SuperTooltip.C1SuperErrorProvider
+    Friend WithEvents C1SuperTooltip1 As C1.Win.C1SuperTooltip.C1SuperTooltip
+    Friend WithEvents rFlav10G As Label
+    Friend WithEvents rFlav10Pct As Label
+    Friend WithEvents rFlav10Drops As Label
+    Friend WithEvents rFlav10Ml As Label
+    Friend WithEvents lblFlav10 As Label
+    Friend WithEvents rFlav9G As Label
+    Friend WithEvents rFlav9Pct As Label
+    Friend WithEvents rFlav9Drops As Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,69 @@
+Imports DevExpress.XtraEditors
+
+Partial Public NotInheritable Class AM
+        Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rFlav9Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav9 As System.Windows.Forms.Label
+    Friend WithEvents rFlav8G As System.Windows.Forms.Label
+    Friend WithEvents rFlav8Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav8Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav8Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav8 As System.Windows.Forms.Label
+    Friend WithEvents rFlav7G As System.Windows.Forms.Label
+    Friend WithEvents rFlav7Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav7Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav7Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav7 As System.Windows.Forms.Label
+    Friend WithEvents rFlav6G As System.Windows.Forms.Label
+    Friend WithEvents rFlav6Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav6Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav6Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav6 As System.Windows.Forms.Label
+    Friend WithEvents rFlav5G As System.Windows.Forms.Label
+    Friend WithEvents rFlav5Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav5Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav5Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav5 As System.Windows.Forms.Label
+    Friend WithEvents rFlav4G As System.Windows.Forms.Label
+    Friend WithEvents rFlav4Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav4Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav4Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav4 As System.Windows.Forms.Label
+    Friend WithEvents rFlav3G As System.Windows.Forms.Label
+    Friend WithEvents rFlav3Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav3Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav3Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav3 As System.Windows.Forms.Label
+    Friend WithEvents rFlav2G As System.Windows.Forms.Label
+    Friend WithEvents rFlav2Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav2Drops As System.Windows.Forms.Label
+    Friend WithEvents rFlav2Ml As System.Windows.Forms.Label
+    Friend WithEvents lblFlav2 As System.Windows.Forms.Label
+    Friend WithEvents rFlav1G As System.Windows.Forms.Label
+    Friend WithEvents rFlav1Pct As System.Windows.Forms.Label
+    Friend WithEvents rFlav1Drops As System.Windows.Forms.Label
+    Friend WithEvents lblFlav1 As System.Windows.Forms.Label
+    Friend WithEvents rPGAG As System.Windows.Forms.Label
+    Friend WithEvents rPGAPct As System.Windows.Forms.Label
+    Friend WithEvents rPGADrops As System.Windows.Forms.Label
+    Friend WithEvents rPGAml As System.Windows.Forms.Label
+    Friend WithEvents rVGG As System.Windows.Forms.Label
+    Friend WithEvents rVGPct As System.Windows.Forms.Label
+    Friend WithEvents rVGDrops As System.Windows.Forms.Label
+    Friend WithEvents rVGMl As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents rPGG As System.Windows.Forms.Label
+    Friend WithEvents rPGPct As System.Windows.Forms.Label
+    Friend WithEvents rPGDrops As System.Windows.Forms.Label
+    Friend WithEvents rPGMl As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents rNicG As System.Windows.Forms.Label
+    Friend WithEvents rNicPct As System.Windows.Forms.Label
+    Friend WithEvents rNicDrops As System.Windows.Forms.Label
+    Friend WithEvents rNicMl As System.Windows.Forms.Label
+    Friend WithEvents baseNicVG As System.Windows.Forms.TextBox
+    Friend WithEvents baseNicPG As System.Windows.Forms.TextBox
+    Friend WithEvents ECFGettingStartedMixingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class AM
+    Inherits System.Windows.Forms.Form
+
+End Class

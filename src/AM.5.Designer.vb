@@ -1,0 +1,52 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SuppliesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OneStopDIYShopToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ECigExpressToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents WizardLabsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ForumsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As ToolStripSeparator
+    Friend WithEvents CompressBackupRecipesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents txtBold As Button
+    Friend WithEvents Button14 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button12 As Button
+    Friend WithEvents FontDialog1 As FontDialog
+    Friend WithEvents FileInfoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button15 As Button
+    Friend WithEvents Button16 As Button
+    Friend WithEvents ImportRecipeDataFromWebToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip6 As ContextMenuStrip
+    Friend WithEvents FontToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetToDefaultsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TheFlavorApprenticeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LorannOilsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenDefaultsDialog As OpenFileDialog
+    Friend WithEvents SaveDefaultsDialog As SaveFileDialog
+    Friend WithEvents FindFlavorsInRecipesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents CommercialToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BatchSizeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CalculateBatchCostToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RecipeCardWithIngreidentUsageChartToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents flav4PGPct As TextBox
+    Friend WithEvents ContextMenuStrip7 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem35 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents VapingCostOverTimeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KanthalWireToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Public WithEvents rFilename As Label
+    Friend WithEvents ResetWindowSizeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AsRecipeCardToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip8 As ContextMenuStrip
+    Friend WithEvents OpenDefaultsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveAsDefaultsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As ToolStripSeparator
+    Friend WithEvents HelpToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents BatchLogbookToolStripMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MgToolStripMenuItem53 As ToolStripMenuItem
+    Friend WithEvents Notes As RichTextBox
+    Friend WithEvents ToolStripMenuItem39 As ToolStripSeparator
+    Friend WithEvents ClearToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Button1 As Button
+    Friend WithEvents CommercialFeaturesInfoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents FormsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesLogbookToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BatchTestingSheetToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DebugToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ThrowExceptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents IngredientsTrackingSheetToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As ToolStripSeparator
+    Friend WithEvents RecalculateAfterOpeningToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As ToolStripSeparator
+    Friend WithEvents Button6 As Button
+    Friend WithEvents RestoreBackupsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearErrorReportsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesLogbookLedgerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents comsep As ToolStripSeparator
+    Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ForumFormattedCopyToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BBCodeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RedditToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HTMLToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CombineFlavorsFromAnotherRecipeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenFileDialog2 As OpenFileDialog
+    Friend WithEvents btnCalc As Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ToolStripMenuItem42 As ToolStripSeparator
+    Friend WithEvents Separator2 As FM
+    Friend WithEvents ingres As Label
+    Friend WithEvents Separator1 As FM
+    Friend WithEvents Label34 As Label
+    Friend WithEvents rFlav11G As Label
+    Friend WithEvents rFlav11Pct As Label
+    Friend WithEvents rFlav11Drops As Label
+    Friend WithEvents rFlav11Ml As Label
+    Friend WithEvents lblFlav20 As Label
+    Friend WithEvents lblFlav19 As Label
+    Friend WithEvents lblFlav18 As Label
+    Friend WithEvents lblFlav17 As Label
+    Friend WithEvents lblFlav16 As Label
+    Friend WithEvents lblFlav15 As Label
+    Friend WithEvents lblFlav14 As Label
+    Friend WithEvents lblFlav13 As Label
+    Friend WithEvents lblFlav12 As Label
+End Class

@@ -1,0 +1,25 @@
+Partial Class AM
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Matches the UnhandledExceptionEventHandler signature, so it can be subscribed to
+    ''' AppDomain.UnhandledException. It does nothing unless WON.A accepts the event arguments.
+    ''' </summary>
+    Public Sub XFA(sender As Object, e As System.UnhandledExceptionEventArgs)
+        If WON.A(e) Then
+            ' AON.A(e) goes through VL.A twice and is stored in T.ZA before the dialog opens, so
+            ' T.ZA already holds it while the dialog is shown.
+            Global.A.T.ZA = Global.A.VL.A(Global.A.VL.A(AON.A(e)))
+
+            ' The form itself is passed along with V.L.YS.
+            Dim result As DialogResult = Global.A.ZLA.A(Global.A.V.L.YS, Me)
+        End If
+
+
+    End Sub
+
+    Private Sub BUGToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+End Class

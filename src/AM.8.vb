@@ -1,0 +1,70 @@
+Option Explicit On
+Option Infer On
+
+Partial Public NotInheritable Class AM
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents mruList As EQ
+
+
+#Region "Variables"
+    ''' <summary>
+    ''' Shared, so every instance of this form sees and changes the same value. It stays Nothing
+    ''' until something assigns it.
+    ''' </summary>
+    Private Shared _ledgersReadOnly As Object
+
+    ''' <summary>
+    ''' Typed as Object, so callers must cast the value themselves.
+    ''' </summary>
+    Public Shared Property LedgersReadOnly As Object
+        Get
+            Return _ledgersReadOnly
+        End Get
+        Set(value As Object)
+            _ledgersReadOnly = value
+        End Set
+    End Property
+
+#End Region
+
+    ''' <summary>
+    ''' Windows reads CreateParams only when the window handle is created, so changing these styles
+    ''' later has no effect until the handle is recreated.
+    ''' </summary>
+    Protected Overrides ReadOnly Property CreateParams As CreateParams
+        Get
+            Dim cp As CreateParams = MyBase.CreateParams
+            With cp
+                ' OR-ing keeps the styles the base form already set and only adds the extra bits.
+                .ExStyle = .ExStyle Or XV.W(118428)
+            End With
+            Return cp
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Each of these four handlers passes the same V.L member to IO.A and then to MDQ.S. Keep both
+    ''' calls on the same member and in this order so each menu entry stays tied to one preset.
+    ''' </summary>
+    Private Sub opnALLC1Mat_Click(sender As Object, e As EventArgs)
+        Dim rslt = IO.A(V.L.XW)
+        MDQ.S(V.L.XW)
+    End Sub
+
+    Private Sub opnALLCMAT_Click(sender As Object, e As EventArgs)
+        Dim rslt = IO.A(V.L.CS)
+        MDQ.S(V.L.CS)
+    End Sub
+
+    Private Sub PG20VG80MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim rslt = IO.A(V.L.FS)
+        MDQ.S(V.L.FS)
+    End Sub
+
+    Private Sub PG50VG50MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim rslt = IO.A(V.L.JS)
+        MDQ.S(V.L.JS)
+    End Sub
+
+End Class

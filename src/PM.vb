@@ -1,0 +1,24 @@
+Public NotInheritable Class PM
+    Private Sub cmdOkay_Click(sender As Object, args As EventArgs) Handles Button2.Click
+        CD.W(Me)
+    End Sub
+
+    Private Sub cmdLaunchHelp_Click(sender As Object, args As EventArgs) Handles Button1.Click
+        OV.YA(Q.WB, Me, E.CQG)
+        CD.W(Me)
+    End Sub
+
+
+    Private Sub PM_Load(sender As Object, args As EventArgs) Handles MyBase.Load
+        CUA.A(Me, Button1)
+        CUA.DA(Me, Button2)
+
+        Dim sREGPATH As String = V.UXC
+        V.L.OQ.PVA = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sREGPATH, False).GetValue(E.BWG)
+
+        ' The first handle is read-only, so the key is reopened writable; False means no error if
+        ' the value is already gone.
+        If V.L.OQ.PVA = 0 Then Microsoft.Win32.Registry.CurrentUser.OpenSubKey(V.UXC, True).DeleteValue(E.BWG, False)
+    End Sub
+
+End Class

@@ -1,0 +1,41 @@
+Partial Public NotInheritable Class Y
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents batchSize As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents BatchItems As ListView
+    Friend WithEvents ColumnHeader0 As ColumnHeader
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents ColumnHeader5 As ColumnHeader
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents PrintProductionSlipToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExportToExcelSpreadsheetToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents totBots As Label
+    Friend WithEvents Button3 As Button
+    Friend WithEvents InputDialog1 As DialogExtender.InputDialog
+    Friend WithEvents PrintWindowToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents LinkLabel2 As LinkLabel
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents Batch As GroupBox
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Label4 As Label
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents SaveFileDialog2 As SaveFileDialog
+    Friend WithEvents filename As Label
+    Friend WithEvents Resizer1 As Softgroup.NetResize.NetResize
+    Friend WithEvents BetterSplitButtonReporting As ComponentOwl.BetterSplitButton.BetterSplitButton
+    Friend WithEvents chkAdjustInventoryOnCalculate As CheckBox
+End Class
