@@ -77,11 +77,11 @@ Partial Class OQ
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox1.Location = New System.Drawing.Point(112, 4568)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 420)
         Me.GroupBox1.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox1.Size = New System.Drawing.Size(200, 100)
+        Me.GroupBox1.Size = New System.Drawing.Size(160, 140)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = ""
@@ -182,18 +182,18 @@ Partial Class OQ
         Me.GroupBox3.Controls.Add(Me.Label8)
         Me.GroupBox3.Controls.Add(Me.Label10)
         Me.GroupBox3.Controls.Add(Me.Label11)
-        Me.GroupBox3.Location = New System.Drawing.Point(147, 4639)
+        Me.GroupBox3.Location = New System.Drawing.Point(172, 420)
         Me.GroupBox3.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox3.Size = New System.Drawing.Size(200, 100)
+        Me.GroupBox3.Size = New System.Drawing.Size(160, 140)
         Me.GroupBox3.TabIndex = 7
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = ""
         '
         'TargetVG
         '
-        Me.TargetVG.Location = New System.Drawing.Point(68, 131)
+        Me.TargetVG.Location = New System.Drawing.Point(68, 46)
         Me.TargetVG.Margin = New System.Windows.Forms.Padding(4)
         Me.TargetVG.Name = "TargetVG"
         Me.TargetVG.Size = New System.Drawing.Size(79, 30)
@@ -203,7 +203,7 @@ Partial Class OQ
         '
         'TargetPG
         '
-        Me.TargetPG.Location = New System.Drawing.Point(68, 192)
+        Me.TargetPG.Location = New System.Drawing.Point(68, 80)
         Me.TargetPG.Margin = New System.Windows.Forms.Padding(4)
         Me.TargetPG.Name = "TargetPG"
         Me.TargetPG.Size = New System.Drawing.Size(79, 30)
@@ -213,16 +213,16 @@ Partial Class OQ
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(29, 4659)
+        Me.Label7.Location = New System.Drawing.Point(6, 50)
         Me.Label7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(56, 17)
+        Me.Label7.Size = New System.Drawing.Size(56, 24)
         Me.Label7.TabIndex = 1
-        Me.Label7.Text = "PG"
+        Me.Label7.Text = "VG"
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(35, 4618)
+        Me.Label8.Location = New System.Drawing.Point(6, 84)
         Me.Label8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(50, 24)
@@ -231,7 +231,7 @@ Partial Class OQ
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(40, 4582)
+        Me.Label10.Location = New System.Drawing.Point(22, 20)
         Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(40, 20)
@@ -241,7 +241,7 @@ Partial Class OQ
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(39, 4705)
+        Me.Label11.Location = New System.Drawing.Point(22, 110)
         Me.Label11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(40, 19)

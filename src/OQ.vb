@@ -1,4 +1,7 @@
 Public NotInheritable Class OQ
+    ' The program's help file, opened by the (?) link.
+    Private Const C_HtmlHead As String = "A.chm"
+
     Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -37,7 +40,7 @@ Public NotInheritable Class OQ
 
         If noSplit = True Then
             MsgBox("Can not have a 0% PG mixture with " _
-               & "these instructions!", vbExclamation + vbOKOnly, C_AppTitle)
+               & "these instructions!", vbExclamation + vbOKOnly, Application.ProductName)
         Else
             If Not allInVg Then
                 AddWhat.Text = "PG"
@@ -73,7 +76,7 @@ Public NotInheritable Class OQ
     End Sub
 
     Private Sub ENF_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If F_ENF_MinSize = True Then
+        If My.Settings.enterKeyMoveFocus = True Then
             'if it's the enter key...
             If e.KeyChar = Chr(13) Then
                 'change the ENTER key into the TAB key
@@ -85,7 +88,7 @@ Public NotInheritable Class OQ
     Private Sub ENF_Min_Size(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.AcceptButton = Me.Button1
         Me.CancelButton = Me.Button2
-        If C_BorderType = True Then
+        If My.Settings.ResizableForms = True Then
             Me.AutoScaleMode = AutoScaleMode.Font
             C_SetBorderType(Me)
 
@@ -97,7 +100,7 @@ Public NotInheritable Class OQ
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        S_Messageboximage(C_HtmlHead, Me, "")
-        Alert(New Rectangle(XLoc, YLoc, 10, 15))
+        Utilities.ShowHelp(C_HtmlHead, Me, "")
+        Cursor.Clip = New Rectangle(Cursor.Position.X, Cursor.Position.Y, 10, 15)
     End Sub
 End Class
