@@ -88,7 +88,7 @@ Partial Class OQ
         '
         'OrgVG
         '
-        Me.OrgVG.Location = New System.Drawing.Point(68, 14)
+        Me.OrgVG.Location = New System.Drawing.Point(68, 46)
         Me.OrgVG.Margin = New System.Windows.Forms.Padding(4)
         Me.OrgVG.Name = "OrgVG"
         Me.OrgVG.Size = New System.Drawing.Size(79, 30)
@@ -98,7 +98,7 @@ Partial Class OQ
         '
         'OrgPG
         '
-        Me.OrgPG.Location = New System.Drawing.Point(68, 75)
+        Me.OrgPG.Location = New System.Drawing.Point(68, 78)
         Me.OrgPG.Margin = New System.Windows.Forms.Padding(4)
         Me.OrgPG.Name = "OrgPG"
         Me.OrgPG.Size = New System.Drawing.Size(79, 30)
@@ -108,7 +108,7 @@ Partial Class OQ
         '
         'OrgMl
         '
-        Me.OrgMl.Location = New System.Drawing.Point(68, 46)
+        Me.OrgMl.Location = New System.Drawing.Point(68, 14)
         Me.OrgMl.Margin = New System.Windows.Forms.Padding(4)
         Me.OrgMl.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.OrgMl.Name = "OrgMl"
@@ -119,7 +119,7 @@ Partial Class OQ
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(13, 48)
+        Me.Label6.Location = New System.Drawing.Point(16, 84)
         Me.Label6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(49, 20)
@@ -128,7 +128,7 @@ Partial Class OQ
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(16, 80)
+        Me.Label5.Location = New System.Drawing.Point(16, 84)
         Me.Label5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(46, 15)
@@ -137,16 +137,16 @@ Partial Class OQ
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(17, 20)
+        Me.Label4.Location = New System.Drawing.Point(17, 52)
         Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(45, 15)
+        Me.Label4.Size = New System.Drawing.Size(45, 24)
         Me.Label4.TabIndex = 3
         Me.Label4.Text = "VG"
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(20, 109)
+        Me.Label3.Location = New System.Drawing.Point(90, 114)
         Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(42, 20)
@@ -156,7 +156,7 @@ Partial Class OQ
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(22, 69)
+        Me.Label2.Location = New System.Drawing.Point(22, 114)
         Me.Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(40, 18)
@@ -166,7 +166,7 @@ Partial Class OQ
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(23, 28)
+        Me.Label1.Location = New System.Drawing.Point(23, 18)
         Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(39, 18)
