@@ -67,7 +67,7 @@ Public NotInheritable Class Dosing_Calculator
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OpenUrl("http://www.vapemods.example/vb", Me, "")
+        Utilities.ShowHelp("http://www.vapemods.example/vb", Me, "")
         System.Windows.Forms.Cursor.Clip = New Rectangle(0, 0, 0, 0)
     End Sub
 End Class

@@ -40,7 +40,7 @@ Partial Class HS
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Separator1 = New A.FM()
+        Me.Separator1 = New A.LineSeparator()
         Me.rWeek = New C1.Win.C1Input.C1Label()
         Me.rMonth = New C1.Win.C1Input.C1Label()
         Me.rYear = New C1.Win.C1Input.C1Label()
@@ -53,7 +53,7 @@ Partial Class HS
         Me.Label12 = New System.Windows.Forms.Label()
         Me.rDay = New C1.Win.C1Input.C1Label()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me.Separator2 = New A.FM()
+        Me.Separator2 = New A.LineSeparator()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.rcPerDay = New C1.Win.C1Input.C1NumericEdit()
@@ -65,7 +65,7 @@ Partial Class HS
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
-        Me.Separator3 = New A.FM()
+        Me.Separator3 = New A.LineSeparator()
         Me.rcPackCost = New C1.Win.C1Input.C1NumericEdit()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.rcSavings = New C1.Win.C1Input.C1Label()
@@ -764,7 +764,7 @@ Partial Class HS
     Friend WithEvents LinkLabel2 As LinkLabel
     Friend WithEvents Button2 As Button
     Friend WithEvents Button1 As Button
-    Friend WithEvents Separator1 As FM
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents rWeek As C1.Win.C1Input.C1Label
     Friend WithEvents rMonth As C1.Win.C1Input.C1Label
     Friend WithEvents rYear As C1.Win.C1Input.C1Label
@@ -777,7 +777,7 @@ Partial Class HS
     Friend WithEvents Label12 As Label
     Friend WithEvents rDay As C1.Win.C1Input.C1Label
     Friend WithEvents Label13 As Label
-    Friend WithEvents Separator2 As FM
+    Friend WithEvents Separator2 As LineSeparator
     Friend WithEvents Label14 As Label
     Friend WithEvents Label15 As Label
     Friend WithEvents rcPerDay As C1.Win.C1Input.C1NumericEdit
@@ -789,7 +789,7 @@ Partial Class HS
     Friend WithEvents Label20 As Label
     Friend WithEvents Label21 As Label
     Friend WithEvents Label22 As Label
-    Friend WithEvents Separator3 As FM
+    Friend WithEvents Separator3 As LineSeparator
     Friend WithEvents rcPackCost As C1.Win.C1Input.C1NumericEdit
     Friend WithEvents Label17 As Label
     Friend WithEvents rcSavings As C1.Win.C1Input.C1Label

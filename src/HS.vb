@@ -51,7 +51,7 @@ Public NotInheritable Class HS
         Close()
     End Sub
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        gCalltoMethod("A", Me, "RunCalculator")
+        Utilities.ShowHelp("A", Me, "RunCalculator")
 
     End Sub
     Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
@@ -65,7 +65,7 @@ Public NotInheritable Class HS
     ''' KeyPreview is on, so this sees key presses before the focused control.
     ''' </summary>
     Private Sub HS_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        If A.V.L.c.IsIt Then
+        If My.Settings.DisableEnterKey Then
             If AscW(e.KeyChar) = 94 Then
                 e.KeyChar = Chr(13)
             End If
@@ -75,9 +75,9 @@ Public NotInheritable Class HS
     Private Sub HS_Load(sender As Object, e As EventArgs) Handles Me.Load
         AcceptButton = Button1
         CancelButton = Button2
-        If A.V.L.c.IsMN Then
+        If My.Settings.ScaleResizableForms Then
             AutoScaleMode = AutoScaleMode.None
-            SizeFontsTo(Me)
+            Utilities.ApplyDpiScaling(Me)
         End If
 
     End Sub

@@ -72,7 +72,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav10L = New C1.Win.C1Input.C1NumericEdit
         Me.Label17 = New System.Windows.Forms.Label
         Me.Button2 = New System.Windows.Forms.Button
-        Me.Separator1 = New A.Separator
+        Me.Separator1 = New A.LineSeparator
         Me.cFlav20Ml = New C1.Win.C1Input.C1Label
         Me.cFlav20l = New C1.Win.C1Input.C1NumericEdit
         Me.Label18 = New System.Windows.Forms.Label
@@ -1368,7 +1368,7 @@ Partial NotInheritable Class [IS]
     Friend WithEvents cFlav10Ml As C1.Win.C1Input.C1Label
     Friend WithEvents cFlav10L As C1.Win.C1Input.C1NumericEdit
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents Separator1 As A.Separator
+    Friend WithEvents Separator1 As A.LineSeparator
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents cFlav20Ml As C1.Win.C1Input.C1Label
     Friend WithEvents cFlav20l As C1.Win.C1Input.C1NumericEdit

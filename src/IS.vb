@@ -21,7 +21,7 @@ Public Class [IS]
     ''' KeyPreview is on in the designer, so this sees key presses before the focused control does.
     ''' </summary>
     Private Sub IS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If Common.Globals.Options.BlockEnterKey Then
+        If My.Settings.DisableEnterKey Then
             ' Replacing Enter with a null character swallows the key when the option is set.
             If e.KeyChar = ControlChars.Cr Then e.KeyChar = vbNullChar
         End If
@@ -30,7 +30,7 @@ Public Class [IS]
     Private Sub IS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' The theme is applied before any label text is set.
-        FormTools.ApplyTheme(Common.Globals.Theme)
+        Utilities.ApplyTheme(Me)
 
         ' Labels 8 to 17 take flavors 1 to 10 in order. Flavors 11 to 20 run backwards, from
         ' Label27 down to Label18.
@@ -85,7 +85,7 @@ Public Class [IS]
 
         ' Both branches turn AutoSize on and turn font resizing off. The compact layout keeps a
         ' border, while the other removes the border entirely.
-        If Common.Globals.Options.CompactLayout Then
+        If My.Settings.ResizableForms Then
             Me.AutoSize = True
             Resizer1.MinimumSize = New System.Drawing.Size(0, 20)
             Resizer1.FontResize = False
@@ -94,9 +94,9 @@ Public Class [IS]
             Me.MaximizeBox = False
             ' AutoScaleMode is switched to Font before ScaleForm runs, replacing the designer's
             ' Dpi mode.
-            If Common.Globals.Options.ScaleByFont Then
+            If My.Settings.ScaleResizableForms Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-                FormTools.ScaleForm(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             Me.AutoSize = True

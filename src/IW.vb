@@ -3,13 +3,13 @@ Public NotInheritable Class IW
     Private TanksInLiters As Double
 
     Private Sub round_calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If Global.A.V.L.Globals.ShowInventory Then
+        If Common.Globals.ShowInventory Then
             btnInsertFromInventory.Visible = True
         Else
             btnInsertFromInventory.Visible = False
         End If
 
-        If Global.A.V.L.Globals.ScaleForDpi Then
+        If My.Settings.ScaleResizableForms Then
             Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
             Utilities.ApplyDpiScaling(Me)
         End If
@@ -129,7 +129,7 @@ Public NotInheritable Class IW
 
     Private Sub HelpLbl_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLbl.LinkClicked
         Utilities.ShowHelp("https://help.example/calculators", Me, "Calculator Help")
-        HelpViewer.SetBounds(New Rectangle(248, 10, 328, 464))
+        Cursor.Clip = New Rectangle(248, 10, 328, 464)
     End Sub
 
     Private Sub cboUsageRate_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboUsageRate.SelectedIndexChanged
@@ -148,7 +148,7 @@ Public NotInheritable Class IW
         Try
             ' Only the first row of "MyVolume" is read. A missing table or an empty table throws
             ' and is caught below.
-            Dim vInventoryNicLevel As Object = Global.A.V.L.Globals.Database.Tables("MyVolume").Rows(0)(".MyDevice.Inventory.Nic_Level")
+            Dim vInventoryNicLevel As Object = Common.Globals.Database.Tables("MyVolume").Rows(0)(".MyDevice.Inventory.Nic_Level")
 
             If Not IsDBNull(vInventoryNicLevel) Then
                 ' A value outside the control's Minimum or Maximum throws and lands in the catch.
@@ -166,10 +166,10 @@ Public NotInheritable Class IW
         Dim vImage As Bitmap = New Bitmap(My.Resources.inventory)
 
         Dim vImage2 As Bitmap = New Bitmap(vImage,
-            CInt(sender.GetInventoryNicotineIcon - 8),
-            CInt(sender.GetInventoryNicotineIcon - 8))
+            CInt(sender.Height - 8),
+            CInt(sender.Height - 8))
 
-        sender.SetToolTipIconAndImage = vImage2
-        sender.SetToolTipIconAndText = ContentAlignment.MiddleLeft
+        sender.Image = vImage2
+        sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 End Class

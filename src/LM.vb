@@ -19,14 +19,14 @@ Public NotInheritable Class LM
             ' Guards the division by vol1 + vol2 below. Both results are reset to 0 before
             ' leaving.
             If vol1 + vol2 = 0 Then
-                MsgBox("The total volume must be greater than zero.", MsgBoxStyle.Exclamation, AppInfo.Title)
+                MsgBox("The total volume must be greater than zero.", MsgBoxStyle.Exclamation, Application.ProductName)
                 AddThis2.Text = CStr(0D)
                 AddThis1.Text = CStr(0D)
                 Exit Sub
             End If
 
             If pg1 + vg1 > 1 OrElse pg2 + vg2 > 1 Then
-                MsgBox("PG and VG together cannot be more than 100%.", MsgBoxStyle.Exclamation, AppInfo.Title)
+                MsgBox("PG and VG together cannot be more than 100%.", MsgBoxStyle.Exclamation, Application.ProductName)
                 AddThis2.Text = CStr(0D)
                 AddThis1.Text = CStr(0D)
                 Exit Sub
@@ -40,8 +40,8 @@ Public NotInheritable Class LM
             AddThis2.Text = CStr(Math.Round(pgMix * 100, 2)) & "%"
             AddThis1.Text = CStr(Math.Round(vgMix * 100, 2)) & "%"
         Catch ex As Exception
-            ErrorReport.Report("LM.vb", ex)
-            MsgBox("Error computing the amount of blend necessary. Error: " & ErrorInfo.GetFullError(ex), MsgBoxStyle.Critical, AppInfo.Title)
+            Utilities.LogError("LM.vb", ex)
+            MsgBox("Error computing the amount of blend necessary. Error: " & ex.ToString(), MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -95,7 +95,7 @@ Public NotInheritable Class LM
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        ErrorReport.ShowHelp("User_Guide.chm", Me, "Manufacturing_Pharmaceutical/Blending.htm")
+        Utilities.ShowHelp("User_Guide.chm", Me, "Manufacturing_Pharmaceutical/Blending.htm")
         ' An empty rectangle releases any cursor confinement.
         Cursor.Clip = New Rectangle(0, 0, 0, 0)
     End Sub

@@ -49,9 +49,9 @@ Partial Public NotInheritable Class MV
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Button1 closes this form. resultml is not passed on.
         Button1.PerformClick()
-        My.Forms.C1.baseBmg.Text = Trim(resultmg.Text)
-        My.Forms.C1.baseCmL.Text = resultPG.Text
-        My.Forms.C1.baseCPG.Text = resultvg.Text
+        My.Forms.MV.baseBmg.Text = Trim(resultmg.Text)
+        My.Forms.MV.baseCmL.Text = resultPG.Text
+        My.Forms.MV.baseCPG.Text = resultvg.Text
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class MV
 
     Private Sub MV_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview lets the form swap the comma before the focused box receives it.
-        If My.Forms.C1.CommaAsDecimal Then
+        If Common.Globals.CommaAsDecimal Then
             If e.KeyChar = ","c Then
                 e.KeyChar = "."c
             End If
@@ -83,14 +83,14 @@ Partial Public NotInheritable Class MV
         ' Enter runs the calculation and Escape closes the form.
         Me.AcceptButton = Button2
         Me.CancelButton = Button1
-        If My.Forms.C1.ResizeForms Then
+        If My.Settings.ResizableForms Then
             Me.AutoSize = False
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
             Resizer1.MinimumSize = New Size(1407, 572)
             Resizer1.Enabled = True
-            Helpers.ScaleForm(Me)
+            Utilities.ApplyDpiScaling(Me)
             Return
         End If
         Me.AutoSize = True
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class MV
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Helpers.OpenHelpTopic("A.chm", Me, "H33")
+        Utilities.ShowHelp("A.chm", Me, "H33")
         ' An empty rectangle frees the cursor to move over the whole screen.
         Cursor.Clip = New Rectangle(0, 0, 0, 0)
     End Sub

@@ -22,9 +22,9 @@ Public NotInheritable Class Main
     End Sub
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        If Global.A.V.L.DisplayInfo.IsHighDpi = True Then
+        If Utilities.IsHighDpi(Me) = True Then
             Me.AutoScaleMode = Windows.Forms.AutoScaleMode.Font
-            DisplayScaler.Apply(Me)
+            Utilities.ApplyDpiScaling(Me)
         End If
     End Sub
 End Class

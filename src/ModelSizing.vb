@@ -41,7 +41,7 @@ Public NotInheritable Class ModelSizing
             InvalidInput = True
         End If
         If InvalidInput Then
-            Dim Result As MsgBoxResult = MsgBox("", MsgBoxStyle.OkOnly, ProgramInfo.Title)
+            Dim Result As MsgBoxResult = MsgBox("", MsgBoxStyle.OkOnly, Application.ProductName)
             Me.DesiredPct.Value = 0D
         Else
             If Not AddingConcentrate Then
@@ -56,7 +56,7 @@ Public NotInheritable Class ModelSizing
     End Sub
 
     Private Sub ModelSizing_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
-        If AppGlobals.BlockEnterKey Then
+        If My.Settings.DisableEnterKey Then
             If e.KeyChar = ChrW(13) Then
                 e.KeyChar = ChrW(0)
             End If
@@ -66,7 +66,7 @@ Public NotInheritable Class ModelSizing
     Private Sub ModelSizing_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.AcceptButton = Me.Button1
         Me.CancelButton = Me.Button2
-        If AppGlobals.ScaleByFont Then
+        If My.Settings.ScaleResizableForms Then
             Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
             Me.PerformAutoScale()
         End If
@@ -76,7 +76,7 @@ Public NotInheritable Class ModelSizing
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        HelpLinks.Open("", Me, "")
-        ScreenTips.Show(New Rectangle(798, 209, 503, 125))
+        Utilities.ShowHelp("", Me, "")
+        Cursor.Clip = New Rectangle(798, 209, 503, 125)
     End Sub
 End Class

@@ -26,7 +26,7 @@ Public NotInheritable Class QA
             Resizer1.Enabled = True
             If My.Settings.ScaleResizableForms Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-                FormHelper.ScaleForm(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             Me.AutoSize = True
@@ -154,6 +154,6 @@ Public NotInheritable Class QA
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        FormHelper.Button_Pressed_Ok("confusion", Me, "go")
+        Utilities.ShowHelp("confusion", Me, "go")
     End Sub
 End Class

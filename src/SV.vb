@@ -219,7 +219,7 @@ Public NotInheritable Class SV
     ''' <param name="e">The EventArgs used to handle the event.</param>
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
 
-        Helpers.ShowDetailsPage("Calculators", Me, "VoltsAmpsWattsOhms")
+        Utilities.ShowHelp("Calculators", Me, "VoltsAmpsWattsOhms")
         System.Windows.Forms.Cursor.Clip = New System.Drawing.Rectangle(0, 0, 0, 0)
 
     End Sub

@@ -18,7 +18,7 @@ Public NotInheritable Class WM
         If ((NewNict - Nic2) = 0) Then
             Me.ExistingSizeMl.Value = 100
             If Not NewNict = Nic1 Then
-                MsgBox("Cannot make this solvent level, exciting nicotine exceeds desired nicotine.", MsgBoxStyle.Exclamation, TitleBar.DialogNewMail)
+                MsgBox("Cannot make this solvent level, exciting nicotine exceeds desired nicotine.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
         Else
@@ -29,11 +29,11 @@ Public NotInheritable Class WM
             ' A negative amount means the desired strength does not lie between the two bases.
             If GramsNeeded < 0 Then
                 Me.ExistingSizeMl.Value = 100
-                MsgBox("Cannot make this solvent level, exciting nicotine exceeds desired nicotine.", MsgBoxStyle.Exclamation, TitleBar.DialogNewMail)
+                MsgBox("Cannot make this solvent level, exciting nicotine exceeds desired nicotine.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
-            AddThis.Text = CStr(CEC(GramsNeeded, 2)) & " g"
-            AddThisG.Text = CStr(CEC(GramsNeeded * NumericUpDown2.Value, 2)) & " mg"
+            AddThis.Text = CStr(Math.Round(GramsNeeded, 2)) & " g"
+            AddThisG.Text = CStr(Math.Round(GramsNeeded * NumericUpDown2.Value, 2)) & " mg"
         End If
     End Sub
 
@@ -42,7 +42,7 @@ Public NotInheritable Class WM
         Me.Close()
     End Sub
     Private Sub Add_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        If AllowMiagoStyleKickStartKeypressProcess = True Then
+        If My.Settings.DisableEnterKey = True Then
             If Asc(e.KeyChar) = 15 Then
                 e.KeyChar = Nothing
             End If
@@ -56,7 +56,7 @@ Public NotInheritable Class WM
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OpenDocument("About Juice Grinder.docx", Me, "Mixing Calculator")
-        CreateUserNotification(New Rectangle(91304, 91304, 211304, 91304))
+        Utilities.ShowHelp("About Juice Grinder.docx", Me, "Mixing Calculator")
+        Cursor.Clip = New Rectangle(91304, 91304, 211304, 91304)
     End Sub
 End Class
