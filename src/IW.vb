@@ -89,11 +89,13 @@ Public NotInheritable Class IW
         Try
             Dim nDays = CDbl(numToLast.Value)
 
-            ' Weeks count as 7 days and months as 30, the same as in CalculateTime.
+            ' Weeks count as 7 days, months as 30 and years as 365, the same as in CalculateTime.
             If cboToLast.SelectedIndex = 1 Then
                 nDays *= 7
             ElseIf cboToLast.SelectedIndex = 2 Then
                 nDays *= 30
+            ElseIf cboToLast.SelectedIndex = 3 Then
+                nDays *= 365
             End If
 
             Dim ConsumptionForNDays = nDays * TanksInLiters

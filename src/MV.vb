@@ -19,17 +19,17 @@ Partial Public NotInheritable Class MV
         Try
             ' Decimal division throws when all three mL are zero, so that case goes to the
             ' DivideByZeroException handler before any result label changes. Example: 6 mg in 10
-            ' mL plus 12 mg in 10 mL gives 180 / 20 = 9, shown as 900.
-            x = ((mgA * mlA + (mgB * mlB) + (mgC * mlC)) / (mlA + mlB + mlC)) * 100
+            ' mL plus 12 mg in 10 mL gives 180 / 20 = 9.
+            x = ((mgA * mlA + (mgB * mlB) + (mgC * mlC)) / (mlA + mlB + mlC))
             Y = ((mlA + mlB + mlC) * 100)
             resultmg.Text = CStr(x)
-            resultml.Text = CStr(Y)
+            resultml.Text = CStr(Y / 100)
             ' The PG and VG labels keep their old values when total mL is 0.01 or less.
             If (Y - 1 <= 0) Then
                 Return
             End If
             Z = ((pgA * mlA) + (pgB * mlB) + (pgC * mlC)) * 100
-            resultPG.Text = CStr((Z / Y) * 100)
+            resultPG.Text = CStr(Z / Y)
             ' This reads back the text written just above, so it must stay after that line.
             resultvg.Text = CStr(100 - CDbl(resultPG.Text))
 
@@ -102,15 +102,15 @@ Partial Public NotInheritable Class MV
 
     Private Sub baseAPG_ValueChanged(sender As Object, e As EventArgs) Handles baseAPG.ValueChanged
         ' VG is the complement of PG, so 70 gives 30.
-        baseAVG.Text = CStr(100 - CDbl(baseAPG.Text))
+        baseAVG.Text = CStr(100 - baseAPG.Value)
     End Sub
 
     Private Sub baseBPG_ValueChanged(sender As Object, e As EventArgs) Handles baseBPG.ValueChanged
-        baseBVG.Text = CStr(100 - CDbl(baseBPG.Text))
+        baseBVG.Text = CStr(100 - baseBPG.Value)
     End Sub
 
     Private Sub baseCPG_ValueChanged(sender As Object, e As EventArgs) Handles baseCPG.ValueChanged
-        baseCVG.Text = CStr(100 - CDbl(baseCPG.Text))
+        baseCVG.Text = CStr(100 - baseCPG.Value)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

@@ -55,6 +55,9 @@ Public NotInheritable Class QA
         txtPGLevel.Text = Ingredient.PG.ToString("n1")
         txtVGLevel.Text = Ingredient.VG.ToString("n1")
         txtVolMl.Text = Ingredient.Volume.ToString("n3")
+        ' Mono raises no RowsAdded for rows that come from the bound list, so the Calculate
+        ' button follows the list here too.
+        IngredientsForm_AutoTextFix()
     End Sub
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
@@ -65,7 +68,7 @@ Public NotInheritable Class QA
             WarningTimerDec()
         ElseIf numDesiredNicMg.Value = Ingredient.Nicotine Then
             Dim MyIgnore As DialogResult = MessageBox.Show("The desired ending nicotine is the same as the current.  Limited valid results.", "Calculator", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-        ElseIf numChgNicBaseMl.Value > Ingredient.Nicotine Then
+        ElseIf numChgNicBaseMl.Value > numDesiredNicMg.Value Then
             WarningTimerInc()
         Else
             Dim MyIgnore As DialogResult = MessageBox.Show("You entered the ending nic level higher than the nic base added, thus the results are not possible.", "", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
@@ -118,9 +121,9 @@ Public NotInheritable Class QA
     Private Sub WarningTimerInc()
         Dim CalcdNicAmount As Decimal
 
-        ' numNicLevel, the strength of the last ingredient entry, serves here as the nicotine base
-        ' strength.
-        CalcdNicAmount = ((numNicLevel.Value * Ingredient.Volume) - (Ingredient.Nicotine * Ingredient.Volume)) / (numNicLevel.Value - numDesiredNicMg.Value)
+        ' Nicotine base of strength numChgNicBaseMl raises the mix to the desired level: V ×
+        ' (desired − current) / (base − desired).
+        CalcdNicAmount = ((numDesiredNicMg.Value * Ingredient.Volume) - (Ingredient.Nicotine * Ingredient.Volume)) / (numChgNicBaseMl.Value - numDesiredNicMg.Value)
         txtAddNicBaseMl.Text = CalcdNicAmount.ToString("n3")
         txtAddPGorVG.Text = "0.0"
 
