@@ -43,7 +43,7 @@ Partial Class FS
         Me.Label5 = New System.Windows.Forms.Label()
         Me.lblFeatures = New System.Windows.Forms.Label()
         Me.Button5 = New System.Windows.Forms.Button()
-        Me.Separator1 = New Separator()
+        Me.Separator1 = New LineSeparator()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.lblMachineID = New System.Windows.Forms.Label()
         Me.txtMachineID = New System.Windows.Forms.TextBox()
@@ -342,7 +342,7 @@ Partial Class FS
     Friend WithEvents Label5 As Label
     Friend WithEvents lblFeatures As Label
     Friend WithEvents Button5 As Button
-    Friend WithEvents Separator1 As Separator
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents Button6 As Button
     Friend WithEvents lblMachineID As Label
     Friend WithEvents txtMachineID As TextBox

@@ -2,7 +2,7 @@
 ''' IComparer for ListView.ListViewItemSorter. It compares the text of subitem SortColumn in each
 ''' row.
 ''' </summary>
-Friend NotInheritable Class ListViewColumnSorter
+Partial Friend NotInheritable Class ListViewColumnSorter
     Implements System.Collections.IComparer
     ' Specifies the column to be sorted
     Private ColumnToSort As Int32
@@ -68,7 +68,7 @@ Friend NotInheritable Class ListViewColumnSorter
                 Return 0
             End If
         Catch ex As Exception
-            ErrorLogger.LogException("", ex)
+            Utilities.LogError("ListViewColumnSorter", ex)
             Return 0
         End Try
     End Function

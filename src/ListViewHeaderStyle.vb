@@ -81,7 +81,7 @@ Public Module ListViewHeaderStyle
                 End If
             Next
         Catch ex As Exception
-            ErrorLogger.LogException("", ex)
+            Utilities.LogError("ListViewHeaderStyle", ex)
         End Try
     End Sub
 

@@ -58,8 +58,8 @@ Partial Class TS
         Me.dtpick2 = New System.Windows.Forms.DateTimePicker()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
-        Me.Separator1 = New Separator()
-        Me.Separator2 = New Separator()
+        Me.Separator1 = New LineSeparator()
+        Me.Separator2 = New LineSeparator()
         Me.Resizer1 = New Softgroup.NetResize.NetResize(Me.components)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Resizer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -402,7 +402,7 @@ Partial Class TS
         Me.Separator2.Location = New System.Drawing.Point(270, 518)
         Me.Separator2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Separator2.Name = "Separator2"
-        Me.Separator2.Orientation = Separator.LineOrientation.Vertical
+        Me.Separator2.Orientation = LineSeparator.LineOrientation.Vertical
         Me.Separator2.Size = New System.Drawing.Size(2, 20)
         Me.Separator2.TabIndex = 29
         '
@@ -500,8 +500,8 @@ Partial Class TS
     Friend WithEvents lblSearch As Label
     Friend WithEvents dtPick1 As DateTimePicker
     Friend WithEvents Label8 As Label
-    Friend WithEvents Separator1 As Separator
-    Friend WithEvents Separator2 As Separator
+    Friend WithEvents Separator1 As LineSeparator
+    Friend WithEvents Separator2 As LineSeparator
     Friend WithEvents dtpick2 As DateTimePicker
     Friend WithEvents Label9 As Label
     Friend WithEvents SaveFileDialog1 As SaveFileDialog
