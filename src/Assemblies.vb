@@ -44,7 +44,7 @@ Friend NotInheritable Class Assemblies
         '  leaves off the PublicKeyToken.)
         If args.Name.StartsWith(resFileName) Then
             Dim manifestResourceStream As IO.Stream = assem.GetManifestResourceStream(resFileName)
-            Dim buf As Byte() = EV.N(97L, manifestResourceStream)
+            Dim buf As Byte() = ResourceDecoder.Decode(97L, manifestResourceStream)
             ' Loaded from memory, so the assembly has no file location.
             Return System.Reflection.Assembly.Load(buf)
         End If

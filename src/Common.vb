@@ -13,6 +13,8 @@ Namespace Common
         Friend Shared Database As New DataSet()
         ''' <summary>Whether a comma typed in a number is taken as its decimal point.</summary>
         Friend Shared CommaAsDecimal As Boolean
+        ''' <summary>The record that the side windows show and print.</summary>
+        Friend Shared ReadOnly CurrentRecord As New RecordValues()
 
     End Class
 
@@ -40,6 +42,26 @@ Namespace Common
         Public Property Flavor18Name As String = ""
         Public Property Flavor19Name As String = ""
         Public Property Flavor20Name As String = ""
+    End Class
+
+    ''' <summary>
+    ''' The fields of one record, in the order the windows show them.
+    ''' </summary>
+    Friend NotInheritable Class RecordValues
+        Public Property Value1 As Object
+        Public Property Value2 As Object
+        Public Property Value3 As Object
+        Public Property Value4 As Object
+        Public Property Value5 As Object
+        Public Property Value6 As Object
+        Public Property Value7 As Object
+        Public Property Value8 As Object
+        Public Property Value9 As Object
+        Public Property Value10 As Object
+        Public Property Value11 As Object
+        Public Property Value12 As Object
+        Public Property Value13 As Object
+        Public Property Value14 As Object
     End Class
 
 End Namespace

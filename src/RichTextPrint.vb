@@ -58,10 +58,10 @@ Public Module RichTextPrint
 
     Public Sub RTFPrint(ByVal rtb As RichTextBox)
         Try
-            RTFPrint(rtb, CBool(ConstantTable.IntValue(61680)), "", "")
+            RTFPrint(rtb, CBool(ConstantTable.GetInt32(61680)), "", "")
         Catch ex As Exception
-            ErrorLog.Write(StringTable.Text(142033), ex)
-            MsgBox(StringTable.Text(142140) & ex.Message, CType(ConstantTable.IntValue(61684), MsgBoxStyle), AppInfo.Title)
+            Utilities.LogError(StringTable.GetString(142033), ex)
+            MsgBox(StringTable.GetString(142140) & ex.Message, CType(ConstantTable.GetInt32(61684), MsgBoxStyle), Application.ProductName)
         End Try
     End Sub
 
@@ -85,7 +85,7 @@ Public Module RichTextPrint
                 Dim dialog As New PrintDialog()
                 ' Printing happens only for the matching dialog result. Otherwise no page
                 ' handler runs.
-                If CInt(dialog.ShowDialog()) = ConstantTable.IntValue(61688) Then
+                If CInt(dialog.ShowDialog()) = ConstantTable.GetInt32(61688) Then
                     document.PrinterSettings = dialog.PrinterSettings
                     document.Print()
                 End If
@@ -93,8 +93,8 @@ Public Module RichTextPrint
                 document.Print()
             End If
         Catch ex As Exception
-            ErrorLog.Write(StringTable.Text(142239), ex)
-            MsgBox(StringTable.Text(142140) & ex.Message, CType(ConstantTable.IntValue(61692), MsgBoxStyle), AppInfo.Title)
+            Utilities.LogError(StringTable.GetString(142239), ex)
+            MsgBox(StringTable.GetString(142140) & ex.Message, CType(ConstantTable.GetInt32(61692), MsgBoxStyle), Application.ProductName)
         End Try
     End Sub
 
@@ -102,8 +102,8 @@ Public Module RichTextPrint
         Try
             RTFPreview(rtb, "", "")
         Catch ex As Exception
-            ErrorLog.Write(StringTable.Text(142354), ex)
-            MsgBox(StringTable.Text(142140) & ex.Message, CType(ConstantTable.IntValue(61696), MsgBoxStyle), AppInfo.Title)
+            Utilities.LogError(StringTable.GetString(142354), ex)
+            MsgBox(StringTable.GetString(142140) & ex.Message, CType(ConstantTable.GetInt32(61696), MsgBoxStyle), Application.ProductName)
         End Try
     End Sub
 
@@ -123,8 +123,8 @@ Public Module RichTextPrint
             dialog.Document = document
             Dim result As DialogResult = dialog.ShowDialog()
         Catch ex As Exception
-            ErrorLog.Write(StringTable.Text(142475), ex)
-            MsgBox(StringTable.Text(142140) & ex.Message, CType(ConstantTable.IntValue(61700), MsgBoxStyle), AppInfo.Title)
+            Utilities.LogError(StringTable.GetString(142475), ex)
+            MsgBox(StringTable.GetString(142140) & ex.Message, CType(ConstantTable.GetInt32(61700), MsgBoxStyle), Application.ProductName)
         End Try
     End Sub
 
@@ -169,16 +169,16 @@ Public Module RichTextPrint
         range.rcPage = rectPage
         Dim wParam As Integer
         If measureOnly Then
-            wParam = ConstantTable.IntValue(61704)
+            wParam = ConstantTable.GetInt32(61704)
         Else
-            wParam = ConstantTable.IntValue(61708)
+            wParam = ConstantTable.GetInt32(61708)
         End If
 
         ' The unmanaged copy is needed only during SendMessage, which returns after the
         ' control is done with it, so it is freed right afterwards.
         Dim lParam As IntPtr = Marshal.AllocCoTaskMem(Marshal.SizeOf(range))
-        Marshal.StructureToPtr(range, lParam, CBool(ConstantTable.IntValue(61712)))
-        Dim result As Integer = SendMessage(rtbToPrint.Handle, ConstantTable.IntValue(61716), wParam, lParam)
+        Marshal.StructureToPtr(range, lParam, CBool(ConstantTable.GetInt32(61712)))
+        Dim result As Integer = SendMessage(rtbToPrint.Handle, ConstantTable.GetInt32(61716), wParam, lParam)
         Marshal.FreeCoTaskMem(lParam)
         e.Graphics.ReleaseHdc(hdc)
         Return result
@@ -190,12 +190,12 @@ Public Module RichTextPrint
     ''' becomes 1440 twips.
     ''' </summary>
     Private Function HundredthInchToTwips(ByVal n As Integer) As Integer
-        Return CInt(n * ConstantTable.DoubleValue(61720))
+        Return CInt(n * ConstantTable.GetDouble(61720))
     End Function
 
     Private Sub FormatRangeDone()
-        Dim lParam As New IntPtr(ConstantTable.IntValue(61728))
-        Dim result As Integer = SendMessage(rtbToPrint.Handle, ConstantTable.IntValue(61732), ConstantTable.IntValue(61736), lParam)
+        Dim lParam As New IntPtr(ConstantTable.GetInt32(61728))
+        Dim result As Integer = SendMessage(rtbToPrint.Handle, ConstantTable.GetInt32(61732), ConstantTable.GetInt32(61736), lParam)
     End Sub
 
     ''' <summary>
@@ -203,20 +203,20 @@ Public Module RichTextPrint
     ''' the start index has to begin again here.
     ''' </summary>
     Private Sub Document_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs)
-        checkPrint = ConstantTable.IntValue(61740)
+        checkPrint = ConstantTable.GetInt32(61740)
     End Sub
 
     Private Sub Document_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        e.Graphics.DrawString(headerText, New Font(StringTable.Text(21271), ConstantTable.SingleValue(61744)), Brushes.Black, ConstantTable.SingleValue(61748), ConstantTable.SingleValue(61752))
+        e.Graphics.DrawString(headerText, New Font(StringTable.GetString(21271), ConstantTable.GetSingle(61744)), Brushes.Black, ConstantTable.GetSingle(61748), ConstantTable.GetSingle(61752))
 
-        e.Graphics.DrawString(footerText, New Font(StringTable.Text(21271), ConstantTable.SingleValue(61756)), Brushes.Black, ConstantTable.SingleValue(61760), e.PageBounds.Bottom - ConstantTable.IntValue(61764))
+        e.Graphics.DrawString(footerText, New Font(StringTable.GetString(21271), ConstantTable.GetSingle(61756)), Brushes.Black, ConstantTable.GetSingle(61760), e.PageBounds.Bottom - ConstantTable.GetInt32(61764))
 
-        checkPrint = FormatPageRange(CBool(ConstantTable.IntValue(61768)), e, checkPrint, rtbToPrint.TextLength)
+        checkPrint = FormatPageRange(CBool(ConstantTable.GetInt32(61768)), e, checkPrint, rtbToPrint.TextLength)
         ' More pages follow as long as the returned index is below the text length.
         If checkPrint < rtbToPrint.TextLength Then
-            e.HasMorePages = CBool(ConstantTable.IntValue(61772))
+            e.HasMorePages = CBool(ConstantTable.GetInt32(61772))
         Else
-            e.HasMorePages = CBool(ConstantTable.IntValue(61776))
+            e.HasMorePages = CBool(ConstantTable.GetInt32(61776))
         End If
     End Sub
 

@@ -33,16 +33,16 @@ Friend NotInheritable Class WindowPositioner
         ' The delegate is held in a local for the whole loop. EnumThreadWindows calls it
         ' synchronously, so it cannot be collected while a thread is being enumerated.
         Dim callback As EnumThreadWndProc = Function(ByVal hWnd As IntPtr, ByVal lp As IntPtr) As Boolean
-                                                Dim controlClassName As New Text.StringBuilder(ConstantTable.IntValue(184684))
+                                                Dim controlClassName As New Text.StringBuilder(ConstantTable.GetInt32(184684))
                                                 ' GetClassName truncates to the buffer capacity, so
                                                 ' a class name longer than that never equals the
                                                 ' compared name.
                                                 Dim length As Integer = GetClassName(hWnd, controlClassName, controlClassName.Capacity)
-                                                If controlClassName.ToString() <> StringTable.Text(317022) Then
-                                                    Return CBool(ConstantTable.IntValue(184692))
+                                                If controlClassName.ToString() <> StringTable.GetString(317022) Then
+                                                    Return CBool(ConstantTable.GetInt32(184692))
                                                 End If
-                                                Dim moved As Boolean = MoveWindow(hWnd, bounds.Left, bounds.Top, bounds.Width, bounds.Height, CBool(ConstantTable.IntValue(184696)))
-                                                Return CBool(ConstantTable.IntValue(184700))
+                                                Dim moved As Boolean = MoveWindow(hWnd, bounds.Left, bounds.Top, bounds.Width, bounds.Height, CBool(ConstantTable.GetInt32(184696)))
+                                                Return CBool(ConstantTable.GetInt32(184700))
                                             End Function
         ' EnumThreadWindows visits only the top-level windows of each thread, so child
         ' controls are never matched. Every matching window gets the same rectangle, so
