@@ -791,25 +791,25 @@ Partial Public NotInheritable Class AM
         End If
 
         ' The configuration path follows FLA, in the same way the option source does.
-        CIN.A(Me, New EQ(JIO.A(Me), Me))
+        CIN.A(Me, New MRUCollection(JIO.A(Me), Me))
         If FLA Then
-            XNN.A(Me).AA = Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(243005))
+            XNN.A(Me).FilePath = Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(243005))
         Else
-            XNN.A(Me).AA = Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(243005)))
+            XNN.A(Me).FilePath = Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(243005)))
         End If
-        XNN.A(Me).WA = Global.A.XV.W(132856)
-        ' EQ.CA is accessed through the type name, so it is shared by every EQ rather than by
+        XNN.A(Me).MaxMenuItems = Global.A.XV.W(132856)
+        ' MaxPathWidth is accessed through the type name, so it is shared by every list rather than by
         ' this instance alone.
-        Global.A.EQ.CA = Global.A.XV.W(132860)
-        XNN.A(Me)(Global.A.PV.A(243030)) = Global.A.XV.W(132864) <> 0
+        Global.A.MRUCollection.MaxPathWidth = Global.A.XV.W(132860)
+        XNN.A(Me).ShowClearItem(Global.A.PV.A(243030)) = Global.A.XV.W(132864) <> 0
         If INA Then
-            XNN.A(Me).QA = Global.A.XV.W(132868) <> 0
+            XNN.A(Me).FilterMissing = Global.A.XV.W(132868) <> 0
         Else
-            XNN.A(Me).QA = Global.A.XV.W(132872) <> 0
+            XNN.A(Me).FilterMissing = Global.A.XV.W(132872) <> 0
         End If
-        XNN.A(Me).MA = Global.A.XV.W(132876) <> 0
+        XNN.A(Me).UseRelativePaths = Global.A.XV.W(132876) <> 0
         Try
-            XNN.A(Me).ZA()
+            XNN.A(Me).Load()
         Catch ex As Exception
             Global.A.OV.QA(Global.A.PV.A(243067), ex)
             ' The two pairs of exception tests share a message each. Any other exception shows

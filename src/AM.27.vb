@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AM
         Try
             ' This call is repeated after the registry writes, and both calls catch their own
             ' failures. A failure before the writes does not keep the settings from being saved.
-            XNN.A(Me).LA()
+            XNN.A(Me).Persist()
         Catch ex As Exception
             OV.QA(PV.A(247111), ex)
             Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), KWJ.C)
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class AM
                 ' This is the second call. A failure here is reported, and the window placement
                 ' below is still saved.
                 Try
-                    XNN.A(Me).LA()
+                    XNN.A(Me).Persist()
                 Catch ex As Exception
                     OV.QA(PV.A(247336), ex)
                     Dim result As MsgBoxResult = HO.A(PV.A(247383), CType(XV.W(137496), MsgBoxStyle), KWJ.C)
@@ -466,7 +466,7 @@ Partial Public NotInheritable Class AM
 
             ' Unlike the registry path, this call has no Try of its own. A failure jumps to the
             ' outer Catch after the file has been saved.
-            XNN.A(Me).LA()
+            XNN.A(Me).Persist()
 
             If NSM.A(XJV.A(osVersion)) >= XV.W(137664) Then
                 Dim restoredAfterSave As Boolean = SNW(RMQ.S(Me))

@@ -4,7 +4,7 @@ Option Infer On
 Partial Public NotInheritable Class AM
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents mruList As EQ
+    Public WithEvents mruList As MRUCollection
 
 
 #Region "Variables"

@@ -43,7 +43,7 @@ Public NotInheritable Class MRUCollection
             Dim result As String = _filePath
             ' Nothing or an empty value falls back to a file in the local user data folder.
             If result Is Nothing Or result = "" Then
-                result = Path.Combine(CStr(App.LocalUserAppDataPath), My.Resources.s.File_OutilsFile)
+                result = Path.Combine(Application.LocalUserAppDataPath, My.Resources.s.File_OutilsFile)
             End If
             Return result
         End Get
@@ -332,7 +332,7 @@ Public NotInheritable Class MRUCollection
     ''' </summary>
     Private Function ConvertPath(ByVal strPath As String, Optional ByVal toRelative As Boolean = True) As String
         Dim res As String = ""
-        Dim commonPathRoot As String = CStr(App.LocalUserAppDataPath)
+        Dim commonPathRoot As String = Application.LocalUserAppDataPath
         If toRelative Then
             Dim curPathParts As String() = strPath.Split("\"c)
             Dim rootParts As String() = commonPathRoot.Split("\"c)
