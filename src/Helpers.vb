@@ -10,4 +10,40 @@ Friend Module Helpers
         Return CStr(Math.Round(Val(text), digits))
     End Function
 
+    ''' <summary>
+    ''' Puts the administrator shield on a button whose action needs raised rights.
+    ''' </summary>
+    Friend Sub AddShieldIcon(button As Button)
+        button.Image = New Bitmap(SystemIcons.Shield.ToBitmap(), 16, 16)
+        button.ImageAlign = ContentAlignment.MiddleLeft
+    End Sub
+
+    ''' <summary>
+    ''' Writes a line about what the program did to its log, beside the error log.
+    ''' </summary>
+    Friend Sub LogInfo(text As String)
+        IO.File.AppendAllText(IO.Path.Combine(Application.LocalUserAppDataPath, "info.log"),
+                              String.Format("{0:u} {1}{2}", Date.Now, text, Environment.NewLine))
+    End Sub
+
+    ''' <summary>
+    ''' True when the update address (My.Settings.UpdateUrl) answers.
+    ''' </summary>
+    Friend Function IsInternetAvailable() As Boolean
+        Try
+            Using response As Net.WebResponse = Net.WebRequest.Create(My.Settings.UpdateUrl).GetResponse()
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A number of bytes in megabytes, to two decimal places.
+    ''' </summary>
+    Friend Function BytesToMegabytes(bytes As Double) As Double
+        Return Math.Round(bytes / 1048576, 2)
+    End Function
+
 End Module

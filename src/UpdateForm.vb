@@ -10,7 +10,7 @@ Public Class UpdateForm
     Public Result As Object
 
     Private Sub UpdateForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Helpers.ApplyTheme(Me)
+        Utilities.ApplyTheme(Me)
 
         CurrentVersion.Text = String.Format("v{0}.{1}.{2}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
 
@@ -29,7 +29,7 @@ Public Class UpdateForm
 
         Catch ex As Exception
 
-            Helpers.LogError("The changelog could not be loaded", ex)
+            Utilities.LogError("The changelog could not be loaded", ex)
             Dim result = MsgBox("The changelog could not be loaded.", MsgBoxStyle.Critical)
 
             Exit Sub
@@ -70,7 +70,7 @@ Public Class UpdateForm
         totalSize = Helpers.BytesToMegabytes(Double.Parse(e.TotalBytesToReceive.ToString()))
         totalBytes = Double.Parse(e.TotalBytesToReceive.ToString())
         percentage = bytesIn / totalBytes * 100
-        speed = Helpers.FormatSpeed(CLng((e.BytesReceived / downloadStopwatch.Elapsed.TotalSeconds).ToString()))
+        speed = BytesToString(CLng((e.BytesReceived / downloadStopwatch.Elapsed.TotalSeconds).ToString()))
         percent.Value = Integer.Parse(Math.Truncate(percentage).ToString())
 
         If DateTime.Now.Subtract(BytesCurrent).TotalSeconds >= 0.5 Then
@@ -97,7 +97,7 @@ Public Class UpdateForm
             End If
         Else
             If e.Error IsNot Nothing Then
-                Helpers.LogError("The update could not be downloaded", e.Error)
+                Utilities.LogError("The update could not be downloaded", e.Error)
                 Dim result = MsgBox(String.Format("The update could not be downloaded.{0}{1}Please try again later.{2}{3}Details: {4}", " ", " ", " ", " ", e.Error.Message), MsgBoxStyle.Critical)
                 Return
             End If
@@ -116,12 +116,12 @@ Public Class UpdateForm
                     Dim started = Process.Start(startInfo)
                 Catch ex As Win32Exception
                     If ex.NativeErrorCode = 1223 Then
-                        Helpers.LogError("The installation was cancelled by the user", ex)
+                        Utilities.LogError("The installation was cancelled by the user", ex)
                         Dim result = MsgBox("The installation was cancelled.", MsgBoxStyle.Exclamation)
                         Return
                     End If
                 Catch ex As Exception
-                    Helpers.LogError("The installer could not be started", ex)
+                    Utilities.LogError("The installer could not be started", ex)
                     Dim result = MsgBox("The installer could not be started. Please run it manually.", MsgBoxStyle.Critical)
                     Return
                 End Try
@@ -170,11 +170,11 @@ Public Class UpdateForm
                 browser = Process.Start(AppInfo.InstallerUrl)
                 Me.Close()
             Else
-                Dim betaBrowser = Process.Start("https://downloads.example/beta/SetupBeta.exe")
+                Dim betaBrowser = Process.Start(AppInfo.InstallerUrl)
             End If
 
         Catch Ex As Exception
-            Helpers.LogError("The browser could not be started", Ex)
+            Utilities.LogError("The browser could not be started", Ex)
 
             If AppInfo.overrideUpdating Then
                 Dim result = MsgBox(Ex.Message, MsgBoxStyle.Critical)
@@ -202,7 +202,7 @@ Public Class UpdateForm
             Dim browser = Process.Start("https://updates.example/changelog")
 
         Catch Ex As Exception
-            Helpers.LogError("The changelog page could not be opened", Ex)
+            Utilities.LogError("The changelog page could not be opened", Ex)
 
             If AppInfo.overrideUpdating Then
                 Dim result = MsgBox(Ex.Message, MsgBoxStyle.Critical)
@@ -227,7 +227,7 @@ Public Class UpdateForm
             If x < 1024 Then Return (byteCount / KB).ToString("0.00") & " kB"
             If x < 1048576 Then Return (byteCount / MB).ToString("0.00") & " MB"
             If x < 1073741824 Then Return (byteCount / MB / KB).ToString("0.00") & " GB"
-            If x < 1099511627776 Then Return (byteCount / GB / MB / KB).ToString("0.00") & " TB"
+            If x < 1099511627776 Then Return (byteCount / GB / KB).ToString("0.00") & " TB"
             Return byteCount.ToString() & " KB"
         Catch ex As Exception
             Return byteCount.ToString()
@@ -303,12 +303,10 @@ Public Class UpdateForm
                     client.Timeout = 30000
                     client.DownloadFileAsync(New Uri(AppInfo.InstallerUrl), String.Format("{0}Setup.exe", AppInfo.UpdateFolder))
                     client.Dispose()
-                    downloadStopwatch.Stop()
                 Case "zip"
                     client.Timeout = 30000
                     client.DownloadFileAsync(New Uri(AppInfo.PackageUrl), String.Format("{0}Setup.exe", AppInfo.UpdateFolder))
                     client.Dispose()
-                    downloadStopwatch.Stop()
                 Case "manual"
                     Dim answer = MessageBox.Show("The installer for this version is not available. Do you want to download it manually?", "Installer not available", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                     Select Case answer
@@ -316,7 +314,7 @@ Public Class UpdateForm
                             Try
                                 Dim browser = Process.Start(AppInfo.PackageUrl)
                             Catch ex As Exception
-                                Helpers.LogError("The download page could not be opened", ex)
+                                Utilities.LogError("The download page could not be opened", ex)
                                 MsgBox("The download page could not be opened. Please visit: " & AppInfo.PackageUrl, MsgBoxStyle.Exclamation)
                             End Try
                         Case Windows.Forms.DialogResult.No
@@ -333,13 +331,13 @@ Public Class UpdateForm
                     Select Case response.StatusCode
                         Case Net.HttpStatusCode.NotFound
                             MsgBox("The update could not be found on the server.", MsgBoxStyle.Exclamation)
-                            Helpers.LogError("Update file not found", ex)
+                            Utilities.LogError("Update file not found", ex)
                             txtDown.Visible = False
                             percent.Visible = False
                             downCancel.Visible = False
                         Case Else
                             MsgBox("The server returned an error: " & ex.ToString & " " & response.StatusCode.ToString, MsgBoxStyle.Exclamation)
-                            Helpers.LogError("Server error while downloading the update", ex)
+                            Utilities.LogError("Server error while downloading the update", ex)
                             txtDown.Visible = False
                             percent.Visible = False
                             downCancel.Visible = False
@@ -347,20 +345,20 @@ Public Class UpdateForm
 
                 Case WebExceptionStatus.Timeout
                     MsgBox("The connection to the update server timed out. Please try again later.", MsgBoxStyle.Exclamation)
-                    Helpers.LogError("Connection error while downloading the update", ex)
+                    Utilities.LogError("Connection error while downloading the update", ex)
                     txtDown.Visible = False
                     percent.Visible = False
                     downCancel.Visible = False
                     Exit Sub
                 Case WebExceptionStatus.NameResolutionFailure
                     MsgBox("The update server could not be reached. Please check your connection.", MsgBoxStyle.Exclamation)
-                    Helpers.LogError("Connection error while downloading the update", ex)
+                    Utilities.LogError("Connection error while downloading the update", ex)
                     txtDown.Visible = False
                     percent.Visible = False
                     downCancel.Visible = False
             End Select
         Catch ex As Exception
-            Helpers.LogError("Unexpected error while updating", ex)
+            Utilities.LogError("Unexpected error while updating", ex)
             Dim result = MessageBox.Show("An error has occurred: " & ex.ToString, "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
             txtDown.Visible = False
             percent.Visible = False
@@ -402,9 +400,8 @@ Public Class UpdateForm
             downloadStopwatch.Start()
 
             client.Timeout = 30000
-            client.DownloadFileAsync(New Uri("https://downloads.example/beta/SetupBeta.exe"), String.Format("{0}\SetupBeta.exe", My.Application.Info.DirectoryPath))
+            client.DownloadFileAsync(New Uri(AppInfo.InstallerUrl), String.Format("{0}\SetupBeta.exe", My.Application.Info.DirectoryPath))
             client.Dispose()
-            downloadStopwatch.Stop()
 
         Catch ex As WebException
             Select Case ex.Status
@@ -413,13 +410,13 @@ Public Class UpdateForm
                     Select Case response.StatusCode
                         Case Net.HttpStatusCode.NotFound
                             MsgBox("The update could not be found on the server.", MsgBoxStyle.Exclamation)
-                            Helpers.LogError("Update file not found", ex)
+                            Utilities.LogError("Update file not found", ex)
                             txtDown.Visible = False
                             percent.Visible = False
                             downCancel.Visible = False
                         Case Else
                             MsgBox("The server returned an error: " & ex.ToString & " " & response.StatusCode.ToString, MsgBoxStyle.Exclamation)
-                            Helpers.LogError("Server error while downloading the update", ex)
+                            Utilities.LogError("Server error while downloading the update", ex)
                             txtDown.Visible = False
                             percent.Visible = False
                             downCancel.Visible = False
@@ -427,20 +424,20 @@ Public Class UpdateForm
 
                 Case WebExceptionStatus.Timeout
                     MsgBox("The connection to the update server timed out. Please try again later.", MsgBoxStyle.Exclamation)
-                    Helpers.LogError("Connection error while downloading the update", ex)
+                    Utilities.LogError("Connection error while downloading the update", ex)
                     txtDown.Visible = False
                     percent.Visible = False
                     downCancel.Visible = False
                     Exit Sub
                 Case WebExceptionStatus.NameResolutionFailure
                     MsgBox("The update server could not be reached. Please check your connection.", MsgBoxStyle.Exclamation)
-                    Helpers.LogError("Connection error while downloading the update", ex)
+                    Utilities.LogError("Connection error while downloading the update", ex)
                     txtDown.Visible = False
                     percent.Visible = False
                     downCancel.Visible = False
             End Select
         Catch ex As Exception
-            Helpers.LogError("Unexpected error while updating", ex)
+            Utilities.LogError("Unexpected error while updating", ex)
             Dim result = MessageBox.Show("An error has occurred: " & ex.ToString, "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
             txtDown.Visible = False
             percent.Visible = False
