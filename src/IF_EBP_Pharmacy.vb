@@ -1,13 +1,13 @@
 Partial Public Class IF_EBP_Pharmacy
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Options.AppOptions.Current.EbpPharmacyEnabled = ConstantTable.GetInt32(18760) <> 0
-        Options.AppOptions.Current.Save()
+        My.Settings.EbpPharmacyEnabled = ConstantTable.GetInt32(18760) <> 0
+        My.Settings.Save()
         Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' End stops the process at once, so FormClosing and FormClosed handlers do not run.
-        Options.AppOptions.Current.EbpPharmacyEnabled = ConstantTable.GetInt32(18764) <> 0
+        My.Settings.EbpPharmacyEnabled = ConstantTable.GetInt32(18764) <> 0
         End
     End Sub
 

@@ -5,7 +5,14 @@ Imports DialogExtender
 
 Public NotInheritable Class TS
 
-    Private Declare Function PathIsRoot Lib "shlwapi" Alias "PathIsRootA" (ByVal path As String) As Long
+    ''' <summary>
+    ''' Windows' PathIsRoot (shlwapi), which can't be had here, from the framework: 1 when path is a
+    ''' root such as C:\ or \\server\share, else 0.
+    ''' </summary>
+    Private Shared Function PathIsRoot(ByVal path As String) As Long
+        Dim root As String = IO.Path.GetPathRoot(path)
+        Return If(root <> "" AndAlso root.TrimEnd("\"c, "/"c) = path.TrimEnd("\"c, "/"c), 1, 0)
+    End Function
 
     ''' <summary>
     ''' Holds the last sorted column header. While it is set, its Text starts with a two-character
@@ -26,11 +33,14 @@ Public NotInheritable Class TS
     ''' </summary>
     Dim fbd1 As New VistaFolderBrowserDialog
     Public ver As Integer
+    ''' <summary>
+    ''' The search that runs, so that Button1 can stop it.
+    ''' </summary>
+    Private thr1 As Thread
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Start is called without an argument, so folder arrives as Nothing. Do_Search reads
         ' fbd1.SelectedPath instead.
-        Dim thr1 As Thread = New Thread(AddressOf Do_Search)
         ' Button1 shows Rml("HSD") only while a search runs. It is set just before the thread
         ' starts and cleared when Do_Search finishes.
         If Button1.Text = Rml("HSD") Then
@@ -67,6 +77,7 @@ Public NotInheritable Class TS
         pb1.Minimum = 0
         lblSearch.Text = Rml("SCPRG")
         Button1.Text = Rml("HSD")
+        thr1 = New Thread(AddressOf Do_Search)
         thr1.Start()
     End Sub
 
@@ -426,10 +437,11 @@ Public NotInheritable Class TS
 
             End If
         Catch ex As Exception
-            ' Select Case True runs the first case that is True. Argument and path exceptions end
-            ' the search with no message.
+            ' Select Case True runs the first case that is True. Argument and path exceptions, and
+            ' Button1 stopping the search, end it with no message.
             Select Case True
                 Case _
+                    TypeOf ex Is ThreadAbortException,
                     TypeOf ex Is ArgumentException,
                     TypeOf ex Is ArgumentNullException,
                     TypeOf ex Is ArgumentOutOfRangeException,
@@ -439,7 +451,7 @@ Public NotInheritable Class TS
                     ' other one is logged, and Exit Sub skips the reset at the end, so the bar and
                     ' Button1 keep their running state.
                     If Not String.Equals(ex.Message, Rml("UEFNF")) Then
-                        GeneralRoutines.LogError("Heat_Seeker.vb", ex)
+                        Utilities.LogError("Heat_Seeker.vb", ex)
                         Dim out = MsgBox(Rml("DOFMSG1") & ex.Message, MsgBoxStyle.Critical)
                         Exit Sub
                     End If
@@ -447,7 +459,7 @@ Public NotInheritable Class TS
                     pb1.Style = ProgressBarStyle.Continuous
                     pb1.Value = 0
                     pb1.Minimum = 0
-                    GeneralRoutines.LogError("Heat_Seeker.vb", ex)
+                    Utilities.LogError("Heat_Seeker.vb", ex)
                     Dim out = MsgBox(Rml("DOFMSG1") & ex.Message, MsgBoxStyle.Critical)
             End Select
         End Try
@@ -470,7 +482,7 @@ Public NotInheritable Class TS
     ''' locked, this one character is dropped.
     ''' </summary>
     Private Sub TS_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
-        If App.Forms.Main.KeysLocked Then
+        If My.Settings.DisableEnterKey Then
             If e.KeyChar = ChrW(844) Then
                 e.KeyChar = ChrW(0)
             End If
@@ -494,10 +506,10 @@ Public NotInheritable Class TS
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The browser starts in the Rml("fBox") folder beside the current file when the file path
         ' begins with it. Otherwise it starts in the main folder passed through StripVSS.
-        If App.fls.Text.StartsWith(New FileInfo(App.fls.Text).DirectoryName & Rml("fBox")) Then
-            fbd1.SelectedPath = New FileInfo(App.fls.Text).DirectoryName & Rml("fBox")
+        If Common.Globals.CurrentFile.StartsWith(New FileInfo(Common.Globals.CurrentFile).DirectoryName & Rml("fBox")) Then
+            fbd1.SelectedPath = New FileInfo(Common.Globals.CurrentFile).DirectoryName & Rml("fBox")
         Else
-            fbd1.SelectedPath = StripVSS(App.MainFolder.FullName)
+            fbd1.SelectedPath = StripVSS(Common.Globals.MainFolder.FullName)
         End If
 
         ' A later search reads fbd1.SelectedPath as it stands, whatever the dialog returned.
@@ -538,7 +550,7 @@ Public NotInheritable Class TS
             lvwColumnSorter.Text = "  " & lvwColumnSorter.Text
         End If
 
-        ListView1.ListViewItemSorter = New ListViewItemComparer(e.Column,
+        ListView1.ListViewItemSorter = New ListViewColumnSorter(e.Column,
         order)
 
         Me.ListView1.Sort()
@@ -549,18 +561,18 @@ Public NotInheritable Class TS
             ' The placeholder row added when nothing matched is not opened.
             If ListView1.SelectedItems(0).Text <> Rml("NMCS") Then
                 If subfolder.Checked Then
-                    App.Forms.Main.Busy = False
+                    Common.Globals.Busy = False
 
                     ' Substring(1) drops the "\" added in front of the folder at search time.
                     Dim FName As String = ListView1.SelectedItems(0).ToolTipText.Substring(1) & "\" & ListView1.SelectedItems(0).Text
-                    App.Forms.Main.FileNameBox.Text = FName
-                    App.Forms.Main.OpenButton.PerformClick()
+                    Common.Globals.CurrentFile = FName
+                    Common.Globals.OpenFile?.Invoke()
                     Me.Close()
                 Else
-                    App.Forms.Main.Busy = False
+                    Common.Globals.Busy = False
 
-                    App.Forms.Main.FileNameBox.Text = fbd1.SelectedPath & "\" & ListView1.SelectedItems(0).Text
-                    App.Forms.Main.OpenButton.PerformClick()
+                    Common.Globals.CurrentFile = fbd1.SelectedPath & "\" & ListView1.SelectedItems(0).Text
+                    Common.Globals.OpenFile?.Invoke()
                     Me.Close()
                 End If
 
@@ -584,8 +596,8 @@ Public NotInheritable Class TS
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        GeneralRoutines.Ads(Rml("dmjrd"), Me, Rml("MC"))
-        Highlight.Create(New Rectangle(0, 0, 0, 0))
+        Utilities.ShowHelp(Rml("dmjrd"), Me, Rml("MC"))
+        Cursor.Clip = New Rectangle(0, 0, 0, 0)
     End Sub
 
     ''' <summary>
@@ -621,7 +633,7 @@ Public NotInheritable Class TS
                         pb1.Style = ProgressBarStyle.Continuous
                         pb1.Value = 0
                         pb1.Minimum = 0
-                        GeneralRoutines.LogError("Heat_Seeker.vb", ex)
+                        Utilities.LogError("Heat_Seeker.vb", ex)
                         Dim out As Object = MsgBox(Rml("DOFMSG1") & ex.Message, MsgBoxStyle.Critical)
                 End Select
             End Try

@@ -204,6 +204,17 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property EbpPharmacyEnabled() As Boolean
+            Get
+                Return CType(Me("EbpPharmacyEnabled"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("EbpPharmacyEnabled") = value
+            End Set
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _

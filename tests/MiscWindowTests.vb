@@ -1,0 +1,80 @@
+Imports System.IO
+Imports A
+
+''' <summary>
+''' The file search window (TS) and the footprint line: each job as the program builds it, and
+''' one mistake the search checks for.
+''' </summary>
+Public Class MiscWindowTests
+
+    ' A file of the kind the search reads: a data set in the search's namespace whose Data rows
+    ' hold the fields it looks through (field names as a data set writes them).
+    Private Shared Sub WriteSearchFile(path As String, text As String)
+        Dim fields = {"w", "w_x003A_rsidR", "w_x003A_rsidRPr", "w_x003A_rsidRDefault", "w_x003A_rsidP",
+                      "w_x003A_rsidRoot", "xmlns", "xmlns_x003A_as", "xmlns_x003A_sql", "diffgr_x003A_id"}
+        File.WriteAllText(path, "<Document xmlns=""www.vendor.example/TS""><Data>" &
+                          String.Concat(fields.Select(Function(n, i) String.Format("<{0}>{1}</{0}>", n, If(i = 0, text, "0")))) &
+                          "</Data></Document>")
+    End Sub
+
+    <Fact>
+    Public Sub FileSearchFindsTheFileThatHoldsTheTextAndOpensIt()
+        Dim folder = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        WriteSearchFile(Path.Combine(folder, "peach.xml"), "Peach")
+        WriteSearchFile(Path.Combine(folder, "cream.xml"), "Ripe Strawberry")
+        Common.Globals.MainFolder = New DirectoryInfo(folder)
+        Common.Globals.CurrentFile = Path.Combine(folder, "recipe.jg")
+        Using f As New TS()
+            f.Show()
+            ' The folder button opens the browser in the main folder; closing it keeps that folder.
+            Using closer As New Timer With {.Interval = 200}
+                AddHandler closer.Tick, Sub()
+                                            For Each other As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                If other IsNot f Then other.Close()
+                                            Next
+                                        End Sub
+                closer.Start()
+                f.Button2.PerformClick()
+            End Using
+            f.TextBox1.Text = "strawberry"
+            f.Button1.PerformClick()
+            Dim until = Date.Now.AddSeconds(20)
+            Do Until f.lblSearch.Text = "Search complete." OrElse Date.Now > until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.Equal({"cream.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+            Assert.Equal("Match", f.ListView1.Items(0).SubItems(1).Text)
+            Assert.Equal("Total file: 1", f.count.Text)
+            ' Picking the file hands it to the main window to open.
+            Dim opened As String = Nothing
+            Common.Globals.OpenFile = Sub() opened = Common.Globals.CurrentFile
+            f.ListView1.Items(0).Selected = True
+            Common.Globals.OpenFile = Nothing
+            Assert.Equal(folder & "\cream.xml", opened)
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub FileSearchAsksForAFolderFirst()
+        Using f As New TS()
+            f.Show()
+            f.TextBox1.Text = "strawberry"
+            Assert.Equal("Please choose the folder to search.", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FootprintLineTurnedUprightKeepsItsLength()
+        Using line As New FootprintUserControl()
+            line.Width = 150
+            line.Height = 40
+            Assert.Equal(New Drawing.Size(150, 2), line.Size)
+            line.Orientation = FootprintUserControl.FootprintOrientation.Vertical
+            Assert.Equal(New Drawing.Size(2, 150), line.Size)
+        End Using
+    End Sub
+
+End Class
