@@ -73,7 +73,7 @@ Partial Class AA
         Me.MgToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MgToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MgToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.JuiceSalesTableAdapter = New DW()
+        Me.JuiceSalesTableAdapter = New JuiceGrinder.JLSalesSetTableAdapters.JuiceSalesTableAdapter()
         Me.VistaFolderBrowserDialog1 = New DialogExtender.VistaFolderBrowserDialog()
         Me.SaveFileDialog2 = New System.Windows.Forms.SaveFileDialog()
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
@@ -470,7 +470,7 @@ Partial Class AA
         '
         'JuiceSalesTableAdapter
         '
-        Me.JuiceSalesTableAdapter.B = True
+        Me.JuiceSalesTableAdapter.ClearBeforeFill = True
         '
         'PrintForm1
         '
@@ -586,9 +586,9 @@ Partial Class AA
     Friend WithEvents RecipeNamefromMainWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents JlSales1 As JuiceGrinder.JLSalesSet
-    Friend WithEvents JuiceSalesTableAdapter1 As DW
+    Friend WithEvents JuiceSalesTableAdapter1 As JuiceGrinder.JLSalesSetTableAdapters.JuiceSalesTableAdapter
     Friend WithEvents JlSalesSet As JuiceGrinder.JLSalesSet
-    Friend WithEvents JuiceSalesTableAdapter As DW
+    Friend WithEvents JuiceSalesTableAdapter As JuiceGrinder.JLSalesSetTableAdapters.JuiceSalesTableAdapter
     Friend WithEvents VistaFolderBrowserDialog1 As DialogExtender.VistaFolderBrowserDialog
     Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip

@@ -11,7 +11,7 @@ Imports DevExpress.XtraReports.UserDesigner
 
 ''' <summary>
 ''' Archived sales list bound to JlSales1.JuiceSales. The data comes from JuiceSales.vdb5 under
-''' AM.UOA or OQ.NFA depending on OQ.LFA, and is reloaded on a timer.
+''' Common.Globals.DataFolder or OQ.NFA depending on OQ.LFA, and is reloaded on a timer.
 ''' </summary>
 Public NotInheritable Class AA
 
@@ -24,7 +24,7 @@ Public NotInheritable Class AA
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\license.lic"), CStr(My.Forms.OQ.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.OQ.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
@@ -42,7 +42,7 @@ Public NotInheritable Class AA
 
         Try
             If Not ReadOnlyMode Then
-                JuiceSalesTableAdapter.O(JlSales1.JuiceSales)
+                JuiceSalesTableAdapter.Update(JlSales1.JuiceSales)
             End If
         Catch ex As DBConcurrencyException
             MsgBox(strUnableToSaveData + vbNewLine + ex.Message(), MsgBoxStyle.OkOnly)
@@ -54,8 +54,8 @@ Public NotInheritable Class AA
     Private Sub ArchivedSalesList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Saved on every close and read back at load, so column order, widths and grouping persist
         ' between sessions.
-        grid.MainView.SaveLayoutToXml(CStr(AM.UOA & "\Datasets\ArchivedSchema.dat"))
-        JuiceSalesTableAdapter.J.Close()
+        grid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\Datasets\ArchivedSchema.dat"))
+        JuiceSalesTableAdapter.Connection.Close()
     End Sub
 
     Private Sub ArchivedSalesList_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
@@ -75,11 +75,13 @@ Public NotInheritable Class AA
         Me.CancelButton = Button5
         ReadOnlyMode = IsArchiveReadOnly()
 
-        ' LFA 1 reads the file under AM.UOA, and 2 and 3 read the one under OQ.NFA. Any other
-        ' value skips this check and the connection setup below.
+        ' LFA 1 reads the file under Common.Globals.DataFolder, made from the shipped schema the
+        ' first time, and 2 and 3 read the one under OQ.NFA. Any other value skips this check and
+        ' the connection setup below.
         Select Case My.Forms.OQ.LFA
             Case 1
-                If Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\JuiceSales.vdb5")) Then
+                DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceSales.vdb5")
+                If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5")) Then
                     MsgBox(strViewOnlyAccessMessage, vbExclamation + vbOKOnly)
                     Me.Close()
                     Exit Sub
@@ -101,17 +103,17 @@ Public NotInheritable Class AA
         Try
             Select Case My.Forms.OQ.LFA
                 Case 1
-                    JuiceSalesTableAdapter.J.ConnectionString = CStr("Data Source=" & AM.UOA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite")
-                    JuiceSalesTableAdapter.V(JlSales1.JuiceSales)
+                    JuiceSalesTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite")
+                    JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                 Case 2
-                    JuiceSalesTableAdapter.J.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
-                    JuiceSalesTableAdapter.V(JlSales1.JuiceSales)
+                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
+                    JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                 Case 3
                     ' Level 3 opens the file NonexclusiveReadOnly and locks the grid and commit
                     ' controls. Unlike the ReadOnlyMode block below, it leaves Button1 and Button2
                     ' enabled.
-                    JuiceSalesTableAdapter.J.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadOnly"
-                    JuiceSalesTableAdapter.V(JlSales1.JuiceSales)
+                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadOnly"
+                    JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                     GridView1.OptionsBehavior.AllowAddRows = DefaultBoolean.False
                     GridView1.OptionsBehavior.AllowDeleteRows = DefaultBoolean.False
                     GridView1.OptionsBehavior.Editable = False
@@ -152,7 +154,7 @@ Public NotInheritable Class AA
         Try
             ' A missing or unreadable layout file, as on first run, is ignored and the designer
             ' layout is kept. FormClosing writes this file.
-            grid.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\Datasets\ArchivedSchema.dat"))
+            grid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\Datasets\ArchivedSchema.dat"))
         Catch ex As Exception
         End Try
 
@@ -185,7 +187,7 @@ Public NotInheritable Class AA
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\license.lic"), CStr(My.Forms.OQ.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.OQ.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
@@ -233,7 +235,7 @@ Public NotInheritable Class AA
             If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
                 VistaFolderBrowserDialog1.SelectedPath = My.Forms.OQ.NFA
             Else
-                VistaFolderBrowserDialog1.SelectedPath = CStr(AM.UOA)
+                VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
             End If
 
             Dim result As System.Windows.Forms.DialogResult = VistaFolderBrowserDialog1.ShowDialog()
@@ -244,7 +246,7 @@ Public NotInheritable Class AA
                         ' replaced with no further prompt.
                         My.Computer.FileSystem.CopyFile(My.Forms.OQ.NFA & "\JuiceSales.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     Else
-                        My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\JuiceSales.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
+                        My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     End If
                 Catch ex As Exception
                     OV.QA("Backup database", ex)
@@ -263,7 +265,7 @@ Public NotInheritable Class AA
                 If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
                     conOverload.PackDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5")
                 Else
-                    conOverload.PackDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"))
+                    conOverload.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
                 End If
             End Using
         Catch ex As Exception
@@ -288,7 +290,7 @@ Public NotInheritable Class AA
                     If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
                         conOverload.RepairDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5")
                     Else
-                        conOverload.RepairDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"))
+                        conOverload.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
                     End If
                 End Using
             Catch ex As Exception
@@ -305,7 +307,7 @@ Public NotInheritable Class AA
         Dim schema As IVistaDBDatabase = Nothing
         Dim oldFileName As String = SaveFileDialog2.FileName
         Dim xmlfilename As String = SaveFileDialog2.FileName
-        SaveFileDialog2.InitialDirectory = CStr(AM.UOA)
+        SaveFileDialog2.InitialDirectory = CStr(Common.Globals.DataFolder)
         Dim resp As System.Windows.Forms.DialogResult = SaveFileDialog2.ShowDialog()
         If resp = System.Windows.Forms.DialogResult.OK Then
             xmlfilename = SaveFileDialog2.FileName
@@ -315,7 +317,7 @@ Public NotInheritable Class AA
                     ' That error goes to the catch.
                     schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5", VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 Else
-                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"), VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
+                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 End If
 
                 ' The transfer list is rebuilt each time from every table name, so the XML holds
@@ -473,10 +475,10 @@ Public NotInheritable Class AA
         Try
             Me.Cursor = Cursors.WaitCursor
             If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                ' LFA 0 or 1 reads SalesList.doc from AM.UOA, and any other value reads it from
+                ' LFA 0 or 1 reads SalesList.doc from Common.Globals.DataFolder, and any other value reads it from
                 ' OQ.NFA.
                 If My.Forms.OQ.LFA = 0 Or My.Forms.OQ.LFA = 1 Then
-                    doc = wordApp.Documents.Open(AM.UOA & "\SalesList.doc")
+                    doc = wordApp.Documents.Open(Common.Globals.DataFolder & "\SalesList.doc")
                 Else
                     doc = wordApp.Documents.Open(My.Forms.OQ.NFA & "\SalesList.doc")
                 End If
@@ -537,7 +539,7 @@ Public NotInheritable Class AA
 
     Private Sub NetworkUpdateDataset_DoWork(sender As Object, e As DoWorkEventArgs) Handles NetworkUpdateDataset.DoWork
         Try
-            JuiceSalesTableAdapter.V(JlSales1.JuiceSales)
+            JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
             grid.RefreshDataSource()
             grid.Refresh()
         Catch ex As Exception

@@ -16,6 +16,22 @@ Namespace Common
         ''' <summary>The record that the side windows show and print.</summary>
         Friend Shared ReadOnly CurrentRecord As New RecordValues()
 
+        Private Shared _dataFolder As String
+        ''' <summary>
+        ''' The program's local data folder (also named AM.UOA, InventoryDataFolder, DataFolder,
+        ''' ModGlobal.DataPath), ending in a folder separator so that both Folder &amp; "File" and
+        ''' Folder &amp; "\File" name a file in it. Unless set, the user's local application data folder.
+        ''' </summary>
+        Friend Shared Property DataFolder As String
+            Get
+                If _dataFolder Is Nothing Then _dataFolder = Application.LocalUserAppDataPath & IO.Path.DirectorySeparatorChar
+                Return _dataFolder
+            End Get
+            Set(value As String)
+                _dataFolder = value
+            End Set
+        End Property
+
     End Class
 
     ''' <summary>

@@ -28,12 +28,12 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                     Me.Close()
                     Exit Sub
                 End If
-            ElseIf Not My.Computer.FileSystem.FileExists(CStr(InventoryDataFolder & "\InvDB.vdb5")) Then
+            ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
                 MsgBox("The inventory database could not be found.", MsgBoxStyle.Exclamation)
                 Me.Close()
                 Exit Sub
             End If
-        ElseIf Not My.Computer.FileSystem.FileExists(CStr(InventoryDataFolder & "\InvDB.vdb5")) Then
+        ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
             MsgBox("The inventory database could not be found.", MsgBoxStyle.Exclamation)
             Me.Close()
             Exit Sub
@@ -43,7 +43,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
             If My.Application.SI.IsEmbedded Then
                 Select Case My.Application.SI.ProductTableMode
                     Case 1
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & InventoryDataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 2
                         IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Application.SI.DatabaseFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite"
@@ -54,7 +54,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                 End Select
             Else
-                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & InventoryDataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
+                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
                 IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
             End If
         Catch ex As Exception

@@ -10,7 +10,7 @@ Public NotInheritable Class UW
 
     Private _updateOrder As BW
 
-    Private _connection As DW
+    Private _connection As Global.JuiceGrinder.JLSalesSetTableAdapters.JuiceSalesTableAdapter
 
     Private _backupDataSetBeforeUpdate As Boolean
 
@@ -36,7 +36,7 @@ Public NotInheritable Class UW
      Global.System.ComponentModel.EditorAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerPropertyEditor, "& _ 
         "Microsoft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f"& _ 
         "11d50a3a", "System.Drawing.Design.UITypeEditor")>  _
-    Public Property Connection() As DW
+    Public Property Connection() As Global.JuiceGrinder.JLSalesSetTableAdapters.JuiceSalesTableAdapter
         Get
             Return Me._connection
         End Get
@@ -65,8 +65,8 @@ Public NotInheritable Class UW
                 Return Me._transaction
             End If
             If (Not (Me.Connection) Is Nothing) Then
-                If (Not (Me.Connection.J) Is Nothing) Then
-                    Return Me.Connection.J
+                If (Not (Me.Connection.Connection) Is Nothing) Then
+                    Return Me.Connection.Connection
                 End If
             End If
             Return Nothing
@@ -96,11 +96,11 @@ Public NotInheritable Class UW
         Dim count As Integer
         count = 0
         If (Not (Me.Connection) Is Nothing) Then
-            Dim updatedRows() As Global.System.Data.DataRow = dataSet.SalesRecord.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+            Dim updatedRows() As Global.System.Data.DataRow = dataSet.JuiceSales.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
             updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
             If (Not (updatedRows) Is Nothing) Then
                 If (0 < updatedRows.Length) Then
-                    count = (count + Me.Connection.O(updatedRows))
+                    count = (count + Me.Connection.Update(updatedRows))
                     allChangedRows.AddRange(updatedRows)
                 End If
             End If
@@ -114,10 +114,10 @@ Public NotInheritable Class UW
         Dim count As Integer
         count = 0
         If (Not (Me.Connection) Is Nothing) Then
-            Dim deletedRows() As Global.System.Data.DataRow = dataSet.SalesRecord.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+            Dim deletedRows() As Global.System.Data.DataRow = dataSet.JuiceSales.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
             If (Not (deletedRows) Is Nothing) Then
                 If (0 < deletedRows.Length) Then
-                    count = (count + Me.Connection.O(deletedRows))
+                    count = (count + Me.Connection.Update(deletedRows))
                     allChangedRows.AddRange(deletedRows)
                 End If
             End If
@@ -131,10 +131,10 @@ Public NotInheritable Class UW
         Dim count As Integer
         count = 0
         If (Not (Me.Connection) Is Nothing) Then
-            Dim addedRows() As Global.System.Data.DataRow = dataSet.SalesRecord.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+            Dim addedRows() As Global.System.Data.DataRow = dataSet.JuiceSales.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
             If (Not (addedRows) Is Nothing) Then
                 If (0 < addedRows.Length) Then
-                    count = (count + Me.Connection.O(addedRows))
+                    count = (count + Me.Connection.Update(addedRows))
                     allAddedRows.AddRange(addedRows)
                 End If
             End If
@@ -179,7 +179,7 @@ Public NotInheritable Class UW
             Return 0
         End If
         If (Not (Me.Connection) Is Nothing) Then
-            If (Me.MatchTableAdapterConnection(Me.Connection.J) = false) Then
+            If (Me.MatchTableAdapterConnection(Me.Connection.Connection) = false) Then
                 Throw New Global.System.ArgumentException("TableAdapterManager.UpdateAll requires all child update adapters to u"& _ 
                         "se the same transaction. Set the Transaction property on each child adapter with"& _ 
                         " the value from this.Connection.Transaction")
@@ -220,12 +220,12 @@ Public NotInheritable Class UW
             '---- Prepare for update -----------
             '
             If (Not (Me.Connection) Is Nothing) Then
-                revertConnections.Add(Me.Connection, Me.Connection.J)
-                Me.Connection.J = CType(workConnection,Global.VistaDB.Provider.VistaDBConnection)
-                Me.Connection.Y = CType(workTransaction,Global.VistaDB.Provider.VistaDBTransaction)
-                If Me.Connection.I.AcceptChangesDuringUpdate Then
-                    Me.Connection.I.AcceptChangesDuringUpdate = false
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me.Connection.I)
+                revertConnections.Add(Me.Connection, Me.Connection.Connection)
+                Me.Connection.Connection = CType(workConnection,Global.VistaDB.Provider.VistaDBConnection)
+                Me.Connection.Transaction = CType(workTransaction,Global.VistaDB.Provider.VistaDBTransaction)
+                If Me.Connection.Adapter.AcceptChangesDuringUpdate Then
+                    Me.Connection.Adapter.AcceptChangesDuringUpdate = false
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me.Connection.Adapter)
                 End If
             End If
             '
@@ -288,8 +288,8 @@ Public NotInheritable Class UW
                 workConnection.Close
             End If
             If (Not (Me.Connection) Is Nothing) Then
-                Me.Connection.J = CType(revertConnections(Me.Connection),Global.VistaDB.Provider.VistaDBConnection)
-                Me.Connection.Y = Nothing
+                Me.Connection.Connection = CType(revertConnections(Me.Connection),Global.VistaDB.Provider.VistaDBConnection)
+                Me.Connection.Transaction = Nothing
             End If
             If (0 < adaptersWithAcceptChangesDuringUpdate.Count) Then
                 Dim adapters((adaptersWithAcceptChangesDuringUpdate.Count) - 1) As Global.System.Data.Common.DataAdapter

@@ -1,3 +1,4 @@
+Namespace Global.JuiceGrinder.JLDataSetTableAdapters
 '''<summary>
 '''Represents a sealed class of type-safe DataAdapters and other objects
 '''</summary>
@@ -7,7 +8,7 @@
  Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner" & _
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-Public NotInheritable Class WS
+Public NotInheritable Class JuiceCostsTableAdapter
     Inherits Global.System.ComponentModel.Component
 
     Private WithEvents _adapter As Global.VistaDB.Provider.VistaDBDataAdapter
@@ -508,7 +509,7 @@ Public NotInheritable Class WS
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitConnection()
         Me._connection = New Global.VistaDB.Provider.VistaDBConnection()
-        Me._connection.ConnectionString = "Data Source=""""" & Globals.DataFolder & "Juice.vdb5"""""
+        Me._connection.ConnectionString = "Data Source=""""" & Global.A.Common.Globals.DataFolder & "Juice.vdb5"""""
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -577,3 +578,4 @@ Public NotInheritable Class WS
     End Function
 
 End Class
+End Namespace

@@ -18,8 +18,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' connections.
     ''' </summary>
     Private Sub WarningScreenWithTextEntry_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.grid.MainView.SaveLayoutToXml(CStr(GlobalvoTiables.DataFolder & "\BatchListGridView.xml"))
-        Me.grid2.MainView.SaveLayoutToXml(CStr(GlobalvoTiables.DataFolder & "\BatchCostGridView.xml"))
+        Me.grid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\BatchListGridView.xml"))
+        Me.grid2.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\BatchCostGridView.xml"))
         Me.JuiceCostsTableAdapter.Connection.Close()
         Me.JuiceDataTableAdapter.Connection.Close()
     End Sub
@@ -58,12 +58,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' ViewOnly is declared Object but is tested as a Boolean later, through late binding.
         ViewOnly = GlobalvoTiables.ReadOnlyAccess
 
-        ' Mode 1 uses JuiceLedger.vdb5 in the local data folder. Modes 2 and 3 use
-        ' MainWindow.DatabasePath; mode 3 opens that file read-only. Close is followed by Return
-        ' so no Fill is attempted against a missing file.
+        ' Mode 1 uses JuiceLedger.vdb5 in the local data folder, made from the shipped schema the
+        ' first time. Modes 2 and 3 use MainWindow.DatabasePath; mode 3 opens that file read-only.
+        ' Close is followed by Return so no Fill is attempted against a missing file.
         Select Case MainWindow.DatabaseMode
             Case 1
-                If Not My.Computer.FileSystem.FileExists(CStr(GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5")) Then
+                DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceLedger.vdb5")
+                If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5")) Then
                     MsgBox("The database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
@@ -87,8 +88,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 Case 1
                     ' Both adapters point at the same file but keep separate connections, so each
                     ' connection string must be set before its own Fill.
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = CStr("Data Source=" & GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = CStr("Data Source=" & GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
                     Dim dataRowsLocal As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsLocal As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                 Case 2
@@ -146,8 +147,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' The layout files are written on FormClosing. On a first run they don't exist yet, and
         ' the empty Catch lets the designer layout stand.
         Try
-            Me.grid.MainView.RestoreLayoutFromXml(CStr(GlobalvoTiables.DataFolder & "\BatchListGridView.xml"))
-            Me.grid2.MainView.RestoreLayoutFromXml(CStr(GlobalvoTiables.DataFolder & "\BatchCostGridView.xml"))
+            Me.grid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\BatchListGridView.xml"))
+            Me.grid2.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\BatchCostGridView.xml"))
         Catch ex As Exception
         End Try
 
@@ -176,7 +177,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' cost edits need btnSave2.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(GlobalvoTiables.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -204,7 +205,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as btnSave_Click, but it writes only JuiceCosts.
     ''' </summary>
     Private Sub btnSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(GlobalvoTiables.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -373,7 +374,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
             VistaFolderBrowserDialog1.SelectedPath = MainWindow.DatabasePath
         Else
-            VistaFolderBrowserDialog1.SelectedPath = CStr(GlobalvoTiables.DataFolder)
+            VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
         End If
 
         Dim folderResult As DialogResult = VistaFolderBrowserDialog1.ShowDialog()
@@ -382,7 +383,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
                     My.Computer.FileSystem.CopyFile(MainWindow.DatabasePath & "\JuiceLedger.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 Else
-                    My.Computer.FileSystem.CopyFile(CStr(GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
+                    My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 End If
             Catch genEx As Exception
                 OurStupidWaytoOUTLOOKemail("Database backup error", genEx)
@@ -401,7 +402,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
                     connection.PackDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5")
                 Else
-                    connection.PackDatabase(CStr(GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5"))
+                    connection.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
                 End If
             End Using
         Catch genEx As Exception
@@ -427,7 +428,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
                         connection.RepairDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5")
                     Else
-                        connection.RepairDatabase(CStr(GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5"))
+                        connection.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
                     End If
                 End Using
             Catch genEx As Exception
@@ -456,7 +457,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
             SaveFileDialog2.FileName = MainWindow.DatabasePath
         Else
-            SaveFileDialog2.FileName = CStr(GlobalvoTiables.DataFolder)
+            SaveFileDialog2.FileName = CStr(Common.Globals.DataFolder)
         End If
         Dim result As DialogResult = SaveFileDialog2.ShowDialog()
         If result = DialogResult.OK Then
@@ -464,7 +465,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
                     database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5", VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 Else
-                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(GlobalvoTiables.DataFolder & "\JuiceLedger.vdb5"), VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
+                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 End If
                 database.ClearXmlTransferList()
                 For Each tableName As String In database.GetTableNames()
@@ -502,7 +503,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' instance.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(GlobalvoTiables.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -533,7 +534,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as Button2_Click, but for EnterCostScreen.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(GlobalvoTiables.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then

@@ -60,8 +60,8 @@ Public NotInheritable Class _
                 Return Me._connection
             End If
             If (Not (Me._suppliersTableAdapter) Is Nothing) Then
-                If (Not (Me._suppliersTableAdapter.J) Is Nothing) Then
-                    Return Me._suppliersTableAdapter.J
+                If (Not (Me._suppliersTableAdapter.Connection) Is Nothing) Then
+                    Return Me._suppliersTableAdapter.Connection
                 End If
             End If
             Return Nothing
@@ -95,7 +95,7 @@ Public NotInheritable Class _
 
             If (Not (changedRows) Is Nothing) Then
                 If (0 < changedRows.Length) Then
-                    result = (result + Me._suppliersTableAdapter.O(changedRows))
+                    result = (result + Me._suppliersTableAdapter.Update(changedRows))
                     allChangedRows.AddRange(changedRows)
 
                 End If
@@ -114,7 +114,7 @@ Public NotInheritable Class _
             Dim addedRows() As Global.System.Data.DataRow = (dataSet.Suppliers.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added))
             If (Not (addedRows) Is Nothing) Then
                 If (0 < addedRows.Length) Then
-                    result = (result + Me._suppliersTableAdapter.O(addedRows))
+                    result = (result + Me._suppliersTableAdapter.Update(addedRows))
                     allAddedRows.AddRange(addedRows)
 
                 End If
@@ -133,7 +133,7 @@ Public NotInheritable Class _
             Dim deletedRows() As Global.System.Data.DataRow = (dataSet.Suppliers.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted))
             If (Not (deletedRows) Is Nothing) Then
                 If (0 < deletedRows.Length) Then
-                    result = (result + Me._suppliersTableAdapter.O(deletedRows))
+                    result = (result + Me._suppliersTableAdapter.Update(deletedRows))
                     allChangedRows.AddRange(deletedRows)
 
                 End If
@@ -182,7 +182,7 @@ Public NotInheritable Class _
             Return 0
         End If
         If (Not (Me._suppliersTableAdapter) Is Nothing) Then
-            If (Me.CheckIfOKToUpdate(Me._suppliersTableAdapter.J) = False) Then
+            If (Me.CheckIfOKToUpdate(Me._suppliersTableAdapter.Connection) = False) Then
                 Throw New Global.System.ArgumentException("The connectionstring for the data controllers don't match the one in the DataBaseIma" & _
                         "ge provided to the method.")
             End If
@@ -216,12 +216,12 @@ Public NotInheritable Class _
         End If
         Try
             If (Not (Me._suppliersTableAdapter) Is Nothing) Then
-                adaptersWithAcceptChangesDuringUpdate.Add(Me._suppliersTableAdapter, Me._suppliersTableAdapter.J)
-                Me._suppliersTableAdapter.J = iTheConnection
-                Me._suppliersTableAdapter.Y = iTheTransaction
-                If Me._suppliersTableAdapter.I.AcceptChangesDuringUpdate Then
-                    Me._suppliersTableAdapter.I.AcceptChangesDuringUpdate = False
-                    Call allAdapters.Add(Me._suppliersTableAdapter.I)
+                adaptersWithAcceptChangesDuringUpdate.Add(Me._suppliersTableAdapter, Me._suppliersTableAdapter.Connection)
+                Me._suppliersTableAdapter.Connection = iTheConnection
+                Me._suppliersTableAdapter.Transaction = iTheTransaction
+                If Me._suppliersTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                    Me._suppliersTableAdapter.Adapter.AcceptChangesDuringUpdate = False
+                    Call allAdapters.Add(Me._suppliersTableAdapter.Adapter)
                 End If
             End If
             If (Me.O = EM.TM.C) Then
@@ -280,8 +280,8 @@ Public NotInheritable Class _
                 Call iTheConnection.Close
             End If
             If (Not (Me._suppliersTableAdapter) Is Nothing) Then
-                Me._suppliersTableAdapter.J = adaptersWithAcceptChangesDuringUpdate(Me._suppliersTableAdapter)
-                Me._suppliersTableAdapter.Y = Nothing
+                Me._suppliersTableAdapter.Connection = adaptersWithAcceptChangesDuringUpdate(Me._suppliersTableAdapter)
+                Me._suppliersTableAdapter.Transaction = Nothing
             End If
             If (0 < allAdapters.Count) Then
                 Dim adapters((allAdapters.Count) - 1) As Global.System.Data.Common.DataAdapter

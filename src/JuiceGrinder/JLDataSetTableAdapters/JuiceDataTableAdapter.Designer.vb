@@ -125,20 +125,20 @@ Namespace Global.JuiceGrinder.JLDataSetTableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "Juice"
             tableMapping.DataSetTable = "JuiceData"
-            tableMapping.ColumnMappings.Add("Deleted", "Deleted")
-            tableMapping.ColumnMappings.Add("Version", "Version")
-            tableMapping.ColumnMappings.Add("Creation_Date", "Creation_Date")
-            tableMapping.ColumnMappings.Add("MUserId", "MUserId")
-            tableMapping.ColumnMappings.Add("MUserName", "MUserName")
-            tableMapping.ColumnMappings.Add("MComputerName", "MComputerName")
-            tableMapping.ColumnMappings.Add("ValidationCode", "ValidationCode")
-            tableMapping.ColumnMappings.Add("DownloadCode", "DownloadCode")
-            tableMapping.ColumnMappings.Add("FirstName", "FirstName")
-            tableMapping.ColumnMappings.Add("LastName", "LastName")
-            tableMapping.ColumnMappings.Add("Email", "Email")
-            tableMapping.ColumnMappings.Add("Company", "Company")
-            tableMapping.ColumnMappings.Add("IsRegistered", "IsRegistered")
-            tableMapping.ColumnMappings.Add("Id", "Id")
+            tableMapping.ColumnMappings.Add("Deleted", "Batch_Number")
+            tableMapping.ColumnMappings.Add("Version", "Flavor_Name")
+            tableMapping.ColumnMappings.Add("Creation_Date", "Date_Created")
+            tableMapping.ColumnMappings.Add("MUserId", "Batch_Quantity")
+            tableMapping.ColumnMappings.Add("MUserName", "Total_Bottles")
+            tableMapping.ColumnMappings.Add("MComputerName", "Mixing_Employee")
+            tableMapping.ColumnMappings.Add("ValidationCode", "Check_Employee")
+            tableMapping.ColumnMappings.Add("DownloadCode", "Nic_Batch")
+            tableMapping.ColumnMappings.Add("FirstName", "PG_VG_Batch")
+            tableMapping.ColumnMappings.Add("LastName", "Wat_Vod_PGA_Batch")
+            tableMapping.ColumnMappings.Add("Email", "Flavorings_Batch")
+            tableMapping.ColumnMappings.Add("Company", "Notes")
+            tableMapping.ColumnMappings.Add("IsRegistered", "Destroyed")
+            tableMapping.ColumnMappings.Add("Id", "ID")
             Me._adapter.TableMappings.AddRange(New Global.System.Data.Common.DataTableMapping() {tableMapping})
             Me._adapter.DeleteCommand = New Global.VistaDB.Provider.VistaDBCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -687,7 +687,7 @@ Namespace Global.JuiceGrinder.JLDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.VistaDB.Provider.VistaDBConnection
-            Me._connection.ConnectionString = CStr("Data Source=" & Globals.DatabasePath & ";Open Mode=NonexclusiveReadWrite")
+            Me._connection.ConnectionString = CStr("Data Source=" & Global.A.Common.Globals.DataFolder & "JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

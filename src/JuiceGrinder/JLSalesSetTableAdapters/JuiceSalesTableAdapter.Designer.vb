@@ -134,12 +134,12 @@ Namespace Global.JuiceGrinder.JLSalesSetTableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "JuiceSales"
-            tableMapping.ColumnMappings.Add("Counter", "Counter")
-            tableMapping.ColumnMappings.Add("DayAndDate", "DayAndDate")
-            tableMapping.ColumnMappings.Add("Cups_Sold", "Cups_Sold")
-            tableMapping.ColumnMappings.Add("Juice_Sold", "Juice_Sold")
-            tableMapping.ColumnMappings.Add("Juice_Left", "Juice_Left")
-            tableMapping.ColumnMappings.Add("Cost", "Cost")
+            tableMapping.ColumnMappings.Add("Counter", "ID")
+            tableMapping.ColumnMappings.Add("DayAndDate", "Flavor_Name")
+            tableMapping.ColumnMappings.Add("Cups_Sold", "Nic_Level")
+            tableMapping.ColumnMappings.Add("Juice_Sold", "Batch_Number")
+            tableMapping.ColumnMappings.Add("Juice_Left", "_Date_Time")
+            tableMapping.ColumnMappings.Add("Cost", "Sold_By")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.VistaDB.Provider.VistaDBCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -389,7 +389,7 @@ Namespace Global.JuiceGrinder.JLSalesSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.VistaDB.Provider.VistaDBConnection
-            Me._connection.ConnectionString = "Data Source=" & MainModule.DataPath & "\Juice Grinder Database.vdb5"
+            Me._connection.ConnectionString = "Data Source=" & Global.A.Common.Globals.DataFolder & "\Juice Grinder Database.vdb5"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
