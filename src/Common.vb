@@ -43,3 +43,36 @@ Namespace Common
     End Class
 
 End Namespace
+
+Namespace Common
+
+    Partial Friend NotInheritable Class Globals
+        ''' <summary>The record the main window shows, whose values the graph window YQ plots.</summary>
+        Friend Shared CurrentRecord As New RecordValues()
+        ''' <summary>Whether the Step Motor window SM saves its chart as a picture when it opens.</summary>
+        Friend Shared ChartAutoSave As Boolean
+        ''' <summary>Whether SM's saving on open writes both of its charts, not only the first.</summary>
+        Friend Shared ChartSaveBoth As Boolean
+    End Class
+
+    ''' <summary>
+    ''' The values of one record, as the text the main window shows them in.
+    ''' </summary>
+    Friend NotInheritable Class RecordValues
+        Public Property Value1 As String = ""
+        Public Property Value2 As String = ""
+        Public Property Value3 As String = ""
+        Public Property Value4 As String = ""
+        Public Property Value5 As String = ""
+        Public Property Value6 As String = ""
+        Public Property Value7 As String = ""
+        Public Property Value8 As String = ""
+        Public Property Value9 As String = ""
+        Public Property Value10 As String = ""
+        Public Property Value11 As String = ""
+        Public Property Value12 As String = ""
+        Public Property Value13 As String = ""
+        Public Property Value14 As String = ""
+    End Class
+
+End Namespace

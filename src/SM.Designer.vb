@@ -95,7 +95,7 @@ Partial Class SM
         Me.RadioButton1.Size = New System.Drawing.Size(120, 24)
         Me.RadioButton1.TabIndex = 16
         Me.RadioButton1.TabStop = True
-        Me.RadioButton1.Text = "Step Data"
+        Me.RadioButton1.Text = "Stall Data"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -106,7 +106,7 @@ Partial Class SM
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(120, 24)
         Me.RadioButton2.TabIndex = 17
-        Me.RadioButton2.Text = "Stall Data"
+        Me.RadioButton2.Text = "Step Data"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'OtherChart

@@ -68,9 +68,9 @@ Public NotInheritable Class SM
             Chart.ChartArea.AxisX.Visible = False
         Catch ex As Exception
             ' The error is logged and reported here, and loading goes on to chart 2.
-            ErrorsAndLogs.SMI("Error plotting Step Motor Chart 1", ex)
+            Utilities.LogError("Error plotting Step Motor Chart 1", ex)
             Dim msgResult As MsgBoxResult = MsgBox("There was a problem plotting the chart." + vbCrLf + vbCrLf +
-                   "Error Message:  " + ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, AppGlobals.ProgramTitle)
+                   "Error Message:  " + ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Application.ProductName)
         End Try
 
         'Set Chart 2 Up Properly
@@ -141,14 +141,14 @@ Public NotInheritable Class SM
                 alp.PointIndex = 0
             Next
         Catch ex As Exception
-            ErrorsAndLogs.SMI("Error plotting Step Motor Chart 2", ex)
+            Utilities.LogError("Error plotting Step Motor Chart 2", ex)
             Dim msgResult As MsgBoxResult = MsgBox("There was a problem plotting the chart." + vbCrLf + vbCrLf +
-                   "Error Message:  " + ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, AppGlobals.ProgramTitle)
+                   "Error Message:  " + ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Application.ProductName)
         End Try
 
-        If ChartExport.AutoSave Then
+        If Common.Globals.ChartAutoSave Then
             Try
-                If ChartExport.SaveBoth Then
+                If Common.Globals.ChartSaveBoth Then
                     ' The fixed file names under Documents are reused on every run. Only SaveBoth
                     ' writes chart 2, at 1000x750; otherwise chart 1 is saved at its own size.
                     Chart.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\StepMotorChart1.png", ImageFormat.Png, New Size(1000, 750))
@@ -193,17 +193,17 @@ Public NotInheritable Class SM
                 Try
                     Chart.SaveImage(SaveFileDialog1.FileName, ImageFormat.Png)
                 Catch ex As Exception
-                    ErrorsAndLogs.SMI("Error exporting Step Motor Chart 1", ex)
+                    Utilities.LogError("Error exporting Step Motor Chart 1", ex)
                     Dim saveagain = MsgBox("There was an unexpected error." + vbCrLf + vbCrLf +
-                                           "Error Message:  " + ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, AppGlobals.ProgramTitle)
+                                           "Error Message:  " + ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Application.ProductName)
                 End Try
             Else
                 Try
                     OtherChart.SaveImage(SaveFileDialog1.FileName, ImageFormat.Png)
                 Catch ex As Exception
-                    ErrorsAndLogs.SMI("Error exporting Step Motor Chart 2", ex)
+                    Utilities.LogError("Error exporting Step Motor Chart 2", ex)
                     Dim saveagain = MsgBox("There was an unexpected error." + vbCrLf + vbCrLf +
-                                           "Error Message:  " + ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, AppGlobals.ProgramTitle)
+                                           "Error Message:  " + ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Application.ProductName)
                 End Try
             End If
         End If
@@ -216,7 +216,7 @@ Public NotInheritable Class SM
     Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
         Chart.Hide()
         OtherChart.Show()
-        ' A ticked grid box keeps OtherChart hidden. RadioButton1's handler has no such test.
+        ' A ticked grid box keeps the chart hidden.
         If CheckBox1.Checked Then
             OtherChart.Visible = False
         End If
@@ -225,11 +225,14 @@ Public NotInheritable Class SM
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         Chart.Show()
         OtherChart.Hide()
+        If CheckBox1.Checked Then
+            Chart.Visible = False
+        End If
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
-        ' Each branch acts only on a chart that is visible when the box changes.
-        If Chart.Visible Then
+        ' Each branch acts on the chart that its radio button selects.
+        If RadioButton1.Checked Then
             If CheckBox1.Checked Then
                 Chart.Visible = False
             Else
@@ -237,7 +240,7 @@ Public NotInheritable Class SM
             End If
         End If
 
-        If OtherChart.Visible Then
+        If RadioButton2.Checked Then
             If CheckBox1.Checked Then
                 OtherChart.Visible = False
                 Return
@@ -248,11 +251,11 @@ Public NotInheritable Class SM
 
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        ErrorsAndLogs.SMIMessage("LinkClicked", Me, "Showing About screen")
-        AboutScreen.ShowAbout(New Rectangle(0, 0, 450, 300))
+        Utilities.ShowHelp("LinkClicked", Me, "Showing About screen")
+        Cursor.Clip = New Rectangle(0, 0, 450, 300)
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
     End Sub
 
     ''' <summary>
