@@ -13,8 +13,6 @@ Namespace Common
         Friend Shared Database As New DataSet()
         ''' <summary>Whether a comma typed in a number is taken as its decimal point.</summary>
         Friend Shared CommaAsDecimal As Boolean
-        ''' <summary>The record that the side windows show and print.</summary>
-        Friend Shared ReadOnly CurrentRecord As New RecordValues()
 
         Private Shared _dataFolder As String
         ''' <summary>
@@ -60,24 +58,38 @@ Namespace Common
         Public Property Flavor20Name As String = ""
     End Class
 
+
+End Namespace
+
+Namespace Common
+
+    Partial Friend NotInheritable Class Globals
+        ''' <summary>The record the main window shows, whose values the graph window YQ plots.</summary>
+        Friend Shared CurrentRecord As New RecordValues()
+        ''' <summary>Whether the Step Motor window SM saves its chart as a picture when it opens.</summary>
+        Friend Shared ChartAutoSave As Boolean
+        ''' <summary>Whether SM's saving on open writes both of its charts, not only the first.</summary>
+        Friend Shared ChartSaveBoth As Boolean
+    End Class
+
     ''' <summary>
-    ''' The fields of one record, in the order the windows show them.
+    ''' The values of one record, as the text the main window shows them in.
     ''' </summary>
     Friend NotInheritable Class RecordValues
-        Public Property Value1 As Object
-        Public Property Value2 As Object
-        Public Property Value3 As Object
-        Public Property Value4 As Object
-        Public Property Value5 As Object
-        Public Property Value6 As Object
-        Public Property Value7 As Object
-        Public Property Value8 As Object
-        Public Property Value9 As Object
-        Public Property Value10 As Object
-        Public Property Value11 As Object
-        Public Property Value12 As Object
-        Public Property Value13 As Object
-        Public Property Value14 As Object
+        Public Property Value1 As String = ""
+        Public Property Value2 As String = ""
+        Public Property Value3 As String = ""
+        Public Property Value4 As String = ""
+        Public Property Value5 As String = ""
+        Public Property Value6 As String = ""
+        Public Property Value7 As String = ""
+        Public Property Value8 As String = ""
+        Public Property Value9 As String = ""
+        Public Property Value10 As String = ""
+        Public Property Value11 As String = ""
+        Public Property Value12 As String = ""
+        Public Property Value13 As String = ""
+        Public Property Value14 As String = ""
     End Class
 
 End Namespace
