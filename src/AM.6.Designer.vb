@@ -33,9 +33,9 @@ Partial Class AM
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Panel1 As Panel
     Friend WithEvents ToolStripMenuItem42 As ToolStripSeparator
-    Friend WithEvents Separator2 As FM
+    Friend WithEvents Separator2 As LineSeparator
     Friend WithEvents ingres As Label
-    Friend WithEvents Separator1 As FM
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents Label34 As Label
     Friend WithEvents rFlav11G As Label
     Friend WithEvents rFlav11Pct As Label

@@ -2,7 +2,7 @@ Partial Class AM
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents lblFlav11 As Label
-    Friend WithEvents Separator3 As FM
+    Friend WithEvents Separator3 As LineSeparator
     Friend WithEvents Label37 As Label
     Friend WithEvents Label35 As Label
     Friend WithEvents Label21 As Label

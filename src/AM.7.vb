@@ -9,7 +9,7 @@ Partial Class AM
         If WON.A(e) Then
             ' AON.A(e) goes through VL.A twice and is stored in T.ZA before the dialog opens, so
             ' T.ZA already holds it while the dialog is shown.
-            Global.A.T.ZA = Global.A.VL.A(Global.A.VL.A(AON.A(e)))
+            Global.A.T.ExceptionObject = Global.A.VL.A(Global.A.VL.A(AON.A(e)))
 
             ' The form itself is passed along with V.L.YS.
             Dim result As DialogResult = Global.A.ZLA.A(Global.A.V.L.YS, Me)

@@ -44,26 +44,26 @@ Partial Public NotInheritable Class AM
     End Property
 
     ''' <summary>
-    ''' Each of these four handlers passes the same V.L member to IO.A and then to MDQ.S. Keep both
+    ''' Each of these four handlers shows the same V.L member as a dialog and then passes it to MDQ.S. Keep both
     ''' calls on the same member and in this order so each menu entry stays tied to one preset.
     ''' </summary>
     Private Sub opnALLC1Mat_Click(sender As Object, e As EventArgs)
-        Dim rslt = IO.A(V.L.XW)
+        Dim rslt = V.L.XW.ShowDialog()
         MDQ.S(V.L.XW)
     End Sub
 
     Private Sub opnALLCMAT_Click(sender As Object, e As EventArgs)
-        Dim rslt = IO.A(V.L.CS)
+        Dim rslt = V.L.CS.ShowDialog()
         MDQ.S(V.L.CS)
     End Sub
 
     Private Sub PG20VG80MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim rslt = IO.A(V.L.FS)
+        Dim rslt = V.L.FS.ShowDialog()
         MDQ.S(V.L.FS)
     End Sub
 
     Private Sub PG50VG50MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim rslt = IO.A(V.L.JS)
+        Dim rslt = V.L.JS.ShowDialog()
         MDQ.S(V.L.JS)
     End Sub
 

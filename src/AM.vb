@@ -417,25 +417,10 @@ Partial Public NotInheritable Class AM
     Public Shared HMA As Object
 
     ''' <summary>
-    ''' All of these Integer fields start at 0. Any of them used as a divisor must be assigned a
-    ''' nonzero value first, or integer division throws DivideByZeroException.
-    ''' </summary>
-    Public EMA, PMA, XMA, CVA, AVA, WVA, SVA, QVA,
-           MVA, VVA, ZVA, OVA, LVA, NVA, IVA, FVA, JVA,
-           YVA, KVA, DVA, BVA, RVA, UVA, GVA As Integer
-    ''' <summary>
     ''' String instance fields start as Nothing.
     ''' </summary>
     Public TVA As String
 
-    ''' <summary>
-    ''' These Double fields start at 0.0. Floating-point division by an unassigned one gives
-    ''' Infinity or NaN rather than an exception, and that value would then flow silently into
-    ''' displayed results.
-    ''' </summary>
-    Public VZA, ZZA, OZA, LZA, NZA, IZA, FZA, JZA,
-           YZA, KZA, DZA, BZA, RZA, UZA, GZA, TZA, HZA, EZA,
-           PZA, XZA, COA, AOA, WOA, SOA As Double
 
 
     Public MOA As Boolean

@@ -1,5 +1,5 @@
 ' Stand-in for DialogExtender, which can't be had here: its Vista-style folder browser, which
-' hands the work on to the framework's FolderBrowserDialog.
+' hands the work on to the framework's FolderBrowserDialog, and its input dialog component.
 ' Only the members the program uses are here.
 Namespace DialogExtender
 
@@ -21,6 +21,20 @@ Namespace DialogExtender
             Return _dialog.ShowDialog(owner)
         End Function
 
+    End Class
+
+    ' A component that asks the user for a line of text; Input holds the text.
+    Public Class InputDialog
+        Inherits System.ComponentModel.Component
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property Input As String = ""
     End Class
 
 End Namespace

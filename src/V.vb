@@ -1,0 +1,34 @@
+''' <summary>
+''' The code's own name for My: V.L holds the program's windows under the names the code gives
+''' them, V.bf is My.Computer and V.Z is My.Application. V.L is late bound, so a name that fits no
+''' window of the program fails where it is read, with a MissingMemberException.
+''' </summary>
+Friend NotInheritable Class V
+    Friend Shared ReadOnly L As Object = New Windows()
+
+    Friend Shared ReadOnly Property bf As Microsoft.VisualBasic.Devices.Computer
+        Get
+            Return My.Computer
+        End Get
+    End Property
+
+    Friend Shared ReadOnly Property Z As My.MyApplication
+        Get
+            Return My.Application
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The windows under the names the code gives them.
+    ''' </summary>
+    Public NotInheritable Class Windows
+
+        ''' <summary>The main recipe window.</summary>
+        Public ReadOnly Property OQ As AM
+            Get
+                Return My.Forms.AM
+            End Get
+        End Property
+
+    End Class
+End Class
