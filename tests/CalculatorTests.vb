@@ -93,6 +93,22 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
+    Public Sub CostOfVapingOverTimeAndBottles()
+        Using f = Shown(Of HS)()
+            f.cCost.Value = 10
+            f.cBotSize.Value = 30
+            f.cUsedDay.Value = 3
+            f.Button1.PerformClick()
+            Assert.Equal("10", f.cWeekRet.Text)
+            Assert.Equal("30", f.cMonthRet.Text)
+            Assert.Equal("370", f.cYearRet.Text)
+            Assert.Equal(365D, Math.Round(CDec(f.rYear.Value), 2))
+            f.cBotSize.Value = 0
+            Assert.StartsWith("error:::", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LitresInStockBecomeMillilitres()
         Common.Globals.Options.Flavor1Name = "Mango"
         Using f = Shown(Of [IS])()
