@@ -5,10 +5,10 @@ Partial Class AM
     ''' Matches the UnhandledExceptionEventHandler signature, so it can be subscribed to
     ''' AppDomain.UnhandledException. It does nothing unless WON.A accepts the event arguments.
     ''' </summary>
-    Public Sub XFA(sender As Object, e As System.UnhandledExceptionEventArgs)
+    Public Sub XFA(sender As Object, e As System.UnhandledExceptionEventArgs) Handles ProgramDomain.UnhandledException
         If WON.A(e) Then
-            ' AON.A(e) goes through VL.A twice and is stored in T.ZA before the dialog opens, so
-            ' T.ZA already holds it while the dialog is shown.
+            ' AON.A(e) goes through VL.A twice and is stored in T.ExceptionObject before the dialog
+            ' opens, so T.ExceptionObject already holds it while the dialog is shown.
             Global.A.T.ExceptionObject = Global.A.VL.A(Global.A.VL.A(AON.A(e)))
 
             ' The form itself is passed along with V.L.YS.
@@ -17,6 +17,9 @@ Partial Class AM
 
 
     End Sub
+
+    ''' <summary>The program's AppDomain, whose UnhandledException XFA handles.</summary>
+    Private WithEvents ProgramDomain As AppDomain = AppDomain.CurrentDomain
 
     Private Sub BUGToolStripMenuItem2_Click(sender As Object, e As EventArgs)
 

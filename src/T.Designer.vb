@@ -43,7 +43,7 @@ Partial Class T
         Me.chkNonCrit = New System.Windows.Forms.CheckBox()
         Me.DescriptionLabel = New System.Windows.Forms.Label()
         Me.DescriptionTextBox = New System.Windows.Forms.TextBox()
-        Me.Separator1 = New A.FM()
+        Me.Separator1 = New LineSeparator()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.titleGroupBox.SuspendLayout()
         CType(Me.InformationHeaderPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -309,7 +309,7 @@ Partial Class T
     Friend WithEvents Label2 As Label
     Friend WithEvents lblBaseError As Label
     Friend WithEvents chkNonCrit As CheckBox
-    Friend WithEvents Separator1 As FM
+    Friend WithEvents Separator1 As LineSeparator
     Private WithEvents DescriptionLabel As Label
     Private WithEvents DescriptionTextBox As TextBox
     Friend WithEvents btnClose As Button

@@ -30,5 +30,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The exception window.</summary>
+        Public ReadOnly Property YS As T
+            Get
+                Return My.Forms.T
+            End Get
+        End Property
+
     End Class
 End Class

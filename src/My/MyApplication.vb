@@ -9,6 +9,7 @@ Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraReports
 Imports System.Globalization
 Imports Microsoft.VisualBasic.ApplicationServices
+Imports Gurock.SmartInspect
 
 Namespace My
     Partial Friend Class MyApplication
@@ -21,17 +22,23 @@ Namespace My
 
 
             ' Requests a single-threaded apartment on the startup thread before any form is
-            ' created.
-            Thread.CurrentThread.ApartmentState = ApartmentState.STA
+            ' created. Main already runs in one (STAThread), and Mono refuses any change of apartment
+            ' on a running thread, so the request is made only when the thread is in another.
+            If Thread.CurrentThread.GetApartmentState() <> ApartmentState.STA Then Thread.CurrentThread.ApartmentState = ApartmentState.STA
 
 
             ' An invalid language name makes the CultureInfo constructor throw; the error is
             ' logged and the system culture stays in effect.
             Try
-                Thread.CurrentThread.CurrentCulture = New CultureInfo(LanguageItem(1))
-                Thread.CurrentThread.CurrentUICulture = New CultureInfo(LanguageItem(1))
+                Thread.CurrentThread.CurrentCulture = New CultureInfo(StringTable.GetString(1))
+                Thread.CurrentThread.CurrentUICulture = New CultureInfo(StringTable.GetString(1))
             Catch
-                My.Application.Log.WriteEntry(LanguageItem(12), TraceEventType.Error)
+                ' The log text comes from the string table too; when that can't be read, start-up
+                ' goes on without the entry.
+                Try
+                    My.Application.Log.WriteEntry(StringTable.GetString(12), TraceEventType.Error)
+                Catch
+                End Try
             End Try
 
             ' Any failure querying the scan service is ignored so startup never stops here.
@@ -47,25 +54,25 @@ Namespace My
         Private Sub App_UnhandledException(sender As Object, e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
 
             'Missing Object Model - Scanning Interface
-            If e.Exception.ToString.Replace("Vintasoft.Twain.TwainException: ", "").Contains(LanguageItem(105)) Then
+            If e.Exception.ToString.Replace("Vintasoft.Twain.TwainException: ", "").Contains(StringTable.GetString(105)) Then
                 ' Matched against the exception text with the library type prefix removed; this
                 ' case shows a message and skips all logging.
-                MsgBox(LanguageItem(176), vbCritical)
+                MsgBox(StringTable.GetString(176), vbCritical)
                 Exit Sub
             End If
             'TWAIN Low Memory
-            If e.Exception.ToString.Replace("VintaSoft.TWAIN.TwainException: ", "") = LanguageItem(112) Then
+            If e.Exception.ToString.Replace("VintaSoft.TWAIN.TwainException: ", "") = StringTable.GetString(112) Then
                 ' End terminates the process at once, so nothing below runs for this case.
-                MsgBox(LanguageItem(176), vbExclamation)
+                MsgBox(StringTable.GetString(176), vbExclamation)
                 End
 
             End If
 
-            If CBool(AppSettings(LanguageItem(116))) Then
+            If CBool(Configuration.ConfigurationManager.AppSettings(StringTable.GetString(116))) Then
                 SmartInspect.AddSession("App").Reset()
             End If
 
-            SmartInspect.AddSession("App").LogError(LanguageItem(400) & Date.Now.ToString & LanguageItem(451) & Date.Now.ToString)
+            SmartInspect.AddSession("App").LogError(StringTable.GetString(400) & Date.Now.ToString & StringTable.GetString(451) & Date.Now.ToString)
 
             SmartInspect.AddSession("App").LogException(e.Exception)
 
@@ -73,16 +80,16 @@ Namespace My
             ' it shows.
             SmartInspect.AddSession("App").Flush()
 
-            ' Both branches hand the exception over through T.ZA before YS opens modally.
+            ' Both branches hand the exception over through T.ExceptionObject before T opens modally.
             Try
                 If My.Settings.ErrorNotification Then
-                    T.ZA = e.Exception
-                    Dim dR As DialogResult = My.Forms.YS.ShowDialog()
-                    My.Forms.YS.Visible = False
+                    T.ExceptionObject = e.Exception
+                    Dim dR As DialogResult = My.Forms.T.ShowDialog()
+                    My.Forms.T.Visible = False
                 Else
 
-                    T.ZA = e.Exception
-                    Dim dR As DialogResult = My.Forms.YS.ShowDialog()
+                    T.ExceptionObject = e.Exception
+                    Dim dR As DialogResult = My.Forms.T.ShowDialog()
 
 
                 End If
@@ -92,11 +99,11 @@ Namespace My
                 Try
 
 
-                    SmartInspect.AddSession("App").LogError(LanguageItem(454))
+                    SmartInspect.AddSession("App").LogError(StringTable.GetString(454))
                     SmartInspect.AddSession("App").LogException(ex)
                 Catch
                 End Try
-                Functions.MsgBox(LanguageItem(517), e.Exception)
+                Functions.MsgBox(StringTable.GetString(517), e.Exception)
             End Try
 
         End Sub
