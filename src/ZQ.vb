@@ -94,14 +94,14 @@ Public NotInheritable Class ZQ
 
 
         AddWhat.Text = "Amount to Add to Base:"
-        AddThis.Text = OV.SA(CurrentMg, 2) & "ml"
+        AddThis.Text = Math.Round(CurrentMg, 2) & "ml"
         ' AddThisG is only updated on this path. The other paths leave its previous value.
-        AddThisG.Text = OV.SA(CurrentMg * NumericUpDown1.Value, 2) & "mg"
+        AddThisG.Text = Math.Round(CurrentMg * NumericUpDown1.Value, 2) & "mg"
 
     End Sub
 
     Private Sub Liquid_Tab_Dose_Calculator_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If Global.A.V.L.OQ.EnterKeyIsCalculate = True Then
+        If My.Settings.DisableEnterKey = True Then
 
             ' KeyPreview lets the form see Enter before the focused control does.
             If e.KeyChar = Chr(13) Then
@@ -112,22 +112,22 @@ Public NotInheritable Class ZQ
     End Sub
 
     Private Sub Liquid_Tab_Dose_Calculator_Load(sender As Object, e As System.EventArgs) Handles Me.Load
-        BZ.SLZ(Me, Button1)
-        DZ.VAD(Me, Button2)
+        Me.AcceptButton = Button1
+        Me.CancelButton = Button2
 
 
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As System.EventArgs) Handles Button2.Click
-        PO.QO(Me)
+        Me.Close()
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles ExistingNicMg.ValueChanged
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OV.YA("Tutorial", Me, "Liquid Tab Dose Calculator")
-        XS.C(New Rectangle(0, 0, 0, 0))
+        Utilities.ShowHelp("Tutorial", Me, "Liquid Tab Dose Calculator")
+        Cursor.Clip = New Rectangle(0, 0, 0, 0)
 
     End Sub
 End Class
