@@ -1,17 +1,17 @@
 Public NotInheritable Class PM
     Private Sub cmdOkay_Click(sender As Object, args As EventArgs) Handles Button2.Click
-        CD.W(Me)
+        Me.Close()
     End Sub
 
     Private Sub cmdLaunchHelp_Click(sender As Object, args As EventArgs) Handles Button1.Click
-        OV.YA(Q.WB, Me, E.CQG)
-        CD.W(Me)
+        Utilities.ShowHelp(Q.WB, Me, E.CQG)
+        Me.Close()
     End Sub
 
 
     Private Sub PM_Load(sender As Object, args As EventArgs) Handles MyBase.Load
-        CUA.A(Me, Button1)
-        CUA.DA(Me, Button2)
+        Me.AcceptButton = Button1
+        Me.CancelButton = Button2
 
         Dim sREGPATH As String = V.UXC
         V.L.OQ.PVA = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sREGPATH, False).GetValue(E.BWG)

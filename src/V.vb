@@ -6,6 +6,9 @@
 Friend NotInheritable Class V
     Friend Shared ReadOnly L As Object = New Windows()
 
+    ''' <summary>The program's key under HKEY_CURRENT_USER.</summary>
+    Friend Shared ReadOnly UXC As String = "Software\" & Application.ProductName
+
     Friend Shared ReadOnly Property bf As Microsoft.VisualBasic.Devices.Computer
         Get
             Return My.Computer
