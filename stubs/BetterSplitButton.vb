@@ -1,0 +1,40 @@
+' Stand-in for ComponentOwl BetterSplitButton, which can't be had here: a button with a drop-down
+' arrow at its right edge; a click on the arrow opens DropDownMenuStrip below the button, a click on
+' the rest of the button is an ordinary Click.
+' Only the members the main window AM uses are here.
+Namespace ComponentOwl.BetterSplitButton
+
+    Public Class BetterSplitButton
+        Inherits Button
+
+        Private Const ArrowWidth As Integer = 16
+        Private _onArrow As Boolean
+
+        ''' <summary>The menu that the arrow opens.</summary>
+        Public Property DropDownMenuStrip As ContextMenuStrip
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _onArrow = e.X >= Width - ArrowWidth
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If _onArrow AndAlso DropDownMenuStrip IsNot Nothing Then
+                _onArrow = False
+                DropDownMenuStrip.Show(Me, New Point(0, Height))
+                Return
+            End If
+            MyBase.OnClick(e)
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim x As Integer = Width - ArrowWidth
+            e.Graphics.DrawLine(SystemPens.ControlDark, x, 4, x, Height - 5)
+            Dim cx As Integer = x + ArrowWidth \ 2
+            Dim cy As Integer = Height \ 2
+            e.Graphics.FillPolygon(SystemBrushes.ControlText, {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
+        End Sub
+    End Class
+
+End Namespace
