@@ -6,6 +6,14 @@ Partial Public NotInheritable Class AM
 
     Public WithEvents mruList As MRUCollection
 
+    ''' <summary>
+    ''' Opens the recipe chosen in the recent-files list through the program's open command.
+    ''' </summary>
+    Private Sub mruList_ItemSelected(ByVal mruPath As String) Handles mruList.ItemSelected
+        Common.Globals.CurrentFile = mruPath
+        Common.Globals.OpenFile?.Invoke()
+    End Sub
+
 
 #Region "Variables"
     ''' <summary>
