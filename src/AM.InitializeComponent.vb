@@ -411,6 +411,7 @@ Partial Public NotInheritable Class AM
         Me.flav10VGPct = New System.Windows.Forms.TextBox()
         Me.totG = New System.Windows.Forms.Label()
         Me.ProgramOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PACKToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConvertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1138,7 +1139,7 @@ Partial Public NotInheritable Class AM
         '
         'ToolsToolStripMenuItem
         '
-        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NicotineCombineToolStripMenuItem, Me.FlavorPercentageToolStripMenuItem, Me.ToolStripMenuItem3, Me.ExistingJuiceToolsToolStripMenuItem, Me.FindFlavorsInRecipesToolStripMenuItem, Me.ToolStripSeparator7, Me.CalculatorToolStripMenuItem, Me.WindowsNotepadToolStripMenuItem, Me.ToolStripMenuItem22, Me.OptionsToolStripMenuItem, Me.ProgramOptionsToolStripMenuItem})
+        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NicotineCombineToolStripMenuItem, Me.FlavorPercentageToolStripMenuItem, Me.ToolStripMenuItem3, Me.ExistingJuiceToolsToolStripMenuItem, Me.FindFlavorsInRecipesToolStripMenuItem, Me.ToolStripSeparator7, Me.CalculatorToolStripMenuItem, Me.WindowsNotepadToolStripMenuItem, Me.ToolStripMenuItem22, Me.OptionsToolStripMenuItem, Me.ProgramOptionsToolStripMenuItem, Me.PACKToolStripMenuItem})
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
         Me.ToolsToolStripMenuItem.Text = "&Tools"
         '
@@ -1278,6 +1279,12 @@ Partial Public NotInheritable Class AM
         '
         Me.ProgramOptionsToolStripMenuItem.Name = "ProgramOptionsToolStripMenuItem"
         Me.ProgramOptionsToolStripMenuItem.Text = "Program Options"
+        '
+        'PACKToolStripMenuItem
+        '
+        Me.PACKToolStripMenuItem.Enabled = False
+        Me.PACKToolStripMenuItem.Name = "PACKToolStripMenuItem"
+        Me.PACKToolStripMenuItem.Text = "Pack Layout"
         '
         'ToolboxToolStripMenuItem
         '

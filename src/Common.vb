@@ -13,6 +13,10 @@ Namespace Common
         Friend Shared Database As New DataSet()
         ''' <summary>Whether a comma typed in a number is taken as its decimal point.</summary>
         Friend Shared CommaAsDecimal As Boolean
+        ''' <summary>The state of a licence activation before the activation service answers.</summary>
+        Friend Shared ActivationPending As Object
+        ''' <summary>Whether licences that may only be activated online are refused here.</summary>
+        Friend Shared OnlineActivation As Boolean
 
         Private Shared _dataFolder As String
         ''' <summary>

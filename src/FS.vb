@@ -31,7 +31,7 @@ Public NotInheritable Class FS
     End Sub
 
     Private Sub Form_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        If MainMenuDynamic.ShowDeveloperOptions Then
+        If My.Settings.DisableEnterKey Then
             If AscW(e.KeyChar) = 13 Then
                 e.KeyChar = ChrW(0)
             End If
@@ -43,9 +43,9 @@ Public NotInheritable Class FS
         Me.AcceptButton = Me.Button1
         Me.CancelButton = Me.Button2
 
-        If MainMenuDynamic.DockEnabledForm Then
+        If My.Settings.ScaleResizableForms Then
             Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-            ModProgramState.ApplyDPISettings(Me)
+            Utilities.ApplyDpiScaling(Me)
         End If
 
         Try
@@ -58,7 +58,7 @@ Public NotInheritable Class FS
 
         Try
             ' open the license
-            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(ModGlobal.DataPath & "License.lic"), CStr(MainMenuDynamic.LicenseKey))
+            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
             ModLic.InitLicense(license)
             Dim features As New Collection
 
@@ -87,7 +87,7 @@ Public NotInheritable Class FS
 
                 If license.IsFeaturePresent(LicenseFeatures.Feature2, True) Then
                     features.Add("Pack Layout", CStr(2))
-                    MainMenuDynamic.PackLayout = True
+                    My.Forms.AM.PackLayout = True
                 End If
 
                 If license.IsFeaturePresent(LicenseFeatures.Feature3, True) Then
@@ -207,7 +207,7 @@ Public NotInheritable Class FS
             license.Dispose()
 
         Catch ex As Exception
-            ModProgramState.LogError("Reading the license failed.", ex)
+            Utilities.LogError("Reading the license failed.", ex)
             MsgBox("The license information could not be read: " & ex.Message, MsgBoxStyle.Critical)
             Me.Close()
         End Try
@@ -216,44 +216,44 @@ Public NotInheritable Class FS
 
     Public Sub ApplyLicenseSettings()
         Try
-            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(ModGlobal.DataPath & "License.lic"), CStr(MainMenuDynamic.LicenseKey))
+            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
             ModLic.InitLicense(license)
             Dim features As New Collection
 
             If license.Load() Then
                 If license.Status = LicenseStatus.Valid Then
                     If license.IsFeaturePresent(LicenseFeatures.Feature1, True) Then
-                        MainMenuDynamic.LicensedShaper = True
+                        My.Forms.AM.LicensedShaper = True
                     End If
 
                     If license.IsFeaturePresent(LicenseFeatures.Feature2, True) Then
-                        MainMenuDynamic.PackLayout = True
-                        MainMenuDynamic.PACKToolStripMenuItem.Enabled = True
+                        My.Forms.AM.PackLayout = True
+                        My.Forms.AM.PACKToolStripMenuItem.Enabled = True
                     End If
 
                     If license.IsEvaluationLicense() Then
-                        MainMenuDynamic.PackLayout = True
+                        My.Forms.AM.PackLayout = True
                     End If
                 Else
-                    MainMenuDynamic.LicensedShaper = False
-                    MainMenuDynamic.PackLayout = False
-                    MainMenuDynamic.LicensedRater = False
-                    MainMenuDynamic.PACKToolStripMenuItem.Enabled = False
+                    My.Forms.AM.LicensedShaper = False
+                    My.Forms.AM.PackLayout = False
+                    My.Forms.AM.LicensedRater = False
+                    My.Forms.AM.PACKToolStripMenuItem.Enabled = False
                 End If
             End If
 
             If Me.licData.Text = String.Empty Then
-                MainMenuDynamic.LicensedShaper = False
-                MainMenuDynamic.PackLayout = False
-                MainMenuDynamic.LicensedRater = False
-                MainMenuDynamic.PACKToolStripMenuItem.Enabled = False
+                My.Forms.AM.LicensedShaper = False
+                My.Forms.AM.PackLayout = False
+                My.Forms.AM.LicensedRater = False
+                My.Forms.AM.PACKToolStripMenuItem.Enabled = False
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(ModGlobal.DataPath & "License.lic"), CStr(MainMenuDynamic.LicenseKey))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
         Try
             Dim answer As DialogResult = MessageBox.Show("Do you really want to remove the license from this computer?" & String.Empty & " You can activate it again on another computer afterwards.", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If answer = DialogResult.Yes Then
@@ -284,12 +284,12 @@ Public NotInheritable Class FS
     End Sub
 
     Private Sub AcceptAndOpen(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(ModGlobal.DataPath & "License.lic"), CStr(MainMenuDynamic.LicenseKey))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
         If Me.ShowSettings Then
 
             If Me.licData.Text <> String.Empty Then
                 Try
-                    license.ValidationKey = CStr(MainMenuDynamic.LicenseKey)
+                    license.ValidationKey = CStr(My.Forms.AM.LMA)
                     license.LicenseCode = Me.licData.Text
                     If ModLic.IsCodeRevoked(license, CStr(1)) Then
                         MsgBox("This license code has been revoked.", MsgBoxStyle.Exclamation)
@@ -332,11 +332,11 @@ Public NotInheritable Class FS
                             Me.Close()
                         End If
                     ElseIf license.Status = LicenseStatus.Valid Then
-                        If Not ModProgramState.IsInternetAvailable() Then
+                        If Not Helpers.IsInternetAvailable() Then
                             MsgBox("An Internet connection is required to activate the license. Please check your connection and try again.", MsgBoxStyle.Exclamation)
                             Return
                         End If
-                        Dim activated As Object = ModGlobal.ActivationPending
+                        Dim activated As Object = Common.Globals.ActivationPending
                         Try
                             Dim response As String
                             Dim responseStream As Stream
@@ -356,26 +356,26 @@ Public NotInheritable Class FS
                             ElseIf result = "0" Then
                                 activated = False
                             Else
-                                ModProgramState.LogMessage("Unexpected answer from the activation service.")
+                                Helpers.LogInfo("Unexpected answer from the activation service.")
                                 MsgBox("The activation service returned an unexpected answer. Please try again later.", MsgBoxStyle.Exclamation)
                                 Return
                             End If
                         Catch ex As WebException
                             If ex.Status = WebExceptionStatus.Timeout Then
                                 MessageBox.Show("The activation service did not answer in time." & String.Empty & " Please try again later.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                                ModProgramState.LogError("Activation request timed out.", ex)
+                                Utilities.LogError("Activation request timed out.", ex)
                                 Return
                             End If
                             If ex.Status = WebExceptionStatus.ConnectFailure Then
                                 MessageBox.Show("The activation service could not be reached." & String.Empty & " Please check your firewall and proxy settings." & String.Empty & " Then try again.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                                ModProgramState.LogError("Activation service could not be reached.", ex)
+                                Utilities.LogError("Activation service could not be reached.", ex)
                                 Return
                             End If
-                            ModProgramState.LogError("Activation request failed.", ex)
+                            Utilities.LogError("Activation request failed.", ex)
                             MsgBox("The license could not be activated: " & ex.Message, MsgBoxStyle.Critical)
                             Return
                         Catch ex As Exception
-                            ModProgramState.LogError("Activation request failed.", ex)
+                            Utilities.LogError("Activation request failed.", ex)
                             MsgBox("The license could not be activated: " & ex.Message, MsgBoxStyle.Critical)
                             Return
                         End Try
@@ -384,28 +384,28 @@ Public NotInheritable Class FS
                             MsgBox("This license code is not valid. Please contact support.", MsgBoxStyle.Exclamation)
                             Me.licData.Clear()
                             Try
-                                If My.Computer.FileSystem.FileExists(CStr(ModGlobal.DataPath & "License.lic")) Then
+                                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "License.lic")) Then
                                     Dim removed As Boolean = license.Remove()
                                 End If
                             Catch ex As Exception
                                 Try
-                                    File.Delete(CStr(ModGlobal.DataPath & "License.lic"))
+                                    File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
                                 Catch ex2 As Exception
                                 End Try
                             End Try
                             Return
                         End If
 
-                        If license.IsFeaturePresent(LicenseFeatures.Feature4, True) AndAlso ModGlobal.OnlineActivation Then
+                        If license.IsFeaturePresent(LicenseFeatures.Feature4, True) AndAlso Common.Globals.OnlineActivation Then
                             MessageBox.Show("This license cannot be activated on this computer.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Me.licData.Clear()
                             Try
-                                If My.Computer.FileSystem.FileExists(CStr(ModGlobal.DataPath & "License.lic")) Then
+                                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "License.lic")) Then
                                     Dim removed As Boolean = license.Remove()
                                 End If
                             Catch ex As Exception
                                 Try
-                                    File.Delete(CStr(ModGlobal.DataPath & "License.lic"))
+                                    File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
                                 Catch ex2 As Exception
                                 End Try
                             End Try
@@ -414,7 +414,7 @@ Public NotInheritable Class FS
 
                         MessageBox.Show("Thank you. Your license has been activated.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         license.StorageMode = LicenseStorageMode.ToFile
-                        license.Path = CStr(ModGlobal.DataPath & "License.lic")
+                        license.Path = CStr(Common.Globals.DataFolder & "License.lic")
                         Dim saved As Boolean = license.Save()
                         license.Dispose()
                         Me.ApplyLicenseSettings()
@@ -426,7 +426,7 @@ Public NotInheritable Class FS
                     End If
 
                 Catch ex As Exception
-                    ModProgramState.LogError("Installing the license failed.", ex)
+                    Utilities.LogError("Installing the license failed.", ex)
                     MsgBox("Install unsuccessful: " & ex.Message, MsgBoxStyle.Critical)
                     Me.Close()
                 End Try
@@ -437,7 +437,7 @@ Public NotInheritable Class FS
                     license.Dispose()
                 Catch ex As Exception
                     Try
-                        File.Delete(CStr(ModGlobal.DataPath & "License.lic"))
+                        File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
                     Catch ex2 As Exception
                     End Try
                 End Try
@@ -460,13 +460,13 @@ Public NotInheritable Class FS
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub DoLicenseMenu()
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(ModGlobal.DataPath & "License.lic"), CStr(MainMenuDynamic.LicenseKey))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
         Try
             If license.Load() Then
                 If license.IsFeaturePresent(LicenseFeatures.Feature2, True) Then
-                    MainMenuDynamic.PACKToolStripMenuItem.Enabled = True
+                    My.Forms.AM.PACKToolStripMenuItem.Enabled = True
                 Else
-                    MainMenuDynamic.PACKToolStripMenuItem.Enabled = False
+                    My.Forms.AM.PACKToolStripMenuItem.Enabled = False
                 End If
             End If
             Return

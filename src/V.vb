@@ -40,5 +40,18 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The licence window, which also shows the activation information.</summary>
+        Public ReadOnly Property FS As FS
+            Get
+                Return My.Forms.FS
+            End Get
+        End Property
+
+        Public ReadOnly Property InfoForm As FS
+            Get
+                Return My.Forms.FS
+            End Get
+        End Property
+
     End Class
 End Class
