@@ -27,7 +27,7 @@ Friend Module Helpers
     ''' <summary>
     ''' Puts the administrator shield on a button whose action needs raised rights.
     ''' </summary>
-    Friend Sub AddShieldIcon(button As Button)
+    Friend Sub AddShieldIcon(button As ButtonBase)
         button.Image = New Bitmap(SystemIcons.Shield.ToBitmap(), 16, 16)
         button.ImageAlign = ContentAlignment.MiddleLeft
     End Sub

@@ -39,4 +39,18 @@ Friend Module OV
         window.Refresh()
     End Sub
 
+    ''' <summary>
+    ''' Encrypts text with the given key, the reverse of J: the text in UTF-8 is encrypted with
+    ''' Triple DES (ECB, PKCS7) keyed with the MD5 hash of the key, and given back in Base64.
+    ''' </summary>
+    Friend Function Y(ByVal plainText As String, ByVal key As String) As String
+        Using md5 As New Security.Cryptography.MD5CryptoServiceProvider(), des As New Security.Cryptography.TripleDESCryptoServiceProvider()
+            des.Key = md5.ComputeHash(Text.Encoding.UTF8.GetBytes(key))
+            des.Mode = Security.Cryptography.CipherMode.ECB
+            des.Padding = Security.Cryptography.PaddingMode.PKCS7
+            Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(plainText)
+            Return Convert.ToBase64String(des.CreateEncryptor().TransformFinalBlock(bytes, 0, bytes.Length))
+        End Using
+    End Function
+
 End Module

@@ -15,103 +15,103 @@ Public NotInheritable Class Options
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         If optTips.Checked Then
-            My.Forms.MainForm.TipsMode = 1
-            My.Forms.MainForm.TipTimer.Enabled = True
+            My.Forms.AM.TipsMode = 1
+            My.Forms.AM.TipTimer.Enabled = True
         Else
-            My.Forms.MainForm.TipsMode = 0
-            My.Forms.MainForm.TipTimer.Enabled = False
+            My.Forms.AM.TipsMode = 0
+            My.Forms.AM.TipTimer.Enabled = False
         End If
-        My.Forms.MainForm.OptUpgrade = optUpgrade.Checked
-        My.Forms.MainForm.OptUpdates = optUpdates.Checked
-        My.Forms.MainForm.OptPrecise = optPrecise.Checked
-        My.Forms.MainForm.OptPaths = optPaths.Checked
-        My.Forms.MainForm.OptNewFile = optNewFile.Checked
-        My.Forms.MainForm.OptOpenFile = optOpenFile.Checked
-        My.Forms.MainForm.OptAskExit = optAskExit.Checked
-        My.Forms.MainForm.OptNotes = optNotes.Checked
-        MainForm.OutputFont = FontDialog1.Font
-        MainForm.CardFont = FontDialog2.Font
-        My.Forms.MainForm.OptAlwaysPreview = alwayspp.Checked
-        My.Forms.MainForm.OptForceDecimal = forceDecimal.Checked
-        My.Forms.MainForm.OptShowName = optShowName.Checked
-        My.Forms.MainForm.OptAlternate = chkAlternate.Checked
-        My.Forms.MainForm.OptWordpad = chkWordpad.Checked
-        My.Forms.MainForm.OptAutoCalc = chkAutoCalc.Checked
-        My.Forms.MainForm.OptHighDPI = chkHighDPI.Checked
-        My.Forms.MainForm.OptBackup = chkBackup.Checked
-        My.Forms.MainForm.BackupLocation = txtBackupLocation.Text
+        My.Forms.AM.OptUpgrade = optUpgrade.Checked
+        My.Forms.AM.OptUpdates = optUpdates.Checked
+        My.Forms.AM.OptPrecise = optPrecise.Checked
+        My.Forms.AM.OptPaths = optPaths.Checked
+        My.Forms.AM.OptNewFile = optNewFile.Checked
+        My.Forms.AM.OptOpenFile = optOpenFile.Checked
+        My.Forms.AM.OptAskExit = optAskExit.Checked
+        My.Forms.AM.OptNotes = optNotes.Checked
+        AM.CZA = FontDialog1.Font
+        AM.AZA = FontDialog2.Font
+        My.Forms.AM.VMA = alwayspp.Checked
+        My.Forms.AM.SZA = forceDecimal.Checked
+        My.Forms.AM.BNA = optShowName.Checked
+        My.Forms.AM.OptAlternate = chkAlternate.Checked
+        My.Forms.AM.OptWordpad = chkWordpad.Checked
+        My.Forms.AM.OptAutoCalc = chkAutoCalc.Checked
+        My.Forms.AM.FIA = chkHighDPI.Checked
+        My.Forms.AM.CFA = chkBackup.Checked
+        My.Forms.AM.XIA = txtBackupLocation.Text
         If chkWordpad.Checked Then
-            My.Forms.MainForm.mnuOpenInEditor.Text = ""
+            My.Forms.AM.mnuOpenInEditor.Text = ""
         Else
-            My.Forms.MainForm.mnuOpenInEditor.Text = ""
+            My.Forms.AM.mnuOpenInEditor.Text = ""
         End If
         If optShowName.Checked Then
-            My.Forms.MainForm.TitleBarIndex = cboTitleBar.SelectedIndex
-            Select Case My.Forms.MainForm.TitleBarIndex
+            My.Forms.AM.RNA = cboTitleBar.SelectedIndex
+            Select Case My.Forms.AM.RNA
                 Case 0
-                    My.Forms.MainForm.Text = My.Forms.MainForm.BaseTitle & "" & My.Forms.MainForm.txtRecipeName.Text
+                    My.Forms.AM.Text = My.Forms.AM.UNA & "" & My.Forms.AM.txtRecName.Text
                 Case 1
-                    My.Forms.MainForm.Text = My.Forms.MainForm.BaseTitle & "" & My.Forms.MainForm.cboFlavor.Text
+                    My.Forms.AM.Text = My.Forms.AM.UNA & "" & My.Forms.AM.DetailToolStripLabel.Text
                 Case 2
-                    My.Forms.MainForm.Text = My.Forms.MainForm.BaseTitle & "" & My.Forms.MainForm.txtRecipeName.Text & "" & My.Forms.MainForm.cboFlavor.Text & ""
+                    My.Forms.AM.Text = My.Forms.AM.UNA & "" & My.Forms.AM.txtRecName.Text & "" & My.Forms.AM.DetailToolStripLabel.Text & ""
             End Select
         Else
-            My.Forms.MainForm.TitleBarIndex = 0
+            My.Forms.AM.RNA = 0
         End If
         If Not optUpgrade.Checked Then
-            My.Forms.MainForm.chkUpgrade.Enabled = False
-            My.Forms.MainForm.chkUpgrade.Checked = False
+            My.Forms.AM.chkUpgrade.Enabled = False
+            My.Forms.AM.chkUpgrade.Checked = False
         Else
-            My.Forms.MainForm.chkUpgrade.Enabled = True
-            My.Forms.MainForm.chkUpgrade.Checked = True
+            My.Forms.AM.chkUpgrade.Enabled = True
+            My.Forms.AM.chkUpgrade.Checked = True
         End If
         If optUseFile.Checked Then
             If txtDeftsLoc.Text = "" Then
                 Dim missingFileAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
                 optDefaults.Checked = True
             Else
-                My.Forms.MainForm.UseDefaultsFile = True
-                My.Forms.MainForm.DefaultsFile = txtDeftsLoc.Text
+                My.Forms.AM.VLA = True
+                My.Forms.AM.LNA = txtDeftsLoc.Text
             End If
         Else
-            My.Forms.MainForm.UseDefaultsFile = False
-            My.Forms.MainForm.DefaultsFile = ""
+            My.Forms.AM.VLA = False
+            My.Forms.AM.LNA = ""
         End If
         If optMax.Checked Then
-            My.Forms.MainForm.OptMaximize = True
-            My.Forms.MainForm.AutoSizeMode = AutoSizeMode.GrowOnly
-            My.Forms.MainForm.AutoSize = False
-            My.Forms.MainForm.FormBorderStyle = FormBorderStyle.Sizable
-            My.Forms.MainForm.MaximizeBox = True
-            My.Forms.MainForm.MainPanel.AutoScroll = True
-            My.Forms.MainForm.StatusBar.SizingGrip = True
+            My.Forms.AM.WMA = True
+            My.Forms.AM.AutoSizeMode = AutoSizeMode.GrowOnly
+            My.Forms.AM.AutoSize = False
+            My.Forms.AM.FormBorderStyle = FormBorderStyle.Sizable
+            My.Forms.AM.MaximizeBox = True
+            My.Forms.AM.Panel1.AutoScroll = True
+            My.Forms.AM.StatusBar.SizingGrip = True
         Else
-            If My.Forms.MainForm.WindowState = FormWindowState.Maximized Then
-                My.Forms.MainForm.WindowState = FormWindowState.Normal
+            If My.Forms.AM.WindowState = FormWindowState.Maximized Then
+                My.Forms.AM.WindowState = FormWindowState.Normal
             End If
-            My.Forms.MainForm.OptMaximize = False
-            My.Forms.MainForm.AutoSize = True
-            My.Forms.MainForm.FormBorderStyle = FormBorderStyle.FixedSingle
-            My.Forms.MainForm.AutoSizeMode = AutoSizeMode.GrowAndShrink
-            My.Forms.MainForm.MaximizeBox = False
-            My.Forms.MainForm.MainPanel.AutoScroll = False
-            My.Forms.MainForm.StatusBar.SizingGrip = False
+            My.Forms.AM.WMA = False
+            My.Forms.AM.AutoSize = True
+            My.Forms.AM.FormBorderStyle = FormBorderStyle.FixedSingle
+            My.Forms.AM.AutoSizeMode = AutoSizeMode.GrowAndShrink
+            My.Forms.AM.MaximizeBox = False
+            My.Forms.AM.Panel1.AutoScroll = False
+            My.Forms.AM.StatusBar.SizingGrip = False
         End If
         If optHearts.Checked Then
-            My.Forms.MainForm.OptHearts = True
-            My.Forms.MainForm.Rating.Shape = ShaperRater.Rater.eShape.Heart
-            My.Forms.MainForm.Rating.ShapeColorFill = Color.Red
-            My.Forms.MainForm.Rating.ShapeColorHover = Color.Red
-            My.Forms.MainForm.Rating.Refresh()
+            My.Forms.AM.ONA = True
+            My.Forms.AM.JuiceRating.Shape = ShaperRater.Rater.eShape.Heart
+            My.Forms.AM.JuiceRating.ShapeColorFill = Color.Red
+            My.Forms.AM.JuiceRating.ShapeColorHover = Color.Red
+            My.Forms.AM.JuiceRating.Refresh()
         Else
-            My.Forms.MainForm.OptHearts = False
-            My.Forms.MainForm.Rating.Shape = ShaperRater.Rater.eShape.Star
-            My.Forms.MainForm.Rating.ShapeColorFill = Color.Gold
-            My.Forms.MainForm.Rating.ShapeColorHover = Color.Gold
-            My.Forms.MainForm.Rating.Refresh()
+            My.Forms.AM.ONA = False
+            My.Forms.AM.JuiceRating.Shape = ShaperRater.Rater.eShape.Star
+            My.Forms.AM.JuiceRating.ShapeColorFill = Color.Gold
+            My.Forms.AM.JuiceRating.ShapeColorHover = Color.Gold
+            My.Forms.AM.JuiceRating.Refresh()
         End If
         If chkAlternate.Checked Then
-            My.Forms.MainForm.ApplyAlternateColors()
+            My.Forms.AM.ApplyAlternateColors()
         ElseIf CBool(WasAlternate) Then
             For i As Integer = 1 To 10
                 Dim name1 As String = "" & i.ToString()
@@ -119,11 +119,11 @@ Public NotInheritable Class Options
                 Dim name3 As String = "" & i.ToString()
                 Dim name4 As String = "" & i.ToString()
                 Dim name5 As String = "" & i.ToString()
-                Dim label1 As Label = CType(My.Forms.MainForm.Controls("").Controls("").Controls(name1), Label)
-                Dim label2 As Label = CType(My.Forms.MainForm.Controls("").Controls("").Controls(name2), Label)
-                Dim label3 As Label = CType(My.Forms.MainForm.Controls("").Controls("").Controls(name3), Label)
-                Dim label4 As Label = CType(My.Forms.MainForm.Controls("").Controls("").Controls(name4), Label)
-                Dim label5 As Label = CType(My.Forms.MainForm.Controls("").Controls("").Controls(name5), Label)
+                Dim label1 As Label = CType(My.Forms.AM.Controls("").Controls("").Controls(name1), Label)
+                Dim label2 As Label = CType(My.Forms.AM.Controls("").Controls("").Controls(name2), Label)
+                Dim label3 As Label = CType(My.Forms.AM.Controls("").Controls("").Controls(name3), Label)
+                Dim label4 As Label = CType(My.Forms.AM.Controls("").Controls("").Controls(name4), Label)
+                Dim label5 As Label = CType(My.Forms.AM.Controls("").Controls("").Controls(name5), Label)
                 label1.Font = New Font(label1.Font, FontStyle.Regular)
                 label2.Font = New Font(label2.Font, FontStyle.Regular)
                 label3.Font = New Font(label3.Font, FontStyle.Regular)
@@ -156,7 +156,7 @@ Public NotInheritable Class Options
                     Dim started As Process = Process.Start(startInfo)
                 Catch ex As System.ComponentModel.Win32Exception
                     If ex.NativeErrorCode = 1223 Then
-                        Helpers.LogError("", ex)
+                        Utilities.LogError("", ex)
                         Dim cancelledAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
                         If optAssocEJMU.Checked Then
                             optAssocEJMU.Checked = False
@@ -167,7 +167,7 @@ Public NotInheritable Class Options
                         Exit Sub
                     End If
                 Catch ex As Exception
-                    Helpers.LogError("", ex)
+                    Utilities.LogError("", ex)
                     Dim failedAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical)
                     Exit Sub
                 End Try
@@ -196,7 +196,7 @@ Public NotInheritable Class Options
                         Dim removeStarted As Process = Process.Start(removeInfo)
                     Catch ex As System.ComponentModel.Win32Exception
                         If ex.NativeErrorCode = 1223 Then
-                            Helpers.LogError("", ex)
+                            Utilities.LogError("", ex)
                             Dim cancelledAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
                             If Not optAssocEJMU.Checked Then
                                 optAssocEJMU.Checked = True
@@ -207,18 +207,18 @@ Public NotInheritable Class Options
                             Exit Sub
                         End If
                     Catch ex As Exception
-                        Helpers.LogError("", ex)
+                        Utilities.LogError("", ex)
                         Dim failedAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical)
                         Exit Sub
                     End Try
                 End If
             End If
         End If
-        My.Forms.MainForm.CalcHotkeyCode = CInt(My.Forms.MainForm.CalcHotkey.Keys)
-        My.Forms.MainForm.ResetHotkeyCode = CInt(My.Forms.MainForm.ResetHotkey.Keys)
-        My.Forms.MainForm.QuickSaveHotkeyCode = CInt(My.Forms.MainForm.QuickSaveHotkey.Keys)
+        My.Forms.AM.RIA = CInt(My.Forms.AM.SystemHotKey.HotKey)
+        My.Forms.AM.UIA = CInt(My.Forms.AM.SystemHotKey2.HotKey)
+        My.Forms.AM.GIA = CInt(My.Forms.AM.SystemHotKey3.HotKey)
         If chkColor.Checked Then
-            My.Forms.MainForm.HighlightColor = Me.ColorToInt(ColorEdit.Color)
+            My.Forms.AM.IFA = Me.ColorToInt(ColorEdit.Color)
         End If
         Me.Close()
     End Sub
@@ -230,50 +230,50 @@ Public NotInheritable Class Options
             Me.DpiX = g.DpiX
         End Using
         If Environment.OSVersion.Version.Major >= 6 Then
-            optAssocEJMU.Image = Helpers.GetShieldImage()
-            optAssocEZM.Image = Helpers.GetShieldImage()
+            Helpers.AddShieldIcon(optAssocEJMU)
+            Helpers.AddShieldIcon(optAssocEZM)
         End If
-        If My.Forms.MainForm.IsCompact Then
+        If My.Forms.AM.IsCompact Then
             optMax.Enabled = False
             optMax.Checked = False
         End If
-        If My.Forms.MainForm.AutoCalcAvailable Then
+        If My.Forms.AM.AutoCalcAvailable Then
             chkAutoCalc.Enabled = True
         Else
             chkAutoCalc.Enabled = False
         End If
-        If MainForm.IsPortable Then
+        If AM.FLA Then
             optAssocEJMU.Enabled = False
             optAssocEZM.Enabled = False
         ElseIf Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "") Then
             optAssocEJMU.Enabled = False
             optAssocEZM.Enabled = False
         End If
-        optTips.Checked = (My.Forms.MainForm.TipsMode <> 0)
-        optUpgrade.Checked = My.Forms.MainForm.OptUpgrade
-        optUpdates.Checked = My.Forms.MainForm.OptUpdates
-        optPrecise.Checked = My.Forms.MainForm.OptPrecise
-        optPaths.Checked = My.Forms.MainForm.OptPaths
-        optNewFile.Checked = My.Forms.MainForm.OptNewFile
-        optOpenFile.Checked = My.Forms.MainForm.OptOpenFile
-        optAskExit.Checked = My.Forms.MainForm.OptAskExit
-        optNotes.Checked = My.Forms.MainForm.OptNotes
-        optMax.Checked = My.Forms.MainForm.OptMaximize
-        optHearts.Checked = My.Forms.MainForm.OptHearts
-        optNoNotesPrint.Checked = MainForm.OptNoNotesPrint
-        optShowName.Checked = My.Forms.MainForm.OptShowName
-        chkAlternate.Checked = My.Forms.MainForm.OptAlternate
-        If My.Forms.MainForm.OptAlternate Then
+        optTips.Checked = (My.Forms.AM.TipsMode <> 0)
+        optUpgrade.Checked = My.Forms.AM.OptUpgrade
+        optUpdates.Checked = My.Forms.AM.OptUpdates
+        optPrecise.Checked = My.Forms.AM.OptPrecise
+        optPaths.Checked = My.Forms.AM.OptPaths
+        optNewFile.Checked = My.Forms.AM.OptNewFile
+        optOpenFile.Checked = My.Forms.AM.OptOpenFile
+        optAskExit.Checked = My.Forms.AM.OptAskExit
+        optNotes.Checked = My.Forms.AM.OptNotes
+        optMax.Checked = My.Forms.AM.WMA
+        optHearts.Checked = My.Forms.AM.ONA
+        optNoNotesPrint.Checked = AM.CLA
+        optShowName.Checked = My.Forms.AM.BNA
+        chkAlternate.Checked = My.Forms.AM.OptAlternate
+        If My.Forms.AM.OptAlternate Then
             WasAlternate = True
         End If
         cboTitleBar.SelectedIndex = 0
-        chkWordpad.Checked = My.Forms.MainForm.OptWordpad
-        chkAutoCalc.Checked = My.Forms.MainForm.OptAutoCalc
-        alwayspp.Checked = CBool(My.Forms.MainForm.OptAlwaysPreview)
-        forceDecimal.Checked = My.Forms.MainForm.OptForceDecimal
-        chkHighDPI.Checked = My.Forms.MainForm.OptHighDPI
-        chkBackup.Checked = My.Forms.MainForm.OptBackup
-        txtBackupLocation.Text = My.Forms.MainForm.BackupLocation
+        chkWordpad.Checked = My.Forms.AM.OptWordpad
+        chkAutoCalc.Checked = My.Forms.AM.OptAutoCalc
+        alwayspp.Checked = CBool(My.Forms.AM.VMA)
+        forceDecimal.Checked = My.Forms.AM.SZA
+        chkHighDPI.Checked = My.Forms.AM.FIA
+        chkBackup.Checked = My.Forms.AM.CFA
+        txtBackupLocation.Text = My.Forms.AM.XIA
         If optMax.Checked Then
             If Me.DpiX > 96.0! Then
                 chkHighDPI.Enabled = True
@@ -283,8 +283,8 @@ Public NotInheritable Class Options
         End If
         ShowFontNames()
         If optShowName.Checked Then
-            cboTitleBar.SelectedIndex = My.Forms.MainForm.TitleBarIndex
-            cboTitleBar.Text = cboTitleBar.GetItemText(My.Forms.MainForm.TitleBarIndex)
+            cboTitleBar.SelectedIndex = My.Forms.AM.RNA
+            cboTitleBar.Text = cboTitleBar.GetItemText(My.Forms.AM.RNA)
         Else
             cboTitleBar.Enabled = False
         End If
@@ -294,9 +294,9 @@ Public NotInheritable Class Options
         If My.Computer.Registry.GetValue("", "", Nothing) = "" Then
             optAssocEJMU.Checked = True
         End If
-        If My.Forms.MainForm.UseDefaultsFile Then
+        If My.Forms.AM.VLA Then
             optUseFile.Checked = True
-            txtDeftsLoc.Text = My.Forms.MainForm.DefaultsFile
+            txtDeftsLoc.Text = My.Forms.AM.LNA
         Else
             optDefaults.Checked = True
             txtDeftsLoc.Text = ""
@@ -306,16 +306,16 @@ Public NotInheritable Class Options
         Else
             forceDecimal.Enabled = False
         End If
-        If My.Forms.MainForm.HotkeysEnabled Then
+        If Not My.Forms.AM.PIA Then
             lblCalcHotkey.Enabled = True
             lblQuickSaveHotkey.Enabled = True
             lblResetHotkey.Enabled = True
             btnChange.Enabled = True
             Button4.Enabled = True
             Button5.Enabled = True
-            My.Forms.MainForm.CalcHotkey.Enabled = True
-            My.Forms.MainForm.ResetHotkey.Enabled = True
-            My.Forms.MainForm.QuickSaveHotkey.Enabled = True
+            My.Forms.AM.SystemHotKey.Enabled = True
+            My.Forms.AM.SystemHotKey2.Enabled = True
+            My.Forms.AM.SystemHotKey3.Enabled = True
             chkDisableAllHotkeys.Checked = False
         Else
             lblCalcHotkey.Enabled = False
@@ -324,22 +324,22 @@ Public NotInheritable Class Options
             btnChange.Enabled = False
             Button4.Enabled = False
             Button5.Enabled = False
-            My.Forms.MainForm.CalcHotkey.Enabled = False
-            My.Forms.MainForm.ResetHotkey.Enabled = False
-            My.Forms.MainForm.QuickSaveHotkey.Enabled = False
-            My.Forms.MainForm.HotkeysEnabled = False
+            My.Forms.AM.SystemHotKey.Enabled = False
+            My.Forms.AM.SystemHotKey2.Enabled = False
+            My.Forms.AM.SystemHotKey3.Enabled = False
+            My.Forms.AM.PIA = True
             chkDisableAllHotkeys.Checked = True
         End If
-        lblCalcHotkey.Text = My.Forms.MainForm.CalcHotkey.DisplayText
-        lblResetHotkey.Text = My.Forms.MainForm.ResetHotkey.DisplayText
-        lblQuickSaveHotkey.Text = My.Forms.MainForm.QuickSaveHotkey.DisplayText
-        If MainForm.IsPortable Then
+        lblCalcHotkey.Text = My.Forms.AM.SystemHotKey.DisplayText
+        lblResetHotkey.Text = My.Forms.AM.SystemHotKey2.DisplayText
+        lblQuickSaveHotkey.Text = My.Forms.AM.SystemHotKey3.DisplayText
+        If AM.FLA Then
             chkBackup.Enabled = False
             txtBackupLocation.Enabled = False
             btnSelect.Enabled = False
             chkAutoCalc.Enabled = False
         End If
-        Select Case My.Forms.MainForm.BackupMode
+        Select Case My.Forms.AM.AFA
             Case 0
                 rbOverwrite.Checked = True
                 rbDateTime.Checked = False
@@ -347,9 +347,9 @@ Public NotInheritable Class Options
                 rbOverwrite.Checked = False
                 rbDateTime.Checked = True
         End Select
-        If My.Forms.MainForm.HighlightColor <> Me.ColorToInt(Color.Empty) Then
+        If My.Forms.AM.IFA <> Me.ColorToInt(Color.Empty) Then
             chkColor.Checked = True
-            ColorEdit.Color = IntToColor(My.Forms.MainForm.HighlightColor)
+            ColorEdit.Color = IntToColor(My.Forms.AM.IFA)
         Else
             chkColor.Checked = False
             ColorEdit.Enabled = False
@@ -365,25 +365,25 @@ Public NotInheritable Class Options
     End Function
 
     Private Sub ShowFontNames()
-        If MainForm.OutputFont.Style.ToString() = "" Then
-            FontPref.Text = MainForm.OutputFont.FontFamily.Name & "" & MainForm.OutputFont.Size.ToString() & ""
-        ElseIf MainForm.OutputFont.Style.ToString() = "" Then
-            FontPref.Text = MainForm.OutputFont.FontFamily.Name & "" & MainForm.OutputFont.Size.ToString() & "" & MainForm.OutputFont.Style.ToString()
+        If AM.CZA.Style.ToString() = "" Then
+            FontPref.Text = AM.CZA.FontFamily.Name & "" & AM.CZA.Size.ToString() & ""
+        ElseIf AM.CZA.Style.ToString() = "" Then
+            FontPref.Text = AM.CZA.FontFamily.Name & "" & AM.CZA.Size.ToString() & "" & AM.CZA.Style.ToString()
         Else
-            FontPref.Text = MainForm.OutputFont.FontFamily.Name & "" & MainForm.OutputFont.Size.ToString() & "" & MainForm.OutputFont.Style.ToString()
+            FontPref.Text = AM.CZA.FontFamily.Name & "" & AM.CZA.Size.ToString() & "" & AM.CZA.Style.ToString()
         End If
-        If MainForm.CardFont.Style.ToString() = "" Then
-            FontPrefCard.Text = MainForm.CardFont.FontFamily.Name & "" & MainForm.CardFont.Size.ToString() & ""
-        ElseIf MainForm.CardFont.Style.ToString() = "" Then
-            FontPrefCard.Text = MainForm.CardFont.FontFamily.Name & "" & MainForm.CardFont.Size.ToString() & "" & MainForm.CardFont.Style.ToString()
+        If AM.AZA.Style.ToString() = "" Then
+            FontPrefCard.Text = AM.AZA.FontFamily.Name & "" & AM.AZA.Size.ToString() & ""
+        ElseIf AM.AZA.Style.ToString() = "" Then
+            FontPrefCard.Text = AM.AZA.FontFamily.Name & "" & AM.AZA.Size.ToString() & "" & AM.AZA.Style.ToString()
         Else
-            FontPrefCard.Text = MainForm.CardFont.FontFamily.Name & "" & MainForm.CardFont.Size.ToString() & "" & MainForm.CardFont.Style.ToString()
+            FontPrefCard.Text = AM.AZA.FontFamily.Name & "" & AM.AZA.Size.ToString() & "" & AM.AZA.Style.ToString()
         End If
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Helpers.ShowHelp("", Me, "")
-        ScreenHighlight.Flash(New Rectangle(8, 40, 520, 320))
+        Utilities.ShowHelp(My.Settings.OptionsHelpUrl, Me, "")
+        System.Windows.Forms.Cursor.Clip = New Rectangle(8, 40, 520, 320)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -415,7 +415,7 @@ Public NotInheritable Class Options
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button2.Click
-        Me.FontDialog1.Font = MainForm.OutputFont
+        Me.FontDialog1.Font = AM.CZA
         Dim result As DialogResult = FontDialog1.ShowDialog()
         If FontDialog1.Font.Style.ToString() = "" Then
             FontPref.Text = FontDialog1.Font.FontFamily.Name & "" & FontDialog1.Font.Size.ToString() & ""
@@ -429,7 +429,7 @@ Public NotInheritable Class Options
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Me.FontDialog2.Font = MainForm.CardFont
+        Me.FontDialog2.Font = AM.AZA
         Dim result As DialogResult = FontDialog2.ShowDialog()
         If FontDialog2.Font.Style.ToString() = "" Then
             FontPrefCard.Text = FontDialog2.Font.FontFamily.Name & "" & FontDialog2.Font.Size.ToString() & ""
@@ -448,15 +448,15 @@ Public NotInheritable Class Options
         End If
     End Sub
 
-    Private Sub PictureBox1_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub PictureBox1_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
 
     End Sub
 
     Private Sub optShowName_CheckedChanged(sender As Object, e As EventArgs) Handles optShowName.CheckedChanged
         If optShowName.Checked Then
             cboTitleBar.Enabled = True
-            If My.Forms.MainForm.TitleBarIndex <> 0 Then
-                cboTitleBar.SelectedIndex = My.Forms.MainForm.TitleBarIndex
+            If My.Forms.AM.RNA <> 0 Then
+                cboTitleBar.SelectedIndex = My.Forms.AM.RNA
                 Exit Sub
             End If
             cboTitleBar.SelectedIndex = 0
@@ -470,7 +470,7 @@ Public NotInheritable Class Options
     End Sub
 
     Private Sub btnCheck_Click(sender As Object, e As EventArgs) Handles btnCheck.Click
-        If Not Helpers.IsOnline() Then
+        If Not Helpers.IsInternetAvailable() Then
             Dim answer As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -483,19 +483,19 @@ Public NotInheritable Class Options
         Dim currentVersion As String = CStr(My.Application.Info.Version.Major) & "" & CStr(My.Application.Info.Version.Minor) & "" & CStr(My.Application.Info.Version.Build) & "" & CStr(My.Application.Info.Version.Revision)
         Try
             Dim client As New TimeoutWebClient With {.Timeout = 10000}
-            client.DownloadFile(New Uri(""), CStr(MainForm.TempFolder & ""))
-            Dim reader As New UpdateInfoReader()
-            reader.Load(CStr(MainForm.TempFolder & ""), False)
-            LatestVersion = reader.Section("").Key("").GetValue()
-            DownloadUrl = reader.Section("").Key("").GetValue()
+            client.DownloadFile(New Uri(My.Settings.UpdateUrl), CStr(AppInfo.UpdateFolder & "update.ini"))
+            Dim reader As New IniFile()
+            reader.Load(CStr(AppInfo.UpdateFolder & "update.ini"), False)
+            LatestVersion = reader.GetSection("").GetKey("LatestVersion").GetValue()
+            DownloadUrl = reader.GetSection("").GetKey("InstallerUrl").GetValue()
             If LatestVersion <> currentVersion Then
                 Dim result As DialogResult = My.Forms.UpdateForm.ShowDialog(Me)
                 My.Forms.UpdateForm.Dispose()
             Else
                 Dim answer As MsgBoxResult = MsgBox("", MsgBoxStyle.Information)
             End If
-            If My.Computer.FileSystem.FileExists(CStr(MainForm.TempFolder & "")) Then
-                My.Computer.FileSystem.DeleteFile(CStr(MainForm.TempFolder & ""))
+            If My.Computer.FileSystem.FileExists(CStr(AppInfo.UpdateFolder & "update.ini")) Then
+                My.Computer.FileSystem.DeleteFile(CStr(AppInfo.UpdateFolder & "update.ini"))
             End If
             Me.Cursor = Cursors.Default
             Exit Sub
@@ -504,29 +504,29 @@ Public NotInheritable Class Options
                 Dim response As HttpWebResponse = CType(ex.Response, HttpWebResponse)
                 If response.StatusCode = HttpStatusCode.NotFound Then
                     Dim notFoundAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
-                    Helpers.LogError("", ex)
+                    Utilities.LogError("", ex)
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 Dim errorAnswer As MsgBoxResult = MsgBox("" & ex.Message & "" & response.StatusCode.ToString(), MsgBoxStyle.Critical)
-                Helpers.LogError("", ex)
+                Utilities.LogError("", ex)
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
         Catch ex As Exception
             If TypeOf ex Is IO.IOException Then
                 Dim ioAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical)
-                Helpers.LogError("", ex)
+                Utilities.LogError("", ex)
             Else
                 Dim errorAnswer As MsgBoxResult = MsgBox("" & ex.Message, MsgBoxStyle.Critical)
-                Helpers.LogError("", ex)
+                Utilities.LogError("", ex)
             End If
         Finally
-            If My.Computer.FileSystem.FileExists(CStr(MainForm.TempFolder & "")) Then
-                My.Computer.FileSystem.DeleteFile(CStr(MainForm.TempFolder & ""))
+            If My.Computer.FileSystem.FileExists(CStr(AppInfo.UpdateFolder & "update.ini")) Then
+                My.Computer.FileSystem.DeleteFile(CStr(AppInfo.UpdateFolder & "update.ini"))
             End If
-            If My.Computer.FileSystem.FileExists(CStr(MainForm.TempFolder & "")) Then
-                My.Computer.FileSystem.DeleteFile(CStr(MainForm.TempFolder & ""))
+            If My.Computer.FileSystem.FileExists(CStr(AppInfo.UpdateFolder & "")) Then
+                My.Computer.FileSystem.DeleteFile(CStr(AppInfo.UpdateFolder & ""))
             End If
             Me.Cursor = Cursors.Default
         End Try
@@ -549,8 +549,8 @@ Public NotInheritable Class Options
     End Sub
 
     Private Sub btnChange_Click(sender As Object, e As EventArgs) Handles btnChange.Click
-        Dim result As DialogResult = My.Forms.MainForm.CalcHotkey.ShowSetupDialog()
-        lblCalcHotkey.Text = "" & My.Forms.MainForm.CalcHotkey.DisplayText
+        Dim result As DialogResult = My.Forms.AM.SystemHotKey.ShowSetupDialog()
+        lblCalcHotkey.Text = "" & My.Forms.AM.SystemHotKey.DisplayText
     End Sub
 
     Private Sub XtraTabPage8_Paint(sender As Object, e As PaintEventArgs) Handles XtraTabPage8.Paint
@@ -558,13 +558,13 @@ Public NotInheritable Class Options
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim result As DialogResult = My.Forms.MainForm.ResetHotkey.ShowSetupDialog()
-        lblResetHotkey.Text = "" & My.Forms.MainForm.ResetHotkey.DisplayText
+        Dim result As DialogResult = My.Forms.AM.SystemHotKey2.ShowSetupDialog()
+        lblResetHotkey.Text = "" & My.Forms.AM.SystemHotKey2.DisplayText
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        Dim result As DialogResult = My.Forms.MainForm.QuickSaveHotkey.ShowSetupDialog()
-        lblQuickSaveHotkey.Text = "" & My.Forms.MainForm.QuickSaveHotkey.DisplayText
+        Dim result As DialogResult = My.Forms.AM.SystemHotKey3.ShowSetupDialog()
+        lblQuickSaveHotkey.Text = "" & My.Forms.AM.SystemHotKey3.DisplayText
     End Sub
 
     Private Sub chkDisableAllHotkeys_CheckedChanged(sender As Object, e As EventArgs) Handles chkDisableAllHotkeys.CheckedChanged
@@ -575,10 +575,10 @@ Public NotInheritable Class Options
             btnChange.Enabled = False
             Button4.Enabled = False
             Button5.Enabled = False
-            My.Forms.MainForm.CalcHotkey.Enabled = False
-            My.Forms.MainForm.ResetHotkey.Enabled = False
-            My.Forms.MainForm.QuickSaveHotkey.Enabled = False
-            My.Forms.MainForm.HotkeysEnabled = False
+            My.Forms.AM.SystemHotKey.Enabled = False
+            My.Forms.AM.SystemHotKey2.Enabled = False
+            My.Forms.AM.SystemHotKey3.Enabled = False
+            My.Forms.AM.PIA = True
             Exit Sub
         End If
         lblCalcHotkey.Enabled = True
@@ -587,10 +587,10 @@ Public NotInheritable Class Options
         btnChange.Enabled = True
         Button4.Enabled = True
         Button5.Enabled = True
-        My.Forms.MainForm.CalcHotkey.Enabled = True
-        My.Forms.MainForm.ResetHotkey.Enabled = True
-        My.Forms.MainForm.QuickSaveHotkey.Enabled = True
-        My.Forms.MainForm.HotkeysEnabled = True
+        My.Forms.AM.SystemHotKey.Enabled = True
+        My.Forms.AM.SystemHotKey2.Enabled = True
+        My.Forms.AM.SystemHotKey3.Enabled = True
+        My.Forms.AM.PIA = False
     End Sub
 
     Private Sub btnSelect_Click(sender As Object, e As EventArgs) Handles btnSelect.Click
@@ -602,13 +602,13 @@ Public NotInheritable Class Options
 
     Private Sub rbOverwrite_CheckedChanged(sender As Object, e As EventArgs) Handles rbOverwrite.CheckedChanged
         If rbOverwrite.Checked Then
-            My.Forms.MainForm.BackupMode = 0
+            My.Forms.AM.AFA = 0
         End If
     End Sub
 
     Private Sub rbDateTime_CheckedChanged(sender As Object, e As EventArgs) Handles rbDateTime.CheckedChanged
         If rbDateTime.Checked Then
-            My.Forms.MainForm.BackupMode = 1
+            My.Forms.AM.AFA = 1
         End If
     End Sub
 End Class

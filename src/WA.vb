@@ -46,19 +46,20 @@ Public NotInheritable Class WA
                 My.Computer.Registry.SetValue(jj, "Right" & B, O2)
             Next
         Catch ex As Exception
-            OV.QA("Error removing user menu items", ex)
+            Utilities.LogError("Error removing user menu items", ex)
             Dim T1 As MsgBoxResult = MsgBox("Error in remove button" & ex.ToString, MsgBoxStyle.Critical)
         End Try
     End Sub
     ''' <summary>
-    ''' This handler serves Button1 (captioned "Restore") and adds a program row. A row is added
-    ''' only when both the file name and InputDialog1.Input are non-empty. Both are then cleared so
-    ''' the next add starts empty.
+    ''' This handler serves Button1 (captioned "Restore") and adds a program row: the program's
+    ''' file, then its menu name asked in InputDialog1. A row is added only when both are non-empty.
+    ''' Both are then cleared so the next add starts empty.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim Answer As DialogResult
         Answer = OpenFileDialog1.ShowDialog
         If Answer <> DialogResult.Cancel Then
+            InputDialog1.ShowDialog()
             If Not (OpenFileDialog1.FileName = "" Or InputDialog1.Input = "") Then
                 Dim sub1 As System.Windows.Forms.ListViewItem.ListViewSubItem = Me.ListView1.Items.Add(OpenFileDialog1.FileName).SubItems.Add(InputDialog1.Input)
                 OpenFileDialog1.FileName = ""
@@ -73,9 +74,9 @@ Public NotInheritable Class WA
     ''' </summary>
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         If chkUserMenus.Checked Then
-            My.Forms.OQ.NNA = True
+            My.Forms.AM.NNA = True
         Else
-            My.Forms.OQ.NNA = False
+            My.Forms.AM.NNA = False
         End If
         Try
             If My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\DalleTec\Shaper Rater", True).GetValue("UserSetup") Is Nothing Then
@@ -101,7 +102,7 @@ Public NotInheritable Class WA
             ' index.
             My.Computer.Registry.SetValue(jj, "DeductType", cboDeductType.SelectedIndex)
         Catch ex As Exception
-            OV.QA("Error while saving the user menu settings", ex)
+            Utilities.LogError("Error while saving the user menu settings", ex)
             Dim T1 As MsgBoxResult = MsgBox("Error in remove button" & ex.ToString, MsgBoxStyle.Critical)
         End Try
         If chkPrivate.Checked Then
@@ -112,32 +113,32 @@ Public NotInheritable Class WA
                 Return
             End If
         End If
-        My.Forms.OQ.QFA = chkAutoBackup.Checked
-        My.Forms.OQ.MFA = txtFileLocation.Text
+        My.Forms.AM.QFA = chkAutoBackup.Checked
+        My.Forms.AM.MFA = txtFileLocation.Text
         ' Load reverses this with OV.J and the same key argument, so the two key strings must be
         ' changed together.
-        My.Forms.OQ.OFA = OV.Y(txtPassword.Text, "<ENCRYPTION-KEY>")
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBPassword", My.Forms.OQ.OFA)
-        My.Forms.OQ.VFA = chkPrivate.Checked
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "IsPrivate", My.Forms.OQ.VFA)
-        My.Forms.OQ.ZFA = chkNoLedgers.Checked
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "NoBOLs", My.Forms.OQ.ZFA)
+        My.Forms.AM.OFA = OV.Y(txtPassword.Text, "<ENCRYPTION-KEY>")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBPassword", My.Forms.AM.OFA)
+        My.Forms.AM.VFA = chkPrivate.Checked
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "IsPrivate", My.Forms.AM.VFA)
+        My.Forms.AM.ZFA = chkNoLedgers.Checked
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "NoBOLs", My.Forms.AM.ZFA)
         ' LFA takes 1, 2 or 3 for Local, Master and Client, and DBLocation stores the same number
         ' as a string. Load maps LFA back to the radio buttons with this numbering.
         If Me.rbtLocalDB.Checked Then
-            My.Forms.OQ.LFA = 1
+            My.Forms.AM.LFA = 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBLocation", "1", RegistryValueKind.String)
         ElseIf Me.rbtMaster.Checked Then
-            My.Forms.OQ.LFA = 2
+            My.Forms.AM.LFA = 2
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBLocation", "2", RegistryValueKind.String)
         ElseIf Me.rbtClient.Checked Then
-            My.Forms.OQ.LFA = 3
+            My.Forms.AM.LFA = 3
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBLocation", "3", RegistryValueKind.String)
         End If
         ' An empty folder means no custom location, so any stored DBFilesFolder value is removed.
         ' Errors there are ignored.
         If txtDBFiles.Text <> "" Then
-            My.Forms.OQ.NFA = txtDBFiles.Text
+            My.Forms.AM.NFA = txtDBFiles.Text
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBFilesFolder", txtDBFiles.Text)
         Else
             Try
@@ -148,7 +149,7 @@ Public NotInheritable Class WA
             End Try
         End If
         ' The designer limits numReloadTime to 15 through 1000 seconds.
-        My.Forms.OQ.JFA = CInt(numReloadTime.Value)
+        My.Forms.AM.JFA = CInt(numReloadTime.Value)
         Me.Close()
     End Sub
     ''' <summary>
@@ -156,16 +157,16 @@ Public NotInheritable Class WA
     ''' The minimum size matches the designer's 991x519.
     ''' </summary>
     Private Sub WasSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If My.Forms.OQ.WMA Then
+        If My.Forms.AM.WMA Then
             Me.AutoSize = True
             Resizer1.ShouldResize = True
             Resizer1.MinimumSize = New System.Drawing.Size(991, 519)
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
             Me.MaximizeBox = False
-            If My.Forms.OQ.FIA Then
+            If My.Forms.AM.FIA Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-                OV.OW(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             Me.AutoSize = False
@@ -176,7 +177,7 @@ Public NotInheritable Class WA
         End If
         ' Changing chkUserMenus.Checked here raises CheckedChanged. When the box turns on, that
         ' handler creates a missing UserSetup key before the read below.
-        If My.Forms.OQ.NNA = True Then
+        If My.Forms.AM.NNA = True Then
             chkUserMenus.Checked = True
         Else
             chkUserMenus.Checked = False
@@ -212,7 +213,7 @@ Public NotInheritable Class WA
                     Next
                 End If
             Catch ex As Exception
-                OV.QA("Error while loading logged settings", ex)
+                Utilities.LogError("Error while loading logged settings", ex)
                 Dim Result As MsgBoxResult = MsgBox("Error while loading logged settings" & ex.ToString, MsgBoxStyle.Critical)
             End Try
         Else
@@ -233,19 +234,19 @@ Public NotInheritable Class WA
                 cboDeductType.SelectedIndex = AM.SFA
             End If
         Catch ex As Exception
-            OV.QA("Error while loading the deduct type setting", ex)
+            Utilities.LogError("Error while loading the deduct type setting", ex)
             cboDeductType.SelectedIndex = 0
             AM.SFA = 0
         End Try
-        Me.chkAutoBackup.Checked = My.Forms.OQ.QFA
-        Me.txtFileLocation.Text = My.Forms.OQ.MFA
-        Me.chkPrivate.Checked = My.Forms.OQ.VFA
-        Me.chkNoLedgers.Checked = My.Forms.OQ.ZFA
-        If My.Forms.OQ.OFA IsNot Nothing Then
-            Me.txtPassword.Text = OV.J(My.Forms.OQ.OFA, "<ENCRYPTION-KEY>")
+        Me.chkAutoBackup.Checked = My.Forms.AM.QFA
+        Me.txtFileLocation.Text = My.Forms.AM.MFA
+        Me.chkPrivate.Checked = My.Forms.AM.VFA
+        Me.chkNoLedgers.Checked = My.Forms.AM.ZFA
+        If My.Forms.AM.OFA IsNot Nothing Then
+            Me.txtPassword.Text = OV.J(My.Forms.AM.OFA, "<ENCRYPTION-KEY>")
         End If
         ' Any other LFA value leaves the designer default, which is Local checked.
-        Select Case My.Forms.OQ.LFA
+        Select Case My.Forms.AM.LFA
             Case 1
                 Me.rbtLocalDB.Checked = True
                 Me.rbtClient.Checked = False
@@ -259,13 +260,13 @@ Public NotInheritable Class WA
                 Me.rbtClient.Checked = True
                 Me.rbtMaster.Checked = False
         End Select
-        If My.Forms.OQ.NFA <> "" Then
-            Me.txtDBFiles.Text = My.Forms.OQ.NFA
+        If My.Forms.AM.NFA <> "" Then
+            Me.txtDBFiles.Text = My.Forms.AM.NFA
         Else
             Me.txtDBFiles.Text = ""
         End If
         ' JFA must lie between 15 and 1000, or NumericUpDown.Value throws here.
-        Me.numReloadTime.Value = My.Forms.OQ.JFA
+        Me.numReloadTime.Value = My.Forms.AM.JFA
     End Sub
 
     Private Sub chkUserMenus_CheckedChanged(sender As Object, e As EventArgs) Handles chkUserMenus.CheckedChanged
@@ -305,25 +306,26 @@ Public NotInheritable Class WA
     End Sub
 
     ''' <summary>
-    ''' The seven files are copied from AM.UOA in order and overwrite any existing copies. A failure
-    ''' stops the copy midway and leaves the earlier files in place.
+    ''' The seven files are copied from the local data folder (Common.Globals.DataFolder) in order
+    ''' and overwrite any existing copies. A failure stops the copy midway and leaves the earlier
+    ''' files in place.
     ''' </summary>
     Private Sub btnCopyFiles_Click(sender As Object, e As EventArgs) Handles btnCopyFiles.Click
         Try
             If txtDBFiles.Text <> "" Then
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\BusinessMain.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\BusinessMain.vdb5"),
                                  txtDBFiles.Text & "\BusinessMain.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\MasterData.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\MasterData.vdb5"),
                                  txtDBFiles.Text & "\MasterData.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Employees.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Employees.vdb5"),
                                  txtDBFiles.Text & "\Employees.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Business_GBL.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Business_GBL.vdb5"),
                                  txtDBFiles.Text & "\Business_GBL.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Adapters.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Adapters.vdb5"),
                                  txtDBFiles.Text & "\Adapters.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Batches.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Batches.vdb5"),
                                  txtDBFiles.Text & "\Batches.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Inventory.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Inventory.vdb5"),
                                  txtDBFiles.Text & "\Inventory.vdb5", True)
                 Dim Done As MsgBoxResult = MsgBox("Copy database files completed.", MsgBoxStyle.Information)
             Else
@@ -368,7 +370,7 @@ Public NotInheritable Class WA
     End Function
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OV.KA("https://www.youtube.com/watch?v=PaEzLeMGTXg", Me, "Privacy Settings")
+        Utilities.ShowHelp(My.Settings.PrivacyHelpUrl, Me, "Privacy Settings")
         ' An empty rectangle releases any cursor clipping, so the cursor can move over the whole
         ' screen again.
         System.Windows.Forms.Cursor.Clip = New Rectangle(0, 0, 0, 0)

@@ -44,3 +44,70 @@ Namespace DevExpress.XtraEditors
     End Class
 
 End Namespace
+
+Namespace DevExpress.XtraEditors
+
+    ' The colour box's value as the designer sets it, and its settings object.
+    Partial Public Class ColorEdit
+
+        Public ReadOnly Property Properties As New Repository.RepositoryItemColorEdit()
+
+        ' The colour as an Object, as the designer writes it.
+        Public Property EditValue As Object
+            Get
+                Return Color
+            End Get
+            Set(value As Object)
+                Color = If(TypeOf value Is System.Drawing.Color, CType(value, System.Drawing.Color), System.Drawing.Color.Empty)
+            End Set
+        End Property
+
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    ' The colour box's settings: its buttons and which colour lists it offers.
+    Public Class RepositoryItemColorEdit
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public ReadOnly Property Buttons As New Controls.EditorButtonCollection()
+        Public Property ShowSystemColors As Boolean = True
+        Public Property ShowWebColors As Boolean = True
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Controls
+
+    Public Enum ButtonPredefines
+        Combo
+    End Enum
+
+    ' A button of an editor, of one of the predefined kinds.
+    Public Class EditorButton
+        Public ReadOnly Property Kind As ButtonPredefines
+
+        Public Sub New(kind As ButtonPredefines)
+            Me.Kind = kind
+        End Sub
+    End Class
+
+    Public Class EditorButtonCollection
+        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
+
+        Public Sub AddRange(buttons As EditorButton())
+            For Each button As EditorButton In buttons
+                Add(button)
+            Next
+        End Sub
+    End Class
+
+End Namespace

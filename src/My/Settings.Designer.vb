@@ -226,6 +226,28 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property OptionsHelpUrl() As String
+            Get
+                Return CType(Me("OptionsHelpUrl"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OptionsHelpUrl") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property PrivacyHelpUrl() As String
+            Get
+                Return CType(Me("PrivacyHelpUrl"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("PrivacyHelpUrl") = value
+            End Set
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
