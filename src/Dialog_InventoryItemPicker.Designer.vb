@@ -28,7 +28,7 @@ Partial Class Dialog_InventoryItemPicker
         Me.lblInventory = New System.Windows.Forms.Label()
         Me.btnAddAll = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.IngredientsInventoryTableAdapter1 = New IngredientsInventoryTableAdapter()
+        Me.IngredientsInventoryTableAdapter1 = New JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter()
         Me.InvDBDataset1 = New JuiceGrinder.InvDBDataset()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -285,7 +285,7 @@ Partial Class Dialog_InventoryItemPicker
     Friend WithEvents lblInventory As Label
     Friend WithEvents btnAddAll As Button
     Friend WithEvents Button2 As Button
-    Friend WithEvents IngredientsInventoryTableAdapter1 As IngredientsInventoryTableAdapter
+    Friend WithEvents IngredientsInventoryTableAdapter1 As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
     Friend WithEvents InvDBDataset1 As JuiceGrinder.InvDBDataset
     Friend WithEvents Button1 As Button
     Friend WithEvents ContextMenuStrip1 As ContextMenuStrip

@@ -16,14 +16,14 @@ Public NotInheritable Class Dialog_InventoryItemPicker
 
     Private Sub Dialog_InventoryItemPicker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        If My.Application.SI.IsEmbedded Then
+        If Common.Globals.UseNetworkDatabase Then
             ' The background refresh runs only in this setup, and the Close button stops it.
             NetworkUpdateTimer.Start()
-            If My.Application.SI.ProductTableMode = 2 Or My.Application.SI.ProductTableMode = 3 Then
+            If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
                 ' Modes 2 and 3 read the database from the shared folder, and every other case
                 ' reads it from the local inventory folder. The file is checked before any
                 ' connection is opened.
-                If Not My.Computer.FileSystem.FileExists(My.Application.SI.DatabaseFolder & "\InvDB.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\InvDB.vdb5") Then
                     MsgBox("The shared inventory database could not be found.", MsgBoxStyle.Exclamation)
                     Me.Close()
                     Exit Sub
@@ -40,17 +40,17 @@ Public NotInheritable Class Dialog_InventoryItemPicker
         End If
 
         Try
-            If My.Application.SI.IsEmbedded Then
-                Select Case My.Application.SI.ProductTableMode
+            If Common.Globals.UseNetworkDatabase Then
+                Select Case Common.Globals.DatabaseMode
                     Case 1
                         IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 2
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Application.SI.DatabaseFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite"
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 3
                         ' Mode 3 opens the shared database read-only.
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Application.SI.DatabaseFolder & "\InvDB.vdb5;Open Mode=SharedReadOnly"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\InvDB.vdb5;Open Mode=SharedReadOnly"
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                 End Select
             Else
@@ -58,21 +58,21 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                 IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
             End If
         Catch ex As Exception
-            LogException("Could not load the inventory.", ex)
+            Utilities.LogError("Could not load the inventory.", ex)
             MsgBox("The inventory could not be loaded: " & ex.Message, MsgBoxStyle.Critical)
             Me.Close()
         End Try
 
         ' The resizer is enabled only when the form is sizable. In the auto-sized layout it stays
         ' off, so it does not fight AutoSize.
-        If My.Application.SI.WindowMaximized Then
+        If My.Settings.ResizableForms Then
             Me.AutoSize = False
             Me.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
             Resizer1.MinimumSize = New Size(330, 160)
             Resizer1.Enabled = True
-            ResizeBuddy(Me)
+            Utilities.ApplyDpiScaling(Me)
         Else
             Me.AutoSize = True
             Resizer1.Enabled = False
@@ -80,9 +80,9 @@ Public NotInheritable Class Dialog_InventoryItemPicker
             Me.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             Me.MaximizeBox = False
         End If
-        If My.Application.SI.FontSizeSelected Then
+        If My.Settings.ScaleResizableForms Then
             Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
-            ResizeBuddy(Me)
+            Utilities.ApplyDpiScaling(Me)
         End If
         Me.ActiveControl = btnClose
     End Sub
@@ -200,12 +200,12 @@ Public NotInheritable Class Dialog_InventoryItemPicker
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        ShellOpen("ShoppingList", Me, "")
+        Utilities.ShowHelp("ShoppingList", Me, "")
         System.Windows.Forms.Cursor.Clip = New Rectangle(0, 0, 0, 0)
     End Sub
 
     Private Sub AddInventoryItemToShoppingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddInventoryItemToShoppingListToolStripMenuItem.Click
-        My.Application.AddInventoryItemDialog.ShowDialog()
+        Common.Globals.AddInventoryItemDialog.ShowDialog()
     End Sub
 
     Private Sub ManuallyTypeItemForShoppingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManuallyTypeItemForShoppingListToolStripMenuItem.Click
@@ -268,19 +268,19 @@ Public NotInheritable Class Dialog_InventoryItemPicker
 
     Private Sub ResultsList_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles ListView1.ColumnClick
         Dim lastSortOrder As Integer = CInt(ListView1.Columns(e.Column).Tag)
-        Dim tmpListViewItemSorter As New ListViewItemComparer()
+        Dim tmpListViewItemSorter As New ListViewColumnSorter()
 
-        If lastSortOrder = ListViewExtensions.SortOrder.Ascending Then
-            ListView1.Columns(e.Column).Tag = ListViewExtensions.SortOrder.Descending
-            ListViewExtensions.SetSortIcon(ListView1, e.Column, ListViewExtensions.SortOrder.Descending)
-            tmpListViewItemSorter.Order = ListViewExtensions.SortOrder.Descending
+        If lastSortOrder = ListViewHeaderStyle.ColumnSortOrder.Ascending Then
+            ListView1.Columns(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Descending
+            ListViewHeaderStyle.SetSortIcon(ListView1, e.Column, ListViewHeaderStyle.ColumnSortOrder.Descending)
+            tmpListViewItemSorter.Order = ListViewHeaderStyle.ColumnSortOrder.Descending
         Else
-            ListView1.Columns(e.Column).Tag = ListViewExtensions.SortOrder.Ascending
-            ListViewExtensions.SetSortIcon(ListView1, e.Column, ListViewExtensions.SortOrder.Ascending)
-            tmpListViewItemSorter.Order = ListViewExtensions.SortOrder.Ascending
+            ListView1.Columns(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Ascending
+            ListViewHeaderStyle.SetSortIcon(ListView1, e.Column, ListViewHeaderStyle.ColumnSortOrder.Ascending)
+            tmpListViewItemSorter.Order = ListViewHeaderStyle.ColumnSortOrder.Ascending
         End If
 
-        tmpListViewItemSorter.Column = e.Column
+        tmpListViewItemSorter.SortColumn = e.Column
 
         ' Assigning a new sorter re-sorts the list at once. The column's Tag keeps the order in
         ' effect so the next click flips it.
@@ -292,7 +292,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
         ' makes it 1. At the timer's 1000 ms interval it counts seconds, so an interval setting of
         ' 30 starts a refresh about every 30 seconds.
         NetworkUpdateTimer_LastUpdate += 1
-        If NetworkUpdateTimer_LastUpdate >= My.Application.SI.NetworkUpdateInterval Then
+        If NetworkUpdateTimer_LastUpdate >= Common.Globals.NetworkUpdateInterval Then
             Me.Cursor = Cursors.WaitCursor
             Try
                 NetworkUpdateDataset.RunWorkerAsync()
@@ -300,7 +300,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                 ' tick tries again.
                 NetworkUpdateTimer_LastUpdate = 0
             Catch ex As Exception
-                LogException("The network update could not be started.", ex)
+                Utilities.LogError("The network update could not be started.", ex)
                 Me.Cursor = Cursors.Default
             End Try
         End If

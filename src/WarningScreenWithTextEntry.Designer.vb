@@ -106,7 +106,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
         Me.SaveFileDialog2 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.Separator1 = New A.HorizontalSeparator()
+        Me.Separator1 = New LineSeparator()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Resizer1 = New Softgroup.NetResize.NetResize(Me.components)
@@ -362,7 +362,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colBatchNumber
         '
         Me.colBatchNumber.Caption = "Batch Number"
-        Me.colBatchNumber.FieldName = "Batch Number"
+        Me.colBatchNumber.FieldName = "Batch_Number"
         Me.colBatchNumber.Visible = True
         Me.colBatchNumber.VisibleIndex = 0
         Me.colBatchNumber.Width = 80
@@ -370,7 +370,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colFlavorName
         '
         Me.colFlavorName.Caption = "Flavor Name"
-        Me.colFlavorName.FieldName = "Flavor Name"
+        Me.colFlavorName.FieldName = "Flavor_Name"
         Me.colFlavorName.Visible = True
         Me.colFlavorName.VisibleIndex = 1
         Me.colFlavorName.Width = 120
@@ -378,7 +378,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colDateCreated
         '
         Me.colDateCreated.Caption = "Date Created"
-        Me.colDateCreated.FieldName = "Date Created"
+        Me.colDateCreated.FieldName = "Date_Created"
         Me.colDateCreated.Visible = True
         Me.colDateCreated.VisibleIndex = 2
         Me.colDateCreated.Width = 80
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colBatchQuantity
         '
         Me.colBatchQuantity.Caption = "Batch Quantity"
-        Me.colBatchQuantity.FieldName = "Batch Quantity"
+        Me.colBatchQuantity.FieldName = "Batch_Quantity"
         Me.colBatchQuantity.Visible = True
         Me.colBatchQuantity.VisibleIndex = 3
         Me.colBatchQuantity.Width = 70
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colTotalBottles
         '
         Me.colTotalBottles.Caption = "Total Bottles"
-        Me.colTotalBottles.FieldName = "Total Bottles"
+        Me.colTotalBottles.FieldName = "Total_Bottles"
         Me.colTotalBottles.Visible = True
         Me.colTotalBottles.VisibleIndex = 4
         Me.colTotalBottles.Width = 70
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colMixingEmployee
         '
         Me.colMixingEmployee.Caption = "Mixing Employee"
-        Me.colMixingEmployee.FieldName = "Mixing Employee"
+        Me.colMixingEmployee.FieldName = "Mixing_Employee"
         Me.colMixingEmployee.Visible = True
         Me.colMixingEmployee.VisibleIndex = 5
         Me.colMixingEmployee.Width = 90
@@ -410,7 +410,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colCheckEmployee
         '
         Me.colCheckEmployee.Caption = "Check Employee"
-        Me.colCheckEmployee.FieldName = "Check Employee"
+        Me.colCheckEmployee.FieldName = "Check_Employee"
         Me.colCheckEmployee.Visible = True
         Me.colCheckEmployee.VisibleIndex = 6
         Me.colCheckEmployee.Width = 90
@@ -418,14 +418,14 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colNicBatch
         '
         Me.colNicBatch.Caption = "PG/VG Batch"
-        Me.colNicBatch.FieldName = "PG/VG Batch"
+        Me.colNicBatch.FieldName = "PG_VG_Batch"
         Me.colNicBatch.Visible = True
         Me.colNicBatch.VisibleIndex = 7
         '
         'GridColumn1
         '
         Me.GridColumn1.Caption = "Nic Batch"
-        Me.GridColumn1.FieldName = "Nic Batch"
+        Me.GridColumn1.FieldName = "Nic_Batch"
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 8
         Me.GridColumn1.Width = 70
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colFlavoringsBatch
         '
         Me.colFlavoringsBatch.Caption = "Flavorings Batch"
-        Me.colFlavoringsBatch.FieldName = "Flavorings Batch"
+        Me.colFlavoringsBatch.FieldName = "Flavorings_Batch"
         Me.colFlavoringsBatch.Visible = True
         Me.colFlavoringsBatch.VisibleIndex = 10
         Me.colFlavoringsBatch.Width = 90
@@ -530,7 +530,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colBatchNumber1
         '
         Me.colBatchNumber1.Caption = "Batch Number"
-        Me.colBatchNumber1.FieldName = "Batch Number"
+        Me.colBatchNumber1.FieldName = "Batch_Number"
         Me.colBatchNumber1.Visible = True
         Me.colBatchNumber1.VisibleIndex = 0
         Me.colBatchNumber1.Width = 80
@@ -542,7 +542,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colRawMatCost.Caption = "Raw Material Cost"
         Me.colRawMatCost.GroupFormat.FormatString = "c2"
         Me.colRawMatCost.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.colRawMatCost.FieldName = "Raw Material Cost"
+        Me.colRawMatCost.FieldName = "Raw_Mat_Cost"
         Me.colRawMatCost.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.colRawMatCost.Visible = True
         Me.colRawMatCost.VisibleIndex = 1
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colBulkProdCost.DisplayFormat.FormatString = "c2"
         Me.colBulkProdCost.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colBulkProdCost.Caption = "Bulk Production Cost"
-        Me.colBulkProdCost.FieldName = "Bulk Production Cost"
+        Me.colBulkProdCost.FieldName = "Bulk_Prod_Cost"
         Me.colBulkProdCost.Visible = True
         Me.colBulkProdCost.VisibleIndex = 2
         Me.colBulkProdCost.Width = 90
@@ -563,7 +563,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colFinishingOpsCost.DisplayFormat.FormatString = "c2"
         Me.colFinishingOpsCost.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colFinishingOpsCost.Caption = "Finishing Ops Cost"
-        Me.colFinishingOpsCost.FieldName = "Finishing Ops Cost"
+        Me.colFinishingOpsCost.FieldName = "Finishing_Ops_Cost"
         Me.colFinishingOpsCost.Visible = True
         Me.colFinishingOpsCost.VisibleIndex = 3
         Me.colFinishingOpsCost.Width = 90
@@ -573,7 +573,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colTotalOpsCost.DisplayFormat.FormatString = "c2"
         Me.colTotalOpsCost.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colTotalOpsCost.Caption = "Total Ops Cost"
-        Me.colTotalOpsCost.FieldName = "Total Ops Cost"
+        Me.colTotalOpsCost.FieldName = "Total_Ops_Cost"
         Me.colTotalOpsCost.Visible = True
         Me.colTotalOpsCost.VisibleIndex = 4
         Me.colTotalOpsCost.Width = 90
@@ -592,7 +592,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colMarkedUpBatch.DisplayFormat.FormatString = "c2"
         Me.colMarkedUpBatch.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colMarkedUpBatch.Caption = "Marked Up Batch"
-        Me.colMarkedUpBatch.FieldName = "Marked Up Batch"
+        Me.colMarkedUpBatch.FieldName = "Marked_Up_Batch"
         Me.colMarkedUpBatch.Visible = True
         Me.colMarkedUpBatch.VisibleIndex = 6
         Me.colMarkedUpBatch.Width = 90
@@ -602,7 +602,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         Me.colMarkedUpBottle.DisplayFormat.FormatString = "c2"
         Me.colMarkedUpBottle.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colMarkedUpBottle.Caption = "Marked Up Bottle"
-        Me.colMarkedUpBottle.FieldName = "Marked Up Bottle"
+        Me.colMarkedUpBottle.FieldName = "Marked_Up_Bottle"
         Me.colMarkedUpBottle.Visible = True
         Me.colMarkedUpBottle.VisibleIndex = 7
         Me.colMarkedUpBottle.Width = 90
@@ -610,7 +610,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'colID1
         '
         Me.colID1.Caption = "ID"
-        Me.colID1.FieldName = "ID"
+        Me.colID1.FieldName = "ID1"
         '
         'SearchControl1
         '
@@ -941,7 +941,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Separator1 As A.HorizontalSeparator
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents InsertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TodaysDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RecipeNamefromMainWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

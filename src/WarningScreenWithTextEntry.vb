@@ -39,10 +39,10 @@ Public NotInheritable Class WarningScreenWithTextEntry
 
     ''' <summary>
     ''' Character 27 is Escape. With KeyPreview on, the form sees it first and replaces it with 0
-    ''' when MainWindow.SuppressEscapeKey is set.
+    ''' when My.Settings.SuppressEscapeKey is set.
     ''' </summary>
     Private Sub WarningScreenWithTextEntry_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        If MainWindow.SuppressEscapeKey Then
+        If My.Settings.SuppressEscapeKey Then
             If e.KeyChar = ChrW(27) Then
                 e.KeyChar = ChrW(0)
             End If
@@ -56,12 +56,12 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' Escape and the form's cancel action route to Button5, which closes the form.
         Me.CancelButton = Button5
         ' ViewOnly is declared Object but is tested as a Boolean later, through late binding.
-        ViewOnly = GlobalvoTiables.ReadOnlyAccess
+        ViewOnly = Common.Globals.ReadOnlyAccess
 
         ' Mode 1 uses JuiceLedger.vdb5 in the local data folder, made from the shipped schema the
-        ' first time. Modes 2 and 3 use MainWindow.DatabasePath; mode 3 opens that file read-only.
+        ' first time. Modes 2 and 3 use Common.Globals.DatabaseFolder; mode 3 opens that file read-only.
         ' Close is followed by Return so no Fill is attempted against a missing file.
-        Select Case MainWindow.DatabaseMode
+        Select Case Common.Globals.DatabaseMode
             Case 1
                 DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceLedger.vdb5")
                 If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5")) Then
@@ -70,13 +70,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     Return
                 End If
             Case 2
-                If Not My.Computer.FileSystem.FileExists(MainWindow.DatabasePath & "\JuiceLedger.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5") Then
                     MsgBox("The network database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
                 End If
             Case 3
-                If Not My.Computer.FileSystem.FileExists(MainWindow.DatabasePath & "\JuiceLedger.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5") Then
                     MsgBox("The network database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
@@ -84,7 +84,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         End Select
 
         Try
-            Select Case MainWindow.DatabaseMode
+            Select Case Common.Globals.DatabaseMode
                 Case 1
                     ' Both adapters point at the same file but keep separate connections, so each
                     ' connection string must be set before its own Fill.
@@ -93,13 +93,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     Dim dataRowsLocal As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsLocal As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                 Case 2
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & MainWindow.DatabasePath & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & MainWindow.DatabasePath & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
                     Dim dataRowsNetwork As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsNetwork As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                 Case 3
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & MainWindow.DatabasePath & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & MainWindow.DatabasePath & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
                     Dim dataRowsReadOnly As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsReadOnly As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                     ' In mode 3 the file is opened NonexclusiveReadOnly, so the grids and all save
@@ -125,16 +125,16 @@ Public NotInheritable Class WarningScreenWithTextEntry
 
         ' When auto-resize is on, the designer's fixed-size, auto-sizing setup is replaced by a
         ' sizable window with a 1280x900 minimum.
-        If MainWindow.AutoResizeForms Then
+        If My.Settings.ResizableForms Then
             Me.AutoSize = False
             Resizer1.MinimumSize = New Size(1280, 900)
             Resizer1.Enabled = True
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
-            If MainWindow.ScaleToScreen Then
+            If My.Settings.ScaleResizableForms Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-                ScaleFormToScreen(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             Me.AutoSize = True
@@ -173,11 +173,11 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     ''' <summary>
-    ''' The license is re-read from License.lic on every save. The Update writes only JuiceData;
-    ''' cost edits need btnSave2.
+    ''' The license is re-read from License.lic on every save, and nothing is saved without a valid
+    ''' one. The Update writes only JuiceData; cost edits need btnSave2.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -188,6 +188,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 MsgBox("Your license is not valid.", MsgBoxStyle.Critical)
                 Me.Close()
             End If
+            Return
         End If
 
         Try
@@ -205,7 +206,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as btnSave_Click, but it writes only JuiceCosts.
     ''' </summary>
     Private Sub btnSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -216,6 +217,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 MsgBox("Your license is not valid.", MsgBoxStyle.Critical)
                 Me.Close()
             End If
+            Return
         End If
 
         Try
@@ -267,7 +269,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 GridView2.SetRowCellValue(GridView2.FocusedRowHandle, colMarkedUpBatch, EnterCostScreen.TextEditMarkedUpBatch.EditValue)
                 GridView2.SetRowCellValue(GridView2.FocusedRowHandle, colMarkedUpBottle, EnterCostScreen.TextEditMarkedUpBottle.EditValue)
             Catch ex As Exception
-                OurStupidWaytoOUTLOOKemail("Cost copy error", ex)
+                Utilities.LogError("Cost copy error", ex)
                 MsgBox("Error copying cost values: " & ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
@@ -371,8 +373,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-            VistaFolderBrowserDialog1.SelectedPath = MainWindow.DatabasePath
+        If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+            VistaFolderBrowserDialog1.SelectedPath = Common.Globals.DatabaseFolder
         Else
             VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
         End If
@@ -380,13 +382,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Dim folderResult As DialogResult = VistaFolderBrowserDialog1.ShowDialog()
         If folderResult = DialogResult.OK Then
             Try
-                If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-                    My.Computer.FileSystem.CopyFile(MainWindow.DatabasePath & "\JuiceLedger.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
+                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+                    My.Computer.FileSystem.CopyFile(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 Else
                     My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 End If
             Catch genEx As Exception
-                OurStupidWaytoOUTLOOKemail("Database backup error", genEx)
+                Utilities.LogError("Database backup error", genEx)
                 MsgBox("Database backup encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -399,14 +401,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Dim objResult As MsgBoxResult = MsgBox("The database will now be packed. This may take a while.", MsgBoxStyle.Information)
         Try
             Using connection As IVistaDBDDA = VistaDBEngine.Connections.OpenDDA()
-                If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-                    connection.PackDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5")
+                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+                    connection.PackDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5")
                 Else
                     connection.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
                 End If
             End Using
         Catch genEx As Exception
-            OurStupidWaytoOUTLOOKemail("Database pack error", genEx)
+            Utilities.LogError("Database pack error", genEx)
             MsgBox("Database pack encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
             Return
         End Try
@@ -425,14 +427,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     btnSave.Enabled = False
                     btnSave2.Enabled = False
                     BetterSplitButtonReporting.Enabled = False
-                    If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-                        connection.RepairDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5")
+                    If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+                        connection.RepairDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5")
                     Else
                         connection.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
                     End If
                 End Using
             Catch genEx As Exception
-                OurStupidWaytoOUTLOOKemail("Database repair error", genEx)
+                Utilities.LogError("Database repair error", genEx)
                 MsgBox("Repair and optimize your database encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
                 Return
             End Try
@@ -442,8 +444,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OpenUserGuide("UserGuide.pdf", Me, "User Guide")
-        HelpHighlighter.ShowAt(New Rectangle(84, 28, 138, 32))
+        Utilities.ShowHelp("UserGuide.pdf", Me, "User Guide")
+        Cursor.Clip = New Rectangle(84, 28, 138, 32)
     End Sub
 
     ''' <summary>
@@ -454,16 +456,16 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Dim database As IVistaDBDatabase = Nothing
         Dim previousFileName As String = SaveFileDialog2.FileName
         Dim xmlFilename As String = SaveFileDialog2.FileName
-        If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-            SaveFileDialog2.FileName = MainWindow.DatabasePath
+        If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+            SaveFileDialog2.FileName = Common.Globals.DatabaseFolder
         Else
             SaveFileDialog2.FileName = CStr(Common.Globals.DataFolder)
         End If
         Dim result As DialogResult = SaveFileDialog2.ShowDialog()
         If result = DialogResult.OK Then
             Try
-                If MainWindow.DatabaseMode = 2 Or MainWindow.DatabaseMode = 3 Then
-                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(MainWindow.DatabasePath & "\JuiceLedger.vdb5", VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
+                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5", VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 Else
                     database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 End If
@@ -480,7 +482,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 ' the database on both the success path and the error path.
                 Return
             Catch genEx As Exception
-                OurStupidWaytoOUTLOOKemail("DB Export Error", genEx)
+                Utilities.LogError("DB Export Error", genEx)
                 MsgBox("Database Export encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
                 Return
             Finally
@@ -498,12 +500,12 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     ''' <summary>
-    ''' Unlike the save buttons, this handler returns after a failed license check. If DataEntryForm
+    ''' Like the save buttons, this handler returns after a failed license check. If DataEntryForm
     ''' is already open, this form hides and activates it instead of opening a second modal
     ''' instance.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -517,14 +519,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If MainWindow.PermissionShowScreens Then
+        If Common.Globals.PermissionShowScreens Then
             If DataEntryForm.Visible Then
                 Me.Hide()
                 DataEntryForm.Activate()
                 Return
             End If
             Me.Hide()
-            Dim result As DialogResult = DataEntryForm.ShowDialog(MainWindow)
+            Dim result As DialogResult = DataEntryForm.ShowDialog(Me.Owner)
             Return
         End If
         MsgBox("You do not possess permissions to use this account feature. Please contact your God", MsgBoxStyle.Exclamation)
@@ -534,7 +536,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as Button2_Click, but for EnterCostScreen.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(MainWindow.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -548,14 +550,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If MainWindow.PermissionShowScreens Then
+        If Common.Globals.PermissionShowScreens Then
             If EnterCostScreen.Visible Then
                 Me.Hide()
                 EnterCostScreen.Activate()
                 Return
             End If
             Me.Hide()
-            Dim result As DialogResult = EnterCostScreen.ShowDialog(MainWindow)
+            Dim result As DialogResult = EnterCostScreen.ShowDialog(Me.Owner)
             Return
         End If
         MsgBox("You do not possess permissions to use this account feature. Please contact your God", MsgBoxStyle.Exclamation)
@@ -580,13 +582,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, datString)
             End If
         Catch ex As Exception
-            OurStupidWaytoOUTLOOKemail("preventer", ex)
+            Utilities.LogError("preventer", ex)
             MsgBox("Could not insert the date.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Inserts the recipe name shown in MainWindow.TextBoxRecipeName into the focused cell of the
+    ''' Inserts the recipe name that the main window shows (Common.Globals.RecipeName) into the focused cell of the
     ''' focused grid.
     ''' </summary>
     Private Sub RecipeNamefromMainWindowToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecipeNamefromMainWindowToolStripMenuItem.Click
@@ -594,13 +596,13 @@ Public NotInheritable Class WarningScreenWithTextEntry
 
         Try
             If String.Compare(workControl.Name, "grid", False) = 0 Then
-                GridView1.SetFocusedRowCellValue(GridView1.FocusedColumn, MainWindow.TextBoxRecipeName.Text)
+                GridView1.SetFocusedRowCellValue(GridView1.FocusedColumn, Common.Globals.RecipeName)
             End If
             If workControl.Name Is "grid2" Then
-                GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, MainWindow.TextBoxRecipeName.Text)
+                GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, Common.Globals.RecipeName)
             End If
         Catch ex As Exception
-            OurStupidWaytoOUTLOOKemail("Error Message 7700a", ex)
+            Utilities.LogError("Error Message 7700a", ex)
             MsgBox("Could not insert the recipe name.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
@@ -620,7 +622,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                 GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, DateTime.Now.ToShortTimeString())
             End If
         Catch ex As Exception
-            OurStupidWaytoOUTLOOKemail("Error Message 7702", ex)
+            Utilities.LogError("Error Message 7702", ex)
             MsgBox("Could not insert the time.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
@@ -699,7 +701,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
             End If
         Catch genEx As Exception
             Me.Cursor = Cursors.Default
-            OurStupidWaytoOUTLOOKemail("Export error", genEx)
+            Utilities.LogError("Export error", genEx)
             MsgBox("Export encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -732,7 +734,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
             End If
         Catch genEx As Exception
             Me.Cursor = Cursors.Default
-            OurStupidWaytoOUTLOOKemail("Export error", genEx)
+            Utilities.LogError("Export error", genEx)
             MsgBox("Export encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -746,7 +748,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' </summary>
     Private Sub PrintAsSeenOnScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAsSeenOnScreenToolStripMenuItem.Click
         If Not ViewOnly Then
-            PrintForm1.PrinterSettings = MainWindow.PrintDocument1.PrinterSettings
+            PrintForm1.PrinterSettings = Common.Globals.PrinterSettings
             PrintForm1.Print()
         End If
     End Sub
@@ -765,7 +767,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Try
             Dim result As DialogResult = SaveFileDialog1.ShowDialog()
         Catch genEx As Exception
-            OurStupidWaytoOUTLOOKemail("Excel export error", genEx)
+            Utilities.LogError("Excel export error", genEx)
             MsgBox("Excel export encountered Error: " & genEx.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -775,7 +777,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
 #Region "Network help functions"
 
     ''' <summary>
-    ''' Runs every 2000 ms (the timer's Interval). For example, with MainWindow.NetworkUpdateTicks =
+    ''' Runs every 2000 ms (the timer's Interval). For example, with Common.Globals.NetworkUpdateInterval =
     ''' 5, a reload starts about every 10 seconds. The counter resets only when a reload actually
     ''' starts, so while GridView1 is being edited it keeps climbing, and the reload fires on the
     ''' first tick after editing ends.
@@ -784,7 +786,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' UpdateTimer is an Object that starts as Nothing; late-bound Nothing + 1 gives 1, so no
         ' explicit initial value is needed.
         UpdateTimer = UpdateTimer + 1
-        If UpdateTimer >= MainWindow.NetworkUpdateTicks Then
+        If UpdateTimer >= Common.Globals.NetworkUpdateInterval Then
             Me.Cursor = Cursors.AppStarting
             Try
                 If Not GridView1.IsEditing Then
@@ -794,7 +796,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     UpdateTimer = 0
                 End If
             Catch ex As Exception
-                OurStupidWaytoOUTLOOKemail("Error Message 7702 timer internal error", ex)
+                Utilities.LogError("Error Message 7702 timer internal error", ex)
                 Me.Cursor = Cursors.Default
             End Try
         End If

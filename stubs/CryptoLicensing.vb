@@ -6,6 +6,7 @@ Namespace LogicNP.CryptoLicensing
     Public Enum LicenseStatus
         Valid
         NotValidated
+        Expired
     End Enum
 
     Public Class CryptoLicense
@@ -15,6 +16,26 @@ Namespace LogicNP.CryptoLicensing
 
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
+    End Class
+
+    ''' <summary>Where a licence is kept.</summary>
+    Public Enum LicenseStorageMode
+        ToFile
+    End Enum
+
+    Partial Public Class CryptoLicense
+
+        Public Sub New()
+        End Sub
+
+        ''' <summary>A licence kept in storage (a licence file's path), checked with the product's validation key.</summary>
+        Public Sub New(storageMode As LicenseStorageMode, path As String, validationKey As String)
+        End Sub
+
+        ''' <summary>Reads the stored licence: none is read here, so it stays unvalidated.</summary>
+        Public Function Load() As Boolean
+            Return False
+        End Function
     End Class
 
 End Namespace

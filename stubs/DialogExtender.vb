@@ -21,6 +21,20 @@ Namespace DialogExtender
             Return _dialog.ShowDialog(owner)
         End Function
 
+        ' The text shown above the folders.
+        Public Property Description As String
+            Get
+                Return _dialog.Description
+            End Get
+            Set(value As String)
+                _dialog.Description = value
+            End Set
+        End Property
+
+        Public Function ShowDialog() As DialogResult
+            Return _dialog.ShowDialog()
+        End Function
+
     End Class
 
 End Namespace
