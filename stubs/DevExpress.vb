@@ -206,18 +206,17 @@ Namespace DevExpress.XtraGrid
             Using w As XmlWriter = XmlWriter.Create(filePath, New XmlWriterSettings With {.Indent = True})
                 w.WriteStartDocument()
                 w.WriteProcessingInstruction("mso-application", "progid=""Excel.Sheet""")
-                w.WriteStartElement("Workbook", ss)
-                w.WriteAttributeString("xmlns", "ss", Nothing, ss)
-                w.WriteStartElement("Worksheet", ss)
+                w.WriteStartElement("ss", "Workbook", ss)
+                w.WriteStartElement("ss", "Worksheet", ss)
                 w.WriteAttributeString("Name", ss, If(view.Name, "Sheet1"))
-                w.WriteStartElement("Table", ss)
-                w.WriteStartElement("Row", ss)
+                w.WriteStartElement("ss", "Table", ss)
+                w.WriteStartElement("ss", "Row", ss)
                 For Each c As DxGridColumn In columns
                     WriteCell(w, "String", c.Caption)
                 Next
                 w.WriteEndElement()
                 For row As Integer = 0 To view.RowCount - 1
-                    w.WriteStartElement("Row", ss)
+                    w.WriteStartElement("ss", "Row", ss)
                     For Each c As DxGridColumn In columns
                         Dim value As Object = view.GetRowCellValue(row, c)
                         If TypeOf value Is Double OrElse TypeOf value Is Decimal OrElse TypeOf value Is Integer OrElse TypeOf value Is Long OrElse TypeOf value Is Single Then
@@ -234,8 +233,8 @@ Namespace DevExpress.XtraGrid
 
         Private Shared Sub WriteCell(w As XmlWriter, type As String, text As String)
             Const ss As String = "urn:schemas-microsoft-com:office:spreadsheet"
-            w.WriteStartElement("Cell", ss)
-            w.WriteStartElement("Data", ss)
+            w.WriteStartElement("ss", "Cell", ss)
+            w.WriteStartElement("ss", "Data", ss)
             w.WriteAttributeString("Type", ss, type)
             w.WriteString(text)
             w.WriteEndElement()
@@ -602,8 +601,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub BestFitColumns()
             If _grid Is Nothing Then Return
             _grid.Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
-            For Each shown As DataGridViewColumn In _grid.Table.Columns
-                DirectCast(shown.Tag, DxGridColumn).Width = shown.Width
+            Dim fitted = _grid.Table.Columns.Cast(Of DataGridViewColumn)().Select(Function(shown) New With {.Column = DirectCast(shown.Tag, DxGridColumn), shown.Width}).ToList()
+            For Each fit In fitted
+                fit.Column.Width = fit.Width
             Next
         End Sub
 

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports A
 Imports JuiceGrinder
 Imports JuiceGrinder.JLDataSetTableAdapters
@@ -51,5 +52,100 @@ Public Class BatchesTests
         batches.Fill(read.JuiceData)
         Assert.Equal("500", read.JuiceData(0).Batch_Quantity)
     End Sub
+
+    <Fact>
+    Public Sub TheLedgerIsExportedAsTextExcelAndPdf()
+        LedgerWithOneBatch()
+        Dim window As New WarningScreenWithTextEntry()
+        window.Show()
+        Answer(Sub() window.LedgerToolStripMenuItem3.PerformClick(), window.SaveFileDialog1, _folder & "ledger.txt")
+        Assert.Equal({"Batch Number", "B-7"}, File.ReadAllLines(_folder & "ledger.txt").Select(Function(line) line.Split(ControlChars.Tab)(0)))
+        Answer(Sub() window.LedgerToolStripMenuItem2.PerformClick(), window.SaveFileDialog1, _folder & "ledger.xls")
+        Dim sheet As New Xml.XmlDocument()
+        sheet.Load(_folder & "ledger.xls")
+        Assert.Equal(2, sheet.GetElementsByTagName("Row", "urn:schemas-microsoft-com:office:spreadsheet").Count)
+        Answer(Sub() window.LedgerToolStripMenuItem4.PerformClick(), window.SaveFileDialog1, _folder & "ledger.pdf")
+        Dim pdf As String = File.ReadAllText(_folder & "ledger.pdf")
+        Assert.StartsWith("%PDF-1.4", pdf)
+        Assert.Contains("(B-7  ", pdf)
+        ' The "HTML" export is the text export without its header row.
+        Dim shown As List(Of String) = Answer(Sub() window.ExportToolStripMenuItem.PerformClick(), window.SaveFileDialog3, _folder & "ledger.html")
+        Assert.Equal("Do you want to export the current Batch List to .html tables file.", shown(0))
+        Assert.StartsWith("B-7" & ControlChars.Tab & "Apple", File.ReadAllLines(_folder & "ledger.html").Single())
+        window.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheColumnLayoutIsSavedOnClosingAndRestoredOnOpening()
+        LedgerWithOneBatch()
+        Dim window As New WarningScreenWithTextEntry()
+        window.Show()
+        window.colNotes.Width = 222
+        window.colMixingEmployee.Visible = False
+        window.Close()
+        Assert.True(File.Exists(_folder & "BatchListGridView.xml"))
+        window = New WarningScreenWithTextEntry()
+        window.Show()
+        Assert.Equal(222, window.colNotes.Width)
+        Assert.False(window.colMixingEmployee.Visible)
+        window.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheLedgerFileIsPackedExportedToXmlAndRepaired()
+        LedgerWithOneBatch()
+        Dim window As New WarningScreenWithTextEntry()
+        window.Show()
+        Assert.Equal("Database pack complete", Answer(Sub() window.PackDatabaseToolStripMenuItem.PerformClick()).Last())
+        Assert.Equal("DB Export Complete", Answer(Sub() window.ExportDatabaseToXMLToolStripMenuItem.PerformClick(), window.SaveFileDialog2, _folder & "ledger.xml").Single())
+        Dim exported As New DataSet()
+        exported.ReadXml(_folder & "ledger.xml")
+        Assert.Equal("B-7", exported.Tables("Juice").Rows(0)("Deleted"))
+        Assert.Equal("Repair  & Optimize complete", Answer(Sub() window.RepairDatabaseToolStripMenuItem.PerformClick()).Last())
+    End Sub
+
+    <Fact>
+    Public Sub TheShoppingListStopsWhereItReadsTheInventory()
+        Dim picker As New Dialog_InventoryItemPicker()
+        Assert.Equal("The inventory database could not be found.", MessageBoxWatcher.TextShownBy(Sub() picker.Show()))
+        picker.Dispose()
+        ' With the file there, the inventory adapter reads its connection from the encoded tables.
+        File.WriteAllText(_folder & "InvDB.vdb5", "")
+        picker = New Dialog_InventoryItemPicker()
+        Assert.StartsWith("The inventory could not be loaded: ", MessageBoxWatcher.TextShownBy(Sub() picker.Show()))
+        picker.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action, answering what it shows: a message box with Yes where it has one, else it is
+    ''' closed; the file dialog with the file name. Returns the texts of the message boxes.
+    ''' </summary>
+    Private Shared Function Answer(action As Action, Optional dialog As FileDialog = Nothing, Optional fileName As String = Nothing) As List(Of String)
+        Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim shown As New List(Of String)
+        If dialog IsNot Nothing Then dialog.InitialDirectory = Path.GetDirectoryName(fileName)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dialogForm As Form = If(dialog Is Nothing, Nothing, CType(GetType(FileDialog).GetField("form", flags).GetValue(dialog), Form))
+                    If dialogForm IsNot Nothing AndAlso dialogForm.Visible Then
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
+                        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                        Return
+                    End If
+                    For Each f As Form In Application.OpenForms
+                        Dim text = f.GetType().GetField("msgbox_text", flags)
+                        If text Is Nothing Then Continue For
+                        shown.Add(CStr(text.GetValue(f)))
+                        Dim yes As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
+                        Exit For
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
 
 End Class
