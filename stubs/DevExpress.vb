@@ -262,7 +262,9 @@ Namespace DevExpress.XtraGrid
             objects.Add("<< /Type /Pages /Kids [" & String.Join(" ", Enumerable.Range(0, pages).Select(Function(p) (4 + 2 * p) & " 0 R")) & "] /Count " & pages & " >>")
             objects.Add("<< /Type /Font /Subtype /Type1 /BaseFont /Courier /Encoding /WinAnsiEncoding >>")
             For p As Integer = 0 To pages - 1
-                Dim text As New StringBuilder("BT /F1 8 Tf 10 TL 30 560 Td" & vbLf)
+                ' Courier is 0.6 em wide: the font is made small enough for the longest line to fit.
+                Dim size As Double = Math.Min(8, 780 / (0.6 * Math.Max(1, lines.Max(Function(l) l.Length))))
+                Dim text As New StringBuilder(String.Format(CultureInfo.InvariantCulture, "BT /F1 {0:0.##} Tf {1:0.##} TL 30 560 Td", size, size * 1.25) & vbLf)
                 For Each line As String In lines.Skip(p * perPage).Take(perPage)
                     text.Append("(" & line.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)") & ") Tj T*" & vbLf)
                 Next
