@@ -95,6 +95,9 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class EditorButton
         Public ReadOnly Property Kind As ButtonPredefines
 
+        Public Sub New()
+        End Sub
+
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
         End Sub

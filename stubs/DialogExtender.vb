@@ -3,7 +3,7 @@
 ' Only the members the program uses are here.
 Namespace DialogExtender
 
-    Public Class VistaFolderBrowserDialog
+    Partial Public Class VistaFolderBrowserDialog
 
         Private ReadOnly _dialog As New FolderBrowserDialog()
 
@@ -24,7 +24,7 @@ Namespace DialogExtender
     End Class
 
     ' A component that asks the user for a line of text; Input holds the text.
-    Public Class InputDialog
+    Partial Public Class InputDialog
         Inherits System.ComponentModel.Component
 
         Public Sub New()

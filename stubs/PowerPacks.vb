@@ -1,6 +1,6 @@
-' Stand-in for Microsoft Visual Basic PowerPacks (Printing), which can't be had here: its PrintForm
-' component, which prints a window as it is drawn on screen.
-' Only the members the main window AM uses are here.
+' Stand-in for the Visual Basic PowerPacks printing component (Microsoft.VisualBasic.PowerPacks
+' .Printing.PrintForm), which can't be had here. PrintForm prints an image of a form as it is seen;
+' a printer is a device, so Print does nothing here. Only the members the program uses are here.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -13,14 +13,17 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
+            container?.Add(Me)
         End Sub
 
-        ''' <summary>The window that is printed.</summary>
         Public Property Form As Form
+        Public Property PrintAction As PrintAction
+        Public Property PrinterSettings As PrinterSettings
+        Public Property PrintFileName As String
 
-        ''' <summary>Where the printout goes: the printer, a preview or a file.</summary>
-        Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
+        ''' <summary>Printing is the printer's job: nothing is printed.</summary>
+        Public Sub Print()
+        End Sub
     End Class
 
 End Namespace
