@@ -7,22 +7,22 @@ Public NotInheritable Class DM
 
 
     Private Sub DM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.DateTimePicker.Value = GD
+        Me.DateTimePicker.Value = Date.Today
         Me.AcceptButton = Me.btnOK
         Me.CancelButton = Me.btnCancel
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If Me.txtRecipeName.Text = "" Or Me.txtRecipeName.Text = "123" Then
+        If Me.txtRecipeName.Text <> "" And Me.txtRecipeName.Text <> "123" Then
 
             ' FindItemWithText matches by prefix and also searches sub-items, so text that begins
             ' another row's entry counts as taken.
-            If frmMain.bpOil.FindItemWithText(Me.txtRecipeName.Text) Is Nothing Then
+            If My.Forms.KM.Steeps.FindItemWithText(Me.txtRecipeName.Text) Is Nothing Then
                 ' The press date is the mix date plus the steep days, and DaysLeft is the whole
-                ' days from GD to it, with any part day dropped. Example: mix date 25 days before
-                ' GD and 30 steep days gives 5, which is turned away here.
+                ' days from today to it, with any part day dropped. Example: mix date 25 days before
+                ' today and 30 steep days gives 5, which is turned away here.
                 Dim PressDate As Date = DateAdd(DateInterval.Day, Me.numDaysToSteep.Value, Me.DateTimePicker.Value)
-                Dim Diff As TimeSpan = (PressDate - GD)
+                Dim Diff As TimeSpan = (PressDate - Date.Today)
                 Dim DaysLeft As Integer = Diff.Days
                 If (DaysLeft <= 7) Then
                     Dim result As MsgBoxResult = MsgBox("Mix Date Cannot Be Less Than 7 Days From Now", MsgBoxStyle.OkOnly)
@@ -32,15 +32,15 @@ Public NotInheritable Class DM
 
                     ' Sub-items go in column order: mix date, steep days, days left, then the band
                     ' text.
-                    Dim lvi2 As System.Windows.Forms.ListViewItem = frmMain.bpOil.Items.Add(Me.txtRecipeName.Text)
-                    Dim l As Integer = (frmMain.bpOil.Items.Count - 1)
-                    frmMain.bpOil.Items(l).SubItems.Add(Me.DateTimePicker.Value.Date.ToShortDateString)
-                    frmMain.bpOil.Items(l).SubItems.Add(Me.numDaysToSteep.Value)
-                    frmMain.bpOil.Items(l).SubItems.Add(DaysLeft.ToString)
+                    Dim lvi2 As System.Windows.Forms.ListViewItem = My.Forms.KM.Steeps.Items.Add(Me.txtRecipeName.Text)
+                    Dim l As Integer = (My.Forms.KM.Steeps.Items.Count - 1)
+                    My.Forms.KM.Steeps.Items(l).SubItems.Add(Me.DateTimePicker.Value.Date.ToShortDateString)
+                    My.Forms.KM.Steeps.Items(l).SubItems.Add(Me.numDaysToSteep.Value)
+                    My.Forms.KM.Steeps.Items(l).SubItems.Add(DaysLeft.ToString)
                     If (DaysLeft <= 3) Then
-                        frmMain.bpOil.Items(l).SubItems.Add("<=3")
+                        My.Forms.KM.Steeps.Items(l).SubItems.Add("<=3")
                     Else
-                        frmMain.bpOil.Items(l).SubItems.Add(">3")
+                        My.Forms.KM.Steeps.Items(l).SubItems.Add(">3")
                     End If
 
                 End If
@@ -57,8 +57,8 @@ Public NotInheritable Class DM
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If frmFormula.txtFormulaName.Text <> "" Then
-            Me.txtRecipeName.Text = frmFormula.txtFormulaName.Text
+        If My.Forms.AM.txtRecName.Text <> "" Then
+            Me.txtRecipeName.Text = My.Forms.AM.txtRecName.Text
         End If
     End Sub
 
@@ -83,7 +83,7 @@ Public NotInheritable Class DM
 
                 Catch ex As Exception
                     Dim result As MsgBoxResult = MsgBox("Cant Seem to Load this recipe file!", MsgBoxStyle.OkOnly)
-                    LogError("Loading Batch Formula", ex)
+                    Utilities.LogError("Loading Batch Formula", ex)
                     HideSplash()
                     Return
                 End Try

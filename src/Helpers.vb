@@ -60,4 +60,14 @@ Friend Module Helpers
         Return Math.Round(bytes / 1048576, 2)
     End Function
 
+    ''' <summary>
+    ''' Hides the program's splash screen if one is showing, so that it does not cover a message.
+    ''' The program sets no splash screen (My.Application.SplashScreen is Nothing): then this does
+    ''' nothing.
+    ''' </summary>
+    Friend Sub HideSplash()
+        Dim splash As Form = My.Application.SplashScreen
+        If splash IsNot Nothing AndAlso splash.IsHandleCreated Then splash.Invoke(New MethodInvoker(AddressOf splash.Hide))
+    End Sub
+
 End Module

@@ -12,15 +12,15 @@ Public NotInheritable Class KM
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         Try
-            Dim dr As DialogResult = frmSteepsFinished.ShowDialog(Me)
+            Dim dr As DialogResult = My.Forms.DM.ShowDialog(Me)
         Finally
-            frmSteepsFinished.Dispose()
+            My.Forms.DM.Dispose()
         End Try
 
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If OQ.WMA Then
+        If My.Settings.ResizableForms Then
             MinimizeBox = True
             AutoSizeMode = Windows.Forms.AutoSizeMode.GrowOnly
             FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
@@ -28,7 +28,7 @@ Public NotInheritable Class KM
             ' Same as the designed client size, so the form never shrinks below its layout.
             Resizer1.MinimumSize = New Size(668, 356)
             Resizer1.Enabled = True
-            ApplyResources(Me)
+            Utilities.ApplyDpiScaling(Me)
         Else
             MinimizeBox = True
             Resizer1.Enabled = False
@@ -37,14 +37,14 @@ Public NotInheritable Class KM
             ControlBox = True
         End If
 
-        If OQ.FIA Then
+        If My.Settings.ScaleResizableForms Then
             AutoScaleMode = Windows.Forms.AutoScaleMode.Dpi
-            ApplyResources(Me)
+            Utilities.ApplyDpiScaling(Me)
         End If
 
         AcceptButton = btnOK
 
-        If OQ.WFA = 1 Then
+        If My.Forms.AM.WFA = 1 Then
             chkNotifyMeWhenTheSteepingIsComplete.Checked = True
         End If
 
@@ -63,9 +63,9 @@ Public NotInheritable Class KM
         Dim ds As DataSet
         Dim itemindex As Object
         Try
-            If My.Computer.FileSystem.FileExists(AM.UOA & "_user") Then
+            If My.Computer.FileSystem.FileExists(Common.Globals.DataFolder & "_user") Then
                 ds = New DataSet
-                ds.ReadXml(AM.UOA & "_user")
+                ds.ReadXml(Common.Globals.DataFolder & "_user")
                 ' A file with no tables leaves the list empty.
                 If ds.Tables.Count = 0 Then Exit Sub
                 For Each dr As DataRow In ds.Tables("grinder").Rows
@@ -107,7 +107,7 @@ Public NotInheritable Class KM
             End If
 
         Catch ex As Exception
-            LogException("KM.vb:", ex)
+            Utilities.LogError("KM.vb:", ex)
             Dim dr2 = MsgBox("Sorry, an error has occured in KM.vb:" & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
 
@@ -124,7 +124,7 @@ Public NotInheritable Class KM
                 End If
             Next
         Catch ex As Exception
-            LogException("KM.vb:", ex)
+            Utilities.LogError("KM.vb:", ex)
             Dim dr2 = MsgBox("Sorry, an error has occured." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -137,7 +137,7 @@ Public NotInheritable Class KM
 
             ' Overwrites the file read on Shown, using the same element and attribute names so the
             ' list round-trips. Remaining time is not saved; it is recomputed on the next load.
-            Using xWrite As Xml.XmlWriter = Xml.XmlWriter.Create(AM.UOA & "_user", settings)
+            Using xWrite As Xml.XmlWriter = Xml.XmlWriter.Create(Common.Globals.DataFolder & "_user", settings)
                 With xWrite
                     .WriteStartDocument()
                     .WriteStartElement("userGrinderList")
@@ -153,40 +153,41 @@ Public NotInheritable Class KM
                 End With
             End Using
         Catch ex As Exception
-            LogException("", ex)
+            Utilities.LogError("", ex)
             Dim dr2 = MsgBox("Sorry, an error has occured." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' The notify choice is stored even when writing the file failed.
         If Me.chkNotifyMeWhenTheSteepingIsComplete.Checked Then
-            OQ.WFA = 1
+            My.Forms.AM.WFA = 1
         Else
-            OQ.WFA = 0
+            My.Forms.AM.WFA = 0
         End If
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        LearnMore("How_to_make_a_drying_list.htm", Me, "#current_grinders_list")
+        Utilities.ShowHelp("How_to_make_a_drying_list.htm", Me, "#current_grinders_list")
 
         Dim Rect As New Rectangle(0, 0, 300, 150)
 
     End Sub
 
     Private Sub Steeps_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles Steeps.ColumnClick
-        ' Check whether the clicked column must be sorted ascending or descending.
-        Dim sortColumn As Integer = CInt(Steeps.Columns(e.Column).Name)
-        Dim fieldsort As New sfld
-        If sortColumn = 0 Then
-            Me.Steeps.Columns(e.Column).Tag = VW.AW.Ascending
-            VW.Z(Me.Steeps, e.Column, VW.AW.Ascending)
-            fieldsort.M = VW.AW.Ascending
+        ' Check whether the clicked column must be sorted ascending or descending: the column's Tag
+        ' holds the order it was last sorted in, so an unsorted or descending column goes ascending.
+        Dim sortColumn As Integer = CInt(Steeps.Columns(e.Column).Tag)
+        Dim fieldsort As New ListViewColumnSorter
+        If sortColumn <> ListViewHeaderStyle.ColumnSortOrder.Ascending Then
+            Me.Steeps.Columns(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Ascending
+            ListViewHeaderStyle.SetSortIcon(Me.Steeps, e.Column, ListViewHeaderStyle.ColumnSortOrder.Ascending)
+            fieldsort.Order = ListViewHeaderStyle.ColumnSortOrder.Ascending
         Else
-            Me.Steeps.Columns(e.Column).Tag = VW.AW.Descending
-            VW.Z(Me.Steeps, e.Column, VW.AW.Descending)
-            fieldsort.M = VW.AW.Descending
+            Me.Steeps.Columns(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Descending
+            ListViewHeaderStyle.SetSortIcon(Me.Steeps, e.Column, ListViewHeaderStyle.ColumnSortOrder.Descending)
+            fieldsort.Order = ListViewHeaderStyle.ColumnSortOrder.Descending
         End If
 
-        fieldsort.fldToSort = e.Column
-        Me.Steeps.FldSorter = fieldsort
+        fieldsort.SortColumn = e.Column
+        Me.Steeps.ListViewItemSorter = fieldsort
     End Sub
 End Class

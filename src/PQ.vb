@@ -5,28 +5,28 @@ Public Class PQ
     Private Sub PQ_FormClosing(ByVal _Sender As Object, ByVal E As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Modified is cleared before the assignment, so reading it afterwards shows whether the
         ' copy changed the recipe form's notes.
-        My.Forms.OQ.Notes.Modified = False
+        My.Forms.AM.Notes.Modified = False
         ' Every close runs this copy, so the notes reach the recipe form whichever button or key
         ' closed the window.
-        My.Forms.OQ.Notes.Rtf = BigNotes.Rtf
-        Dim bb As Boolean = My.Forms.OQ.Notes.Modified
+        My.Forms.AM.Notes.Rtf = BigNotes.Rtf
+        Dim bb As Boolean = My.Forms.AM.Notes.Modified
     End Sub
 
     Private Sub PQ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'transfer tmp 
-        BigNotes.Rtf = My.Forms.OQ.Notes.Rtf
+        BigNotes.Rtf = My.Forms.AM.Notes.Rtf
         ' This puts the caret after the loaded text. Len of empty or Nothing notes is 0, which
         ' puts it at the start.
-        BigNotes.Select(Len(My.Forms.OQ.Notes.Text), 0)
+        BigNotes.Select(Len(My.Forms.AM.Notes.Text), 0)
         ' Pressing Esc presses Button3.
         Me.CancelButton = Button3
-        OV.UA(My.Forms.OQ)
+        OV.UA(My.Forms.AM)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' FormClosing copies Rtf again when Close runs, so the recipe form gets the same content
         ' twice.
-        My.Forms.OQ.Notes.Rtf = BigNotes.Rtf
+        My.Forms.AM.Notes.Rtf = BigNotes.Rtf
         Me.Close()
     End Sub
 
@@ -130,7 +130,7 @@ Public Class PQ
         If result <> DialogResult.OK Then
             Exit Sub
         End If
-        SQ.Z(BigNotes, True, Nothing, Nothing)
+        RichTextPrint.RTFPrint(BigNotes, True, Nothing, Nothing)
     End Sub
 
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
@@ -175,7 +175,7 @@ Public Class PQ
     Private Sub BigNotes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BigNotes.TextChanged
         ' This runs for every text change, including the Rtf assignment in PQ_Load, so opening the
         ' window already sets FNA on the recipe form.
-        My.Forms.OQ.FNA = True
+        My.Forms.AM.FNA = True
     End Sub
 
     Private Sub BigNotes_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles BigNotes.LinkClicked
@@ -194,7 +194,7 @@ Public Class PQ
         SaveFileDialog1.Title = "Save Notes"
         ' When TLA is set, only RTF is offered, and the save below writes rich text regardless of
         ' the filter index.
-        If My.Forms.OQ.TLA Then
+        If My.Forms.AM.TLA Then
             SaveFileDialog1.Filter = "Rich Text Files (*.rtf)|*.rtf"
         Else
             SaveFileDialog1.Filter = "Rich Text Files (*.rtf)|*.rtf|Text Files (*.txt)|*.txt"
@@ -209,7 +209,7 @@ Public Class PQ
         Dim result As DialogResult = SaveFileDialog1.ShowDialog()
         ' Only OK saves the file.
         If result <> DialogResult.Cancel AndAlso result = DialogResult.OK Then
-            If My.Forms.OQ.TLA Then
+            If My.Forms.AM.TLA Then
                 BigNotes.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
             ElseIf SaveFileDialog1.FilterIndex = 1 Then
                 BigNotes.SaveFile(SaveFileDialog1.FileName)
@@ -267,7 +267,7 @@ Public Class PQ
                 Next
             End If
         Catch ex As Exception
-            OV.QA("An error occurred while inserting an image into the notes.", ex)
+            Utilities.LogError("An error occurred while inserting an image into the notes.", ex)
             Dim response As MsgBoxResult = MsgBox("Unable to insert the image: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
         Clipboard.SetDataObject(cvp)
@@ -298,7 +298,7 @@ Public Class PQ
 
     Private Sub InsertRecipeNameToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertRecipeNameToolStripMenuItem.Click
         Dim i As Integer = BigNotes.SelectionStart
-        Dim F As String = BigNotes.Text
+        Dim F As String = My.Forms.AM.txtRecName.Text
         BigNotes.Text = BigNotes.Text.Insert(i, F)
         BigNotes.SelectionStart = i + Len(F)
 
@@ -310,7 +310,7 @@ Public Class PQ
 
     End Sub
 
-    Private Sub btnNotesExtraFeatures_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNotesExtraFeatures_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNotesExtraFeatures.MouseEnter
         Me.ContextMenuStripText.Show(MousePosition)
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public NotInheritable Class ShowFlavors
     ''' <remarks></remarks>
     Private Sub Activate_Window(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
-        If My.Forms.MainForm.AllowResize Then
+        If My.Settings.ResizableForms Then
 
             Me.AutoSize = False
             ' The minimum size matches the designer's client size of 752 x 541.
@@ -47,11 +47,10 @@ Public NotInheritable Class ShowFlavors
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
 
-            If My.Forms.MainForm.UseDpiScaling Then
+            If My.Settings.ScaleResizableForms Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-                ' Scaling is applied only when both resizing and DPI scaling are enabled in
-                ' MainForm.
-                ScreenScaling.ScaleForm(Me)
+                ' Scaling is applied only when both resizing and DPI scaling are enabled.
+                Utilities.ApplyDpiScaling(Me)
             End If
 
         Else
@@ -63,26 +62,26 @@ Public NotInheritable Class ShowFlavors
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
             Me.MaximizeBox = False
         End If
-        Dim flavorItem1 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor1.Text)
-        Dim flavorItem2 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor2.Text)
-        Dim flavorItem3 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor3.Text)
-        Dim flavorItem4 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor4.Text)
-        Dim flavorItem5 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor5.Text)
-        Dim flavorItem6 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor6.Text)
-        Dim flavorItem7 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor7.Text)
-        Dim flavorItem8 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor8.Text)
-        Dim flavorItem9 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor9.Text)
-        Dim flavorItem10 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor10.Text)
-        Dim flavorItem11 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor11.Text)
-        Dim flavorItem12 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor12.Text)
-        Dim flavorItem13 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor13.Text)
-        Dim flavorItem14 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor14.Text)
-        Dim flavorItem15 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor15.Text)
-        Dim flavorItem16 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor16.Text)
-        Dim flavorItem17 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor17.Text)
-        Dim flavorItem18 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor18.Text)
-        Dim flavorItem19 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor19.Text)
-        Dim flavorItem20 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.MainForm.txtFlavor20.Text)
+        Dim flavorItem1 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav1Name.Text)
+        Dim flavorItem2 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav2Name.Text)
+        Dim flavorItem3 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav3Name.Text)
+        Dim flavorItem4 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav4Name.Text)
+        Dim flavorItem5 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav5Name.Text)
+        Dim flavorItem6 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav6Name.Text)
+        Dim flavorItem7 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav7Name.Text)
+        Dim flavorItem8 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav8Name.Text)
+        Dim flavorItem9 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav9Name.Text)
+        Dim flavorItem10 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav10Name.Text)
+        Dim flavorItem11 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav11Name.Text)
+        Dim flavorItem12 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav12Name.Text)
+        Dim flavorItem13 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav13Name.Text)
+        Dim flavorItem14 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav14Name.Text)
+        Dim flavorItem15 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav15Name.Text)
+        Dim flavorItem16 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav16Name.Text)
+        Dim flavorItem17 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav17Name.Text)
+        Dim flavorItem18 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav18Name.Text)
+        Dim flavorItem19 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav19Name.Text)
+        Dim flavorItem20 As ListViewItem = Me.lstFlavors.Items.Add(My.Forms.AM.flav20Name.Text)
         ' Indexes 0 to 19 assume the list was empty before the twenty adds above. Every later loop
         ' also relies on exactly twenty rows.
         Dim listItem1 As ListViewItem = Me.lstFlavors.Items(0)
@@ -112,16 +111,17 @@ Public NotInheritable Class ShowFlavors
         Dim amountLabel As Label
         ' The total is summed in its own pass first, because every share needs the complete total.
         For i As Integer = 1 To 20
-            labelName = "lblAmount" & i.ToString
-            ' This requires MainForm to have lblAmount1 to lblAmount20 under TabControl1/TabPage1,
-            ' each holding numeric text. Otherwise the lookup or CDbl throws and loading stops.
-            amountLabel = CType(My.Forms.MainForm.Controls("TabControl1").Controls("TabPage1").Controls(labelName), Label)
+            labelName = "rFlav" & i.ToString & "Ml"
+            ' This requires the main window to have the amount labels rFlav1Ml to rFlav20Ml in its
+            ' GroupBox3, each holding numeric text. Otherwise the lookup or CDbl throws and loading
+            ' stops.
+            amountLabel = CType(My.Forms.AM.GroupBox3.Controls(labelName), Label)
             total += CDbl(amountLabel.Text)
         Next
         rowIndex = 0
         For j As Integer = 1 To 20
-            Dim shareLabelName As String = "lblAmount" & j.ToString
-            Dim shareLabel As Label = CType(My.Forms.MainForm.Controls("TabControl1").Controls("TabPage1").Controls(shareLabelName), Label)
+            Dim shareLabelName As String = "rFlav" & j.ToString & "Ml"
+            Dim shareLabel As Label = CType(My.Forms.AM.GroupBox3.Controls(shareLabelName), Label)
             ' This is a text comparison, so only the exact string "0" takes the else branch.
             If shareLabel.Text <> "0" Then
                 ' Each share is the row's amount as a percentage of the sum of all twenty amounts.
@@ -175,9 +175,9 @@ Public NotInheritable Class ShowFlavors
                 ' calcVar is a string compared with a number, so the comparison is numeric. "0.0"
                 ' therefore counts as zero here.
                 If calcVar <> 0 Then
-                    ' For example, a share of 20.00 with a bottle value of 100 gives 20 * 100 /
-                    ' 1000 = 2.00.
-                    Dim Var_all_amounts As Double = calcVar * Me.numBottleSize.Value / 1000
+                    ' For example, a share of 20.00 with a bottle of 100 ml gives 20 * 100 / 100 =
+                    ' 20.00 ml.
+                    Dim Var_all_amounts As Double = calcVar * Me.numBottleSize.Value / 100
 
                     Me.lstFlavors.Items(i).SubItems(2).Text = Var_all_amounts.ToString("N2")
                 Else
@@ -192,7 +192,7 @@ Public NotInheritable Class ShowFlavors
         End While
     End Sub
 
-    Private Sub PrintWindowAsIsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintWindowAsisToolStripMenuItem.Click
+    Private Sub PrintWindowAsIsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintWindowAsIsToolStripMenuItem1.Click
 
         If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Flavor lists") Then
             SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Flavor lists"
@@ -206,7 +206,7 @@ Public NotInheritable Class ShowFlavors
         If result = System.Windows.Forms.DialogResult.OK Then
             ' An existing file at the chosen path is overwritten.
             Dim writer As StreamWriter = New StreamWriter(SaveFileDialog1.FileName)
-            writer.WriteLine("Flavor amounts - " & My.Forms.MainForm.txtRecipeName.Text)
+            writer.WriteLine("Flavor amounts - " & My.Forms.AM.txtRecName.Text)
             writer.WriteLine("Flavor;Cost share;Amount")
             For i As Integer = 0 To 19
                 ' Fields are separated by semicolons. The trailing ";" adds an empty fourth field
@@ -223,16 +223,16 @@ Public NotInheritable Class ShowFlavors
     Private Sub handler1(sender As Object, e As EventArgs) Handles PrintStructuredCostReportToolStripMenuItem.Click
 
         ' The fourth argument is True whenever at least one row is selected.
-        Dim ffg As New TablePanel(lstFlavors, New Point(0, 0), False, lstFlavors.SelectedItems.Count > 0, "Flavor amounts - " & My.Forms.MainForm.txtRecipeName.Text)
-        ffg.GenerateTheReport(840)
+        Dim ffg As New ListViewPrintHandler(lstFlavors, New Point(0, 0), False, lstFlavors.SelectedItems.Count > 0, "Flavor amounts - " & My.Forms.AM.txtRecName.Text)
+        ffg.PrintPreview(840)
 
     End Sub
 
-    Private Sub PrintWindowAsIsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PrintWindowAsIsToolStripMenuItem1.Click
+    Private Sub PrintWindowAsIsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PrintWindowAsisToolStripMenuItem.Click
 
         ' The main window's printer choice is copied over first. The designer sets PrintAction to
         ' PrintToPreview, so a preview is shown.
-        Me.PrintForm1.PrinterSettings = My.Forms.MainForm.PrintDocument1.PrinterSettings
+        Me.PrintForm1.PrinterSettings = My.Forms.AM.PrintDocument1.PrinterSettings
         Me.PrintForm1.Print()
 
     End Sub
@@ -261,19 +261,19 @@ Public NotInheritable Class ShowFlavors
         ' The column's Tag holds the direction it was last sorted in. An untagged column converts
         ' to 0.
         Dim bw As Integer = CInt(lstFlavors.Columns.Item(e.Column).Tag)
-        Dim ew = New SortMe
-        If bw = SortDirection.Ascending Then
-            lstFlavors.Columns.Item(e.Column).Tag = SortDirection.Descending
+        Dim ew = New ListViewColumnSorter
+        If bw = ListViewHeaderStyle.ColumnSortOrder.Ascending Then
+            lstFlavors.Columns.Item(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Descending
 
-            SetGroups(lstFlavors, e.Column, SortDirection.Descending)
-            ew.sDirection = SortDirection.Descending
+            ListViewHeaderStyle.SetSortIcon(lstFlavors, e.Column, ListViewHeaderStyle.ColumnSortOrder.Descending)
+            ew.Order = ListViewHeaderStyle.ColumnSortOrder.Descending
 
         Else
-            lstFlavors.Columns.Item(e.Column).Tag = SortDirection.Ascending
-            SetGroups(lstFlavors, e.Column, SortDirection.Ascending)
-            ew.sDirection = SortDirection.Ascending
+            lstFlavors.Columns.Item(e.Column).Tag = ListViewHeaderStyle.ColumnSortOrder.Ascending
+            ListViewHeaderStyle.SetSortIcon(lstFlavors, e.Column, ListViewHeaderStyle.ColumnSortOrder.Ascending)
+            ew.Order = ListViewHeaderStyle.ColumnSortOrder.Ascending
         End If
-        ew.ColumnToSort = e.Column
+        ew.SortColumn = e.Column
         ' Assigning the sorter sorts the list right away with the new direction.
         lstFlavors.ListViewItemSorter = ew
 

@@ -40,7 +40,7 @@ Partial Class UA
         Me.colPurchaseDate = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colVendor = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colNotes = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.IngredientsInventoryTableAdapter1 = New InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter()
+        Me.IngredientsInventoryTableAdapter1 = New JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter()
         Me.LabelSearch = New System.Windows.Forms.Label()
         Me.SearchControl1 = New DevExpress.XtraEditors.SearchControl()
         Me.Resizer1 = New Softgroup.NetResize.NetResize(Me.components)
@@ -250,7 +250,7 @@ Partial Class UA
     Friend WithEvents colPurchaseDate As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colVendor As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colNotes As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents IngredientsInventoryTableAdapter1 As InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
+    Friend WithEvents IngredientsInventoryTableAdapter1 As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
 
     Friend WithEvents LabelSearch As System.Windows.Forms.Label
     Friend WithEvents SearchControl1 As DevExpress.XtraEditors.SearchControl

@@ -18,49 +18,49 @@ Public NotInheritable Class UA
     ''' empty. A missing file or a failed fill closes the dialog.
     ''' </summary>
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Select Case My.Forms.MainForm.DatabaseMode
+        Select Case My.Forms.AM.LFA
             Case 1
-                If My.Computer.FileSystem.FileExists(CStr(DefaultDatabaseFolder & "")) Then
+                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "")) Then
                     Try
-                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("" & DefaultDatabaseFolder & "")
+                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("" & Common.Globals.DataFolder & "")
                         Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
-                        LogError("", ex)
+                        Utilities.LogError("", ex)
                         MsgBox("" & ex.Message, MsgBoxStyle.Critical)
                         Me.Close()
                     End Try
                 Else
-                    LogMessage("")
+                    Helpers.LogInfo("")
                     MsgBox("", MsgBoxStyle.Exclamation)
                     Me.Close()
                 End If
             Case 2
-                If My.Computer.FileSystem.FileExists(My.Forms.MainForm.DatabaseFolder & "") Then
+                If My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "") Then
                     Try
-                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "" & My.Forms.MainForm.DatabaseFolder & ""
+                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "" & My.Forms.AM.NFA & ""
                         Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
-                        LogError("", ex)
+                        Utilities.LogError("", ex)
                         MsgBox("" & ex.Message, MsgBoxStyle.Critical)
                         Me.Close()
                     End Try
                 Else
-                    LogMessage("")
+                    Helpers.LogInfo("")
                     MsgBox("", MsgBoxStyle.Exclamation)
                     Me.Close()
                 End If
             Case 3
-                If My.Computer.FileSystem.FileExists(My.Forms.MainForm.DatabaseFolder & "") Then
+                If My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "") Then
                     Try
-                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "" & My.Forms.MainForm.DatabaseFolder & ""
+                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "" & My.Forms.AM.NFA & ""
                         Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
-                        LogError("", ex)
+                        Utilities.LogError("", ex)
                         MsgBox("" & ex.Message, MsgBoxStyle.Critical)
                         Me.Close()
                     End Try
                 Else
-                    LogMessage("")
+                    Helpers.LogInfo("")
                     MsgBox("", MsgBoxStyle.Exclamation)
                     Me.Close()
                 End If
@@ -68,14 +68,14 @@ Public NotInheritable Class UA
 
         ' Sizable mode turns on Resizer1 with a 600x500 minimum; otherwise the form stays a fixed,
         ' auto-sized dialog as in the designer.
-        If My.Forms.MainForm.ResizeFormsEnabled Then
+        If My.Settings.ResizableForms Then
             Me.AutoSize = False
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
             Resizer1.MinimumSize = New Size(600, 500)
             Resizer1.Enabled = True
-            InitResizableForm(Me)
+            Utilities.ApplyDpiScaling(Me)
         Else
             Me.AutoSize = True
             Resizer1.Enabled = False
@@ -109,8 +109,8 @@ Public NotInheritable Class UA
 
         Dim currEnum As Integer = 0
         ' Each target control is looked up by a name ending in the active ingredient index, so
-        ' only the row MainForm reports as active is written.
-        currEnum = My.Forms.MainForm.ActiveIngredientIndex
+        ' only the row the main window reports as active is written.
+        currEnum = My.Forms.AM.ActiveIngredientIndex
         UnitControlName = "" & currEnum.ToString()
         DensityControlName = "" & currEnum.ToString()
         UnitComboBoxName = "" & currEnum.ToString()
@@ -121,12 +121,12 @@ Public NotInheritable Class UA
         Try
             ' A control that is not found comes back as Nothing, and the first assignment to it
             ' throws into the Catch below.
-            Dim CurUnitBox As TextBox = DirectCast(My.Forms.MainForm.IngredientsPanel.Controls(UnitControlName), TextBox)
-            Dim CurDensityBox As TextBox = DirectCast(My.Forms.MainForm.IngredientsPanel.Controls(DensityControlName), TextBox)
-            Dim CurUnitDesc As TextBox = DirectCast(My.Forms.MainForm.IngredientsPanel.Controls(UnitComboBoxName), TextBox)
-            Dim CurDensityDesc As TextBox = DirectCast(My.Forms.MainForm.IngredientsPanel.Controls(DensityComboBoxName), TextBox)
-            Dim CurTaxExempt As CheckBox = DirectCast(My.Forms.MainForm.IngredientsPanel.Controls(TaxExempt), CheckBox)
-            Dim CurTotalLbl As Label = DirectCast(My.Forms.MainForm.TotalsPanel.Controls(LabelID), Label)
+            Dim CurUnitBox As TextBox = DirectCast(My.Forms.AM.GroupBox2.Controls(UnitControlName), TextBox)
+            Dim CurDensityBox As TextBox = DirectCast(My.Forms.AM.GroupBox2.Controls(DensityControlName), TextBox)
+            Dim CurUnitDesc As TextBox = DirectCast(My.Forms.AM.GroupBox2.Controls(UnitComboBoxName), TextBox)
+            Dim CurDensityDesc As TextBox = DirectCast(My.Forms.AM.GroupBox2.Controls(DensityComboBoxName), TextBox)
+            Dim CurTaxExempt As CheckBox = DirectCast(My.Forms.AM.GroupBox2.Controls(TaxExempt), CheckBox)
+            Dim CurTotalLbl As Label = DirectCast(My.Forms.AM.GroupBox3.Controls(LabelID), Label)
 
             CurUnitBox.Text = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, "IngredientName")
             CurTotalLbl.Text = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, "IngredientName")
@@ -177,7 +177,7 @@ Public NotInheritable Class UA
             End If
 
         Catch ex As Exception
-            LogError("", ex)
+            Utilities.LogError("", ex)
             MsgBox("error." & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
 
             Exit Sub

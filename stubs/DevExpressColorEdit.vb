@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress XtraEditors ColorEdit, which can't be had here: a box that shows a colour
 ' and lets the user pick another one from the colour dialog when clicked.
-' Only the members the main window AM uses are here.
+' Only the members the main window AM and the notes window PQ use are here. Opening the dialog
+' raises Popup, a new colour ColorChanged and EditValueChanged, and closing it Closed.
 Namespace DevExpress.XtraEditors
 
     Public Class ColorEdit
@@ -18,17 +19,22 @@ Namespace DevExpress.XtraEditors
                 Return _color
             End Get
             Set(value As System.Drawing.Color)
+                If value = _color Then Return
                 _color = value
                 Invalidate()
+                RaiseEvent ColorChanged(Me, EventArgs.Empty)
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
+            RaiseEvent Popup(Me, EventArgs.Empty)
             Using dialog As New ColorDialog()
                 dialog.Color = _color
                 If dialog.ShowDialog(FindForm()) = DialogResult.OK Then Color = dialog.Color
             End Using
+            RaiseEvent Closed(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
@@ -40,6 +46,85 @@ Namespace DevExpress.XtraEditors
                 End Using
             End If
             e.Graphics.DrawRectangle(SystemPens.ControlDark, box)
+        End Sub
+
+        ''' <summary>Raised when the colour changes.</summary>
+        Public Event ColorChanged As EventHandler
+        ''' <summary>Raised when the edit value (the colour) changes.</summary>
+        Public Event EditValueChanged As EventHandler
+        ''' <summary>Raised as the colour dialog opens.</summary>
+        Public Event Popup As EventHandler
+        ''' <summary>Raised when the colour dialog has closed.</summary>
+        Public Event Closed As EventHandler
+
+        ''' <summary>The colour, as the editor's value; a value that is no colour is Color.Empty.</summary>
+        Public Property EditValue As Object
+            Get
+                Return _color
+            End Get
+            Set(value As Object)
+                Color = If(TypeOf value Is System.Drawing.Color, DirectCast(value, System.Drawing.Color), System.Drawing.Color.Empty)
+            End Set
+        End Property
+
+        Public ReadOnly Property Properties As New Repository.RepositoryItemColorEdit()
+
+        Private _tip As ToolTip
+        ''' <summary>The text shown when the pointer rests on the box.</summary>
+        Public Property ToolTip As String
+            Get
+                Return If(_tip Is Nothing, "", _tip.GetToolTip(Me))
+            End Get
+            Set(value As String)
+                If _tip Is Nothing Then _tip = New ToolTip()
+                _tip.SetToolTip(Me, value)
+            End Set
+        End Property
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Controls
+
+    Public Enum ButtonPredefines
+        Combo
+    End Enum
+
+    ''' <summary>A button of an editor, of a predefined kind.</summary>
+    Public Class EditorButton
+        Public Sub New()
+        End Sub
+
+        Public Sub New(kind As ButtonPredefines)
+            Me.Kind = kind
+        End Sub
+
+        Public Property Kind As ButtonPredefines
+    End Class
+
+    Public Class EditorButtonCollection
+        Inherits List(Of EditorButton)
+
+        Public Overloads Sub AddRange(buttons As EditorButton())
+            MyBase.AddRange(buttons)
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    ''' <summary>The settings of a ColorEdit: its buttons, and which colour lists it offers.</summary>
+    Public Class RepositoryItemColorEdit
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public ReadOnly Property Buttons As New Controls.EditorButtonCollection()
+        Public Property ShowSystemColors As Boolean = True
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 
