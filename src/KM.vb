@@ -20,7 +20,7 @@ Public NotInheritable Class KM
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If My.Settings.ResizableForms Then
+        If My.Forms.AM.WMA Then
             MinimizeBox = True
             AutoSizeMode = Windows.Forms.AutoSizeMode.GrowOnly
             FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
@@ -37,7 +37,7 @@ Public NotInheritable Class KM
             ControlBox = True
         End If
 
-        If My.Settings.ScaleResizableForms Then
+        If My.Forms.AM.FIA Then
             AutoScaleMode = Windows.Forms.AutoScaleMode.Dpi
             Utilities.ApplyDpiScaling(Me)
         End If

@@ -37,7 +37,7 @@ Public NotInheritable Class ShowFlavors
     ''' <remarks></remarks>
     Private Sub Activate_Window(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
-        If My.Settings.ResizableForms Then
+        If My.Forms.AM.WMA Then
 
             Me.AutoSize = False
             ' The minimum size matches the designer's client size of 752 x 541.
@@ -47,7 +47,7 @@ Public NotInheritable Class ShowFlavors
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
 
-            If My.Settings.ScaleResizableForms Then
+            If My.Forms.AM.FIA Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
                 ' Scaling is applied only when both resizing and DPI scaling are enabled.
                 Utilities.ApplyDpiScaling(Me)

@@ -68,7 +68,7 @@ Public NotInheritable Class UA
 
         ' Sizable mode turns on Resizer1 with a 600x500 minimum; otherwise the form stays a fixed,
         ' auto-sized dialog as in the designer.
-        If My.Settings.ResizableForms Then
+        If My.Forms.AM.WMA Then
             Me.AutoSize = False
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable

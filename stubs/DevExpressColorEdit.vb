@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress XtraEditors ColorEdit, which can't be had here: a box that shows a colour
 ' and lets the user pick another one from the colour dialog when clicked.
-' Only the members the main window AM and the notes window PQ use are here. Opening the dialog
-' raises Popup, a new colour ColorChanged and EditValueChanged, and closing it Closed.
+' Only the members the main window AM, Options and the notes window PQ use are here. Opening the
+' dialog raises Popup, a new colour ColorChanged and EditValueChanged, and closing it Closed.
 Namespace DevExpress.XtraEditors
 
     Public Class ColorEdit
@@ -57,18 +57,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Raised when the colour dialog has closed.</summary>
         Public Event Closed As EventHandler
 
-        ''' <summary>The colour, as the editor's value; a value that is no colour is Color.Empty.</summary>
-        Public Property EditValue As Object
-            Get
-                Return _color
-            End Get
-            Set(value As Object)
-                Color = If(TypeOf value Is System.Drawing.Color, DirectCast(value, System.Drawing.Color), System.Drawing.Color.Empty)
-            End Set
-        End Property
-
-        Public ReadOnly Property Properties As New Repository.RepositoryItemColorEdit()
-
         Private _tip As ToolTip
         ''' <summary>The text shown when the pointer rests on the box.</summary>
         Public Property ToolTip As String
@@ -84,47 +72,70 @@ Namespace DevExpress.XtraEditors
 
 End Namespace
 
-Namespace DevExpress.XtraEditors.Controls
+Namespace DevExpress.XtraEditors
 
-    Public Enum ButtonPredefines
-        Combo
-    End Enum
+    ' The colour box's value as the designer sets it, and its settings object.
+    Partial Public Class ColorEdit
 
-    ''' <summary>A button of an editor, of a predefined kind.</summary>
-    Public Class EditorButton
-        Public Sub New()
-        End Sub
+        Public ReadOnly Property Properties As New Repository.RepositoryItemColorEdit()
 
-        Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
-        End Sub
+        ' The colour as an Object, as the designer writes it.
+        Public Property EditValue As Object
+            Get
+                Return Color
+            End Get
+            Set(value As Object)
+                Color = If(TypeOf value Is System.Drawing.Color, CType(value, System.Drawing.Color), System.Drawing.Color.Empty)
+            End Set
+        End Property
 
-        Public Property Kind As ButtonPredefines
-    End Class
-
-    Public Class EditorButtonCollection
-        Inherits List(Of EditorButton)
-
-        Public Overloads Sub AddRange(buttons As EditorButton())
-            MyBase.AddRange(buttons)
-        End Sub
     End Class
 
 End Namespace
 
 Namespace DevExpress.XtraEditors.Repository
 
-    ''' <summary>The settings of a ColorEdit: its buttons, and which colour lists it offers.</summary>
+    ' The colour box's settings: its buttons and which colour lists it offers.
     Public Class RepositoryItemColorEdit
         Implements System.ComponentModel.ISupportInitialize
 
         Public ReadOnly Property Buttons As New Controls.EditorButtonCollection()
         Public Property ShowSystemColors As Boolean = True
+        Public Property ShowWebColors As Boolean = True
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Controls
+
+    Public Enum ButtonPredefines
+        Combo
+        Clear
+        Search
+    End Enum
+
+    ' A button of an editor, of one of the predefined kinds.
+    Public Class EditorButton
+        Public ReadOnly Property Kind As ButtonPredefines
+
+        Public Sub New(kind As ButtonPredefines)
+            Me.Kind = kind
+        End Sub
+    End Class
+
+    Public Class EditorButtonCollection
+        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
+
+        Public Sub AddRange(buttons As EditorButton())
+            For Each button As EditorButton In buttons
+                Add(button)
+            Next
         End Sub
     End Class
 

@@ -342,10 +342,18 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class ClearButton
         Inherits Controls.EditorButton
+
+        Public Sub New()
+            MyBase.New(Controls.ButtonPredefines.Clear)
+        End Sub
     End Class
 
     Public Class SearchButton
         Inherits Controls.EditorButton
+
+        Public Sub New()
+            MyBase.New(Controls.ButtonPredefines.Search)
+        End Sub
     End Class
 
     ''' <summary>The settings of a SearchControl.</summary>
