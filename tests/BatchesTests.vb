@@ -122,6 +122,7 @@ Public Class BatchesTests
     ''' </summary>
     Private Shared Function Answer(action As Action, Optional dialog As FileDialog = Nothing, Optional fileName As String = Nothing) As List(Of String)
         Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        MessageBoxWatcher.QuietProgramThreadHandler()
         Dim shown As New List(Of String)
         If dialog IsNot Nothing Then dialog.InitialDirectory = Path.GetDirectoryName(fileName)
         Using timer As New Timer With {.Interval = 100}
