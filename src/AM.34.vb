@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public NotInheritable Class AM
     Inherits System.Windows.Forms.Form
 
-    Private Sub ExportSummary_Click(sender As Object, e As EventArgs)
+    Private Sub ExportSummary_Click(sender As Object, e As EventArgs) Handles RedditToolStripMenuItem.Click
         Try
             ' The report is built by repeated concatenation into one string, and nothing is
             ' written until the last step of this Try block. An exception anywhere from here
@@ -303,16 +303,16 @@ Partial Public NotInheritable Class AM
         Catch ex As Exception
             ' Any exception from reading, formatting or writing ends up here. The report built
             ' so far is discarded.
-            Global.A.OV.QA(Global.A.PV.A(257132), ex)
+            Utilities.LogError(Global.A.PV.A(257132), ex)
             Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(212985), Global.A.PO.A(ex)), CType(Global.A.XV.W(145484), MsgBoxStyle), KWJ.C)
         End Try
     End Sub
 
-    Private Sub UndoText_Click(sender As Object, e As EventArgs)
+    Private Sub UndoText_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click
         ' Is compares references, so this branch runs only when both calls return the very
         ' same object, not merely equal ones.
         If Global.A.SZW.A(Global.A.JQW.W(Me)) Is Global.A.WL.A(JZJ.C()) Then
-            Dim textBox As RichTextBox = YZJ.C(Me.XWW())
+            Dim textBox As RichTextBox = YZJ.C(Me.ActiveControl)
             ' CKN.A is called only when AKN.A returns True for the same text box.
             If AKN.A(textBox) Then
                 CKN.A(textBox)
@@ -320,16 +320,16 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SetBoldFont_Click(sender As Object, e As EventArgs)
+    Private Sub SetBoldFont_Click(sender As Object, e As EventArgs) Handles ResetToDefaultsToolStripMenuItem.Click
         LUZ.A(MUZ.A(Me), IDS.A(Global.A.PV.A(7425), Global.A.XV.M(145488), CType(Global.A.XV.W(145492), FontStyle)))
     End Sub
 
-    Private Sub ResetLayout_Click(sender As Object, e As EventArgs)
+    Private Sub ResetLayout_Click(sender As Object, e As EventArgs) Handles ResetWindowSizeToolStripMenuItem.Click
         JJZ.S(Me, Global.A.XV.W(145496))
         Global.A.RLW.W(Me, Global.A.XV.W(145500))
     End Sub
 
-    Private Sub ShowOptions_Click(sender As Object, e As EventArgs)
+    Private Sub ShowOptions_Click(sender As Object, e As EventArgs) Handles ProgramOptionsToolStripMenuItem.Click
         ' myResult is never read, so the outcome of ZLA.A has no effect on what this handler
         ' does.
         Dim myResult As DialogResult = Global.A.ZLA.A(Global.A.V.L.US, Me)
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class AM
                 ' so far are never shown. Nothing here removes copies that were already made.
                 ' Exit Sub still releases the lock, because SyncLock releases it on every way
                 ' out of its block.
-                Global.A.OV.QA(Global.A.PV.A(257361), ex)
+                Utilities.LogError(Global.A.PV.A(257361), ex)
                 Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(257450), Global.A.PO.A(ex)), CType(Global.A.XV.W(145576), MsgBoxStyle), KWJ.C)
                 Exit Sub
             End Try

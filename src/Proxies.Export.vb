@@ -1,0 +1,1126 @@
+' The proxies of the export, print and clipboard pieces of the main window (AM.14 CSV export,
+' AM.16 Excel export, AM.25 print as a text list, AM.29 and AM.34 summaries to the clipboard).
+' Each stands for one framework or form member; its one Shared member makes that one call.
+
+' ---- The main window's controls: each returns the one AM control it names ----
+' The recipe rows: flavN Name/Pct/PGPct/VGPct are the inputs; rFlavN Pct/Ml/Drops/G and rNic*,
+' rPG*, rVG*, rPGA* are the results; the target and base boxes are the batch and nicotine base.
+
+Friend NotInheritable Class AAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav9Pct
+    End Function
+End Class
+
+Friend NotInheritable Class AEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGG
+    End Function
+End Class
+
+Friend NotInheritable Class AK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav15Name
+    End Function
+End Class
+
+Friend NotInheritable Class AOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav19Ml
+    End Function
+End Class
+
+Friend NotInheritable Class AXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav16Pct
+    End Function
+End Class
+
+Friend NotInheritable Class BCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav19Pct
+    End Function
+End Class
+
+Friend NotInheritable Class BHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav5Drops
+    End Function
+End Class
+
+Friend NotInheritable Class BOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav3Ml
+    End Function
+End Class
+
+Friend NotInheritable Class BPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav13Drops
+    End Function
+End Class
+
+Friend NotInheritable Class BXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav20G
+    End Function
+End Class
+
+Friend NotInheritable Class CAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav10Pct
+    End Function
+End Class
+
+Friend NotInheritable Class CEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav6Pct
+    End Function
+End Class
+
+Friend NotInheritable Class CHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav3Drops
+    End Function
+End Class
+
+Friend NotInheritable Class CK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav16Name
+    End Function
+End Class
+
+Friend NotInheritable Class COA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav20Ml
+    End Function
+End Class
+
+Friend NotInheritable Class CXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav16Drops
+    End Function
+End Class
+
+Friend NotInheritable Class DCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav20Pct
+    End Function
+End Class
+
+Friend NotInheritable Class DEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav8G
+    End Function
+End Class
+
+Friend NotInheritable Class DNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicPG
+    End Function
+End Class
+
+Friend NotInheritable Class DOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav4Ml
+    End Function
+End Class
+
+Friend NotInheritable Class DPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav12G
+    End Function
+End Class
+
+Friend NotInheritable Class ECZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav13Pct
+    End Function
+End Class
+
+Friend NotInheritable Class EEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav10Pct
+    End Function
+End Class
+
+Friend NotInheritable Class EHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rVGDrops
+    End Function
+End Class
+
+Friend NotInheritable Class EOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rNicMl
+    End Function
+End Class
+
+Friend NotInheritable Class EPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav15Drops
+    End Function
+End Class
+
+Friend NotInheritable Class ETO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav2Pct
+    End Function
+End Class
+
+Friend NotInheritable Class EY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav19Name
+    End Function
+End Class
+
+Friend NotInheritable Class FK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav4Name
+    End Function
+End Class
+
+Friend NotInheritable Class FOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav8Ml
+    End Function
+End Class
+
+Friend NotInheritable Class FPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav11Pct
+    End Function
+End Class
+
+Friend NotInheritable Class GCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav16Pct
+    End Function
+End Class
+
+Friend NotInheritable Class GEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav9G
+    End Function
+End Class
+
+Friend NotInheritable Class GHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav5G
+    End Function
+End Class
+
+Friend NotInheritable Class GPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav14Drops
+    End Function
+End Class
+
+Friend NotInheritable Class HCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav14Pct
+    End Function
+End Class
+
+Friend NotInheritable Class HEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav10Drops
+    End Function
+End Class
+
+Friend NotInheritable Class HOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGMl
+    End Function
+End Class
+
+Friend NotInheritable Class HPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav14G
+    End Function
+End Class
+
+Friend NotInheritable Class HTO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav2G
+    End Function
+End Class
+
+Friend NotInheritable Class HY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav20Name
+    End Function
+End Class
+
+Friend NotInheritable Class IEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rNicPct
+    End Function
+End Class
+
+Friend NotInheritable Class IHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav4Pct
+    End Function
+End Class
+
+Friend NotInheritable Class IK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav5Name
+    End Function
+End Class
+
+Friend NotInheritable Class IOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav9Ml
+    End Function
+End Class
+
+Friend NotInheritable Class IPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav11Drops
+    End Function
+End Class
+
+Friend NotInheritable Class IXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav19G
+    End Function
+End Class
+
+Friend NotInheritable Class JEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rNicDrops
+    End Function
+End Class
+
+Friend NotInheritable Class JHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav4G
+    End Function
+End Class
+
+Friend NotInheritable Class JK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav3Name
+    End Function
+End Class
+
+Friend NotInheritable Class JOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav7Ml
+    End Function
+End Class
+
+Friend NotInheritable Class JPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav11G
+    End Function
+End Class
+
+Friend NotInheritable Class JXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav20Drops
+    End Function
+End Class
+
+Friend NotInheritable Class KEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav8Pct
+    End Function
+End Class
+
+Friend NotInheritable Class KK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav1Name
+    End Function
+End Class
+
+Friend NotInheritable Class KOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav5Ml
+    End Function
+End Class
+
+Friend NotInheritable Class KPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav12Pct
+    End Function
+End Class
+
+Friend NotInheritable Class KXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav20Pct
+    End Function
+End Class
+
+Friend NotInheritable Class LAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav1Pct
+    End Function
+End Class
+
+Friend NotInheritable Class LEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rNicG
+    End Function
+End Class
+
+Friend NotInheritable Class LHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav4Drops
+    End Function
+End Class
+
+Friend NotInheritable Class LK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav7Name
+    End Function
+End Class
+
+Friend NotInheritable Class LOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav11Ml
+    End Function
+End Class
+
+Friend NotInheritable Class LXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav19Drops
+    End Function
+End Class
+
+Friend NotInheritable Class MAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav5Pct
+    End Function
+End Class
+
+Friend NotInheritable Class MEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGDrops
+    End Function
+End Class
+
+Friend NotInheritable Class MHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav1Pct
+    End Function
+End Class
+
+Friend NotInheritable Class MK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav11Name
+    End Function
+End Class
+
+Friend NotInheritable Class MOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav15Ml
+    End Function
+End Class
+
+Friend NotInheritable Class MUZ
+    Friend Shared Function A(ByVal form As AM) As RichTextBox
+        Return form.Notes
+    End Function
+End Class
+
+Friend NotInheritable Class MXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav17G
+    End Function
+End Class
+
+Friend NotInheritable Class NEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav7G
+    End Function
+End Class
+
+Friend NotInheritable Class NK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav6Name
+    End Function
+End Class
+
+Friend NotInheritable Class NOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav10Ml
+    End Function
+End Class
+
+Friend NotInheritable Class NXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav19Pct
+    End Function
+End Class
+
+Friend NotInheritable Class OAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav2Pct
+    End Function
+End Class
+
+Friend NotInheritable Class OEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav7Pct
+    End Function
+End Class
+
+Friend NotInheritable Class OK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav8Name
+    End Function
+End Class
+
+Friend NotInheritable Class OOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav12Ml
+    End Function
+End Class
+
+Friend NotInheritable Class OXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav18G
+    End Function
+End Class
+
+Friend NotInheritable Class PCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav12Pct
+    End Function
+End Class
+
+Friend NotInheritable Class PEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav10G
+    End Function
+End Class
+
+Friend NotInheritable Class PHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav6Drops
+    End Function
+End Class
+
+Friend NotInheritable Class PPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav15Pct
+    End Function
+End Class
+
+Friend NotInheritable Class PY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav18Name
+    End Function
+End Class
+
+Friend NotInheritable Class PZA
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetAmount
+    End Function
+End Class
+
+Friend NotInheritable Class QAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav6Pct
+    End Function
+End Class
+
+Friend NotInheritable Class QHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav3G
+    End Function
+End Class
+
+Friend NotInheritable Class QK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav12Name
+    End Function
+End Class
+
+Friend NotInheritable Class QOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav16Ml
+    End Function
+End Class
+
+Friend NotInheritable Class QXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav17Pct
+    End Function
+End Class
+
+Friend NotInheritable Class RCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav18Pct
+    End Function
+End Class
+
+Friend NotInheritable Class REO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav9Drops
+    End Function
+End Class
+
+Friend NotInheritable Class RHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav5Pct
+    End Function
+End Class
+
+Friend NotInheritable Class RNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicPct
+    End Function
+End Class
+
+Friend NotInheritable Class ROA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav2Ml
+    End Function
+End Class
+
+Friend NotInheritable Class RPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav13Pct
+    End Function
+End Class
+
+Friend NotInheritable Class SAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav7Pct
+    End Function
+End Class
+
+Friend NotInheritable Class SD
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.txtRecName
+    End Function
+End Class
+
+Friend NotInheritable Class SDQ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetPctPG
+    End Function
+End Class
+
+Friend NotInheritable Class SEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGPct
+    End Function
+End Class
+
+Friend NotInheritable Class SHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav1G
+    End Function
+End Class
+
+Friend NotInheritable Class SK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav13Name
+    End Function
+End Class
+
+Friend NotInheritable Class SOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav17Ml
+    End Function
+End Class
+
+Friend NotInheritable Class SXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav17Drops
+    End Function
+End Class
+
+Friend NotInheritable Class TCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav15Pct
+    End Function
+End Class
+
+Friend NotInheritable Class THO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rVGPct
+    End Function
+End Class
+
+Friend NotInheritable Class TOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rVGMl
+    End Function
+End Class
+
+Friend NotInheritable Class TPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav14Pct
+    End Function
+End Class
+
+Friend NotInheritable Class UCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav17Pct
+    End Function
+End Class
+
+Friend NotInheritable Class UEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav9Pct
+    End Function
+End Class
+
+Friend NotInheritable Class UHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rVGG
+    End Function
+End Class
+
+Friend NotInheritable Class UNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicVG
+    End Function
+End Class
+
+Friend NotInheritable Class UOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav1ml
+    End Function
+End Class
+
+Friend NotInheritable Class UPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav13G
+    End Function
+End Class
+
+Friend NotInheritable Class VAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav4Pct
+    End Function
+End Class
+
+Friend NotInheritable Class VEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav7Drops
+    End Function
+End Class
+
+Friend NotInheritable Class VK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav10Name
+    End Function
+End Class
+
+Friend NotInheritable Class VOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav14Ml
+    End Function
+End Class
+
+Friend NotInheritable Class VXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav18Drops
+    End Function
+End Class
+
+Friend NotInheritable Class WAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav8Pct
+    End Function
+End Class
+
+Friend NotInheritable Class WDQ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetPctVG
+    End Function
+End Class
+
+Friend NotInheritable Class WEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav6G
+    End Function
+End Class
+
+Friend NotInheritable Class WHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav3Pct
+    End Function
+End Class
+
+Friend NotInheritable Class WK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav14Name
+    End Function
+End Class
+
+Friend NotInheritable Class WOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav18Ml
+    End Function
+End Class
+
+Friend NotInheritable Class WXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav16G
+    End Function
+End Class
+
+Friend NotInheritable Class XCZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav11Pct
+    End Function
+End Class
+
+Friend NotInheritable Class XPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav15G
+    End Function
+End Class
+
+Friend NotInheritable Class XTO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav2Drops
+    End Function
+End Class
+
+Friend NotInheritable Class XY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav17Name
+    End Function
+End Class
+
+Friend NotInheritable Class YEO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav8Drops
+    End Function
+End Class
+
+Friend NotInheritable Class YK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav2Name
+    End Function
+End Class
+
+Friend NotInheritable Class YOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav6Ml
+    End Function
+End Class
+
+Friend NotInheritable Class YPO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav12Drops
+    End Function
+End Class
+
+Friend NotInheritable Class ZAZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav3Pct
+    End Function
+End Class
+
+Friend NotInheritable Class ZHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav1Drops
+    End Function
+End Class
+
+Friend NotInheritable Class ZK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav9Name
+    End Function
+End Class
+
+Friend NotInheritable Class ZOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav13Ml
+    End Function
+End Class
+
+Friend NotInheritable Class ZXO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav18Pct
+    End Function
+End Class
+
+' ---- Text and numbers: the string joins, conversions and formats the summaries and exports use ----
+
+''' <summary>String.Concat of three strings.</summary>
+Friend NotInheritable Class OX
+    Friend Shared Function A(ByVal first As String, ByVal second As String, ByVal third As String) As String
+        Return String.Concat(first, second, third)
+    End Function
+End Class
+
+''' <summary>String.Concat of four strings.</summary>
+Friend NotInheritable Class KO
+    Friend Shared Function A(ByVal first As String, ByVal second As String, ByVal third As String, ByVal fourth As String) As String
+        Return String.Concat(first, second, third, fourth)
+    End Function
+End Class
+
+''' <summary>String.Concat of a string array.</summary>
+Friend NotInheritable Class JD
+    Friend Shared Function A(ByVal parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+End Class
+
+''' <summary>A new string array of the given length.</summary>
+Friend NotInheritable Class HWJ
+    Friend Shared Function C(ByVal length As Integer) As String()
+        Return New String(length - 1) {}
+    End Function
+End Class
+
+''' <summary>The length of an array.</summary>
+Friend NotInheritable Class WQJ
+    Friend Shared Function C(ByVal items As Array) As Integer
+        Return items.Length
+    End Function
+End Class
+
+''' <summary>CDec of a string: the number in the current culture.</summary>
+Friend NotInheritable Class RIZ
+    Friend Shared Function A(ByVal value As String) As Decimal
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(value)
+    End Function
+End Class
+
+''' <summary>Decimal.Parse.</summary>
+Friend NotInheritable Class EBM
+    Friend Shared Function A(ByVal value As String) As Decimal
+        Return Decimal.Parse(value)
+    End Function
+End Class
+
+''' <summary>The sum of two Decimals.</summary>
+Friend NotInheritable Class CSS
+    Friend Shared Function A(ByVal first As Decimal, ByVal second As Decimal) As Decimal
+        Return Decimal.Add(first, second)
+    End Function
+End Class
+
+''' <summary>Decimal.ToString(format).</summary>
+Friend NotInheritable Class UWS
+    Friend Shared Function A(ByVal value As Decimal, ByVal format As String) As String
+        Return value.ToString(format)
+    End Function
+End Class
+
+''' <summary>The comparison of two strings that VB's = and &lt;&gt; make (0 when equal).</summary>
+Friend NotInheritable Class DY
+    Friend Shared Function A(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
+        Return Microsoft.VisualBasic.CompilerServices.Operators.CompareString(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>CStr of an Integer.</summary>
+Friend NotInheritable Class CRA
+    Friend Shared Function A(ByVal value As Integer) As String
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>String.Length.</summary>
+Friend NotInheritable Class GHW
+    Friend Shared Function A(ByVal value As String) As Integer
+        Return value.Length
+    End Function
+End Class
+
+''' <summary>String.Substring(start).</summary>
+Friend NotInheritable Class YIM
+    Friend Shared Function A(ByVal value As String, ByVal start As Integer) As String
+        Return value.Substring(start)
+    End Function
+End Class
+
+''' <summary>Exception.Message.</summary>
+Friend NotInheritable Class PO
+    Friend Shared Function A(ByVal ex As Exception) As String
+        Return ex.Message
+    End Function
+End Class
+
+''' <summary>MsgBox(prompt, buttons, title).</summary>
+Friend NotInheritable Class HO
+    Friend Shared Function A(ByVal prompt As Object, ByVal buttons As MsgBoxStyle, ByVal title As Object) As MsgBoxResult
+        Return Interaction.MsgBox(prompt, buttons, title)
+    End Function
+End Class
+
+' ---- Controls: the text of boxes and labels, the notes box, undo, the window size ----
+
+''' <summary>TextBox.Text.</summary>
+Friend NotInheritable Class TY
+    Friend Shared Function A(ByVal box As TextBox) As String
+        Return box.Text
+    End Function
+End Class
+
+''' <summary>Label.Text.</summary>
+Friend NotInheritable Class KY
+    Friend Shared Function A(ByVal label As Label) As String
+        Return label.Text
+    End Function
+End Class
+
+''' <summary>RichTextBox.Text.</summary>
+Friend NotInheritable Class OUZ
+    Friend Shared Function A(ByVal box As RichTextBox) As String
+        Return box.Text
+    End Function
+End Class
+
+''' <summary>Sets RichTextBox.Font.</summary>
+Friend NotInheritable Class LUZ
+    Friend Shared Sub A(ByVal box As RichTextBox, ByVal value As Font)
+        box.Font = value
+    End Sub
+End Class
+
+''' <summary>The active control of a window.</summary>
+Friend NotInheritable Class JQW
+    Friend Shared Function W(ByVal window As ContainerControl) As Control
+        Return window.ActiveControl
+    End Function
+End Class
+
+''' <summary>Object.GetType.</summary>
+Friend NotInheritable Class SZW
+    Friend Shared Function A(ByVal value As Object) As Type
+        Return value.GetType()
+    End Function
+End Class
+
+''' <summary>Type.GetTypeFromHandle, which GetType(X) compiles to.</summary>
+Friend NotInheritable Class WL
+    Friend Shared Function A(ByVal handle As RuntimeTypeHandle) As Type
+        Return Type.GetTypeFromHandle(handle)
+    End Function
+End Class
+
+''' <summary>The type handle of RichTextBox.</summary>
+Friend NotInheritable Class JZJ
+    Friend Shared Function C() As RuntimeTypeHandle
+        Return GetType(RichTextBox).TypeHandle
+    End Function
+End Class
+
+''' <summary>CType(value, RichTextBox).</summary>
+Friend NotInheritable Class YZJ
+    Friend Shared Function C(ByVal value As Object) As RichTextBox
+        Return CType(value, RichTextBox)
+    End Function
+End Class
+
+''' <summary>TextBoxBase.CanUndo.</summary>
+Friend NotInheritable Class AKN
+    Friend Shared Function A(ByVal box As TextBoxBase) As Boolean
+        Return box.CanUndo
+    End Function
+End Class
+
+''' <summary>TextBoxBase.Undo.</summary>
+Friend NotInheritable Class CKN
+    Friend Shared Sub A(ByVal box As TextBoxBase)
+        box.Undo()
+    End Sub
+End Class
+
+''' <summary>Sets Form.Width.</summary>
+Friend NotInheritable Class JJZ
+    Friend Shared Sub S(ByVal window As Form, ByVal value As Integer)
+        window.Width = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.Height.</summary>
+Friend NotInheritable Class RLW
+    Friend Shared Sub W(ByVal window As Form, ByVal value As Integer)
+        window.Height = value
+    End Sub
+End Class
+
+' ---- Clipboard, files and folders ----
+
+''' <summary>My.Computer.Clipboard.</summary>
+Friend NotInheritable Class DCQ
+    Friend Shared Function A(ByVal computer As Microsoft.VisualBasic.Devices.Computer) As Microsoft.VisualBasic.MyServices.ClipboardProxy
+        Return computer.Clipboard
+    End Function
+End Class
+
+''' <summary>ClipboardProxy.SetText.</summary>
+Friend NotInheritable Class YCQ
+    Friend Shared Sub A(ByVal clipboard As Microsoft.VisualBasic.MyServices.ClipboardProxy, ByVal text As String)
+        clipboard.SetText(text)
+    End Sub
+End Class
+
+''' <summary>Path.GetDirectoryName.</summary>
+Friend NotInheritable Class QKN
+    Friend Shared Function A(ByVal path As String) As String
+        Return IO.Path.GetDirectoryName(path)
+    End Function
+End Class
+
+''' <summary>Path.GetFileName.</summary>
+Friend NotInheritable Class IIN
+    Friend Shared Function A(ByVal path As String) As String
+        Return IO.Path.GetFileName(path)
+    End Function
+End Class
+
+''' <summary>Path.Combine of two parts.</summary>
+Friend NotInheritable Class MFZ
+    Friend Shared Function A(ByVal first As String, ByVal second As String) As String
+        Return IO.Path.Combine(first, second)
+    End Function
+End Class
+
+''' <summary>Directory.Exists.</summary>
+Friend NotInheritable Class PTA
+    Friend Shared Function A(ByVal path As String) As Boolean
+        Return IO.Directory.Exists(path)
+    End Function
+End Class
+
+''' <summary>Directory.CreateDirectory.</summary>
+Friend NotInheritable Class SKN
+    Friend Shared Function A(ByVal path As String) As IO.DirectoryInfo
+        Return IO.Directory.CreateDirectory(path)
+    End Function
+End Class
+
+''' <summary>Directory.GetFiles(path, pattern, option).</summary>
+Friend NotInheritable Class HVW
+    Friend Shared Function A(ByVal path As String, ByVal pattern As String, ByVal searchOption As IO.SearchOption) As String()
+        Return IO.Directory.GetFiles(path, pattern, searchOption)
+    End Function
+End Class
+
+''' <summary>Directory.GetDirectories.</summary>
+Friend NotInheritable Class OHA
+    Friend Shared Function A(ByVal path As String) As String()
+        Return IO.Directory.GetDirectories(path)
+    End Function
+End Class
+
+''' <summary>File.Copy(source, destination, overwrite).</summary>
+Friend NotInheritable Class QCQ
+    Friend Shared Sub A(ByVal source As String, ByVal destination As String, ByVal overwrite As Boolean)
+        IO.File.Copy(source, destination, overwrite)
+    End Sub
+End Class
+
+''' <summary>My.Computer.FileSystem.CopyDirectory(source, destination, overwrite).</summary>
+Friend NotInheritable Class WKN
+    Friend Shared Sub A(ByVal source As String, ByVal destination As String, ByVal overwrite As Boolean)
+        Microsoft.VisualBasic.FileIO.FileSystem.CopyDirectory(source, destination, overwrite)
+    End Sub
+End Class
