@@ -39,4 +39,13 @@ Friend Module OV
         window.Refresh()
     End Sub
 
+    ''' <summary>
+    ''' True when a save failed because the file is in use: a sharing or lock violation, or the
+    ''' error Excel gives when it cannot write over a workbook that is open.
+    ''' </summary>
+    Friend Function R(ByVal ex As Exception) As Boolean
+        Dim result As Integer = Runtime.InteropServices.Marshal.GetHRForException(ex)
+        Return result = &H80070020 OrElse result = &H80070021 OrElse result = &H800A03EC
+    End Function
+
 End Module

@@ -12,6 +12,24 @@ Friend NotInheritable Class AAZ
     End Function
 End Class
 
+Friend NotInheritable Class ABO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav11Check
+    End Function
+End Class
+
+Friend NotInheritable Class ADO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav8PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class ADQ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetNicMg
+    End Function
+End Class
+
 Friend NotInheritable Class AEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rPGG
@@ -24,15 +42,33 @@ Friend NotInheritable Class AK
     End Function
 End Class
 
+Friend NotInheritable Class AKO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav4Check
+    End Function
+End Class
+
 Friend NotInheritable Class AOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav19Ml
     End Function
 End Class
 
+Friend NotInheritable Class ARO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav19VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class AXO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav16Pct
+    End Function
+End Class
+
+Friend NotInheritable Class BBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav17PGPct
     End Function
 End Class
 
@@ -48,6 +84,18 @@ Friend NotInheritable Class BHO
     End Function
 End Class
 
+Friend NotInheritable Class BKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav2VGPct
+    End Function
+End Class
+
+Friend NotInheritable Class BNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetPGA
+    End Function
+End Class
+
 Friend NotInheritable Class BOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav3Ml
@@ -60,9 +108,21 @@ Friend NotInheritable Class BPO
     End Function
 End Class
 
+Friend NotInheritable Class BUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav13VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class BXO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav20G
+    End Function
+End Class
+
+Friend NotInheritable Class BYO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav5Check
     End Function
 End Class
 
@@ -78,6 +138,12 @@ Friend NotInheritable Class CEO
     End Function
 End Class
 
+Friend NotInheritable Class CGO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav14PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class CHO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav3Drops
@@ -87,6 +153,12 @@ End Class
 Friend NotInheritable Class CK
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav16Name
+    End Function
+End Class
+
+Friend NotInheritable Class CKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav6PGPct
     End Function
 End Class
 
@@ -114,6 +186,12 @@ Friend NotInheritable Class DEO
     End Function
 End Class
 
+Friend NotInheritable Class DHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGADrops
+    End Function
+End Class
+
 Friend NotInheritable Class DNZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.baseNicPG
@@ -132,9 +210,27 @@ Friend NotInheritable Class DPO
     End Function
 End Class
 
+Friend NotInheritable Class DYO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav5PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class EBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav18PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class ECZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav13Pct
+    End Function
+End Class
+
+Friend NotInheritable Class EDO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav11VGPct
     End Function
 End Class
 
@@ -147,6 +243,12 @@ End Class
 Friend NotInheritable Class EHO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rVGDrops
+    End Function
+End Class
+
+Friend NotInheritable Class EKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav1VGPct
     End Function
 End Class
 
@@ -174,9 +276,27 @@ Friend NotInheritable Class EY
     End Function
 End Class
 
+Friend NotInheritable Class EYO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav4VGPct
+    End Function
+End Class
+
+Friend NotInheritable Class FHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGAG
+    End Function
+End Class
+
 Friend NotInheritable Class FK
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav4Name
+    End Function
+End Class
+
+Friend NotInheritable Class FKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav7VGPct
     End Function
 End Class
 
@@ -189,6 +309,12 @@ End Class
 Friend NotInheritable Class FPO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav11Pct
+    End Function
+End Class
+
+Friend NotInheritable Class FUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav12PGPct
     End Function
 End Class
 
@@ -207,6 +333,12 @@ End Class
 Friend NotInheritable Class GHO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav5G
+    End Function
+End Class
+
+Friend NotInheritable Class GOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGAml
     End Function
 End Class
 
@@ -252,6 +384,18 @@ Friend NotInheritable Class HY
     End Function
 End Class
 
+Friend NotInheritable Class IBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav16PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class IDO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav9VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class IEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rNicPct
@@ -270,6 +414,12 @@ Friend NotInheritable Class IK
     End Function
 End Class
 
+Friend NotInheritable Class IKO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav3Check
+    End Function
+End Class
+
 Friend NotInheritable Class IOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav9Ml
@@ -282,9 +432,21 @@ Friend NotInheritable Class IPO
     End Function
 End Class
 
+Friend NotInheritable Class IRO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav20Check
+    End Function
+End Class
+
 Friend NotInheritable Class IXO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav19G
+    End Function
+End Class
+
+Friend NotInheritable Class JBO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav16Check
     End Function
 End Class
 
@@ -324,6 +486,12 @@ Friend NotInheritable Class JXO
     End Function
 End Class
 
+Friend NotInheritable Class KBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav17VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class KEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav8Pct
@@ -360,6 +528,18 @@ Friend NotInheritable Class LAZ
     End Function
 End Class
 
+Friend NotInheritable Class LBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav16VGPct
+    End Function
+End Class
+
+Friend NotInheritable Class LDO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav9PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class LEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rNicG
@@ -378,9 +558,21 @@ Friend NotInheritable Class LK
     End Function
 End Class
 
+Friend NotInheritable Class LKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav3PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class LOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav11Ml
+    End Function
+End Class
+
+Friend NotInheritable Class LRO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav20PGPct
     End Function
 End Class
 
@@ -393,6 +585,12 @@ End Class
 Friend NotInheritable Class MAZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav5Pct
+    End Function
+End Class
+
+Friend NotInheritable Class MBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav15PGPct
     End Function
 End Class
 
@@ -420,6 +618,18 @@ Friend NotInheritable Class MOA
     End Function
 End Class
 
+Friend NotInheritable Class MRO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav19Check
+    End Function
+End Class
+
+Friend NotInheritable Class MUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav10PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class MUZ
     Friend Shared Function A(ByVal form As AM) As RichTextBox
         Return form.Notes
@@ -444,9 +654,21 @@ Friend NotInheritable Class NK
     End Function
 End Class
 
+Friend NotInheritable Class NKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav7PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class NOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav10Ml
+    End Function
+End Class
+
+Friend NotInheritable Class NUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav12VGPct
     End Function
 End Class
 
@@ -462,6 +684,12 @@ Friend NotInheritable Class OAZ
     End Function
 End Class
 
+Friend NotInheritable Class ODO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav9Check
+    End Function
+End Class
+
 Friend NotInheritable Class OEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav7Pct
@@ -471,6 +699,12 @@ End Class
 Friend NotInheritable Class OK
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav8Name
+    End Function
+End Class
+
+Friend NotInheritable Class OKO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav7Check
     End Function
 End Class
 
@@ -504,15 +738,33 @@ Friend NotInheritable Class PHO
     End Function
 End Class
 
+Friend NotInheritable Class PKO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav8Check
+    End Function
+End Class
+
 Friend NotInheritable Class PPO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav15Pct
     End Function
 End Class
 
+Friend NotInheritable Class PUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav14VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class PY
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav18Name
+    End Function
+End Class
+
+Friend NotInheritable Class PYO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav6Check
     End Function
 End Class
 
@@ -531,6 +783,12 @@ End Class
 Friend NotInheritable Class QHO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav3G
+    End Function
+End Class
+
+Friend NotInheritable Class QJV
+    Friend Shared Function A(ByVal form As AM) As ShaperRater.Rater
+        Return form.JuiceRating
     End Function
 End Class
 
@@ -558,6 +816,12 @@ Friend NotInheritable Class RCZ
     End Function
 End Class
 
+Friend NotInheritable Class RDO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav1Check
+    End Function
+End Class
+
 Friend NotInheritable Class REO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav9Drops
@@ -567,6 +831,18 @@ End Class
 Friend NotInheritable Class RHO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav5Pct
+    End Function
+End Class
+
+Friend NotInheritable Class RKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav2PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class RLN
+    Friend Shared Function A(ByVal form As AM) As SaveFileDialog
+        Return form.SaveFileDialog3
     End Function
 End Class
 
@@ -588,9 +864,21 @@ Friend NotInheritable Class RPO
     End Function
 End Class
 
+Friend NotInheritable Class RYO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav5VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class SAZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav7Pct
+    End Function
+End Class
+
+Friend NotInheritable Class SBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav15VGPct
     End Function
 End Class
 
@@ -630,9 +918,27 @@ Friend NotInheritable Class SOA
     End Function
 End Class
 
+Friend NotInheritable Class SRO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav19PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class SUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav10VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class SXO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav17Drops
+    End Function
+End Class
+
+Friend NotInheritable Class TBO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav18VGPct
     End Function
 End Class
 
@@ -648,6 +954,12 @@ Friend NotInheritable Class THO
     End Function
 End Class
 
+Friend NotInheritable Class TIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ViewExportedFileAfterCreationToolStripMenuItem
+    End Function
+End Class
+
 Friend NotInheritable Class TOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rVGMl
@@ -657,6 +969,18 @@ End Class
 Friend NotInheritable Class TPO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav14Pct
+    End Function
+End Class
+
+Friend NotInheritable Class TUO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav13Check
+    End Function
+End Class
+
+Friend NotInheritable Class UBO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav17Check
     End Function
 End Class
 
@@ -678,6 +1002,12 @@ Friend NotInheritable Class UHO
     End Function
 End Class
 
+Friend NotInheritable Class UKO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav2Check
+    End Function
+End Class
+
 Friend NotInheritable Class UNZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.baseNicVG
@@ -693,6 +1023,12 @@ End Class
 Friend NotInheritable Class UPO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav13G
+    End Function
+End Class
+
+Friend NotInheritable Class UUO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav13PGPct
     End Function
 End Class
 
@@ -732,6 +1068,12 @@ Friend NotInheritable Class WAZ
     End Function
 End Class
 
+Friend NotInheritable Class WDO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav8VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class WDQ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.targetPctVG
@@ -741,6 +1083,12 @@ End Class
 Friend NotInheritable Class WEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav6G
+    End Function
+End Class
+
+Friend NotInheritable Class WGO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav14Check
     End Function
 End Class
 
@@ -756,6 +1104,12 @@ Friend NotInheritable Class WK
     End Function
 End Class
 
+Friend NotInheritable Class WKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav6VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class WOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav18Ml
@@ -768,9 +1122,27 @@ Friend NotInheritable Class WXO
     End Function
 End Class
 
+Friend NotInheritable Class XBO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav18Check
+    End Function
+End Class
+
 Friend NotInheritable Class XCZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav11Pct
+    End Function
+End Class
+
+Friend NotInheritable Class XDO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav11PGPct
+    End Function
+End Class
+
+Friend NotInheritable Class XKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav1PGPct
     End Function
 End Class
 
@@ -792,9 +1164,21 @@ Friend NotInheritable Class XY
     End Function
 End Class
 
+Friend NotInheritable Class XYO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav4PGPct
+    End Function
+End Class
+
 Friend NotInheritable Class YEO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav8Drops
+    End Function
+End Class
+
+Friend NotInheritable Class YHO
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGAPct
     End Function
 End Class
 
@@ -816,9 +1200,21 @@ Friend NotInheritable Class YPO
     End Function
 End Class
 
+Friend NotInheritable Class YUO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav12Check
+    End Function
+End Class
+
 Friend NotInheritable Class ZAZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav3Pct
+    End Function
+End Class
+
+Friend NotInheritable Class ZBO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav15Check
     End Function
 End Class
 
@@ -834,9 +1230,27 @@ Friend NotInheritable Class ZK
     End Function
 End Class
 
+Friend NotInheritable Class ZKO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav3VGPct
+    End Function
+End Class
+
 Friend NotInheritable Class ZOA
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav13Ml
+    End Function
+End Class
+
+Friend NotInheritable Class ZRO
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav20VGPct
+    End Function
+End Class
+
+Friend NotInheritable Class ZUO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.flav10Check
     End Function
 End Class
 
@@ -1123,4 +1537,195 @@ Friend NotInheritable Class WKN
     Friend Shared Sub A(ByVal source As String, ByVal destination As String, ByVal overwrite As Boolean)
         Microsoft.VisualBasic.FileIO.FileSystem.CopyDirectory(source, destination, overwrite)
     End Sub
+End Class
+
+' ---- Export to a file: the save dialog, the text writer, the wait cursor, messages, opening the file ----
+
+''' <summary>Rater.Value, the rating the user gave.</summary>
+Friend NotInheritable Class ULN
+    Friend Shared Function A(ByVal rater As ShaperRater.Rater) As Integer
+        Return rater.Value
+    End Function
+End Class
+
+''' <summary>CInt of a string.</summary>
+Friend NotInheritable Class CLW
+    Friend Shared Function A(ByVal value As String) As Integer
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(value)
+    End Function
+End Class
+
+''' <summary>CStr of a Boolean.</summary>
+Friend NotInheritable Class IZW
+    Friend Shared Function A(ByVal value As Boolean) As String
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>CheckBox.Checked.</summary>
+Friend NotInheritable Class QB
+    Friend Shared Function A(ByVal box As CheckBox) As Boolean
+        Return box.Checked
+    End Function
+End Class
+
+''' <summary>ToolStripMenuItem.Checked.</summary>
+Friend NotInheritable Class BAQ
+    Friend Shared Function A(ByVal item As ToolStripMenuItem) As Boolean
+        Return item.Checked
+    End Function
+End Class
+
+''' <summary>String.Replace(oldValue, newValue).</summary>
+Friend NotInheritable Class HGA
+    Friend Shared Function A(ByVal value As String, ByVal oldValue As String, ByVal newValue As String) As String
+        Return value.Replace(oldValue, newValue)
+    End Function
+End Class
+
+''' <summary>Sets FileDialog.Title.</summary>
+Friend NotInheritable Class UD
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.Title = value
+    End Sub
+End Class
+
+''' <summary>Sets FileDialog.InitialDirectory.</summary>
+Friend NotInheritable Class GD
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.InitialDirectory = value
+    End Sub
+End Class
+
+''' <summary>CommonDialog.ShowDialog().</summary>
+Friend NotInheritable Class RD
+    Friend Shared Function A(ByVal dialog As CommonDialog) As DialogResult
+        Return dialog.ShowDialog()
+    End Function
+End Class
+
+''' <summary>FileDialog.FileName.</summary>
+Friend NotInheritable Class DD
+    Friend Shared Function A(ByVal dialog As FileDialog) As String
+        Return dialog.FileName
+    End Function
+End Class
+
+''' <summary>Sets FileDialog.FileName.</summary>
+Friend NotInheritable Class JSA
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.FileName = value
+    End Sub
+End Class
+
+''' <summary>My.Application.Info.</summary>
+Friend NotInheritable Class HD
+    Friend Shared Function A(ByVal application As Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase) As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
+        Return application.Info
+    End Function
+End Class
+
+''' <summary>AssemblyInfo.DirectoryPath, the program's folder.</summary>
+Friend NotInheritable Class TD
+    Friend Shared Function A(ByVal info As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo) As String
+        Return info.DirectoryPath
+    End Function
+End Class
+
+''' <summary>My.Computer.FileSystem.</summary>
+Friend NotInheritable Class XD
+    Friend Shared Function A(ByVal computer As Microsoft.VisualBasic.Devices.Computer) As Microsoft.VisualBasic.MyServices.FileSystemProxy
+        Return computer.FileSystem
+    End Function
+End Class
+
+''' <summary>FileSystem.OpenTextFileWriter(file, append).</summary>
+Friend NotInheritable Class LIZ
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy, ByVal file As String, ByVal append As Boolean) As IO.StreamWriter
+        Return fileSystem.OpenTextFileWriter(file, append)
+    End Function
+End Class
+
+''' <summary>TextWriter.WriteLine(text).</summary>
+Friend NotInheritable Class FD
+    Friend Shared Sub A(ByVal writer As IO.TextWriter, ByVal text As String)
+        writer.WriteLine(text)
+    End Sub
+End Class
+
+''' <summary>TextWriter.Close.</summary>
+Friend NotInheritable Class ND
+    Friend Shared Sub A(ByVal writer As IO.TextWriter)
+        writer.Close()
+    End Sub
+End Class
+
+''' <summary>Sets Control.Cursor.</summary>
+Friend NotInheritable Class NCA
+    Friend Shared Sub W(ByVal control As Control, ByVal value As Cursor)
+        control.Cursor = value
+    End Sub
+End Class
+
+''' <summary>Cursors.WaitCursor.</summary>
+Friend NotInheritable Class HCA
+    Friend Shared Function A() As Cursor
+        Return Cursors.WaitCursor
+    End Function
+End Class
+
+''' <summary>Cursors.AppStarting.</summary>
+Friend NotInheritable Class XAA
+    Friend Shared Function A() As Cursor
+        Return Cursors.AppStarting
+    End Function
+End Class
+
+''' <summary>Cursors.Default.</summary>
+Friend NotInheritable Class ICA
+    Friend Shared Function A() As Cursor
+        Return Cursors.Default
+    End Function
+End Class
+
+''' <summary>Process.Start(file): opens the file in its program.</summary>
+Friend NotInheritable Class QLW
+    Friend Shared Function A(ByVal file As String) As Process
+        Return Process.Start(file)
+    End Function
+End Class
+
+''' <summary>TryCast(ex, COMException).</summary>
+Friend NotInheritable Class RSJ
+    Friend Shared Function C(ByVal ex As Exception) As Runtime.InteropServices.COMException
+        Return TryCast(ex, Runtime.InteropServices.COMException)
+    End Function
+End Class
+
+''' <summary>TryCast(ex, UnauthorizedAccessException).</summary>
+Friend NotInheritable Class USJ
+    Friend Shared Function C(ByVal ex As Exception) As UnauthorizedAccessException
+        Return TryCast(ex, UnauthorizedAccessException)
+    End Function
+End Class
+
+''' <summary>My.Resources.FILELOCKED, the message for a file that is in use.</summary>
+Friend NotInheritable Class JLA
+    Friend Shared Function A() As String
+        Return My.Resources.FILELOCKED
+    End Function
+End Class
+
+''' <summary>My.Resources.PERMDENIED, the message for a file the user may not write.</summary>
+Friend NotInheritable Class FLA
+    Friend Shared Function A() As String
+        Return My.Resources.PERMDENIED
+    End Function
+End Class
+
+''' <summary>MessageBox.Show(text, caption, buttons, icon).</summary>
+Friend NotInheritable Class AAA
+    Friend Shared Function A(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return MessageBox.Show(text, caption, buttons, icon)
+    End Function
 End Class
