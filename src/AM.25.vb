@@ -11,7 +11,7 @@ Partial Public NotInheritable Class AM
     ''' finally the preview or direct printing runs. A guard that fails returns before any file is
     ''' opened.
     ''' </summary>
-    Private Sub PWW(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PWW(ByVal sender As Object, ByVal e As EventArgs) Handles AsSimpleTextListToolStripMenuItem.Click, FullToolStripMenuItem.Click
         ' QOA must be True for the action to go on. The MsgBoxResult from HO.A is only stored in a
         ' local and never read, so the user's choice cannot change the flow: the method always
         ' returns here, before any settings are built or any file is opened.
@@ -1363,7 +1363,7 @@ Partial Public NotInheritable Class AM
                 ' Anything meant for the report must be passed to FD.A before this call.
                 Global.A.ND.A(writer)
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(246505), ex)
+                Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read, and the flow continues to the read-back.
                 Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), KWJ.C)
@@ -1419,7 +1419,7 @@ Partial Public NotInheritable Class AM
                     WIZ.A(SIZ.A(HAO.A(Me)), Global.A.XV.V(137324))
                     ' previewResult is never read, so the method ends the same way whatever IO.A
                     ' returns.
-                    Dim previewResult As DialogResult = Global.A.IO.A(HAO.A(Me))
+                    Dim previewResult As DialogResult = HAO.A(Me).ShowDialog()
                 Else
                     TKM.A(DAO.A(Me), Global.A.ZD.A(Global.A.OD.A(Me)))
                     CIZ.A(DAO.A(Me), AIZ.A())
@@ -1428,7 +1428,7 @@ Partial Public NotInheritable Class AM
                     GKM.A(DAO.A(Me))
                 End If
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(246505), ex)
+                Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read here either, and the method ends after this Catch.
                 Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), KWJ.C)

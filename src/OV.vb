@@ -48,4 +48,9 @@ Friend Module OV
         Return result = &H80070020 OrElse result = &H80070021 OrElse result = &H800A03EC
     End Function
 
+    ''' <summary>The size of a print preview window: the working area of the screen.</summary>
+    Friend Function QW() As Size
+        Return Screen.PrimaryScreen.WorkingArea.Size
+    End Function
+
 End Module

@@ -1,3 +1,5 @@
+Imports System.Drawing.Printing
+
 ' The proxies of the export, print and clipboard pieces of the main window (AM.14 CSV export,
 ' AM.16 Excel export, AM.25 print as a text list, AM.29 and AM.34 summaries to the clipboard).
 ' Each stands for one framework or form member; its one Shared member makes that one call.
@@ -174,6 +176,12 @@ Friend NotInheritable Class CXO
     End Function
 End Class
 
+Friend NotInheritable Class DAO
+    Friend Shared Function A(ByVal form As AM) As System.Drawing.Printing.PrintDocument
+        Return form.PrintDocument1
+    End Function
+End Class
+
 Friend NotInheritable Class DCZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav20Pct
@@ -345,6 +353,12 @@ End Class
 Friend NotInheritable Class GPO
     Friend Shared Function A(ByVal form As AM) As Label
         Return form.rFlav14Drops
+    End Function
+End Class
+
+Friend NotInheritable Class HAO
+    Friend Shared Function A(ByVal form As AM) As PrintPreviewDialog
+        Return form.PrintPreviewDialog1
     End Function
 End Class
 
@@ -681,6 +695,12 @@ End Class
 Friend NotInheritable Class OAZ
     Friend Shared Function A(ByVal form As AM) As TextBox
         Return form.flav2Pct
+    End Function
+End Class
+
+Friend NotInheritable Class OD
+    Friend Shared Function A(ByVal form As AM) As PrintDialog
+        Return form.PrintDialog1
     End Function
 End Class
 
@@ -1728,4 +1748,251 @@ Friend NotInheritable Class AAA
     Friend Shared Function A(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
         Return MessageBox.Show(text, caption, buttons, icon)
     End Function
+End Class
+
+' ---- Print as a text list: the report file, the printer checks, the print preview ----
+
+''' <summary>PrinterSettings.InstalledPrinters.</summary>
+Friend NotInheritable Class UON
+    Friend Shared Function A() As PrinterSettings.StringCollection
+        Return PrinterSettings.InstalledPrinters
+    End Function
+End Class
+
+''' <summary>PrinterSettings.StringCollection.Count.</summary>
+Friend NotInheritable Class RON
+    Friend Shared Function A(ByVal printers As PrinterSettings.StringCollection) As Integer
+        Return printers.Count
+    End Function
+End Class
+
+''' <summary>New PrinterSettings().</summary>
+Friend NotInheritable Class BON
+    Friend Shared Function A() As PrinterSettings
+        Return New PrinterSettings()
+    End Function
+End Class
+
+''' <summary>PrintDialog.PrinterSettings.</summary>
+Friend NotInheritable Class ZD
+    Friend Shared Function A(ByVal dialog As PrintDialog) As PrinterSettings
+        Return dialog.PrinterSettings
+    End Function
+End Class
+
+''' <summary>PrinterSettings.PrinterName.</summary>
+Friend NotInheritable Class NBW
+    Friend Shared Function A(ByVal settings As PrinterSettings) As String
+        Return settings.PrinterName
+    End Function
+End Class
+
+''' <summary>Sets PrinterSettings.PrinterName.</summary>
+Friend NotInheritable Class DON
+    Friend Shared Sub A(ByVal settings As PrinterSettings, ByVal value As String)
+        settings.PrinterName = value
+    End Sub
+End Class
+
+''' <summary>PrinterSettings.IsValid: the printer name names an installed printer.</summary>
+Friend NotInheritable Class KON
+    Friend Shared Function A(ByVal settings As PrinterSettings) As Boolean
+        Return settings.IsValid
+    End Function
+End Class
+
+''' <summary>My.Computer.FileSystem.SpecialDirectories.</summary>
+Friend NotInheritable Class PD
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy) As Microsoft.VisualBasic.MyServices.SpecialDirectoriesProxy
+        Return fileSystem.SpecialDirectories
+    End Function
+End Class
+
+''' <summary>SpecialDirectories.Temp, the temporary folder.</summary>
+Friend NotInheritable Class UTA
+    Friend Shared Function A(ByVal directories As Microsoft.VisualBasic.MyServices.SpecialDirectoriesProxy) As String
+        Return directories.Temp
+    End Function
+End Class
+
+''' <summary>BitArray.Get(index).</summary>
+Friend NotInheritable Class SBQ
+    Friend Shared Function A(ByVal bits As BitArray, ByVal index As Integer) As Boolean
+        Return bits.Get(index)
+    End Function
+End Class
+
+''' <summary>Control.Tag.</summary>
+Friend NotInheritable Class FNN
+    Friend Shared Function A(ByVal control As Control) As Object
+        Return control.Tag
+    End Function
+End Class
+
+''' <summary>The &lt;&gt; of two Objects as a condition.</summary>
+Friend NotInheritable Class LQW
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
+        Return Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectNotEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>Object.ToString.</summary>
+Friend NotInheritable Class ZZA
+    Friend Shared Function W(ByVal value As Object) As String
+        Return value.ToString()
+    End Function
+End Class
+
+''' <summary>IsNothing.</summary>
+Friend NotInheritable Class OKQ
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Information.IsNothing(value)
+    End Function
+End Class
+
+''' <summary>DateTime.Year.</summary>
+Friend NotInheritable Class VFN
+    Friend Shared Function A(ByVal value As DateTime) As Integer
+        Return value.Year
+    End Function
+End Class
+
+''' <summary>Integer.ToString.</summary>
+Friend NotInheritable Class UY
+    Friend Shared Function A(ByVal value As Integer) As String
+        Return value.ToString()
+    End Function
+End Class
+
+''' <summary>CStr of an Object.</summary>
+Friend NotInheritable Class JL
+    Friend Shared Function A(ByVal value As Object) As String
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>CBool of an Object.</summary>
+Friend NotInheritable Class UO
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(value)
+    End Function
+End Class
+
+''' <summary>New FileStream(path, mode).</summary>
+Friend NotInheritable Class ZIZ
+    Friend Shared Function A(ByVal path As String, ByVal mode As IO.FileMode) As IO.FileStream
+        Return New IO.FileStream(path, mode)
+    End Function
+End Class
+
+''' <summary>New StreamReader(stream).</summary>
+Friend NotInheritable Class SSM
+    Friend Shared Function A(ByVal stream As IO.Stream) As IO.StreamReader
+        Return New IO.StreamReader(stream)
+    End Function
+End Class
+
+''' <summary>TextReader.ReadToEnd.</summary>
+Friend NotInheritable Class OOW
+    Friend Shared Function A(ByVal reader As IO.TextReader) As String
+        Return reader.ReadToEnd()
+    End Function
+End Class
+
+''' <summary>TextReader.Close.</summary>
+Friend NotInheritable Class VIZ
+    Friend Shared Sub A(ByVal reader As IO.TextReader)
+        reader.Close()
+    End Sub
+End Class
+
+''' <summary>Stream.Close.</summary>
+Friend NotInheritable Class MIZ
+    Friend Shared Sub A(ByVal stream As IO.Stream)
+        stream.Close()
+    End Sub
+End Class
+
+''' <summary>Sets PrintDocument.DocumentName.</summary>
+Friend NotInheritable Class OIZ
+    Friend Shared Sub A(ByVal document As PrintDocument, ByVal value As String)
+        document.DocumentName = value
+    End Sub
+End Class
+
+''' <summary>New StandardPrintController(): printing without the page-count window.</summary>
+Friend NotInheritable Class AIZ
+    Friend Shared Function A() As StandardPrintController
+        Return New StandardPrintController()
+    End Function
+End Class
+
+''' <summary>Sets PrintDocument.PrintController.</summary>
+Friend NotInheritable Class CIZ
+    Friend Shared Sub A(ByVal document As PrintDocument, ByVal value As PrintController)
+        document.PrintController = value
+    End Sub
+End Class
+
+''' <summary>Sets PrintDocument.PrinterSettings.</summary>
+Friend NotInheritable Class TKM
+    Friend Shared Sub A(ByVal document As PrintDocument, ByVal value As PrinterSettings)
+        document.PrinterSettings = value
+    End Sub
+End Class
+
+''' <summary>PrintDocument.Print.</summary>
+Friend NotInheritable Class GKM
+    Friend Shared Sub A(ByVal document As PrintDocument)
+        document.Print()
+    End Sub
+End Class
+
+''' <summary>Sets PrintPreviewDialog.Document.</summary>
+Friend NotInheritable Class VVQ
+    Friend Shared Sub A(ByVal preview As PrintPreviewDialog, ByVal value As PrintDocument)
+        preview.Document = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.WindowState.</summary>
+Friend NotInheritable Class MVQ
+    Friend Shared Sub A(ByVal window As Form, ByVal value As FormWindowState)
+        window.WindowState = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.StartPosition.</summary>
+Friend NotInheritable Class QIZ
+    Friend Shared Sub A(ByVal window As Form, ByVal value As FormStartPosition)
+        window.StartPosition = value
+    End Sub
+End Class
+
+''' <summary>Sets PrintPreviewDialog.UseAntiAlias.</summary>
+Friend NotInheritable Class LN
+    Friend Shared Sub S(ByVal preview As PrintPreviewDialog, ByVal value As Boolean)
+        preview.UseAntiAlias = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.Size.</summary>
+Friend NotInheritable Class PN
+    Friend Shared Sub S(ByVal window As Form, ByVal value As Size)
+        window.Size = value
+    End Sub
+End Class
+
+''' <summary>PrintPreviewDialog.PrintPreviewControl.</summary>
+Friend NotInheritable Class SIZ
+    Friend Shared Function A(ByVal preview As PrintPreviewDialog) As PrintPreviewControl
+        Return preview.PrintPreviewControl
+    End Function
+End Class
+
+''' <summary>Sets PrintPreviewControl.Zoom.</summary>
+Friend NotInheritable Class WIZ
+    Friend Shared Sub A(ByVal control As PrintPreviewControl, ByVal value As Double)
+        control.Zoom = value
+    End Sub
 End Class
