@@ -1559,6 +1559,211 @@ Friend NotInheritable Class WKN
     End Sub
 End Class
 
+' ---- Excel export through NetOffice (stubs/NetOfficeExcel.vb) ----
+
+''' <summary>New NetOffice.ExcelApi.Application(): starts Excel.</summary>
+Friend NotInheritable Class LNA
+    Friend Shared Function A() As NetOffice.ExcelApi.Application
+        Return New NetOffice.ExcelApi.Application()
+    End Function
+End Class
+
+''' <summary>Sets Application.Visible.</summary>
+Friend NotInheritable Class ONA
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application, ByVal value As Boolean)
+        application.Visible = value
+    End Sub
+End Class
+
+''' <summary>Sets Application.DisplayAlerts.</summary>
+Friend NotInheritable Class VNN
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application, ByVal value As Boolean)
+        application.DisplayAlerts = value
+    End Sub
+End Class
+
+''' <summary>Application.Workbooks.</summary>
+Friend NotInheritable Class ZNA
+    Friend Shared Function A(ByVal application As NetOffice.ExcelApi.Application) As NetOffice.ExcelApi.Workbooks
+        Return application.Workbooks
+    End Function
+End Class
+
+''' <summary>Workbooks.Add(): a new workbook.</summary>
+Friend NotInheritable Class VNA
+    Friend Shared Function A(ByVal workbooks As NetOffice.ExcelApi.Workbooks) As NetOffice.ExcelApi.Workbook
+        Return workbooks.Add()
+    End Function
+End Class
+
+''' <summary>Workbook.Worksheets.</summary>
+Friend NotInheritable Class SNA
+    Friend Shared Function A(ByVal workbook As NetOffice.ExcelApi.Workbook) As NetOffice.ExcelApi.Sheets
+        Return workbook.Worksheets
+    End Function
+End Class
+
+''' <summary>Sheets(index), counted from 1.</summary>
+Friend NotInheritable Class WNA
+    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets, ByVal index As Object) As Object
+        Return sheets(index)
+    End Function
+End Class
+
+''' <summary>Sheets.Count.</summary>
+Friend NotInheritable Class MNA
+    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets) As Integer
+        Return sheets.Count
+    End Function
+End Class
+
+''' <summary>CType(value, Worksheet).</summary>
+Friend NotInheritable Class DSJ
+    Friend Shared Function C(ByVal value As Object) As NetOffice.ExcelApi.Worksheet
+        Return CType(value, NetOffice.ExcelApi.Worksheet)
+    End Function
+End Class
+
+''' <summary>A new Object array of the given length.</summary>
+Friend NotInheritable Class BSJ
+    Friend Shared Function C(ByVal length As Integer) As Object()
+        Return New Object(length - 1) {}
+    End Function
+End Class
+
+''' <summary>NewLateBinding.LateCall: a method called by name on an Object.</summary>
+Friend NotInheritable Class QNA
+    Friend Shared Function A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal copyBack As Boolean(), ByVal ignoreReturn As Boolean) As Object
+        Return Microsoft.VisualBasic.CompilerServices.NewLateBinding.LateCall(instance, type, memberName, arguments, argumentNames, typeArguments, copyBack, ignoreReturn)
+    End Function
+End Class
+
+''' <summary>NewLateBinding.LateSetComplex: a property set by name on an Object.</summary>
+Friend NotInheritable Class ANA
+    Friend Shared Sub A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal optimisticSet As Boolean, ByVal rValueBase As Boolean)
+        Microsoft.VisualBasic.CompilerServices.NewLateBinding.LateSetComplex(instance, type, memberName, arguments, argumentNames, typeArguments, optimisticSet, rValueBase)
+    End Sub
+End Class
+
+''' <summary>Worksheet.Range(address).</summary>
+Friend NotInheritable Class BLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet, ByVal address As Object) As NetOffice.ExcelApi.Range
+        Return sheet.Range(address)
+    End Function
+End Class
+
+''' <summary>Sets Range.Value.</summary>
+Friend NotInheritable Class HLA
+    Friend Shared Sub A(ByVal range As NetOffice.ExcelApi.Range, ByVal value As Object)
+        range.Value = value
+    End Sub
+End Class
+
+''' <summary>Range.Font.</summary>
+Friend NotInheritable Class PLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As NetOffice.ExcelApi.Font
+        Return range.Font
+    End Function
+End Class
+
+''' <summary>Sets Font.Bold.</summary>
+Friend NotInheritable Class ELA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Bold = value
+    End Sub
+End Class
+
+''' <summary>Sets Font.Size.</summary>
+Friend NotInheritable Class XLA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Size = value
+    End Sub
+End Class
+
+''' <summary>Sets Font.Name.</summary>
+Friend NotInheritable Class CNA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Name = value
+    End Sub
+End Class
+
+''' <summary>Worksheet.Cells.</summary>
+Friend NotInheritable Class TLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Cells
+    End Function
+End Class
+
+''' <summary>Worksheet.Columns.</summary>
+Friend NotInheritable Class GLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Columns
+    End Function
+End Class
+
+''' <summary>Worksheet.Rows.</summary>
+Friend NotInheritable Class ULA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Rows
+    End Function
+End Class
+
+''' <summary>Range.Select().</summary>
+Friend NotInheritable Class DLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
+        Return range.Select()
+    End Function
+End Class
+
+''' <summary>Range.AutoFit().</summary>
+Friend NotInheritable Class RLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
+        Return range.AutoFit()
+    End Function
+End Class
+
+''' <summary>Workbook.SaveAs(file).</summary>
+Friend NotInheritable Class YLA
+    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook, ByVal file As Object)
+        workbook.SaveAs(file)
+    End Sub
+End Class
+
+''' <summary>Workbook.SaveAs(file, format).</summary>
+Friend NotInheritable Class MNN
+    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook, ByVal file As Object, ByVal format As Object)
+        workbook.SaveAs(file, format)
+    End Sub
+End Class
+
+''' <summary>Workbook.Close().</summary>
+Friend NotInheritable Class ILA
+    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook)
+        workbook.Close()
+    End Sub
+End Class
+
+''' <summary>Application.Quit().</summary>
+Friend NotInheritable Class NLA
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application)
+        application.Quit()
+    End Sub
+End Class
+
+''' <summary>COMObject.Dispose(): releases a wrapped Excel object.</summary>
+Friend NotInheritable Class QNN
+    Friend Shared Sub A(ByVal value As NetOffice.COMObject)
+        value.Dispose()
+    End Sub
+End Class
+
+''' <summary>Application.Dispose(): releases Excel.</summary>
+Friend NotInheritable Class SNN
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application)
+        application.Dispose()
+    End Sub
+End Class
+
 ' ---- Export to a file: the save dialog, the text writer, the wait cursor, messages, opening the file ----
 
 ''' <summary>Rater.Value, the rating the user gave.</summary>
