@@ -1374,7 +1374,7 @@ Partial Public NotInheritable Class AM
 
             ' The FileMode comes from XV.W(137308). This open and the read below sit outside any
             ' Catch. An exception here therefore leaves PWW to its caller instead of reaching
-            ' OV.QA and the HO.A message, unlike failures in the write and print stages. This can
+            ' Utilities.LogError and the HO.A message, unlike failures in the write and print stages. This can
             ' happen, for example, when the mode needs an existing file and the write stage never
             ' created one.
             reportStream = ZIZ.A(Global.A.TK.A(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), CType(Global.A.XV.W(137308), FileMode))
@@ -1398,7 +1398,7 @@ Partial Public NotInheritable Class AM
             CNA = Global.A.JL.A(Me.XQA)
 
             ' The print stage has its own Try. A preview or print failure goes through the same
-            ' OV.QA call and the same PV.A(246505) and PV.A(166899) strings as a write failure, so
+            ' Utilities.LogError call and the same PV.A(246505) and PV.A(166899) strings as a write failure, so
             ' only PO.A(ex) tells the two apart in the message.
             Try
                 ' UO.A(Me.VMA) chooses the preview path over direct printing. The two paths call
@@ -1406,9 +1406,9 @@ Partial Public NotInheritable Class AM
                 ' first for direct printing. Keep each order as it is unless the two calls are
                 ' known to be independent.
                 If Global.A.UO.A(Me.VMA) Then
-                    ' HAO.A(Me) is fully configured before IO.A is called: DAO.A(Me) first, then
+                    ' HAO.A(Me) is fully configured before ShowDialog is called: DAO.A(Me) first, then
                     ' window state, start position, the LN.S flag, the size from OV.QW() and the
-                    ' WIZ.A call on SIZ.A's result. Any new setting belongs before IO.A too.
+                    ' WIZ.A call on SIZ.A's result. Any new setting belongs before ShowDialog too.
                     CIZ.A(DAO.A(Me), AIZ.A())
                     TKM.A(DAO.A(Me), Global.A.ZD.A(Global.A.OD.A(Me)))
                     VVQ.A(HAO.A(Me), DAO.A(Me))
@@ -1417,7 +1417,7 @@ Partial Public NotInheritable Class AM
                     Global.A.LN.S(HAO.A(Me), Global.A.XV.W(137320) <> 0)
                     Global.A.PN.S(HAO.A(Me), CType(Global.A.OV.QW(), Size))
                     WIZ.A(SIZ.A(HAO.A(Me)), Global.A.XV.V(137324))
-                    ' previewResult is never read, so the method ends the same way whatever IO.A
+                    ' previewResult is never read, so the method ends the same way whatever ShowDialog
                     ' returns.
                     Dim previewResult As DialogResult = HAO.A(Me).ShowDialog()
                 Else

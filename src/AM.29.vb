@@ -371,7 +371,7 @@ Partial Class AM
         Catch ex As Exception
             ' Catching Exception means a failure in any step ends here, including a failure while
             ' reading a form field. The exception is not rethrown. It goes to HZ.A and then to
-            ' OV.QA, the message box shows text that includes PO.A(failure), TZ.A runs last, and
+            ' Utilities.LogError, the message box shows text that includes PO.A(failure), TZ.A runs last, and
             ' the handler returns normally.
             HZ.A(ex)
 
