@@ -53,4 +53,18 @@ Friend Module OV
         End Using
     End Function
 
+    ''' <summary>
+    ''' True when a save failed because the file is in use: a sharing or lock violation, or the
+    ''' error Excel gives when it cannot write over a workbook that is open.
+    ''' </summary>
+    Friend Function R(ByVal ex As Exception) As Boolean
+        Dim result As Integer = Runtime.InteropServices.Marshal.GetHRForException(ex)
+        Return result = &H80070020 OrElse result = &H80070021 OrElse result = &H800A03EC
+    End Function
+
+    ''' <summary>The size of a print preview window: the working area of the screen.</summary>
+    Friend Function QW() As Size
+        Return Screen.PrimaryScreen.WorkingArea.Size
+    End Function
+
 End Module
