@@ -4,30 +4,30 @@ Partial Public NotInheritable Class AM
     'Required by the Windows Form Designer
     Private C As System.ComponentModel.IContainer
 
-    Private Sub UsersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UsersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowBigNotes.Click
         Global.A.FO.A(MUZ.A(Me), Global.A.XV.W(118992) <> 0)
-        Dim dialogResult As DialogResult = Global.A.IO.A(Global.A.V.L.PQ)
+        Dim dialogResult As DialogResult = Global.A.V.L.PQ.ShowDialog()
         VWM.A(MUZ.A(Me), GHW.A(OUZ.A(CBZ.A(Global.A.V.L.PQ))), Global.A.XV.W(118996))
         Dim focused As Boolean = QUZ.A(MUZ.A(Me))
     End Sub
 
-    Private Sub AutoPrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AutoPrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Notes.ModifiedChanged
         ' FNA is true exactly when the table entry is nonzero.
         Me.FNA = (Global.A.XV.W(119000) <> 0)
     End Sub
 
-    Private Sub FlavorCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub FlavorCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles btnCalc.MouseEnter
         ' QYZ runs on the same UJV result before PFW receives it.
         QYZ.A(UJV.A(Me), Global.A.PV.A(178196))
         Global.A.PFW.A(UJV.A(Me), ZCO.A(Me), String.Empty)
     End Sub
 
-    Private Sub PGVGCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PGVGCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles btnReset.MouseEnter
         QYZ.A(UJV.A(Me), Global.A.PV.A(178170))
         Global.A.PFW.A(UJV.A(Me), OCO.A(Me), String.Empty)
     End Sub
 
-    Private Sub UsePGtoVGAlreadyRatioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UsePGtoVGAlreadyRatioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddAdditionalFlavoringToolStripMenuItem.Click
         ' There are three outcomes. LLA false means OLA only. LLA true with SLN false means OLA
         ' and then TDA. LLA true with SLN true means TDA only.
         If Global.A.LLA.A(Global.A.V.L.VM) Then
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class AM
         Global.A.OLA.A(Global.A.V.L.VM)
     End Sub
 
-    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Notes.MouseEnter
         ' Printing happens only when PLA equals the table value. For any other value the click
         ' does nothing.
         If Me.PLA = Global.A.XV.W(119004) Then
@@ -56,10 +56,10 @@ Partial Public NotInheritable Class AM
     End Sub
 
     Private Sub PrintPreviewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
-        Dim dialogResult As DialogResult = Global.A.IO.A(Global.A.V.L.SQ)
+        Dim dialogResult As DialogResult = Global.A.V.L.SQ.ShowDialog()
     End Sub
 
-    Private Sub AddLiquidBaseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddLiquidBaseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
 
         If Not RUZ.A(MUZ.A(Me)) Then
             ' Both branches call BUZ. Only the flag differs, and it is chosen by the RUZ result.
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class AM
 
     End Sub
 
-    Private Sub TestPrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub TestPrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles txtBold.Click
         Dim box As RichTextBox
         ' When the count from YUZ is above the table threshold, the style goes through JUZ/FUZ and
         ' the method returns. Otherwise it goes through NUZ/LUZ. Only one path runs per click.
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class AM
         textBox = IZJ.C
     End Sub
 
-    Private Sub ClosetestToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ClosetestToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         Dim box As RichTextBox
         If YUZ.A(MUZ.A(Me)) > Global.A.XV.W(119036) Then
             box = MUZ.A(Me)
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class AM
         textBox = IZJ.C
     End Sub
 
-    Private Sub UnderlineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UnderlineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         Dim box As RichTextBox
         If YUZ.A(MUZ.A(Me)) > Global.A.XV.W(119056) Then
             box = MUZ.A(Me)
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class AM
         textBox = IZJ.C
     End Sub
 
-    Private Sub tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
         TUZ.A(KXZ.A(Me))
         Dim menu As ContextMenuStrip = KXZ.A(Me)
         Dim cursorPoint As Point = GUZ.A()

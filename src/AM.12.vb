@@ -20,8 +20,8 @@ Partial Public NotInheritable Class AM
         ' never stops the recalculation.
         If Me.LFA <> XV.W(119076) Then
             Try
-                XVA.A(Me).B = XV.W(119080) <> 0
-                Dim rowIndexFound As Integer = XVA.A(Me).V(EVA.A(PVA.A(Me)))
+                Global.A.XVA.A(Me).B = XV.W(119080) <> 0
+                Dim rowIndexFound As Integer = Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
             Catch ex As Exception
                 HZ.A(ex)
                 OV.QA(PV.A(213192), ex)
@@ -33,19 +33,19 @@ Partial Public NotInheritable Class AM
         ' dontLeave is read only by the branch test further down. The required-box loop runs
         ' whatever its value is.
         Dim dontLeave As Boolean = XV.W(119088) <> 0
-        ' These eight controls are the ones the low-value paths at the end pass to UGA.A with
-        ' XGA.A(). Passing them through GGA.A() first, on every run, puts them back in their
+        ' These eight controls are the ones the low-value paths at the end pass to Global.A.UGA.A with
+        ' Global.A.XGA.A(). Passing them through Global.A.GGA.A() first, on every run, puts them back in their
         ' starting state, so a mark left by an earlier run does not survive a run in which the
         ' values are fine.
         DLN.A(JXZ.A(Me))
-        UGA.A(HOA.A(Me), GGA.A())
-        UGA.A(AEO.A(Me), GGA.A())
-        UGA.A(MEO.A(Me), GGA.A())
-        UGA.A(SEO.A(Me), GGA.A())
-        UGA.A(TOA.A(Me), GGA.A())
-        UGA.A(UHO.A(Me), GGA.A())
-        UGA.A(EHO.A(Me), GGA.A())
-        UGA.A(THO.A(Me), GGA.A())
+        Global.A.UGA.A(HOA.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(AEO.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(MEO.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(SEO.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(UHO.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(EHO.A(Me), Global.A.GGA.A())
+        Global.A.UGA.A(THO.A(Me), Global.A.GGA.A())
 
         ' This exit comes before any box is validated or any figure is written, so the result
         ' controls keep what the previous run left in them.
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class AM
 
         ' The two branches write the same controls. The first works in Double throughout. The
         ' Else branch keeps the store values and divZero as Object and combines them through
-        ' TZA.A, AWA.A, KKM.A and XRA.A. A change to an item, a control or a rate usually has
+        ' Global.A.TZA.A, AWA.A, KKM.A and XRA.A. A change to an item, a control or a rate usually has
         ' to be made in both branches.
         If QB.A(KJV.A(Me)) Or dontLeave Then
             Try
@@ -494,9 +494,9 @@ Partial Public NotInheritable Class AM
                 ' ratio itself otherwise. LEO and IEO read EOA back from the control, so this
                 ' has to run before them.
                 If sourceImageHeightToBackgroundHeightRatioBDM = XV.V(120420) Then
-                    AI.A(EOA.A(Me), CRA.A(XV.W(120428)))
+                    AI.A(Global.A.EOA.A(Me), CRA.A(XV.W(120428)))
                 Else
-                    AI.A(EOA.A(Me), Global.A.UZA.A(sourceImageHeightToBackgroundHeightRatioBDM))
+                    AI.A(Global.A.EOA.A(Me), Global.A.UZA.A(sourceImageHeightToBackgroundHeightRatioBDM))
                 End If
 
                 ' This blends COA, AOA and SOA by RNZ. The first term rises with RNZ, while
@@ -516,29 +516,29 @@ Partial Public NotInheritable Class AM
                 ' product.
                 If Me.QZA = XV.W(120472) Then
                     If Me.MZA = XV.W(120476) Then
-                        If YY.A(KY.A(EOA.A(Me))) = XV.V(120480) Then
+                        If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120480) Then
                             AI.A(LEO.A(Me), CRA.A(XV.W(120488)))
                         Else
-                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(EOA.A(Me))) * dataWidthM16, XV.W(120492))))
+                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, XV.W(120492))))
                         End If
-                    ElseIf YY.A(KY.A(EOA.A(Me))) = XV.V(120496) Then
+                    ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120496) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(120504)))
                     Else
-                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(EOA.A(Me))) * dataWidthM16), XV.W(120508))))
+                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16), XV.W(120508))))
                     End If
                 ElseIf Me.MZA = XV.W(120512) Then
-                    If YY.A(KY.A(EOA.A(Me))) = XV.V(120516) Then
+                    If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120516) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(120524)))
                     Else
                         ' In this form the second OV.IA argument is OV.DA of the same product
                         ' less a constant, so it changes with the value being rounded.
-                        Dim divBy16 As Integer = OV.DA(YY.A(KY.A(EOA.A(Me))) * dataWidthM16)
-                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(EOA.A(Me))) * dataWidthM16, divBy16 - XV.W(120528))))
+                        Dim divBy16 As Integer = OV.DA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16)
+                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, divBy16 - XV.W(120528))))
                     End If
-                ElseIf YY.A(KY.A(EOA.A(Me))) = XV.V(120532) Then
+                ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120532) Then
                     AI.A(LEO.A(Me), CRA.A(XV.W(120540)))
                 Else
-                    AI.A(LEO.A(Me), Global.A.UZA.A(YY.A(KY.A(EOA.A(Me))) * dataWidthM16))
+                    AI.A(LEO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16))
                 End If
                 ' JEO scales the ratio variable rather than EOA's control, so the CRA.A
                 ' substitution for EOA does not reach it.
@@ -548,7 +548,7 @@ Partial Public NotInheritable Class AM
                 ' Only EOA and JEO take the fixed values for this RNZ and ADQ pair.
                 If YY.A(TY.A(RNZ.A(Me))) = XV.V(120548) Then
                     If YY.A(TY.A(ADQ.A(Me))) = XV.V(120556) Then
-                        AI.A(EOA.A(Me), CRA.A(XV.W(120564)))
+                        AI.A(Global.A.EOA.A(Me), CRA.A(XV.W(120564)))
                         AI.A(JEO.A(Me), CRA.A(XV.W(120568)))
                     End If
                 End If
@@ -557,26 +557,26 @@ Partial Public NotInheritable Class AM
                 ' rounded amount times its first rate, and FLN.A of the amount times its
                 ' second rate. Every item has its own pair of rates (WOA and UVA here). A
                 ' copied block must change both rates and all three controls.
-                AI.A(GOA.A(Me), Global.A.UZA.A(TCHT))
+                AI.A(Global.A.GOA.A(Me), Global.A.UZA.A(TCHT))
                 If Me.QZA = XV.W(120572) Then
                     If Me.MZA = XV.W(120576) Then
                         ' GOA is read back from its control rather than taken from TCHT, so
                         ' the raw figure has to be written first.
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(GOA.A(Me))) * Me.WOA, XV.W(120580))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(120580))))
                     Else
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(GOA.A(Me))) * Me.WOA), XV.W(120584))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA), XV.W(120584))))
                     End If
                 ElseIf Me.MZA = XV.W(120588) Then
-                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(GOA.A(Me))) * Me.WOA)
-                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(GOA.A(Me))) * Me.WOA, dm16 - XV.W(120592))))
+                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA)
+                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(120592))))
                 Else
-                    AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(GOA.A(Me))) * Me.WOA))
+                    AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA))
                 End If
                 AI.A(DHO.A(Me), Global.A.UZA.A(FLN.A(TCHT * Me.UVA, XV.W(120596))))
 
                 ' tR's rates are VZA for the rounded figure and EMA for the FLN.A figure. The
                 ' totals add these three controls with those of the other items.
-                AI.A(UOA.A(Me), Global.A.UZA.A(tR))
+                AI.A(Global.A.UOA.A(Me), Global.A.UZA.A(tR))
                 If Me.QZA = XV.W(120600) Then
                     If Me.MZA = XV.W(120604) Then
                         AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, XV.W(120608))))
@@ -591,7 +591,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(ZHO.A(Me), Global.A.UZA.A(FLN.A(tR * Me.EMA, XV.W(120624))))
 
-                AI.A(ROA.A(Me), Global.A.UZA.A(gR))
+                AI.A(Global.A.ROA.A(Me), Global.A.UZA.A(gR))
                 If Me.QZA = XV.W(120628) Then
                     If Me.MZA = XV.W(120632) Then
                         AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, XV.W(120636))))
@@ -606,7 +606,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(XTO.A(Me), Global.A.UZA.A(FLN.A(gR * Me.OVA, XV.W(120652))))
 
-                AI.A(BOA.A(Me), Global.A.UZA.A(bR))
+                AI.A(Global.A.BOA.A(Me), Global.A.UZA.A(bR))
                 If Me.QZA = XV.W(120656) Then
                     If Me.MZA = XV.W(120660) Then
                         AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, XV.W(120664))))
@@ -621,7 +621,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(CHO.A(Me), Global.A.UZA.A(FLN.A(bR * Me.NVA, XV.W(120680))))
 
-                AI.A(DOA.A(Me), Global.A.UZA.A(Y))
+                AI.A(Global.A.DOA.A(Me), Global.A.UZA.A(Y))
                 If Me.QZA = XV.W(120684) Then
                     If Me.MZA = XV.W(120688) Then
                         AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, XV.W(120692))))
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(LHO.A(Me), Global.A.UZA.A(FLN.A(Y * Me.IVA, XV.W(120708))))
 
-                AI.A(KOA.A(Me), Global.A.UZA.A(M))
+                AI.A(Global.A.KOA.A(Me), Global.A.UZA.A(M))
                 If Me.QZA = XV.W(120712) Then
                     If Me.MZA = XV.W(120716) Then
                         AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, XV.W(120720))))
@@ -651,7 +651,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(BHO.A(Me), Global.A.UZA.A(FLN.A(M * Me.FVA, XV.W(120736))))
 
-                AI.A(YOA.A(Me), Global.A.UZA.A(C))
+                AI.A(Global.A.YOA.A(Me), Global.A.UZA.A(C))
                 If Me.QZA = XV.W(120740) Then
                     If Me.MZA = XV.W(120744) Then
                         AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, XV.W(120748))))
@@ -666,7 +666,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(PHO.A(Me), Global.A.UZA.A(FLN.A(C * Me.JVA, XV.W(120764))))
 
-                AI.A(JOA.A(Me), Global.A.UZA.A(metersLength))
+                AI.A(Global.A.JOA.A(Me), Global.A.UZA.A(metersLength))
                 If Me.QZA = XV.W(120768) Then
                     If Me.MZA = XV.W(120772) Then
                         AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, XV.W(120776))))
@@ -681,7 +681,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(VEO.A(Me), Global.A.UZA.A(FLN.A(metersLength * Me.YVA, XV.W(120792))))
 
-                AI.A(FOA.A(Me), Global.A.UZA.A(centimetersLength))
+                AI.A(Global.A.FOA.A(Me), Global.A.UZA.A(centimetersLength))
                 If Me.QZA = XV.W(120796) Then
                     If Me.MZA = XV.W(120800) Then
                         AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, XV.W(120804))))
@@ -696,7 +696,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(YEO.A(Me), Global.A.UZA.A(FLN.A(centimetersLength * Me.KVA, XV.W(120820))))
 
-                AI.A(IOA.A(Me), Global.A.UZA.A(millimetersLength))
+                AI.A(Global.A.IOA.A(Me), Global.A.UZA.A(millimetersLength))
                 If Me.QZA = XV.W(120824) Then
                     If Me.MZA = XV.W(120828) Then
                         AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, XV.W(120832))))
@@ -711,7 +711,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(REO.A(Me), Global.A.UZA.A(FLN.A(millimetersLength * Me.DVA, XV.W(120848))))
 
-                AI.A(NOA.A(Me), Global.A.UZA.A(inchLength))
+                AI.A(Global.A.NOA.A(Me), Global.A.UZA.A(inchLength))
                 If Me.QZA = XV.W(120852) Then
                     If Me.MZA = XV.W(120856) Then
                         AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, XV.W(120860))))
@@ -726,7 +726,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(HEO.A(Me), Global.A.UZA.A(FLN.A(inchLength * Me.PMA, XV.W(120876))))
 
-                AI.A(LOA.A(Me), Global.A.UZA.A(ytHeight))
+                AI.A(Global.A.LOA.A(Me), Global.A.UZA.A(ytHeight))
                 If Me.QZA = XV.W(120880) Then
                     If Me.MZA = XV.W(120884) Then
                         AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, XV.W(120888))))
@@ -741,7 +741,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(IPO.A(Me), Global.A.UZA.A(FLN.A(ytHeight * Me.XMA, XV.W(120904))))
 
-                AI.A(OOA.A(Me), Global.A.UZA.A(stnHeight))
+                AI.A(Global.A.OOA.A(Me), Global.A.UZA.A(stnHeight))
                 If Me.QZA = XV.W(120908) Then
                     If Me.MZA = XV.W(120912) Then
                         AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, XV.W(120916))))
@@ -756,7 +756,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(YPO.A(Me), Global.A.UZA.A(FLN.A(stnHeight * Me.CVA, XV.W(120932))))
 
-                AI.A(ZOA.A(Me), Global.A.UZA.A(sodaHeight))
+                AI.A(Global.A.ZOA.A(Me), Global.A.UZA.A(sodaHeight))
                 If Me.QZA = XV.W(120936) Then
                     If Me.MZA = XV.W(120940) Then
                         AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, XV.W(120944))))
@@ -771,7 +771,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(BPO.A(Me), Global.A.UZA.A(FLN.A(sodaHeight * Me.AVA, XV.W(120960))))
 
-                AI.A(VOA.A(Me), Global.A.UZA.A(miscTubHeight))
+                AI.A(Global.A.VOA.A(Me), Global.A.UZA.A(miscTubHeight))
                 If Me.QZA = XV.W(120964) Then
                     If Me.MZA = XV.W(120968) Then
                         AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, XV.W(120972))))
@@ -786,7 +786,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(GPO.A(Me), Global.A.UZA.A(FLN.A(miscTubHeight * Me.WVA, XV.W(120988))))
 
-                AI.A(MOA.A(Me), Global.A.UZA.A(skinniesHeight))
+                AI.A(Global.A.MOA.A(Me), Global.A.UZA.A(skinniesHeight))
                 If Me.QZA = XV.W(120992) Then
                     If Me.MZA = XV.W(120996) Then
                         AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, XV.W(121000))))
@@ -831,7 +831,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(SXO.A(Me), Global.A.UZA.A(FLN.A(bowlingHeight * Me.MVA, XV.W(121072))))
 
-                AI.A(WOA.A(Me), Global.A.UZA.A(miscBswHeight))
+                AI.A(Global.A.WOA.A(Me), Global.A.UZA.A(miscBswHeight))
                 If Me.QZA = XV.W(121076) Then
                     If Me.MZA = XV.W(121080) Then
                         AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, XV.W(121084))))
@@ -898,24 +898,24 @@ Partial Public NotInheritable Class AM
 
                 ' Mirror of HOA for the Source side: usedBGHtSrcPx less the same scaled TCHT
                 ' and LabelSegment2.
-                AI.A(TOA.A(Me), Global.A.UZA.A(usedBGHtSrcPx - TCHT / XV.V(121192) - LabelSegment2))
+                AI.A(Global.A.TOA.A(Me), Global.A.UZA.A(usedBGHtSrcPx - TCHT / XV.V(121192) - LabelSegment2))
                 If Me.QZA = XV.W(121200) Then
                     If Me.MZA = XV.W(121204) Then
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(TOA.A(Me))) * Me.SOA, XV.W(121208))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(121208))))
                     Else
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(TOA.A(Me))) * Me.SOA), XV.W(121212))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA), XV.W(121212))))
                     End If
                 ElseIf Me.MZA = XV.W(121216) Then
-                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(TOA.A(Me))) * Me.SOA)
-                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(TOA.A(Me))) * Me.SOA, dm16 - XV.W(121220))))
+                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA)
+                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(121220))))
                 Else
-                    AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(TOA.A(Me))) * Me.SOA))
+                    AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA))
                 End If
 
                 ' These two are built from the HOA and TOA controls. The Object branch builds
                 ' them from headerRemainder and labelRemainder instead.
                 AI.A(MEO.A(Me), Global.A.UZA.A(YY.A(KY.A(HOA.A(Me))) * Me.RVA))
-                AI.A(EHO.A(Me), Global.A.UZA.A(YY.A(KY.A(TOA.A(Me))) * Me.GVA))
+                AI.A(EHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.GVA))
 
                 ' Each percentage is an amount over the base times a fixed factor, rounded by
                 ' FLN.A. An amount of 50 on a base of 200 gives 0.25 times that factor. A zero
@@ -942,20 +942,20 @@ Partial Public NotInheritable Class AM
                 AI.A(KXO.A(Me), Global.A.UZA.A(FLN.A(miscMswHeight / linedImageDataLength * XV.V(121452), XV.W(121460))))
                 ' The four summary rows read their amounts back from the controls and wrap the
                 ' quotient in JLN.A, unlike the twenty item rows above.
-                AI.A(IEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(EOA.A(Me))) / linedImageDataLength) * XV.V(121464), XV.W(121472))))
+                AI.A(IEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.EOA.A(Me))) / linedImageDataLength) * XV.V(121464), XV.W(121472))))
                 AI.A(SEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(HOA.A(Me))) / linedImageDataLength) * XV.V(121476), XV.W(121484))))
-                AI.A(THO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(TOA.A(Me))) / linedImageDataLength) * XV.V(121488), XV.W(121496))))
-                AI.A(YHO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(GOA.A(Me))) / linedImageDataLength) * XV.V(121500), XV.W(121508))))
+                AI.A(THO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.TOA.A(Me))) / linedImageDataLength) * XV.V(121488), XV.W(121496))))
+                AI.A(YHO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.GOA.A(Me))) / linedImageDataLength) * XV.V(121500), XV.W(121508))))
 
                 ' Each total adds the same twenty-four rows within one family: HZA adds the
                 ' raw amounts, TTO the rounded figures, UTO the FLN.A figures and GTO the
                 ' percentages. A new item has to be added to all four sums in both branches.
-                AI.A(Global.A.HZA.A(Me), Global.A.UZA.A(MLN.A(KY.A(EOA.A(Me))) + MLN.A(KY.A(GOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(TOA.A(Me))) +
-                    MLN.A(KY.A(UOA.A(Me))) + MLN.A(KY.A(ROA.A(Me))) + MLN.A(KY.A(BOA.A(Me))) + MLN.A(KY.A(DOA.A(Me))) +
-                    MLN.A(KY.A(KOA.A(Me))) + MLN.A(KY.A(YOA.A(Me))) + MLN.A(KY.A(JOA.A(Me))) + MLN.A(KY.A(FOA.A(Me))) +
-                    MLN.A(KY.A(IOA.A(Me))) + MLN.A(KY.A(NOA.A(Me))) + MLN.A(KY.A(LOA.A(Me))) + MLN.A(KY.A(OOA.A(Me))) +
-                    MLN.A(KY.A(ZOA.A(Me))) + MLN.A(KY.A(VOA.A(Me))) + MLN.A(KY.A(MOA.A(Me))) + MLN.A(KY.A(Global.A.QOA.A(Me))) +
-                    MLN.A(KY.A(Global.A.SOA.A(Me))) + MLN.A(KY.A(WOA.A(Me))) + MLN.A(KY.A(Global.A.AOA.A(Me))) + MLN.A(KY.A(Global.A.COA.A(Me)))))
+                AI.A(Global.A.HZA.A(Me), Global.A.UZA.A(MLN.A(KY.A(Global.A.EOA.A(Me))) + MLN.A(KY.A(Global.A.GOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(Global.A.TOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.UOA.A(Me))) + MLN.A(KY.A(Global.A.ROA.A(Me))) + MLN.A(KY.A(Global.A.BOA.A(Me))) + MLN.A(KY.A(Global.A.DOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.KOA.A(Me))) + MLN.A(KY.A(Global.A.YOA.A(Me))) + MLN.A(KY.A(Global.A.JOA.A(Me))) + MLN.A(KY.A(Global.A.FOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.IOA.A(Me))) + MLN.A(KY.A(Global.A.NOA.A(Me))) + MLN.A(KY.A(Global.A.LOA.A(Me))) + MLN.A(KY.A(Global.A.OOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.ZOA.A(Me))) + MLN.A(KY.A(Global.A.VOA.A(Me))) + MLN.A(KY.A(Global.A.MOA.A(Me))) + MLN.A(KY.A(Global.A.QOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.SOA.A(Me))) + MLN.A(KY.A(Global.A.WOA.A(Me))) + MLN.A(KY.A(Global.A.AOA.A(Me))) + MLN.A(KY.A(Global.A.COA.A(Me)))))
                 AI.A(TTO.A(Me), Global.A.UZA.A(MLN.A(KY.A(LEO.A(Me))) + MLN.A(KY.A(FHO.A(Me))) + MLN.A(KY.A(AEO.A(Me))) + MLN.A(KY.A(UHO.A(Me))) +
                     MLN.A(KY.A(SHO.A(Me))) + MLN.A(KY.A(HTO.A(Me))) + MLN.A(KY.A(QHO.A(Me))) + MLN.A(KY.A(JHO.A(Me))) +
                     MLN.A(KY.A(GHO.A(Me))) + MLN.A(KY.A(WEO.A(Me))) + MLN.A(KY.A(NEO.A(Me))) + MLN.A(KY.A(DEO.A(Me))) +
@@ -981,21 +981,21 @@ Partial Public NotInheritable Class AM
                 Dim msg As String = NLN.A()
                 ' The both-low case is tested first because each single-side path ends in Exit
                 ' Sub and would leave the other side unreported. Every path here marks its
-                ' controls through UGA.A with XGA.A() and then leaves. Leaving skips the four
+                ' controls through Global.A.UGA.A with Global.A.XGA.A() and then leaves. Leaving skips the four
                 ' subtotals, the stamping and saving under WIA, and the KMA step.
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(121512) Then
-                    If YY.A(KY.A(TOA.A(Me))) < XV.V(121520) Then
+                    If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(121520) Then
                         Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(121528), KWJ.C)
                         VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                         VLN.A(JXZ.A(Me), XHO.A(Me), msg)
-                        UGA.A(HOA.A(Me), XGA.A())
-                        UGA.A(AEO.A(Me), XGA.A())
-                        UGA.A(MEO.A(Me), XGA.A())
-                        UGA.A(SEO.A(Me), XGA.A())
-                        UGA.A(TOA.A(Me), XGA.A())
-                        UGA.A(UHO.A(Me), XGA.A())
-                        UGA.A(EHO.A(Me), XGA.A())
-                        UGA.A(THO.A(Me), XGA.A())
+                        Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(MEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(SEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(EHO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(THO.A(Me), Global.A.XGA.A())
                         Exit Sub
                     End If
                 End If
@@ -1004,21 +1004,21 @@ Partial Public NotInheritable Class AM
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(121532) Then
                     Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(121540), KWJ.C)
                     VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
-                    UGA.A(HOA.A(Me), XGA.A())
-                    UGA.A(AEO.A(Me), XGA.A())
-                    UGA.A(MEO.A(Me), XGA.A())
-                    UGA.A(SEO.A(Me), XGA.A())
+                    Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(MEO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(SEO.A(Me), Global.A.XGA.A())
                     Exit Sub
                 End If
                 ' TOA alone is below its constant, so only the four TOA-side controls are
                 ' marked and only msg is passed to VLN.A.
-                If YY.A(KY.A(TOA.A(Me))) < XV.V(121544) Then
+                If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(121544) Then
                     Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(121552), KWJ.C)
                     VLN.A(JXZ.A(Me), XHO.A(Me), msg)
-                    UGA.A(TOA.A(Me), XGA.A())
-                    UGA.A(UHO.A(Me), XGA.A())
-                    UGA.A(EHO.A(Me), XGA.A())
-                    UGA.A(THO.A(Me), XGA.A())
+                    Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(EHO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(THO.A(Me), Global.A.XGA.A())
                     Exit Sub
                 End If
 
@@ -1036,7 +1036,7 @@ Partial Public NotInheritable Class AM
 
             ' Object branch. It writes the same controls as the Double branch, but the store
             ' values and divZero can hold either a parsed Double or an Integer fallback, and
-            ' every sum over them goes through TZA.A, AWA.A and KKM.A.
+            ' every sum over them goes through Global.A.TZA.A, AWA.A and KKM.A.
             Try
                 AI.A(NHO.A(Me), TY.A(KK.A(Me)))
                 AI.A(AHO.A(Me), TY.A(YK.A(Me)))
@@ -1117,7 +1117,7 @@ Partial Public NotInheritable Class AM
                 Dim TCHT As Double = linedImageDataLength * YY.A(TY.A(BNZ.A(Me))) / XV.V(121760)
 
                 ' divZero holds either the quotient, a Double, or an Integer constant, so the
-                ' later BZA.A and LQW.A tests on it work on an Object. The equality test on
+                ' later Global.A.BZA.A and LQW.A tests on it work on an Object. The equality test on
                 ' saveValue keeps the division from running for that one value.
                 Dim divZero As Object
                 If saveValue <> XV.V(121768) Then
@@ -1336,7 +1336,7 @@ Partial Public NotInheritable Class AM
                     SourceStoreNum02 = XV.W(121952)
                 End If
 
-                ' Nineteen AWA.A calls fold twenty TZA.A terms left to right, one term per
+                ' Nineteen AWA.A calls fold twenty Global.A.TZA.A terms left to right, one term per
                 ' item, each pairing a share with its Image store value. Adding an item needs
                 ' one more AWA.A( at the front and one more term at the end. The item order
                 ' must match sourceTotal and the Double branch's LabelSegment.
@@ -1395,10 +1395,10 @@ Partial Public NotInheritable Class AM
                 Dim headerRemainder As Object = KKM.A(linedImageDataLength / (XV.V(122116) / sourceContent) - SROsourceRibbonHeightToPrintedTextHeightRatioBDM - TCHT / XV.V(122124), imageTotal)
                 Dim labelRemainder As Object = KKM.A(linedImageDataLength / (XV.V(122132) / destContent) - SROdestRibbonHeightToPrintedTextHeightRatioBDM - TCHT / XV.V(122140), sourceTotal)
 
-                ' EOA takes a fixed value when BZA.A matches divZero. Otherwise divZero is
+                ' EOA takes a fixed value when Global.A.BZA.A matches divZero. Otherwise divZero is
                 ' passed through XRA.A with roundArgs.
                 If Global.A.BZA.A(divZero, XV.W(122148), XV.W(122152) <> 0) Then
-                    AI.A(EOA.A(Me), CRA.A(XV.W(122156)))
+                    AI.A(Global.A.EOA.A(Me), CRA.A(XV.W(122156)))
                 Else
                     ' roundArgs and roundFlags travel together. After XRA.A, if the flag for
                     ' the value slot is set, that slot is copied back into divZero. The header
@@ -1413,7 +1413,7 @@ Partial Public NotInheritable Class AM
                     If roundFlags(XV.W(122188)) Then
                         divZero = VL.A(roundArgs(XV.W(122192)))
                     End If
-                    AI.A(EOA.A(Me), JL.A(VL.A(rounded)))
+                    AI.A(Global.A.EOA.A(Me), JL.A(VL.A(rounded)))
                 End If
 
                 Dim lengthMinusBG As Object
@@ -1429,21 +1429,21 @@ Partial Public NotInheritable Class AM
 
                 If Me.QZA = XV.W(122248) Then
                     If Me.MZA = XV.W(122252) Then
-                        If YY.A(KY.A(EOA.A(Me))) = XV.V(122256) Then
+                        If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(122256) Then
                             AI.A(LEO.A(Me), CRA.A(XV.W(122264)))
                         Else
-                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(EOA.A(Me)), lengthMinusBG)), XV.W(122268))))
+                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), XV.W(122268))))
                         End If
-                    ElseIf YY.A(KY.A(EOA.A(Me))) = XV.V(122272) Then
+                    ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(122272) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(122280)))
                     Else
-                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.SA(Global.A.GZA.A(Global.A.XZA.A(KY.A(EOA.A(Me)), lengthMinusBG)), XV.W(122284))))
+                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.SA(Global.A.GZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), XV.W(122284))))
                     End If
                 ElseIf Me.MZA = XV.W(122288) Then
-                    Dim divBy16 As Integer = OV.DA(Global.A.JZA.A(Global.A.XZA.A(KY.A(EOA.A(Me)), lengthMinusBG)))
-                    AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(EOA.A(Me)), lengthMinusBG)), divBy16 - XV.W(122292))))
+                    Dim divBy16 As Integer = OV.DA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)))
+                    AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), divBy16 - XV.W(122292))))
                 Else
-                    AI.A(LEO.A(Me), JL.A(Global.A.XZA.A(KY.A(EOA.A(Me)), lengthMinusBG)))
+                    AI.A(LEO.A(Me), JL.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)))
                 End If
 
                 Dim marginArgs As Object() = BSJ.C(XV.W(122296))
@@ -1455,22 +1455,22 @@ Partial Public NotInheritable Class AM
 
                 ' From here down to the last item, the per-item blocks match the Double branch
                 ' block for block; change them together.
-                AI.A(GOA.A(Me), Global.A.UZA.A(TCHT))
+                AI.A(Global.A.GOA.A(Me), Global.A.UZA.A(TCHT))
                 If Me.QZA = XV.W(122312) Then
                     If Me.MZA = XV.W(122316) Then
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(GOA.A(Me))) * Me.WOA, XV.W(122320))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(122320))))
                     Else
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(GOA.A(Me))) * Me.WOA), XV.W(122324))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA), XV.W(122324))))
                     End If
                 ElseIf Me.MZA = XV.W(122328) Then
-                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(GOA.A(Me))) * Me.WOA)
-                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(GOA.A(Me))) * Me.WOA, dm16 - XV.W(122332))))
+                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA)
+                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(122332))))
                 Else
-                    AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(GOA.A(Me))) * Me.WOA))
+                    AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA))
                 End If
                 AI.A(DHO.A(Me), Global.A.UZA.A(FLN.A(TCHT * Me.UVA, XV.W(122336))))
 
-                AI.A(UOA.A(Me), Global.A.UZA.A(tR))
+                AI.A(Global.A.UOA.A(Me), Global.A.UZA.A(tR))
                 If Me.QZA = XV.W(122340) Then
                     If Me.MZA = XV.W(122344) Then
                         AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, XV.W(122348))))
@@ -1485,7 +1485,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(ZHO.A(Me), Global.A.UZA.A(FLN.A(tR * Me.EMA, XV.W(122364))))
 
-                AI.A(ROA.A(Me), Global.A.UZA.A(gR))
+                AI.A(Global.A.ROA.A(Me), Global.A.UZA.A(gR))
                 If Me.QZA = XV.W(122368) Then
                     If Me.MZA = XV.W(122372) Then
                         AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, XV.W(122376))))
@@ -1500,7 +1500,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(XTO.A(Me), Global.A.UZA.A(FLN.A(gR * Me.OVA, XV.W(122392))))
 
-                AI.A(BOA.A(Me), Global.A.UZA.A(bR))
+                AI.A(Global.A.BOA.A(Me), Global.A.UZA.A(bR))
                 If Me.QZA = XV.W(122396) Then
                     If Me.MZA = XV.W(122400) Then
                         AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, XV.W(122404))))
@@ -1515,7 +1515,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(CHO.A(Me), Global.A.UZA.A(FLN.A(bR * Me.NVA, XV.W(122420))))
 
-                AI.A(DOA.A(Me), Global.A.UZA.A(Y))
+                AI.A(Global.A.DOA.A(Me), Global.A.UZA.A(Y))
                 If Me.QZA = XV.W(122424) Then
                     If Me.MZA = XV.W(122428) Then
                         AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, XV.W(122432))))
@@ -1530,7 +1530,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(LHO.A(Me), Global.A.UZA.A(FLN.A(Y * Me.IVA, XV.W(122448))))
 
-                AI.A(KOA.A(Me), Global.A.UZA.A(M))
+                AI.A(Global.A.KOA.A(Me), Global.A.UZA.A(M))
                 If Me.QZA = XV.W(122452) Then
                     If Me.MZA = XV.W(122456) Then
                         AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, XV.W(122460))))
@@ -1545,7 +1545,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(BHO.A(Me), Global.A.UZA.A(FLN.A(M * Me.FVA, XV.W(122476))))
 
-                AI.A(YOA.A(Me), Global.A.UZA.A(C))
+                AI.A(Global.A.YOA.A(Me), Global.A.UZA.A(C))
                 If Me.QZA = XV.W(122480) Then
                     If Me.MZA = XV.W(122484) Then
                         AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, XV.W(122488))))
@@ -1560,7 +1560,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(PHO.A(Me), Global.A.UZA.A(FLN.A(C * Me.JVA, XV.W(122504))))
 
-                AI.A(JOA.A(Me), Global.A.UZA.A(metersLength))
+                AI.A(Global.A.JOA.A(Me), Global.A.UZA.A(metersLength))
                 If Me.QZA = XV.W(122508) Then
                     If Me.MZA = XV.W(122512) Then
                         AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, XV.W(122516))))
@@ -1575,7 +1575,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(VEO.A(Me), Global.A.UZA.A(FLN.A(metersLength * Me.YVA, XV.W(122532))))
 
-                AI.A(FOA.A(Me), Global.A.UZA.A(centimetersLength))
+                AI.A(Global.A.FOA.A(Me), Global.A.UZA.A(centimetersLength))
                 If Me.QZA = XV.W(122536) Then
                     If Me.MZA = XV.W(122540) Then
                         AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, XV.W(122544))))
@@ -1590,7 +1590,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(YEO.A(Me), Global.A.UZA.A(FLN.A(centimetersLength * Me.KVA, XV.W(122560))))
 
-                AI.A(IOA.A(Me), Global.A.UZA.A(millimetersLength))
+                AI.A(Global.A.IOA.A(Me), Global.A.UZA.A(millimetersLength))
                 If Me.QZA = XV.W(122564) Then
                     If Me.MZA = XV.W(122568) Then
                         AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, XV.W(122572))))
@@ -1605,7 +1605,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(REO.A(Me), Global.A.UZA.A(FLN.A(millimetersLength * Me.DVA, XV.W(122588))))
 
-                AI.A(NOA.A(Me), Global.A.UZA.A(inchLength))
+                AI.A(Global.A.NOA.A(Me), Global.A.UZA.A(inchLength))
                 If Me.QZA = XV.W(122592) Then
                     If Me.MZA = XV.W(122596) Then
                         AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, XV.W(122600))))
@@ -1620,7 +1620,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(HEO.A(Me), Global.A.UZA.A(FLN.A(inchLength * Me.PMA, XV.W(122616))))
 
-                AI.A(LOA.A(Me), Global.A.UZA.A(ytHeight))
+                AI.A(Global.A.LOA.A(Me), Global.A.UZA.A(ytHeight))
                 If Me.QZA = XV.W(122620) Then
                     If Me.MZA = XV.W(122624) Then
                         AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, XV.W(122628))))
@@ -1635,7 +1635,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(IPO.A(Me), Global.A.UZA.A(FLN.A(ytHeight * Me.XMA, XV.W(122644))))
 
-                AI.A(OOA.A(Me), Global.A.UZA.A(stnHeight))
+                AI.A(Global.A.OOA.A(Me), Global.A.UZA.A(stnHeight))
                 If Me.QZA = XV.W(122648) Then
                     If Me.MZA = XV.W(122652) Then
                         AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, XV.W(122656))))
@@ -1650,7 +1650,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(YPO.A(Me), Global.A.UZA.A(FLN.A(stnHeight * Me.CVA, XV.W(122672))))
 
-                AI.A(ZOA.A(Me), Global.A.UZA.A(sodaHeight))
+                AI.A(Global.A.ZOA.A(Me), Global.A.UZA.A(sodaHeight))
                 If Me.QZA = XV.W(122676) Then
                     If Me.MZA = XV.W(122680) Then
                         AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, XV.W(122684))))
@@ -1665,7 +1665,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(BPO.A(Me), Global.A.UZA.A(FLN.A(sodaHeight * Me.AVA, XV.W(122700))))
 
-                AI.A(VOA.A(Me), Global.A.UZA.A(miscTubHeight))
+                AI.A(Global.A.VOA.A(Me), Global.A.UZA.A(miscTubHeight))
                 If Me.QZA = XV.W(122704) Then
                     If Me.MZA = XV.W(122708) Then
                         AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, XV.W(122712))))
@@ -1680,7 +1680,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(GPO.A(Me), Global.A.UZA.A(FLN.A(miscTubHeight * Me.WVA, XV.W(122728))))
 
-                AI.A(MOA.A(Me), Global.A.UZA.A(skinniesHeight))
+                AI.A(Global.A.MOA.A(Me), Global.A.UZA.A(skinniesHeight))
                 If Me.QZA = XV.W(122732) Then
                     If Me.MZA = XV.W(122736) Then
                         AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, XV.W(122740))))
@@ -1725,7 +1725,7 @@ Partial Public NotInheritable Class AM
                 End If
                 AI.A(SXO.A(Me), Global.A.UZA.A(FLN.A(bowlingHeight * Me.MVA, XV.W(122812))))
 
-                AI.A(WOA.A(Me), Global.A.UZA.A(miscBswHeight))
+                AI.A(Global.A.WOA.A(Me), Global.A.UZA.A(miscBswHeight))
                 If Me.QZA = XV.W(122816) Then
                     If Me.MZA = XV.W(122820) Then
                         AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, XV.W(122824))))
@@ -1807,18 +1807,18 @@ Partial Public NotInheritable Class AM
                 If labelFlags(XV.W(122988)) Then
                     labelRemainder = VL.A(labelArgs(XV.W(122992)))
                 End If
-                AI.A(TOA.A(Me), JL.A(VL.A(labelRounded)))
+                AI.A(Global.A.TOA.A(Me), JL.A(VL.A(labelRounded)))
                 If Me.QZA = XV.W(122996) Then
                     If Me.MZA = XV.W(123000) Then
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(TOA.A(Me))) * Me.SOA, XV.W(123004))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(123004))))
                     Else
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(TOA.A(Me))) * Me.SOA), XV.W(123008))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA), XV.W(123008))))
                     End If
                 ElseIf Me.MZA = XV.W(123012) Then
-                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(TOA.A(Me))) * Me.SOA)
-                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(TOA.A(Me))) * Me.SOA, dm16 - XV.W(123016))))
+                    Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA)
+                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(123016))))
                 Else
-                    AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(TOA.A(Me))) * Me.SOA))
+                    AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA))
                 End If
 
                 ' MEO and EHO scale the remainders, after any copy-back, by RVA and GVA rather
@@ -1852,10 +1852,10 @@ Partial Public NotInheritable Class AM
                 AI.A(ZXO.A(Me), Global.A.UZA.A(FLN.A(miscBswHeight / linedImageDataLength * XV.V(123256), XV.W(123264))))
                 AI.A(NXO.A(Me), Global.A.UZA.A(FLN.A(miscLswHeight / linedImageDataLength * XV.V(123268), XV.W(123276))))
                 AI.A(KXO.A(Me), Global.A.UZA.A(FLN.A(miscMswHeight / linedImageDataLength * XV.V(123280), XV.W(123288))))
-                AI.A(IEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(EOA.A(Me))) / linedImageDataLength) * XV.V(123292), XV.W(123300))))
+                AI.A(IEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.EOA.A(Me))) / linedImageDataLength) * XV.V(123292), XV.W(123300))))
                 AI.A(SEO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(HOA.A(Me))) / linedImageDataLength) * XV.V(123304), XV.W(123312))))
-                AI.A(THO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(TOA.A(Me))) / linedImageDataLength) * XV.V(123316), XV.W(123324))))
-                AI.A(YHO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(GOA.A(Me))) / linedImageDataLength) * XV.V(123328), XV.W(123336))))
+                AI.A(THO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.TOA.A(Me))) / linedImageDataLength) * XV.V(123316), XV.W(123324))))
+                AI.A(YHO.A(Me), Global.A.UZA.A(FLN.A(JLN.A(YY.A(KY.A(Global.A.GOA.A(Me))) / linedImageDataLength) * XV.V(123328), XV.W(123336))))
 
                 ' Merges the summary rows for one RNZ range and ADQ value. JEO takes MEO plus
                 ' EHO, EOA takes HOA plus TOA, IEO takes SEO plus THO, and each merged source
@@ -1866,9 +1866,9 @@ Partial Public NotInheritable Class AM
                         AI.A(JEO.A(Me), Global.A.UZA.A(FZM.A(KY.A(MEO.A(Me))) + FZM.A(KY.A(EHO.A(Me)))))
                         AI.A(MEO.A(Me), CRA.A(XV.W(123356)))
                         AI.A(EHO.A(Me), CRA.A(XV.W(123360)))
-                        AI.A(EOA.A(Me), Global.A.UZA.A(FZM.A(KY.A(HOA.A(Me))) + FZM.A(KY.A(TOA.A(Me)))))
+                        AI.A(Global.A.EOA.A(Me), Global.A.UZA.A(FZM.A(KY.A(HOA.A(Me))) + FZM.A(KY.A(Global.A.TOA.A(Me)))))
                         AI.A(HOA.A(Me), CRA.A(XV.W(123364)))
-                        AI.A(TOA.A(Me), CRA.A(XV.W(123368)))
+                        AI.A(Global.A.TOA.A(Me), CRA.A(XV.W(123368)))
                         AI.A(IEO.A(Me), Global.A.UZA.A(FZM.A(KY.A(SEO.A(Me))) + FZM.A(KY.A(THO.A(Me)))))
                         AI.A(SEO.A(Me), CRA.A(XV.W(123372)))
                         AI.A(THO.A(Me), CRA.A(XV.W(123376)))
@@ -1877,12 +1877,12 @@ Partial Public NotInheritable Class AM
 
                 ' These are the same four totals as in the Double branch. They come after the
                 ' merge, which changes the rows they add.
-                AI.A(Global.A.HZA.A(Me), Global.A.UZA.A(MLN.A(KY.A(EOA.A(Me))) + MLN.A(KY.A(GOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(TOA.A(Me))) +
-                    MLN.A(KY.A(UOA.A(Me))) + MLN.A(KY.A(ROA.A(Me))) + MLN.A(KY.A(BOA.A(Me))) + MLN.A(KY.A(DOA.A(Me))) +
-                    MLN.A(KY.A(KOA.A(Me))) + MLN.A(KY.A(YOA.A(Me))) + MLN.A(KY.A(JOA.A(Me))) + MLN.A(KY.A(FOA.A(Me))) +
-                    MLN.A(KY.A(IOA.A(Me))) + MLN.A(KY.A(NOA.A(Me))) + MLN.A(KY.A(LOA.A(Me))) + MLN.A(KY.A(OOA.A(Me))) +
-                    MLN.A(KY.A(ZOA.A(Me))) + MLN.A(KY.A(VOA.A(Me))) + MLN.A(KY.A(MOA.A(Me))) + MLN.A(KY.A(Global.A.QOA.A(Me))) +
-                    MLN.A(KY.A(Global.A.SOA.A(Me))) + MLN.A(KY.A(WOA.A(Me))) + MLN.A(KY.A(Global.A.AOA.A(Me))) + MLN.A(KY.A(Global.A.COA.A(Me)))))
+                AI.A(Global.A.HZA.A(Me), Global.A.UZA.A(MLN.A(KY.A(Global.A.EOA.A(Me))) + MLN.A(KY.A(Global.A.GOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(Global.A.TOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.UOA.A(Me))) + MLN.A(KY.A(Global.A.ROA.A(Me))) + MLN.A(KY.A(Global.A.BOA.A(Me))) + MLN.A(KY.A(Global.A.DOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.KOA.A(Me))) + MLN.A(KY.A(Global.A.YOA.A(Me))) + MLN.A(KY.A(Global.A.JOA.A(Me))) + MLN.A(KY.A(Global.A.FOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.IOA.A(Me))) + MLN.A(KY.A(Global.A.NOA.A(Me))) + MLN.A(KY.A(Global.A.LOA.A(Me))) + MLN.A(KY.A(Global.A.OOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.ZOA.A(Me))) + MLN.A(KY.A(Global.A.VOA.A(Me))) + MLN.A(KY.A(Global.A.MOA.A(Me))) + MLN.A(KY.A(Global.A.QOA.A(Me))) +
+                    MLN.A(KY.A(Global.A.SOA.A(Me))) + MLN.A(KY.A(Global.A.WOA.A(Me))) + MLN.A(KY.A(Global.A.AOA.A(Me))) + MLN.A(KY.A(Global.A.COA.A(Me)))))
                 AI.A(TTO.A(Me), Global.A.UZA.A(MLN.A(KY.A(LEO.A(Me))) + MLN.A(KY.A(FHO.A(Me))) + MLN.A(KY.A(AEO.A(Me))) + MLN.A(KY.A(UHO.A(Me))) +
                     MLN.A(KY.A(SHO.A(Me))) + MLN.A(KY.A(HTO.A(Me))) + MLN.A(KY.A(QHO.A(Me))) + MLN.A(KY.A(JHO.A(Me))) +
                     MLN.A(KY.A(GHO.A(Me))) + MLN.A(KY.A(WEO.A(Me))) + MLN.A(KY.A(NEO.A(Me))) + MLN.A(KY.A(DEO.A(Me))) +
@@ -1907,37 +1907,37 @@ Partial Public NotInheritable Class AM
                 ' Same three low-value paths as the Double branch, in the same order, each
                 ' with its own constants. Each path exits before the subtotals and the save.
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(123380) Then
-                    If YY.A(KY.A(TOA.A(Me))) < XV.V(123388) Then
+                    If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(123388) Then
                         Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(123396), KWJ.C)
                         VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                         VLN.A(JXZ.A(Me), XHO.A(Me), msg)
-                        UGA.A(HOA.A(Me), XGA.A())
-                        UGA.A(AEO.A(Me), XGA.A())
-                        UGA.A(MEO.A(Me), XGA.A())
-                        UGA.A(SEO.A(Me), XGA.A())
-                        UGA.A(TOA.A(Me), XGA.A())
-                        UGA.A(UHO.A(Me), XGA.A())
-                        UGA.A(EHO.A(Me), XGA.A())
-                        UGA.A(THO.A(Me), XGA.A())
+                        Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(MEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(SEO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(EHO.A(Me), Global.A.XGA.A())
+                        Global.A.UGA.A(THO.A(Me), Global.A.XGA.A())
                         Exit Sub
                     End If
                 End If
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(123400) Then
                     Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(123408), KWJ.C)
                     VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
-                    UGA.A(HOA.A(Me), XGA.A())
-                    UGA.A(AEO.A(Me), XGA.A())
-                    UGA.A(MEO.A(Me), XGA.A())
-                    UGA.A(SEO.A(Me), XGA.A())
+                    Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(MEO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(SEO.A(Me), Global.A.XGA.A())
                     Exit Sub
                 End If
-                If YY.A(KY.A(TOA.A(Me))) < XV.V(123412) Then
+                If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(123412) Then
                     Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(123420), KWJ.C)
                     VLN.A(JXZ.A(Me), XHO.A(Me), msg)
-                    UGA.A(TOA.A(Me), XGA.A())
-                    UGA.A(UHO.A(Me), XGA.A())
-                    UGA.A(EHO.A(Me), XGA.A())
-                    UGA.A(THO.A(Me), XGA.A())
+                    Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(EHO.A(Me), Global.A.XGA.A())
+                    Global.A.UGA.A(THO.A(Me), Global.A.XGA.A())
                     Exit Sub
                 End If
 
@@ -1964,7 +1964,7 @@ Partial Public NotInheritable Class AM
         ' These subtotals cover the four summary rows only: amounts, rounded figures, FLN.A
         ' figures and percentages of EOA, HOA, TOA and GOA. They are reached only when no
         ' earlier Return or Exit Sub has fired.
-        AI.A(FXO.A(Me), Global.A.UZA.A(MLN.A(KY.A(EOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(TOA.A(Me))) + MLN.A(KY.A(GOA.A(Me)))))
+        AI.A(FXO.A(Me), Global.A.UZA.A(MLN.A(KY.A(Global.A.EOA.A(Me))) + MLN.A(KY.A(HOA.A(Me))) + MLN.A(KY.A(Global.A.TOA.A(Me))) + MLN.A(KY.A(Global.A.GOA.A(Me)))))
         AI.A(YXO.A(Me), Global.A.UZA.A(MLN.A(KY.A(LEO.A(Me))) + MLN.A(KY.A(AEO.A(Me))) + MLN.A(KY.A(UHO.A(Me))) + MLN.A(KY.A(FHO.A(Me)))))
         AI.A(UXO.A(Me), Global.A.UZA.A(MLN.A(KY.A(JEO.A(Me))) + MLN.A(KY.A(MEO.A(Me))) + MLN.A(KY.A(EHO.A(Me))) + MLN.A(KY.A(DHO.A(Me)))))
         AI.A(DXO.A(Me), Global.A.UZA.A(MLN.A(KY.A(IEO.A(Me))) + MLN.A(KY.A(SEO.A(Me))) + MLN.A(KY.A(THO.A(Me))) + MLN.A(KY.A(YHO.A(Me)))))
@@ -1972,7 +1972,7 @@ Partial Public NotInheritable Class AM
 
         dontLeave = XV.W(123452) <> 0
 
-        ' Each row access in this section goes through the same chain from PVA.A(Me) with
+        ' Each row access in this section goes through the same chain from Global.A.PVA.A(Me) with
         ' PV.A(18796) rather than a held reference.
         If Me.WIA Then
             Dim matchKey As Object
@@ -1994,19 +1994,19 @@ Partial Public NotInheritable Class AM
             If Me.DIA Then
                 Try
                     'search for entered existing values
-                    Dim lastRow As Integer = Global.A.KZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796)))) - XV.W(123540)
+                    Dim lastRow As Integer = Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123540)
                     ' The row range is fixed by constants. A row is collected when its date is
-                    ' present, passes XOA.A and DXS.A, and GKS.A of it against RO.A(AZA.A())
+                    ' present, passes Global.A.XOA.A and DXS.A, and GKS.A of it against RO.A(Global.A.AZA.A())
                     ' reaches the constant.
                     For rowIndex = XV.W(123544) To XV.W(123556)
-                        Dim entryKey As Object = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
-                        Dim entryDate As Object = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(65728)))
-                        ' The Nothing test has to come first because VL.A, XOA.A and DXS.A are
+                        Dim entryKey As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
+                        Dim entryDate As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(65728)))
+                        ' The Nothing test has to come first because VL.A, Global.A.XOA.A and DXS.A are
                         ' applied to entryDate only once it is known to be present.
                         If entryDate IsNot Nothing Then
-                            If Not XOA.A(VL.A(entryDate)) Then
+                            If Not Global.A.XOA.A(VL.A(entryDate)) Then
                                 If DXS.A(VL.A(entryDate)) Then
-                                    If GKS.A(HKS.A(RO.A(AZA.A())), TKS.A(entryDate)) >= XV.W(123548) Then
+                                    If GKS.A(HKS.A(RO.A(Global.A.AZA.A())), TKS.A(entryDate)) >= XV.W(123548) Then
                                         Global.A.IZA.A(expiredList, Global.A.ZZA.W(entryKey))
                                     End If
                                 End If
@@ -2015,14 +2015,14 @@ Partial Public NotInheritable Class AM
                     Next
 
                     ' Second expiry pass, driven by the number boxes. A row counts only if its
-                    ' key matches a box's text under YZA.A and its PV.A(18922) column passes
+                    ' key matches a box's text under Global.A.YZA.A and its PV.A(18922) column passes
                     ' UO.A(GO.A(...)). A key collected by both passes is added to expiredList
                     ' twice.
                     For Each numberBox As TextBox In numbers
-                        For rowNumber As Integer = XV.W(123568) To Global.A.KZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796)))) - XV.W(123564)
-                            Dim rowKey As Object = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
-                            Dim rowDate As Object = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(65728)))
-                            Dim rowFlag As Object = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922)))
+                        For rowNumber As Integer = XV.W(123568) To Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123564)
+                            Dim rowKey As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
+                            Dim rowDate As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(65728)))
+                            Dim rowFlag As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922)))
                             If DY.A(Global.A.YZA.A(Global.A.ZZA.W(rowKey)), Global.A.YZA.A(TY.A(numberBox)), XV.W(123572) <> 0) = 0 Then
                                 ' Exit For leaves only the inner row loop. The scan moves on
                                 ' to the next number box, so later rows with the same key are
@@ -2030,9 +2030,9 @@ Partial Public NotInheritable Class AM
                                 If rowDate Is Nothing Then
                                     Exit For
                                 End If
-                                If Not XOA.A(VL.A(rowDate)) Then
+                                If Not Global.A.XOA.A(VL.A(rowDate)) Then
                                     If DXS.A(VL.A(rowDate)) Then
-                                        If GKS.A(HKS.A(RO.A(AZA.A())), TKS.A(rowDate)) >= XV.W(123576) Then
+                                        If GKS.A(HKS.A(RO.A(Global.A.AZA.A())), TKS.A(rowDate)) >= XV.W(123576) Then
                                             If UO.A(GO.A(rowFlag)) Then
                                                 Global.A.IZA.A(expiredList, Global.A.ZZA.W(rowKey))
                                             End If
@@ -2095,34 +2095,34 @@ Partial Public NotInheritable Class AM
                     Exit Sub
                 End If
                 Try
-                    rowIndex = Global.A.KZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796)))) - XV.W(123632)
+                    rowIndex = Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123632)
                     ' First stamping pass, over a fixed row range. The row's key decides which
                     ' summary amount is taken off its stored level: EOA, HOA, TOA or GOA.
                     For rowIndex = XV.W(123636) To XV.W(123736)
-                        storeKey = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
+                        storeKey = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
                         ' storeLevel comes from the PV.A(18866) column, which is the column
                         ' rewritten with remainingDays further down. storeThreshold comes from
                         ' PV.A(18897).
-                        storeLevel = Global.A.JZA.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18866)))
-                        storeThreshold = Global.A.JZA.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18897)))
+                        storeLevel = Global.A.JZA.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18866)))
+                        storeThreshold = Global.A.JZA.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18897)))
                         If Global.A.BZA.A(storeKey, PV.A(16487), XV.W(123640) <> 0) Then
                             ' The difference goes through New Decimal, so a NaN or Infinity
                             ' summary amount throws OverflowException here. That exception
                             ' ends in the outer Catch, which returns.
-                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(EOA.A(Me)))), XV.W(123644))
+                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.EOA.A(Me)))), XV.W(123644))
                             ' lockedFlag is raised when the EOA amount, or the GOA amount in
                             ' that key's case, equals its constant. A locked row is kept out
                             ' of both warnList and alertList.
-                            If YY.A(KY.A(EOA.A(Me))) = XV.V(123648) Then
+                            If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(123648) Then
                                 lockedFlag = CByte(XV.W(123656)) <> 0
                             End If
                         ElseIf Global.A.BZA.A(storeKey, PV.A(16504), XV.W(123660) <> 0) Then
                             remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(HOA.A(Me)))), XV.W(123664))
                         ElseIf Global.A.BZA.A(storeKey, PV.A(16509), XV.W(123668) <> 0) Then
-                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(TOA.A(Me)))), XV.W(123672))
+                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.TOA.A(Me)))), XV.W(123672))
                         ElseIf Global.A.BZA.A(storeKey, PV.A(16514), XV.W(123676) <> 0) Then
-                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(GOA.A(Me)))), XV.W(123680))
-                            If YY.A(KY.A(GOA.A(Me))) = XV.V(123684) Then
+                            remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.GOA.A(Me)))), XV.W(123680))
+                            If YY.A(KY.A(Global.A.GOA.A(Me))) = XV.V(123684) Then
                                 lockedFlag = CByte(XV.W(123692)) <> 0
                             End If
                         End If
@@ -2132,14 +2132,14 @@ Partial Public NotInheritable Class AM
                         ' take only rows whose PV.A(18922) column passes UO.A(GO.A(...)).
                         If Me.ENA AndAlso remainingDays <= storeThreshold Then
                             If Not (remainingDays <= XV.V(123696)) AndAlso Not lockedFlag Then
-                                If UO.A(GO.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
+                                If UO.A(GO.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
                                     Global.A.IZA.A(warnList, Global.A.ZZA.W(storeKey))
                                 End If
                             End If
                         End If
                         If Me.XNA Then
                             If remainingDays <= XV.V(123704) AndAlso Not lockedFlag Then
-                                If UO.A(GO.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
+                                If UO.A(GO.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
                                     Global.A.IZA.A(alertList, Global.A.ZZA.W(storeKey))
                                 End If
                             End If
@@ -2153,10 +2153,10 @@ Partial Public NotInheritable Class AM
                             remainingDays = XV.V(123724)
                         End If
                         ' In this pass only rows that pass the PV.A(18922) test get the new
-                        ' level and the RO.A(AZA.A()) value in PV.A(18945).
-                        If UO.A(GO.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
-                            CZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18866), remainingDays)
-                            CZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18945), RO.A(AZA.A()))
+                        ' level and the RO.A(Global.A.AZA.A()) value in PV.A(18945).
+                        If UO.A(GO.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
+                            Global.A.CZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18866), remainingDays)
+                            Global.A.CZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18945), RO.A(Global.A.AZA.A()))
                         End If
                     Next
 
@@ -2229,59 +2229,59 @@ Partial Public NotInheritable Class AM
                     ' First save, covering the rows changed by the fixed-range pass. A failure
                     ' here goes to the outer Catch, which returns before the per-box pass and
                     ' the KMA step.
-                    Dim savedRows As Integer = XVA.A(Me).O(EVA.A(PVA.A(Me)))
+                    Dim savedRows As Integer = Global.A.XVA.A(Me).O(Global.A.EVA.A(Global.A.PVA.A(Me)))
                     ' The per-box pass runs only when the row count less a constant reaches a
-                    ' constant. warnList and alertList are passed to DZA.A before being
+                    ' constant. warnList and alertList are passed to Global.A.DZA.A before being
                     ' refilled.
-                    If Global.A.KZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796)))) - XV.W(123800) >= XV.W(123804) Then
+                    If Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123800) >= XV.W(123804) Then
                         Global.A.DZA.A(warnList)
                         Global.A.DZA.A(alertList)
                         For Each numberBox As TextBox In numbers
-                            For rowNumber As Integer = XV.W(123816) To Global.A.KZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796)))) - XV.W(123812)
-                                matchKey = VL.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
-                                ' Rows are matched to number boxes by key under YZA.A. The
-                                ' box's name from FZA.A then picks which of the twenty item
+                            For rowNumber As Integer = XV.W(123816) To Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123812)
+                                matchKey = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
+                                ' Rows are matched to number boxes by key under Global.A.YZA.A. The
+                                ' box's name from Global.A.FZA.A then picks which of the twenty item
                                 ' amounts is taken off the stored level.
                                 If DY.A(Global.A.YZA.A(Global.A.ZZA.W(matchKey)), Global.A.YZA.A(TY.A(numberBox)), XV.W(123820) <> 0) = 0 Then
-                                    storeLevel = Global.A.JZA.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18866)))
-                                    storeThreshold = Global.A.JZA.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18897)))
+                                    storeLevel = Global.A.JZA.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18866)))
+                                    storeThreshold = Global.A.JZA.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18897)))
                                     Dim boxName As String = Global.A.FZA.A(numberBox)
                                     If DY.A(boxName, PV.A(19893), XV.W(123824) <> 0) = 0 Then
-                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(UOA.A(Me)))), XV.W(123828))
+                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.UOA.A(Me)))), XV.W(123828))
                                     ElseIf DY.A(boxName, PV.A(19912), XV.W(123832) <> 0) = 0 Then
-                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(ROA.A(Me)))), XV.W(123836))
+                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.ROA.A(Me)))), XV.W(123836))
                                     ElseIf DY.A(boxName, PV.A(19931), XV.W(123840) <> 0) = 0 Then
-                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(BOA.A(Me)))), XV.W(123844))
+                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.BOA.A(Me)))), XV.W(123844))
                                     ElseIf DY.A(boxName, PV.A(19950), XV.W(123848) <> 0) = 0 Then
-                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(DOA.A(Me)))), XV.W(123852))
+                                        remainingDays = OV.SA(New Decimal(storeLevel - YY.A(KY.A(Global.A.DOA.A(Me)))), XV.W(123852))
                                     ElseIf DY.A(boxName, PV.A(19969), XV.W(123856) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(KOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.KOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(19988), XV.W(123860) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(YOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.YOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20007), XV.W(123864) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(JOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.JOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20026), XV.W(123868) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(FOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.FOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20045), XV.W(123872) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(IOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.IOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20064), XV.W(123876) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(NOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.NOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20085), XV.W(123880) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(LOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.LOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20106), XV.W(123884) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(OOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.OOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20127), XV.W(123888) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(ZOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.ZOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20148), XV.W(123892) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(VOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.VOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20169), XV.W(123896) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(MOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.MOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20190), XV.W(123900) <> 0) = 0 Then
                                         remainingDays = storeLevel - YY.A(KY.A(Global.A.QOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20211), XV.W(123904) <> 0) = 0 Then
                                         remainingDays = storeLevel - YY.A(KY.A(Global.A.SOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20232), XV.W(123908) <> 0) = 0 Then
-                                        remainingDays = storeLevel - YY.A(KY.A(WOA.A(Me)))
+                                        remainingDays = storeLevel - YY.A(KY.A(Global.A.WOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20253), XV.W(123912) <> 0) = 0 Then
                                         remainingDays = storeLevel - YY.A(KY.A(Global.A.AOA.A(Me)))
                                     ElseIf DY.A(boxName, PV.A(20274), XV.W(123916) <> 0) = 0 Then
@@ -2357,10 +2357,10 @@ Partial Public NotInheritable Class AM
                                     ' In this pass the level is written only for rows passing
                                     ' the PV.A(18922) test, but the PV.A(18945) value is
                                     ' written on every matched row.
-                                    If UO.A(GO.A(Global.A.VZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922)))) Then
-                                        CZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18866), remainingDays)
+                                    If UO.A(GO.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922)))) Then
+                                        Global.A.CZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18866), remainingDays)
                                     End If
-                                    CZA.A(WZA.A(SZA.W(Global.A.QZA.A(Global.A.MZA.W(PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18945), RO.A(AZA.A()))
+                                    Global.A.CZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18945), RO.A(Global.A.AZA.A()))
                                 End If
                             Next
                         Next
@@ -2371,7 +2371,7 @@ Partial Public NotInheritable Class AM
                         ' or delete affects no rows. Both Catch blocks return, which skips the
                         ' KMA step.
                         Try
-                            Dim updatedRows As Integer = XVA.A(Me).O(EVA.A(PVA.A(Me)))
+                            Dim updatedRows As Integer = Global.A.XVA.A(Me).O(Global.A.EVA.A(Global.A.PVA.A(Me)))
                         Catch ex As DBConcurrencyException
                             HZ.A(ex)
                             OV.QA(PV.A(19183), ex)
