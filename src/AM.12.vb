@@ -8,7 +8,7 @@ Partial Public NotInheritable Class AM
     ''' matching rows and saves. Every Return or Exit Sub skips the subtotals, the stamping and
     ''' the KMA step.
     ''' </summary>
-    Private Sub TotalOrders(sender As Object, e As EventArgs)
+    Private Sub TotalOrders(sender As Object, e As EventArgs) Handles btnCalc.Click
         ' remainingDays and lockedFlag are declared once for the whole method, so their values
         ' carry from one row to the next in both stamping loops. lockedFlag is cleared after
         ' each row's warning tests. remainingDays is reassigned only when the row's key or the
@@ -20,11 +20,11 @@ Partial Public NotInheritable Class AM
         ' never stops the recalculation.
         If Me.LFA <> XV.W(119076) Then
             Try
-                Global.A.XVA.A(Me).B = XV.W(119080) <> 0
-                Dim rowIndexFound As Integer = Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                Global.A.XVA.A(Me).ClearBeforeFill = XV.W(119080) <> 0
+                Dim rowIndexFound As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
             Catch ex As Exception
                 HZ.A(ex)
-                OV.QA(PV.A(213192), ex)
+                Utilities.LogError(PV.A(213192), ex)
                 Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(213291), PO.A(ex)), XV.W(119084), KWJ.C)
                 TZ.A()
             End Try
@@ -507,8 +507,8 @@ Partial Public NotInheritable Class AM
                                              (XV.V(120440) - YY.A(TY.A(RNZ.A(Me))) / XV.V(120448)) * OV.NA(TY.A(DNZ.A(Me))) * Me.AOA +
                                              (XV.V(120456) - YY.A(TY.A(RNZ.A(Me))) / XV.V(120464)) * OV.NA(TY.A(UNZ.A(Me))) * Me.SOA
                 ' This is the rounding scheme repeated for every rounded figure below. QZA and
-                ' MZA select one of four forms: OV.IA with a fixed second argument, OV.SA on a
-                ' Decimal, OV.IA with a second argument taken from OV.DA of the same product
+                ' MZA select one of four forms: Utilities.RoundUp with a fixed second argument, OV.SA on a
+                ' Decimal, Utilities.RoundUp with a second argument taken from OV.DA of the same product
                 ' less a constant, or the plain product. New Decimal throws OverflowException
                 ' for NaN, Infinity or a value outside Decimal's range, and that exception
                 ' lands in the Catch at the end of this branch. EOA is compared with a
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class AM
                         If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120480) Then
                             AI.A(LEO.A(Me), CRA.A(XV.W(120488)))
                         Else
-                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, XV.W(120492))))
+                            AI.A(LEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, XV.W(120492))))
                         End If
                     ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120496) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(120504)))
@@ -530,10 +530,10 @@ Partial Public NotInheritable Class AM
                     If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120516) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(120524)))
                     Else
-                        ' In this form the second OV.IA argument is OV.DA of the same product
+                        ' In this form the second Utilities.RoundUp argument is OV.DA of the same product
                         ' less a constant, so it changes with the value being rounded.
                         Dim divBy16 As Integer = OV.DA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16)
-                        AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, divBy16 - XV.W(120528))))
+                        AI.A(LEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.EOA.A(Me))) * dataWidthM16, divBy16 - XV.W(120528))))
                     End If
                 ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(120532) Then
                     AI.A(LEO.A(Me), CRA.A(XV.W(120540)))
@@ -562,13 +562,13 @@ Partial Public NotInheritable Class AM
                     If Me.MZA = XV.W(120576) Then
                         ' GOA is read back from its control rather than taken from TCHT, so
                         ' the raw figure has to be written first.
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(120580))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(120580))))
                     Else
                         AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA), XV.W(120584))))
                     End If
                 ElseIf Me.MZA = XV.W(120588) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA)
-                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(120592))))
+                    AI.A(FHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(120592))))
                 Else
                     AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA))
                 End If
@@ -579,13 +579,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.UOA.A(Me), Global.A.UZA.A(tR))
                 If Me.QZA = XV.W(120600) Then
                     If Me.MZA = XV.W(120604) Then
-                        AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, XV.W(120608))))
+                        AI.A(SHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(tR * Me.VZA, XV.W(120608))))
                     Else
                         AI.A(SHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(tR * Me.VZA), XV.W(120612))))
                     End If
                 ElseIf Me.MZA = XV.W(120616) Then
                     Dim dm16 As Integer = OV.DA(tR * Me.VZA)
-                    AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, dm16 - XV.W(120620))))
+                    AI.A(SHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(tR * Me.VZA, dm16 - XV.W(120620))))
                 Else
                     AI.A(SHO.A(Me), Global.A.UZA.A(tR * Me.VZA))
                 End If
@@ -594,13 +594,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.ROA.A(Me), Global.A.UZA.A(gR))
                 If Me.QZA = XV.W(120628) Then
                     If Me.MZA = XV.W(120632) Then
-                        AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, XV.W(120636))))
+                        AI.A(HTO.A(Me), Global.A.UZA.A(Utilities.RoundUp(gR * Me.BZA, XV.W(120636))))
                     Else
                         AI.A(HTO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(gR * Me.BZA), XV.W(120640))))
                     End If
                 ElseIf Me.MZA = XV.W(120644) Then
                     Dim dm16 As Integer = OV.DA(gR * Me.BZA)
-                    AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, dm16 - XV.W(120648))))
+                    AI.A(HTO.A(Me), Global.A.UZA.A(Utilities.RoundUp(gR * Me.BZA, dm16 - XV.W(120648))))
                 Else
                     AI.A(HTO.A(Me), Global.A.UZA.A(gR * Me.BZA))
                 End If
@@ -609,13 +609,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.BOA.A(Me), Global.A.UZA.A(bR))
                 If Me.QZA = XV.W(120656) Then
                     If Me.MZA = XV.W(120660) Then
-                        AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, XV.W(120664))))
+                        AI.A(QHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bR * Me.UZA, XV.W(120664))))
                     Else
                         AI.A(QHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(bR * Me.UZA), XV.W(120668))))
                     End If
                 ElseIf Me.MZA = XV.W(120672) Then
                     Dim dm16 As Integer = OV.DA(bR * Me.UZA)
-                    AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, dm16 - XV.W(120676))))
+                    AI.A(QHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bR * Me.UZA, dm16 - XV.W(120676))))
                 Else
                     AI.A(QHO.A(Me), Global.A.UZA.A(bR * Me.UZA))
                 End If
@@ -624,13 +624,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.DOA.A(Me), Global.A.UZA.A(Y))
                 If Me.QZA = XV.W(120684) Then
                     If Me.MZA = XV.W(120688) Then
-                        AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, XV.W(120692))))
+                        AI.A(JHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Y * Me.GZA, XV.W(120692))))
                     Else
                         AI.A(JHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(Y * Me.GZA), XV.W(120696))))
                     End If
                 ElseIf Me.MZA = XV.W(120700) Then
                     Dim dm16 As Integer = OV.DA(Y * Me.GZA)
-                    AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, dm16 - XV.W(120704))))
+                    AI.A(JHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Y * Me.GZA, dm16 - XV.W(120704))))
                 Else
                     AI.A(JHO.A(Me), Global.A.UZA.A(Y * Me.GZA))
                 End If
@@ -639,13 +639,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.KOA.A(Me), Global.A.UZA.A(M))
                 If Me.QZA = XV.W(120712) Then
                     If Me.MZA = XV.W(120716) Then
-                        AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, XV.W(120720))))
+                        AI.A(GHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(M * Me.TZA, XV.W(120720))))
                     Else
                         AI.A(GHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(M * Me.TZA), XV.W(120724))))
                     End If
                 ElseIf Me.MZA = XV.W(120728) Then
                     Dim dm16 As Integer = OV.DA(M * Me.TZA)
-                    AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, dm16 - XV.W(120732))))
+                    AI.A(GHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(M * Me.TZA, dm16 - XV.W(120732))))
                 Else
                     AI.A(GHO.A(Me), Global.A.UZA.A(M * Me.TZA))
                 End If
@@ -654,13 +654,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.YOA.A(Me), Global.A.UZA.A(C))
                 If Me.QZA = XV.W(120740) Then
                     If Me.MZA = XV.W(120744) Then
-                        AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, XV.W(120748))))
+                        AI.A(WEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(C * Me.HZA, XV.W(120748))))
                     Else
                         AI.A(WEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(C * Me.HZA), XV.W(120752))))
                     End If
                 ElseIf Me.MZA = XV.W(120756) Then
                     Dim dm16 As Integer = OV.DA(C * Me.HZA)
-                    AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, dm16 - XV.W(120760))))
+                    AI.A(WEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(C * Me.HZA, dm16 - XV.W(120760))))
                 Else
                     AI.A(WEO.A(Me), Global.A.UZA.A(C * Me.HZA))
                 End If
@@ -669,13 +669,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.JOA.A(Me), Global.A.UZA.A(metersLength))
                 If Me.QZA = XV.W(120768) Then
                     If Me.MZA = XV.W(120772) Then
-                        AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, XV.W(120776))))
+                        AI.A(NEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(metersLength * Me.EZA, XV.W(120776))))
                     Else
                         AI.A(NEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(metersLength * Me.EZA), XV.W(120780))))
                     End If
                 ElseIf Me.MZA = XV.W(120784) Then
                     Dim dm16 As Integer = OV.DA(metersLength * Me.EZA)
-                    AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, dm16 - XV.W(120788))))
+                    AI.A(NEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(metersLength * Me.EZA, dm16 - XV.W(120788))))
                 Else
                     AI.A(NEO.A(Me), Global.A.UZA.A(metersLength * Me.EZA))
                 End If
@@ -684,13 +684,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.FOA.A(Me), Global.A.UZA.A(centimetersLength))
                 If Me.QZA = XV.W(120796) Then
                     If Me.MZA = XV.W(120800) Then
-                        AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, XV.W(120804))))
+                        AI.A(DEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(centimetersLength * Me.PZA, XV.W(120804))))
                     Else
                         AI.A(DEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(centimetersLength * Me.PZA), XV.W(120808))))
                     End If
                 ElseIf Me.MZA = XV.W(120812) Then
                     Dim dm16 As Integer = OV.DA(centimetersLength * Me.PZA)
-                    AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, dm16 - XV.W(120816))))
+                    AI.A(DEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(centimetersLength * Me.PZA, dm16 - XV.W(120816))))
                 Else
                     AI.A(DEO.A(Me), Global.A.UZA.A(centimetersLength * Me.PZA))
                 End If
@@ -699,13 +699,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.IOA.A(Me), Global.A.UZA.A(millimetersLength))
                 If Me.QZA = XV.W(120824) Then
                     If Me.MZA = XV.W(120828) Then
-                        AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, XV.W(120832))))
+                        AI.A(GEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(millimetersLength * Me.XZA, XV.W(120832))))
                     Else
                         AI.A(GEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(millimetersLength * Me.XZA), XV.W(120836))))
                     End If
                 ElseIf Me.MZA = XV.W(120840) Then
                     Dim dm16 As Integer = OV.DA(millimetersLength * Me.XZA)
-                    AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, dm16 - XV.W(120844))))
+                    AI.A(GEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(millimetersLength * Me.XZA, dm16 - XV.W(120844))))
                 Else
                     AI.A(GEO.A(Me), Global.A.UZA.A(millimetersLength * Me.XZA))
                 End If
@@ -714,13 +714,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.NOA.A(Me), Global.A.UZA.A(inchLength))
                 If Me.QZA = XV.W(120852) Then
                     If Me.MZA = XV.W(120856) Then
-                        AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, XV.W(120860))))
+                        AI.A(PEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(inchLength * Me.ZZA, XV.W(120860))))
                     Else
                         AI.A(PEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(inchLength * Me.ZZA), XV.W(120864))))
                     End If
                 ElseIf Me.MZA = XV.W(120868) Then
                     Dim dm16 As Integer = OV.DA(inchLength * Me.ZZA)
-                    AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, dm16 - XV.W(120872))))
+                    AI.A(PEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(inchLength * Me.ZZA, dm16 - XV.W(120872))))
                 Else
                     AI.A(PEO.A(Me), Global.A.UZA.A(inchLength * Me.ZZA))
                 End If
@@ -729,13 +729,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.LOA.A(Me), Global.A.UZA.A(ytHeight))
                 If Me.QZA = XV.W(120880) Then
                     If Me.MZA = XV.W(120884) Then
-                        AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, XV.W(120888))))
+                        AI.A(JPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(ytHeight * Me.OZA, XV.W(120888))))
                     Else
                         AI.A(JPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(ytHeight * Me.OZA), XV.W(120892))))
                     End If
                 ElseIf Me.MZA = XV.W(120896) Then
                     Dim dm16 As Integer = OV.DA(ytHeight * Me.OZA)
-                    AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, dm16 - XV.W(120900))))
+                    AI.A(JPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(ytHeight * Me.OZA, dm16 - XV.W(120900))))
                 Else
                     AI.A(JPO.A(Me), Global.A.UZA.A(ytHeight * Me.OZA))
                 End If
@@ -744,13 +744,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.OOA.A(Me), Global.A.UZA.A(stnHeight))
                 If Me.QZA = XV.W(120908) Then
                     If Me.MZA = XV.W(120912) Then
-                        AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, XV.W(120916))))
+                        AI.A(DPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(stnHeight * Me.LZA, XV.W(120916))))
                     Else
                         AI.A(DPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(stnHeight * Me.LZA), XV.W(120920))))
                     End If
                 ElseIf Me.MZA = XV.W(120924) Then
                     Dim dm16 As Integer = OV.DA(stnHeight * Me.LZA)
-                    AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, dm16 - XV.W(120928))))
+                    AI.A(DPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(stnHeight * Me.LZA, dm16 - XV.W(120928))))
                 Else
                     AI.A(DPO.A(Me), Global.A.UZA.A(stnHeight * Me.LZA))
                 End If
@@ -759,13 +759,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.ZOA.A(Me), Global.A.UZA.A(sodaHeight))
                 If Me.QZA = XV.W(120936) Then
                     If Me.MZA = XV.W(120940) Then
-                        AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, XV.W(120944))))
+                        AI.A(UPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(sodaHeight * Me.NZA, XV.W(120944))))
                     Else
                         AI.A(UPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(sodaHeight * Me.NZA), XV.W(120948))))
                     End If
                 ElseIf Me.MZA = XV.W(120952) Then
                     Dim dm16 As Integer = OV.DA(sodaHeight * Me.NZA)
-                    AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, dm16 - XV.W(120956))))
+                    AI.A(UPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(sodaHeight * Me.NZA, dm16 - XV.W(120956))))
                 Else
                     AI.A(UPO.A(Me), Global.A.UZA.A(sodaHeight * Me.NZA))
                 End If
@@ -774,13 +774,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.VOA.A(Me), Global.A.UZA.A(miscTubHeight))
                 If Me.QZA = XV.W(120964) Then
                     If Me.MZA = XV.W(120968) Then
-                        AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, XV.W(120972))))
+                        AI.A(HPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscTubHeight * Me.IZA, XV.W(120972))))
                     Else
                         AI.A(HPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscTubHeight * Me.IZA), XV.W(120976))))
                     End If
                 ElseIf Me.MZA = XV.W(120980) Then
                     Dim dm16 As Integer = OV.DA(miscTubHeight * Me.IZA)
-                    AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, dm16 - XV.W(120984))))
+                    AI.A(HPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscTubHeight * Me.IZA, dm16 - XV.W(120984))))
                 Else
                     AI.A(HPO.A(Me), Global.A.UZA.A(miscTubHeight * Me.IZA))
                 End If
@@ -789,13 +789,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.MOA.A(Me), Global.A.UZA.A(skinniesHeight))
                 If Me.QZA = XV.W(120992) Then
                     If Me.MZA = XV.W(120996) Then
-                        AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, XV.W(121000))))
+                        AI.A(XPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(skinniesHeight * Me.FZA, XV.W(121000))))
                     Else
                         AI.A(XPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(skinniesHeight * Me.FZA), XV.W(121004))))
                     End If
                 ElseIf Me.MZA = XV.W(121008) Then
                     Dim dm16 As Integer = OV.DA(skinniesHeight * Me.FZA)
-                    AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, dm16 - XV.W(121012))))
+                    AI.A(XPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(skinniesHeight * Me.FZA, dm16 - XV.W(121012))))
                 Else
                     AI.A(XPO.A(Me), Global.A.UZA.A(skinniesHeight * Me.FZA))
                 End If
@@ -804,13 +804,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.QOA.A(Me), Global.A.UZA.A(truckHeight))
                 If Me.QZA = XV.W(121020) Then
                     If Me.MZA = XV.W(121024) Then
-                        AI.A(WXO.A(Me), Global.A.UZA.A(OV.IA(truckHeight * Me.JZA, XV.W(121028))))
+                        AI.A(WXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(truckHeight * Me.JZA, XV.W(121028))))
                     Else
                         AI.A(WXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(truckHeight * Me.JZA), XV.W(121032))))
                     End If
                 ElseIf Me.MZA = XV.W(121036) Then
                     Dim dm16 As Integer = OV.DA(truckHeight * Me.JZA)
-                    AI.A(WXO.A(Me), Global.A.UZA.A(OV.IA(truckHeight * Me.JZA, dm16 - XV.W(121040))))
+                    AI.A(WXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(truckHeight * Me.JZA, dm16 - XV.W(121040))))
                 Else
                     AI.A(WXO.A(Me), Global.A.UZA.A(truckHeight * Me.JZA))
                 End If
@@ -819,13 +819,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.SOA.A(Me), Global.A.UZA.A(bowlingHeight))
                 If Me.QZA = XV.W(121048) Then
                     If Me.MZA = XV.W(121052) Then
-                        AI.A(MXO.A(Me), Global.A.UZA.A(OV.IA(bowlingHeight * Me.YZA, XV.W(121056))))
+                        AI.A(MXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bowlingHeight * Me.YZA, XV.W(121056))))
                     Else
                         AI.A(MXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(bowlingHeight * Me.YZA), XV.W(121060))))
                     End If
                 ElseIf Me.MZA = XV.W(121064) Then
                     Dim dm16 As Integer = OV.DA(bowlingHeight * Me.YZA)
-                    AI.A(MXO.A(Me), Global.A.UZA.A(OV.IA(bowlingHeight * Me.YZA, dm16 - XV.W(121068))))
+                    AI.A(MXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bowlingHeight * Me.YZA, dm16 - XV.W(121068))))
                 Else
                     AI.A(MXO.A(Me), Global.A.UZA.A(bowlingHeight * Me.YZA))
                 End If
@@ -834,13 +834,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.WOA.A(Me), Global.A.UZA.A(miscBswHeight))
                 If Me.QZA = XV.W(121076) Then
                     If Me.MZA = XV.W(121080) Then
-                        AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, XV.W(121084))))
+                        AI.A(OXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscBswHeight * Me.KZA, XV.W(121084))))
                     Else
                         AI.A(OXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscBswHeight * Me.KZA), XV.W(121088))))
                     End If
                 ElseIf Me.MZA = XV.W(121092) Then
                     Dim dm16 As Integer = OV.DA(miscBswHeight * Me.KZA)
-                    AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, dm16 - XV.W(121096))))
+                    AI.A(OXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscBswHeight * Me.KZA, dm16 - XV.W(121096))))
                 Else
                     AI.A(OXO.A(Me), Global.A.UZA.A(miscBswHeight * Me.KZA))
                 End If
@@ -849,13 +849,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.AOA.A(Me), Global.A.UZA.A(miscLswHeight))
                 If Me.QZA = XV.W(121104) Then
                     If Me.MZA = XV.W(121108) Then
-                        AI.A(IXO.A(Me), Global.A.UZA.A(OV.IA(miscLswHeight * Me.DZA, XV.W(121112))))
+                        AI.A(IXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscLswHeight * Me.DZA, XV.W(121112))))
                     Else
                         AI.A(IXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscLswHeight * Me.DZA), XV.W(121116))))
                     End If
                 ElseIf Me.MZA = XV.W(121120) Then
                     Dim dm16 As Integer = OV.DA(miscLswHeight * Me.DZA)
-                    AI.A(IXO.A(Me), Global.A.UZA.A(OV.IA(miscLswHeight * Me.DZA, dm16 - XV.W(121124))))
+                    AI.A(IXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscLswHeight * Me.DZA, dm16 - XV.W(121124))))
                 Else
                     AI.A(IXO.A(Me), Global.A.UZA.A(miscLswHeight * Me.DZA))
                 End If
@@ -864,13 +864,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.COA.A(Me), Global.A.UZA.A(miscMswHeight))
                 If Me.QZA = XV.W(121132) Then
                     If Me.MZA = XV.W(121136) Then
-                        AI.A(BXO.A(Me), Global.A.UZA.A(OV.IA(miscMswHeight * Me.RZA, XV.W(121140))))
+                        AI.A(BXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscMswHeight * Me.RZA, XV.W(121140))))
                     Else
                         AI.A(BXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscMswHeight * Me.RZA), XV.W(121144))))
                     End If
                 ElseIf Me.MZA = XV.W(121148) Then
                     Dim dm16 As Integer = OV.DA(miscMswHeight * Me.RZA)
-                    AI.A(BXO.A(Me), Global.A.UZA.A(OV.IA(miscMswHeight * Me.RZA, dm16 - XV.W(121152))))
+                    AI.A(BXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscMswHeight * Me.RZA, dm16 - XV.W(121152))))
                 Else
                     AI.A(BXO.A(Me), Global.A.UZA.A(miscMswHeight * Me.RZA))
                 End If
@@ -885,13 +885,13 @@ Partial Public NotInheritable Class AM
                     If Me.MZA = XV.W(121172) Then
                         ' HOA is read back from its control, so it has to be written first.
                         ' The rate AOA also appears inside the dataWidthM16 blend.
-                        AI.A(AEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(HOA.A(Me))) * Me.AOA, XV.W(121176))))
+                        AI.A(AEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(HOA.A(Me))) * Me.AOA, XV.W(121176))))
                     Else
                         AI.A(AEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(HOA.A(Me))) * Me.AOA), XV.W(121180))))
                     End If
                 ElseIf Me.MZA = XV.W(121184) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(HOA.A(Me))) * Me.AOA)
-                    AI.A(AEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(HOA.A(Me))) * Me.AOA, dm16 - XV.W(121188))))
+                    AI.A(AEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(HOA.A(Me))) * Me.AOA, dm16 - XV.W(121188))))
                 Else
                     AI.A(AEO.A(Me), Global.A.UZA.A(YY.A(KY.A(HOA.A(Me))) * Me.AOA))
                 End If
@@ -901,13 +901,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.TOA.A(Me), Global.A.UZA.A(usedBGHtSrcPx - TCHT / XV.V(121192) - LabelSegment2))
                 If Me.QZA = XV.W(121200) Then
                     If Me.MZA = XV.W(121204) Then
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(121208))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(121208))))
                     Else
                         AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA), XV.W(121212))))
                     End If
                 ElseIf Me.MZA = XV.W(121216) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA)
-                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(121220))))
+                    AI.A(UHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(121220))))
                 Else
                     AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA))
                 End If
@@ -1027,7 +1027,7 @@ Partial Public NotInheritable Class AM
                 ' the ADQ check, the four subtotals and, under WIA, the row stamping and
                 ' saving, using whatever controls were written before the exception.
                 HZ.A(ex)
-                OV.QA(PV.A(214500), ex)
+                Utilities.LogError(PV.A(214500), ex)
                 Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(121556), KWJ.C)
                 TZ.A()
             End Try
@@ -1432,7 +1432,7 @@ Partial Public NotInheritable Class AM
                         If YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(122256) Then
                             AI.A(LEO.A(Me), CRA.A(XV.W(122264)))
                         Else
-                            AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), XV.W(122268))))
+                            AI.A(LEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), XV.W(122268))))
                         End If
                     ElseIf YY.A(KY.A(Global.A.EOA.A(Me))) = XV.V(122272) Then
                         AI.A(LEO.A(Me), CRA.A(XV.W(122280)))
@@ -1441,7 +1441,7 @@ Partial Public NotInheritable Class AM
                     End If
                 ElseIf Me.MZA = XV.W(122288) Then
                     Dim divBy16 As Integer = OV.DA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)))
-                    AI.A(LEO.A(Me), Global.A.UZA.A(OV.IA(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), divBy16 - XV.W(122292))))
+                    AI.A(LEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Global.A.JZA.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)), divBy16 - XV.W(122292))))
                 Else
                     AI.A(LEO.A(Me), JL.A(Global.A.XZA.A(KY.A(Global.A.EOA.A(Me)), lengthMinusBG)))
                 End If
@@ -1458,13 +1458,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.GOA.A(Me), Global.A.UZA.A(TCHT))
                 If Me.QZA = XV.W(122312) Then
                     If Me.MZA = XV.W(122316) Then
-                        AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(122320))))
+                        AI.A(FHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, XV.W(122320))))
                     Else
                         AI.A(FHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA), XV.W(122324))))
                     End If
                 ElseIf Me.MZA = XV.W(122328) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA)
-                    AI.A(FHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(122332))))
+                    AI.A(FHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA, dm16 - XV.W(122332))))
                 Else
                     AI.A(FHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.GOA.A(Me))) * Me.WOA))
                 End If
@@ -1473,13 +1473,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.UOA.A(Me), Global.A.UZA.A(tR))
                 If Me.QZA = XV.W(122340) Then
                     If Me.MZA = XV.W(122344) Then
-                        AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, XV.W(122348))))
+                        AI.A(SHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(tR * Me.VZA, XV.W(122348))))
                     Else
                         AI.A(SHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(tR * Me.VZA), XV.W(122352))))
                     End If
                 ElseIf Me.MZA = XV.W(122356) Then
                     Dim dm16 As Integer = OV.DA(tR * Me.VZA)
-                    AI.A(SHO.A(Me), Global.A.UZA.A(OV.IA(tR * Me.VZA, dm16 - XV.W(122360))))
+                    AI.A(SHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(tR * Me.VZA, dm16 - XV.W(122360))))
                 Else
                     AI.A(SHO.A(Me), Global.A.UZA.A(tR * Me.VZA))
                 End If
@@ -1488,13 +1488,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.ROA.A(Me), Global.A.UZA.A(gR))
                 If Me.QZA = XV.W(122368) Then
                     If Me.MZA = XV.W(122372) Then
-                        AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, XV.W(122376))))
+                        AI.A(HTO.A(Me), Global.A.UZA.A(Utilities.RoundUp(gR * Me.BZA, XV.W(122376))))
                     Else
                         AI.A(HTO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(gR * Me.BZA), XV.W(122380))))
                     End If
                 ElseIf Me.MZA = XV.W(122384) Then
                     Dim dm16 As Integer = OV.DA(gR * Me.BZA)
-                    AI.A(HTO.A(Me), Global.A.UZA.A(OV.IA(gR * Me.BZA, dm16 - XV.W(122388))))
+                    AI.A(HTO.A(Me), Global.A.UZA.A(Utilities.RoundUp(gR * Me.BZA, dm16 - XV.W(122388))))
                 Else
                     AI.A(HTO.A(Me), Global.A.UZA.A(gR * Me.BZA))
                 End If
@@ -1503,13 +1503,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.BOA.A(Me), Global.A.UZA.A(bR))
                 If Me.QZA = XV.W(122396) Then
                     If Me.MZA = XV.W(122400) Then
-                        AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, XV.W(122404))))
+                        AI.A(QHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bR * Me.UZA, XV.W(122404))))
                     Else
                         AI.A(QHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(bR * Me.UZA), XV.W(122408))))
                     End If
                 ElseIf Me.MZA = XV.W(122412) Then
                     Dim dm16 As Integer = OV.DA(bR * Me.UZA)
-                    AI.A(QHO.A(Me), Global.A.UZA.A(OV.IA(bR * Me.UZA, dm16 - XV.W(122416))))
+                    AI.A(QHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bR * Me.UZA, dm16 - XV.W(122416))))
                 Else
                     AI.A(QHO.A(Me), Global.A.UZA.A(bR * Me.UZA))
                 End If
@@ -1518,13 +1518,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.DOA.A(Me), Global.A.UZA.A(Y))
                 If Me.QZA = XV.W(122424) Then
                     If Me.MZA = XV.W(122428) Then
-                        AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, XV.W(122432))))
+                        AI.A(JHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Y * Me.GZA, XV.W(122432))))
                     Else
                         AI.A(JHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(Y * Me.GZA), XV.W(122436))))
                     End If
                 ElseIf Me.MZA = XV.W(122440) Then
                     Dim dm16 As Integer = OV.DA(Y * Me.GZA)
-                    AI.A(JHO.A(Me), Global.A.UZA.A(OV.IA(Y * Me.GZA, dm16 - XV.W(122444))))
+                    AI.A(JHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(Y * Me.GZA, dm16 - XV.W(122444))))
                 Else
                     AI.A(JHO.A(Me), Global.A.UZA.A(Y * Me.GZA))
                 End If
@@ -1533,13 +1533,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.KOA.A(Me), Global.A.UZA.A(M))
                 If Me.QZA = XV.W(122452) Then
                     If Me.MZA = XV.W(122456) Then
-                        AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, XV.W(122460))))
+                        AI.A(GHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(M * Me.TZA, XV.W(122460))))
                     Else
                         AI.A(GHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(M * Me.TZA), XV.W(122464))))
                     End If
                 ElseIf Me.MZA = XV.W(122468) Then
                     Dim dm16 As Integer = OV.DA(M * Me.TZA)
-                    AI.A(GHO.A(Me), Global.A.UZA.A(OV.IA(M * Me.TZA, dm16 - XV.W(122472))))
+                    AI.A(GHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(M * Me.TZA, dm16 - XV.W(122472))))
                 Else
                     AI.A(GHO.A(Me), Global.A.UZA.A(M * Me.TZA))
                 End If
@@ -1548,13 +1548,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.YOA.A(Me), Global.A.UZA.A(C))
                 If Me.QZA = XV.W(122480) Then
                     If Me.MZA = XV.W(122484) Then
-                        AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, XV.W(122488))))
+                        AI.A(WEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(C * Me.HZA, XV.W(122488))))
                     Else
                         AI.A(WEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(C * Me.HZA), XV.W(122492))))
                     End If
                 ElseIf Me.MZA = XV.W(122496) Then
                     Dim dm16 As Integer = OV.DA(C * Me.HZA)
-                    AI.A(WEO.A(Me), Global.A.UZA.A(OV.IA(C * Me.HZA, dm16 - XV.W(122500))))
+                    AI.A(WEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(C * Me.HZA, dm16 - XV.W(122500))))
                 Else
                     AI.A(WEO.A(Me), Global.A.UZA.A(C * Me.HZA))
                 End If
@@ -1563,13 +1563,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.JOA.A(Me), Global.A.UZA.A(metersLength))
                 If Me.QZA = XV.W(122508) Then
                     If Me.MZA = XV.W(122512) Then
-                        AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, XV.W(122516))))
+                        AI.A(NEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(metersLength * Me.EZA, XV.W(122516))))
                     Else
                         AI.A(NEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(metersLength * Me.EZA), XV.W(122520))))
                     End If
                 ElseIf Me.MZA = XV.W(122524) Then
                     Dim dm16 As Integer = OV.DA(metersLength * Me.EZA)
-                    AI.A(NEO.A(Me), Global.A.UZA.A(OV.IA(metersLength * Me.EZA, dm16 - XV.W(122528))))
+                    AI.A(NEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(metersLength * Me.EZA, dm16 - XV.W(122528))))
                 Else
                     AI.A(NEO.A(Me), Global.A.UZA.A(metersLength * Me.EZA))
                 End If
@@ -1578,13 +1578,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.FOA.A(Me), Global.A.UZA.A(centimetersLength))
                 If Me.QZA = XV.W(122536) Then
                     If Me.MZA = XV.W(122540) Then
-                        AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, XV.W(122544))))
+                        AI.A(DEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(centimetersLength * Me.PZA, XV.W(122544))))
                     Else
                         AI.A(DEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(centimetersLength * Me.PZA), XV.W(122548))))
                     End If
                 ElseIf Me.MZA = XV.W(122552) Then
                     Dim dm16 As Integer = OV.DA(centimetersLength * Me.PZA)
-                    AI.A(DEO.A(Me), Global.A.UZA.A(OV.IA(centimetersLength * Me.PZA, dm16 - XV.W(122556))))
+                    AI.A(DEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(centimetersLength * Me.PZA, dm16 - XV.W(122556))))
                 Else
                     AI.A(DEO.A(Me), Global.A.UZA.A(centimetersLength * Me.PZA))
                 End If
@@ -1593,13 +1593,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.IOA.A(Me), Global.A.UZA.A(millimetersLength))
                 If Me.QZA = XV.W(122564) Then
                     If Me.MZA = XV.W(122568) Then
-                        AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, XV.W(122572))))
+                        AI.A(GEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(millimetersLength * Me.XZA, XV.W(122572))))
                     Else
                         AI.A(GEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(millimetersLength * Me.XZA), XV.W(122576))))
                     End If
                 ElseIf Me.MZA = XV.W(122580) Then
                     Dim dm16 As Integer = OV.DA(millimetersLength * Me.XZA)
-                    AI.A(GEO.A(Me), Global.A.UZA.A(OV.IA(millimetersLength * Me.XZA, dm16 - XV.W(122584))))
+                    AI.A(GEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(millimetersLength * Me.XZA, dm16 - XV.W(122584))))
                 Else
                     AI.A(GEO.A(Me), Global.A.UZA.A(millimetersLength * Me.XZA))
                 End If
@@ -1608,13 +1608,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.NOA.A(Me), Global.A.UZA.A(inchLength))
                 If Me.QZA = XV.W(122592) Then
                     If Me.MZA = XV.W(122596) Then
-                        AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, XV.W(122600))))
+                        AI.A(PEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(inchLength * Me.ZZA, XV.W(122600))))
                     Else
                         AI.A(PEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(inchLength * Me.ZZA), XV.W(122604))))
                     End If
                 ElseIf Me.MZA = XV.W(122608) Then
                     Dim dm16 As Integer = OV.DA(inchLength * Me.ZZA)
-                    AI.A(PEO.A(Me), Global.A.UZA.A(OV.IA(inchLength * Me.ZZA, dm16 - XV.W(122612))))
+                    AI.A(PEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(inchLength * Me.ZZA, dm16 - XV.W(122612))))
                 Else
                     AI.A(PEO.A(Me), Global.A.UZA.A(inchLength * Me.ZZA))
                 End If
@@ -1623,13 +1623,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.LOA.A(Me), Global.A.UZA.A(ytHeight))
                 If Me.QZA = XV.W(122620) Then
                     If Me.MZA = XV.W(122624) Then
-                        AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, XV.W(122628))))
+                        AI.A(JPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(ytHeight * Me.OZA, XV.W(122628))))
                     Else
                         AI.A(JPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(ytHeight * Me.OZA), XV.W(122632))))
                     End If
                 ElseIf Me.MZA = XV.W(122636) Then
                     Dim dm16 As Integer = OV.DA(ytHeight * Me.OZA)
-                    AI.A(JPO.A(Me), Global.A.UZA.A(OV.IA(ytHeight * Me.OZA, dm16 - XV.W(122640))))
+                    AI.A(JPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(ytHeight * Me.OZA, dm16 - XV.W(122640))))
                 Else
                     AI.A(JPO.A(Me), Global.A.UZA.A(ytHeight * Me.OZA))
                 End If
@@ -1638,13 +1638,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.OOA.A(Me), Global.A.UZA.A(stnHeight))
                 If Me.QZA = XV.W(122648) Then
                     If Me.MZA = XV.W(122652) Then
-                        AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, XV.W(122656))))
+                        AI.A(DPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(stnHeight * Me.LZA, XV.W(122656))))
                     Else
                         AI.A(DPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(stnHeight * Me.LZA), XV.W(122660))))
                     End If
                 ElseIf Me.MZA = XV.W(122664) Then
                     Dim dm16 As Integer = OV.DA(stnHeight * Me.LZA)
-                    AI.A(DPO.A(Me), Global.A.UZA.A(OV.IA(stnHeight * Me.LZA, dm16 - XV.W(122668))))
+                    AI.A(DPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(stnHeight * Me.LZA, dm16 - XV.W(122668))))
                 Else
                     AI.A(DPO.A(Me), Global.A.UZA.A(stnHeight * Me.LZA))
                 End If
@@ -1653,13 +1653,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.ZOA.A(Me), Global.A.UZA.A(sodaHeight))
                 If Me.QZA = XV.W(122676) Then
                     If Me.MZA = XV.W(122680) Then
-                        AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, XV.W(122684))))
+                        AI.A(UPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(sodaHeight * Me.NZA, XV.W(122684))))
                     Else
                         AI.A(UPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(sodaHeight * Me.NZA), XV.W(122688))))
                     End If
                 ElseIf Me.MZA = XV.W(122692) Then
                     Dim dm16 As Integer = OV.DA(sodaHeight * Me.NZA)
-                    AI.A(UPO.A(Me), Global.A.UZA.A(OV.IA(sodaHeight * Me.NZA, dm16 - XV.W(122696))))
+                    AI.A(UPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(sodaHeight * Me.NZA, dm16 - XV.W(122696))))
                 Else
                     AI.A(UPO.A(Me), Global.A.UZA.A(sodaHeight * Me.NZA))
                 End If
@@ -1668,13 +1668,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.VOA.A(Me), Global.A.UZA.A(miscTubHeight))
                 If Me.QZA = XV.W(122704) Then
                     If Me.MZA = XV.W(122708) Then
-                        AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, XV.W(122712))))
+                        AI.A(HPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscTubHeight * Me.IZA, XV.W(122712))))
                     Else
                         AI.A(HPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscTubHeight * Me.IZA), XV.W(122716))))
                     End If
                 ElseIf Me.MZA = XV.W(122720) Then
                     Dim dm16 As Integer = OV.DA(miscTubHeight * Me.IZA)
-                    AI.A(HPO.A(Me), Global.A.UZA.A(OV.IA(miscTubHeight * Me.IZA, dm16 - XV.W(122724))))
+                    AI.A(HPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscTubHeight * Me.IZA, dm16 - XV.W(122724))))
                 Else
                     AI.A(HPO.A(Me), Global.A.UZA.A(miscTubHeight * Me.IZA))
                 End If
@@ -1683,13 +1683,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.MOA.A(Me), Global.A.UZA.A(skinniesHeight))
                 If Me.QZA = XV.W(122732) Then
                     If Me.MZA = XV.W(122736) Then
-                        AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, XV.W(122740))))
+                        AI.A(XPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(skinniesHeight * Me.FZA, XV.W(122740))))
                     Else
                         AI.A(XPO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(skinniesHeight * Me.FZA), XV.W(122744))))
                     End If
                 ElseIf Me.MZA = XV.W(122748) Then
                     Dim dm16 As Integer = OV.DA(skinniesHeight * Me.FZA)
-                    AI.A(XPO.A(Me), Global.A.UZA.A(OV.IA(skinniesHeight * Me.FZA, dm16 - XV.W(122752))))
+                    AI.A(XPO.A(Me), Global.A.UZA.A(Utilities.RoundUp(skinniesHeight * Me.FZA, dm16 - XV.W(122752))))
                 Else
                     AI.A(XPO.A(Me), Global.A.UZA.A(skinniesHeight * Me.FZA))
                 End If
@@ -1698,13 +1698,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.QOA.A(Me), Global.A.UZA.A(truckHeight))
                 If Me.QZA = XV.W(122760) Then
                     If Me.MZA = XV.W(122764) Then
-                        AI.A(WXO.A(Me), Global.A.UZA.A(OV.IA(truckHeight * Me.JZA, XV.W(122768))))
+                        AI.A(WXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(truckHeight * Me.JZA, XV.W(122768))))
                     Else
                         AI.A(WXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(truckHeight * Me.JZA), XV.W(122772))))
                     End If
                 ElseIf Me.MZA = XV.W(122776) Then
                     Dim dm16 As Integer = OV.DA(truckHeight * Me.JZA)
-                    AI.A(WXO.A(Me), Global.A.UZA.A(OV.IA(truckHeight * Me.JZA, dm16 - XV.W(122780))))
+                    AI.A(WXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(truckHeight * Me.JZA, dm16 - XV.W(122780))))
                 Else
                     AI.A(WXO.A(Me), Global.A.UZA.A(truckHeight * Me.JZA))
                 End If
@@ -1713,13 +1713,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.SOA.A(Me), Global.A.UZA.A(bowlingHeight))
                 If Me.QZA = XV.W(122788) Then
                     If Me.MZA = XV.W(122792) Then
-                        AI.A(MXO.A(Me), Global.A.UZA.A(OV.IA(bowlingHeight * Me.YZA, XV.W(122796))))
+                        AI.A(MXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bowlingHeight * Me.YZA, XV.W(122796))))
                     Else
                         AI.A(MXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(bowlingHeight * Me.YZA), XV.W(122800))))
                     End If
                 ElseIf Me.MZA = XV.W(122804) Then
                     Dim dm16 As Integer = OV.DA(bowlingHeight * Me.YZA)
-                    AI.A(MXO.A(Me), Global.A.UZA.A(OV.IA(bowlingHeight * Me.YZA, dm16 - XV.W(122808))))
+                    AI.A(MXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(bowlingHeight * Me.YZA, dm16 - XV.W(122808))))
                 Else
                     AI.A(MXO.A(Me), Global.A.UZA.A(bowlingHeight * Me.YZA))
                 End If
@@ -1728,13 +1728,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.WOA.A(Me), Global.A.UZA.A(miscBswHeight))
                 If Me.QZA = XV.W(122816) Then
                     If Me.MZA = XV.W(122820) Then
-                        AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, XV.W(122824))))
+                        AI.A(OXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscBswHeight * Me.KZA, XV.W(122824))))
                     Else
                         AI.A(OXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscBswHeight * Me.KZA), XV.W(122828))))
                     End If
                 ElseIf Me.MZA = XV.W(122832) Then
                     Dim dm16 As Integer = OV.DA(miscBswHeight * Me.KZA)
-                    AI.A(OXO.A(Me), Global.A.UZA.A(OV.IA(miscBswHeight * Me.KZA, dm16 - XV.W(122836))))
+                    AI.A(OXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscBswHeight * Me.KZA, dm16 - XV.W(122836))))
                 Else
                     AI.A(OXO.A(Me), Global.A.UZA.A(miscBswHeight * Me.KZA))
                 End If
@@ -1743,13 +1743,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.AOA.A(Me), Global.A.UZA.A(miscLswHeight))
                 If Me.QZA = XV.W(122844) Then
                     If Me.MZA = XV.W(122848) Then
-                        AI.A(IXO.A(Me), Global.A.UZA.A(OV.IA(miscLswHeight * Me.DZA, XV.W(122852))))
+                        AI.A(IXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscLswHeight * Me.DZA, XV.W(122852))))
                     Else
                         AI.A(IXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscLswHeight * Me.DZA), XV.W(122856))))
                     End If
                 ElseIf Me.MZA = XV.W(122860) Then
                     Dim dm16 As Integer = OV.DA(miscLswHeight * Me.DZA)
-                    AI.A(IXO.A(Me), Global.A.UZA.A(OV.IA(miscLswHeight * Me.DZA, dm16 - XV.W(122864))))
+                    AI.A(IXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscLswHeight * Me.DZA, dm16 - XV.W(122864))))
                 Else
                     AI.A(IXO.A(Me), Global.A.UZA.A(miscLswHeight * Me.DZA))
                 End If
@@ -1758,13 +1758,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.COA.A(Me), Global.A.UZA.A(miscMswHeight))
                 If Me.QZA = XV.W(122872) Then
                     If Me.MZA = XV.W(122876) Then
-                        AI.A(BXO.A(Me), Global.A.UZA.A(OV.IA(miscMswHeight * Me.RZA, XV.W(122880))))
+                        AI.A(BXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscMswHeight * Me.RZA, XV.W(122880))))
                     Else
                         AI.A(BXO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(miscMswHeight * Me.RZA), XV.W(122884))))
                     End If
                 ElseIf Me.MZA = XV.W(122888) Then
                     Dim dm16 As Integer = OV.DA(miscMswHeight * Me.RZA)
-                    AI.A(BXO.A(Me), Global.A.UZA.A(OV.IA(miscMswHeight * Me.RZA, dm16 - XV.W(122892))))
+                    AI.A(BXO.A(Me), Global.A.UZA.A(Utilities.RoundUp(miscMswHeight * Me.RZA, dm16 - XV.W(122892))))
                 Else
                     AI.A(BXO.A(Me), Global.A.UZA.A(miscMswHeight * Me.RZA))
                 End If
@@ -1785,13 +1785,13 @@ Partial Public NotInheritable Class AM
                 AI.A(HOA.A(Me), JL.A(VL.A(headerRounded)))
                 If Me.QZA = XV.W(122936) Then
                     If Me.MZA = XV.W(122940) Then
-                        AI.A(AEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(HOA.A(Me))) * Me.AOA, XV.W(122944))))
+                        AI.A(AEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(HOA.A(Me))) * Me.AOA, XV.W(122944))))
                     Else
                         AI.A(AEO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(HOA.A(Me))) * Me.AOA), XV.W(122948))))
                     End If
                 ElseIf Me.MZA = XV.W(122952) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(HOA.A(Me))) * Me.AOA)
-                    AI.A(AEO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(HOA.A(Me))) * Me.AOA, dm16 - XV.W(122956))))
+                    AI.A(AEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(HOA.A(Me))) * Me.AOA, dm16 - XV.W(122956))))
                 Else
                     AI.A(AEO.A(Me), Global.A.UZA.A(YY.A(KY.A(HOA.A(Me))) * Me.AOA))
                 End If
@@ -1810,13 +1810,13 @@ Partial Public NotInheritable Class AM
                 AI.A(Global.A.TOA.A(Me), JL.A(VL.A(labelRounded)))
                 If Me.QZA = XV.W(122996) Then
                     If Me.MZA = XV.W(123000) Then
-                        AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(123004))))
+                        AI.A(UHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(123004))))
                     Else
                         AI.A(UHO.A(Me), Global.A.UZA.A(OV.SA(New Decimal(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA), XV.W(123008))))
                     End If
                 ElseIf Me.MZA = XV.W(123012) Then
                     Dim dm16 As Integer = OV.DA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA)
-                    AI.A(UHO.A(Me), Global.A.UZA.A(OV.IA(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(123016))))
+                    AI.A(UHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, dm16 - XV.W(123016))))
                 Else
                     AI.A(UHO.A(Me), Global.A.UZA.A(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA))
                 End If
@@ -1946,7 +1946,7 @@ Partial Public NotInheritable Class AM
                 ' subtotals and the stamping section, so a partly written sheet can still be
                 ' stamped and saved.
                 HZ.A(ex)
-                OV.QA(PV.A(214776), ex)
+                Utilities.LogError(PV.A(214776), ex)
                 Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(123424), KWJ.C)
                 TZ.A()
             End Try
@@ -2082,7 +2082,7 @@ Partial Public NotInheritable Class AM
                     ' A failure in the expiry scan is reported, and then the method goes on to
                     ' the stamping under FWM.A.
                     HZ.A(ex)
-                    OV.QA(PV.A(215347), ex)
+                    Utilities.LogError(PV.A(215347), ex)
                     Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(215434), PO.A(ex)), XV.W(123620), KWJ.C)
                     TZ.A()
                 End Try
@@ -2229,7 +2229,7 @@ Partial Public NotInheritable Class AM
                     ' First save, covering the rows changed by the fixed-range pass. A failure
                     ' here goes to the outer Catch, which returns before the per-box pass and
                     ' the KMA step.
-                    Dim savedRows As Integer = Global.A.XVA.A(Me).O(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                    Dim savedRows As Integer = Global.A.XVA.A(Me).Update(Global.A.EVA.A(Global.A.PVA.A(Me)))
                     ' The per-box pass runs only when the row count less a constant reaches a
                     ' constant. warnList and alertList are passed to Global.A.DZA.A before being
                     ' refilled.
@@ -2371,16 +2371,16 @@ Partial Public NotInheritable Class AM
                         ' or delete affects no rows. Both Catch blocks return, which skips the
                         ' KMA step.
                         Try
-                            Dim updatedRows As Integer = Global.A.XVA.A(Me).O(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                            Dim updatedRows As Integer = Global.A.XVA.A(Me).Update(Global.A.EVA.A(Global.A.PVA.A(Me)))
                         Catch ex As DBConcurrencyException
                             HZ.A(ex)
-                            OV.QA(PV.A(19183), ex)
+                            Utilities.LogError(PV.A(19183), ex)
                             Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216187), PO.A(ex)), XV.W(124004), KWJ.C)
                             TZ.A()
                             Return
                         Catch ex As Exception
                             HZ.A(ex)
-                            OV.QA(PV.A(19667), ex)
+                            Utilities.LogError(PV.A(19667), ex)
                             Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(19768), PO.A(ex)), XV.W(124008), KWJ.C)
                             TZ.A()
                             Return
@@ -2389,7 +2389,7 @@ Partial Public NotInheritable Class AM
 
                 Catch ex As Exception
                     HZ.A(ex)
-                    OV.QA(PV.A(216497), ex)
+                    Utilities.LogError(PV.A(216497), ex)
                     Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216594), UAA.A(ex)), XV.W(124012), KWJ.C)
                     TZ.A()
                     Return
@@ -2400,7 +2400,7 @@ Partial Public NotInheritable Class AM
         ' This is reached only when no Return or Exit Sub fired above. A failure caught in the
         ' calculation branches or in the expiry scan still gets here.
         If KMA Then
-            QLN.A(LO.A(), Me, PV.A(216721))
+            Utilities.ShowHelp(LO.A(), Me, PV.A(216721))
         End If
 
     End Sub

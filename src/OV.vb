@@ -39,4 +39,27 @@ Friend Module OV
         window.Refresh()
     End Sub
 
+    ''' <summary>Rounds a Decimal to the given number of decimal places (Math.Round).</summary>
+    Friend Function SA(ByVal value As Decimal, ByVal digits As Integer) As Decimal
+        Return Math.Round(value, digits)
+    End Function
+
+    ''' <summary>
+    ''' The decimal place of the first significant digit of a number: 0 for 1 to 9.99, 1 for 0.1 to
+    ''' 0.99, -1 for 10 to 99.9, and 0 for zero. Rounding to this place less a constant keeps that
+    ''' many significant digits whatever the size of the number.
+    ''' </summary>
+    Friend Function DA(ByVal value As Double) As Integer
+        If value = 0 Then Return 0
+        Return -CInt(Math.Floor(Math.Log10(Math.Abs(value))))
+    End Function
+
+    ''' <summary>
+    ''' The share a percentage text stands for: 60 gives 0.6 (Val, so a text that is no number
+    ''' gives 0). The nicotine base's density is blended from its PG and VG shares with it.
+    ''' </summary>
+    Friend Function NA(ByVal text As String) As Double
+        Return Conversion.Val(text) / 100
+    End Function
+
 End Module
