@@ -6,7 +6,7 @@ Partial Public NotInheritable Class AM
     ''' value the handler does nothing. Every handler of this shape keeps the same order: QYZ first,
     ''' then PFW.
     ''' </summary>
-    Private Sub MGA(sender As Object, e As EventArgs)
+    Private Sub MGA(sender As Object, e As EventArgs) Handles flav16Check.MouseEnter
         If Me.PLA = Global.A.XV.W(128996) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228282))
             Global.A.PFW.A(UJV.A(Me), JBO.A(Me), Global.A.PV.A(224022))
@@ -17,7 +17,7 @@ Partial Public NotInheritable Class AM
     ''' Exactly one INN call runs per event, always with DCO and CK. WIA and then UO only choose how
     ''' the second argument is built.
     ''' </summary>
-    Private Sub VGA(sender As Object, e As EventArgs)
+    Private Sub VGA(sender As Object, e As EventArgs) Handles flav16Name.MouseEnter
         If Me.PLA = Global.A.XV.W(129000) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228325))
             Global.A.PFW.A(UJV.A(Me), Global.A.CK.A(Me), Global.A.PV.A(228358))
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class AM
     ''' FNA is assigned before the test, so it holds this value whichever way TCQ decides. XQM on KK
     ''' then receives one of two values.
     ''' </summary>
-    Private Sub ZGA(sender As Object, e As EventArgs)
+    Private Sub ZGA(sender As Object, e As EventArgs) Handles flav16Name.TextChanged
         FNA = Global.A.XV.W(129012)
         If (TCQ.A(Global.A.XRA.A(sender, Nothing, Global.A.PV.A(224430), BSJ.C(Global.A.XV.W(129016)), Nothing, Nothing, XSJ.C), Global.A.XV.W(129020), Global.A.XV.W(129024))) Then
             XQM.A(Global.A.KK.A(Me), Global.A.XV.W(129028))
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class AM
     ''' the DY comparison of its XON form, and the char being neither of the two excluded codes. A
     ''' key that fails any test is left untouched by this handler.
     ''' </summary>
-    Private Sub OGA(sender As Object, e As KeyPressEventArgs)
+    Private Sub OGA(sender As Object, e As KeyPressEventArgs) Handles flav16Pct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129036)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129040)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129044))) Then
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class AM
     ''' The three checks run in order, and each one reads the field text again. A later check
     ''' therefore sees whatever an earlier one wrote, so reordering them changes the result.
     ''' </summary>
-    Private Sub LGA(sender As Object, e As EventArgs)
+    Private Sub LGA(sender As Object, e As EventArgs) Handles flav16Pct.TextChanged
         If Not (RVM.A(Global.A.TY.A(GCZ.A(Me)))) Then
             Global.A.YMW.A(GCZ.A(Me), Global.A.PV.A(7985))
         End If
@@ -81,18 +81,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NGA(sender As Object, e As EventArgs)
+    Private Sub NGA(sender As Object, e As EventArgs) Handles flav16Pct.MouseEnter
         If Me.PLA = Global.A.XV.W(129064) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228471))
             Global.A.PFW.A(UJV.A(Me), GCZ.A(Me), Global.A.PV.A(228510))
         End If
     End Sub
 
-    Private Sub IGA(sender As Object, e As EventArgs)
+    Private Sub IGA(sender As Object, e As EventArgs) Handles flav16Pct.ModifiedChanged
         FNA = Global.A.XV.W(129068)
     End Sub
 
-    Private Sub FGA(sender As Object, e As KeyPressEventArgs)
+    Private Sub FGA(sender As Object, e As KeyPressEventArgs) Handles flav16PGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129072)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129076)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129080))) Then
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class AM
     ''' A CLW result of zero writes a default into LBO, the partner field, and not into IBO. QB of
     ''' JBO picks which default. Both inner steps are skipped when OKQ holds for IBO's text.
     ''' </summary>
-    Private Sub JGA(sender As Object, e As EventArgs)
+    Private Sub JGA(sender As Object, e As EventArgs) Handles flav16PGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(IBO.A(Me)))) Then
             Global.A.YMW.A(IBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub YGA(sender As Object, e As EventArgs)
+    Private Sub YGA(sender As Object, e As EventArgs) Handles flav16PGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129104) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228644))
             Global.A.PFW.A(UJV.A(Me), IBO.A(Me), Global.A.PV.A(228697))
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class AM
     ''' When DY returns zero for IBO's text against String.Empty, the handler ends without touching
     ''' FNA or either field.
     ''' </summary>
-    Private Sub KGA(sender As Object, e As EventArgs)
+    Private Sub KGA(sender As Object, e As EventArgs) Handles flav16PGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(IBO.A(Me)), String.Empty, Global.A.XV.W(129108)) <> 0 Then
             If RVM.A(Global.A.TY.A(IBO.A(Me))) Then
                 ' A CLW result of zero writes nothing, but FNA is still set below as long as the
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub DGA(sender As Object, e As KeyPressEventArgs)
+    Private Sub DGA(sender As Object, e As KeyPressEventArgs) Handles flav16VGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129128)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129132)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129136))) Then
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub BGA(sender As Object, e As EventArgs)
+    Private Sub BGA(sender As Object, e As EventArgs) Handles flav16VGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(LBO.A(Me)))) Then
             Global.A.YMW.A(LBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub RGA(sender As Object, e As EventArgs)
+    Private Sub RGA(sender As Object, e As EventArgs) Handles flav16VGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129160) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228798))
             Global.A.PFW.A(UJV.A(Me), LBO.A(Me), Global.A.PV.A(228851))
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class AM
     ''' Here FNA is set only when RVM accepts LBO's text. In the KGA handler, by contrast, FNA is
     ''' set whenever the outer DY test passes.
     ''' </summary>
-    Private Sub UGA(sender As Object, e As EventArgs)
+    Private Sub UGA(sender As Object, e As EventArgs) Handles flav16VGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(LBO.A(Me)), String.Empty, Global.A.XV.W(129164)) <> 0 Then
             If RVM.A(Global.A.TY.A(LBO.A(Me))) Then
                 If Global.A.CLW.A(Global.A.TY.A(LBO.A(Me))) <> 0 Then
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class AM
     ''' would run last and its values would stand. A NNN result matching neither test leaves BBO and
     ''' KBO as they are, and FNA is still set on every run.
     ''' </summary>
-    Private Sub GGA(sender As Object, e As EventArgs)
+    Private Sub GGA(sender As Object, e As EventArgs) Handles flav17Check.CheckedChanged
         If NNN.A(UBO.A(Me)) = Global.A.XV.W(129184) Then
             Global.A.YMW.A(BBO.A(Me), Global.A.PV.A(7985))
             Global.A.XP.A(BBO.A(Me), Global.A.XV.W(129188))
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class AM
         FNA = Global.A.XV.W(129204)
     End Sub
 
-    Private Sub TGA(sender As Object, e As EventArgs)
+    Private Sub TGA(sender As Object, e As EventArgs) Handles flav17Check.MouseEnter
         If Me.PLA = Global.A.XV.W(129208) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228952))
             Global.A.PFW.A(UJV.A(Me), UBO.A(Me), Global.A.PV.A(224022))
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same flow as VGA, with XY as the field passed to PFW and INN.
     ''' </summary>
-    Private Sub HGA(sender As Object, e As EventArgs)
+    Private Sub HGA(sender As Object, e As EventArgs) Handles flav17Name.MouseEnter
         If Me.PLA = Global.A.XV.W(129212) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(228995))
             Global.A.PFW.A(UJV.A(Me), Global.A.XY.A(Me), Global.A.PV.A(229028))
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same flow as ZGA: FNA is set first, then XQM on KK gets one of two values.
     ''' </summary>
-    Private Sub EGA(sender As Object, e As EventArgs)
+    Private Sub EGA(sender As Object, e As EventArgs) Handles flav17Name.TextChanged
         FNA = Global.A.XV.W(129224)
         If (TCQ.A(Global.A.XRA.A(sender, Nothing, Global.A.PV.A(224430), BSJ.C(Global.A.XV.W(129228)), Nothing, Nothing, XSJ.C), Global.A.XV.W(129232), Global.A.XV.W(129236))) Then
             XQM.A(Global.A.KK.A(Me), Global.A.XV.W(129240))
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub PGA(sender As Object, e As KeyPressEventArgs)
+    Private Sub PGA(sender As Object, e As KeyPressEventArgs) Handles flav17Pct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129248)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129252)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129256))) Then
@@ -287,7 +287,7 @@ Partial Public NotInheritable Class AM
     ''' Same ordered checks as LGA, applied to UCZ. Each check reads the text again after any
     ''' earlier write.
     ''' </summary>
-    Private Sub XGA(sender As Object, e As EventArgs)
+    Private Sub XGA(sender As Object, e As EventArgs) Handles flav17Pct.TextChanged
         If Not (RVM.A(Global.A.TY.A(UCZ.A(Me)))) Then
             Global.A.YMW.A(UCZ.A(Me), Global.A.PV.A(7985))
         End If
@@ -299,18 +299,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub CTA(sender As Object, e As EventArgs)
+    Private Sub CTA(sender As Object, e As EventArgs) Handles flav17Pct.MouseEnter
         If Me.PLA = Global.A.XV.W(129276) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229141))
             Global.A.PFW.A(UJV.A(Me), UCZ.A(Me), Global.A.PV.A(229180))
         End If
     End Sub
 
-    Private Sub ATA(sender As Object, e As EventArgs)
+    Private Sub ATA(sender As Object, e As EventArgs) Handles flav17Pct.ModifiedChanged
         FNA = Global.A.XV.W(129280)
     End Sub
 
-    Private Sub WTA(sender As Object, e As KeyPressEventArgs)
+    Private Sub WTA(sender As Object, e As KeyPressEventArgs) Handles flav17PGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129284)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129288)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129292))) Then
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class AM
     ''' Mirrors JGA for the BBO/KBO pair, with UBO as the QB switch. A CLW result of zero defaults
     ''' KBO, not BBO.
     ''' </summary>
-    Private Sub STA(sender As Object, e As EventArgs)
+    Private Sub STA(sender As Object, e As EventArgs) Handles flav17PGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(BBO.A(Me)))) Then
             Global.A.YMW.A(BBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub QTA(sender As Object, e As EventArgs)
+    Private Sub QTA(sender As Object, e As EventArgs) Handles flav17PGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129316) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229314))
             Global.A.PFW.A(UJV.A(Me), BBO.A(Me), Global.A.PV.A(229367))
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Mirrors KGA: FNA is set whenever the outer DY test passes, even if RVM rejects the text.
     ''' </summary>
-    Private Sub MTA(sender As Object, e As EventArgs)
+    Private Sub MTA(sender As Object, e As EventArgs) Handles flav17PGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(BBO.A(Me)), String.Empty, Global.A.XV.W(129320)) <> 0 Then
             If RVM.A(Global.A.TY.A(BBO.A(Me))) Then
                 If Global.A.CLW.A(Global.A.TY.A(BBO.A(Me))) <> 0 Then
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub VTA(sender As Object, e As KeyPressEventArgs)
+    Private Sub VTA(sender As Object, e As KeyPressEventArgs) Handles flav17VGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129340)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129344)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129348))) Then
@@ -382,7 +382,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Mirrors BGA: a CLW result of zero on KBO writes the default into BBO.
     ''' </summary>
-    Private Sub ZTA(sender As Object, e As EventArgs)
+    Private Sub ZTA(sender As Object, e As EventArgs) Handles flav17VGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(KBO.A(Me)))) Then
             Global.A.YMW.A(KBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub OTA(sender As Object, e As EventArgs)
+    Private Sub OTA(sender As Object, e As EventArgs) Handles flav17VGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129372) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229468))
             Global.A.PFW.A(UJV.A(Me), KBO.A(Me), Global.A.PV.A(229521))
@@ -410,7 +410,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Mirrors UGA: FNA is set only when RVM accepts KBO's text.
     ''' </summary>
-    Private Sub LTA(sender As Object, e As EventArgs)
+    Private Sub LTA(sender As Object, e As EventArgs) Handles flav17VGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(KBO.A(Me)), String.Empty, Global.A.XV.W(129376)) <> 0 Then
             If RVM.A(Global.A.TY.A(KBO.A(Me))) Then
                 If Global.A.CLW.A(Global.A.TY.A(KBO.A(Me))) <> 0 Then
@@ -429,7 +429,7 @@ Partial Public NotInheritable Class AM
     ''' Same two separate tests as GGA, applied to the EBO/TBO pair and keyed on XBO. If both
     ''' matched, the zero block's values would stand.
     ''' </summary>
-    Private Sub NTA(sender As Object, e As EventArgs)
+    Private Sub NTA(sender As Object, e As EventArgs) Handles flav18Check.CheckedChanged
         If NNN.A(XBO.A(Me)) = Global.A.XV.W(129396) Then
             Global.A.YMW.A(EBO.A(Me), Global.A.PV.A(7985))
             Global.A.XP.A(EBO.A(Me), Global.A.XV.W(129400))
@@ -445,7 +445,7 @@ Partial Public NotInheritable Class AM
         FNA = Global.A.XV.W(129416)
     End Sub
 
-    Private Sub ITA(sender As Object, e As EventArgs)
+    Private Sub ITA(sender As Object, e As EventArgs) Handles flav18Check.MouseEnter
         If Me.PLA = Global.A.XV.W(129420) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229622))
             Global.A.PFW.A(UJV.A(Me), XBO.A(Me), Global.A.PV.A(224022))
@@ -455,7 +455,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same flow as VGA, with PY as the field.
     ''' </summary>
-    Private Sub FTA(sender As Object, e As EventArgs)
+    Private Sub FTA(sender As Object, e As EventArgs) Handles flav18Name.MouseEnter
         If Me.PLA = Global.A.XV.W(129424) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229665))
             Global.A.PFW.A(UJV.A(Me), Global.A.PY.A(Me), Global.A.PV.A(229698))
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub JTA(sender As Object, e As EventArgs)
+    Private Sub JTA(sender As Object, e As EventArgs) Handles flav18Name.TextChanged
         FNA = Global.A.XV.W(129436)
         If (TCQ.A(Global.A.XRA.A(sender, Nothing, Global.A.PV.A(224430), BSJ.C(Global.A.XV.W(129440)), Nothing, Nothing, XSJ.C), Global.A.XV.W(129444), Global.A.XV.W(129448))) Then
             XQM.A(Global.A.KK.A(Me), Global.A.XV.W(129452))
@@ -480,7 +480,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub YTA(sender As Object, e As KeyPressEventArgs)
+    Private Sub YTA(sender As Object, e As KeyPressEventArgs) Handles flav18Pct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129460)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129464)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129468))) Then
@@ -493,7 +493,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same ordered checks as LGA, applied to RCZ.
     ''' </summary>
-    Private Sub KTA(sender As Object, e As EventArgs)
+    Private Sub KTA(sender As Object, e As EventArgs) Handles flav18Pct.TextChanged
         If Not (RVM.A(Global.A.TY.A(RCZ.A(Me)))) Then
             Global.A.YMW.A(RCZ.A(Me), Global.A.PV.A(7985))
         End If
@@ -505,18 +505,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub DTA(sender As Object, e As EventArgs)
+    Private Sub DTA(sender As Object, e As EventArgs) Handles flav18Pct.MouseEnter
         If Me.PLA = Global.A.XV.W(129488) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229811))
             Global.A.PFW.A(UJV.A(Me), RCZ.A(Me), Global.A.PV.A(229850))
         End If
     End Sub
 
-    Private Sub BTA(sender As Object, e As EventArgs)
+    Private Sub BTA(sender As Object, e As EventArgs) Handles flav18Pct.ModifiedChanged
         FNA = Global.A.XV.W(129492)
     End Sub
 
-    Private Sub RTA(sender As Object, e As KeyPressEventArgs)
+    Private Sub RTA(sender As Object, e As KeyPressEventArgs) Handles flav18PGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129496)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129500)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129504))) Then
@@ -529,7 +529,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' A CLW result of zero on EBO writes the default into TBO. QB of XBO picks which default.
     ''' </summary>
-    Private Sub UTA(sender As Object, e As EventArgs)
+    Private Sub UTA(sender As Object, e As EventArgs) Handles flav18PGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(EBO.A(Me)))) Then
             Global.A.YMW.A(EBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -547,7 +547,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub GTA(sender As Object, e As EventArgs)
+    Private Sub GTA(sender As Object, e As EventArgs) Handles flav18PGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129528) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(229984))
             Global.A.PFW.A(UJV.A(Me), EBO.A(Me), Global.A.PV.A(230037))
@@ -558,7 +558,7 @@ Partial Public NotInheritable Class AM
     ''' FNA is set only inside the RVM branch. A DY result of nonzero with rejected text leaves FNA
     ''' unchanged.
     ''' </summary>
-    Private Sub TTA(sender As Object, e As EventArgs)
+    Private Sub TTA(sender As Object, e As EventArgs) Handles flav18PGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(EBO.A(Me)), String.Empty, Global.A.XV.W(129532)) <> 0 Then
             If RVM.A(Global.A.TY.A(EBO.A(Me))) Then
                 If Global.A.CLW.A(Global.A.TY.A(EBO.A(Me))) <> 0 Then
@@ -574,7 +574,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub HTA(sender As Object, e As KeyPressEventArgs)
+    Private Sub HTA(sender As Object, e As KeyPressEventArgs) Handles flav18VGPct.KeyPress
         If Not (CLN.A(Global.A.BX.A(e))) Then
             If Global.A.DY.A(XON.A(Global.A.BX.A(e)), Global.A.PV.A(128147), Global.A.XV.W(129552)) <> 0 Then
                 If (Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129556)) AndAlso Global.A.BX.A(e) <> ChrW(Global.A.XV.W(129560))) Then
@@ -587,7 +587,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' A CLW result of zero on TBO writes the default into EBO, the partner field.
     ''' </summary>
-    Private Sub ETA(sender As Object, e As EventArgs)
+    Private Sub ETA(sender As Object, e As EventArgs) Handles flav18VGPct.TextChanged
         If Not (RVM.A(Global.A.TY.A(TBO.A(Me)))) Then
             Global.A.YMW.A(TBO.A(Me), Global.A.PV.A(7985))
         End If
@@ -605,7 +605,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub PTA(sender As Object, e As EventArgs)
+    Private Sub PTA(sender As Object, e As EventArgs) Handles flav18VGPct.MouseEnter
         If Me.PLA = Global.A.XV.W(129584) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(230138))
             Global.A.PFW.A(UJV.A(Me), TBO.A(Me), Global.A.PV.A(230191))
@@ -615,7 +615,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Both branches write EBO. FNA is set only when RVM accepts TBO's text.
     ''' </summary>
-    Private Sub XTA(sender As Object, e As EventArgs)
+    Private Sub XTA(sender As Object, e As EventArgs) Handles flav18VGPct.Leave
         If Global.A.DY.A(Global.A.TY.A(TBO.A(Me)), String.Empty, Global.A.XV.W(129588)) <> 0 Then
             If RVM.A(Global.A.TY.A(TBO.A(Me))) Then
                 If Global.A.CLW.A(Global.A.TY.A(TBO.A(Me))) <> 0 Then
@@ -633,7 +633,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same two separate tests as GGA, for the SRO/ARO pair keyed on MRO. FNA is set on every run.
     ''' </summary>
-    Private Sub CHA(sender As Object, e As EventArgs)
+    Private Sub CHA(sender As Object, e As EventArgs) Handles flav19Check.CheckedChanged
         If NNN.A(MRO.A(Me)) = Global.A.XV.W(129608) Then
             Global.A.YMW.A(SRO.A(Me), Global.A.PV.A(7985))
             Global.A.XP.A(SRO.A(Me), Global.A.XV.W(129612))
@@ -649,7 +649,7 @@ Partial Public NotInheritable Class AM
         FNA = Global.A.XV.W(129628)
     End Sub
 
-    Private Sub AHA(sender As Object, e As EventArgs)
+    Private Sub AHA(sender As Object, e As EventArgs) Handles flav19Check.MouseEnter
         If Me.PLA = Global.A.XV.W(129632) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(230292))
             Global.A.PFW.A(UJV.A(Me), MRO.A(Me), Global.A.PV.A(224022))
@@ -659,7 +659,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same flow as VGA, with EY as the field.
     ''' </summary>
-    Private Sub WHA(sender As Object, e As EventArgs)
+    Private Sub WHA(sender As Object, e As EventArgs) Handles flav19Name.MouseEnter
         If Me.PLA = Global.A.XV.W(129636) Then
             QYZ.A(UJV.A(Me), Global.A.PV.A(230335))
             Global.A.PFW.A(UJV.A(Me), Global.A.EY.A(Me), Global.A.PV.A(230368))
@@ -678,7 +678,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same flow as ZGA: FNA is set before the TCQ test decides XQM's value.
     ''' </summary>
-    Private Sub SHA(sender As Object, e As EventArgs)
+    Private Sub SHA(sender As Object, e As EventArgs) Handles flav19Name.TextChanged
         FNA = Global.A.XV.W(129648)
         If (TCQ.A(Global.A.XRA.A(sender, Nothing, Global.A.PV.A(224430), BSJ.C(Global.A.XV.W(129652)), Nothing, Nothing, XSJ.C), Global.A.XV.W(129656), Global.A.XV.W(129660))) Then
             XQM.A(Global.A.KK.A(Me), Global.A.XV.W(129664))

@@ -274,7 +274,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Computed once when the window is created; the stored value is not refreshed afterwards.
     ''' </summary>
-    Public IFA As Integer = OV.LW(GGA.A())
+    Public IFA As Integer = OV.LW(Global.A.GGA.A())
     Public JFA As Integer = XV.W(153468)
     Public DFA As Integer = XV.W(153472)
     Public BFA As Boolean = XV.W(153476) <> 0

@@ -2456,3 +2456,112 @@ Friend NotInheritable Class XVA
 End Class
 
 #End Region
+
+#Region "Main window: the flavour rows' own handlers"
+
+''' <summary>The ingredient tooltip of the main window, shown on a flavour name.</summary>
+Friend NotInheritable Class DCO
+    Friend Shared Function A(ByVal window As AM) As C1.Win.C1SuperTooltip.C1SuperTooltip
+        Return window.IngTooltip
+    End Function
+End Class
+
+''' <summary>C1SuperTooltip.Show(text, control).</summary>
+Friend NotInheritable Class INN
+    Friend Shared Sub A(ByVal tip As C1.Win.C1SuperTooltip.C1SuperTooltip, ByVal text As String, ByVal target As Control)
+        tip.Show(text, target)
+    End Sub
+End Class
+
+''' <summary>Control.Tag get.</summary>
+Friend NotInheritable Class FNN
+    Friend Shared Function A(ByVal target As Control) As Object
+        Return target.Tag
+    End Function
+End Class
+
+''' <summary>Control.Text set.</summary>
+Friend NotInheritable Class YMW
+    Friend Shared Sub A(ByVal target As Control, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>Control.Enabled set.</summary>
+Friend NotInheritable Class XP
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
+        target.Enabled = value
+    End Sub
+End Class
+
+''' <summary>TextBox.TextAlign set.</summary>
+Friend NotInheritable Class XQM
+    Friend Shared Sub A(ByVal box As TextBox, ByVal value As HorizontalAlignment)
+        box.TextAlign = value
+    End Sub
+End Class
+
+''' <summary>CheckBox.CheckState get.</summary>
+Friend NotInheritable Class NNN
+    Friend Shared Function A(ByVal box As CheckBox) As CheckState
+        Return box.CheckState
+    End Function
+End Class
+
+''' <summary>KeyPressEventArgs.KeyChar.</summary>
+Friend NotInheritable Class BX
+    Friend Shared Function A(ByVal e As KeyPressEventArgs) As Char
+        Return e.KeyChar
+    End Function
+End Class
+
+''' <summary>KeyPressEventArgs.Handled set.</summary>
+Friend NotInheritable Class PON
+    Friend Shared Sub A(ByVal e As KeyPressEventArgs, ByVal value As Boolean)
+        e.Handled = value
+    End Sub
+End Class
+
+''' <summary>Char.IsDigit.</summary>
+Friend NotInheritable Class CLN
+    Friend Shared Function A(ByVal value As Char) As Boolean
+        Return Char.IsDigit(value)
+    End Function
+End Class
+
+''' <summary>CStr of a Char (Conversions.ToString).</summary>
+Friend NotInheritable Class XON
+    Friend Shared Function A(ByVal value As Char) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>String.IsNullOrEmpty.</summary>
+Friend NotInheritable Class OKQ
+    Friend Shared Function A(ByVal text As String) As Boolean
+        Return String.IsNullOrEmpty(text)
+    End Function
+End Class
+
+''' <summary>The = test on Objects in an If (Operators.ConditionalCompareObjectEqual).</summary>
+Friend NotInheritable Class TCQ
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
+        Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>The = operator on Objects (Operators.CompareObjectEqual).</summary>
+Friend NotInheritable Class MRS
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
+        Return CompilerServices.Operators.CompareObjectEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>The Or operator on Objects (Operators.OrObject).</summary>
+Friend NotInheritable Class HBA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return CompilerServices.Operators.OrObject(left, right)
+    End Function
+End Class
+
+#End Region
