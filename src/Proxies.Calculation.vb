@@ -14,9 +14,9 @@ Friend NotInheritable Class MUZ
     End Function
 End Class
 
-''' <summary>The big notes box of the notes window (late bound: that window is not in every build).</summary>
+''' <summary>The big notes box of the large notes window.</summary>
 Friend NotInheritable Class CBZ
-    Friend Shared Function A(ByVal window As Object) As RichTextBox
+    Friend Shared Function A(ByVal window As PQ) As RichTextBox
         Return window.BigNotes
     End Function
 End Class

@@ -1,7 +1,8 @@
 ' Stand-in for ComponentOwl BetterSplitButton, which can't be had here: a button with a drop-down
-' arrow at its right edge; a click on the arrow opens DropDownMenuStrip below the button, a click on
-' the rest of the button is an ordinary Click.
-' Only the members the main window AM uses are here.
+' arrow at its right edge. A click on the arrow opens DropDownMenuStrip below the button; a click
+' on the rest of the button is an ordinary Click, after which a button with no DropDownMenuStrip
+' opens its ContextMenuStrip below itself.
+' Only the members the program uses are here.
 Namespace ComponentOwl.BetterSplitButton
 
     Public Class BetterSplitButton
@@ -12,6 +13,16 @@ Namespace ComponentOwl.BetterSplitButton
 
         ''' <summary>The menu that the arrow opens.</summary>
         Public Property DropDownMenuStrip As ContextMenuStrip
+
+        ''' <summary>Whether the button takes the focus when clicked.</summary>
+        Public Property AllowFocus As Boolean
+            Get
+                Return GetStyle(ControlStyles.Selectable)
+            End Get
+            Set(value As Boolean)
+                SetStyle(ControlStyles.Selectable, value)
+            End Set
+        End Property
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _onArrow = e.X >= Width - ArrowWidth
@@ -25,6 +36,7 @@ Namespace ComponentOwl.BetterSplitButton
                 Return
             End If
             MyBase.OnClick(e)
+            If DropDownMenuStrip Is Nothing Then ContextMenuStrip?.Show(Me, New Point(0, Height))
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
