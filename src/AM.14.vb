@@ -64,7 +64,7 @@ Partial Public NotInheritable Class AM
                             ' The outer HGA.A call works on the inner call's result, so the two
                             ' PV.A pairs apply in this order. Swapping them can give a different
                             ' str.
-                            str = HGA.A(HGA.A(str, PV.A(44222), PV.A(217315)), PV.A(8358), PV.A(217322))
+                            str = Global.A.HGA.A(Global.A.HGA.A(str, PV.A(44222), PV.A(217315)), PV.A(8358), PV.A(217322))
 
                             ' Every index assigned below comes from XV.W and must fall inside the
                             ' length returned by HWJ.C here. An index at or past that length
@@ -504,7 +504,7 @@ Partial Public NotInheritable Class AM
                         ' Same str preparation as in the other branch. A change to one copy does
                         ' not reach the other.
                         Dim str As String = OUZ.A(MUZ.A(Me))
-                        str = HGA.A(HGA.A(str, PV.A(44222), PV.A(217315)), PV.A(8358), PV.A(217322))
+                        str = Global.A.HGA.A(Global.A.HGA.A(str, PV.A(44222), PV.A(217315)), PV.A(8358), PV.A(217322))
 
                         ' The two branches build different field lists. Each has its own array
                         ' size from HWJ.C and its own index set, and this one leaves out some

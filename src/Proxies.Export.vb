@@ -1773,10 +1773,10 @@ Friend NotInheritable Class ULN
     End Function
 End Class
 
-''' <summary>CInt of a string.</summary>
+''' <summary>Val of a text: the number it starts with, 0 when it has none.</summary>
 Friend NotInheritable Class CLW
-    Friend Shared Function A(ByVal value As String) As Integer
-        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(value)
+    Friend Shared Function A(ByVal text As String) As Double
+        Return Conversion.Val(text)
     End Function
 End Class
 
@@ -2048,10 +2048,10 @@ Friend NotInheritable Class ZZA
     End Function
 End Class
 
-''' <summary>IsNothing.</summary>
+''' <summary>String.IsNullOrEmpty.</summary>
 Friend NotInheritable Class OKQ
-    Friend Shared Function A(ByVal value As Object) As Boolean
-        Return Information.IsNothing(value)
+    Friend Shared Function A(ByVal text As String) As Boolean
+        Return String.IsNullOrEmpty(text)
     End Function
 End Class
 

@@ -53,5 +53,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The large notes window, which the main window's Show Big Notes opens.</summary>
+        Public ReadOnly Property PQ As PQ
+            Get
+                Return My.Forms.PQ
+            End Get
+        End Property
+
     End Class
 End Class
