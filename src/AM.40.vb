@@ -11,7 +11,7 @@ Partial Public NotInheritable Class AM
         ' A failure in either of the next two steps is caught and does not stop CMQ.A from
         ' running. Their Boolean results are not used afterwards.
         Try
-            Dim abcde5 As Boolean = SDN.A(lgc, Global.A.CRA.A(Global.A.XV.W(152048)))
+            Dim abcde5 As Boolean = ModLic.SetDeactivated(lgc, Global.A.CRA.A(Global.A.XV.W(152048)))
         Catch ex As Exception
         End Try
 
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class AM
                 Next
             Next
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(265978), ex)
+            Utilities.LogError(Global.A.PV.A(265978), ex)
         End Try
     End Sub
 
@@ -102,16 +102,16 @@ Partial Public NotInheritable Class AM
                 If MMQ.A(lgc) Then
 
                     If Global.A.JX.A(lgc) = Global.A.XV.W(152172) Then
-                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265020), String.Empty, Global.A.PV.A(265133)), Global.A.WAA.A(Global.A.HD.A(Global.A.V.Z)), Global.A.XV.W(152176), Global.A.XV.W(152180))
+                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265020), String.Empty, Global.A.PV.A(265133)), Application.ProductName, Global.A.XV.W(152176), Global.A.XV.W(152180))
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152184) Or Global.A.JX.A(lgc) = Global.A.XV.W(152188) Or Global.A.JX.A(lgc) = Global.A.XV.W(152192) Then
-                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265020), String.Empty, Global.A.PV.A(265133)), Global.A.WAA.A(Global.A.HD.A(Global.A.V.Z)), Global.A.XV.W(152196), Global.A.XV.W(152200))
+                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265020), String.Empty, Global.A.PV.A(265133)), Application.ProductName, Global.A.XV.W(152196), Global.A.XV.W(152200))
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152204) Then
                         Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91095), Global.A.XV.W(152208), KWJ.C)
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152212) Or Global.A.JX.A(lgc) = Global.A.XV.W(152216) Or Global.A.JX.A(lgc) = Global.A.XV.W(152220) Then
-                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265351), String.Empty, Global.A.PV.A(265575)), Global.A.WAA.A(Global.A.HD.A(Global.A.V.Z)), Global.A.XV.W(152224), Global.A.XV.W(152228))
+                        Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265351), String.Empty, Global.A.PV.A(265575)), Application.ProductName, Global.A.XV.W(152224), Global.A.XV.W(152228))
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152232) Then
                         Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91317), Global.A.XV.W(152236), KWJ.C)
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class AM
                         End Try
 
                     Else
-                        Dim dlg As DialogResult = Global.A.IO.A(Global.A.V.L.YQ)
+                        Dim dlg As DialogResult = Global.A.V.L.YQ.ShowDialog()
                     End If
 
                 ElseIf Global.A.JX.A(lgc) = LicenseStatus.Valid Then
@@ -139,18 +139,18 @@ Partial Public NotInheritable Class AM
                             MDQ.S(Global.A.V.L.FQ)
                         End Try
                     Else
-                        Dim gh3 As DialogResult = Global.A.IO.A(Global.A.V.L.YQ)
+                        Dim gh3 As DialogResult = Global.A.V.L.YQ.ShowDialog()
                     End If
                 End If
 
             Else
 
-                Dim dlg As DialogResult = Global.A.IO.A(Global.A.V.L.YQ)
+                Dim dlg As DialogResult = Global.A.V.L.YQ.ShowDialog()
 
             End If
 
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(266320), ex)
+            Utilities.LogError(Global.A.PV.A(266320), ex)
             Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(265822), Global.A.PO.A(ex)), Global.A.XV.W(152248), KWJ.C)
         End Try
 
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' MDQ.S runs even if showing the ZM window throws.
     ''' </summary>
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem1.Click
         Try
             Dim dlg As DialogResult = Global.A.ZLA.A(Global.A.V.L.ZM, Me)
 
