@@ -7,7 +7,7 @@ Partial Public NotInheritable Class AM
     ''' The popup is fetched again and the cursor re-read before the second call. If the pointer
     ''' moves in between, the two calls see different positions.
     ''' </summary>
-    Private Sub ShowMenuAtCursor1(sender As Object, e As EventArgs)
+    Private Sub ShowMenuAtCursor1(sender As Object, e As EventArgs) Handles Button2.Click
         TUZ.A(GXZ.A(Me))
         Dim popup As ContextMenuStrip = GXZ.A(Me)
         Dim cursorPos As Point = GUZ.A()
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as ShowMenuAtCursor1, on the popup from UXZ.A.
     ''' </summary>
-    Private Sub ShowMenuAtCursor2(sender As Object, e As EventArgs)
+    Private Sub ShowMenuAtCursor2(sender As Object, e As EventArgs) Handles Button3.Click
         TUZ.A(UXZ.A(Me))
         Dim popup As ContextMenuStrip = UXZ.A(Me)
         Dim cursorPos As Point = GUZ.A()
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as ShowMenuAtCursor1, on the popup from RXZ.A.
     ''' </summary>
-    Private Sub ShowMenuAtCursor3(sender As Object, e As EventArgs)
+    Private Sub ShowMenuAtCursor3(sender As Object, e As EventArgs) Handles Button4.Click
         TUZ.A(RXZ.A(Me))
         Dim popup As ContextMenuStrip = RXZ.A(Me)
         Dim cursorPos As Point = GUZ.A()
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as ShowMenuAtCursor1, on the popup from BXZ.A.
     ''' </summary>
-    Private Sub ShowMenuAtCursor4(sender As Object, e As EventArgs)
+    Private Sub ShowMenuAtCursor4(sender As Object, e As EventArgs) Handles Button5.Click
         TUZ.A(BXZ.A(Me))
         Dim popup As ContextMenuStrip = BXZ.A(Me)
         Dim cursorPos As Point = GUZ.A()
@@ -56,11 +56,11 @@ Partial Public NotInheritable Class AM
         YLW.S(popup2, SZQ.A(cursorPos))
     End Sub
 
-    Private Sub OpenLinkedItem(sender As Object, e As EventArgs)
+    Private Sub OpenLinkedItem(sender As Object, e As EventArgs) Handles HelpLbl.Click
         MCQ.A(JJO.A(Me))
     End Sub
 
-    Private Sub ShowHelpDialog(sender As Object, e As EventArgs)
+    Private Sub ShowHelpDialog(sender As Object, e As EventArgs) Handles CostOfMixingJuicingCalculatorToolStripMenuItem.Click
         ' keepForm decides whether the Finally block calls MDQ.S on V.L.KQ. The Finally block runs
         ' after the Return in Try and after either Catch, so it sees keepForm as left by whichever
         ' path ran. The FormatException branch reassigns keepForm before Finally reads it.
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class AM
         End Try
     End Sub
 
-    Private Sub ApplyModeText1(sender As Object, e As EventArgs)
+    Private Sub ApplyModeText1(sender As Object, e As EventArgs) Handles txtRecName.Enter
         ' Does nothing unless PLA equals this value. QYZ.A runs before PFW.A on the same target.
         If Me.PLA = XV.W(124032) Then
             QYZ.A(UJV.A(Me), PV.A(216748))
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as ShowMenuAtCursor1, on the popup from DXZ.A.
     ''' </summary>
-    Private Sub ShowMenuAtCursor5(sender As Object, e As EventArgs)
+    Private Sub ShowMenuAtCursor5(sender As Object, e As EventArgs) Handles Button7.Click
         TUZ.A(DXZ.A(Me))
         Dim popup As ContextMenuStrip = DXZ.A(Me)
         Dim cursorPos As Point = GUZ.A()
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class AM
         ' false. V.L.LQ goes to MDQ.S even if showing it throws.
         If Me.QOA Then
             Try
-                Dim result As DialogResult = Global.A.IO.A(V.L.LQ)
+                Dim result As DialogResult = V.L.LQ.ShowDialog()
                 Return
             Catch ex As InvalidOperationException
                 If EO.A(PO.A(ex), PV.A(211331)) Then
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class AM
         Dim message As MsgBoxResult = HO.A(PV.A(216836), CType(XV.W(124040), MsgBoxStyle), KWJ.C)
     End Sub
 
-    Private Sub ApplyModeText2(sender As Object, e As EventArgs)
+    Private Sub ApplyModeText2(sender As Object, e As EventArgs) Handles Notes.Enter
         ' Does nothing unless PLA equals this value. QYZ.A runs before PFW.A on the same target.
         If Me.PLA = XV.W(124044) Then
             QYZ.A(UJV.A(Me), PV.A(216943))
@@ -134,11 +134,11 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub ShowSettingsDialog(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.ZQ)
+    Private Sub ShowSettingsDialog(sender As Object, e As EventArgs) Handles AddAdditionalNicotineCalculatorToolStripMenuItem.Click, AddAdditionalNicotineToolStripMenuItem.Click
+        Dim result As DialogResult = V.L.ZQ.ShowDialog()
     End Sub
 
-    Private Sub SaveWithLicenseCheck(sender As Object, e As EventArgs)
+    Private Sub SaveWithLicenseCheck(sender As Object, e As EventArgs) Handles FindFlavorsInRecipesToolStripMenuItem.Click
         If Me.QOA Then
             ' The license is built from a path under UOA and from LMA. Saving goes ahead only when
             ' its status is Valid.
@@ -173,26 +173,26 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub OpenManual(sender As Object, e As EventArgs)
+    Private Sub OpenManual(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem1.Click
         Try
             Dim manual As Process = QLW.A(TK.A(HVM.A(EVM.A()), PV.A(138980)))
         Catch ex As Exception
-            OV.QA(PV.A(217057), ex)
-            ' The exception is passed to OV.QA before the message box, and it is not rethrown.
+            Utilities.LogError(PV.A(217057), ex)
+            ' The exception is passed to Utilities.LogError before the message box, and it is not rethrown.
             Dim message As MsgBoxResult = HO.A(PV.A(139082), CType(XV.W(124076), MsgBoxStyle), KWJ.C)
         End Try
     End Sub
 
-    Private Sub StartBackgroundCheck(sender As Object, e As EventArgs)
+    Private Sub StartBackgroundCheck(sender As Object, e As EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click, CheckForUpdatesToolStripMenuItem1.Click
         ' Or does not short-circuit, so both operands are always evaluated. Both branches require
-        ' OV.ZA() to return True before the thread starts, but only the first tells the user when
+        ' IsInternetAvailable() to return True before the thread starts, but only the first tells the user when
         ' it does not.
         If (If(OMA, 1, 0) = XV.W(124080)) Or (XV.W(124084) <> 0) Then
-            If Not OV.ZA() Then
+            If Not Helpers.IsInternetAvailable() Then
                 Dim message As MsgBoxResult = HO.A(PV.A(157311), CType(XV.W(124088), MsgBoxStyle), KWJ.C)
                 Return
             End If
-        ElseIf Not OV.ZA() Then
+        ElseIf Not Helpers.IsInternetAvailable() Then
             Return
         End If
         ' TIW is handed to a new thread rather than called here. Control access from it must be
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class AM
         TGA.A(EGA.A(New System.Threading.ThreadStart(AddressOf Me.TIW)))
     End Sub
 
-    Private Sub ClearCacheFiles(sender As Object, e As EventArgs)
+    Private Sub ClearCacheFiles(sender As Object, e As EventArgs) Handles ClearErrorReportsToolStripMenuItem.Click
         Try
             ' Each listed file is deleted in turn, then one further path. The success message
             ' appears only if every deletion succeeded.
@@ -223,10 +223,10 @@ Partial Public NotInheritable Class AM
         ' Is compares references. The two checks are independent, so both run if both references
         ' match.
         If SZW.A(JQW.W(Me)) Is WL.A(FZJ.C()) Then
-            PWM.A(CVJ.C(Me.XWW()))
+            PWM.A(CVJ.C(Me.GetFocusedControl()))
         End If
         If SZW.A(JQW.W(Me)) Is WL.A(JZJ.C()) Then
-            PWM.A(YZJ.C(Me.XWW()))
+            PWM.A(YZJ.C(Me.GetFocusedControl()))
         End If
     End Sub
 
@@ -239,10 +239,10 @@ Partial Public NotInheritable Class AM
     End Sub
 
     Private Sub ShowSetupDialog(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.XQ)
+        Dim result As DialogResult = V.L.XQ.ShowDialog()
     End Sub
 
-    Private Sub AdjustSelection(sender As Object, e As EventArgs)
+    Private Sub AdjustSelection(sender As Object, e As EventArgs) Handles ColorEdit1.EditValueChanged
         ' KOA holds the value last stored by SetPointerInside or SetPointerOutside.
         If Global.A.BZA.A(Me.KOA, XV.W(124112) <> 0, XV.W(124116) <> 0) Then
             If YUZ.A(MUZ.A(Me)) > XV.W(124120) Then
@@ -253,23 +253,23 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SetPointerInside(sender As Object, e As EventArgs)
+    Private Sub SetPointerInside(sender As Object, e As EventArgs) Handles ColorEdit1.Popup
         ' KOA is declared Object, so this stores a boxed Boolean.
         Me.KOA = XV.W(124124) <> 0
     End Sub
 
-    Private Sub SetPointerOutside(sender As Object, e As EventArgs)
+    Private Sub SetPointerOutside(sender As Object, e As EventArgs) Handles ColorEdit1.Closed
         Me.KOA = XV.W(124128) <> 0
     End Sub
 
-    Private Sub UpdateDisplayText(sender As Object, e As EventArgs)
+    Private Sub UpdateDisplayText(sender As Object, e As EventArgs) Handles ColorEdit1.ColorChanged
         MGZ.A(CCO.A(Me), DFV.A(CCO.A(Me)).ToString())
     End Sub
 
     Private Sub ShowPreferences(sender As Object, e As EventArgs)
         ' A new instance is created on each call and passed to MDQ.S in Finally, even if showing
         ' it throws.
-        Dim preferences As YW = New YW()
+        Dim preferences As WA = New WA()
         Try
             Dim result As DialogResult = Global.A.ZLA.A(preferences, Me)
         Finally
@@ -277,12 +277,12 @@ Partial Public NotInheritable Class AM
         End Try
     End Sub
 
-    Private Sub ShowLayoutDialog(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.TQ)
+    Private Sub ShowLayoutDialog(sender As Object, e As EventArgs) Handles ProgramOptionsToolStripMenuItem.Click
+        Dim result As DialogResult = V.L.TQ.ShowDialog()
         ' V.L.TQ goes to MDQ.S as soon as the dialog returns, before FIA is read.
         MDQ.S(V.L.TQ)
         ' Both branches set the values applied through UK, BK, RK, DK and BI. Only this branch
-        ' also sets a size through GK and calls OV.OW.
+        ' also sets a size through GK and calls ApplyDpiScaling.
         If Me.FIA Then
             UK.A(Me, XV.W(124132) <> 0)
             BK.W(Me, CType(XV.W(124136), AutoSizeMode))
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class AM
             DK.W(Me, XV.W(124144) <> 0)
             GK.A(NJV.A(Me), New Size(XV.W(124148), XV.W(124152)))
             BI.A(NJV.A(Me), XV.W(124156) <> 0)
-            OV.OW(Me)
+            Utilities.ApplyDpiScaling(Me)
         Else
             UK.A(Me, XV.W(124160) <> 0)
             BI.A(NJV.A(Me), XV.W(124164) <> 0)

@@ -324,6 +324,379 @@ Friend NotInheritable Class HY
     End Function
 End Class
 
+' ---- Menus, windows and the cursor (AM.13) ----
+
+''' <summary>ContextMenuStrip.Show().</summary>
+Friend NotInheritable Class TUZ
+    Friend Shared Sub A(ByVal menu As ContextMenuStrip)
+        menu.Show()
+    End Sub
+End Class
+
+''' <summary>Cursor.Position.</summary>
+Friend NotInheritable Class GUZ
+    Friend Shared Function A() As Point
+        Return Cursor.Position
+    End Function
+End Class
+
+''' <summary>Point.X.</summary>
+Friend NotInheritable Class QZQ
+    Friend Shared Function A(ByVal value As Point) As Integer
+        Return value.X
+    End Function
+End Class
+
+''' <summary>Point.Y.</summary>
+Friend NotInheritable Class SZQ
+    Friend Shared Function A(ByVal value As Point) As Integer
+        Return value.Y
+    End Function
+End Class
+
+''' <summary>ToolStripDropDown.Left (set).</summary>
+Friend NotInheritable Class ILW
+    Friend Shared Sub S(ByVal menu As ContextMenuStrip, ByVal value As Integer)
+        menu.Left = value
+    End Sub
+End Class
+
+''' <summary>ToolStripDropDown.Top (set).</summary>
+Friend NotInheritable Class YLW
+    Friend Shared Sub S(ByVal menu As ContextMenuStrip, ByVal value As Integer)
+        menu.Top = value
+    End Sub
+End Class
+
+''' <summary>ToolStripItem.PerformClick.</summary>
+Friend NotInheritable Class MCQ
+    Friend Shared Sub A(ByVal item As ToolStripItem)
+        item.PerformClick()
+    End Sub
+End Class
+
+''' <summary>Form.Visible.</summary>
+Friend NotInheritable Class LLA
+    Friend Shared Function A(ByVal window As Form) As Boolean
+        Return window.Visible
+    End Function
+End Class
+
+''' <summary>Form.Activate.</summary>
+Friend NotInheritable Class OLA
+    Friend Shared Sub A(ByVal window As Form)
+        window.Activate()
+    End Sub
+End Class
+
+''' <summary>ToolTip.ToolTipTitle (set).</summary>
+Friend NotInheritable Class QYZ
+    Friend Shared Sub A(ByVal tip As ToolTip, ByVal title As String)
+        tip.ToolTipTitle = title
+    End Sub
+End Class
+
+''' <summary>ToolTip.SetToolTip.</summary>
+Friend NotInheritable Class PFW
+    Friend Shared Sub A(ByVal tip As ToolTip, ByVal target As Control, ByVal text As String)
+        tip.SetToolTip(target, text)
+    End Sub
+End Class
+
+''' <summary>String.Equals of two strings.</summary>
+Friend NotInheritable Class EO
+    Friend Shared Function A(ByVal left As String, ByVal right As String) As Boolean
+        Return String.Equals(left, right)
+    End Function
+End Class
+
+''' <summary>The message that a window is already open.</summary>
+Friend NotInheritable Class ALN
+    Friend Shared Function A() As String
+        Return My.Resources.FormAlreadyOpenMessage
+    End Function
+End Class
+
+''' <summary>The message that a window is already open (its second resource).</summary>
+Friend NotInheritable Class BLN
+    Friend Shared Function A() As String
+        Return My.Resources.msgFormOpen
+    End Function
+End Class
+
+' ---- Files, folders, processes and threads (AM.13) ----
+
+''' <summary>Application.ExecutablePath.</summary>
+Friend NotInheritable Class EVM
+    Friend Shared Function A() As String
+        Return Application.ExecutablePath
+    End Function
+End Class
+
+''' <summary>Path.GetDirectoryName.</summary>
+Friend NotInheritable Class HVM
+    Friend Shared Function A(ByVal path As String) As String
+        Return IO.Path.GetDirectoryName(path)
+    End Function
+End Class
+
+''' <summary>Process.Start of a file.</summary>
+Friend NotInheritable Class QLW
+    Friend Shared Function A(ByVal fileName As String) As Process
+        Return Process.Start(fileName)
+    End Function
+End Class
+
+''' <summary>Directory.GetFiles(folder, pattern, search option).</summary>
+Friend NotInheritable Class HVW
+    Friend Shared Function A(ByVal folder As String, ByVal pattern As String, ByVal searchOption As IO.SearchOption) As String()
+        Return IO.Directory.GetFiles(folder, pattern, searchOption)
+    End Function
+End Class
+
+''' <summary>The length of an array of strings.</summary>
+Friend NotInheritable Class WQJ
+    Friend Shared Function C(ByVal values As String()) As Integer
+        Return values.Length
+    End Function
+End Class
+
+''' <summary>File.Delete.</summary>
+Friend NotInheritable Class EWM
+    Friend Shared Sub A(ByVal path As String)
+        IO.File.Delete(path)
+    End Sub
+End Class
+
+''' <summary>New Thread(start).</summary>
+Friend NotInheritable Class EGA
+    Friend Shared Function A(ByVal start As Threading.ThreadStart) As Threading.Thread
+        Return New Threading.Thread(start)
+    End Function
+End Class
+
+''' <summary>Thread.Start.</summary>
+Friend NotInheritable Class TGA
+    Friend Shared Sub A(ByVal thread As Threading.Thread)
+        thread.Start()
+    End Sub
+End Class
+
+' ---- Types and the focused box (AM.13) ----
+
+''' <summary>Object.GetType.</summary>
+Friend NotInheritable Class SZW
+    Friend Shared Function A(ByVal value As Object) As Type
+        Return value.GetType()
+    End Function
+End Class
+
+''' <summary>Type.GetTypeFromHandle.</summary>
+Friend NotInheritable Class WL
+    Friend Shared Function A(ByVal handle As RuntimeTypeHandle) As Type
+        Return Type.GetTypeFromHandle(handle)
+    End Function
+End Class
+
+''' <summary>The type handle of TextBox.</summary>
+Friend NotInheritable Class FZJ
+    Friend Shared Function C() As RuntimeTypeHandle
+        Return GetType(TextBox).TypeHandle
+    End Function
+End Class
+
+''' <summary>The type handle of RichTextBox.</summary>
+Friend NotInheritable Class JZJ
+    Friend Shared Function C() As RuntimeTypeHandle
+        Return GetType(RichTextBox).TypeHandle
+    End Function
+End Class
+
+''' <summary>ContainerControl.ActiveControl.</summary>
+Friend NotInheritable Class JQW
+    Friend Shared Function W(ByVal window As Form) As Control
+        Return window.ActiveControl
+    End Function
+End Class
+
+''' <summary>A value as a TextBox (CType).</summary>
+Friend NotInheritable Class CVJ
+    Friend Shared Function C(ByVal value As Object) As TextBox
+        Return CType(value, TextBox)
+    End Function
+End Class
+
+''' <summary>A value as a RichTextBox (CType).</summary>
+Friend NotInheritable Class YZJ
+    Friend Shared Function C(ByVal value As Object) As RichTextBox
+        Return CType(value, RichTextBox)
+    End Function
+End Class
+
+''' <summary>TextBoxBase.Copy.</summary>
+Friend NotInheritable Class PWM
+    Friend Shared Sub A(ByVal box As TextBoxBase)
+        box.Copy()
+    End Sub
+End Class
+
+''' <summary>TextBoxBase.SelectionLength.</summary>
+Friend NotInheritable Class YUZ
+    Friend Shared Function A(ByVal box As TextBoxBase) As Integer
+        Return box.SelectionLength
+    End Function
+End Class
+
+''' <summary>RichTextBox.SelectionBackColor (set).</summary>
+Friend NotInheritable Class XUZ
+    Friend Shared Sub A(ByVal box As RichTextBox, ByVal value As Color)
+        box.SelectionBackColor = value
+    End Sub
+End Class
+
+''' <summary>RichTextBox.BackColor (set).</summary>
+Friend NotInheritable Class HUZ
+    Friend Shared Sub A(ByVal box As RichTextBox, ByVal value As Color)
+        box.BackColor = value
+    End Sub
+End Class
+
+''' <summary>ColorEdit.Color.</summary>
+Friend NotInheritable Class DFV
+    Friend Shared Function A(ByVal edit As DevExpress.XtraEditors.ColorEdit) As Color
+        Return edit.Color
+    End Function
+End Class
+
+''' <summary>Control.Text (set).</summary>
+Friend NotInheritable Class MGZ
+    Friend Shared Sub A(ByVal target As Control, ByVal text As String)
+        target.Text = text
+    End Sub
+End Class
+
+' ---- Window layout (AM.13, AM.22) ----
+
+''' <summary>Form.AutoSize (set).</summary>
+Friend NotInheritable Class UK
+    Friend Shared Sub A(ByVal window As Form, ByVal value As Boolean)
+        window.AutoSize = value
+    End Sub
+End Class
+
+''' <summary>Form.AutoSizeMode (set).</summary>
+Friend NotInheritable Class BK
+    Friend Shared Sub W(ByVal window As Form, ByVal value As AutoSizeMode)
+        window.AutoSizeMode = value
+    End Sub
+End Class
+
+''' <summary>Form.FormBorderStyle (set).</summary>
+Friend NotInheritable Class RK
+    Friend Shared Sub W(ByVal window As Form, ByVal value As FormBorderStyle)
+        window.FormBorderStyle = value
+    End Sub
+End Class
+
+''' <summary>Form.MaximizeBox (set).</summary>
+Friend NotInheritable Class DK
+    Friend Shared Sub W(ByVal window As Form, ByVal value As Boolean)
+        window.MaximizeBox = value
+    End Sub
+End Class
+
+''' <summary>NetResize.MinimumSize (set).</summary>
+Friend NotInheritable Class GK
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Size)
+        resizer.MinimumSize = value
+    End Sub
+End Class
+
+''' <summary>NetResize.Enabled (set).</summary>
+Friend NotInheritable Class BI
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Boolean)
+        resizer.Enabled = value
+    End Sub
+End Class
+
+' ---- More of the main window's fields (AM.13) ----
+
+''' <summary>The notes box.</summary>
+Friend NotInheritable Class MUZ
+    Friend Shared Function A(ByVal form As AM) As RichTextBox
+        Return form.Notes
+    End Function
+End Class
+
+''' <summary>The colour box of the notes' highlighting.</summary>
+Friend NotInheritable Class CCO
+    Friend Shared Function A(ByVal form As AM) As DevExpress.XtraEditors.ColorEdit
+        Return form.ColorEdit1
+    End Function
+End Class
+
+''' <summary>The tooltip of the fields' help texts.</summary>
+Friend NotInheritable Class UJV
+    Friend Shared Function A(ByVal form As AM) As ToolTip
+        Return form.ToolTip1
+    End Function
+End Class
+
+''' <summary>The main window's resizer.</summary>
+Friend NotInheritable Class NJV
+    Friend Shared Function A(ByVal form As AM) As Softgroup.NetResize.NetResize
+        Return form.Resizer1
+    End Function
+End Class
+
+''' <summary>The Help item of the Help menu.</summary>
+Friend NotInheritable Class JJO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.HelpToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>The recipe name box.</summary>
+Friend NotInheritable Class OCL
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.txtRecName
+    End Function
+End Class
+
+''' <summary>The notes box, as the control its help text is set on.</summary>
+Friend NotInheritable Class DTO
+    Friend Shared Function A(ByVal form As AM) As RichTextBox
+        Return form.Notes
+    End Function
+End Class
+
+' The drop-down menus of presets that buttons open at the cursor.
+Friend NotInheritable Class GXZ
+    Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
+        Return form.ContextMenuStrip1
+    End Function
+End Class
+Friend NotInheritable Class UXZ
+    Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
+        Return form.ContextMenuStrip2
+    End Function
+End Class
+Friend NotInheritable Class RXZ
+    Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
+        Return form.ContextMenuStrip3
+    End Function
+End Class
+Friend NotInheritable Class BXZ
+    Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
+        Return form.ContextMenuStrip4
+    End Function
+End Class
+Friend NotInheritable Class DXZ
+    Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
+        Return form.ContextMenuStrip5
+    End Function
+End Class
+
 ' ---- More of the helper module OV ----
 
 ''' <summary>
@@ -336,5 +709,15 @@ Partial Friend Module OV
     Friend Function L() As String
         Return Environment.MachineName
     End Function
+
+    ''' <summary>Runs a program, or opens a file in the program the system has for it.</summary>
+    Friend Sub BA(ByVal command As String)
+        Try
+            Process.Start(command)
+        Catch ex As Exception
+            Utilities.LogError("OV.BA", ex)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Application.ProductName)
+        End Try
+    End Sub
 
 End Module

@@ -53,5 +53,26 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The file search, a licensed window (opened where the licence is valid).</summary>
+        Public ReadOnly Property SS As TS
+            Get
+                Return My.Forms.TS
+            End Get
+        End Property
+
+        ''' <summary>The program options (it sets the main window's layout flags FIA and WMA).</summary>
+        Public ReadOnly Property TQ As Options
+            Get
+                Return My.Forms.Options
+            End Get
+        End Property
+
+        ''' <summary>The nicotine tab dosage calculator.</summary>
+        Public ReadOnly Property ZQ As ZQ
+            Get
+                Return My.Forms.ZQ
+            End Get
+        End Property
+
     End Class
 End Class
