@@ -6,12 +6,12 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' QDA runs after the prompt on every path; nothing here branches on the reply held in message.
     ''' </summary>
-    Private Sub DateTicketBegin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DateTicketBegin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftExcelWorkbookxlsxToolStripMenuItem.Click, ExcelWorkbookxlsToolStripMenuItem.Click
         Dim message As MsgBoxResult = HO.A(PV.A(218897), CType(XV.W(127484), MsgBoxStyle), KWJ.C)
         Me.QDA(XV.W(127488))
     End Sub
 
-    Private Sub DateTicketEnd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DateTicketEnd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripMenuItem1.Click
         CD.W(Me)
     End Sub
 
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class AM
     ''' BOA is set, a truck profile supplies the truck type and overrides the source/destination and
     ''' entity class read from the form.
     ''' </summary>
-    Private Sub ShowRateCardIdColumns(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowRateCardIdColumns(ByVal sender As Object, ByVal e As System.EventArgs) Handles FileInfoToolStripMenuItem.Click
         Dim cardType As String = Me.RLA
         Dim entityClass As String = Me.GLA
         Dim classType As String = Me.YMA
@@ -30,12 +30,12 @@ Partial Public NotInheritable Class AM
         ' DOA is tested before BOA, so when both are set the GIM.A profile is used and HCL.A is
         ' not read.
         If Me.DOA Then
-            truckType = JL.A(OV.GA(CNW.W(NIM.A(DD.A(GIM.A(Me))))))
+            truckType = JL.A(UpdateForm.BytesToString(CNW.W(NIM.A(DD.A(GIM.A(Me))))))
             Dim destinationTruckProfile As FileInfo = ANW.A(XD.A(V.bf), DD.A(GIM.A(Me)))
             sourceOrDestination = ABW.A(QIM.A(destinationTruckProfile))
             entityClass = ABW.A(LNN.A(destinationTruckProfile))
         ElseIf Me.BOA Then
-            truckType = JL.A(OV.GA(CNW.W(NIM.A(DD.A(HCL.A(Me))))))
+            truckType = JL.A(UpdateForm.BytesToString(CNW.W(NIM.A(DD.A(HCL.A(Me))))))
             Dim sourceTruckProfile As FileInfo = ANW.A(XD.A(V.bf), DD.A(HCL.A(Me)))
             sourceOrDestination = ABW.A(QIM.A(sourceTruckProfile))
             entityClass = ABW.A(LNN.A(sourceTruckProfile))
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class AM
     ''' MDQ.S.
     ''' </summary>
     Private Sub global_HidePadlock(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.EQ)
+        Dim result As DialogResult = V.L.EQ.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -95,17 +95,17 @@ Partial Public NotInheritable Class AM
     ''' keys must stay matched.
     ''' </summary>
     Private Sub global_ShowRecoilExdMarkInfo(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.MQ)
+        Dim result As DialogResult = V.L.MQ.ShowDialog()
         MDQ.S(V.L.MQ)
     End Sub
 
     Private Sub global_ShowRecoilMarkInfo(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.UQ)
+        Dim result As DialogResult = V.L.UQ.ShowDialog()
         MDQ.S(V.L.UQ)
     End Sub
 
     Private Sub global_ShowPadlockMarkInfo(sender As Object, e As EventArgs)
-        Dim result As DialogResult = Global.A.IO.A(V.L.CM)
+        Dim result As DialogResult = V.L.CM.ShowDialog()
         MDQ.S(V.L.CM)
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class AM
     ''' XP.A sets each field's flag alongside. Any other state leaves the fields unchanged, but FNA
     ''' is still set on every click.
     ''' </summary>
-    Private Sub TypeA_Click(sender As Object, e As EventArgs)
+    Private Sub TypeA_Click(sender As Object, e As EventArgs) Handles flav10Check.CheckedChanged
         If CInt(NNN.A(ZUO.A(Me))) = XV.W(127720) Then
             YMW.A(MUO.A(Me), PV.A(7985))
             XP.A(MUO.A(Me), XV.W(127724) <> 0)
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class AM
     ''' Field help appears only while PLA equals the tested XV.W value. The TypeB and TypeC handlers
     ''' reuse the same second text, PV.A(224022).
     ''' </summary>
-    Private Sub TypeA_Enter(sender As Object, e As EventArgs)
+    Private Sub TypeA_Enter(sender As Object, e As EventArgs) Handles flav10Check.MouseEnter
         If Me.PLA = XV.W(127744) Then
             QYZ.A(UJV.A(Me), PV.A(223979))
             PFW.A(UJV.A(Me), ZUO.A(Me), PV.A(224022))
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class AM
     ''' both "" and Nothing. The first branch then appends that value to the text, and the second
     ''' uses the field text alone.
     ''' </summary>
-    Private Sub RateA_Enter(sender As Object, e As EventArgs)
+    Private Sub RateA_Enter(sender As Object, e As EventArgs) Handles flav10Name.MouseEnter
         If Me.PLA = XV.W(127748) Then
             QYZ.A(UJV.A(Me), PV.A(224149))
             PFW.A(UJV.A(Me), VK.A(Me), PV.A(224182))
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class AM
     ''' FNA is set before the test. The alignment goes to KK.A(Me), not to the sender, so RateA,
     ''' RateB and RateC all change the same control.
     ''' </summary>
-    Private Sub RateA_Changed(sender As Object, e As EventArgs)
+    Private Sub RateA_Changed(sender As Object, e As EventArgs) Handles flav10Name.TextChanged
         Me.FNA = XV.W(127760) <> 0
         If TCQ.A(XRA.A(sender, Nothing, PV.A(224430), BSJ.C(XV.W(127764)), Nothing, Nothing, XSJ.C), XV.W(127768), XV.W(127772) <> 0) Then
             XQM.A(KK.A(Me), CType(XV.W(127776), HorizontalAlignment))
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class AM
     ''' or when it is one of the two ChrW characters. Every other key goes to PON.A. All KeyPress
     ''' handlers here use this same test, so change them together.
     ''' </summary>
-    Private Sub RateA_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub RateA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav10Pct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(127784) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(127788)) Then
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class AM
     ''' text RVM.A rejects becomes PV.A(7985). Next, OKQ.A can swap in a CRA.A value. Last, a CLW.A
     ''' result above XV.W(127804) is replaced.
     ''' </summary>
-    Private Sub NoteA_Leave(sender As Object, e As EventArgs)
+    Private Sub NoteA_Leave(sender As Object, e As EventArgs) Handles flav10Pct.TextChanged
         If Not RVM.A(TY.A(CAZ.A(Me))) Then
             YMW.A(CAZ.A(Me), PV.A(7985))
         End If
@@ -210,18 +210,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NoteA_Enter(sender As Object, e As EventArgs)
+    Private Sub NoteA_Enter(sender As Object, e As EventArgs) Handles flav10Pct.MouseEnter
         If Me.PLA = XV.W(127812) Then
             QYZ.A(UJV.A(Me), PV.A(224451))
             PFW.A(UJV.A(Me), CAZ.A(Me), PV.A(224490))
         End If
     End Sub
 
-    Private Sub NoteA_Changed(sender As Object, e As EventArgs)
+    Private Sub NoteA_Changed(sender As Object, e As EventArgs) Handles flav10Pct.ModifiedChanged
         Me.FNA = XV.W(127816) <> 0
     End Sub
 
-    Private Sub NoteA_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub NoteA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav10PGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(127820) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(127824)) Then
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class AM
     ''' destination field, not this one, with a CRA.A value chosen by QB.A on the group option. A
     ''' result above XV.W(127844) resets this field.
     ''' </summary>
-    Private Sub SourceA_Leave(sender As Object, e As EventArgs)
+    Private Sub SourceA_Leave(sender As Object, e As EventArgs) Handles flav10PGPct.TextChanged
         If Not RVM.A(TY.A(MUO.A(Me))) Then
             YMW.A(MUO.A(Me), PV.A(7985))
         End If
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceA_Enter(sender As Object, e As EventArgs)
+    Private Sub SourceA_Enter(sender As Object, e As EventArgs) Handles flav10PGPct.MouseEnter
         If Me.PLA = XV.W(127852) Then
             QYZ.A(UJV.A(Me), PV.A(224624))
             PFW.A(UJV.A(Me), MUO.A(Me), PV.A(224677))
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Nothing below runs unless DY.A of the text against String.Empty is nonzero.
     ''' </summary>
-    Private Sub SourceA_Changed(sender As Object, e As EventArgs)
+    Private Sub SourceA_Changed(sender As Object, e As EventArgs) Handles flav10PGPct.Leave
         If DY.A(TY.A(MUO.A(Me)), String.Empty, XV.W(127856) <> 0) <> 0 Then
             If RVM.A(TY.A(MUO.A(Me))) Then
                 If CLW.A(TY.A(MUO.A(Me))) <> 0 Then
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class AM
                         ' The destination becomes XV.V(127864) minus this entry, passed through
                         ' UZA.A. For example, with N as that XV.V value, typing 30 here sends N -
                         ' 30.
-                        YMW.A(SUO.A(Me), UZA.A(XV.V(127864) - YY.A(TY.A(MUO.A(Me)))))
+                        YMW.A(SUO.A(Me), Global.A.UZA.A(XV.V(127864) - YY.A(TY.A(MUO.A(Me)))))
                     End If
                 End If
             End If
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceA_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub SourceA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav10VGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(127876) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(127880)) Then
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Mirror of SourceA_Leave: a zero CLW.A result here fills the source field.
     ''' </summary>
-    Private Sub DestinationA_Leave(sender As Object, e As EventArgs)
+    Private Sub DestinationA_Leave(sender As Object, e As EventArgs) Handles flav10VGPct.TextChanged
         If Not RVM.A(TY.A(SUO.A(Me))) Then
             YMW.A(SUO.A(Me), PV.A(7985))
         End If
@@ -322,14 +322,14 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub DestinationA_Enter(sender As Object, e As EventArgs)
+    Private Sub DestinationA_Enter(sender As Object, e As EventArgs) Handles flav10VGPct.MouseEnter
         If Me.PLA = XV.W(127908) Then
             QYZ.A(UJV.A(Me), PV.A(224778))
             PFW.A(UJV.A(Me), SUO.A(Me), PV.A(224831))
         End If
     End Sub
 
-    Private Sub DestinationA_Changed(sender As Object, e As EventArgs)
+    Private Sub DestinationA_Changed(sender As Object, e As EventArgs) Handles flav10VGPct.Leave
         If DY.A(TY.A(SUO.A(Me)), String.Empty, XV.W(127912) <> 0) <> 0 Then
             If RVM.A(TY.A(SUO.A(Me))) Then
                 If CLW.A(TY.A(SUO.A(Me))) <> 0 Then
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class AM
                     Else
                         ' The source becomes XV.V(127920) minus this entry, the reverse of
                         ' SourceA_Changed.
-                        YMW.A(MUO.A(Me), UZA.A(XV.V(127920) - YY.A(TY.A(SUO.A(Me)))))
+                        YMW.A(MUO.A(Me), Global.A.UZA.A(XV.V(127920) - YY.A(TY.A(SUO.A(Me)))))
                     End If
                 End If
                 Me.FNA = XV.W(127928) <> 0
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same rules as TypeA_Click for the B pair, with XDO.A as source and EDO.A as destination.
     ''' </summary>
-    Private Sub TypeB_Click(sender As Object, e As EventArgs)
+    Private Sub TypeB_Click(sender As Object, e As EventArgs) Handles flav11Check.CheckedChanged
         If CInt(NNN.A(ABO.A(Me))) = XV.W(127932) Then
             YMW.A(XDO.A(Me), PV.A(7985))
             XP.A(XDO.A(Me), XV.W(127936) <> 0)
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class AM
         Me.FNA = XV.W(127952) <> 0
     End Sub
 
-    Private Sub TypeB_Enter(sender As Object, e As EventArgs)
+    Private Sub TypeB_Enter(sender As Object, e As EventArgs) Handles flav11Check.MouseEnter
         If Me.PLA = XV.W(127956) Then
             QYZ.A(UJV.A(Me), PV.A(224932))
             PFW.A(UJV.A(Me), ABO.A(Me), PV.A(224022))
@@ -375,7 +375,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same as RateA_Enter for MK.A; the INN.A texts are shared.
     ''' </summary>
-    Private Sub RateB_Enter(sender As Object, e As EventArgs)
+    Private Sub RateB_Enter(sender As Object, e As EventArgs) Handles flav11Name.MouseEnter
         If Me.PLA = XV.W(127960) Then
             QYZ.A(UJV.A(Me), PV.A(224975))
             PFW.A(UJV.A(Me), MK.A(Me), PV.A(225008))
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Like RateA_Changed, this aligns KK.A(Me), not the sender.
     ''' </summary>
-    Private Sub RateB_Changed(sender As Object, e As EventArgs)
+    Private Sub RateB_Changed(sender As Object, e As EventArgs) Handles flav11Name.TextChanged
         Me.FNA = XV.W(127972) <> 0
         If TCQ.A(XRA.A(sender, Nothing, PV.A(224430), BSJ.C(XV.W(127976)), Nothing, Nothing, XSJ.C), XV.W(127980), XV.W(127984) <> 0) Then
             XQM.A(KK.A(Me), CType(XV.W(127988), HorizontalAlignment))
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub RateB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub RateB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav11Pct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(127996) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128000)) Then
@@ -418,7 +418,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same ordered steps as NoteA_Leave for XCZ.A.
     ''' </summary>
-    Private Sub NoteB_Leave(sender As Object, e As EventArgs)
+    Private Sub NoteB_Leave(sender As Object, e As EventArgs) Handles flav11Pct.TextChanged
         If Not RVM.A(TY.A(XCZ.A(Me))) Then
             YMW.A(XCZ.A(Me), PV.A(7985))
         End If
@@ -430,18 +430,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NoteB_Enter(sender As Object, e As EventArgs)
+    Private Sub NoteB_Enter(sender As Object, e As EventArgs) Handles flav11Pct.MouseEnter
         If Me.PLA = XV.W(128024) Then
             QYZ.A(UJV.A(Me), PV.A(225121))
             PFW.A(UJV.A(Me), XCZ.A(Me), PV.A(225160))
         End If
     End Sub
 
-    Private Sub NoteB_Changed(sender As Object, e As EventArgs)
+    Private Sub NoteB_Changed(sender As Object, e As EventArgs) Handles flav11Pct.ModifiedChanged
         Me.FNA = XV.W(128028) <> 0
     End Sub
 
-    Private Sub NoteB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub NoteB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav11PGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(128032) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128036)) Then
@@ -456,7 +456,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as SourceA_Leave. A zero CLW.A result fills EDO.A.
     ''' </summary>
-    Private Sub SourceB_Leave(sender As Object, e As EventArgs)
+    Private Sub SourceB_Leave(sender As Object, e As EventArgs) Handles flav11PGPct.TextChanged
         If Not RVM.A(TY.A(XDO.A(Me))) Then
             YMW.A(XDO.A(Me), PV.A(7985))
         End If
@@ -474,14 +474,14 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceB_Enter(sender As Object, e As EventArgs)
+    Private Sub SourceB_Enter(sender As Object, e As EventArgs) Handles flav11PGPct.MouseEnter
         If Me.PLA = XV.W(128064) Then
             QYZ.A(UJV.A(Me), PV.A(225294))
             PFW.A(UJV.A(Me), XDO.A(Me), PV.A(225347))
         End If
     End Sub
 
-    Private Sub SourceB_Changed(sender As Object, e As EventArgs)
+    Private Sub SourceB_Changed(sender As Object, e As EventArgs) Handles flav11PGPct.Leave
         If DY.A(TY.A(XDO.A(Me)), String.Empty, XV.W(128068) <> 0) <> 0 Then
             If RVM.A(TY.A(XDO.A(Me))) Then
                 If CLW.A(TY.A(XDO.A(Me))) <> 0 Then
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class AM
                         YMW.A(XDO.A(Me), CRA.A(XV.W(128072)))
                     Else
                         ' EDO.A becomes XV.V(128076) minus this entry, passed through UZA.A.
-                        YMW.A(EDO.A(Me), UZA.A(XV.V(128076) - YY.A(TY.A(XDO.A(Me)))))
+                        YMW.A(EDO.A(Me), Global.A.UZA.A(XV.V(128076) - YY.A(TY.A(XDO.A(Me)))))
                     End If
                 End If
             End If
@@ -497,7 +497,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub SourceB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav11VGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(128088) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128092)) Then
@@ -512,7 +512,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' A zero CLW.A result here fills XDO.A, the source field.
     ''' </summary>
-    Private Sub DestinationB_Leave(sender As Object, e As EventArgs)
+    Private Sub DestinationB_Leave(sender As Object, e As EventArgs) Handles flav11VGPct.TextChanged
         If Not RVM.A(TY.A(EDO.A(Me))) Then
             YMW.A(EDO.A(Me), PV.A(7985))
         End If
@@ -530,14 +530,14 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub DestinationB_Enter(sender As Object, e As EventArgs)
+    Private Sub DestinationB_Enter(sender As Object, e As EventArgs) Handles flav11VGPct.MouseEnter
         If Me.PLA = XV.W(128120) Then
             QYZ.A(UJV.A(Me), PV.A(225448))
             PFW.A(UJV.A(Me), EDO.A(Me), PV.A(225501))
         End If
     End Sub
 
-    Private Sub DestinationB_Changed(sender As Object, e As EventArgs)
+    Private Sub DestinationB_Changed(sender As Object, e As EventArgs) Handles flav11VGPct.Leave
         If DY.A(TY.A(EDO.A(Me)), String.Empty, XV.W(128124) <> 0) <> 0 Then
             If RVM.A(TY.A(EDO.A(Me))) Then
                 If CLW.A(TY.A(EDO.A(Me))) <> 0 Then
@@ -545,7 +545,7 @@ Partial Public NotInheritable Class AM
                         YMW.A(XDO.A(Me), CRA.A(XV.W(128128)))
                     Else
                         ' XDO.A becomes XV.V(128132) minus this entry, passed through UZA.A.
-                        YMW.A(XDO.A(Me), UZA.A(XV.V(128132) - YY.A(TY.A(EDO.A(Me)))))
+                        YMW.A(XDO.A(Me), Global.A.UZA.A(XV.V(128132) - YY.A(TY.A(EDO.A(Me)))))
                     End If
                 End If
                 Me.FNA = XV.W(128140) <> 0
@@ -556,7 +556,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same rules as TypeA_Click for the C pair, with FUO.A as source and NUO.A as destination.
     ''' </summary>
-    Private Sub TypeC_Click(sender As Object, e As EventArgs)
+    Private Sub TypeC_Click(sender As Object, e As EventArgs) Handles flav12Check.CheckedChanged
         If CInt(NNN.A(YUO.A(Me))) = XV.W(128144) Then
             YMW.A(FUO.A(Me), PV.A(7985))
             XP.A(FUO.A(Me), XV.W(128148) <> 0)
@@ -572,14 +572,14 @@ Partial Public NotInheritable Class AM
         Me.FNA = XV.W(128164) <> 0
     End Sub
 
-    Private Sub TypeC_Enter(sender As Object, e As EventArgs)
+    Private Sub TypeC_Enter(sender As Object, e As EventArgs) Handles flav12Check.MouseEnter
         If Me.PLA = XV.W(128168) Then
             QYZ.A(UJV.A(Me), PV.A(225602))
             PFW.A(UJV.A(Me), YUO.A(Me), PV.A(224022))
         End If
     End Sub
 
-    Private Sub RateC_Enter(sender As Object, e As EventArgs)
+    Private Sub RateC_Enter(sender As Object, e As EventArgs) Handles flav12Name.MouseEnter
         If Me.PLA = XV.W(128172) Then
             QYZ.A(UJV.A(Me), PV.A(225645))
             PFW.A(UJV.A(Me), QK.A(Me), PV.A(225678))
@@ -598,7 +598,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Like RateA_Changed, this aligns KK.A(Me), not the sender.
     ''' </summary>
-    Private Sub RateC_Changed(sender As Object, e As EventArgs)
+    Private Sub RateC_Changed(sender As Object, e As EventArgs) Handles flav12Name.TextChanged
         Me.FNA = XV.W(128184) <> 0
         If TCQ.A(XRA.A(sender, Nothing, PV.A(224430), BSJ.C(XV.W(128188)), Nothing, Nothing, XSJ.C), XV.W(128192), XV.W(128196) <> 0) Then
             XQM.A(KK.A(Me), CType(XV.W(128200), HorizontalAlignment))
@@ -607,7 +607,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub RateC_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub RateC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav12Pct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(128208) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128212)) Then
@@ -622,7 +622,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same ordered steps as NoteA_Leave for PCZ.A.
     ''' </summary>
-    Private Sub NoteC_Leave(sender As Object, e As EventArgs)
+    Private Sub NoteC_Leave(sender As Object, e As EventArgs) Handles flav12Pct.TextChanged
         If Not RVM.A(TY.A(PCZ.A(Me))) Then
             YMW.A(PCZ.A(Me), PV.A(7985))
         End If
@@ -634,18 +634,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NoteC_Enter(sender As Object, e As EventArgs)
+    Private Sub NoteC_Enter(sender As Object, e As EventArgs) Handles flav12Pct.MouseEnter
         If Me.PLA = XV.W(128236) Then
             QYZ.A(UJV.A(Me), PV.A(225791))
             PFW.A(UJV.A(Me), PCZ.A(Me), PV.A(225830))
         End If
     End Sub
 
-    Private Sub NoteC_Changed(sender As Object, e As EventArgs)
+    Private Sub NoteC_Changed(sender As Object, e As EventArgs) Handles flav12Pct.ModifiedChanged
         Me.FNA = XV.W(128240) <> 0
     End Sub
 
-    Private Sub NoteC_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub NoteC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav12PGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(128244) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128248)) Then
@@ -660,7 +660,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Same steps as SourceA_Leave. A zero CLW.A result fills NUO.A.
     ''' </summary>
-    Private Sub SourceC_Leave(sender As Object, e As EventArgs)
+    Private Sub SourceC_Leave(sender As Object, e As EventArgs) Handles flav12PGPct.TextChanged
         If Not RVM.A(TY.A(FUO.A(Me))) Then
             YMW.A(FUO.A(Me), PV.A(7985))
         End If
@@ -678,14 +678,14 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceC_Enter(sender As Object, e As EventArgs)
+    Private Sub SourceC_Enter(sender As Object, e As EventArgs) Handles flav12PGPct.MouseEnter
         If Me.PLA = XV.W(128276) Then
             QYZ.A(UJV.A(Me), PV.A(225964))
             PFW.A(UJV.A(Me), FUO.A(Me), PV.A(226017))
         End If
     End Sub
 
-    Private Sub SourceC_Changed(sender As Object, e As EventArgs)
+    Private Sub SourceC_Changed(sender As Object, e As EventArgs) Handles flav12PGPct.Leave
         If DY.A(TY.A(FUO.A(Me)), String.Empty, XV.W(128280) <> 0) <> 0 Then
             If RVM.A(TY.A(FUO.A(Me))) Then
                 If CLW.A(TY.A(FUO.A(Me))) <> 0 Then
@@ -693,7 +693,7 @@ Partial Public NotInheritable Class AM
                         YMW.A(FUO.A(Me), CRA.A(XV.W(128284)))
                     Else
                         ' NUO.A becomes XV.V(128288) minus this entry, passed through UZA.A.
-                        YMW.A(NUO.A(Me), UZA.A(XV.V(128288) - YY.A(TY.A(FUO.A(Me)))))
+                        YMW.A(NUO.A(Me), Global.A.UZA.A(XV.V(128288) - YY.A(TY.A(FUO.A(Me)))))
                     End If
                 End If
             End If
@@ -701,7 +701,7 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub SourceC_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub SourceC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles flav12VGPct.KeyPress
         If Not CLN.A(BX.A(e)) Then
             If DY.A(XON.A(BX.A(e)), PV.A(128147), XV.W(128300) <> 0) <> 0 Then
                 If BX.A(e) <> ChrW(XV.W(128304)) Then

@@ -27,4 +27,9 @@ Partial Public NotInheritable Class AM
         End Try
     End Sub
 
+    ' The Excel export QDA is in AM.16. Until that piece is in the build, the export that AM.17
+    ' asks for is left out here: remove this declaration when AM.16, which holds QDA, comes in.
+    Partial Private Sub QDA(ByVal C As Integer)
+    End Sub
+
 End Class

@@ -199,10 +199,10 @@ End Class
 
 ' ---- Controls ----
 
-''' <summary>TextBox.Text (get).</summary>
+''' <summary>Control.Text (get).</summary>
 Friend NotInheritable Class TY
-    Friend Shared Function A(ByVal box As TextBox) As String
-        Return box.Text
+    Friend Shared Function A(ByVal target As Control) As String
+        Return target.Text
     End Function
 End Class
 
@@ -333,10 +333,10 @@ Friend NotInheritable Class TUZ
     End Sub
 End Class
 
-''' <summary>Cursor.Position.</summary>
+''' <summary>Control.MousePosition, where the mouse pointer is on the screen.</summary>
 Friend NotInheritable Class GUZ
     Friend Shared Function A() As Point
-        Return Cursor.Position
+        Return Control.MousePosition
     End Function
 End Class
 
@@ -375,17 +375,17 @@ Friend NotInheritable Class MCQ
     End Sub
 End Class
 
-''' <summary>Form.Visible.</summary>
+''' <summary>Control.Created: the window has been shown and not yet closed.</summary>
 Friend NotInheritable Class LLA
     Friend Shared Function A(ByVal window As Form) As Boolean
-        Return window.Visible
+        Return window.Created
     End Function
 End Class
 
-''' <summary>Form.Activate.</summary>
+''' <summary>Form.Show.</summary>
 Friend NotInheritable Class OLA
     Friend Shared Sub A(ByVal window As Form)
-        window.Activate()
+        window.Show()
     End Sub
 End Class
 
@@ -694,6 +694,352 @@ End Class
 Friend NotInheritable Class DXZ
     Friend Shared Function A(ByVal form As AM) As ContextMenuStrip
         Return form.ContextMenuStrip5
+    End Function
+End Class
+
+' ---- The flavour rows' boxes, keys and checks (AM.17) ----
+
+''' <summary>The check box of flavour row 11.</summary>
+Friend NotInheritable Class ABO
+    Friend Shared Function A(ByVal window As AM) As CheckBox
+        Return window.flav11Check
+    End Function
+End Class
+
+''' <summary>A new Object array of the given length.</summary>
+Friend NotInheritable Class BSJ
+    Friend Shared Function C(ByVal length As Integer) As Object()
+        Return New Object(length - 1) {}
+    End Function
+End Class
+
+''' <summary>KeyPressEventArgs.KeyChar.</summary>
+Friend NotInheritable Class BX
+    Friend Shared Function A(ByVal e As KeyPressEventArgs) As Char
+        Return e.KeyChar
+    End Function
+End Class
+
+''' <summary>The percentage box of flavour row 10.</summary>
+Friend NotInheritable Class CAZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav10Pct
+    End Function
+End Class
+
+''' <summary>Form.Close.</summary>
+Friend NotInheritable Class CD
+    Friend Shared Sub W(ByVal form As Form)
+        form.Close()
+    End Sub
+End Class
+
+''' <summary>Char.IsDigit.</summary>
+Friend NotInheritable Class CLN
+    Friend Shared Function A(ByVal value As Char) As Boolean
+        Return Char.IsDigit(value)
+    End Function
+End Class
+
+''' <summary>Val of a text: the number it starts with, 0 when it has none.</summary>
+Friend NotInheritable Class CLW
+    Friend Shared Function A(ByVal text As String) As Double
+        Return Conversion.Val(text)
+    End Function
+End Class
+
+''' <summary>The ingredient tooltip of the main window, shown on a flavour name.</summary>
+Friend NotInheritable Class DCO
+    Friend Shared Function A(ByVal window As AM) As C1.Win.C1SuperTooltip.C1SuperTooltip
+        Return window.IngTooltip
+    End Function
+End Class
+
+''' <summary>FileDialog.FileName.</summary>
+Friend NotInheritable Class DD
+    Friend Shared Function A(ByVal dialog As FileDialog) As String
+        Return dialog.FileName
+    End Function
+End Class
+
+''' <summary>The VG share box of flavour row 11.</summary>
+Friend NotInheritable Class EDO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav11VGPct
+    End Function
+End Class
+
+''' <summary>Control.Tag get.</summary>
+Friend NotInheritable Class FNN
+    Friend Shared Function A(ByVal target As Control) As Object
+        Return target.Tag
+    End Function
+End Class
+
+''' <summary>The PG share box of flavour row 12.</summary>
+Friend NotInheritable Class FUO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav12PGPct
+    End Function
+End Class
+
+''' <summary>The Or operator on Objects (Operators.OrObject).</summary>
+Friend NotInheritable Class HBA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return CompilerServices.Operators.OrObject(left, right)
+    End Function
+End Class
+
+''' <summary>A new string array of the given length.</summary>
+Friend NotInheritable Class HWJ
+    Friend Shared Function C(ByVal length As Integer) As String()
+        Return New String(length - 1) {}
+    End Function
+End Class
+
+''' <summary>C1SuperTooltip.Show(text, control).</summary>
+Friend NotInheritable Class INN
+    Friend Shared Sub A(ByVal tip As C1.Win.C1SuperTooltip.C1SuperTooltip, ByVal text As String, ByVal target As Control)
+        tip.Show(text, target)
+    End Sub
+End Class
+
+''' <summary>String.Concat of a string array.</summary>
+Friend NotInheritable Class JD
+    Friend Shared Function A(ByVal parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+End Class
+
+''' <summary>Operators.CompareObjectNotEqual, the &lt;&gt; of two Object values.</summary>
+Friend NotInheritable Class MRS
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
+        Return CompilerServices.Operators.CompareObjectNotEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>The PG share box of flavour row 10.</summary>
+Friend NotInheritable Class MUO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav10PGPct
+    End Function
+End Class
+
+''' <summary>CheckBox.CheckState get.</summary>
+Friend NotInheritable Class NNN
+    Friend Shared Function A(ByVal box As CheckBox) As CheckState
+        Return box.CheckState
+    End Function
+End Class
+
+''' <summary>The VG share box of flavour row 12.</summary>
+Friend NotInheritable Class NUO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav12VGPct
+    End Function
+End Class
+
+''' <summary>String.IsNullOrEmpty.</summary>
+Friend NotInheritable Class OKQ
+    Friend Shared Function A(ByVal text As String) As Boolean
+        Return String.IsNullOrEmpty(text)
+    End Function
+End Class
+
+''' <summary>The percentage box of flavour row 12.</summary>
+Friend NotInheritable Class PCZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav12Pct
+    End Function
+End Class
+
+''' <summary>KeyPressEventArgs.Handled set.</summary>
+Friend NotInheritable Class PON
+    Friend Shared Sub A(ByVal e As KeyPressEventArgs, ByVal value As Boolean)
+        e.Handled = value
+    End Sub
+End Class
+
+''' <summary>CheckBox.Checked get.</summary>
+Friend NotInheritable Class QB
+    Friend Shared Function A(ByVal box As CheckBox) As Boolean
+        Return box.Checked
+    End Function
+End Class
+
+''' <summary>IsNumeric.</summary>
+Friend NotInheritable Class RVM
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Information.IsNumeric(value)
+    End Function
+End Class
+
+''' <summary>The VG share box of flavour row 10.</summary>
+Friend NotInheritable Class SUO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav10VGPct
+    End Function
+End Class
+
+''' <summary>The = test on Objects in an If (Operators.ConditionalCompareObjectEqual).</summary>
+Friend NotInheritable Class TCQ
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
+        Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>CBool of an Object (Conversions.ToBoolean).</summary>
+Friend NotInheritable Class UO
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Conversions.ToBoolean(value)
+    End Function
+End Class
+
+''' <summary>CStr of a Double (Conversions.ToString).</summary>
+Friend NotInheritable Class UZA
+    Friend Shared Function A(ByVal value As Double) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>The percentage box of flavour row 11.</summary>
+Friend NotInheritable Class XCZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav11Pct
+    End Function
+End Class
+
+''' <summary>My.Computer.FileSystem.</summary>
+Friend NotInheritable Class XD
+    Friend Shared Function A(ByVal computer As Microsoft.VisualBasic.Devices.Computer) As Microsoft.VisualBasic.MyServices.FileSystemProxy
+        Return computer.FileSystem
+    End Function
+End Class
+
+''' <summary>The PG share box of flavour row 11.</summary>
+Friend NotInheritable Class XDO
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.flav11PGPct
+    End Function
+End Class
+
+''' <summary>CStr of a Char (Conversions.ToString).</summary>
+Friend NotInheritable Class XON
+    Friend Shared Function A(ByVal value As Char) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>Control.Enabled set.</summary>
+Friend NotInheritable Class XP
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
+        target.Enabled = value
+    End Sub
+End Class
+
+''' <summary>TextBox.TextAlign set.</summary>
+Friend NotInheritable Class XQM
+    Friend Shared Sub A(ByVal box As TextBox, ByVal value As HorizontalAlignment)
+        box.TextAlign = value
+    End Sub
+End Class
+
+''' <summary>A late-bound read of a member (NewLateBinding.LateGet).</summary>
+Friend NotInheritable Class XRA
+    Friend Shared Function A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(),
+                             ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal copyBack As Boolean()) As Object
+        Return NewLateBinding.LateGet(instance, type, memberName, arguments, argumentNames, typeArguments, copyBack)
+    End Function
+End Class
+
+''' <summary>Nothing, as the copy-back flags of a late-bound call.</summary>
+Friend NotInheritable Class XSJ
+    Friend Shared ReadOnly C As Boolean() = Nothing
+End Class
+
+''' <summary>Control.Text set.</summary>
+Friend NotInheritable Class YMW
+    Friend Shared Sub A(ByVal target As Control, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>The check box of flavour row 12.</summary>
+Friend NotInheritable Class YUO
+    Friend Shared Function A(ByVal window As AM) As CheckBox
+        Return window.flav12Check
+    End Function
+End Class
+
+''' <summary>CDbl of a text (Conversions.ToDouble).</summary>
+Friend NotInheritable Class YY
+    Friend Shared Function A(ByVal text As String) As Double
+        Return Conversions.ToDouble(text)
+    End Function
+End Class
+
+''' <summary>The check box of flavour row 10.</summary>
+Friend NotInheritable Class ZUO
+    Friend Shared Function A(ByVal window As AM) As CheckBox
+        Return window.flav10Check
+    End Function
+End Class
+
+' ---- The recipe file's details (AM.17, AM.22) ----
+
+''' <summary>The open dialog of recipe files.</summary>
+Friend NotInheritable Class GIM
+    Friend Shared Function A(ByVal form As AM) As OpenFileDialog
+        Return form.OpenFileDialog1
+    End Function
+End Class
+
+''' <summary>The save dialog of recipe files.</summary>
+Friend NotInheritable Class HCL
+    Friend Shared Function A(ByVal form As AM) As SaveFileDialog
+        Return form.SaveFileDialog1
+    End Function
+End Class
+
+''' <summary>New FileInfo(path).</summary>
+Friend NotInheritable Class NIM
+    Friend Shared Function A(ByVal path As String) As IO.FileInfo
+        Return New IO.FileInfo(path)
+    End Function
+End Class
+
+''' <summary>FileInfo.Length.</summary>
+Friend NotInheritable Class CNW
+    Friend Shared Function W(ByVal file As IO.FileInfo) As Long
+        Return file.Length
+    End Function
+End Class
+
+''' <summary>FileSystemProxy.GetFileInfo (My.Computer.FileSystem).</summary>
+Friend NotInheritable Class ANW
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy, ByVal path As String) As IO.FileInfo
+        Return fileSystem.GetFileInfo(path)
+    End Function
+End Class
+
+''' <summary>FileSystemInfo.CreationTime.</summary>
+Friend NotInheritable Class QIM
+    Friend Shared Function A(ByVal file As IO.FileInfo) As Date
+        Return file.CreationTime
+    End Function
+End Class
+
+''' <summary>FileSystemInfo.LastWriteTime.</summary>
+Friend NotInheritable Class LNN
+    Friend Shared Function A(ByVal file As IO.FileInfo) As Date
+        Return file.LastWriteTime
+    End Function
+End Class
+
+''' <summary>Conversions.ToString of a date (CStr).</summary>
+Friend NotInheritable Class ABW
+    Friend Shared Function A(ByVal value As Date) As String
+        Return Conversions.ToString(value)
     End Function
 End Class
 
