@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class AM
     Inherits System.Windows.Forms.Form
 
-    Private Sub CKW(sender As Object, e As EventArgs)
+    Private Sub CKW(sender As Object, e As EventArgs) Handles InventoryToolStripMenuItem1.Click
         Dim license = KX.A(XV.W(152600), JL.A(YL.A(UOA, PV.A(11755))), JL.A(Me.LMA))
         Dim licensedValue As Boolean = YX.A(license)
 
@@ -15,9 +15,9 @@ Partial Public NotInheritable Class AM
                 ' the sub exits without opening anything.
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
-                    namesAreEquivalent = VLA.A(UCO.A(Me))
+                    namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
                     Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), KWJ.C))
-                    If (DY.A(MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152640) <> 0) = 0) Then
+                    If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152640) <> 0) = 0) Then
                         ' MDQ.S runs on UCO.A(Me) whichever way the comparison goes, before the
                         ' window opens or the sub exits.
                         Call MDQ.S(UCO.A(Me))
@@ -81,9 +81,9 @@ Partial Public NotInheritable Class AM
                 WLN.A(XV.W(152612) <> 0)
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
-                    namesAreEquivalent = VLA.A(UCO.A(Me))
+                    namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
                     Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), KWJ.C))
-                    If (DY.A(MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152616) <> 0) = 0) Then
+                    If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152616) <> 0) = 0) Then
                         Call MDQ.S(UCO.A(Me))
                         If LLA.A(V.L.[IS]) Then
                             Try
@@ -140,10 +140,10 @@ Partial Public NotInheritable Class AM
     Private Sub AKW(sender As Object, e As EventArgs)
         Dim dr As System.Windows.Forms.DialogResult
 
-        dr = IO.A(V.L.[AS])
+        dr = V.L.[AS].ShowDialog()
     End Sub
 
-    Private Sub WKW(sender As Object, e As EventArgs)
+    Private Sub WKW(sender As Object, e As EventArgs) Handles flav1Name.TextChanged
         ' Every handler in this group calls NDN.A(DCO.A(Me)) first. The copying handlers then
         ' write the TY.A text of the source field into the target through AI.A, so the copy always
         ' follows NDN.A.
@@ -152,115 +152,115 @@ Partial Public NotInheritable Class AM
         AI.A(NHO.A(Me), TY.A(KK.A(Me)))
     End Sub
 
-    Private Sub SKW(sender As Object, e As EventArgs)
+    Private Sub SKW(sender As Object, e As EventArgs) Handles flav2Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(AHO.A(Me), TY.A(YK.A(Me)))
     End Sub
 
-    Private Sub QKW(sender As Object, e As EventArgs)
+    Private Sub QKW(sender As Object, e As EventArgs) Handles flav3Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(PTO.A(Me), TY.A(JK.A(Me)))
     End Sub
 
-    Private Sub MKW(sender As Object, e As EventArgs)
+    Private Sub MKW(sender As Object, e As EventArgs) Handles flav4Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(VHO.A(Me), TY.A(FK.A(Me)))
     End Sub
 
-    Private Sub VKW(sender As Object, e As EventArgs)
+    Private Sub VKW(sender As Object, e As EventArgs) Handles flav5Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(KHO.A(Me), TY.A(IK.A(Me)))
     End Sub
 
-    Private Sub ZKW(sender As Object, e As EventArgs)
+    Private Sub ZKW(sender As Object, e As EventArgs) Handles flav6Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(HHO.A(Me), TY.A(NK.A(Me)))
     End Sub
 
-    Private Sub OKW(sender As Object, e As EventArgs)
+    Private Sub OKW(sender As Object, e As EventArgs) Handles flav7Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(QEO.A(Me), TY.A(LK.A(Me)))
     End Sub
 
-    Private Sub LKW(sender As Object, e As EventArgs)
+    Private Sub LKW(sender As Object, e As EventArgs) Handles flav8Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(FEO.A(Me), TY.A(OK.A(Me)))
     End Sub
 
-    Private Sub NKW(sender As Object, e As EventArgs)
+    Private Sub NKW(sender As Object, e As EventArgs) Handles flav9Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(BEO.A(Me), TY.A(ZK.A(Me)))
     End Sub
 
-    Private Sub IKW(sender As Object, e As EventArgs)
+    Private Sub IKW(sender As Object, e As EventArgs) Handles flav10Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(TEO.A(Me), TY.A(VK.A(Me)))
     End Sub
 
-    Private Sub FKW(sender As Object, e As EventArgs)
+    Private Sub FKW(sender As Object, e As EventArgs) Handles flav11Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(APO.A(Me), TY.A(MK.A(Me)))
     End Sub
 
-    Private Sub JKW(sender As Object, e As EventArgs)
+    Private Sub JKW(sender As Object, e As EventArgs) Handles flav12Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(WPO.A(Me), TY.A(QK.A(Me)))
     End Sub
 
-    Private Sub YKW(sender As Object, e As EventArgs)
+    Private Sub YKW(sender As Object, e As EventArgs) Handles flav13Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(SPO.A(Me), TY.A(SK.A(Me)))
     End Sub
 
-    Private Sub KKW(sender As Object, e As EventArgs)
+    Private Sub KKW(sender As Object, e As EventArgs) Handles flav14Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(QPO.A(Me), TY.A(WK.A(Me)))
     End Sub
 
-    Private Sub DKW(sender As Object, e As EventArgs)
+    Private Sub DKW(sender As Object, e As EventArgs) Handles flav15Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(MPO.A(Me), TY.A(AK.A(Me)))
     End Sub
 
-    Private Sub BKW(sender As Object, e As EventArgs)
+    Private Sub BKW(sender As Object, e As EventArgs) Handles flav16Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(VPO.A(Me), TY.A(CK.A(Me)))
     End Sub
 
-    Private Sub RKW(sender As Object, e As EventArgs)
+    Private Sub RKW(sender As Object, e As EventArgs) Handles flav17Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(ZPO.A(Me), TY.A(XY.A(Me)))
     End Sub
 
-    Private Sub UKW(sender As Object, e As EventArgs)
+    Private Sub UKW(sender As Object, e As EventArgs) Handles flav18Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(OPO.A(Me), TY.A(PY.A(Me)))
     End Sub
 
-    Private Sub GKW(sender As Object, e As EventArgs)
+    Private Sub GKW(sender As Object, e As EventArgs) Handles flav19Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(LPO.A(Me), TY.A(EY.A(Me)))
     End Sub
 
-    Private Sub TKW(sender As Object, e As EventArgs)
+    Private Sub TKW(sender As Object, e As EventArgs) Handles flav20Name.TextChanged
         NDN.A(DCO.A(Me))
 
         AI.A(NPO.A(Me), TY.A(HY.A(Me)))
@@ -269,98 +269,98 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' This and the handlers below run only the shared NDN.A step and copy nothing.
     ''' </summary>
-    Private Sub HKW(sender As Object, e As EventArgs)
+    Private Sub HKW(sender As Object, e As EventArgs) Handles flav1Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub EKW(sender As Object, e As EventArgs)
+    Private Sub EKW(sender As Object, e As EventArgs) Handles flav2Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub PKW(sender As Object, e As EventArgs)
+    Private Sub PKW(sender As Object, e As EventArgs) Handles flav3Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub XKW(sender As Object, e As EventArgs)
+    Private Sub XKW(sender As Object, e As EventArgs) Handles flav4Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub CDW(sender As Object, e As EventArgs)
+    Private Sub CDW(sender As Object, e As EventArgs) Handles flav5Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub ADW(sender As Object, e As EventArgs)
+    Private Sub ADW(sender As Object, e As EventArgs) Handles flav6Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub WDW(sender As Object, e As EventArgs)
+    Private Sub WDW(sender As Object, e As EventArgs) Handles flav7Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub SDW(sender As Object, e As EventArgs)
+    Private Sub SDW(sender As Object, e As EventArgs) Handles flav8Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub QDW(sender As Object, e As EventArgs)
+    Private Sub QDW(sender As Object, e As EventArgs) Handles flav9Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub MDW(sender As Object, e As EventArgs)
+    Private Sub MDW(sender As Object, e As EventArgs) Handles flav10Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub VDW(sender As Object, e As EventArgs)
+    Private Sub VDW(sender As Object, e As EventArgs) Handles flav11Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub ZDW(sender As Object, e As EventArgs)
+    Private Sub ZDW(sender As Object, e As EventArgs) Handles flav12Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub ODW(sender As Object, e As EventArgs)
+    Private Sub ODW(sender As Object, e As EventArgs) Handles flav13Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub LDW(sender As Object, e As EventArgs)
+    Private Sub LDW(sender As Object, e As EventArgs) Handles flav14Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub NDW(sender As Object, e As EventArgs)
+    Private Sub NDW(sender As Object, e As EventArgs) Handles flav15Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub IDW(sender As Object, e As EventArgs)
+    Private Sub IDW(sender As Object, e As EventArgs) Handles flav16Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub FDW(sender As Object, e As EventArgs)
+    Private Sub FDW(sender As Object, e As EventArgs) Handles flav17Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub JDW(sender As Object, e As EventArgs)
+    Private Sub JDW(sender As Object, e As EventArgs) Handles flav18Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub YDW(sender As Object, e As EventArgs)
+    Private Sub YDW(sender As Object, e As EventArgs) Handles flav19Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub KDW(sender As Object, e As EventArgs)
+    Private Sub KDW(sender As Object, e As EventArgs) Handles flav20Name.MouseLeave
         NDN.A(DCO.A(Me))
     End Sub
 
-    Private Sub DDW(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub DDW(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles NetworkUpdateDataset.DoWork
         Try
             ' This runs on the BackgroundWorker thread. The Catch takes every exception, so the
             ' worker finishes without an error and RDW still runs afterwards.
-            XVA.A(Me).B = XV.W(152668) <> 0
-            Dim i As Integer = XVA.A(Me).V(EVA.A(PVA.A(Me)))
+            Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152668) <> 0
+            Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
             Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152672), KWJ.C)
         End Try
     End Sub
 
-    Private Sub BDW(sender As Object, e As EventArgs)
+    Private Sub BDW(sender As Object, e As EventArgs) Handles NetworkUpdateTimer.Tick
         ' FFA counts ticks in fixed steps. The work below starts once it reaches JFA.
         FFA += XV.W(152676)
 
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class AM
                     FFA = XV.W(152680)
                 End If
             Catch ex As Exception
-                OV.QA(PV.A(16025), ex)
+                Utilities.LogError(PV.A(16025), ex)
                 NCA.W(Me, ICA.A())
             End Try
         End If
@@ -387,11 +387,11 @@ Partial Public NotInheritable Class AM
     ''' This is the worker's completion handler. It writes the same ICA value through NCA.W that the
     ''' tick handlers restore on failure.
     ''' </summary>
-    Private Sub RDW(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub RDW(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles NetworkUpdateDataset.RunWorkerCompleted
         NCA.W(Me, ICA.A())
     End Sub
 
-    Private Sub UDW(sender As Object, e As EventArgs)
+    Private Sub UDW(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem.DropDownOpening
         ' Both ZZO and VZO are set in each branch, so neither keeps an earlier value whichever way
         ' FDN.A compares.
         If FDN.A() = XV.W(152684) Then
@@ -403,18 +403,18 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub GDW(sender As Object, e As EventArgs)
+    Private Sub GDW(sender As Object, e As EventArgs) Handles ForceDatabaseReloadFromNetworkToolStripMenuItem.Click
         Try
             ' These are the same steps as DDW, but they run from an ordinary event handler rather
             ' than as worker DoWork.
-            XVA.A(Me).B = XV.W(152704) <> 0
-            Dim i As Integer = XVA.A(Me).V(EVA.A(PVA.A(Me)))
+            Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152704) <> 0
+            Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
             Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152708), KWJ.C)
         End Try
     End Sub
 
-    Private Sub TDW(sender As Object, e As EventArgs)
+    Private Sub TDW(sender As Object, e As EventArgs) Handles CheckSteepStatusTimer.Tick
         YFA += XV.W(152712)
 
         ' This follows the same pattern as BDW, but it compares against a fixed threshold and has
@@ -425,7 +425,7 @@ Partial Public NotInheritable Class AM
                 HAA.A(TFN.A(Me))
                 YFA = XV.W(152720)
             Catch ex As Exception
-                OV.QA(PV.A(268499), ex)
+                Utilities.LogError(PV.A(268499), ex)
                 NCA.W(Me, ICA.A())
             End Try
         End If
@@ -494,7 +494,7 @@ Partial Public NotInheritable Class AM
         Return result
     End Function
 
-    Private Sub PDW(sender As Object, e As EventArgs)
+    Private Sub PDW(sender As Object, e As EventArgs) Handles chkAutoInv.CheckedChanged
         If QB.A(FWM.A(Me)) Then
             ' XNA follows the QB.A test of FWM.A(Me) each time this handler runs.
             Me.XNA = XV.W(152788) <> 0

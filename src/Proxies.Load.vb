@@ -1043,6 +1043,358 @@ Friend NotInheritable Class ABW
     End Function
 End Class
 
+' ---- The result labels, the inventory table, workers and the cursor (AM.41) ----
+
+''' <summary>The name label of result row 1.</summary>
+Friend NotInheritable Class NHO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav1
+    End Function
+End Class
+
+''' <summary>The name label of result row 2.</summary>
+Friend NotInheritable Class AHO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav2
+    End Function
+End Class
+
+''' <summary>The name label of result row 3.</summary>
+Friend NotInheritable Class PTO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav3
+    End Function
+End Class
+
+''' <summary>The name label of result row 4.</summary>
+Friend NotInheritable Class VHO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav4
+    End Function
+End Class
+
+''' <summary>The name label of result row 5.</summary>
+Friend NotInheritable Class KHO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav5
+    End Function
+End Class
+
+''' <summary>The name label of result row 6.</summary>
+Friend NotInheritable Class HHO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav6
+    End Function
+End Class
+
+''' <summary>The name label of result row 7.</summary>
+Friend NotInheritable Class QEO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav7
+    End Function
+End Class
+
+''' <summary>The name label of result row 8.</summary>
+Friend NotInheritable Class FEO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav8
+    End Function
+End Class
+
+''' <summary>The name label of result row 9.</summary>
+Friend NotInheritable Class BEO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav9
+    End Function
+End Class
+
+''' <summary>The name label of result row 10.</summary>
+Friend NotInheritable Class TEO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav10
+    End Function
+End Class
+
+''' <summary>The name label of result row 11.</summary>
+Friend NotInheritable Class APO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav11
+    End Function
+End Class
+
+''' <summary>The name label of result row 12.</summary>
+Friend NotInheritable Class WPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav12
+    End Function
+End Class
+
+''' <summary>The name label of result row 13.</summary>
+Friend NotInheritable Class SPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav13
+    End Function
+End Class
+
+''' <summary>The name label of result row 14.</summary>
+Friend NotInheritable Class QPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav14
+    End Function
+End Class
+
+''' <summary>The name label of result row 15.</summary>
+Friend NotInheritable Class MPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav15
+    End Function
+End Class
+
+''' <summary>The name label of result row 16.</summary>
+Friend NotInheritable Class VPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav16
+    End Function
+End Class
+
+''' <summary>The name label of result row 17.</summary>
+Friend NotInheritable Class ZPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav17
+    End Function
+End Class
+
+''' <summary>The name label of result row 18.</summary>
+Friend NotInheritable Class OPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav18
+    End Function
+End Class
+
+''' <summary>The name label of result row 19.</summary>
+Friend NotInheritable Class LPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav19
+    End Function
+End Class
+
+''' <summary>The name label of result row 20.</summary>
+Friend NotInheritable Class NPO
+    Friend Shared Function A(ByVal window As AM) As Label
+        Return window.lblFlav20
+    End Function
+End Class
+
+''' <summary>Control.Text set.</summary>
+Friend NotInheritable Class AI
+    Friend Shared Sub A(ByVal target As Control, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>Control.Controls.</summary>
+Friend NotInheritable Class DN
+    Friend Shared Function S(ByVal parent As Control) As Control.ControlCollection
+        Return parent.Controls
+    End Function
+
+    Friend Shared Function W(ByVal window As Form) As Control.ControlCollection
+        Return window.Controls
+    End Function
+    Friend Shared Function W(ByVal parent As Control) As Control.ControlCollection
+        Return parent.Controls
+    End Function
+End Class
+
+''' <summary>Integer.ToString.</summary>
+Friend NotInheritable Class UY
+    Friend Shared Function A(ByVal value As Integer) As String
+        Return value.ToString()
+    End Function
+End Class
+
+''' <summary>Control.Text get, on a result label.</summary>
+Friend NotInheritable Class KY
+    Friend Shared Function A(ByVal target As Control) As String
+        Return target.Text
+    End Function
+End Class
+
+''' <summary>Sets Control.Cursor.</summary>
+Friend NotInheritable Class NCA
+    Friend Shared Sub W(ByVal control As Control, ByVal value As Cursor)
+        control.Cursor = value
+    End Sub
+End Class
+
+''' <summary>Cursors.AppStarting.</summary>
+Friend NotInheritable Class XAA
+    Friend Shared Function A() As Cursor
+        Return Cursors.AppStarting
+    End Function
+End Class
+
+''' <summary>Cursors.Default.</summary>
+Friend NotInheritable Class ICA
+    Friend Shared Function A() As Cursor
+        Return Cursors.Default
+    End Function
+End Class
+
+''' <summary>The check box that takes each mix off the ingredient stock.</summary>
+Friend NotInheritable Class FWM
+    Friend Shared Function A(ByVal window As AM) As CheckBox
+        Return window.chkAutoInv
+    End Function
+End Class
+
+''' <summary>The ingredient stock table adapter.</summary>
+Friend NotInheritable Class XVA
+    Friend Shared Function A(ByVal window As AM) As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
+        Return window.IngredientsInventoryTableAdapter1
+    End Function
+End Class
+
+''' <summary>The stock table of the ingredient dataset.</summary>
+Friend NotInheritable Class EVA
+    Friend Shared Function A(ByVal data As JuiceGrinder.InvDBDataset) As JuiceGrinder.InvDBDataset.IngredientsInventoryDataTable
+        Return data.IngredientsInventory
+    End Function
+End Class
+
+''' <summary>InputDialog.ShowDialog.</summary>
+Friend NotInheritable Class VLA
+    Friend Shared Function A(ByVal dialog As DialogExtender.InputDialog) As DialogResult
+        Return dialog.ShowDialog()
+    End Function
+End Class
+
+''' <summary>InputDialog.Input.</summary>
+Friend NotInheritable Class MLA
+    Friend Shared Function A(ByVal dialog As DialogExtender.InputDialog) As String
+        Return dialog.Input
+    End Function
+End Class
+
+''' <summary>Exception.ToString: the type, message and stack of the exception.</summary>
+Friend NotInheritable Class UAA
+    Friend Shared Function A(ByVal ex As Exception) As String
+        Return ex.ToString()
+    End Function
+End Class
+
+''' <summary>C1SuperTooltip.Hide: takes the tip away.</summary>
+Friend NotInheritable Class NDN
+    Friend Shared Sub A(ByVal tip As C1.Win.C1SuperTooltip.C1SuperTooltip)
+        tip.Hide()
+    End Sub
+End Class
+
+''' <summary>Control.ControlCollection.Item(name).</summary>
+Friend NotInheritable Class BY
+    Friend Shared Function A(ByVal controls As Control.ControlCollection, ByVal name As String) As Control
+        Return controls(name)
+    End Function
+End Class
+
+''' <summary>String.Concat of two strings.</summary>
+Friend NotInheritable Class RY
+    Friend Shared Function A(ByVal first As String, ByVal second As String) As String
+        Return String.Concat(first, second)
+    End Function
+End Class
+
+''' <summary>A value as a Label (CType).</summary>
+Friend NotInheritable Class PWJ
+    Friend Shared Function C(ByVal value As Object) As Label
+        Return CType(value, Label)
+    End Function
+End Class
+
+''' <summary>String.Format(format, arguments).</summary>
+Friend NotInheritable Class JDN
+    Friend Shared Function A(ByVal format As String, ByVal args As Object()) As String
+        Return String.Format(format, args)
+    End Function
+End Class
+
+''' <summary>BackgroundWorker.RunWorkerAsync.</summary>
+Friend NotInheritable Class HAA
+    Friend Shared Sub A(ByVal worker As System.ComponentModel.BackgroundWorker)
+        worker.RunWorkerAsync()
+    End Sub
+End Class
+
+''' <summary>Control.ModifierKeys, the modifier keys held down.</summary>
+Friend NotInheritable Class FDN
+    Friend Shared Function A() As Keys
+        Return Control.ModifierKeys
+    End Function
+End Class
+
+''' <summary>ToolStripItem.Visible (set).</summary>
+Friend NotInheritable Class IJV
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As Boolean)
+        item.Visible = value
+    End Sub
+End Class
+
+''' <summary>Application.UseWaitCursor (set).</summary>
+Friend NotInheritable Class WLN
+    Friend Shared Sub A(ByVal value As Boolean)
+        Application.UseWaitCursor = value
+    End Sub
+End Class
+
+''' <summary>Computer.Registry (My.Computer.Registry).</summary>
+Friend NotInheritable Class QHW
+    Friend Shared Function A(ByVal computer As Microsoft.VisualBasic.Devices.Computer) As Microsoft.VisualBasic.MyServices.RegistryProxy
+        Return computer.Registry
+    End Function
+End Class
+
+''' <summary>RegistryProxy.GetValue(key name, value name, default).</summary>
+Friend NotInheritable Class BHW
+    Friend Shared Function A(ByVal registry As Microsoft.VisualBasic.MyServices.RegistryProxy, ByVal keyName As String, ByVal valueName As String, ByVal defaultValue As Object) As Object
+        Return registry.GetValue(keyName, valueName, defaultValue)
+    End Function
+End Class
+
+''' <summary>The worker that reloads the inventory from the shared database.</summary>
+Friend NotInheritable Class IDN
+    Friend Shared Function A(ByVal form As AM) As System.ComponentModel.BackgroundWorker
+        Return form.NetworkUpdateDataset
+    End Function
+End Class
+
+''' <summary>The worker that checks the steeping juices.</summary>
+Friend NotInheritable Class TFN
+    Friend Shared Function A(ByVal form As AM) As System.ComponentModel.BackgroundWorker
+        Return form.CheckSteepStatus
+    End Function
+End Class
+
+''' <summary>The Help menu's Debug item.</summary>
+Friend NotInheritable Class ZZO
+    Friend Shared Function A(ByVal form As AM) As ToolStripItem
+        Return form.DebugToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The separator under the Help menu's Debug item.</summary>
+Friend NotInheritable Class VZO
+    Friend Shared Function A(ByVal form As AM) As ToolStripItem
+        Return form.ToolStripMenuItem18
+    End Function
+End Class
+
+''' <summary>The password dialog.</summary>
+Friend NotInheritable Class UCO
+    Friend Shared Function A(ByVal form As AM) As DialogExtender.InputDialog
+        Return form.PasswordDialog
+    End Function
+End Class
+
 ' ---- More of the helper module OV ----
 
 ''' <summary>

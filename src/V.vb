@@ -74,5 +74,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The stock quantities window, a licensed window.</summary>
+        Public ReadOnly Property [IS] As [IS]
+            Get
+                Return My.Forms.IS
+            End Get
+        End Property
+
     End Class
 End Class

@@ -42,3 +42,15 @@ Namespace C1.Win.C1SuperTooltip
     End Class
 
 End Namespace
+
+Namespace C1.Win.C1SuperTooltip
+
+    Partial Public Class C1SuperTooltip
+        ''' <summary>Takes away the tips shown.</summary>
+        Public Sub Hide()
+            tip.Active = False
+            tip.Active = True
+        End Sub
+    End Class
+
+End Namespace
