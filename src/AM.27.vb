@@ -17,7 +17,7 @@ Partial Public NotInheritable Class AM
     ''' pending changes are settled and the settings go to the registry. When FLA is True, they go
     ''' to a settings file. Either path may stop the close by returning early.
     ''' </summary>
-    Private Sub WSW(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub WSW(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         SAA.A(YCO.A(Me))
         SAA.A(JCO.A(Me))
@@ -25,16 +25,16 @@ Partial Public NotInheritable Class AM
         Dim registryPath As String = PV.A(53325)
 
         If KMA Then
-            GFN.A(LO.A(), Me, PV.A(246590))
+            Utilities.ShowHelp(LO.A(), Me, PV.A(246590))
         End If
 
         If Me.WIA Then
             Try
                 ' A failure here only logs and shows a message; the window still closes.
-                Dim columnPosition As Integer = XVA.A(Me).O(EVA.A(PVA.A(Me)))
-                WQW.A(XVA.A(Me).J)
+                Dim columnPosition As Integer = Global.A.XVA.A(Me).Update(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                WQW.A(Global.A.XVA.A(Me).Connection)
             Catch ex As Exception
-                OV.QA(PV.A(246639), ex)
+                Utilities.LogError(PV.A(246639), ex)
                 Dim result As MsgBoxResult = HO.A(TK.A(PV.A(246734), PO.A(ex)), CType(XV.W(137400), MsgBoxStyle), KWJ.C)
             End Try
         End If
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class AM
                 End If
             End If
         Catch ex As Exception
-            OV.QA(PV.A(246998), ex)
+            Utilities.LogError(PV.A(246998), ex)
         End Try
 
         Try
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class AM
             ' failures. A failure before the writes does not keep the settings from being saved.
             XNN.A(Me).Persist()
         Catch ex As Exception
-            OV.QA(PV.A(247111), ex)
+            Utilities.LogError(PV.A(247111), ex)
             Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), KWJ.C)
         End Try
 
@@ -141,14 +141,14 @@ Partial Public NotInheritable Class AM
                 End If
                 ' BLA is written only when BZA accepts it. When BZA rejects it, the earlier
                 ' registry value stays as it was.
-                If BZA.A(BLA, XV.W(137456) <> 0, XV.W(137460) <> 0) Then
+                If Global.A.BZA.A(BLA, XV.W(137456) <> 0, XV.W(137460) <> 0) Then
                     SHW.A(QHW.A(V.bf), registryPath, PV.A(222315), VL.A(BLA))
                 End If
-                If BZA.A(Me.VMA, XV.W(137464) <> 0, XV.W(137468) <> 0) Then
+                If Global.A.BZA.A(Me.VMA, XV.W(137464) <> 0, XV.W(137468) <> 0) Then
                     SHW.A(QHW.A(V.bf), registryPath, PV.A(222344), VL.A(Me.VMA))
                 End If
                 If Me.WMA Then
-                    ' When YJV.S(Me) matches, ZLA and NLA are stored. Otherwise NOW.W and FLW.W
+                    ' When YJV.S(Me) matches, ZLA and NLA are stored. Otherwise Width and FLW.W
                     ' supply the two values.
                     If YJV.S(Me) = XV.W(137472) Then
                         If UO.A(GO.A(EBA.A(Me.ZLA, Nothing, XV.W(137476) <> 0))) Then
@@ -158,11 +158,11 @@ Partial Public NotInheritable Class AM
                             SHW.A(QHW.A(V.bf), registryPath, PV.A(247317), VL.A(Me.NLA))
                         End If
                     Else
-                        SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), NOW.W(Me))
+                        SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), Me.Width)
                         SHW.A(QHW.A(V.bf), registryPath, PV.A(247317), FLW.W(Me))
                     End If
                 End If
-                If BZA.A(Me.NNA, XV.W(137484) <> 0, XV.W(137488) <> 0) Then
+                If Global.A.BZA.A(Me.NNA, XV.W(137484) <> 0, XV.W(137488) <> 0) Then
                     SHW.A(QHW.A(V.bf), registryPath, PV.A(238675), PV.A(145690))
                 Else
                     SHW.A(QHW.A(V.bf), registryPath, PV.A(238675), PV.A(145699))
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class AM
                 Try
                     XNN.A(Me).Persist()
                 Catch ex As Exception
-                    OV.QA(PV.A(247336), ex)
+                    Utilities.LogError(PV.A(247336), ex)
                     Dim result As MsgBoxResult = HO.A(PV.A(247383), CType(XV.W(137496), MsgBoxStyle), KWJ.C)
                 End Try
 
@@ -306,10 +306,10 @@ Partial Public NotInheritable Class AM
                 End If
 
             Catch ex As System.Security.SecurityException
-                OV.QA(PV.A(248108), ex)
+                Utilities.LogError(PV.A(248108), ex)
                 Dim result As MsgBoxResult = HO.A(DFN.A(), CType(XV.W(137588), MsgBoxStyle), KWJ.C)
             Catch ex As Exception
-                OV.QA(PV.A(248108), ex)
+                Utilities.LogError(PV.A(248108), ex)
                 Dim result As MsgBoxResult = HO.A(TK.A(KFN.A(), PO.A(ex)), CType(XV.W(137592), MsgBoxStyle), KWJ.C)
             Finally
                 ' This Finally runs on success, on a caught error and on the early return. So SNW
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class AM
         Try
             ' Values are collected in memory and written to disk only at the end by
             ' settingsFile.W. An exception before that leaves the file unwritten.
-            Dim settingsFile As New VM()
+            Dim settingsFile As New IniFile()
             ' When RMA is set, MCQ and [TO].A() run before any change prompt, even if the close is
             ' cancelled afterwards.
             If Me.RMA Then
@@ -371,98 +371,98 @@ Partial Public NotInheritable Class AM
                 End If
             End If
 
-            ' QNA is stored only when YIN.A() is False. Otherwise the key keeps whatever VM gives
+            ' QNA is stored only when YIN.A() is False. Otherwise the key keeps whatever IniFile gives
             ' it by default.
             If Not YIN.A() Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222174)).M = CRA.A(Me.QNA)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222174)).Value = CRA.A(Me.QNA)
             End If
             If Me.ZOA Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222189)).M = PV.A(145690)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222189)).Value = PV.A(145690)
             Else
-                settingsFile.M(PV.A(222157)).V(PV.A(222189)).M = PV.A(145699)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222189)).Value = PV.A(145699)
             End If
             If Me.PLA = XV.W(137644) Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222214)).M = PV.A(145690)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222214)).Value = PV.A(145690)
             Else
-                settingsFile.M(PV.A(222157)).V(PV.A(222214)).M = PV.A(145699)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222214)).Value = PV.A(145699)
             End If
             If BAQ.A(TIO.A(Me)) Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222239)).M = PV.A(145690)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222239)).Value = PV.A(145690)
             Else
-                settingsFile.M(PV.A(222157)).V(PV.A(222239)).M = PV.A(145699)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222239)).Value = PV.A(145699)
             End If
             If Me.VLA Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222282)).M = Me.LNA
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222282)).Value = Me.LNA
             End If
             ' Here BLA and VMA are stored as the two flag strings. On the registry path, VL.A of
             ' the value is stored instead.
-            If BZA.A(BLA, XV.W(137648) <> 0, XV.W(137652) <> 0) Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222315)).M = PV.A(145690)
+            If Global.A.BZA.A(BLA, XV.W(137648) <> 0, XV.W(137652) <> 0) Then
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222315)).Value = PV.A(145690)
             Else
-                settingsFile.M(PV.A(222157)).V(PV.A(222315)).M = PV.A(145699)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222315)).Value = PV.A(145699)
             End If
-            If BZA.A(Me.VMA, XV.W(137656) <> 0, XV.W(137660) <> 0) Then
-                settingsFile.M(PV.A(222157)).V(PV.A(222344)).M = PV.A(145690)
+            If Global.A.BZA.A(Me.VMA, XV.W(137656) <> 0, XV.W(137660) <> 0) Then
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222344)).Value = PV.A(145690)
             Else
-                settingsFile.M(PV.A(222157)).V(PV.A(222344)).M = PV.A(145699)
+                settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222344)).Value = PV.A(145699)
             End If
-            settingsFile.M(PV.A(222157)).V(PV.A(222369)).M = IZW.A(Me.VOA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222402)).M = IZW.A(Me.HLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222431)).M = IZW.A(Me.MMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222464)).M = IZW.A(Me.DNA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222489)).M = IZW.A(Me.BMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222512)).M = IZW.A(Me.UMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222547)).M = IZW.A(Me.HVA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222574)).M = IZW.A(Me.TMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222611)).M = IZW.A(Me.RMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222650)).M = IZW.A(KMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222669)).M = IZW.A(Me.EOA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222704)).M = IZW.A(Me.JOA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222743)).M = IZW.A(Me.FOA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222784)).M = IZW.A(Me.POA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222809)).M = IZW.A(Me.WLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222836)).M = IZW.A(Me.INA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222859)).M = IZW.A(Me.GMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222886)).M = IZW.A(Me.TLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222282)).M = Me.LNA
-            settingsFile.M(PV.A(222157)).V(PV.A(222923)).M = IZW.A(Me.VLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222964)).M = IZW.A(Me.WMA)
-            settingsFile.M(PV.A(222157)).V(PV.A(222987)).M = IZW.A(Me.ONA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223071)).M = IZW.A(Me.LOA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223096)).M = CRA.A(Me.OOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222369)).Value = IZW.A(Me.VOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222402)).Value = IZW.A(Me.HLA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222431)).Value = IZW.A(Me.MMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222464)).Value = IZW.A(Me.DNA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222489)).Value = IZW.A(Me.BMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222512)).Value = IZW.A(Me.UMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222547)).Value = IZW.A(Me.HVA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222574)).Value = IZW.A(Me.TMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222611)).Value = IZW.A(Me.RMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222650)).Value = IZW.A(KMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222669)).Value = IZW.A(Me.EOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222704)).Value = IZW.A(Me.JOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222743)).Value = IZW.A(Me.FOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222784)).Value = IZW.A(Me.POA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222809)).Value = IZW.A(Me.WLA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222836)).Value = IZW.A(Me.INA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222859)).Value = IZW.A(Me.GMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222886)).Value = IZW.A(Me.TLA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222282)).Value = Me.LNA
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222923)).Value = IZW.A(Me.VLA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222964)).Value = IZW.A(Me.WMA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222987)).Value = IZW.A(Me.ONA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223071)).Value = IZW.A(Me.LOA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223096)).Value = CRA.A(Me.OOA)
             Dim selectedValue As Object = SA.A(Me.YLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223127)).M = JL.A(selectedValue)
-            settingsFile.M(PV.A(222157)).V(PV.A(238654)).M = TOA
-            settingsFile.M(PV.A(222157)).V(PV.A(223154)).M = IZW.A(Me.SZA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223179)).M = IZW.A(Me.BNA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223196)).M = CRA.A(Me.RNA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223225)).M = IZW.A(Me.TNA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223248)).M = IZW.A(Me.XNA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223269)).M = IZW.A(Me.ENA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223288)).M = IZW.A(Me.QIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223309)).M = IZW.A(Me.MIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223334)).M = IZW.A(Me.ZIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223361)).M = IZW.A(Me.FIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223378)).M = IZW.A(Me.IIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223403)).M = IZW.A(Me.DIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223430)).M = CRA.A(Me.RIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223445)).M = CRA.A(Me.UIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223460)).M = CRA.A(Me.GIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223475)).M = CRA.A(Me.TIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223498)).M = CRA.A(Me.HIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223521)).M = CRA.A(Me.EIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(238808)).M = IZW.A(Me.PIA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223571)).M = CRA.A(Me.WFA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223610)).M = CRA.A(Me.IFA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223127)).Value = JL.A(selectedValue)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(238654)).Value = TOA
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223154)).Value = IZW.A(Me.SZA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223179)).Value = IZW.A(Me.BNA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223196)).Value = CRA.A(Me.RNA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223225)).Value = IZW.A(Me.TNA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223248)).Value = IZW.A(Me.XNA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223269)).Value = IZW.A(Me.ENA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223288)).Value = IZW.A(Me.QIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223309)).Value = IZW.A(Me.MIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223334)).Value = IZW.A(Me.ZIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223361)).Value = IZW.A(Me.FIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223378)).Value = IZW.A(Me.IIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223403)).Value = IZW.A(Me.DIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223430)).Value = CRA.A(Me.RIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223445)).Value = CRA.A(Me.UIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223460)).Value = CRA.A(Me.GIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223475)).Value = CRA.A(Me.TIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223498)).Value = CRA.A(Me.HIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223521)).Value = CRA.A(Me.EIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(238808)).Value = IZW.A(Me.PIA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223571)).Value = CRA.A(Me.WFA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223610)).Value = CRA.A(Me.IFA)
             Dim converter As System.Drawing.FontConverter = ONN.A()
             Dim primaryFontText As String = ZNN.A(converter, CZA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223006)).M = IZW.A(CLA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223031)).M = primaryFontText
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223006)).Value = IZW.A(CLA)
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223031)).Value = primaryFontText
             Dim secondaryFontText As String = ZNN.A(converter, AZA)
-            settingsFile.M(PV.A(222157)).V(PV.A(223050)).M = secondaryFontText
+            settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223050)).Value = secondaryFontText
             ' The file is written once, after every key has been set. A new key must be assigned
             ' before this line to be saved.
-            settingsFile.W(TK.A(TD.A(HD.A(V.Z)), PV.A(223645)))
+            settingsFile.Save(TK.A(TD.A(HD.A(V.Z)), PV.A(223645)))
 
             ' Unlike the registry path, this call has no Try of its own. A failure jumps to the
             ' outer Catch after the file has been saved.
@@ -476,7 +476,7 @@ Partial Public NotInheritable Class AM
             End If
 
         Catch ex As Exception
-            OV.QA(PV.A(248213), ex)
+            Utilities.LogError(PV.A(248213), ex)
             Dim result As MsgBoxResult = HO.A(TK.A(OFN.A(), PO.A(ex)), CType(XV.W(137668), MsgBoxStyle), KWJ.C)
         Finally
             If NSM.A(XJV.A(osVersion)) >= XV.W(137672) Then
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class AM
 
     End Sub
 
-    Private Sub SSW(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SSW(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         ' disallows it to beep the ugly Windows Bing system dialog if user types [enter]in  a keypress text fiel
         If Me.SZA Then

@@ -33,9 +33,26 @@ Friend NotInheritable Class IniFile
         Return section
     End Function
 
+    ''' <summary>Writes the sections and their keys to the file, which is made or replaced.</summary>
+    Friend Sub Save(ByVal fileName As String)
+        Using writer As New IO.StreamWriter(fileName, False)
+            For Each pair As KeyValuePair(Of String, IniSection) In sections
+                If pair.Key <> "" Then writer.WriteLine("[" & pair.Key & "]")
+                pair.Value.WriteTo(writer)
+            Next
+        End Using
+    End Sub
+
     ''' <summary>The keys of one section.</summary>
     Friend NotInheritable Class IniSection
         Private ReadOnly keys As New Dictionary(Of String, IniKey)(StringComparer.OrdinalIgnoreCase)
+
+        ''' <summary>Writes the section's keys as Key=Value lines.</summary>
+        Friend Sub WriteTo(ByVal writer As IO.TextWriter)
+            For Each pair As KeyValuePair(Of String, IniKey) In keys
+                writer.WriteLine(pair.Key & "=" & pair.Value.Value)
+            Next
+        End Sub
 
         ''' <summary>The key of that name, without a value when the section has none.</summary>
         Friend Function GetKey(ByVal name As String) As IniKey

@@ -1395,6 +1395,404 @@ Friend NotInheritable Class UCO
     End Function
 End Class
 
+' ---- Closing: settings, backups, the save prompt, the screens (AM.27) ----
+
+''' <summary>ToolStripMenuItem.Checked.</summary>
+Friend NotInheritable Class BAQ
+    Friend Shared Function A(ByVal item As ToolStripMenuItem) As Boolean
+        Return item.Checked
+    End Function
+End Class
+
+''' <summary>Sets KeyPressEventArgs.KeyChar.</summary>
+Friend NotInheritable Class DX
+    Friend Shared Sub A(ByVal e As KeyPressEventArgs, ByVal value As Char)
+        e.KeyChar = value
+    End Sub
+End Class
+
+''' <summary>The Not operator on an Object (Operators.NotObject).</summary>
+Friend NotInheritable Class GO
+    Friend Shared Function A(ByVal value As Object) As Object
+        Return CompilerServices.Operators.NotObject(value)
+    End Function
+End Class
+
+''' <summary>My.Application.Info.</summary>
+Friend NotInheritable Class HD
+    Friend Shared Function A(ByVal application As Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase) As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
+        Return application.Info
+    End Function
+End Class
+
+''' <summary>CStr of a Boolean.</summary>
+Friend NotInheritable Class IZW
+    Friend Shared Function A(ByVal value As Boolean) As String
+        Return Microsoft.VisualBasic.CompilerServices.Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>String.Concat of four strings.</summary>
+Friend NotInheritable Class KO
+    Friend Shared Function A(ByVal first As String, ByVal second As String, ByVal third As String, ByVal fourth As String) As String
+        Return String.Concat(first, second, third, fourth)
+    End Function
+End Class
+
+''' <summary>The program's help file.</summary>
+Friend NotInheritable Class LO
+    Friend Shared Function A() As String
+        Return Q.WB
+    End Function
+End Class
+
+''' <summary>The &lt;&gt; test on Objects in an If (Operators.ConditionalCompareObjectNotEqual).</summary>
+Friend NotInheritable Class LQW
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
+        Return CompilerServices.Operators.ConditionalCompareObjectNotEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>My.Computer.FileSystem.SpecialDirectories.</summary>
+Friend NotInheritable Class PD
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy) As Microsoft.VisualBasic.MyServices.SpecialDirectoriesProxy
+        Return fileSystem.SpecialDirectories
+    End Function
+End Class
+
+''' <summary>File.Copy(source, destination, overwrite).</summary>
+Friend NotInheritable Class QCQ
+    Friend Shared Sub A(ByVal source As String, ByVal destination As String, ByVal overwrite As Boolean)
+        IO.File.Copy(source, destination, overwrite)
+    End Sub
+End Class
+
+''' <summary>AssemblyInfo.DirectoryPath, the program's folder.</summary>
+Friend NotInheritable Class TD
+    Friend Shared Function A(ByVal info As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo) As String
+        Return info.DirectoryPath
+    End Function
+End Class
+
+Friend NotInheritable Class TIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ViewExportedFileAfterCreationToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>SpecialDirectories.Temp, the temporary folder.</summary>
+Friend NotInheritable Class UTA
+    Friend Shared Function A(ByVal directories As Microsoft.VisualBasic.MyServices.SpecialDirectoriesProxy) As String
+        Return directories.Temp
+    End Function
+End Class
+
+''' <summary>Debugger.IsAttached: whether the program runs under a debugger.</summary>
+Friend NotInheritable Class YIN
+    Friend Shared Function A() As Boolean
+        Return Debugger.IsAttached
+    End Function
+End Class
+
+''' <summary>File.Copy(source, destination).</summary>
+Friend NotInheritable Class BFN
+    Friend Shared Sub A(ByVal source As String, ByVal destination As String)
+        IO.File.Copy(source, destination)
+    End Sub
+End Class
+
+''' <summary>File.Exists.</summary>
+Friend NotInheritable Class ETA
+    Friend Shared Function A(ByVal path As String) As Boolean
+        Return IO.File.Exists(path)
+    End Function
+End Class
+
+''' <summary>FileSystemProxy.DeleteFile (My.Computer.FileSystem).</summary>
+Friend NotInheritable Class HTA
+    Friend Shared Sub A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy, ByVal path As String)
+        fileSystem.DeleteFile(path)
+    End Sub
+End Class
+
+''' <summary>DbConnection.Close.</summary>
+Friend NotInheritable Class WQW
+    Friend Shared Sub A(ByVal connection As System.Data.Common.DbConnection)
+        connection.Close()
+    End Sub
+End Class
+
+''' <summary>Environment.OSVersion.</summary>
+Friend NotInheritable Class DZW
+    Friend Shared Function A() As OperatingSystem
+        Return Environment.OSVersion
+    End Function
+End Class
+
+''' <summary>OperatingSystem.Version.</summary>
+Friend NotInheritable Class XJV
+    Friend Shared Function A(ByVal system As OperatingSystem) As Version
+        Return system.Version
+    End Function
+End Class
+
+''' <summary>Version.Major.</summary>
+Friend NotInheritable Class NSM
+    Friend Shared Function A(ByVal value As Version) As Integer
+        Return value.Major
+    End Function
+End Class
+
+''' <summary>Control.Handle.</summary>
+Friend NotInheritable Class RMQ
+    Friend Shared Function S(ByVal window As Form) As IntPtr
+        Return window.Handle
+    End Function
+End Class
+
+''' <summary>The question whether to save the changes.</summary>
+Friend NotInheritable Class LFN
+    Friend Shared Function A() As String
+        Return My.Resources.SAVEQUESTION
+    End Function
+End Class
+
+''' <summary>The reason shown while the window holds up a shutdown.</summary>
+Friend NotInheritable Class YFN
+    Friend Shared Function A() As String
+        Return My.Resources.MSG_SHUTDOWN
+    End Function
+End Class
+
+''' <summary>The message that the settings could not be saved to the registry for want of rights.</summary>
+Friend NotInheritable Class DFN
+    Friend Shared Function A() As String
+        Return My.Resources.SAVE_SETTINGS_ERR_REG_PERMS
+    End Function
+End Class
+
+''' <summary>The message that the settings could not be saved to the registry.</summary>
+Friend NotInheritable Class KFN
+    Friend Shared Function A() As String
+        Return My.Resources.SAVE_SETTINGS_ERR_REG
+    End Function
+End Class
+
+''' <summary>The message that the settings file could not be saved.</summary>
+Friend NotInheritable Class OFN
+    Friend Shared Function A() As String
+        Return My.Resources.SAVE_SETTINGS_ERR_FILE
+    End Function
+End Class
+
+''' <summary>C1TaskDialog.IsPlatformSupported: whether task dialogs can be shown here.</summary>
+Friend NotInheritable Class JFN
+    Friend Shared Function A() As Boolean
+        Return C1.Win.C1Win7Pack.C1TaskDialog.IsPlatformSupported
+    End Function
+End Class
+
+''' <summary>C1TaskDialog.Content (set).</summary>
+Friend NotInheritable Class FFN
+    Friend Shared Sub A(ByVal dialog As C1.Win.C1Win7Pack.C1TaskDialog, ByVal text As String)
+        dialog.Content = text
+    End Sub
+End Class
+
+''' <summary>C1TaskDialog.Show.</summary>
+Friend NotInheritable Class IFN
+    Friend Shared Function A(ByVal dialog As C1.Win.C1Win7Pack.C1TaskDialog) As C1.Win.C1Win7Pack.TaskDialogResult
+        Return dialog.Show()
+    End Function
+End Class
+
+''' <summary>C1TaskDialog.IsVerificationChecked: the "don't ask again" box.</summary>
+Friend NotInheritable Class NFN
+    Friend Shared Function A(ByVal dialog As C1.Win.C1Win7Pack.C1TaskDialog) As Boolean
+        Return dialog.IsVerificationChecked
+    End Function
+End Class
+
+''' <summary>CancelEventArgs.Cancel (set).</summary>
+Friend NotInheritable Class MNW
+    Friend Shared Sub A(ByVal e As System.ComponentModel.CancelEventArgs, ByVal value As Boolean)
+        e.Cancel = value
+    End Sub
+End Class
+
+''' <summary>CancelEventArgs.Cancel (get).</summary>
+Friend NotInheritable Class ZFN
+    Friend Shared Function A(ByVal e As System.ComponentModel.CancelEventArgs) As Boolean
+        Return e.Cancel
+    End Function
+End Class
+
+''' <summary>Application.Exit.</summary>
+Friend NotInheritable Class [TO]
+    Friend Shared Sub A()
+        Application.Exit()
+    End Sub
+End Class
+
+''' <summary>Operators.CompareObjectEqual, the = of two Object values.</summary>
+Friend NotInheritable Class EBA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
+        Return Operators.CompareObjectEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>RegistryProxy.SetValue(key name, value name, value).</summary>
+Friend NotInheritable Class SHW
+    Friend Shared Sub A(ByVal registry As Microsoft.VisualBasic.MyServices.RegistryProxy, ByVal keyName As String, ByVal valueName As String, ByVal value As Object)
+        registry.SetValue(keyName, valueName, value)
+    End Sub
+End Class
+
+''' <summary>RegistryProxy.SetValue(key name, value name, value, kind).</summary>
+Friend NotInheritable Class RHW
+    Friend Shared Sub A(ByVal registry As Microsoft.VisualBasic.MyServices.RegistryProxy, ByVal keyName As String, ByVal valueName As String, ByVal value As Object, ByVal kind As Microsoft.Win32.RegistryValueKind)
+        registry.SetValue(keyName, valueName, value, kind)
+    End Sub
+End Class
+
+''' <summary>New FontConverter().</summary>
+Friend NotInheritable Class ONN
+    Friend Shared Function A() As FontConverter
+        Return New FontConverter()
+    End Function
+End Class
+
+''' <summary>TypeConverter.ConvertToString.</summary>
+Friend NotInheritable Class ZNN
+    Friend Shared Function A(ByVal converter As System.ComponentModel.TypeConverter, ByVal value As Object) As String
+        Return converter.ConvertToString(value)
+    End Function
+End Class
+
+''' <summary>BitArray.Clone.</summary>
+Friend NotInheritable Class SA
+    Friend Shared Function A(ByVal bits As BitArray) As Object
+        Return bits.Clone()
+    End Function
+
+    ''' <summary>New BitArray(bits).</summary>
+    Friend Shared Function C(ByVal bits As BitArray) As BitArray
+        Return New BitArray(bits)
+    End Function
+End Class
+
+''' <summary>DateTime.ToString(format).</summary>
+Friend NotInheritable Class GZW
+    Friend Shared Function A(ByVal value As Date, ByVal format As String) As String
+        Return value.ToString(format)
+    End Function
+End Class
+
+''' <summary>Screen.AllScreens.</summary>
+Friend NotInheritable Class XIN
+    Friend Shared Function A() As Screen()
+        Return Screen.AllScreens
+    End Function
+End Class
+
+''' <summary>The length of an array.</summary>
+Friend NotInheritable Class EZJ
+    Friend Shared Function C(ByVal items As Array) As Integer
+        Return items.Length
+    End Function
+End Class
+
+''' <summary>Screen.DeviceName.</summary>
+Friend NotInheritable Class RFN
+    Friend Shared Function A(ByVal display As Screen) As String
+        Return display.DeviceName
+    End Function
+End Class
+
+''' <summary>Screen.FromControl.</summary>
+Friend NotInheritable Class UFN
+    Friend Shared Function A(ByVal target As Control) As Screen
+        Return Screen.FromControl(target)
+    End Function
+End Class
+
+''' <summary>Form.WindowState (get).</summary>
+Friend NotInheritable Class YJV
+    Friend Shared Function S(ByVal window As Form) As FormWindowState
+        Return window.WindowState
+    End Function
+End Class
+
+''' <summary>Form.WindowState (set).</summary>
+Friend NotInheritable Class JJV
+    Friend Shared Sub S(ByVal window As Form, ByVal value As FormWindowState)
+        window.WindowState = value
+    End Sub
+End Class
+
+''' <summary>Control.Left.</summary>
+Friend NotInheritable Class DVM
+    Friend Shared Function S(ByVal window As Form) As Integer
+        Return window.Left
+    End Function
+End Class
+
+''' <summary>Control.Top.</summary>
+Friend NotInheritable Class KVM
+    Friend Shared Function S(ByVal window As Form) As Integer
+        Return window.Top
+    End Function
+End Class
+
+''' <summary>Control.Height.</summary>
+Friend NotInheritable Class FLW
+    Friend Shared Function W(ByVal window As Form) As Integer
+        Return window.Height
+    End Function
+End Class
+
+''' <summary>Timer.Stop.</summary>
+Friend NotInheritable Class SAA
+    Friend Shared Sub A(ByVal timer As Timer)
+        timer.Stop()
+    End Sub
+End Class
+
+''' <summary>The timer that reloads the inventory from the shared database.</summary>
+Friend NotInheritable Class YCO
+    Friend Shared Function A(ByVal form As AM) As Timer
+        Return form.NetworkUpdateTimer
+    End Function
+End Class
+
+''' <summary>The timer that checks the steeping juices.</summary>
+Friend NotInheritable Class JCO
+    Friend Shared Function A(ByVal form As AM) As Timer
+        Return form.CheckSteepStatusTimer
+    End Function
+End Class
+
+''' <summary>The closing prompt "save changes?", a task dialog.</summary>
+Friend NotInheritable Class VAO
+    Friend Shared Function A(ByVal form As AM) As C1.Win.C1Win7Pack.C1TaskDialog
+        Return form.ExitSaveMsg
+    End Function
+End Class
+
+''' <summary>The Save item of the File menu.</summary>
+Friend NotInheritable Class FJO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.SaveRecipeToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The recent-files list.</summary>
+Friend NotInheritable Class XNN
+    Friend Shared Function A(ByVal form As AM) As MRUCollection
+        Return form.mruList
+    End Function
+End Class
+
 ' ---- More of the helper module OV ----
 
 ''' <summary>
@@ -1417,5 +1815,10 @@ Partial Friend Module OV
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Application.ProductName)
         End Try
     End Sub
+
+    ''' <summary>A screen's device name without the NUL characters and spaces that may pad it.</summary>
+    Friend Function D(ByVal deviceName As String) As String
+        Return deviceName.Replace(ControlChars.NullChar, "").Trim()
+    End Function
 
 End Module
