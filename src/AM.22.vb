@@ -10,7 +10,7 @@ Partial Public NotInheritable Class AM
     ''' FLA, before the window, configuration file, menus, buttons, hotkeys and printers are set
     ''' up.
     ''' </summary>
-    Private Sub AM_Load(sender As Object, e As EventArgs)
+    Private Sub AM_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim managementObject As Object = Nothing
         ' All registry option reads in this method use this key name, including those after
         ' the branch split.
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class AM
             If Global.A.DY.A(Global.A.UZW.A(), Global.A.PV.A(237443), Global.A.XV.W(131988) <> 0) <> 0 Then
                 If Global.A.DY.A(Global.A.AFW.A(Global.A.OV.L()), Global.A.PV.A(237454), Global.A.XV.W(131992) <> 0) <> 0 Then
                     If CInt(Global.A.JX.A(license)) = Global.A.XV.W(131996) Then
-                        Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(237469), String.Empty, Global.A.PV.A(237697)), Global.A.WAA.A(Global.A.HD.A(Global.A.V.Z)), CType(Global.A.XV.W(132000), MessageBoxButtons), CType(Global.A.XV.W(132004), MessageBoxIcon))
+                        Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(237469), String.Empty, Global.A.PV.A(237697)), Application.ProductName, CType(Global.A.XV.W(132000), MessageBoxButtons), CType(Global.A.XV.W(132004), MessageBoxIcon))
                         AIA = Global.A.XV.W(132008) <> 0
                         WIA = Global.A.XV.W(132012) <> 0
                         SIA = Global.A.XV.W(132016) <> 0
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class AM
                 ' This test and its two calls are repeated in the settings-file branch.
                 If Not ZOA Then
                     Global.A.QLA.W(Me)
-                    Global.A.IO.A(Global.A.V.L.BS)
+                    Global.A.V.L.BS.ShowDialog()
                 End If
                 ' The counter is read only when the PV.A(238356) file is missing and AIA is
                 ' false.
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class AM
                     QNA = IOA
                     QNA += Global.A.XV.W(132300)
                     If Global.A.OV.I(QNA, Global.A.XV.W(132304)) Then
-                        Global.A.IO.A(Global.A.V.L.WQ)
+                        Global.A.V.L.WQ.ShowDialog()
                         MDQ.S(Global.A.V.L.WQ)
                     End If
                     ' A stored count of 0 marks the first run. PVA, set here, is acted on near
@@ -372,10 +372,10 @@ Partial Public NotInheritable Class AM
                 End If
 
             Catch ex As System.Security.SecurityException
-                Global.A.OV.QA(Global.A.PV.A(239074), ex)
-                Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(239242), String.Empty, Global.A.PV.A(239436)), Global.A.WAA.A(Global.A.HD.A(Global.A.V.Z)), CType(Global.A.XV.W(132440), MessageBoxButtons), CType(Global.A.XV.W(132444), MessageBoxIcon))
+                Utilities.LogError(Global.A.PV.A(239074), ex)
+                Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(239242), String.Empty, Global.A.PV.A(239436)), Application.ProductName, CType(Global.A.XV.W(132440), MessageBoxButtons), CType(Global.A.XV.W(132444), MessageBoxIcon))
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(239529), ex)
+                Utilities.LogError(Global.A.PV.A(239529), ex)
                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239656), Global.A.PO.A(ex)), CType(Global.A.XV.W(132448), MsgBoxStyle), KWJ.C)
                 Global.A.[TO].A()
             End Try
@@ -388,19 +388,19 @@ Partial Public NotInheritable Class AM
             IJV.A(YIO.A(Me), Global.A.XV.W(132460) <> 0)
             Try
                 ' Any exception from here on ends in TO.A through one of the catches below.
-                Dim licenseIni As New VM()
-                licenseIni.A(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249)), Global.A.XV.W(132464) <> 0)
-                ZOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222189)).Z())
+                Dim licenseIni As New IniFile()
+                licenseIni.Load(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249)), Global.A.XV.W(132464) <> 0)
+                ZOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222189)).GetValue())
                 If Not ZOA Then
                     Global.A.QLA.W(Me)
-                    Global.A.IO.A(Global.A.V.L.BS)
+                    Global.A.V.L.BS.ShowDialog()
                 End If
                 If Not YIN.A() AndAlso Not AIA Then
-                    IOA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222174)).Z())
+                    IOA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222174)).GetValue())
                     QNA = IOA
                     QNA += Global.A.XV.W(132468)
                     If Global.A.OV.I(QNA, Global.A.XV.W(132472)) Then
-                        Global.A.IO.A(Global.A.V.L.WQ)
+                        Global.A.V.L.WQ.ShowDialog()
                         MDQ.S(Global.A.V.L.WQ)
                     End If
                     If DMA Then
@@ -412,73 +412,73 @@ Partial Public NotInheritable Class AM
                 If IOA = 0 Then
                     PVA = Global.A.XV.W(132480) <> 0
                 End If
-                MNA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222214)).Z())
-                VOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222369)).Z())
-                DNA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222464)).Z())
-                BMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222489)).Z())
-                UMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222512)).Z())
-                HVA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222547)).Z())
-                TMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222574)).Z())
-                ELA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222239)).Z())
-                HLA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222402)).Z())
-                RMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222611)).Z())
-                MMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222431)).Z())
-                EOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222669)).Z())
-                JOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222704)).Z())
-                FOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222743)).Z())
-                POA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222784)).Z())
-                WLA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222809)).Z())
-                INA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222836)).Z())
-                GMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222859)).Z())
-                TLA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222886)).Z())
-                VLA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222923)).Z())
-                LNA = licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222282)).Z()
-                WMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222964)).Z())
-                ONA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222987)).Z())
+                MNA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222214)).GetValue())
+                VOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222369)).GetValue())
+                DNA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222464)).GetValue())
+                BMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222489)).GetValue())
+                UMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222512)).GetValue())
+                HVA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222547)).GetValue())
+                TMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222574)).GetValue())
+                ELA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222239)).GetValue())
+                HLA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222402)).GetValue())
+                RMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222611)).GetValue())
+                MMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222431)).GetValue())
+                EOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222669)).GetValue())
+                JOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222704)).GetValue())
+                FOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222743)).GetValue())
+                POA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222784)).GetValue())
+                WLA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222809)).GetValue())
+                INA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222836)).GetValue())
+                GMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222859)).GetValue())
+                TLA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222886)).GetValue())
+                VLA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222923)).GetValue())
+                LNA = licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222282)).GetValue()
+                WMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222964)).GetValue())
+                ONA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222987)).GetValue())
                 Dim fontConverter As FontConverter = ONN.A()
-                CZA = HZJ.C(JIN.A(fontConverter, licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223031)).Z()))
-                AZA = HZJ.C(JIN.A(fontConverter, licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223050)).Z()))
-                CLA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223006)).Z())
-                BLA = licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222315)).Z()
-                VMA = licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222344)).Z()
-                LOA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223071)).Z())
-                OOA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223096)).Z())
-                Dim loadCopyPath As Object = licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223127)).Z()
+                CZA = HZJ.C(JIN.A(fontConverter, licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223031)).GetValue()))
+                AZA = HZJ.C(JIN.A(fontConverter, licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223050)).GetValue()))
+                CLA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223006)).GetValue())
+                BLA = licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222315)).GetValue()
+                VMA = licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222344)).GetValue()
+                LOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223071)).GetValue())
+                OOA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223096)).GetValue())
+                Dim loadCopyPath As Object = licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223127)).GetValue()
                 ' The path is compared with both Nothing and String.Empty, and FIN.A sees it
                 ' only when the combined test passes. If it fails, YLA keeps its previous
                 ' value.
                 If Global.A.UO.A(Global.A.HBA.A(MRS.A(loadCopyPath, Nothing, Global.A.XV.W(132484) <> 0), MRS.A(loadCopyPath, String.Empty, Global.A.XV.W(132488) <> 0))) Then
                     YLA = Global.A.SA.C(FIN.A(loadCopyPath))
                 End If
-                TOA = licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(238654)).Z()
-                SZA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223154)).Z())
+                TOA = licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(238654)).GetValue()
+                SZA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223154)).GetValue())
                 If Not SZA Then
                     SZA = Global.A.XV.W(132492) <> 0
                 End If
-                BNA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223179)).Z())
-                RNA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223196)).Z())
-                TNA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223225)).Z())
-                XNA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223248)).Z())
-                ENA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223269)).Z())
-                QIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223288)).Z())
-                MIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223309)).Z())
-                ZIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223334)).Z())
+                BNA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223179)).GetValue())
+                RNA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223196)).GetValue())
+                TNA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223225)).GetValue())
+                XNA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223248)).GetValue())
+                ENA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223269)).GetValue())
+                QIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223288)).GetValue())
+                MIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223309)).GetValue())
+                ZIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223334)).GetValue())
                 Try
-                    IIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223378)).Z())
+                    IIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223378)).GetValue())
                 Catch ex As Exception
                 End Try
-                FIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223361)).Z())
-                IIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223378)).Z())
-                DIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223403)).Z())
-                RIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223430)).Z())
-                UIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223445)).Z())
-                GIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223460)).Z())
-                TIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223475)).Z())
-                HIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223498)).Z())
-                EIA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223521)).Z())
-                PIA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(238808)).Z())
-                WFA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223571)).Z())
-                IFA = Global.A.CLW.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(223610)).Z())
+                FIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223361)).GetValue())
+                IIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223378)).GetValue())
+                DIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223403)).GetValue())
+                RIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223430)).GetValue())
+                UIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223445)).GetValue())
+                GIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223460)).GetValue())
+                TIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223475)).GetValue())
+                HIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223498)).GetValue())
+                EIA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223521)).GetValue())
+                PIA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(238808)).GetValue())
+                WFA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223571)).GetValue())
+                IFA = Global.A.CLW.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(223610)).GetValue())
                 ' Both the YY.A("") result and the XV.W value count as unset. They fall back
                 ' to the same value the registry branch uses as its default.
                 If IFA = Global.A.YY.A("") Or IFA = Global.A.XV.W(132496) Then
@@ -486,19 +486,19 @@ Partial Public NotInheritable Class AM
                 End If
                 'Registry option has priority, so don't set anything if Registry key exists
                 If Not JMA Then
-                    KMA = ABQ.A(licenseIni.O(Global.A.PV.A(222157)).L(Global.A.PV.A(222650)).Z())
+                    KMA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222650)).GetValue())
                 End If
 
             Catch ex As System.NullReferenceException
-                Global.A.OV.QA(Global.A.PV.A(239777), ex)
+                Utilities.LogError(Global.A.PV.A(239777), ex)
                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239951), Global.A.PO.A(ex)), CType(Global.A.XV.W(132500), MsgBoxStyle), KWJ.C)
                 Global.A.[TO].A()
             Catch ex As System.IO.FileNotFoundException
-                Global.A.OV.QA(Global.A.PV.A(240255), ex)
+                Utilities.LogError(Global.A.PV.A(240255), ex)
                 Global.A.HO.A(Global.A.PV.A(240401), CType(Global.A.XV.W(132504), MsgBoxStyle), KWJ.C)
                 Global.A.[TO].A()
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(240627), ex)
+                Utilities.LogError(Global.A.PV.A(240627), ex)
                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(240767), Global.A.PO.A(ex)), CType(Global.A.XV.W(132508), MsgBoxStyle), KWJ.C)
                 Global.A.[TO].A()
             End Try
@@ -574,7 +574,7 @@ Partial Public NotInheritable Class AM
             ' with nothing after the version line consumed.
             If Global.A.DY.A(labelFileVersion, Global.A.PV.A(240986), Global.A.XV.W(132624) <> 0) <> 0 AndAlso Global.A.DY.A(labelFileVersion, Global.A.PV.A(241197), Global.A.XV.W(132628) <> 0) <> 0 AndAlso Global.A.DY.A(labelFileVersion, Global.A.PV.A(241526), Global.A.XV.W(132632) <> 0) <> 0 Then
                 Global.A.HO.A(Global.A.PV.A(241547), CType(Global.A.XV.W(132636), MsgBoxStyle), KWJ.C)
-                Global.A.OV.MA(Global.A.PV.A(241687))
+                Helpers.LogInfo(Global.A.PV.A(241687))
                 Exit Try
             End If
 
@@ -670,7 +670,7 @@ Partial Public NotInheritable Class AM
             Global.A.TSA.A(HXZ.A(Me), Global.A.TK.A(Global.A.PV.A(241792), IIN.A(labelFilePath)))
 
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(241811), ex)
+            Utilities.LogError(Global.A.PV.A(241811), ex)
             If If(VLA, 1, 0) = Global.A.XV.W(132652) Then
                 If DWJ.C(ex) IsNot Nothing Then
                     Global.A.HO.A(NIN.A(), CType(Global.A.XV.W(132656), MsgBoxStyle), KWJ.C)
@@ -811,7 +811,7 @@ Partial Public NotInheritable Class AM
         Try
             XNN.A(Me).Load()
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(243067), ex)
+            Utilities.LogError(Global.A.PV.A(243067), ex)
             ' The two pairs of exception tests share a message each. Any other exception shows
             ' its own text via PO.A.
             If USJ.C(ex) IsNot Nothing Then
@@ -846,7 +846,7 @@ Partial Public NotInheritable Class AM
                 IJV.A(FJV.A(Me), Global.A.XV.W(132924) <> 0)
                 Global.A.BI.A(NJV.A(Me), Global.A.XV.W(132928) <> 0)
                 If FIA Then
-                    Global.A.OV.OW(Me)
+                    Utilities.ApplyDpiScaling(Me)
                 End If
             Else
                 Global.A.UK.A(Me, Global.A.XV.W(132932) <> 0)
@@ -900,7 +900,7 @@ Partial Public NotInheritable Class AM
             RXS.A(OGO.A(Me), Global.A.XV.W(132988) <> 0)
         End If
         If TNA Then
-            SFW()
+            ApplyAlternateColors()
         End If
         ' This value is read from the registry even when the options came from the settings
         ' file.
@@ -1030,42 +1030,42 @@ Partial Public NotInheritable Class AM
                             Try
                                 ' Case 0 builds its path from UOA. Cases 1 and 2 below use NFA
                                 ' with different file names.
-                                Global.A.ZX.A(Global.A.XVA.A(Me).J, Global.A.JL.A(Global.A.YL.A(Global.A.YL.A(Global.A.PV.A(6750), UOA), Global.A.PV.A(73936))))
-                                Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                                Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.JL.A(Global.A.YL.A(Global.A.YL.A(Global.A.PV.A(6750), UOA), Global.A.PV.A(73936))))
+                                Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
-                                Global.A.OV.QA(Global.A.PV.A(244058), ex)
+                                Utilities.LogError(Global.A.PV.A(244058), ex)
                                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244165), Global.A.PO.A(ex)), CType(Global.A.XV.W(133252), MsgBoxStyle), KWJ.C)
                             End Try
                         Else
-                            Global.A.OV.MA(Global.A.PV.A(79062))
+                            Helpers.LogInfo(Global.A.PV.A(79062))
                             Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133256), MsgBoxStyle), KWJ.C)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133260) <> 0)
                         End If
                     Case 1
                         If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(NFA, Global.A.PV.A(26586))) Then
                             Try
-                                Global.A.ZX.A(Global.A.XVA.A(Me).J, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(73936)))
-                                Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                                Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(73936)))
+                                Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
-                                Global.A.OV.QA(Global.A.PV.A(78955), ex)
+                                Utilities.LogError(Global.A.PV.A(78955), ex)
                                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133264), MsgBoxStyle), KWJ.C)
                             End Try
                         Else
-                            Global.A.OV.MA(Global.A.PV.A(79062))
+                            Helpers.LogInfo(Global.A.PV.A(79062))
                             Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133268), MsgBoxStyle), KWJ.C)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133272) <> 0)
                         End If
                     Case 2
                         If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(NFA, Global.A.PV.A(26586))) Then
                             Try
-                                Global.A.ZX.A(Global.A.XVA.A(Me).J, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(76944)))
-                                Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                                Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(76944)))
+                                Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
-                                Global.A.OV.QA(Global.A.PV.A(78955), ex)
+                                Utilities.LogError(Global.A.PV.A(78955), ex)
                                 Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133276), MsgBoxStyle), KWJ.C)
                             End Try
                         Else
-                            Global.A.OV.MA(Global.A.PV.A(79062))
+                            Helpers.LogInfo(Global.A.PV.A(79062))
                             Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133280), MsgBoxStyle), KWJ.C)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133284) <> 0)
                         End If
@@ -1073,14 +1073,14 @@ Partial Public NotInheritable Class AM
             Else
                 If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(26586)))) Then
                     Try
-                        Global.A.ZX.A(Global.A.XVA.A(Me).J, Global.A.JL.A(Global.A.YL.A(Global.A.YL.A(Global.A.PV.A(6750), UOA), Global.A.PV.A(73936))))
-                        Global.A.XVA.A(Me).V(Global.A.EVA.A(Global.A.PVA.A(Me)))
+                        Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.JL.A(Global.A.YL.A(Global.A.YL.A(Global.A.PV.A(6750), UOA), Global.A.PV.A(73936))))
+                        Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                     Catch ex As Exception
-                        Global.A.OV.QA(Global.A.PV.A(78955), ex)
+                        Utilities.LogError(Global.A.PV.A(78955), ex)
                         Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133288), MsgBoxStyle), KWJ.C)
                     End Try
                 Else
-                    Global.A.OV.MA(Global.A.PV.A(79062))
+                    Helpers.LogInfo(Global.A.PV.A(79062))
                     Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133292), MsgBoxStyle), KWJ.C)
                     Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133296) <> 0)
                 End If
@@ -1125,7 +1125,7 @@ Partial Public NotInheritable Class AM
                 Global.A.ALA.A(RFO.A(Me), Global.A.PV.A(244338))
             End If
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(244415), ex)
+            Utilities.LogError(Global.A.PV.A(244415), ex)
             Global.A.CX.A(RFO.A(Me), Global.A.XV.W(133344) <> 0)
             Global.A.ALA.A(RFO.A(Me), Global.A.PV.A(244338))
         End Try
@@ -1149,7 +1149,7 @@ Partial Public NotInheritable Class AM
                 HJV.A(RFV.A(Me), Global.A.XV.W(133364) <> 0)
             End If
         Catch ex As Exception
-            Global.A.OV.QA(Global.A.PV.A(244524), ex)
+            Utilities.LogError(Global.A.PV.A(244524), ex)
             Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244611), Global.A.PO.A(ex)), CType(Global.A.XV.W(133368), MsgBoxStyle), KWJ.C)
         End Try
 

@@ -32,4 +32,23 @@ Partial Public NotInheritable Class AM
     Partial Private Sub QDA(ByVal C As Integer)
     End Sub
 
+    ''' <summary>
+    ''' The user menu: adds to the Tools menu one item for each program that the Application
+    ''' Settings window (WA) lists under the registry key UserSetup (LeftN the program, RightN its
+    ''' menu name); each item starts its program.
+    ''' </summary>
+    Private Sub PQW()
+        Dim keyName As String = "HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater\UserSetup"
+        Dim index As Integer = 0
+        Do
+            Dim program As Object = My.Computer.Registry.GetValue(keyName, "Left" & index, Nothing)
+            If program Is Nothing Then Exit Do
+            Dim item As New ToolStripMenuItem(CStr(My.Computer.Registry.GetValue(keyName, "Right" & index, program)))
+            item.Tag = CStr(program)
+            AddHandler item.Click, Sub(sender As Object, e As EventArgs) OV.BA(CStr(CType(sender, ToolStripItem).Tag))
+            ToolsToolStripMenuItem.DropDownItems.Add(item)
+            index += 1
+        Loop
+    End Sub
+
 End Class

@@ -1793,6 +1793,1056 @@ Friend NotInheritable Class XNN
     End Function
 End Class
 
+' ---- Start-up: options, licence, screens, defaults, menus and buttons (AM.22) ----
+
+''' <summary>The target nicotine strength (mg/ml).</summary>
+Friend NotInheritable Class ADQ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.targetNicMg
+    End Function
+End Class
+
+''' <summary>Sets ToolStripItem.ToolTipText.</summary>
+Friend NotInheritable Class ALA
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As String)
+        item.ToolTipText = value
+    End Sub
+End Class
+
+''' <summary>DateTime.Now.</summary>
+Friend NotInheritable Class AZA
+    Friend Shared Function A() As DateTime
+        Return DateTime.Now
+    End Function
+End Class
+
+''' <summary>The PGA share of the liquid.</summary>
+Friend NotInheritable Class BNZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.targetPGA
+    End Function
+End Class
+
+''' <summary>Sets ToolStripItem.Enabled.</summary>
+Friend NotInheritable Class CX
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As Boolean)
+        item.Enabled = value
+    End Sub
+End Class
+
+''' <summary>C1SuperErrorProvider.Clear.</summary>
+Friend NotInheritable Class DLN
+    Friend Shared Sub A(ByVal provider As C1.Win.C1SuperTooltip.C1SuperErrorProvider)
+        provider.Clear()
+    End Sub
+End Class
+
+''' <summary>The PG share of the nicotine base.</summary>
+Friend NotInheritable Class DNZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.baseNicPG
+    End Function
+End Class
+
+''' <summary>Sets ToolStripItem.Text.</summary>
+Friend NotInheritable Class GI
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As String)
+        item.Text = value
+    End Sub
+End Class
+
+''' <summary>DateTime.Compare.</summary>
+Friend NotInheritable Class GKS
+    Friend Shared Function A(ByVal first As DateTime, ByVal second As DateTime) As Integer
+        Return DateTime.Compare(first, second)
+    End Function
+End Class
+
+''' <summary>CDate of a text (Conversions.ToDate).</summary>
+Friend NotInheritable Class HKS
+    Friend Shared Function A(ByVal text As String) As DateTime
+        Return Conversions.ToDate(text)
+    End Function
+End Class
+
+''' <summary>Sets Form.AcceptButton.</summary>
+Friend NotInheritable Class HRA
+    Friend Shared Sub A(ByVal form As Form, ByVal button As IButtonControl)
+        form.AcceptButton = button
+    End Sub
+End Class
+
+''' <summary>Path.GetFileName.</summary>
+Friend NotInheritable Class IIN
+    Friend Shared Function A(ByVal path As String) As String
+        Return IO.Path.GetFileName(path)
+    End Function
+End Class
+
+''' <summary>Sets Form.CancelButton.</summary>
+Friend NotInheritable Class IX
+    Friend Shared Sub A(ByVal form As Form, ByVal button As IButtonControl)
+        form.CancelButton = button
+    End Sub
+End Class
+
+''' <summary>Sets FileDialog.FileName.</summary>
+Friend NotInheritable Class JSA
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.FileName = value
+    End Sub
+End Class
+
+''' <summary>The main window's error provider.</summary>
+Friend NotInheritable Class JXZ
+    Friend Shared Function A(ByVal window As AM) As C1.Win.C1SuperTooltip.C1SuperErrorProvider
+        Return window.C1SuperErrorProvider1
+    End Function
+End Class
+
+''' <summary>The check box that chooses the plain Double calculation.</summary>
+Friend NotInheritable Class KJV
+    Friend Shared Function A(ByVal window As AM) As CheckBox
+        Return window.UsePrecise
+    End Function
+End Class
+
+''' <summary>CInt of a value.</summary>
+Friend NotInheritable Class OB
+    Friend Shared Function A(ByVal value As Object) As Integer
+        Return Conversions.ToInteger(value)
+    End Function
+End Class
+
+''' <summary>The Reset button.</summary>
+Friend NotInheritable Class OCO
+    Friend Shared Function A(ByVal window As AM) As Button
+        Return window.btnReset
+    End Function
+End Class
+
+''' <summary>Sets Form.StartPosition.</summary>
+Friend NotInheritable Class [ON]
+    Friend Shared Sub W(ByVal form As Form, ByVal value As FormStartPosition)
+        form.StartPosition = value
+    End Sub
+End Class
+
+''' <summary>The amount of liquid to make (ml).</summary>
+Friend NotInheritable Class PZA
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.targetAmount
+    End Function
+End Class
+
+Friend NotInheritable Class QJV
+    Friend Shared Function A(ByVal form As AM) As ShaperRater.Rater
+        Return form.JuiceRating
+    End Function
+End Class
+
+''' <summary>Control.Hide.</summary>
+Friend NotInheritable Class QLA
+    Friend Shared Sub W(ByVal target As Control)
+        target.Hide()
+    End Sub
+End Class
+
+''' <summary>The nicotine strength of the nicotine base (mg/ml).</summary>
+Friend NotInheritable Class RNZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.baseNicPct
+    End Function
+End Class
+
+''' <summary>DateTime.ToShortDateString.</summary>
+Friend NotInheritable Class RO
+    Friend Shared Function A(ByVal value As DateTime) As String
+        Return value.ToShortDateString()
+    End Function
+End Class
+
+''' <summary>The target PG share.</summary>
+Friend NotInheritable Class SDQ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.targetPctPG
+    End Function
+End Class
+
+''' <summary>AM.MicrosoftExcelWorkbookxlsxToolStripMenuItem.</summary>
+Friend NotInheritable Class SLA
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.MicrosoftExcelWorkbookxlsxToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>Sets Form.ShowInTaskbar.</summary>
+Friend NotInheritable Class SWA
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.ShowInTaskbar = value
+    End Sub
+End Class
+
+''' <summary>Sets GroupBox.Text.</summary>
+Friend NotInheritable Class TSA
+    Friend Shared Sub A(ByVal box As GroupBox, ByVal value As String)
+        box.Text = value
+    End Sub
+End Class
+
+''' <summary>The VG share of the nicotine base.</summary>
+Friend NotInheritable Class UNZ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.baseNicVG
+    End Function
+End Class
+
+''' <summary>TryCast(ex, UnauthorizedAccessException).</summary>
+Friend NotInheritable Class USJ
+    Friend Shared Function C(ByVal ex As Exception) As UnauthorizedAccessException
+        Return TryCast(ex, UnauthorizedAccessException)
+    End Function
+End Class
+
+''' <summary>The target VG share.</summary>
+Friend NotInheritable Class WDQ
+    Friend Shared Function A(ByVal window As AM) As TextBox
+        Return window.targetPctVG
+    End Function
+End Class
+
+''' <summary>The Calculate button.</summary>
+Friend NotInheritable Class ZCO
+    Friend Shared Function A(ByVal window As AM) As Button
+        Return window.btnCalc
+    End Function
+End Class
+
+''' <summary>Control.CheckForIllegalCrossThreadCalls (set).</summary>
+Friend NotInheritable Class FX
+    Friend Shared Sub A(ByVal value As Boolean)
+        Control.CheckForIllegalCrossThreadCalls = value
+    End Sub
+End Class
+
+''' <summary>FileSystemProxy.FileExists (My.Computer.FileSystem).</summary>
+Friend NotInheritable Class LX
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy, ByVal path As String) As Boolean
+        Return fileSystem.FileExists(path)
+    End Function
+End Class
+
+''' <summary>FileSystemProxy.OpenTextFileReader (My.Computer.FileSystem).</summary>
+Friend NotInheritable Class PXM
+    Friend Shared Function A(ByVal fileSystem As Microsoft.VisualBasic.MyServices.FileSystemProxy, ByVal path As String) As IO.StreamReader
+        Return fileSystem.OpenTextFileReader(path)
+    End Function
+End Class
+
+''' <summary>StreamReader.ReadLine.</summary>
+Friend NotInheritable Class EXM
+    Friend Shared Function A(ByVal reader As IO.StreamReader) As String
+        Return reader.ReadLine()
+    End Function
+End Class
+
+''' <summary>StreamReader.Close.</summary>
+Friend NotInheritable Class ZOW
+    Friend Shared Sub A(ByVal reader As IO.StreamReader)
+        reader.Close()
+    End Sub
+End Class
+
+''' <summary>CryptoLicense.HasDateExpires.</summary>
+Friend NotInheritable Class MFN
+    Friend Shared Function A(ByVal license As CryptoLicense) As Boolean
+        Return license.HasDateExpires
+    End Function
+End Class
+
+''' <summary>CryptoLicense.ValidateSignature.</summary>
+Friend NotInheritable Class QFN
+    Friend Shared Function A(ByVal license As CryptoLicense) As Boolean
+        Return license.ValidateSignature()
+    End Function
+End Class
+
+''' <summary>WindowsFormsApplicationBase.CommandLineArgs (My.Application).</summary>
+Friend NotInheritable Class SFN
+    Friend Shared Function A(ByVal application As Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase) As ObjectModel.ReadOnlyCollection(Of String)
+        Return application.CommandLineArgs
+    End Function
+End Class
+
+''' <summary>Console.WriteLine.</summary>
+Friend NotInheritable Class AFN
+    Friend Shared Sub A(ByVal text As String)
+        Console.WriteLine(text)
+    End Sub
+End Class
+
+''' <summary>LikeOperator.LikeString, the Like of a text and a pattern.</summary>
+Friend NotInheritable Class WFW
+    Friend Shared Function A(ByVal source As String, ByVal pattern As String, ByVal compareOption As CompareMethod) As Boolean
+        Return LikeOperator.LikeString(source, pattern, compareOption)
+    End Function
+End Class
+
+''' <summary>The message that a file is no Juice Grinder file.</summary>
+Friend NotInheritable Class CFN
+    Friend Shared Function A() As String
+        Return My.Resources.FILENOTJUICEGRINDER
+    End Function
+End Class
+
+''' <summary>TypeConverter.ConvertFromString.</summary>
+Friend NotInheritable Class JIN
+    Friend Shared Function A(ByVal converter As System.ComponentModel.TypeConverter, ByVal text As String) As Object
+        Return converter.ConvertFromString(text)
+    End Function
+End Class
+
+''' <summary>A value as a Font (CType).</summary>
+Friend NotInheritable Class HZJ
+    Friend Shared Function C(ByVal value As Object) As Font
+        Return CType(value, Font)
+    End Function
+End Class
+
+''' <summary>A value as a BitArray (CType).</summary>
+Friend NotInheritable Class FIN
+    Friend Shared Function A(ByVal value As Object) As BitArray
+        Return CType(value, BitArray)
+    End Function
+End Class
+
+''' <summary>An exception as an IndexOutOfRangeException (TryCast).</summary>
+Friend NotInheritable Class SOJ
+    Friend Shared Function C(ByVal ex As Exception) As IndexOutOfRangeException
+        Return TryCast(ex, IndexOutOfRangeException)
+    End Function
+End Class
+
+''' <summary>An exception as a SecurityException (TryCast).</summary>
+Friend NotInheritable Class MQJ
+    Friend Shared Function C(ByVal ex As Exception) As Security.SecurityException
+        Return TryCast(ex, Security.SecurityException)
+    End Function
+End Class
+
+''' <summary>An exception as a DirectoryNotFoundException (TryCast).</summary>
+Friend NotInheritable Class QOJ
+    Friend Shared Function C(ByVal ex As Exception) As IO.DirectoryNotFoundException
+        Return TryCast(ex, IO.DirectoryNotFoundException)
+    End Function
+End Class
+
+''' <summary>An exception as a FileNotFoundException (TryCast).</summary>
+Friend NotInheritable Class DWJ
+    Friend Shared Function C(ByVal ex As Exception) As IO.FileNotFoundException
+        Return TryCast(ex, IO.FileNotFoundException)
+    End Function
+End Class
+
+''' <summary>Form.CenterToScreen, which is protected, on a window.</summary>
+Friend NotInheritable Class HMV
+    Friend Shared Sub A(ByVal window As Form)
+        GetType(Form).GetMethod("CenterToScreen", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(window, Nothing)
+    End Sub
+End Class
+
+''' <summary>Screen.WorkingArea.</summary>
+Friend NotInheritable Class UIN
+    Friend Shared Function A(ByVal display As Screen) As Rectangle
+        Return display.WorkingArea
+    End Function
+End Class
+
+''' <summary>Rectangle.Contains(point).</summary>
+Friend NotInheritable Class PIN
+    Friend Shared Function A(ByVal area As Rectangle, ByVal value As Point) As Boolean
+        Return area.Contains(value)
+    End Function
+End Class
+
+''' <summary>Rectangle.Left.</summary>
+Friend NotInheritable Class EIN
+    Friend Shared Function A(ByVal area As Rectangle) As Integer
+        Return area.Left
+    End Function
+End Class
+
+''' <summary>Rectangle.Top.</summary>
+Friend NotInheritable Class TIN
+    Friend Shared Function A(ByVal area As Rectangle) As Integer
+        Return area.Top
+    End Function
+End Class
+
+''' <summary>Rectangle.Location.</summary>
+Friend NotInheritable Class RIN
+    Friend Shared Function A(ByVal area As Rectangle) As Point
+        Return area.Location
+    End Function
+End Class
+
+''' <summary>Point.X (set).</summary>
+Friend NotInheritable Class HIN
+    Friend Shared Sub A(ByRef target As Point, ByVal value As Integer)
+        target.X = value
+    End Sub
+End Class
+
+''' <summary>Point.Y (set).</summary>
+Friend NotInheritable Class GIN
+    Friend Shared Sub A(ByRef target As Point, ByVal value As Integer)
+        target.Y = value
+    End Sub
+End Class
+
+''' <summary>A point as a Size (CType).</summary>
+Friend NotInheritable Class BIN
+    Friend Shared Function A(ByVal value As Point) As Size
+        Return CType(value, Size)
+    End Function
+End Class
+
+''' <summary>Point.Add(point, size).</summary>
+Friend NotInheritable Class DIN
+    Friend Shared Function A(ByVal value As Point, ByVal offset As Size) As Point
+        Return Point.Add(value, offset)
+    End Function
+End Class
+
+''' <summary>Form.Location (set).</summary>
+Friend NotInheritable Class KIN
+    Friend Shared Sub W(ByVal window As Form, ByVal value As Point)
+        window.Location = value
+    End Sub
+End Class
+
+''' <summary>Conversions.ToBoolean of a text (CBool).</summary>
+Friend NotInheritable Class ABQ
+    Friend Shared Function A(ByVal text As String) As Boolean
+        Return Conversions.ToBoolean(text)
+    End Function
+End Class
+
+''' <summary>ToolStripMenuItem.Checked (set).</summary>
+Friend NotInheritable Class RXS
+    Friend Shared Sub A(ByVal item As ToolStripMenuItem, ByVal value As Boolean)
+        item.Checked = value
+    End Sub
+End Class
+
+''' <summary>ToolTip.Active (set).</summary>
+Friend NotInheritable Class HFW
+    Friend Shared Sub A(ByVal tip As ToolTip, ByVal value As Boolean)
+        tip.Active = value
+    End Sub
+End Class
+
+''' <summary>CheckBox.Checked (set).</summary>
+Friend NotInheritable Class UDA
+    Friend Shared Sub A(ByVal box As CheckBox, ByVal value As Boolean)
+        box.Checked = value
+    End Sub
+End Class
+
+''' <summary>Operators.ConditionalCompareObjectGreaterEqual, the &gt;= of two Object values in an If.</summary>
+Friend NotInheritable Class CWA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
+        Return Operators.ConditionalCompareObjectGreaterEqual(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>The message that Word is needed.</summary>
+Friend NotInheritable Class MIN
+    Friend Shared Function A() As String
+        Return My.Resources.MSG_NEEDS_WORD
+    End Function
+End Class
+
+''' <summary>The message that Excel is needed.</summary>
+Friend NotInheritable Class QIN
+    Friend Shared Function A() As String
+        Return My.Resources.MSG_REQUIRES_XCL
+    End Function
+End Class
+
+''' <summary>The message that the chosen defaults file is missing.</summary>
+Friend NotInheritable Class NIN
+    Friend Shared Function A() As String
+        Return My.Resources.DEFAULTS_FILE_MISSING
+    End Function
+End Class
+
+''' <summary>The message that the chosen defaults file could not be read.</summary>
+Friend NotInheritable Class LIN
+    Friend Shared Function A() As String
+        Return My.Resources.DEFTSUSERERR
+    End Function
+End Class
+
+''' <summary>The message that the program's defaults file is missing.</summary>
+Friend NotInheritable Class OIN
+    Friend Shared Function A() As String
+        Return My.Resources.DEFAULTS_MISSING
+    End Function
+End Class
+
+''' <summary>The message that the program's defaults file could not be read.</summary>
+Friend NotInheritable Class ZIN
+    Friend Shared Function A() As String
+        Return My.Resources.DEFTSDEFERR
+    End Function
+End Class
+
+''' <summary>The note that the built-in defaults are in use.</summary>
+Friend NotInheritable Class VIN
+    Friend Shared Function A() As String
+        Return My.Resources.DEFAULTS_SRC_BUILTIN
+    End Function
+End Class
+
+''' <summary>Assembly.LoadFrom.</summary>
+Friend NotInheritable Class SIN
+    Friend Shared Function A(ByVal path As String) As Reflection.Assembly
+        Return Reflection.Assembly.LoadFrom(path)
+    End Function
+End Class
+
+''' <summary>Assembly.GetType(name).</summary>
+Friend NotInheritable Class WIN
+    Friend Shared Function A(ByVal assembly As Reflection.Assembly, ByVal name As String) As Type
+        Return assembly.GetType(name)
+    End Function
+End Class
+
+''' <summary>Activator.CreateInstance(type).</summary>
+Friend NotInheritable Class AIN
+    Friend Shared Function A(ByVal type As Type) As Object
+        Return Activator.CreateInstance(type)
+    End Function
+End Class
+
+''' <summary>The recent-files list of the window (set).</summary>
+Friend NotInheritable Class CIN
+    Friend Shared Sub A(ByVal form As AM, ByVal value As MRUCollection)
+        form.mruList = value
+    End Sub
+End Class
+
+''' <summary>Control.CreateGraphics.</summary>
+Friend NotInheritable Class PMQ
+    Friend Shared Function S(ByVal window As Form) As Graphics
+        Return window.CreateGraphics()
+    End Function
+End Class
+
+''' <summary>Graphics.DpiY.</summary>
+Friend NotInheritable Class CYV
+    Friend Shared Function A(ByVal graphics As Graphics) As Single
+        Return graphics.DpiY
+    End Function
+End Class
+
+''' <summary>Rater.Shape (set).</summary>
+Friend NotInheritable Class OJV
+    Friend Shared Sub A(ByVal rater As ShaperRater.Rater, ByVal value As ShaperRater.Rater.eShape)
+        rater.Shape = value
+    End Sub
+End Class
+
+''' <summary>Rater.ShapeColorFill (set).</summary>
+Friend NotInheritable Class ZJV
+    Friend Shared Sub A(ByVal rater As ShaperRater.Rater, ByVal value As Color)
+        rater.ShapeColorFill = value
+    End Sub
+End Class
+
+''' <summary>Rater.ShapeColorHover (set).</summary>
+Friend NotInheritable Class MJV
+    Friend Shared Sub A(ByVal rater As ShaperRater.Rater, ByVal value As Color)
+        rater.ShapeColorHover = value
+    End Sub
+End Class
+
+''' <summary>Color.Red.</summary>
+Friend NotInheritable Class LJV
+    Friend Shared Function A() As Color
+        Return Color.Red
+    End Function
+End Class
+
+''' <summary>Color.Gold.</summary>
+Friend NotInheritable Class VJV
+    Friend Shared Function A() As Color
+        Return Color.Gold
+    End Function
+End Class
+
+''' <summary>DateTime.Date.</summary>
+Friend NotInheritable Class TNN
+    Friend Shared Function A(ByVal value As Date) As Date
+        Return value.Date
+    End Function
+End Class
+
+''' <summary>DateTime.Parse(text).</summary>
+Friend NotInheritable Class NZM
+    Friend Shared Function A(ByVal text As String) As Date
+        Return DateTime.Parse(text)
+    End Function
+End Class
+
+''' <summary>DateTime.AddDays.</summary>
+Friend NotInheritable Class GNN
+    Friend Shared Function A(ByVal value As Date, ByVal days As Double) As Date
+        Return value.AddDays(days)
+    End Function
+End Class
+
+''' <summary>DateTime.Today.</summary>
+Friend NotInheritable Class RWM
+    Friend Shared Function A() As Date
+        Return DateTime.Today
+    End Function
+End Class
+
+''' <summary>New CultureInfo(name, useUserOverride).</summary>
+Friend NotInheritable Class UNN
+    Friend Shared Function A(ByVal name As String, ByVal useUserOverride As Boolean) As Globalization.CultureInfo
+        Return New Globalization.CultureInfo(name, useUserOverride)
+    End Function
+End Class
+
+''' <summary>DateTime.Parse(text, provider).</summary>
+Friend NotInheritable Class RNN
+    Friend Shared Function A(ByVal text As String, ByVal provider As IFormatProvider) As Date
+        Return DateTime.Parse(text, provider)
+    End Function
+End Class
+
+''' <summary>DateTime.Subtract(date), the time between two dates.</summary>
+Friend NotInheritable Class BNN
+    Friend Shared Function A(ByVal value As Date, ByVal other As Date) As TimeSpan
+        Return value.Subtract(other)
+    End Function
+End Class
+
+''' <summary>TimeSpan.FromDays.</summary>
+Friend NotInheritable Class DNN
+    Friend Shared Function A(ByVal days As Double) As TimeSpan
+        Return TimeSpan.FromDays(days)
+    End Function
+End Class
+
+''' <summary>The &gt; of two time spans.</summary>
+Friend NotInheritable Class KNN
+    Friend Shared Function A(ByVal left As TimeSpan, ByVal right As TimeSpan) As Boolean
+        Return left > right
+    End Function
+End Class
+
+''' <summary>A new array of buttons of the given length.</summary>
+Friend NotInheritable Class MOJ
+    Friend Shared Function C(ByVal length As Integer) As Button()
+        Return New Button(length - 1) {}
+    End Function
+End Class
+
+''' <summary>The length of an array.</summary>
+Friend NotInheritable Class VOJ
+    Friend Shared Function C(ByVal items As Array) As Integer
+        Return items.Length
+    End Function
+End Class
+
+''' <summary>DbConnection.ConnectionString (set).</summary>
+Friend NotInheritable Class ZX
+    Friend Shared Sub A(ByVal connection As System.Data.Common.DbConnection, ByVal value As String)
+        connection.ConnectionString = value
+    End Sub
+End Class
+
+''' <summary>The DYMO LabelWriters installed (Framework.GetPrinters).</summary>
+Friend NotInheritable Class DKQ
+    Friend Shared Function A() As DYMO.Label.Framework.Printers
+        Return DYMO.Label.Framework.Framework.GetPrinters()
+    End Function
+End Class
+
+''' <summary>SystemHotKey.SetHotKey(key, modifiers).</summary>
+Friend NotInheritable Class JNN
+    Friend Shared Sub A(ByVal hotKey As LogicNP.ShellObjects.SystemHotKey, ByVal key As Keys, ByVal modifiers As LogicNP.ShellObjects.KeyModifiers)
+        hotKey.SetHotKey(key, modifiers)
+    End Sub
+End Class
+
+''' <summary>SystemHotKey.Enabled (set).</summary>
+Friend NotInheritable Class HJV
+    Friend Shared Sub A(ByVal hotKey As LogicNP.ShellObjects.SystemHotKey, ByVal value As Boolean)
+        hotKey.Enabled = value
+    End Sub
+End Class
+
+''' <summary>Timer.Start.</summary>
+Friend NotInheritable Class MX
+    Friend Shared Sub A(ByVal timer As Timer)
+        timer.Start()
+    End Sub
+End Class
+
+' The main window's menu items, boxes, hot keys and workers that the start-up sets.
+
+''' <summary>The add-on registration item (disabled when the licence status allows none).</summary>
+Friend NotInheritable Class VNO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.AddonRegistrationToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The layout pack item.</summary>
+Friend NotInheritable Class QNO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.PACKToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The Commercial menu, shown with the commercial add-on.</summary>
+Friend NotInheritable Class VOO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.CommercialToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The item that reloads the shared database.</summary>
+Friend NotInheritable Class QLO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ForceDatabaseReloadFromNetworkToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The separator under the shared-database item.</summary>
+Friend NotInheritable Class MLO
+    Friend Shared Function A(ByVal form As AM) As ToolStripItem
+        Return form.ToolStripMenuItem46
+    End Function
+End Class
+
+''' <summary>The Check for Updates item.</summary>
+Friend NotInheritable Class YVO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.CheckForUpdatesToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The Portable item of the options menu.</summary>
+Friend NotInheritable Class EFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.PortableToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The import/export settings item.</summary>
+Friend NotInheritable Class UIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ImportExportSettingsToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The separator under the import/export settings item.</summary>
+Friend NotInheritable Class YIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripItem
+        Return form.ToolStripMenuItem41
+    End Function
+End Class
+
+''' <summary>The Reset Window Size item.</summary>
+Friend NotInheritable Class FJV
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ResetWindowSizeToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The separator under the Reset Window Size item.</summary>
+Friend NotInheritable Class YLO
+    Friend Shared Function A(ByVal form As AM) As ToolStripItem
+        Return form.ToolStripMenuItem40
+    End Function
+End Class
+
+''' <summary>The item that opens a recipe in the text editor.</summary>
+Friend NotInheritable Class BJV
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.mnuOpenInEditor
+    End Function
+End Class
+
+''' <summary>The Recent Files item, the recent-files list's menu.</summary>
+Friend NotInheritable Class JIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.RecentFilesToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The box of the base and target defaults, whose title names the defaults file.</summary>
+Friend NotInheritable Class HXZ
+    Friend Shared Function A(ByVal form As AM) As GroupBox
+        Return form.boxDefaults
+    End Function
+End Class
+
+''' <summary>The Highlight check box.</summary>
+Friend NotInheritable Class HXO
+    Friend Shared Function A(ByVal form As AM) As CheckBox
+        Return form.Highlight
+    End Function
+End Class
+
+''' <summary>The Recalculate After Opening item.</summary>
+Friend NotInheritable Class TFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.RecalculateAfterOpeningToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The Include Grams item of the print menu.</summary>
+Friend NotInheritable Class EIO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.IncludeGramsToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The Include Grams item of the window menu's print menu.</summary>
+Friend NotInheritable Class OGO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.IncludeGramsToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>The PDF export item, made through Word.</summary>
+Friend NotInheritable Class GFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.PortableDocumentFormatpdfToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>An Excel export item.</summary>
+Friend NotInheritable Class SFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.Excel2007WorkbookxlsxToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>An Excel export item.</summary>
+Friend NotInheritable Class WFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.LcompSheetForWindows95ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The window menu's Excel export item.</summary>
+Friend NotInheritable Class AFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.ExcelWorkbookxlsToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The DYMO label print item.</summary>
+Friend NotInheritable Class RFO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.PrintDymoBottleLabelToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The unit item ml.</summary>
+Friend NotInheritable Class YTO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.MLToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>The unit item g.</summary>
+Friend NotInheritable Class FTO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.GToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The unit item drops.</summary>
+Friend NotInheritable Class ITO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.DropsToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The unit item none.</summary>
+Friend NotInheritable Class NTO
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.NoneToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The Open Recipe item.</summary>
+Friend NotInheritable Class BIM
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.OpenRecipeToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>The first hot key.</summary>
+Friend NotInheritable Class GFV
+    Friend Shared Function A(ByVal form As AM) As LogicNP.ShellObjects.SystemHotKey
+        Return form.SystemHotKey
+    End Function
+End Class
+
+''' <summary>The second hot key.</summary>
+Friend NotInheritable Class UFV
+    Friend Shared Function A(ByVal form As AM) As LogicNP.ShellObjects.SystemHotKey
+        Return form.SystemHotKey2
+    End Function
+End Class
+
+''' <summary>The third hot key.</summary>
+Friend NotInheritable Class RFV
+    Friend Shared Function A(ByVal form As AM) As LogicNP.ShellObjects.SystemHotKey
+        Return form.SystemHotKey3
+    End Function
+End Class
+
+''' <summary>The worker of the automatic update check.</summary>
+Friend NotInheritable Class YNN
+    Friend Shared Function A(ByVal form As AM) As System.ComponentModel.BackgroundWorker
+        Return form.UpdateChecker
+    End Function
+End Class
+
+' The flavour rows' F buttons, in row order (RRO, row 6, is listed twice by its caller).
+Friend NotInheritable Class JRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF1
+    End Function
+End Class
+Friend NotInheritable Class YRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF2
+    End Function
+End Class
+Friend NotInheritable Class KRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF3
+    End Function
+End Class
+Friend NotInheritable Class DRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF4
+    End Function
+End Class
+Friend NotInheritable Class BRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF5
+    End Function
+End Class
+Friend NotInheritable Class RRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF6
+    End Function
+End Class
+Friend NotInheritable Class URO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF7
+    End Function
+End Class
+Friend NotInheritable Class GRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF8
+    End Function
+End Class
+Friend NotInheritable Class TRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF9
+    End Function
+End Class
+Friend NotInheritable Class LUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF10
+    End Function
+End Class
+Friend NotInheritable Class HRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF11
+    End Function
+End Class
+Friend NotInheritable Class DUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF12
+    End Function
+End Class
+Friend NotInheritable Class EUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF13
+    End Function
+End Class
+Friend NotInheritable Class QGO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF14
+    End Function
+End Class
+Friend NotInheritable Class ERO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF15
+    End Function
+End Class
+Friend NotInheritable Class PRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF16
+    End Function
+End Class
+Friend NotInheritable Class XRO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF17
+    End Function
+End Class
+Friend NotInheritable Class CUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF18
+    End Function
+End Class
+Friend NotInheritable Class AUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF19
+    End Function
+End Class
+Friend NotInheritable Class WUO
+    Friend Shared Function A(ByVal form As AM) As Button
+        Return form.btnF20
+    End Function
+End Class
+
+''' <summary>Trace.WriteLine.</summary>
+Friend NotInheritable Class PNN
+    Friend Shared Sub A(ByVal text As String)
+        Trace.WriteLine(text)
+    End Sub
+End Class
+
+''' <summary>Debug.WriteLine.</summary>
+Friend NotInheritable Class ENN
+    Friend Shared Sub A(ByVal text As String)
+        Debug.WriteLine(text)
+    End Sub
+End Class
+
+''' <summary>Trace.TraceInformation.</summary>
+Friend NotInheritable Class HNN
+    Friend Shared Sub A(ByVal text As String)
+        Trace.TraceInformation(text)
+    End Sub
+End Class
+
 ' ---- More of the helper module OV ----
 
 ''' <summary>
@@ -1820,5 +2870,56 @@ Partial Friend Module OV
     Friend Function D(ByVal deviceName As String) As String
         Return deviceName.Replace(ControlChars.NullChar, "").Trim()
     End Function
+
+    ''' <summary>Whether the run count has reached another multiple of the interval (the runs at which a notice is shown).</summary>
+    Friend Function I(ByVal count As Integer, ByVal interval As Integer) As Boolean
+        Return interval > 0 AndAlso count Mod interval = 0
+    End Function
+
+    ''' <summary>Whether Microsoft Excel is installed (its automation class Excel.Application is registered).</summary>
+    Friend Function PA() As Boolean
+        Try
+            Return Type.GetTypeFromProgID("Excel.Application") IsNot Nothing
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>The major version of the installed Excel (0 when there is none).</summary>
+    Friend Function CW() As Object
+        Return InstalledVersion("Excel.Application")
+    End Function
+
+    ''' <summary>The major version of the installed Word (0 when there is none).</summary>
+    Friend Function XA() As Object
+        Return InstalledVersion("Word.Application")
+    End Function
+
+    ''' <summary>
+    ''' The major version of an installed Office program, from the registry's name of its current
+    ''' automation class (HKEY_CLASSES_ROOT\name\CurVer, for example "Word.Application.16").
+    ''' </summary>
+    Private Function InstalledVersion(ByVal progId As String) As Integer
+        Try
+            Dim current As String = CStr(My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\" & progId & "\CurVer", "", Nothing))
+            Dim major As Integer
+            If current IsNot Nothing AndAlso Integer.TryParse(current.Substring(current.LastIndexOf("."c) + 1), major) Then Return major
+        Catch ex As Exception
+        End Try
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Opens the program's help, in the mode that the command line or the stored option asks for
+    ''' (the main window opens it again when it closes).
+    ''' </summary>
+    Friend Sub MW()
+        Utilities.ShowHelp(Q.WB, V.L.OQ, Global.A.E.CQG)
+    End Sub
+
+    ''' <summary>Notes in the program's log that the built-in defaults are in use, the defaults file having failed.</summary>
+    Friend Sub E()
+        Helpers.LogInfo(My.Resources.DEFAULTS_SRC_BUILTIN)
+    End Sub
 
 End Module

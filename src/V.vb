@@ -81,5 +81,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The help notice, shown at the first run.</summary>
+        Public ReadOnly Property NM As PM
+            Get
+                Return My.Forms.PM
+            End Get
+        End Property
+
     End Class
 End Class

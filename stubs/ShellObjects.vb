@@ -76,3 +76,15 @@ Namespace LogicNP.ShellObjects
     End Class
 
 End Namespace
+
+Namespace LogicNP.ShellObjects
+
+    Partial Public Class SystemHotKey
+        ''' <summary>Sets the key and its modifiers together.</summary>
+        Public Sub SetHotKey(ByVal key As Keys, ByVal modifiers As KeyModifiers)
+            Me.HotKey = key
+            Me.Modifiers = modifiers
+        End Sub
+    End Class
+
+End Namespace
