@@ -60,7 +60,7 @@ Partial Public NotInheritable Class AM
         MCQ.A(JJO.A(Me))
     End Sub
 
-    Private Sub ShowHelpDialog(sender As Object, e As EventArgs) Handles CostOfMixingJuicingCalculatorToolStripMenuItem.Click
+    Private Sub ShowHelpDialog(sender As Object, e As EventArgs)
         ' keepForm decides whether the Finally block calls MDQ.S on V.L.KQ. The Finally block runs
         ' after the Return in Try and after either Catch, so it sees keepForm as left by whichever
         ' path ran. The FormatException branch reassigns keepForm before Finally reads it.
