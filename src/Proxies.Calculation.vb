@@ -1194,10 +1194,10 @@ Friend NotInheritable Class TCQ
     End Function
 End Class
 
-''' <summary>The = operator on Objects (Operators.CompareObjectEqual).</summary>
+''' <summary>The <> operator on Objects (Operators.CompareObjectNotEqual).</summary>
 Friend NotInheritable Class MRS
     Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
-        Return CompilerServices.Operators.CompareObjectEqual(left, right, textCompare)
+        Return CompilerServices.Operators.CompareObjectNotEqual(left, right, textCompare)
     End Function
 End Class
 

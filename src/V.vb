@@ -60,5 +60,40 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The file search, a licensed window (opened where the licence is valid).</summary>
+        Public ReadOnly Property SS As TS
+            Get
+                Return My.Forms.TS
+            End Get
+        End Property
+
+        ''' <summary>The program options (it sets the main window's layout flags FIA and WMA).</summary>
+        Public ReadOnly Property TQ As Options
+            Get
+                Return My.Forms.Options
+            End Get
+        End Property
+
+        ''' <summary>The nicotine tab dosage calculator.</summary>
+        Public ReadOnly Property ZQ As ZQ
+            Get
+                Return My.Forms.ZQ
+            End Get
+        End Property
+
+        ''' <summary>The stock quantities window, a licensed window.</summary>
+        Public ReadOnly Property [IS] As [IS]
+            Get
+                Return My.Forms.IS
+            End Get
+        End Property
+
+        ''' <summary>The help notice, shown at the first run.</summary>
+        Public ReadOnly Property NM As PM
+            Get
+                Return My.Forms.PM
+            End Get
+        End Property
+
     End Class
 End Class
