@@ -67,6 +67,13 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The program options, opened from the menu item Program Options.</summary>
+        Public ReadOnly Property US As Options
+            Get
+                Return My.Forms.Options
+            End Get
+        End Property
+
         ''' <summary>The program options (it sets the main window's layout flags FIA and WMA).</summary>
         Public ReadOnly Property TQ As Options
             Get
