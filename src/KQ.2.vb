@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class KQ
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Not Global.A.V.L.OQ.SIA Then
             ' The same scan runs twice, once for each check against WM. Any control that trips it
             ' shows one message and returns before CD.W, so the window stays open and only the
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class KQ
     ''' value through TY and YY and divides it by its own divisor before CMA stores it, so a field
     ''' can show a value scaled from what is saved.
     ''' </summary>
-    Private Sub LoadFlavorValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadFlavorValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         CMA.A(URV.A(Me), YY.A(TY.A(LAZ.A(Global.A.V.L.OQ))) / XV.V(85932))
         CMA.A(RRV.A(Me), YY.A(TY.A(OAZ.A(Global.A.V.L.OQ))) / XV.V(85940))
         CMA.A(BRV.A(Me), YY.A(TY.A(ZAZ.A(Global.A.V.L.OQ))) / XV.V(85948))
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class KQ
         CMA.A(LRV.A(Me), YY.A(TY.A(DCZ.A(Global.A.V.L.OQ))) / XV.V(86084))
     End Sub
 
-    Private Sub SetButtonImage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetButtonImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.SizeChanged
         ' Width and height are read from the sender by member name at run time. The sender must
         ' expose that member, or the call fails when the handler runs rather than at compile time.
         Dim sourceImage As System.Drawing.Bitmap = CUA.A(MMM.A())
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class KQ
         ERA.A(alignTarget, Nothing, alignMember, alignArgs, Nothing, CQJ.C)
     End Sub
 
-    Private Sub NumericEdit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericEdit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Flav1Pct.KeyPress, Flav1Cost.KeyPress, Flav1Size.KeyPress, Flav2Pct.KeyPress, Flav2Cost.KeyPress, Flav2Size.KeyPress, Flav3Pct.KeyPress, Flav3Cost.KeyPress, Flav3Size.KeyPress, Flav4Pct.KeyPress, Flav4Cost.KeyPress, Flav4Size.KeyPress, Flav5Pct.KeyPress, Flav5Cost.KeyPress, Flav5Size.KeyPress, Flav6Pct.KeyPress, Flav6Cost.KeyPress, Flav6Size.KeyPress, Flav7Pct.KeyPress, Flav7Cost.KeyPress, Flav7Size.KeyPress, Flav8Pct.KeyPress, Flav8Cost.KeyPress, Flav8Size.KeyPress, Flav9Pct.KeyPress, Flav9Cost.KeyPress, Flav9Size.KeyPress, Flav10Pct.KeyPress, Flav10Cost.KeyPress, Flav10Size.KeyPress, Flav11Pct.KeyPress, Flav11Cost.KeyPress, Flav11Size.KeyPress, Flav12Pct.KeyPress, Flav12Cost.KeyPress, Flav12Size.KeyPress, Flav13Pct.KeyPress, Flav13Cost.KeyPress, Flav13Size.KeyPress, Flav14Pct.KeyPress, Flav14Cost.KeyPress, Flav14Size.KeyPress, Flav15Pct.KeyPress, Flav15Cost.KeyPress, Flav15Size.KeyPress, Flav16Pct.KeyPress, Flav16Cost.KeyPress, Flav16Size.KeyPress, Flav17Pct.KeyPress, Flav17Cost.KeyPress, Flav17Size.KeyPress, Flav18Pct.KeyPress, Flav18Cost.KeyPress, Flav18Size.KeyPress, Flav19Pct.KeyPress, Flav19Cost.KeyPress, Flav19Size.KeyPress, Flav20Pct.KeyPress, Flav20Cost.KeyPress, Flav20Size.KeyPress
         ' The substitution applies only while OQ.SZA is set; otherwise keys pass through
         ' unchanged.
         If Global.A.V.L.OQ.SZA Then
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class KQ
         End If
     End Sub
 
-    Private Sub ResizeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResizeForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Both layout calls take the same QUV value, so they stay consistent with each other.
         HRA.A(Me, QUV.A(Me))
         IX.A(Me, QUV.A(Me))

@@ -53,5 +53,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The flavour cost table, which the main window shows as a dialog.</summary>
+        Public ReadOnly Property KQ As KQ
+            Get
+                Return My.Forms.KQ
+            End Get
+        End Property
+
     End Class
 End Class
