@@ -45,16 +45,16 @@ Partial Public NotInheritable Class BQ
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents SaveFileDialog3 As SaveFileDialog
     Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
-    Friend WithEvents lblRounded As Label
+    Friend WithEvents lblRounded As System.Windows.Forms.Label
     Friend WithEvents baseNicVG As C1.Win.C1Input.C1NumericEdit
-    Friend WithEvents Label3 As Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents baseNicPG As C1.Win.C1Input.C1NumericEdit
-    Friend WithEvents Label2 As Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents BetterSplitButtonPrintSave As ComponentOwl.BetterSplitButton.BetterSplitButton
     Friend WithEvents Resizer1 As Softgroup.NetResize.NetResize
     Friend WithEvents RadioButtonL As RadioButton
     Friend WithEvents RadioButtonML As RadioButton
-    Friend WithEvents lblSizeUnits As Label
+    Friend WithEvents lblSizeUnits As System.Windows.Forms.Label
 
     ''' <summary>
     ''' These fields are typed as Object, so any member access on them is late bound. A wrong member
@@ -65,12 +65,12 @@ Partial Public NotInheritable Class BQ
     Public _Ctrl As Object
     Public _option As Object
     ''' <summary>
-    ''' Both values come from SecStr with fixed arguments and are assigned on every construction.
-    ''' Field initializers run before the body of Sub New, so SecStr runs before InitializeComponent
-    ''' and every control field is still Nothing at that point.
+    ''' Both values are read from the string table with fixed arguments and are assigned on every
+    ''' construction. Field initializers run before the body of Sub New, so the table is read before
+    ''' InitializeComponent and every control field is still Nothing at that point.
     ''' </summary>
-    Public _field As Object = SecStr(94288)
-    Public _domain As Object = SecStr(94292)
+    Public _field As Object = StringTable.GetString(94288)
+    Public _domain As Object = StringTable.GetString(94292)
 
     ''' <summary>
     ''' InitializeComponent must run before any code that touches a control. Until it returns, every

@@ -1,0 +1,9 @@
+' The main window's menu items that open the batch windows, the cost calculator and the web browser.
+Partial Public NotInheritable Class AM
+
+    ''' <summary>Opens the e-liquid cost calculator.</summary>
+    Private Sub CostOfMixingJuicingCalculatorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CostOfMixingJuicingCalculatorToolStripMenuItem.Click
+        My.Forms.BQ.ShowDialog(Me)
+    End Sub
+
+End Class
