@@ -6,4 +6,9 @@ Partial Public NotInheritable Class AM
         My.Forms.BQ.ShowDialog(Me)
     End Sub
 
+    ''' <summary>Opens the web browser, from which page text is copied into the recipe.</summary>
+    Private Sub ImportRecipeDataFromWebToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ImportRecipeDataFromWebToolStripMenuItem.Click
+        My.Forms.NV.Show()
+    End Sub
+
 End Class

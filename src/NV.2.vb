@@ -28,16 +28,16 @@ Partial Public NotInheritable Class NV
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Separator1 As MixerSeparator
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
-    Friend WithEvents Separator2 As MixerSeparator
+    Friend WithEvents Separator2 As LineSeparator
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents st As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Separator3 As MixerSeparator
+    Friend WithEvents Separator3 As LineSeparator
     Friend WithEvents allowPopup As System.Windows.Forms.CheckBox
     Friend WithEvents enc As System.Windows.Forms.PictureBox
     ''' <summary>

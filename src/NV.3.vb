@@ -121,7 +121,7 @@ Partial Public NotInheritable Class NV
             If BZA.A(Nothing, value, XV.W(183108) <> 0) Then
                 value = WOW.A(registryKey, PV.A(250403))
                 If BZA.A(Nothing, value, XV.W(183112) <> 0) Then
-                    Global.A.OV.QA(PV.A(307861), IQJ.C)
+                    Utilities.LogError(PV.A(307861), IQJ.C)
                     Throw EFS.A(PV.A(308005))
                 End If
             End If
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class NV
     ''' An exception from the first call is swallowed so it cannot stop the form closing. MDQ.S runs
     ''' either way.
     ''' </summary>
-    Private Sub CV(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub CV(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             FUF.A(ZZF.A(Me))
         Catch ex As Exception
@@ -161,27 +161,29 @@ Partial Public NotInheritable Class NV
     End Sub
 
     ''' <summary>
-    ''' When the SZA setting is on, this replaces one specific typed character with another.
+    ''' When a comma is taken as the decimal point, this replaces one specific typed character with
+    ''' another.
     ''' </summary>
-    Private Sub AV(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        If (V.L.OQ.SZA AndAlso (BX.A(e) = XV.W(183156))) Then
+    Private Sub AV(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
+        If (Common.Globals.CommaAsDecimal AndAlso (AscW(BX.A(e)) = XV.W(183156))) Then
             DX.A(e, ChrW(XV.W(183160)))
         End If
     End Sub
 
     ''' <summary>
-    ''' Picks one of two window layouts from the WMA setting. The steps after the If block run for
+    ''' Picks one of two window layouts from the resizable-windows setting. The steps after the If
+    ''' block run for
     ''' both layouts.
     ''' </summary>
-    Private Sub WV(ByVal sender As Object, ByVal e As EventArgs)
-        If V.L.OQ.WMA Then
+    Private Sub WV(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        If My.Settings.ResizableForms Then
             UK.A(Me, XV.W(183164) <> 0)
             BI.A(WZF.A(Me), XV.W(183168) <> 0)
             BK.W(Me, CType(XV.W(183172), AutoSizeMode))
             RK.W(Me, CType(XV.W(183176), FormBorderStyle))
             DK.W(Me, XV.W(183180) <> 0)
-            If V.L.OQ.FIA Then
-                Global.A.OV.OW(Me)
+            If My.Settings.ScaleResizableForms Then
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             UK.A(Me, XV.W(183184) <> 0)
@@ -197,7 +199,7 @@ Partial Public NotInheritable Class NV
         JUF.A(ZZF.A(Me), PV.A(308201))
     End Sub
 
-    Private Sub SV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SV(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         ' When the address text matches this value, a message is shown and nothing is navigated.
         If EO.A(DUF.A(MZF.A(Me)), PV.A(308224)) Then
             Dim msgBoxResult As MsgBoxResult = HO.A(PV.A(308237), CType(XV.W(183208), MsgBoxStyle), KWJ.C)
@@ -206,48 +208,48 @@ Partial Public NotInheritable Class NV
         End If
     End Sub
 
-    Private Sub QV(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub QV(ByVal sender As Object, ByVal e As KeyEventArgs) Handles urlbox.KeyDown
         ' Navigates on one key without the address check that SV makes.
         If (QQW.A(e) = CType(XV.W(183212), Keys)) Then
             JUF.A(ZZF.A(Me), DUF.A(MZF.A(Me)))
         End If
     End Sub
 
-    Private Sub MV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MV(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         CD.W(Me)
     End Sub
 
-    Private Sub VV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub VV(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         ' Moves back only when RUF.A allows it. The result of the call is ignored.
         If RUF.A(ZZF.A(Me)) Then
             Dim x As Boolean = BUF.A(ZZF.A(Me))
         End If
     End Sub
 
-    Private Sub ZV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ZV(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         ' Moves forward only when GUF.A allows it. The result of the call is ignored.
         If GUF.A(ZZF.A(Me)) Then
             Dim x As Boolean = UUF.A(ZZF.A(Me))
         End If
     End Sub
 
-    Private Sub OV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OV(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
         FUF.A(ZZF.A(Me))
     End Sub
 
-    Private Sub LV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LV(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
         TUF.A(ZZF.A(Me))
     End Sub
 
-    Private Sub bc(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub bc(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToPGToolStripMenuItem.Click
         TV(DNZ.A(V.L.OQ))
     End Sub
 
-    Private Sub IV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub IV(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToVGToolStripMenuItem.Click
         TV(UNZ.A(V.L.OQ))
     End Sub
 
-    Private Sub FV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FV(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToStrengthToolStripMenuItem.Click
         TV(RNZ.A(V.L.OQ))
     End Sub
 

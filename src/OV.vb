@@ -39,4 +39,9 @@ Friend Module OV
         window.Refresh()
     End Sub
 
+    ''' <summary>Whether the user the program runs as is an administrator of this computer.</summary>
+    Friend Function B() As Object
+        Return My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator)
+    End Function
+
 End Module

@@ -496,3 +496,3022 @@ Friend NotInheritable Class DCZ
         Return form.flav20Pct
     End Function
 End Class
+
+' Creating the windows' parts (their designers' New calls)
+
+''' <summary>New Container: the components of a window.</summary>
+Friend NotInheritable Class PJ
+    Friend Shared Function A() As System.ComponentModel.IContainer
+        Return New System.ComponentModel.Container()
+    End Function
+End Class
+
+''' <summary>New ToolTip.</summary>
+Friend NotInheritable Class RYW
+    Friend Shared Function A(ByVal container As System.ComponentModel.IContainer) As ToolTip
+        Return New ToolTip(container)
+    End Function
+End Class
+
+''' <summary>New ContextMenuStrip.</summary>
+Friend NotInheritable Class FJ
+    Friend Shared Function A(ByVal container As System.ComponentModel.IContainer) As ContextMenuStrip
+        Return New ContextMenuStrip(container)
+    End Function
+End Class
+
+''' <summary>New NetResize.</summary>
+Friend NotInheritable Class XF
+    Friend Shared Function A(ByVal container As System.ComponentModel.IContainer) As Softgroup.NetResize.NetResize
+        Return New Softgroup.NetResize.NetResize(container)
+    End Function
+End Class
+
+''' <summary>New PictureBox.</summary>
+Friend NotInheritable Class DWA
+    Friend Shared Function A() As PictureBox
+        Return New PictureBox()
+    End Function
+End Class
+
+''' <summary>New Button.</summary>
+Friend NotInheritable Class DJ
+    Friend Shared Function A() As Button
+        Return New Button()
+    End Function
+End Class
+
+''' <summary>New SaveFileDialog.</summary>
+Friend NotInheritable Class AJ
+    Friend Shared Function A() As SaveFileDialog
+        Return New SaveFileDialog()
+    End Function
+End Class
+
+''' <summary>New CheckBox.</summary>
+Friend NotInheritable Class TF
+    Friend Shared Function A() As CheckBox
+        Return New CheckBox()
+    End Function
+End Class
+
+''' <summary>New Label.</summary>
+Friend NotInheritable Class UF
+    Friend Shared Function A() As Label
+        Return New Label()
+    End Function
+End Class
+
+''' <summary>New LinkLabel.</summary>
+Friend NotInheritable Class RMA
+    Friend Shared Function A() As LinkLabel
+        Return New LinkLabel()
+    End Function
+End Class
+
+''' <summary>New C1ComboBox.</summary>
+Friend NotInheritable Class ORF
+    Friend Shared Function A() As C1.Win.C1Input.C1ComboBox
+        Return New C1.Win.C1Input.C1ComboBox()
+    End Function
+End Class
+
+''' <summary>New ProgressBar.</summary>
+Friend NotInheritable Class KGA
+    Friend Shared Function A() As ProgressBar
+        Return New ProgressBar()
+    End Function
+End Class
+
+''' <summary>New ComboBox.</summary>
+Friend NotInheritable Class RTW
+    Friend Shared Function A() As ComboBox
+        Return New ComboBox()
+    End Function
+End Class
+
+''' <summary>New WebBrowser.</summary>
+Friend NotInheritable Class TBF
+    Friend Shared Function A() As WebBrowser
+        Return New WebBrowser()
+    End Function
+End Class
+
+''' <summary>New ToolStripMenuItem.</summary>
+Friend NotInheritable Class OJ
+    Friend Shared Function A() As ToolStripMenuItem
+        Return New ToolStripMenuItem()
+    End Function
+End Class
+
+''' <summary>New ToolStripSeparator.</summary>
+Friend NotInheritable Class YH
+    Friend Shared Function A() As ToolStripSeparator
+        Return New ToolStripSeparator()
+    End Function
+End Class
+
+''' <summary>A new ToolStripItem array of the given length.</summary>
+Friend NotInheritable Class ASJ
+    Friend Shared Function C(ByVal length As Integer) As ToolStripItem()
+        Return New ToolStripItem(length - 1) {}
+    End Function
+End Class
+
+''' <summary>A new Char array of the given length.</summary>
+Friend NotInheritable Class DVJ
+    Friend Shared Function C(ByVal length As Integer) As Char()
+        Return New Char(length - 1) {}
+    End Function
+End Class
+
+' Layout and initialisation
+
+''' <summary>ISupportInitialize.BeginInit.</summary>
+Friend NotInheritable Class BF
+    Friend Shared Sub A(ByVal target As System.ComponentModel.ISupportInitialize)
+        target.BeginInit()
+    End Sub
+End Class
+
+''' <summary>ISupportInitialize.EndInit.</summary>
+Friend NotInheritable Class SN
+    Friend Shared Sub A(ByVal target As System.ComponentModel.ISupportInitialize)
+        target.EndInit()
+    End Sub
+End Class
+
+''' <summary>Control.SuspendLayout.</summary>
+Friend NotInheritable Class DF
+    Friend Shared Sub S(ByVal target As Control)
+        target.SuspendLayout()
+    End Sub
+    Friend Shared Sub W(ByVal target As Control)
+        target.SuspendLayout()
+    End Sub
+End Class
+
+''' <summary>Control.ResumeLayout.</summary>
+Friend NotInheritable Class WN
+    Friend Shared Sub S(ByVal target As Control, ByVal performLayout As Boolean)
+        target.ResumeLayout(performLayout)
+    End Sub
+    Friend Shared Sub W(ByVal target As Control, ByVal performLayout As Boolean)
+        target.ResumeLayout(performLayout)
+    End Sub
+End Class
+
+''' <summary>Control.PerformLayout.</summary>
+Friend NotInheritable Class AN
+    Friend Shared Sub W(ByVal target As Control)
+        target.PerformLayout()
+    End Sub
+End Class
+
+''' <summary>Control.ControlCollection.Add.</summary>
+Friend NotInheritable Class YN
+    Friend Shared Sub A(ByVal controls As Control.ControlCollection, ByVal value As Control)
+        controls.Add(value)
+    End Sub
+End Class
+
+' Control properties
+
+''' <summary>Sets Control.Location.</summary>
+Friend NotInheritable Class QI
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Point)
+        target.Location = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Margin.</summary>
+Friend NotInheritable Class BR
+    Friend Shared Sub W(ByVal target As Control, ByVal value As Padding)
+        target.Margin = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Name.</summary>
+Friend NotInheritable Class NN
+    Friend Shared Sub S(ByVal target As Control, ByVal value As String)
+        target.Name = value
+    End Sub
+    Friend Shared Sub W(ByVal target As Control, ByVal value As String)
+        target.Name = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Size.</summary>
+Friend NotInheritable Class SI
+    Friend Shared Sub W(ByVal target As Control, ByVal value As Size)
+        target.Size = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.TabIndex.</summary>
+Friend NotInheritable Class WI
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Integer)
+        target.TabIndex = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Enabled.</summary>
+Friend NotInheritable Class XP
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
+        target.Enabled = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Font.</summary>
+Friend NotInheritable Class FN
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Font)
+        target.Font = value
+    End Sub
+End Class
+
+''' <summary>New Font(family, size, style, unit, character set).</summary>
+Friend NotInheritable Class JN
+    Friend Shared Function A(ByVal familyName As String, ByVal emSize As Single, ByVal style As FontStyle, ByVal unit As GraphicsUnit, ByVal gdiCharSet As Byte) As Font
+        Return New Font(familyName, emSize, style, unit, gdiCharSet)
+    End Function
+End Class
+
+''' <summary>Sets Control.BackgroundImage.</summary>
+Friend NotInheritable Class JWA
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Image)
+        target.BackgroundImage = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.BackgroundImageLayout.</summary>
+Friend NotInheritable Class FWA
+    Friend Shared Sub A(ByVal target As Control, ByVal value As ImageLayout)
+        target.BackgroundImageLayout = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Tag.</summary>
+Friend NotInheritable Class AMA
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Object)
+        target.Tag = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.Visible.</summary>
+Friend NotInheritable Class FO
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
+        target.Visible = value
+    End Sub
+End Class
+
+''' <summary>ToolTip.SetToolTip.</summary>
+Friend NotInheritable Class PFW
+    Friend Shared Sub A(ByVal tip As ToolTip, ByVal target As Control, ByVal caption As String)
+        tip.SetToolTip(target, caption)
+    End Sub
+End Class
+
+''' <summary>Sets Control.ContextMenuStrip.</summary>
+Friend NotInheritable Class DKZ
+    Friend Shared Sub A(ByVal target As Control, ByVal value As ContextMenuStrip)
+        target.ContextMenuStrip = value
+    End Sub
+End Class
+
+' Buttons, check boxes, labels and pictures
+
+''' <summary>Sets ButtonBase.AutoSize.</summary>
+Friend NotInheritable Class OI
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As Boolean)
+        target.AutoSize = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.Image.</summary>
+Friend NotInheritable Class IQA
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As Image)
+        target.Image = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.ImageAlign.</summary>
+Friend NotInheritable Class NQA
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As ContentAlignment)
+        target.ImageAlign = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.TextAlign.</summary>
+Friend NotInheritable Class LQA
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As ContentAlignment)
+        target.TextAlign = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.TextImageRelation.</summary>
+Friend NotInheritable Class DFA
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As TextImageRelation)
+        target.TextImageRelation = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.Text.</summary>
+Friend NotInheritable Class ZI
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.UseVisualStyleBackColor.</summary>
+Friend NotInheritable Class VI
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As Boolean)
+        target.UseVisualStyleBackColor = value
+    End Sub
+End Class
+
+''' <summary>Sets ButtonBase.UseMnemonic.</summary>
+Friend NotInheritable Class CBM
+    Friend Shared Sub A(ByVal target As ButtonBase, ByVal value As Boolean)
+        target.UseMnemonic = value
+    End Sub
+End Class
+
+''' <summary>Sets Label.AutoSize.</summary>
+Friend NotInheritable Class MI
+    Friend Shared Sub A(ByVal target As Label, ByVal value As Boolean)
+        target.AutoSize = value
+    End Sub
+End Class
+
+''' <summary>Sets Label.AutoEllipsis.</summary>
+Friend NotInheritable Class GSA
+    Friend Shared Sub A(ByVal target As Label, ByVal value As Boolean)
+        target.AutoEllipsis = value
+    End Sub
+End Class
+
+''' <summary>Sets Label.Text.</summary>
+Friend NotInheritable Class AI
+    Friend Shared Sub A(ByVal target As Label, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets LinkLabel.TabStop.</summary>
+Friend NotInheritable Class PSA
+    Friend Shared Sub A(ByVal target As LinkLabel, ByVal value As Boolean)
+        target.TabStop = value
+    End Sub
+End Class
+
+''' <summary>Sets LinkLabel.Text.</summary>
+Friend NotInheritable Class ESA
+    Friend Shared Sub A(ByVal target As LinkLabel, ByVal value As String)
+        target.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets PictureBox.Image.</summary>
+Friend NotInheritable Class XSA
+    Friend Shared Sub A(ByVal target As PictureBox, ByVal value As Image)
+        target.Image = value
+    End Sub
+End Class
+
+''' <summary>Sets PictureBox.SizeMode.</summary>
+Friend NotInheritable Class XUA
+    Friend Shared Sub A(ByVal target As PictureBox, ByVal value As PictureBoxSizeMode)
+        target.SizeMode = value
+    End Sub
+End Class
+
+''' <summary>Sets PictureBox.TabIndex.</summary>
+Friend NotInheritable Class IWA
+    Friend Shared Sub A(ByVal target As PictureBox, ByVal value As Integer)
+        target.TabIndex = value
+    End Sub
+End Class
+
+''' <summary>Sets PictureBox.TabStop.</summary>
+Friend NotInheritable Class NWA
+    Friend Shared Sub A(ByVal target As PictureBox, ByVal value As Boolean)
+        target.TabStop = value
+    End Sub
+End Class
+
+''' <summary>Sets ProgressBar.Maximum.</summary>
+Friend NotInheritable Class PGA
+    Friend Shared Sub A(ByVal target As ProgressBar, ByVal value As Integer)
+        target.Maximum = value
+    End Sub
+End Class
+
+''' <summary>Sets ProgressBar.Step.</summary>
+Friend NotInheritable Class UVI
+    Friend Shared Sub A(ByVal target As ProgressBar, ByVal value As Integer)
+        target.Step = value
+    End Sub
+End Class
+
+''' <summary>Sets ComboBox.DropDownStyle.</summary>
+Friend NotInheritable Class GUW
+    Friend Shared Sub A(ByVal target As ComboBox, ByVal value As ComboBoxStyle)
+        target.DropDownStyle = value
+    End Sub
+End Class
+
+''' <summary>Sets ComboBox.FormattingEnabled.</summary>
+Friend NotInheritable Class UUW
+    Friend Shared Sub A(ByVal target As ComboBox, ByVal value As Boolean)
+        target.FormattingEnabled = value
+    End Sub
+End Class
+
+''' <summary>ComboBox.Items.</summary>
+Friend NotInheritable Class RUW
+    Friend Shared Function A(ByVal target As ComboBox) As ComboBox.ObjectCollection
+        Return target.Items
+    End Function
+End Class
+
+''' <summary>ComboBox.ObjectCollection.AddRange.</summary>
+Friend NotInheritable Class BUW
+    Friend Shared Sub A(ByVal items As ComboBox.ObjectCollection, ByVal values As Object())
+        items.AddRange(values)
+    End Sub
+End Class
+
+''' <summary>Sets FileDialog.Filter.</summary>
+Friend NotInheritable Class CAA
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.Filter = value
+    End Sub
+End Class
+
+' Menus
+
+''' <summary>ToolStrip.Items.</summary>
+Friend NotInheritable Class AF
+    Friend Shared Function A(ByVal strip As ToolStrip) As ToolStripItemCollection
+        Return strip.Items
+    End Function
+End Class
+
+''' <summary>ToolStripDropDownItem.DropDownItems.</summary>
+Friend NotInheritable Class JR
+    Friend Shared Function A(ByVal item As ToolStripDropDownItem) As ToolStripItemCollection
+        Return item.DropDownItems
+    End Function
+End Class
+
+''' <summary>ToolStripItemCollection.AddRange.</summary>
+Friend NotInheritable Class CF
+    Friend Shared Sub A(ByVal items As ToolStripItemCollection, ByVal values As ToolStripItem())
+        items.AddRange(values)
+    End Sub
+End Class
+
+''' <summary>Sets ToolStripItem.Name.</summary>
+Friend NotInheritable Class EI
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As String)
+        item.Name = value
+    End Sub
+End Class
+
+''' <summary>Sets ToolStripItem.Size.</summary>
+Friend NotInheritable Class HI
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As Size)
+        item.Size = value
+    End Sub
+End Class
+
+''' <summary>Sets ToolStripItem.Text.</summary>
+Friend NotInheritable Class GI
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As String)
+        item.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets ToolStrip.ImageScalingSize.</summary>
+Friend NotInheritable Class WF
+    Friend Shared Sub A(ByVal strip As ToolStrip, ByVal value As Size)
+        strip.ImageScalingSize = value
+    End Sub
+End Class
+
+' The address box (C1ComboBox)
+
+''' <summary>Sets C1ComboBox.AllowSpinLoop.</summary>
+Friend NotInheritable Class PFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.AllowSpinLoop = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.AutoOpen.</summary>
+Friend NotInheritable Class EFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.AutoOpen = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.AutoSize.</summary>
+Friend NotInheritable Class GJM
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.AutoSize = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.GapHeight.</summary>
+Friend NotInheritable Class HFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Integer)
+        box.GapHeight = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.Image.</summary>
+Friend NotInheritable Class GFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Image)
+        box.Image = value
+    End Sub
+End Class
+
+''' <summary>Sets C1TextBox.ImagePadding, on a number box or the address box.</summary>
+Friend NotInheritable Class WMA
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1TextBox, ByVal value As Padding)
+        box.ImagePadding = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.ItemHeight.</summary>
+Friend NotInheritable Class UFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Integer)
+        box.ItemHeight = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.ItemsDisplayMember.</summary>
+Friend NotInheritable Class RFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As String)
+        box.ItemsDisplayMember = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.ItemsValueMember.</summary>
+Friend NotInheritable Class BFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As String)
+        box.ItemsValueMember = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.NumericInput.</summary>
+Friend NotInheritable Class DFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.NumericInput = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.ShowContextMenu.</summary>
+Friend NotInheritable Class KFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.ShowContextMenu = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.ShowFocusRectangle.</summary>
+Friend NotInheritable Class YFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.ShowFocusRectangle = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.TextDetached.</summary>
+Friend NotInheritable Class JFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As Boolean)
+        box.TextDetached = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.VisibleButtons.</summary>
+Friend NotInheritable Class FFF
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As C1.Win.C1Input.DropDownControlButtonFlags)
+        box.VisibleButtons = value
+    End Sub
+End Class
+
+''' <summary>Sets C1ComboBox.VisualStyle.</summary>
+Friend NotInheritable Class UJM
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1ComboBox, ByVal value As C1.Win.C1Input.VisualStyle)
+        box.VisualStyle = value
+    End Sub
+End Class
+
+''' <summary>C1ComboBox.Text.</summary>
+Friend NotInheritable Class DUF
+    Friend Shared Function A(ByVal box As C1.Win.C1Input.C1ComboBox) As String
+        Return box.Text
+    End Function
+End Class
+
+' The page (WebBrowser)
+
+''' <summary>Sets WebBrowser.IsWebBrowserContextMenuEnabled.</summary>
+Friend NotInheritable Class IFF
+    Friend Shared Sub A(ByVal browser As WebBrowser, ByVal value As Boolean)
+        browser.IsWebBrowserContextMenuEnabled = value
+    End Sub
+End Class
+
+''' <summary>Sets Control.MinimumSize.</summary>
+Friend NotInheritable Class YRA
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Size)
+        target.MinimumSize = value
+    End Sub
+End Class
+
+''' <summary>Sets WebBrowser.ScriptErrorsSuppressed.</summary>
+Friend NotInheritable Class NFF
+    Friend Shared Sub A(ByVal browser As WebBrowser, ByVal value As Boolean)
+        browser.ScriptErrorsSuppressed = value
+    End Sub
+End Class
+
+''' <summary>Sets WebBrowser.WebBrowserShortcutsEnabled.</summary>
+Friend NotInheritable Class LFF
+    Friend Shared Sub A(ByVal browser As WebBrowser, ByVal value As Boolean)
+        browser.WebBrowserShortcutsEnabled = value
+    End Sub
+End Class
+
+''' <summary>Sets WebBrowser.AllowWebBrowserDrop.</summary>
+Friend NotInheritable Class YUF
+    Friend Shared Sub A(ByVal browser As WebBrowser, ByVal value As Boolean)
+        browser.AllowWebBrowserDrop = value
+    End Sub
+End Class
+
+''' <summary>Control.AllowDrop.</summary>
+Friend NotInheritable Class KUF
+    Friend Shared Function A(ByVal target As Control) As Boolean
+        Return target.AllowDrop
+    End Function
+End Class
+
+''' <summary>WebBrowser.Navigate.</summary>
+Friend NotInheritable Class JUF
+    Friend Shared Sub A(ByVal browser As WebBrowser, ByVal address As String)
+        browser.Navigate(address)
+    End Sub
+End Class
+
+''' <summary>WebBrowser.Stop.</summary>
+Friend NotInheritable Class FUF
+    Friend Shared Sub A(ByVal browser As WebBrowser)
+        browser.Stop()
+    End Sub
+End Class
+
+''' <summary>WebBrowser.Refresh.</summary>
+Friend NotInheritable Class TUF
+    Friend Shared Sub A(ByVal browser As WebBrowser)
+        browser.Refresh()
+    End Sub
+End Class
+
+''' <summary>WebBrowser.CanGoBack.</summary>
+Friend NotInheritable Class RUF
+    Friend Shared Function A(ByVal browser As WebBrowser) As Boolean
+        Return browser.CanGoBack
+    End Function
+End Class
+
+''' <summary>WebBrowser.GoBack.</summary>
+Friend NotInheritable Class BUF
+    Friend Shared Function A(ByVal browser As WebBrowser) As Boolean
+        Return browser.GoBack()
+    End Function
+End Class
+
+''' <summary>WebBrowser.CanGoForward.</summary>
+Friend NotInheritable Class GUF
+    Friend Shared Function A(ByVal browser As WebBrowser) As Boolean
+        Return browser.CanGoForward
+    End Function
+End Class
+
+''' <summary>WebBrowser.GoForward.</summary>
+Friend NotInheritable Class UUF
+    Friend Shared Function A(ByVal browser As WebBrowser) As Boolean
+        Return browser.GoForward()
+    End Function
+End Class
+
+' The NetResize component
+
+''' <summary>Sets NetResize.AutoRelocate.</summary>
+Friend NotInheritable Class RI
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Boolean)
+        resizer.AutoRelocate = value
+    End Sub
+End Class
+
+''' <summary>Sets NetResize.Enabled.</summary>
+Friend NotInheritable Class BI
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Boolean)
+        resizer.Enabled = value
+    End Sub
+End Class
+
+''' <summary>Sets NetResize.FontResize.</summary>
+Friend NotInheritable Class DI
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Boolean)
+        resizer.FontResize = value
+    End Sub
+End Class
+
+''' <summary>Sets NetResize.ParentControl.</summary>
+Friend NotInheritable Class KI
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Control)
+        resizer.ParentControl = value
+    End Sub
+End Class
+
+' The window itself
+
+''' <summary>Sets ContainerControl.AutoScaleDimensions.</summary>
+Friend NotInheritable Class CI
+    Friend Shared Sub A(ByVal form As ContainerControl, ByVal value As SizeF)
+        form.AutoScaleDimensions = value
+    End Sub
+End Class
+
+''' <summary>Sets ContainerControl.AutoScaleMode.</summary>
+Friend NotInheritable Class XN
+    Friend Shared Sub A(ByVal form As ContainerControl, ByVal value As AutoScaleMode)
+        form.AutoScaleMode = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.AutoSize.</summary>
+Friend NotInheritable Class UK
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.AutoSize = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.AutoSizeMode.</summary>
+Friend NotInheritable Class BK
+    Friend Shared Sub W(ByVal form As Form, ByVal value As AutoSizeMode)
+        form.AutoSizeMode = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.ClientSize.</summary>
+Friend NotInheritable Class PN
+    Friend Shared Sub W(ByVal form As Form, ByVal value As Size)
+        form.ClientSize = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.ControlBox.</summary>
+Friend NotInheritable Class KZM
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.ControlBox = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.FormBorderStyle.</summary>
+Friend NotInheritable Class RK
+    Friend Shared Sub W(ByVal form As Form, ByVal value As FormBorderStyle)
+        form.FormBorderStyle = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.KeyPreview.</summary>
+Friend NotInheritable Class SSA
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.KeyPreview = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.Margin.</summary>
+Friend NotInheritable Class QWA
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Padding)
+        form.Margin = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.MaximizeBox.</summary>
+Friend NotInheritable Class DK
+    Friend Shared Sub W(ByVal form As Form, ByVal value As Boolean)
+        form.MaximizeBox = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.MinimizeBox.</summary>
+Friend NotInheritable Class [IN]
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.MinimizeBox = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.MinimumSize.</summary>
+Friend NotInheritable Class WSA
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Size)
+        form.MinimumSize = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.ShowIcon.</summary>
+Friend NotInheritable Class LN
+    Friend Shared Sub W(ByVal form As Form, ByVal value As Boolean)
+        form.ShowIcon = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.StartPosition.</summary>
+Friend NotInheritable Class [ON]
+    Friend Shared Sub W(ByVal form As Form, ByVal value As FormStartPosition)
+        form.StartPosition = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.Text.</summary>
+Friend NotInheritable Class ZN
+    Friend Shared Sub A(ByVal form As Form, ByVal value As String)
+        form.Text = value
+    End Sub
+End Class
+
+' Pictures of the program's resources
+
+''' <summary>The lock picture (a secure page).</summary>
+Friend NotInheritable Class VJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brlock
+    End Function
+End Class
+
+''' <summary>The save picture.</summary>
+Friend NotInheritable Class LYS
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_savedisk
+    End Function
+End Class
+
+''' <summary>The browser's refresh picture.</summary>
+Friend NotInheritable Class MJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brrefr
+    End Function
+End Class
+
+''' <summary>The browser's stop picture.</summary>
+Friend NotInheritable Class QJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brstop
+    End Function
+End Class
+
+''' <summary>The browser's forward picture.</summary>
+Friend NotInheritable Class SJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brforw
+    End Function
+End Class
+
+''' <summary>The browser's back picture.</summary>
+Friend NotInheritable Class WJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brback
+    End Function
+End Class
+
+''' <summary>The browser's go picture.</summary>
+Friend NotInheritable Class AJF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources._32px_brgo
+    End Function
+End Class
+
+''' <summary>The help picture.</summary>
+Friend NotInheritable Class CQA
+    Friend Shared Function A() As Bitmap
+        Return My.Resources.help_blue_16
+    End Function
+End Class
+
+''' <summary>The web page picture.</summary>
+Friend NotInheritable Class TFF
+    Friend Shared Function A() As Bitmap
+        Return My.Resources.page_white_world
+    End Function
+End Class
+
+' Keys
+
+''' <summary>KeyEventArgs.KeyCode.</summary>
+Friend NotInheritable Class QQW
+    Friend Shared Function A(ByVal e As KeyEventArgs) As Keys
+        Return e.KeyCode
+    End Function
+End Class
+
+' Text, errors and conversions
+
+''' <summary>Exception.Message.</summary>
+Friend NotInheritable Class PO
+    Friend Shared Function A(ByVal ex As Exception) As String
+        Return ex.Message
+    End Function
+End Class
+
+''' <summary>String.Equals.</summary>
+Friend NotInheritable Class EO
+    Friend Shared Function A(ByVal left As String, ByVal right As String) As Boolean
+        Return String.Equals(left, right)
+    End Function
+End Class
+
+''' <summary>String.Compare.</summary>
+Friend NotInheritable Class OUF
+    Friend Shared Function A(ByVal left As String, ByVal right As String, ByVal ignoreCase As Boolean) As Integer
+        Return String.Compare(left, right, ignoreCase)
+    End Function
+End Class
+
+''' <summary>CBool of a value.</summary>
+Friend NotInheritable Class UO
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Conversions.ToBoolean(value)
+    End Function
+End Class
+
+''' <summary>CStr of a value.</summary>
+Friend NotInheritable Class ZZA
+    Friend Shared Function W(ByVal value As Object) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>String.Split.</summary>
+Friend NotInheritable Class YYZ
+    Friend Shared Function A(ByVal text As String, ByVal separators As Char()) As String()
+        Return text.Split(separators)
+    End Function
+End Class
+
+''' <summary>Integer.TryParse.</summary>
+Friend NotInheritable Class YMQ
+    Friend Shared Function A(ByVal text As String, ByRef result As Integer) As Boolean
+        Return Integer.TryParse(text, result)
+    End Function
+End Class
+
+''' <summary>New Exception(message).</summary>
+Friend NotInheritable Class EFS
+    Friend Shared Function A(ByVal message As String) As Exception
+        Return New Exception(message)
+    End Function
+End Class
+
+''' <summary>No exception.</summary>
+Friend NotInheritable Class IQJ
+    Friend Shared ReadOnly C As Exception = Nothing
+End Class
+
+' The running program and the registry
+
+''' <summary>Process.MainModule.</summary>
+Friend NotInheritable Class NUF
+    Friend Shared Function A(ByVal target As Process) As ProcessModule
+        Return target.MainModule
+    End Function
+End Class
+
+''' <summary>ProcessModule.FileName.</summary>
+Friend NotInheritable Class LUF
+    Friend Shared Function A(ByVal target As ProcessModule) As String
+        Return target.FileName
+    End Function
+End Class
+
+''' <summary>Path.GetFileName.</summary>
+Friend NotInheritable Class IIN
+    Friend Shared Function A(ByVal path As String) As String
+        Return IO.Path.GetFileName(path)
+    End Function
+End Class
+
+''' <summary>Debugger.IsAttached: whether the program runs under a debugger.</summary>
+Friend NotInheritable Class YIN
+    Friend Shared Function A() As Boolean
+        Return Debugger.IsAttached
+    End Function
+End Class
+
+''' <summary>Environment.Is64BitOperatingSystem.</summary>
+Friend NotInheritable Class FZW
+    Friend Shared Function A() As Boolean
+        Return Environment.Is64BitOperatingSystem
+    End Function
+End Class
+
+''' <summary>RegistryKey.CreateSubKey.</summary>
+Friend NotInheritable Class ZUF
+    Friend Shared Function A(ByVal root As Microsoft.Win32.RegistryKey, ByVal subkey As String, ByVal check As Microsoft.Win32.RegistryKeyPermissionCheck) As Microsoft.Win32.RegistryKey
+        Return root.CreateSubKey(subkey, check)
+    End Function
+End Class
+
+''' <summary>RegistryKey.OpenSubKey.</summary>
+Friend NotInheritable Class IUF
+    Friend Shared Function A(ByVal root As Microsoft.Win32.RegistryKey, ByVal subkey As String, ByVal check As Microsoft.Win32.RegistryKeyPermissionCheck, ByVal rights As System.Security.AccessControl.RegistryRights) As Microsoft.Win32.RegistryKey
+        Return root.OpenSubKey(subkey, check, rights)
+    End Function
+End Class
+
+''' <summary>RegistryKey.SetValue.</summary>
+Friend NotInheritable Class VUF
+    Friend Shared Sub A(ByVal key As Microsoft.Win32.RegistryKey, ByVal name As String, ByVal value As Object, ByVal kind As Microsoft.Win32.RegistryValueKind)
+        key.SetValue(name, value, kind)
+    End Sub
+End Class
+
+''' <summary>RegistryKey.GetValue.</summary>
+Friend NotInheritable Class WOW
+    Friend Shared Function A(ByVal key As Microsoft.Win32.RegistryKey, ByVal name As String) As Object
+        Return key.GetValue(name)
+    End Function
+End Class
+
+' The main window's base fields that the browser copies text into
+
+''' <summary>AM.baseNicPG.</summary>
+Friend NotInheritable Class DNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicPG
+    End Function
+End Class
+
+''' <summary>AM.baseNicVG.</summary>
+Friend NotInheritable Class UNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicVG
+    End Function
+End Class
+
+''' <summary>AM.baseNicPct.</summary>
+Friend NotInheritable Class RNZ
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.baseNicPct
+    End Function
+End Class
+
+' The web browser NV: its fields
+
+''' <summary>NV.ToolTip1.</summary>
+Friend NotInheritable Class CJF
+    Friend Shared Function A(ByVal form As NV) As ToolTip
+        Return form.ToolTip1
+    End Function
+End Class
+
+''' <summary>NV.SaveFileDialog1.</summary>
+Friend NotInheritable Class XFF
+    Friend Shared Function A(ByVal form As NV) As SaveFileDialog
+        Return form.SaveFileDialog1
+    End Function
+End Class
+
+''' <summary>NV.BaseToolStripMenuItem.</summary>
+Friend NotInheritable Class OFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.BaseToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToPGToolStripMenuItem.</summary>
+Friend NotInheritable Class ZFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToPGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToVGToolStripMenuItem.</summary>
+Friend NotInheritable Class VFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToVGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToStrengthToolStripMenuItem.</summary>
+Friend NotInheritable Class MFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToStrengthToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.TargetToolStripMenuItem.</summary>
+Friend NotInheritable Class QFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.TargetToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToTargetNicToolStripMenuItem.</summary>
+Friend NotInheritable Class SFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToTargetNicToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToAmountToMakeToolStripMenuItem.</summary>
+Friend NotInheritable Class WFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToAmountToMakeToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToWaterVodkaPGAToolStripMenuItem.</summary>
+Friend NotInheritable Class AFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToWaterVodkaPGAToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem1.</summary>
+Friend NotInheritable Class CFF
+    Friend Shared Function A(ByVal form As NV) As ToolStripSeparator
+        Return form.ToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>NV.CopyToTargetPGToolStripMenuItem.</summary>
+Friend NotInheritable Class XIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToTargetPGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToTargetVGToolStripMenuItem.</summary>
+Friend NotInheritable Class PIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToTargetVGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.FlavoringsToolStripMenuItem.</summary>
+Friend NotInheritable Class EIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.FlavoringsToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.CopyToFlavoring1ToolStripMenuItem.</summary>
+Friend NotInheritable Class HIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.CopyToFlavoring1ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem.</summary>
+Friend NotInheritable Class TIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem.</summary>
+Friend NotInheritable Class GIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem.</summary>
+Friend NotInheritable Class UIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem.</summary>
+Friend NotInheritable Class RIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem2.</summary>
+Friend NotInheritable Class BIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem2
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem1.</summary>
+Friend NotInheritable Class DIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem3.</summary>
+Friend NotInheritable Class KIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem3
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem4.</summary>
+Friend NotInheritable Class YIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem4
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem5.</summary>
+Friend NotInheritable Class JIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem5
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem6.</summary>
+Friend NotInheritable Class FIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem6
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem2.</summary>
+Friend NotInheritable Class IIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem2
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem7.</summary>
+Friend NotInheritable Class NIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem7
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem8.</summary>
+Friend NotInheritable Class LIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem8
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem9.</summary>
+Friend NotInheritable Class OIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem9
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem10.</summary>
+Friend NotInheritable Class ZIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem10
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem3.</summary>
+Friend NotInheritable Class VIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem3
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem11.</summary>
+Friend NotInheritable Class MIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem11
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem12.</summary>
+Friend NotInheritable Class QIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem12
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem13.</summary>
+Friend NotInheritable Class SIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem13
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem14.</summary>
+Friend NotInheritable Class WIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem14
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem4.</summary>
+Friend NotInheritable Class AIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem4
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem15.</summary>
+Friend NotInheritable Class CIF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem15
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem16.</summary>
+Friend NotInheritable Class XNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem16
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem17.</summary>
+Friend NotInheritable Class PNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem17
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem18.</summary>
+Friend NotInheritable Class ENF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem18
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem5.</summary>
+Friend NotInheritable Class HNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem5
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem19.</summary>
+Friend NotInheritable Class TNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem19
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem20.</summary>
+Friend NotInheritable Class GNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem20
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem21.</summary>
+Friend NotInheritable Class UNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem21
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem22.</summary>
+Friend NotInheritable Class RNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem22
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem6.</summary>
+Friend NotInheritable Class BNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem6
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem23.</summary>
+Friend NotInheritable Class DNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem23
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem24.</summary>
+Friend NotInheritable Class KNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem24
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem25.</summary>
+Friend NotInheritable Class YNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem25
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem26.</summary>
+Friend NotInheritable Class JNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem26
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem7.</summary>
+Friend NotInheritable Class FNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem7
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem27.</summary>
+Friend NotInheritable Class INF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem27
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem28.</summary>
+Friend NotInheritable Class NNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem28
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem29.</summary>
+Friend NotInheritable Class LNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem29
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem30.</summary>
+Friend NotInheritable Class ONF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem30
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem8.</summary>
+Friend NotInheritable Class ZNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem8
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem31.</summary>
+Friend NotInheritable Class VNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem31
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem32.</summary>
+Friend NotInheritable Class MNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem32
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem33.</summary>
+Friend NotInheritable Class QNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem33
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem34.</summary>
+Friend NotInheritable Class SNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem34
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem9.</summary>
+Friend NotInheritable Class WNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem9
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem35.</summary>
+Friend NotInheritable Class ANF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem35
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem36.</summary>
+Friend NotInheritable Class CNF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem36
+    End Function
+End Class
+
+''' <summary>NV.ToolStripMenuItem37.</summary>
+Friend NotInheritable Class XLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.ToolStripMenuItem37
+    End Function
+End Class
+
+''' <summary>NV.Flavoring11ToolStripMenuItem.</summary>
+Friend NotInheritable Class PLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring11ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem10.</summary>
+Friend NotInheritable Class ELF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem10
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem1.</summary>
+Friend NotInheritable Class HLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem1.</summary>
+Friend NotInheritable Class TLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem1.</summary>
+Friend NotInheritable Class GLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem1
+    End Function
+End Class
+
+''' <summary>NV.Flavoring12ToolStripMenuItem.</summary>
+Friend NotInheritable Class ULF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring12ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem11.</summary>
+Friend NotInheritable Class RLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem11
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem2.</summary>
+Friend NotInheritable Class BLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem2
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem2.</summary>
+Friend NotInheritable Class DLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem2
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem2.</summary>
+Friend NotInheritable Class KLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem2
+    End Function
+End Class
+
+''' <summary>NV.Flavoring13ToolStripMenuItem.</summary>
+Friend NotInheritable Class YLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring13ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem12.</summary>
+Friend NotInheritable Class JLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem12
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem3.</summary>
+Friend NotInheritable Class FLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem3
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem3.</summary>
+Friend NotInheritable Class ILF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem3
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem3.</summary>
+Friend NotInheritable Class NLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem3
+    End Function
+End Class
+
+''' <summary>NV.Flavoring14ToolStripMenuItem.</summary>
+Friend NotInheritable Class LLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring14ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem13.</summary>
+Friend NotInheritable Class OLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem13
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem4.</summary>
+Friend NotInheritable Class ZLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem4
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem4.</summary>
+Friend NotInheritable Class VLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem4
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem4.</summary>
+Friend NotInheritable Class MLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem4
+    End Function
+End Class
+
+''' <summary>NV.Flavoring15ToolStripMenuItem.</summary>
+Friend NotInheritable Class QLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring15ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem14.</summary>
+Friend NotInheritable Class SLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem14
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem5.</summary>
+Friend NotInheritable Class WLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem5
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem5.</summary>
+Friend NotInheritable Class ALF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem5
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem5.</summary>
+Friend NotInheritable Class CLF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem5
+    End Function
+End Class
+
+''' <summary>NV.Flavoring16ToolStripMenuItem.</summary>
+Friend NotInheritable Class XOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring16ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem15.</summary>
+Friend NotInheritable Class POF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem15
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem6.</summary>
+Friend NotInheritable Class EOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem6
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem6.</summary>
+Friend NotInheritable Class HOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem6
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem6.</summary>
+Friend NotInheritable Class TOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem6
+    End Function
+End Class
+
+''' <summary>NV.Flavoring17ToolStripMenuItem.</summary>
+Friend NotInheritable Class GOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring17ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem16.</summary>
+Friend NotInheritable Class UOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem16
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem7.</summary>
+Friend NotInheritable Class ROF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem7
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem7.</summary>
+Friend NotInheritable Class BOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem7
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem7.</summary>
+Friend NotInheritable Class DOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem7
+    End Function
+End Class
+
+''' <summary>NV.Flavoring18ToolStripMenuItem.</summary>
+Friend NotInheritable Class KOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring18ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem17.</summary>
+Friend NotInheritable Class YOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem17
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem8.</summary>
+Friend NotInheritable Class JOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem8
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem8.</summary>
+Friend NotInheritable Class FOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem8
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem8.</summary>
+Friend NotInheritable Class IOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem8
+    End Function
+End Class
+
+''' <summary>NV.Flavoring19ToolStripMenuItem.</summary>
+Friend NotInheritable Class NOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring19ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem18.</summary>
+Friend NotInheritable Class LOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem18
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem9.</summary>
+Friend NotInheritable Class OOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem9
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem9.</summary>
+Friend NotInheritable Class ZOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem9
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem9.</summary>
+Friend NotInheritable Class VOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem9
+    End Function
+End Class
+
+''' <summary>NV.Flavoring20ToolStripMenuItem.</summary>
+Friend NotInheritable Class MOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.Flavoring20ToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>NV.NameToolStripMenuItem19.</summary>
+Friend NotInheritable Class QOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.NameToolStripMenuItem19
+    End Function
+End Class
+
+''' <summary>NV.PercentToolStripMenuItem10.</summary>
+Friend NotInheritable Class SOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PercentToolStripMenuItem10
+    End Function
+End Class
+
+''' <summary>NV.PGToolStripMenuItem10.</summary>
+Friend NotInheritable Class WOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.PGToolStripMenuItem10
+    End Function
+End Class
+
+''' <summary>NV.VGToolStripMenuItem10.</summary>
+Friend NotInheritable Class AOF
+    Friend Shared Function A(ByVal form As NV) As ToolStripMenuItem
+        Return form.VGToolStripMenuItem10
+    End Function
+End Class
+
+''' <summary>NV.allowPopup.</summary>
+Friend NotInheritable Class COF
+    Friend Shared Function A(ByVal form As NV) As CheckBox
+        Return form.allowPopup
+    End Function
+End Class
+
+''' <summary>NV.Separator3.</summary>
+Friend NotInheritable Class XZF
+    Friend Shared Function A(ByVal form As NV) As LineSeparator
+        Return form.Separator3
+    End Function
+End Class
+
+''' <summary>NV.Label5.</summary>
+Friend NotInheritable Class PZF
+    Friend Shared Function A(ByVal form As NV) As Label
+        Return form.Label5
+    End Function
+End Class
+
+''' <summary>NV.st.</summary>
+Friend NotInheritable Class EZF
+    Friend Shared Function A(ByVal form As NV) As Label
+        Return form.st
+    End Function
+End Class
+
+''' <summary>NV.LinkLabel1.</summary>
+Friend NotInheritable Class HZF
+    Friend Shared Function A(ByVal form As NV) As LinkLabel
+        Return form.LinkLabel1
+    End Function
+End Class
+
+''' <summary>NV.Button8.</summary>
+Friend NotInheritable Class TZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button8
+    End Function
+End Class
+
+''' <summary>NV.Separator2.</summary>
+Friend NotInheritable Class GZF
+    Friend Shared Function A(ByVal form As NV) As LineSeparator
+        Return form.Separator2
+    End Function
+End Class
+
+''' <summary>NV.ProgressBar1.</summary>
+Friend NotInheritable Class UZF
+    Friend Shared Function A(ByVal form As NV) As ProgressBar
+        Return form.ProgressBar1
+    End Function
+End Class
+
+''' <summary>NV.Label3.</summary>
+Friend NotInheritable Class RZF
+    Friend Shared Function A(ByVal form As NV) As Label
+        Return form.Label3
+    End Function
+End Class
+
+''' <summary>NV.Separator1.</summary>
+Friend NotInheritable Class BZF
+    Friend Shared Function A(ByVal form As NV) As LineSeparator
+        Return form.Separator1
+    End Function
+End Class
+
+''' <summary>NV.ComboBox1.</summary>
+Friend NotInheritable Class DZF
+    Friend Shared Function A(ByVal form As NV) As ComboBox
+        Return form.ComboBox1
+    End Function
+End Class
+
+''' <summary>NV.CheckBox1.</summary>
+Friend NotInheritable Class KZF
+    Friend Shared Function A(ByVal form As NV) As CheckBox
+        Return form.CheckBox1
+    End Function
+End Class
+
+''' <summary>NV.Button6.</summary>
+Friend NotInheritable Class YZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button6
+    End Function
+End Class
+
+''' <summary>NV.Button5.</summary>
+Friend NotInheritable Class JZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button5
+    End Function
+End Class
+
+''' <summary>NV.Button4.</summary>
+Friend NotInheritable Class FZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button4
+    End Function
+End Class
+
+''' <summary>NV.Button3.</summary>
+Friend NotInheritable Class IZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button3
+    End Function
+End Class
+
+''' <summary>NV.Button2.</summary>
+Friend NotInheritable Class NZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button2
+    End Function
+End Class
+
+''' <summary>NV.Label2.</summary>
+Friend NotInheritable Class LZF
+    Friend Shared Function A(ByVal form As NV) As Label
+        Return form.Label2
+    End Function
+End Class
+
+''' <summary>NV.Button1.</summary>
+Friend NotInheritable Class OZF
+    Friend Shared Function A(ByVal form As NV) As Button
+        Return form.Button1
+    End Function
+End Class
+
+''' <summary>NV.wb.</summary>
+Friend NotInheritable Class ZZF
+    Friend Shared Function A(ByVal form As NV) As WebBrowser
+        Return form.wb
+    End Function
+End Class
+
+''' <summary>NV.enc.</summary>
+Friend NotInheritable Class VZF
+    Friend Shared Function A(ByVal form As NV) As PictureBox
+        Return form.enc
+    End Function
+End Class
+
+''' <summary>NV.urlbox.</summary>
+Friend NotInheritable Class MZF
+    Friend Shared Function A(ByVal form As NV) As C1.Win.C1Input.C1ComboBox
+        Return form.urlbox
+    End Function
+End Class
+
+''' <summary>NV.PictureBox2.</summary>
+Friend NotInheritable Class QZF
+    Friend Shared Function A(ByVal form As NV) As PictureBox
+        Return form.PictureBox2
+    End Function
+End Class
+
+''' <summary>NV.ContextMenuStrip1.</summary>
+Friend NotInheritable Class SZF
+    Friend Shared Function A(ByVal form As NV) As ContextMenuStrip
+        Return form.ContextMenuStrip1
+    End Function
+End Class
+
+''' <summary>NV.Resizer1.</summary>
+Friend NotInheritable Class WZF
+    Friend Shared Function A(ByVal form As NV) As Softgroup.NetResize.NetResize
+        Return form.Resizer1
+    End Function
+End Class
+
+''' <summary>Sets NV.ToolTip1.</summary>
+Friend NotInheritable Class BRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolTip)
+        form.ToolTip1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PictureBox2.</summary>
+Friend NotInheritable Class DRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As PictureBox)
+        form.PictureBox2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button1.</summary>
+Friend NotInheritable Class KRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button2.</summary>
+Friend NotInheritable Class YRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button3.</summary>
+Friend NotInheritable Class JRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button4.</summary>
+Friend NotInheritable Class FRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button5.</summary>
+Friend NotInheritable Class IRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button6.</summary>
+Friend NotInheritable Class NRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.SaveFileDialog1.</summary>
+Friend NotInheritable Class LRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As SaveFileDialog)
+        form.SaveFileDialog1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.urlbox.</summary>
+Friend NotInheritable Class ZRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As C1.Win.C1Input.C1ComboBox)
+        form.urlbox = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CheckBox1.</summary>
+Friend NotInheritable Class VRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As CheckBox)
+        form.CheckBox1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Label2.</summary>
+Friend NotInheritable Class MRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Label)
+        form.Label2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Label3.</summary>
+Friend NotInheritable Class QRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Label)
+        form.Label3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.LinkLabel1.</summary>
+Friend NotInheritable Class SRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As LinkLabel)
+        form.LinkLabel1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ProgressBar1.</summary>
+Friend NotInheritable Class WRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ProgressBar)
+        form.ProgressBar1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Label5.</summary>
+Friend NotInheritable Class ARF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Label)
+        form.Label5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ComboBox1.</summary>
+Friend NotInheritable Class CRF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ComboBox)
+        form.ComboBox1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.enc.</summary>
+Friend NotInheritable Class XBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As PictureBox)
+        form.enc = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.allowPopup.</summary>
+Friend NotInheritable Class PBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As CheckBox)
+        form.allowPopup = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Button8.</summary>
+Friend NotInheritable Class EBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Button)
+        form.Button8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.st.</summary>
+Friend NotInheritable Class HBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Label)
+        form.st = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.wb.</summary>
+Friend NotInheritable Class GBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As WebBrowser)
+        form.wb = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ContextMenuStrip1.</summary>
+Friend NotInheritable Class UBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ContextMenuStrip)
+        form.ContextMenuStrip1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.BaseToolStripMenuItem.</summary>
+Friend NotInheritable Class RBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.BaseToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToPGToolStripMenuItem.</summary>
+Friend NotInheritable Class BBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToPGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToVGToolStripMenuItem.</summary>
+Friend NotInheritable Class DBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToVGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToStrengthToolStripMenuItem.</summary>
+Friend NotInheritable Class KBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToStrengthToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.TargetToolStripMenuItem.</summary>
+Friend NotInheritable Class YBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.TargetToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToTargetNicToolStripMenuItem.</summary>
+Friend NotInheritable Class JBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToTargetNicToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToAmountToMakeToolStripMenuItem.</summary>
+Friend NotInheritable Class FBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToAmountToMakeToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToWaterVodkaPGAToolStripMenuItem.</summary>
+Friend NotInheritable Class IBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToWaterVodkaPGAToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem1.</summary>
+Friend NotInheritable Class NBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripSeparator)
+        form.ToolStripMenuItem1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToTargetPGToolStripMenuItem.</summary>
+Friend NotInheritable Class LBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToTargetPGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToTargetVGToolStripMenuItem.</summary>
+Friend NotInheritable Class OBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToTargetVGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.FlavoringsToolStripMenuItem.</summary>
+Friend NotInheritable Class ZBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.FlavoringsToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.CopyToFlavoring1ToolStripMenuItem.</summary>
+Friend NotInheritable Class VBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.CopyToFlavoring1ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem.</summary>
+Friend NotInheritable Class MBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem.</summary>
+Friend NotInheritable Class QBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem.</summary>
+Friend NotInheritable Class SBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem.</summary>
+Friend NotInheritable Class WBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem2.</summary>
+Friend NotInheritable Class ABF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem1.</summary>
+Friend NotInheritable Class CBF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem3.</summary>
+Friend NotInheritable Class XDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem4.</summary>
+Friend NotInheritable Class PDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem5.</summary>
+Friend NotInheritable Class EDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem6.</summary>
+Friend NotInheritable Class HDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem2.</summary>
+Friend NotInheritable Class TDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem7.</summary>
+Friend NotInheritable Class GDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem7 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem8.</summary>
+Friend NotInheritable Class UDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem9.</summary>
+Friend NotInheritable Class RDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem9 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem10.</summary>
+Friend NotInheritable Class BDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem10 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem3.</summary>
+Friend NotInheritable Class DDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem11.</summary>
+Friend NotInheritable Class KDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem11 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem12.</summary>
+Friend NotInheritable Class YDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem12 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem13.</summary>
+Friend NotInheritable Class JDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem13 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem14.</summary>
+Friend NotInheritable Class FDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem14 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem4.</summary>
+Friend NotInheritable Class IDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem15.</summary>
+Friend NotInheritable Class NDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem15 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem16.</summary>
+Friend NotInheritable Class LDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem16 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem17.</summary>
+Friend NotInheritable Class ODF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem17 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem18.</summary>
+Friend NotInheritable Class ZDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem18 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem5.</summary>
+Friend NotInheritable Class VDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem19.</summary>
+Friend NotInheritable Class MDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem19 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem20.</summary>
+Friend NotInheritable Class QDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem20 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem21.</summary>
+Friend NotInheritable Class SDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem21 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem22.</summary>
+Friend NotInheritable Class WDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem22 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem6.</summary>
+Friend NotInheritable Class ADF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem23.</summary>
+Friend NotInheritable Class CDF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem23 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem24.</summary>
+Friend NotInheritable Class XKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem24 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem25.</summary>
+Friend NotInheritable Class PKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem25 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem26.</summary>
+Friend NotInheritable Class EKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem26 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem7.</summary>
+Friend NotInheritable Class HKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem7 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem27.</summary>
+Friend NotInheritable Class TKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem27 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem28.</summary>
+Friend NotInheritable Class GKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem28 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem29.</summary>
+Friend NotInheritable Class UKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem29 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem30.</summary>
+Friend NotInheritable Class RKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem30 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem8.</summary>
+Friend NotInheritable Class BKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem31.</summary>
+Friend NotInheritable Class DKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem31 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem32.</summary>
+Friend NotInheritable Class KKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem32 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem33.</summary>
+Friend NotInheritable Class YKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem33 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem34.</summary>
+Friend NotInheritable Class JKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem34 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem9.</summary>
+Friend NotInheritable Class FKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem9 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem35.</summary>
+Friend NotInheritable Class IKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem35 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem36.</summary>
+Friend NotInheritable Class NKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem36 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.ToolStripMenuItem37.</summary>
+Friend NotInheritable Class LKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.ToolStripMenuItem37 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring11ToolStripMenuItem.</summary>
+Friend NotInheritable Class OKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring11ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem10.</summary>
+Friend NotInheritable Class ZKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem10 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem1.</summary>
+Friend NotInheritable Class VKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem1.</summary>
+Friend NotInheritable Class MKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem1.</summary>
+Friend NotInheritable Class QKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring12ToolStripMenuItem.</summary>
+Friend NotInheritable Class SKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring12ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem11.</summary>
+Friend NotInheritable Class WKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem11 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem2.</summary>
+Friend NotInheritable Class AKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem2.</summary>
+Friend NotInheritable Class CKF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem2.</summary>
+Friend NotInheritable Class XYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring13ToolStripMenuItem.</summary>
+Friend NotInheritable Class PYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring13ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem12.</summary>
+Friend NotInheritable Class EYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem12 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem3.</summary>
+Friend NotInheritable Class HYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem3.</summary>
+Friend NotInheritable Class TYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem3.</summary>
+Friend NotInheritable Class GYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem3 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring14ToolStripMenuItem.</summary>
+Friend NotInheritable Class UYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring14ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem13.</summary>
+Friend NotInheritable Class RYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem13 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem4.</summary>
+Friend NotInheritable Class BYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem4.</summary>
+Friend NotInheritable Class DYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem4.</summary>
+Friend NotInheritable Class KYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem4 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring15ToolStripMenuItem.</summary>
+Friend NotInheritable Class YYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring15ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem14.</summary>
+Friend NotInheritable Class JYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem14 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem5.</summary>
+Friend NotInheritable Class FYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem5.</summary>
+Friend NotInheritable Class IYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem5.</summary>
+Friend NotInheritable Class NYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem5 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring16ToolStripMenuItem.</summary>
+Friend NotInheritable Class LYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring16ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem15.</summary>
+Friend NotInheritable Class OYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem15 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem6.</summary>
+Friend NotInheritable Class ZYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem6.</summary>
+Friend NotInheritable Class VYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem6.</summary>
+Friend NotInheritable Class MYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem6 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring17ToolStripMenuItem.</summary>
+Friend NotInheritable Class QYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring17ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem16.</summary>
+Friend NotInheritable Class SYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem16 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem7.</summary>
+Friend NotInheritable Class WYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem7 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem7.</summary>
+Friend NotInheritable Class AYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem7 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem7.</summary>
+Friend NotInheritable Class CYF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem7 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring18ToolStripMenuItem.</summary>
+Friend NotInheritable Class XJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring18ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem17.</summary>
+Friend NotInheritable Class PJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem17 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem8.</summary>
+Friend NotInheritable Class EJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem8.</summary>
+Friend NotInheritable Class HJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem8.</summary>
+Friend NotInheritable Class TJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem8 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring19ToolStripMenuItem.</summary>
+Friend NotInheritable Class GJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring19ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem18.</summary>
+Friend NotInheritable Class UJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem18 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem9.</summary>
+Friend NotInheritable Class RJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem9 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem9.</summary>
+Friend NotInheritable Class BJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem9 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem9.</summary>
+Friend NotInheritable Class DJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem9 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Flavoring20ToolStripMenuItem.</summary>
+Friend NotInheritable Class KJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.Flavoring20ToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.NameToolStripMenuItem19.</summary>
+Friend NotInheritable Class YJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.NameToolStripMenuItem19 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PercentToolStripMenuItem10.</summary>
+Friend NotInheritable Class JJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PercentToolStripMenuItem10 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.PGToolStripMenuItem10.</summary>
+Friend NotInheritable Class FJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.PGToolStripMenuItem10 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.VGToolStripMenuItem10.</summary>
+Friend NotInheritable Class IJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As ToolStripMenuItem)
+        form.VGToolStripMenuItem10 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Resizer1.</summary>
+Friend NotInheritable Class NJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As Softgroup.NetResize.NetResize)
+        form.Resizer1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Separator1.</summary>
+Friend NotInheritable Class LJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As LineSeparator)
+        form.Separator1 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Separator2.</summary>
+Friend NotInheritable Class OJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As LineSeparator)
+        form.Separator2 = value
+    End Sub
+End Class
+
+''' <summary>Sets NV.Separator3.</summary>
+Friend NotInheritable Class ZJF
+    Friend Shared Sub A(ByVal form As NV, ByVal value As LineSeparator)
+        form.Separator3 = value
+    End Sub
+End Class

@@ -1,5 +1,6 @@
 ' Stand-in for ComponentOne C1Input (C1.Win.C1Input), which can't be had here: a numeric edit box
-' whose Value is a Decimal, and a label that shows a value in its display format.
+' whose Value is a Decimal, a label that shows a value in its display format, and a combo box that
+' is a plain text box (the web browser's address box).
 ' Only the members the program uses are here.
 Imports System.ComponentModel
 Imports System.Globalization
@@ -50,7 +51,7 @@ Namespace C1.Win.C1Input
     End Class
 
     Public Class C1NumericEdit
-        Inherits TextBox
+        Inherits C1TextBox
         Implements ISupportInitialize
 
         Private ReadOnly _display As New FormatInfo()
@@ -58,7 +59,6 @@ Namespace C1.Win.C1Input
 
         Public Property FormatType As FormatTypeEnum
         Public Property VisibleButtons As DropDownControlButtonFlags
-        Public Property ImagePadding As Padding
         Public Property VisualStyle As VisualStyle
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -121,6 +121,39 @@ Namespace C1.Win.C1Input
                 If Not TextDetached Then Text = _display.Format(value, FormatType)
             End Set
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ' The text box the C1Input boxes are made from.
+    Public Class C1TextBox
+        Inherits TextBox
+
+        Public Property ImagePadding As Padding
+    End Class
+
+    ' A combo box: here a text box with the combo box's settings and no list.
+    Public Class C1ComboBox
+        Inherits C1TextBox
+        Implements ISupportInitialize
+
+        Public Property AllowSpinLoop As Boolean
+        Public Property AutoOpen As Boolean
+        Public Property GapHeight As Integer
+        Public Property Image As Image
+        Public Property ItemHeight As Integer
+        Public Property ItemsDisplayMember As String = ""
+        Public Property ItemsValueMember As String = ""
+        Public Property NumericInput As Boolean
+        Public Property ShowContextMenu As Boolean = True
+        Public Property ShowFocusRectangle As Boolean
+        Public Property TextDetached As Boolean
+        Public Property VisibleButtons As DropDownControlButtonFlags
+        Public Property VisualStyle As VisualStyle
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
