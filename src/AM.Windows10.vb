@@ -11,4 +11,9 @@ Partial Public NotInheritable Class AM
         My.Forms.NV.Show()
     End Sub
 
+    ''' <summary>Opens the batch production sheet.</summary>
+    Private Sub BatchSizeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BatchSizeToolStripMenuItem.Click
+        My.Forms.Y.Show()
+    End Sub
+
 End Class

@@ -44,4 +44,18 @@ Friend Module OV
         Return My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator)
     End Function
 
+    ''' <summary>
+    ''' Whether an exception from the Excel automation says that Excel is not installed (its class is
+    ''' not registered).
+    ''' </summary>
+    Friend Function R(ByVal ex As Exception) As Boolean
+        Dim comError As Runtime.InteropServices.COMException = TryCast(ex, Runtime.InteropServices.COMException)
+        Return comError IsNot Nothing AndAlso comError.ErrorCode = &H80040154
+    End Function
+
+    ''' <summary>A number rounded to the given count of decimal places.</summary>
+    Friend Function SA(ByVal value As Decimal, ByVal decimals As Integer) As Decimal
+        Return Math.Round(value, decimals)
+    End Function
+
 End Module

@@ -1,12 +1,9 @@
-Partial Public Class PrintingInformation
+Partial Public NotInheritable Class Y
     Inherits System.Windows.Forms.Form
 
-    Private components As System.ComponentModel.IContainer
-    Friend WithEvents BatchItems As ListView
-
     ''' <summary>
-    ''' This has no Handles clause, so it runs only if attached with AddHandler.
+    ''' Runs when another row of the ingredient list is selected; it does nothing.
     ''' </summary>
-    Private Sub BatchItemsHandler(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BatchItemsHandler(ByVal sender As Object, ByVal e As EventArgs) Handles BatchItems.SelectedIndexChanged
     End Sub
 End Class

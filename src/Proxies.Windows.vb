@@ -3515,3 +3515,712 @@ Friend NotInheritable Class ZJF
         form.Separator3 = value
     End Sub
 End Class
+
+' The batch production sheet Y: its fields
+
+''' <summary>Y.ExportToExcelSpreadsheetToolStripMenuItem.</summary>
+Friend NotInheritable Class MQA
+    Friend Shared Function A(ByVal form As Y) As ToolStripMenuItem
+        Return form.ExportToExcelSpreadsheetToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>Y.Resizer1.</summary>
+Friend NotInheritable Class HWA
+    Friend Shared Function A(ByVal form As Y) As Softgroup.NetResize.NetResize
+        Return form.Resizer1
+    End Function
+End Class
+
+''' <summary>Y.Button1.</summary>
+Friend NotInheritable Class QSA
+    Friend Shared Function A(ByVal form As Y) As Button
+        Return form.Button1
+    End Function
+End Class
+
+''' <summary>Y.InputDialog1.</summary>
+Friend NotInheritable Class SQA
+    Friend Shared Function A(ByVal form As Y) As DialogExtender.InputDialog
+        Return form.InputDialog1
+    End Function
+End Class
+
+''' <summary>Y.batchSize.</summary>
+Friend NotInheritable Class ASA
+    Friend Shared Function A(ByVal form As Y) As C1.Win.C1Input.C1NumericEdit
+        Return form.batchSize
+    End Function
+End Class
+
+''' <summary>Y.PrintForm1.</summary>
+Friend NotInheritable Class AQA
+    Friend Shared Function A(ByVal form As Y) As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+        Return form.PrintForm1
+    End Function
+End Class
+
+''' <summary>Y.BatchItems.</summary>
+Friend NotInheritable Class UQA
+    Friend Shared Function A(ByVal form As Y) As ListView
+        Return form.BatchItems
+    End Function
+End Class
+
+''' <summary>Y.SaveFileDialog1.</summary>
+Friend NotInheritable Class KLA
+    Friend Shared Function A(ByVal form As Y) As SaveFileDialog
+        Return form.SaveFileDialog1
+    End Function
+End Class
+
+' The main window's fields that the batch windows read
+
+''' <summary>AM.MicrosoftExcelWorkbookxlsxToolStripMenuItem.</summary>
+Friend NotInheritable Class SLA
+    Friend Shared Function A(ByVal form As AM) As ToolStripMenuItem
+        Return form.MicrosoftExcelWorkbookxlsxToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>AM.totMl.</summary>
+Friend NotInheritable Class HZA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.totMl
+    End Function
+End Class
+
+''' <summary>AM.PrintDialog1.</summary>
+Friend NotInheritable Class OD
+    Friend Shared Function A(ByVal form As AM) As PrintDialog
+        Return form.PrintDialog1
+    End Function
+End Class
+
+''' <summary>AM.txtRecName.</summary>
+Friend NotInheritable Class SD
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.txtRecName
+    End Function
+End Class
+
+''' <summary>AM.flav1Name.</summary>
+Friend NotInheritable Class KK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav1Name
+    End Function
+End Class
+
+''' <summary>AM.flav2Name.</summary>
+Friend NotInheritable Class YK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav2Name
+    End Function
+End Class
+
+''' <summary>AM.flav3Name.</summary>
+Friend NotInheritable Class JK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav3Name
+    End Function
+End Class
+
+''' <summary>AM.flav4Name.</summary>
+Friend NotInheritable Class FK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav4Name
+    End Function
+End Class
+
+''' <summary>AM.flav5Name.</summary>
+Friend NotInheritable Class IK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav5Name
+    End Function
+End Class
+
+''' <summary>AM.flav6Name.</summary>
+Friend NotInheritable Class NK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav6Name
+    End Function
+End Class
+
+''' <summary>AM.flav7Name.</summary>
+Friend NotInheritable Class LK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav7Name
+    End Function
+End Class
+
+''' <summary>AM.flav8Name.</summary>
+Friend NotInheritable Class OK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav8Name
+    End Function
+End Class
+
+''' <summary>AM.flav9Name.</summary>
+Friend NotInheritable Class ZK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav9Name
+    End Function
+End Class
+
+''' <summary>AM.flav10Name.</summary>
+Friend NotInheritable Class VK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav10Name
+    End Function
+End Class
+
+''' <summary>AM.flav11Name.</summary>
+Friend NotInheritable Class MK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav11Name
+    End Function
+End Class
+
+''' <summary>AM.flav12Name.</summary>
+Friend NotInheritable Class QK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav12Name
+    End Function
+End Class
+
+''' <summary>AM.flav13Name.</summary>
+Friend NotInheritable Class SK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav13Name
+    End Function
+End Class
+
+''' <summary>AM.flav14Name.</summary>
+Friend NotInheritable Class WK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav14Name
+    End Function
+End Class
+
+''' <summary>AM.flav15Name.</summary>
+Friend NotInheritable Class AK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav15Name
+    End Function
+End Class
+
+''' <summary>AM.flav16Name.</summary>
+Friend NotInheritable Class CK
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav16Name
+    End Function
+End Class
+
+''' <summary>AM.flav17Name.</summary>
+Friend NotInheritable Class XY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav17Name
+    End Function
+End Class
+
+''' <summary>AM.flav18Name.</summary>
+Friend NotInheritable Class PY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav18Name
+    End Function
+End Class
+
+''' <summary>AM.flav19Name.</summary>
+Friend NotInheritable Class EY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav19Name
+    End Function
+End Class
+
+''' <summary>AM.flav20Name.</summary>
+Friend NotInheritable Class HY
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.flav20Name
+    End Function
+End Class
+
+' Windows, menu items, dialogs and printing
+
+''' <summary>Control.Hide.</summary>
+Friend NotInheritable Class QLA
+    Friend Shared Sub W(ByVal target As Control)
+        target.Hide()
+    End Sub
+End Class
+
+''' <summary>Control.Visible.</summary>
+Friend NotInheritable Class LLA
+    Friend Shared Function A(ByVal target As Control) As Boolean
+        Return target.Visible
+    End Function
+End Class
+
+''' <summary>Form.Activate.</summary>
+Friend NotInheritable Class OLA
+    Friend Shared Sub A(ByVal form As Form)
+        form.Activate()
+    End Sub
+End Class
+
+''' <summary>Control.Select.</summary>
+Friend NotInheritable Class CLA
+    Friend Shared Sub A(ByVal target As Control)
+        target.Select()
+    End Sub
+End Class
+
+''' <summary>Sets Control.Cursor.</summary>
+Friend NotInheritable Class NCA
+    Friend Shared Sub W(ByVal target As Control, ByVal value As Cursor)
+        target.Cursor = value
+    End Sub
+End Class
+
+''' <summary>Cursors.WaitCursor.</summary>
+Friend NotInheritable Class HCA
+    Friend Shared Function A() As Cursor
+        Return Cursors.WaitCursor
+    End Function
+End Class
+
+''' <summary>Cursors.Default.</summary>
+Friend NotInheritable Class ICA
+    Friend Shared Function A() As Cursor
+        Return Cursors.Default
+    End Function
+End Class
+
+''' <summary>Sets ToolStripItem.Enabled.</summary>
+Friend NotInheritable Class CX
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As Boolean)
+        item.Enabled = value
+    End Sub
+End Class
+
+''' <summary>ToolStripItem.Enabled.</summary>
+Friend NotInheritable Class WLA
+    Friend Shared Function A(ByVal item As ToolStripItem) As Boolean
+        Return item.Enabled
+    End Function
+End Class
+
+''' <summary>Sets ToolStripItem.ToolTipText.</summary>
+Friend NotInheritable Class ALA
+    Friend Shared Sub A(ByVal item As ToolStripItem, ByVal value As String)
+        item.ToolTipText = value
+    End Sub
+End Class
+
+''' <summary>Sets NetResize.MinimumSize.</summary>
+Friend NotInheritable Class GK
+    Friend Shared Sub A(ByVal resizer As Softgroup.NetResize.NetResize, ByVal value As Size)
+        resizer.MinimumSize = value
+    End Sub
+End Class
+
+''' <summary>InputDialog.ShowDialog.</summary>
+Friend NotInheritable Class VLA
+    Friend Shared Function A(ByVal dialog As DialogExtender.InputDialog) As DialogResult
+        Return dialog.ShowDialog()
+    End Function
+End Class
+
+''' <summary>InputDialog.Input.</summary>
+Friend NotInheritable Class MLA
+    Friend Shared Function A(ByVal dialog As DialogExtender.InputDialog) As String
+        Return dialog.Input
+    End Function
+End Class
+
+''' <summary>MessageBox.Show.</summary>
+Friend NotInheritable Class AAA
+    Friend Shared Function A(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return MessageBox.Show(text, caption, buttons, icon)
+    End Function
+End Class
+
+''' <summary>Sets FileDialog.InitialDirectory.</summary>
+Friend NotInheritable Class GD
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.InitialDirectory = value
+    End Sub
+End Class
+
+''' <summary>Sets FileDialog.FileName.</summary>
+Friend NotInheritable Class UD
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.FileName = value
+    End Sub
+End Class
+
+''' <summary>FileDialog.FileName.</summary>
+Friend NotInheritable Class DD
+    Friend Shared Function A(ByVal dialog As FileDialog) As String
+        Return dialog.FileName
+    End Function
+End Class
+
+''' <summary>CommonDialog.ShowDialog.</summary>
+Friend NotInheritable Class RD
+    Friend Shared Function A(ByVal dialog As CommonDialog) As DialogResult
+        Return dialog.ShowDialog()
+    End Function
+End Class
+
+''' <summary>ApplicationBase.Info.</summary>
+Friend NotInheritable Class HD
+    Friend Shared Function A(ByVal application As Microsoft.VisualBasic.ApplicationServices.ApplicationBase) As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
+        Return application.Info
+    End Function
+End Class
+
+''' <summary>AssemblyInfo.DirectoryPath.</summary>
+Friend NotInheritable Class TD
+    Friend Shared Function A(ByVal info As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo) As String
+        Return info.DirectoryPath
+    End Function
+End Class
+
+''' <summary>PrintDialog.PrinterSettings.</summary>
+Friend NotInheritable Class ZD
+    Friend Shared Function A(ByVal dialog As PrintDialog) As System.Drawing.Printing.PrinterSettings
+        Return dialog.PrinterSettings
+    End Function
+End Class
+
+''' <summary>Sets PrintForm.PrinterSettings.</summary>
+Friend NotInheritable Class II
+    Friend Shared Sub A(ByVal printer As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, ByVal value As System.Drawing.Printing.PrinterSettings)
+        printer.PrinterSettings = value
+    End Sub
+End Class
+
+''' <summary>PrintForm.Print.</summary>
+Friend NotInheritable Class VD
+    Friend Shared Sub A(ByVal printer As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm)
+        printer.Print()
+    End Sub
+End Class
+
+' Lists
+
+''' <summary>ListView.Items.</summary>
+Friend NotInheritable Class FY
+    Friend Shared Function A(ByVal list As ListView) As ListView.ListViewItemCollection
+        Return list.Items
+    End Function
+End Class
+
+''' <summary>ListView.ListViewItemCollection.Item.</summary>
+Friend NotInheritable Class IY
+    Friend Shared Function A(ByVal items As ListView.ListViewItemCollection, ByVal index As Integer) As ListViewItem
+        Return items(index)
+    End Function
+End Class
+
+''' <summary>ListViewItem.SubItems.</summary>
+Friend NotInheritable Class NY
+    Friend Shared Function A(ByVal item As ListViewItem) As ListViewItem.ListViewSubItemCollection
+        Return item.SubItems
+    End Function
+End Class
+
+''' <summary>ListViewItem.ListViewSubItemCollection.Item.</summary>
+Friend NotInheritable Class PK
+    Friend Shared Function A(ByVal subItems As ListViewItem.ListViewSubItemCollection, ByVal index As Integer) As ListViewItem.ListViewSubItem
+        Return subItems(index)
+    End Function
+End Class
+
+''' <summary>ListViewItem.ListViewSubItem.Text.</summary>
+Friend NotInheritable Class EK
+    Friend Shared Function A(ByVal subItem As ListViewItem.ListViewSubItem) As String
+        Return subItem.Text
+    End Function
+End Class
+
+''' <summary>ListView.Groups.</summary>
+Friend NotInheritable Class MD
+    Friend Shared Function A(ByVal list As ListView) As ListViewGroupCollection
+        Return list.Groups
+    End Function
+End Class
+
+''' <summary>ListViewGroupCollection.Count.</summary>
+Friend NotInheritable Class QD
+    Friend Shared Function A(ByVal groups As ListViewGroupCollection) As Integer
+        Return groups.Count
+    End Function
+End Class
+
+' Text and values
+
+''' <summary>Label.Text.</summary>
+Friend NotInheritable Class KY
+    Friend Shared Function A(ByVal label As Label) As String
+        Return label.Text
+    End Function
+End Class
+
+''' <summary>A new String array of the given length.</summary>
+Friend NotInheritable Class HWJ
+    Friend Shared Function C(ByVal length As Integer) As String()
+        Return New String(length - 1) {}
+    End Function
+End Class
+
+''' <summary>String.Concat of an array.</summary>
+Friend NotInheritable Class JD
+    Friend Shared Function A(ByVal values As String()) As String
+        Return String.Concat(values)
+    End Function
+End Class
+
+''' <summary>CStr of a number.</summary>
+Friend NotInheritable Class UZA
+    Friend Shared Function A(ByVal value As Object) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>CStr of a value.</summary>
+Friend NotInheritable Class JL
+    Friend Shared Function A(ByVal value As Object) As String
+        Return Conversions.ToString(value)
+    End Function
+End Class
+
+''' <summary>Operators.ConcatenateObject: the &amp; operator on two values.</summary>
+Friend NotInheritable Class YL
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return Operators.ConcatenateObject(left, right)
+    End Function
+End Class
+
+''' <summary>TryCast to COMException.</summary>
+Friend NotInheritable Class RSJ
+    Friend Shared Function C(ByVal value As Object) As System.Runtime.InteropServices.COMException
+        Return TryCast(value, System.Runtime.InteropServices.COMException)
+    End Function
+End Class
+
+''' <summary>TryCast to UnauthorizedAccessException.</summary>
+Friend NotInheritable Class USJ
+    Friend Shared Function C(ByVal value As Object) As UnauthorizedAccessException
+        Return TryCast(value, UnauthorizedAccessException)
+    End Function
+End Class
+
+''' <summary>The message that Excel could not be started.</summary>
+Friend NotInheritable Class JLA
+    Friend Shared Function A() As String
+        Return My.Resources.ExcelNotStarted
+    End Function
+End Class
+
+''' <summary>The message that the workbook could not be saved there.</summary>
+Friend NotInheritable Class FLA
+    Friend Shared Function A() As String
+        Return My.Resources.ExcelSaveDenied
+    End Function
+End Class
+
+' The licence
+
+''' <summary>New CryptoLicense.</summary>
+Friend NotInheritable Class KX
+    Friend Shared Function A(ByVal storageMode As LogicNP.CryptoLicensing.LicenseStorageMode, ByVal path As String, ByVal validationKey As String) As LogicNP.CryptoLicensing.CryptoLicense
+        Return New LogicNP.CryptoLicensing.CryptoLicense(storageMode, path, validationKey)
+    End Function
+End Class
+
+''' <summary>CryptoLicense.Load.</summary>
+Friend NotInheritable Class YX
+    Friend Shared Function A(ByVal license As LogicNP.CryptoLicensing.CryptoLicense) As Boolean
+        Return license.Load()
+    End Function
+End Class
+
+''' <summary>CryptoLicense.Status.</summary>
+Friend NotInheritable Class JX
+    Friend Shared Function A(ByVal license As LogicNP.CryptoLicensing.CryptoLicense) As LogicNP.CryptoLicensing.LicenseStatus
+        Return license.Status
+    End Function
+End Class
+
+' Late binding
+
+''' <summary>NewLateBinding.LateCall: calls a member by its name.</summary>
+Friend NotInheritable Class QNA
+    Friend Shared Function A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal copyBack As Boolean(), ByVal ignoreReturn As Boolean) As Object
+        Return NewLateBinding.LateCall(instance, type, memberName, arguments, argumentNames, typeArguments, copyBack, ignoreReturn)
+    End Function
+End Class
+
+''' <summary>NewLateBinding.LateSetComplex: sets a member by its name.</summary>
+Friend NotInheritable Class ANA
+    Friend Shared Sub A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal optimisticSet As Boolean, ByVal rValueBase As Boolean)
+        NewLateBinding.LateSetComplex(instance, type, memberName, arguments, argumentNames, typeArguments, optimisticSet, rValueBase)
+    End Sub
+End Class
+
+' Excel (NetOffice)
+
+''' <summary>New Excel application.</summary>
+Friend NotInheritable Class LNA
+    Friend Shared Function A() As NetOffice.ExcelApi.Application
+        Return New NetOffice.ExcelApi.Application()
+    End Function
+End Class
+
+''' <summary>Sets Application.Visible.</summary>
+Friend NotInheritable Class ONA
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application, ByVal value As Boolean)
+        application.Visible = value
+    End Sub
+End Class
+
+''' <summary>Application.Workbooks.</summary>
+Friend NotInheritable Class ZNA
+    Friend Shared Function A(ByVal application As NetOffice.ExcelApi.Application) As NetOffice.ExcelApi.Workbooks
+        Return application.Workbooks
+    End Function
+End Class
+
+''' <summary>Workbooks.Add.</summary>
+Friend NotInheritable Class VNA
+    Friend Shared Function A(ByVal workbooks As NetOffice.ExcelApi.Workbooks) As NetOffice.ExcelApi.Workbook
+        Return workbooks.Add()
+    End Function
+End Class
+
+''' <summary>Workbook.Worksheets.</summary>
+Friend NotInheritable Class SNA
+    Friend Shared Function A(ByVal workbook As NetOffice.ExcelApi.Workbook) As NetOffice.ExcelApi.Sheets
+        Return workbook.Worksheets
+    End Function
+End Class
+
+''' <summary>Sheets.Item.</summary>
+Friend NotInheritable Class WNA
+    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets, ByVal index As Object) As Object
+        Return sheets(index)
+    End Function
+End Class
+
+''' <summary>Sheets.Count.</summary>
+Friend NotInheritable Class MNA
+    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets) As Integer
+        Return sheets.Count
+    End Function
+End Class
+
+''' <summary>A cast to Worksheet.</summary>
+Friend NotInheritable Class DSJ
+    Friend Shared Function C(ByVal value As Object) As NetOffice.ExcelApi.Worksheet
+        Return CType(value, NetOffice.ExcelApi.Worksheet)
+    End Function
+End Class
+
+''' <summary>Worksheet.Range.</summary>
+Friend NotInheritable Class BLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet, ByVal cell As Object) As NetOffice.ExcelApi.Range
+        Return sheet.Range(cell)
+    End Function
+End Class
+
+''' <summary>Sets Range.Value.</summary>
+Friend NotInheritable Class HLA
+    Friend Shared Sub A(ByVal range As NetOffice.ExcelApi.Range, ByVal value As Object)
+        range.Value = value
+    End Sub
+End Class
+
+''' <summary>Range.Font.</summary>
+Friend NotInheritable Class PLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As NetOffice.ExcelApi.Font
+        Return range.Font
+    End Function
+End Class
+
+''' <summary>Sets Font.Name.</summary>
+Friend NotInheritable Class CNA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Name = value
+    End Sub
+End Class
+
+''' <summary>Sets Font.Size.</summary>
+Friend NotInheritable Class XLA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Size = value
+    End Sub
+End Class
+
+''' <summary>Sets Font.Bold.</summary>
+Friend NotInheritable Class ELA
+    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
+        font.Bold = value
+    End Sub
+End Class
+
+''' <summary>Worksheet.Cells.</summary>
+Friend NotInheritable Class TLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Cells
+    End Function
+End Class
+
+''' <summary>Worksheet.Columns.</summary>
+Friend NotInheritable Class GLA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Columns
+    End Function
+End Class
+
+''' <summary>Worksheet.Rows.</summary>
+Friend NotInheritable Class ULA
+    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
+        Return sheet.Rows
+    End Function
+End Class
+
+''' <summary>Range.Select.</summary>
+Friend NotInheritable Class DLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
+        Return range.Select()
+    End Function
+End Class
+
+''' <summary>Range.AutoFit.</summary>
+Friend NotInheritable Class RLA
+    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
+        Return range.AutoFit()
+    End Function
+End Class
+
+''' <summary>Workbook.SaveAs.</summary>
+Friend NotInheritable Class YLA
+    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook, ByVal fileName As Object)
+        workbook.SaveAs(fileName)
+    End Sub
+End Class
+
+''' <summary>Workbook.Close.</summary>
+Friend NotInheritable Class ILA
+    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook)
+        workbook.Close()
+    End Sub
+End Class
+
+''' <summary>Application.Quit.</summary>
+Friend NotInheritable Class NLA
+    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application)
+        application.Quit()
+    End Sub
+End Class

@@ -60,5 +60,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The batch production sheet, whose batch size the batch cost window reads.</summary>
+        Public ReadOnly Property WS As Y
+            Get
+                Return My.Forms.Y
+            End Get
+        End Property
+
     End Class
 End Class

@@ -12,11 +12,11 @@ Partial Public NotInheritable Class Y
     ''' </summary>
     Public Shared UA As Object
 
-    Private Sub Y_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub Y_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
 
-        If Global.A.V.L.OQ.SZA Then
-            ' Only one key code is matched, and only while OQ.SZA is set. Every other key press is
-            ' left untouched.
+        If Common.Globals.CommaAsDecimal Then
+            ' Only one key code is matched, and only while a comma is taken as the decimal point.
+            ' Every other key press is left untouched.
             If AscW(BX.A(e)) = XV.W(7492) Then
                 DX.A(e, ChrW(XV.W(7496)))
             End If
@@ -24,11 +24,11 @@ Partial Public NotInheritable Class Y
 
     End Sub
 
-    Private Sub Y_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Y_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' QLA.W(Me) runs before the licence check. Dismiss and OpenSearch make the same call.
         QLA.W(Me)
 
-        Dim license As CryptoLicense = KX.A(CType(XV.W(7500), LicenseStorageMode), JL.A(YL.A(AM.UOA, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
+        Dim license As CryptoLicense = KX.A(CType(XV.W(7500), LicenseStorageMode), JL.A(YL.A(Common.Globals.DataFolder, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
         Dim isLicenseValid As Boolean = YX.A(license)
         Dim status As LicenseStatus = JX.A(license)
         ' Any status other than LicenseStatus.Valid reaches CD.W(Me). The comparison inside only
@@ -51,18 +51,18 @@ Partial Public NotInheritable Class Y
             CX.A(MQA.A(Me), XV.W(7512) <> 0)
             ALA.A(MQA.A(Me), PV.A(20493))
         End If
-        If Global.A.V.L.OQ.WMA Then
+        If My.Settings.ResizableForms Then
             UK.A(Me, XV.W(7516) <> 0)
             BK.W(Me, CType(XV.W(7520), AutoSizeMode))
             RK.W(Me, CType(XV.W(7524), FormBorderStyle))
             DK.W(Me, XV.W(7528) <> 0)
             GK.A(HWA.A(Me), New Size(XV.W(7532), XV.W(7536)))
             BI.A(HWA.A(Me), XV.W(7540) <> 0)
-            ' The FIA setting is read only when WMA is set. On the other path the auto-scale mode
-            ' is left as it is.
-            If Global.A.V.L.OQ.FIA Then
+            ' The scaling setting is read only when windows are resizable. On the other path the
+            ' auto-scale mode is left as it is.
+            If My.Settings.ScaleResizableForms Then
                 XN.A(Me, CType(XV.W(7544), AutoScaleMode))
-                OV.OW(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             UK.A(Me, XV.W(7548) <> 0)
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class Y
         CLA.A(QSA.A(Me))
     End Sub
 
-    Private Sub PriceAdjust_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PriceAdjust_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim adjustChoice As DialogResult = VLA.A(SQA.A(Me))
         If CInt(adjustChoice) = XV.W(7568) Then
             Dim total As Double = YY.A(MLA.A(SQA.A(Me))) * YY.A(KY.A(HZA.A(Global.A.V.L.OQ)))
@@ -97,17 +97,17 @@ Partial Public NotInheritable Class Y
         End If
     End Sub
 
-    Private Sub Dismiss_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Dismiss_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
         QLA.W(Me)
     End Sub
 
-    Private Sub RestoreDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RestoreDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintWindowToolStripMenuItem.Click
         ' II.A receives the value derived from OQ before VD.A runs on the same control.
         II.A(AQA.A(Me), ZD.A(OD.A(Global.A.V.L.OQ)))
         VD.A(AQA.A(Me))
     End Sub
 
-    Private Sub OpenSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' QLA.W(Me) is called on both paths before the search window is handled. The early return
         ' keeps ZLA.A from running when LLA.A already holds.
         If LLA.A(Global.A.V.L.SS) Then
@@ -119,18 +119,18 @@ Partial Public NotInheritable Class Y
         ZLA.A(Global.A.V.L.SS, Global.A.V.L.OQ)
     End Sub
 
-    Private Sub OpenFilter_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenFilter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         ZLA.A(Global.A.V.L.HS, Me)
     End Sub
 
-    Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintProductionSlipToolStripMenuItem.Click
         ' The preview is built only when UO.A(UA) holds; otherwise a message is shown instead.
         If UO.A(UA) Then
             Try
-                Dim preview As New YS(UQA.A(Me), New System.Drawing.Point(XV.W(7612), XV.W(7616)), XV.W(7620) <> 0, (QD.A(MD.A(UQA.A(Me))) > XV.W(7624)), TY.A(SD.A(Global.A.V.L.OQ)))
-                preview.J(XV.W(7628))
+                Dim preview As New ListViewPrinter(UQA.A(Me), New System.Drawing.Point(XV.W(7612), XV.W(7616)), XV.W(7620) <> 0, (QD.A(MD.A(UQA.A(Me))) > XV.W(7624)), TY.A(SD.A(Global.A.V.L.OQ)))
+                preview.PrintPreview()
             Catch ex As Exception
-                OV.QA(PV.A(20722), ex)
+                Utilities.LogError(PV.A(20722), ex)
                 HO.A(TK.A(PV.A(20803), PO.A(ex)), CType(XV.W(7632), MsgBoxStyle), KWJ.C)
             End Try
         Else
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class Y
         End If
     End Sub
 
-    Private Sub ExportExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportToExcelSpreadsheetToolStripMenuItem.Click
         HO.A(PV.A(21077), CType(XV.W(7640), MsgBoxStyle), KWJ.C)
         GD.A(KLA.A(Me), TD.A(HD.A(Global.A.V.Z)))
         UD.A(KLA.A(Me), PV.A(21154))
@@ -410,7 +410,7 @@ Partial Public NotInheritable Class Y
                         ' check and then to the general message.
                         If RSJ.C(ex) IsNot Nothing Then
                             If OV.R(ex) Then
-                                OV.QA(PV.A(22290), ex)
+                                Utilities.LogError(PV.A(22290), ex)
                                 HO.A(JLA.A(), CType(XV.W(8312), MsgBoxStyle), KWJ.C)
                                 ' Each failure path calls ILA.A on the workbook before NLA.A on
                                 ' the application, the same order as the normal path. Keep that
@@ -422,14 +422,14 @@ Partial Public NotInheritable Class Y
                             End If
                         End If
                         If USJ.C(ex) IsNot Nothing Then
-                            OV.QA(PV.A(22393), ex)
+                            Utilities.LogError(PV.A(22393), ex)
                             AAA.A(FLA.A(), PV.A(20695), CType(XV.W(8316), MessageBoxButtons), CType(XV.W(8320), MessageBoxIcon))
                             ILA.A(xlWorkBook)
                             NLA.A(xlApp)
                             NCA.W(Me, ICA.A())
                             Return
                         End If
-                        OV.QA(PV.A(22480), ex)
+                        Utilities.LogError(PV.A(22480), ex)
                         HO.A(TK.A(PV.A(22551), PO.A(ex)), CType(XV.W(8324), MsgBoxStyle), KWJ.C)
                         ILA.A(xlWorkBook)
                         NLA.A(xlApp)
@@ -449,8 +449,8 @@ Partial Public NotInheritable Class Y
         End If
     End Sub
 
-    Private Sub BuyNow_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        OV.KA(PV.A(22771), Me, PV.A(22778))
-        XS.C(New Rectangle(XV.W(8332), XV.W(8336), XV.W(8340), XV.W(8344)))
+    Private Sub BuyNow_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Utilities.ShowHelp(PV.A(22771), Me, PV.A(22778))
+        Cursor.Clip = New Rectangle(XV.W(8332), XV.W(8336), XV.W(8340), XV.W(8344))
     End Sub
 End Class

@@ -17,26 +17,26 @@ Partial Public NotInheritable Class Y
     ''' Saves the first fifty rows of BatchItems as one XML document at a path the user picks.
     ''' Nothing is written unless the dialog returns OK.
     ''' </summary>
-    Private Sub ButtonSave_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
 
         ' Directory.Exists returns false for a null path, and GetDirectoryName gives null for a
         ' root path, so that case falls back to the last-submitted folder. This handler only reads
         ' CachedItemsLastSubmittedPath and does not update it after a save.
         If Directory.Exists(Path.GetDirectoryName(My.Settings.LocalDatabase)) Then
             ' Assume the default data directory. 
-            Me.SaveFileDialog.InitialDirectory = Path.GetDirectoryName(My.Settings.LocalDatabase)
+            Me.SaveFileDialog2.InitialDirectory = Path.GetDirectoryName(My.Settings.LocalDatabase)
         Else
             ' Use the path to the directory last opened by the user. 
-            Me.SaveFileDialog.InitialDirectory = My.Settings.CachedItemsLastSubmittedPath
+            Me.SaveFileDialog2.InitialDirectory = My.Settings.CachedItemsLastSubmittedPath
         End If
 
         ' Title and Filter are set again on every click, so they follow the current strings.
-        Me.SaveFileDialog.Title = L.Strings(11033)
+        Me.SaveFileDialog2.Title = L.Strings(11033)
         ' The Filter text must be pipe-separated pairs of description and pattern, or the
         ' assignment throws ArgumentException, and this line is outside the Try.
-        Me.SaveFileDialog.Filter = L.Strings(11034)
+        Me.SaveFileDialog2.Filter = L.Strings(11034)
         ' Passing Me makes this form the dialog's owner, so the dialog is modal to it.
-        Select Case Me.SaveFileDialog.ShowDialog(Me)
+        Select Case Me.SaveFileDialog2.ShowDialog(Me)
             Case Windows.Forms.DialogResult.OK
                 ' The Try covers the row lookups, the XML write and the success message, so each
                 ' failure produces one log entry and one error box.
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class Y
                         ' from here on, such as a row with fewer than six subitems, leaves that
                         ' file holding partial output. Disposing at End Using flushes and closes
                         ' the file before the success message appears.
-                        Using XW As XmlWriter = XmlWriter.Create(Me.SaveFileDialog.FileName, New XmlWriterSettings() With {.Indent = True})
+                        Using XW As XmlWriter = XmlWriter.Create(Me.SaveFileDialog2.FileName, New XmlWriterSettings() With {.Indent = True})
 
                             With XW
                                 ' WriteStartDocument emits the XML declaration. With these
@@ -444,11 +444,7 @@ Partial Public NotInheritable Class Y
                     End With
 
                 Catch ex As Exception
-                    ' Locking Log serializes this call with other code that locks the same object.
-                    ' The lock is held only for the log call, not while the message box is shown.
-                    SyncLock Log
-                        Log.Error(L.Strings(11289), ex)
-                    End SyncLock
+                    Utilities.LogError(L.Strings(11289), ex)
                     ' Only the exception's message goes into the localized text shown to the user,
                     ' while the full exception goes to the log above.
                     Dim result As MsgBoxResult = MessageBox.Show(L.Strings(11290, ex.Message), L.Strings(11291), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -35,6 +35,29 @@ Namespace DialogExtender
         End Sub
 
         Public Property Input As String = ""
+
+        ' Asks for the text in a small window that starts with Input; OK keeps what was typed.
+        Public Function ShowDialog() As DialogResult
+            Using prompt As New Form(), box As New TextBox(), ok As New Button(), cancel As New Button()
+                prompt.FormBorderStyle = FormBorderStyle.FixedDialog
+                prompt.StartPosition = FormStartPosition.CenterParent
+                prompt.ClientSize = New Drawing.Size(260, 70)
+                box.SetBounds(10, 10, 240, 20)
+                box.Text = Input
+                ok.SetBounds(94, 40, 75, 23)
+                ok.Text = "OK"
+                ok.DialogResult = DialogResult.OK
+                cancel.SetBounds(175, 40, 75, 23)
+                cancel.Text = "Cancel"
+                cancel.DialogResult = DialogResult.Cancel
+                prompt.Controls.AddRange(New Control() {box, ok, cancel})
+                prompt.AcceptButton = ok
+                prompt.CancelButton = cancel
+                Dim result As DialogResult = prompt.ShowDialog()
+                If result = DialogResult.OK Then Input = box.Text
+                Return result
+            End Using
+        End Function
     End Class
 
 End Namespace

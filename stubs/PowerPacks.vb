@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Visual Basic PowerPacks (Printing), which can't be had here: its PrintForm
 ' component, which prints a window as it is drawn on screen.
-' Only the members the main window AM uses are here.
+' Only the members the program uses are here.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -21,6 +21,24 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         ''' <summary>Where the printout goes: the printer, a preview or a file.</summary>
         Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
+
+        ''' <summary>The printer the window is printed on.</summary>
+        Public Property PrinterSettings As New PrinterSettings()
+
+        ''' <summary>
+        ''' Prints the window as it is drawn on screen, on one page; does nothing when no printer is
+        ''' installed.
+        ''' </summary>
+        Public Sub Print()
+            If Form Is Nothing OrElse PrinterSettings.InstalledPrinters.Count = 0 Then Return
+            Using picture As New Bitmap(Form.Width, Form.Height), document As New PrintDocument()
+                Form.DrawToBitmap(picture, New Rectangle(0, 0, Form.Width, Form.Height))
+                document.PrinterSettings = PrinterSettings
+                document.PrintController = New StandardPrintController()
+                AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(picture, e.MarginBounds.Location)
+                document.Print()
+            End Using
+        End Sub
     End Class
 
 End Namespace

@@ -2155,5 +2155,17 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property ExcelNotStarted() As String
+            Get
+                Return ResourceManager.GetString("ExcelNotStarted", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ExcelSaveDenied() As String
+            Get
+                Return ResourceManager.GetString("ExcelSaveDenied", resourceCulture)
+            End Get
+        End Property
+
     End Module
 End Namespace
