@@ -16,4 +16,9 @@ Partial Public NotInheritable Class AM
         My.Forms.Y.Show()
     End Sub
 
+    ''' <summary>Opens the batch cost and markup calculator.</summary>
+    Private Sub CalculateBatchCostToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CalculateBatchCostToolStripMenuItem.Click
+        My.Forms.D.Show()
+    End Sub
+
 End Class

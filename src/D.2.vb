@@ -5,14 +5,14 @@ Partial Public NotInheritable Class D
 
 
     ''' <summary>
-    ''' Turns Enter into Tab when the user setting enterKeyMoveFocus is on. With the setting
-    ''' off, every key press passes through unchanged.
+    ''' Turns Enter into Tab when the user setting DisableEnterKey is on. With the setting off,
+    ''' every key press passes through unchanged.
     ''' </summary>
-    Private Sub Op_Order_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Op_Order_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         ' The setting is read on every key press, so changing it takes effect at once, without
         ' reopening the window.
-        If My.Settings.enterKeyMoveFocus Then
+        If My.Settings.DisableEnterKey Then
             ' Keys.Return has the value 13, the same code as the carriage-return character, so
             ' comparing the character code with the Keys value matches Enter.
             If AscW(e.KeyChar) = Keys.Return Then

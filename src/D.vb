@@ -47,7 +47,7 @@ Partial Public NotInheritable Class D
     Friend WithEvents ColumnHeader2 As ColumnHeader
     Friend WithEvents ColumnHeader3 As ColumnHeader
     Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents Separator1 As FM
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents cBulkProd As C1.Win.C1Input.C1Label
     Friend WithEvents cRawMat As C1.Win.C1Input.C1Label
     Friend WithEvents cInProcTesting As C1.Win.C1Input.C1NumericEdit
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class D
     Friend WithEvents Button2 As Button
     Friend WithEvents Label16 As Label
     Friend WithEvents Label15 As Label
-    Friend WithEvents Separator2 As FM
+    Friend WithEvents Separator2 As LineSeparator
     Friend WithEvents Button3 As Button
     Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
     Friend WithEvents PrintStructuredCostReportToolStripMenuItem As ToolStripMenuItem

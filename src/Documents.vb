@@ -7,13 +7,13 @@ Partial Public NotInheritable Class D
     ''' one outer Try, so an exception in the calculation ends the method with a single message
     ''' and no save.
     ''' </summary>
-    Private Sub ApplyBaseWholeToPricesAtExtendedToolStripMenuItems_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyBaseWholeToPricesAtExtendedToolStripMenuItems_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim newPrice As Double
         Dim noCost As Boolean
         ' This is computed once and passed to TK.A for every line price and for the fourth
         ' total, so all of them carry the same prefix.
         Dim pricePrefix As String = PBA.A(XBA.A(PZ.A()))
-        Dim license As LogicNP.CryptoLicensing.CryptoLicense = KX.A(CType(XV.W(13516), LogicNP.CryptoLicensing.LicenseStorageMode), JL.A(YL.A(AM.UOA, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
+        Dim license As LogicNP.CryptoLicensing.CryptoLicense = KX.A(CType(XV.W(13516), LogicNP.CryptoLicensing.LicenseStorageMode), JL.A(YL.A(Common.Globals.DataFolder, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
         Dim licenseLoaded As Boolean = YX.A(license)
         Dim status As LogicNP.CryptoLicensing.LicenseStatus = JX.A(license)
         ' Any status other than Valid shows a message. One status value gets its own text and
@@ -444,16 +444,16 @@ Partial Public NotInheritable Class D
                 Try
                     ' This save runs after the first pass and before the second, so a failure
                     ' here skips the second pass entirely.
-                    XVA.A(Global.A.V.L.OQ).O(EVA.A(PVA.A(Global.A.V.L.OQ)))
+                    XVA.A(Global.A.V.L.OQ).Update(EVA.A(PVA.A(Global.A.V.L.OQ)))
                 Catch concurrencyError As System.Data.DBConcurrencyException
                     ' The concurrency handler has to stay ahead of the general Exception
                     ' handler. DBConcurrencyException derives from Exception, so placed after
                     ' it this handler could never run.
-                    OV.QA(PV.A(19183), concurrencyError)
+                    Utilities.LogError(PV.A(19183), concurrencyError)
                     MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(15404), MsgBoxStyle), KWJ.C)
                     Exit Sub
                 Catch saveError As System.Exception
-                    OV.QA(PV.A(19667), saveError)
+                    Utilities.LogError(PV.A(19667), saveError)
                     MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(15408), MsgBoxStyle), KWJ.C)
                     ' Both kinds of save failure end the method here.
                     Exit Sub
@@ -742,15 +742,15 @@ Partial Public NotInheritable Class D
                 'Update the database
                 Try
                     ' This second save runs only when both loops finish without leaving early.
-                    XVA.A(Global.A.V.L.OQ).O(EVA.A(PVA.A(Global.A.V.L.OQ)))
+                    XVA.A(Global.A.V.L.OQ).Update(EVA.A(PVA.A(Global.A.V.L.OQ)))
                 Catch concurrencyError As System.Data.DBConcurrencyException
                     ' The concurrency handler stays ahead of the general Exception handler for
                     ' the same reason as in the first save.
-                    OV.QA(PV.A(19183), concurrencyError)
+                    Utilities.LogError(PV.A(19183), concurrencyError)
                     MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(16044), MsgBoxStyle), KWJ.C)
                     Exit Sub
                 Catch saveError As System.Exception
-                    OV.QA(PV.A(19667), saveError)
+                    Utilities.LogError(PV.A(19667), saveError)
                     MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(16048), MsgBoxStyle), KWJ.C)
                     Exit Sub
                 End Try
@@ -758,7 +758,7 @@ Partial Public NotInheritable Class D
         Catch ex As Exception
             ' This catches anything thrown outside the two save blocks, passes it to OV.QA and
             ' shows one message. Nothing is saved on this path.
-            OV.QA(PV.A(20295), ex)
+            Utilities.LogError(PV.A(20295), ex)
             MsgBox(TK.A(PV.A(20368), PO.A(ex)), CType(XV.W(16052), MsgBoxStyle), KWJ.C)
         End Try
     End Sub

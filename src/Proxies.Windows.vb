@@ -663,6 +663,9 @@ End Class
 
 ''' <summary>Control.PerformLayout.</summary>
 Friend NotInheritable Class AN
+    Friend Shared Sub S(ByVal target As Control)
+        target.PerformLayout()
+    End Sub
     Friend Shared Sub W(ByVal target As Control)
         target.PerformLayout()
     End Sub
@@ -3851,10 +3854,10 @@ Friend NotInheritable Class GD
     End Sub
 End Class
 
-''' <summary>Sets FileDialog.FileName.</summary>
+''' <summary>Sets FileDialog.Title.</summary>
 Friend NotInheritable Class UD
     Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
-        dialog.FileName = value
+        dialog.Title = value
     End Sub
 End Class
 
@@ -4222,5 +4225,1948 @@ End Class
 Friend NotInheritable Class NLA
     Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application)
         application.Quit()
+    End Sub
+End Class
+
+' The batch cost window D: creating its parts
+
+''' <summary>New ListView.</summary>
+Friend NotInheritable Class HJ
+    Friend Shared Function A() As ListView
+        Return New ListView()
+    End Function
+End Class
+
+''' <summary>New ColumnHeader.</summary>
+Friend NotInheritable Class RJ
+    Friend Shared Function A() As ColumnHeader
+        Return New ColumnHeader()
+    End Function
+End Class
+
+''' <summary>New GroupBox.</summary>
+Friend NotInheritable Class JMA
+    Friend Shared Function A() As GroupBox
+        Return New GroupBox()
+    End Function
+End Class
+
+''' <summary>New C1NumericEdit.</summary>
+Friend NotInheritable Class DVA
+    Friend Shared Function A() As C1.Win.C1Input.C1NumericEdit
+        Return New C1.Win.C1Input.C1NumericEdit()
+    End Function
+End Class
+
+''' <summary>New C1Label.</summary>
+Friend NotInheritable Class WKA
+    Friend Shared Function A() As C1.Win.C1Input.C1Label
+        Return New C1.Win.C1Input.C1Label()
+    End Function
+End Class
+
+''' <summary>New PrintForm.</summary>
+Friend NotInheritable Class EF
+    Friend Shared Function A(ByVal container As System.ComponentModel.IContainer) As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+        Return New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(container)
+    End Function
+End Class
+
+''' <summary>New PrintDocument.</summary>
+Friend NotInheritable Class NYA
+    Friend Shared Function A() As System.Drawing.Printing.PrintDocument
+        Return New System.Drawing.Printing.PrintDocument()
+    End Function
+End Class
+
+''' <summary>New OpenFileDialog.</summary>
+Friend NotInheritable Class ZMA
+    Friend Shared Function A() As OpenFileDialog
+        Return New OpenFileDialog()
+    End Function
+End Class
+
+''' <summary>New BetterSplitButton.</summary>
+Friend NotInheritable Class YJ
+    Friend Shared Function A() As ComponentOwl.BetterSplitButton.BetterSplitButton
+        Return New ComponentOwl.BetterSplitButton.BetterSplitButton()
+    End Function
+End Class
+
+''' <summary>New ListViewItem(texts, picture).</summary>
+Friend NotInheritable Class GVA
+    Friend Shared Function A(ByVal items As String(), ByVal imageIndex As Integer) As ListViewItem
+        Return New ListViewItem(items, imageIndex)
+    End Function
+End Class
+
+''' <summary>New ListViewItem(texts, picture, colours, font).</summary>
+Friend NotInheritable Class UVA
+    Friend Shared Function A(ByVal items As String(), ByVal imageIndex As Integer, ByVal foreColor As Color, ByVal backColor As Color, ByVal font As Font) As ListViewItem
+        Return New ListViewItem(items, imageIndex, foreColor, backColor, font)
+    End Function
+End Class
+
+''' <summary>New ComponentResourceManager: the resources of a window.</summary>
+Friend NotInheritable Class EJ
+    Friend Shared Function A(ByVal type As Type) As System.ComponentModel.ComponentResourceManager
+        Return New System.ComponentModel.ComponentResourceManager(type)
+    End Function
+End Class
+
+''' <summary>The type handle of the batch cost window.</summary>
+Friend NotInheritable Class PSJ
+    Friend Shared Function C() As RuntimeTypeHandle
+        Return GetType(D).TypeHandle
+    End Function
+End Class
+
+''' <summary>ResourceManager.GetObject.</summary>
+Friend NotInheritable Class FI
+    Friend Shared Function A(ByVal resources As Resources.ResourceManager, ByVal name As String) As Object
+        Return resources.GetObject(name)
+    End Function
+End Class
+
+''' <summary>A cast to PrinterSettings.</summary>
+Friend NotInheritable Class SSJ
+    Friend Shared Function C(ByVal value As Object) As System.Drawing.Printing.PrinterSettings
+        Return CType(value, System.Drawing.Printing.PrinterSettings)
+    End Function
+End Class
+
+''' <summary>A new ColumnHeader array of the given length.</summary>
+Friend NotInheritable Class CSJ
+    Friend Shared Function C(ByVal length As Integer) As ColumnHeader()
+        Return New ColumnHeader(length - 1) {}
+    End Function
+End Class
+
+''' <summary>A new ListViewItem array of the given length.</summary>
+Friend NotInheritable Class ESJ
+    Friend Shared Function C(ByVal length As Integer) As ListViewItem()
+        Return New ListViewItem(length - 1) {}
+    End Function
+End Class
+
+''' <summary>A new Integer array of the given length.</summary>
+Friend NotInheritable Class WSJ
+    Friend Shared Function C(ByVal length As Integer) As Integer()
+        Return New Integer(length - 1) {}
+    End Function
+End Class
+
+''' <summary>The calculator picture.</summary>
+Friend NotInheritable Class BFA
+    Friend Shared Function A() As Bitmap
+        Return My.Resources.calculator
+    End Function
+End Class
+
+' The list and its columns
+
+''' <summary>ListView.Columns.</summary>
+Friend NotInheritable Class KF
+    Friend Shared Function A(ByVal list As ListView) As ListView.ColumnHeaderCollection
+        Return list.Columns
+    End Function
+End Class
+
+''' <summary>ListView.ColumnHeaderCollection.AddRange.</summary>
+Friend NotInheritable Class YF
+    Friend Shared Sub A(ByVal columns As ListView.ColumnHeaderCollection, ByVal values As ColumnHeader())
+        columns.AddRange(values)
+    End Sub
+End Class
+
+''' <summary>ListView.ListViewItemCollection.AddRange.</summary>
+Friend NotInheritable Class GQA
+    Friend Shared Sub A(ByVal items As ListView.ListViewItemCollection, ByVal values As ListViewItem())
+        items.AddRange(values)
+    End Sub
+End Class
+
+''' <summary>Sets ListView.FullRowSelect.</summary>
+Friend NotInheritable Class TQA
+    Friend Shared Sub A(ByVal list As ListView, ByVal value As Boolean)
+        list.FullRowSelect = value
+    End Sub
+End Class
+
+''' <summary>Sets ListView.UseCompatibleStateImageBehavior.</summary>
+Friend NotInheritable Class JF
+    Friend Shared Sub A(ByVal list As ListView, ByVal value As Boolean)
+        list.UseCompatibleStateImageBehavior = value
+    End Sub
+End Class
+
+''' <summary>Sets ListView.View.</summary>
+Friend NotInheritable Class FF
+    Friend Shared Sub A(ByVal list As ListView, ByVal value As View)
+        list.View = value
+    End Sub
+End Class
+
+''' <summary>Sets ColumnHeader.Text.</summary>
+Friend NotInheritable Class LF
+    Friend Shared Sub A(ByVal column As ColumnHeader, ByVal value As String)
+        column.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets ColumnHeader.Width.</summary>
+Friend NotInheritable Class ZF
+    Friend Shared Sub A(ByVal column As ColumnHeader, ByVal value As Integer)
+        column.Width = value
+    End Sub
+End Class
+
+''' <summary>ListView.ListViewItemCollection.Clear.</summary>
+Friend NotInheritable Class POA
+    Friend Shared Sub A(ByVal items As ListView.ListViewItemCollection)
+        items.Clear()
+    End Sub
+End Class
+
+''' <summary>ListView.ListViewItemCollection.Add.</summary>
+Friend NotInheritable Class GY
+    Friend Shared Function A(ByVal items As ListView.ListViewItemCollection, ByVal text As String) As ListViewItem
+        Return items.Add(text)
+    End Function
+End Class
+
+''' <summary>ListViewItem.ListViewSubItemCollection.Add.</summary>
+Friend NotInheritable Class LY
+    Friend Shared Function A(ByVal subItems As ListViewItem.ListViewSubItemCollection, ByVal text As String) As ListViewItem.ListViewSubItem
+        Return subItems.Add(text)
+    End Function
+End Class
+
+' Group boxes, number boxes and value labels
+
+''' <summary>Sets Control.Padding.</summary>
+Friend NotInheritable Class KR
+    Friend Shared Sub A(ByVal target As Control, ByVal value As Padding)
+        target.Padding = value
+    End Sub
+End Class
+
+''' <summary>Sets GroupBox.TabStop.</summary>
+Friend NotInheritable Class HSA
+    Friend Shared Sub A(ByVal box As GroupBox, ByVal value As Boolean)
+        box.TabStop = value
+    End Sub
+End Class
+
+''' <summary>Sets GroupBox.Text.</summary>
+Friend NotInheritable Class TSA
+    Friend Shared Sub A(ByVal box As GroupBox, ByVal value As String)
+        box.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets C1NumericEdit.FormatType.</summary>
+Friend NotInheritable Class UFA
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1NumericEdit, ByVal value As C1.Win.C1Input.FormatTypeEnum)
+        box.FormatType = value
+    End Sub
+End Class
+
+''' <summary>Sets C1NumericEdit.VisibleButtons.</summary>
+Friend NotInheritable Class XQA
+    Friend Shared Sub A(ByVal box As C1.Win.C1Input.C1NumericEdit, ByVal value As C1.Win.C1Input.DropDownControlButtonFlags)
+        box.VisibleButtons = value
+    End Sub
+End Class
+
+''' <summary>Sets C1Label.BorderStyle.</summary>
+Friend NotInheritable Class XFA
+    Friend Shared Sub A(ByVal label As C1.Win.C1Input.C1Label, ByVal value As BorderStyle)
+        label.BorderStyle = value
+    End Sub
+End Class
+
+''' <summary>Sets C1Label.FormatType.</summary>
+Friend NotInheritable Class PFA
+    Friend Shared Sub A(ByVal label As C1.Win.C1Input.C1Label, ByVal value As C1.Win.C1Input.FormatTypeEnum)
+        label.FormatType = value
+    End Sub
+End Class
+
+''' <summary>Sets C1Label.Tag.</summary>
+Friend NotInheritable Class EFA
+    Friend Shared Sub A(ByVal label As C1.Win.C1Input.C1Label, ByVal value As Object)
+        label.Tag = value
+    End Sub
+End Class
+
+''' <summary>Sets C1Label.Value.</summary>
+Friend NotInheritable Class HFA
+    Friend Shared Sub A(ByVal label As C1.Win.C1Input.C1Label, ByVal value As Object)
+        label.Value = value
+    End Sub
+End Class
+
+''' <summary>C1Label.Value.</summary>
+Friend NotInheritable Class HDA
+    Friend Shared Function A(ByVal label As C1.Win.C1Input.C1Label) As Object
+        Return label.Value
+    End Function
+End Class
+
+''' <summary>Sets Label.TextAlign.</summary>
+Friend NotInheritable Class OQA
+    Friend Shared Sub A(ByVal label As Label, ByVal value As ContentAlignment)
+        label.TextAlign = value
+    End Sub
+End Class
+
+''' <summary>Sets Label.UseMnemonic.</summary>
+Friend NotInheritable Class VJA
+    Friend Shared Sub A(ByVal label As Label, ByVal value As Boolean)
+        label.UseMnemonic = value
+    End Sub
+End Class
+
+''' <summary>CheckBox.Checked.</summary>
+Friend NotInheritable Class QB
+    Friend Shared Function A(ByVal box As CheckBox) As Boolean
+        Return box.Checked
+    End Function
+End Class
+
+''' <summary>Control.Name.</summary>
+Friend NotInheritable Class FZA
+    Friend Shared Function A(ByVal target As Control) As String
+        Return target.Name
+    End Function
+End Class
+
+''' <summary>Sets FileDialog.FileName.</summary>
+Friend NotInheritable Class JSA
+    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
+        dialog.FileName = value
+    End Sub
+End Class
+
+' Printing the window, and the split button
+
+''' <summary>Sets PrintForm.Form.</summary>
+Friend NotInheritable Class YI
+    Friend Shared Sub A(ByVal printer As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, ByVal value As Form)
+        printer.Form = value
+    End Sub
+End Class
+
+''' <summary>Sets PrintForm.PrintAction.</summary>
+Friend NotInheritable Class JI
+    Friend Shared Sub A(ByVal printer As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, ByVal value As System.Drawing.Printing.PrintAction)
+        printer.PrintAction = value
+    End Sub
+End Class
+
+''' <summary>Sets PrintForm.PrintFileName.</summary>
+Friend NotInheritable Class LI
+    Friend Shared Sub A(ByVal printer As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, ByVal value As String)
+        printer.PrintFileName = value
+    End Sub
+End Class
+
+''' <summary>Sets BetterSplitButton.AlwaysDropDown.</summary>
+Friend NotInheritable Class VF
+    Friend Shared Sub A(ByVal button As ComponentOwl.BetterSplitButton.BetterSplitButton, ByVal value As Boolean)
+        button.AlwaysDropDown = value
+    End Sub
+End Class
+
+''' <summary>Sets BetterSplitButton.DropDownMenuStrip.</summary>
+Friend NotInheritable Class MF
+    Friend Shared Sub A(ByVal button As ComponentOwl.BetterSplitButton.BetterSplitButton, ByVal value As ContextMenuStrip)
+        button.DropDownMenuStrip = value
+    End Sub
+End Class
+
+''' <summary>Sets BetterSplitButton.ImageAlign.</summary>
+Friend NotInheritable Class QF
+    Friend Shared Sub A(ByVal button As ComponentOwl.BetterSplitButton.BetterSplitButton, ByVal value As ContentAlignment)
+        button.ImageAlign = value
+    End Sub
+End Class
+
+''' <summary>Sets BetterSplitButton.Text.</summary>
+Friend NotInheritable Class SF
+    Friend Shared Sub A(ByVal button As ComponentOwl.BetterSplitButton.BetterSplitButton, ByVal value As String)
+        button.Text = value
+    End Sub
+End Class
+
+''' <summary>Sets Form.ShowInTaskbar.</summary>
+Friend NotInheritable Class SWA
+    Friend Shared Sub A(ByVal form As Form, ByVal value As Boolean)
+        form.ShowInTaskbar = value
+    End Sub
+End Class
+
+' Arithmetic and conversions of the cost calculation
+
+''' <summary>Operators.MultiplyObject: the * operator on two values.</summary>
+Friend NotInheritable Class XZA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return Operators.MultiplyObject(left, right)
+    End Function
+End Class
+
+''' <summary>Operators.AddObject: the + operator on two values.</summary>
+Friend NotInheritable Class AWA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return Operators.AddObject(left, right)
+    End Function
+End Class
+
+''' <summary>Operators.OrObject: the Or operator on two values.</summary>
+Friend NotInheritable Class HBA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
+        Return Operators.OrObject(left, right)
+    End Function
+End Class
+
+''' <summary>Operators.CompareObjectLess: the &lt; operator on two values.</summary>
+Friend NotInheritable Class EBA
+    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
+        Return Operators.CompareObjectLess(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>Operators.NotObject: the Not operator on a value.</summary>
+Friend NotInheritable Class GO
+    Friend Shared Function A(ByVal value As Object) As Object
+        Return Operators.NotObject(value)
+    End Function
+End Class
+
+''' <summary>IsNothing.</summary>
+Friend NotInheritable Class XOA
+    Friend Shared Function A(ByVal value As Object) As Boolean
+        Return Information.IsNothing(value)
+    End Function
+End Class
+
+''' <summary>CDec of a value.</summary>
+Friend NotInheritable Class GZA
+    Friend Shared Function A(ByVal value As Object) As Decimal
+        Return Conversions.ToDecimal(value)
+    End Function
+End Class
+
+''' <summary>CDbl of a value.</summary>
+Friend NotInheritable Class JZA
+    Friend Shared Function A(ByVal value As Object) As Double
+        Return Conversions.ToDouble(value)
+    End Function
+End Class
+
+''' <summary>Operators.CompareString: two texts compared as the = operator compares them.</summary>
+Friend NotInheritable Class DY
+    Friend Shared Function A(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
+        Return Operators.CompareString(left, right, textCompare)
+    End Function
+End Class
+
+''' <summary>String.Concat of three texts.</summary>
+Friend NotInheritable Class OX
+    Friend Shared Function A(ByVal first As String, ByVal second As String, ByVal third As String) As String
+        Return String.Concat(first, second, third)
+    End Function
+End Class
+
+''' <summary>Mid: part of a text.</summary>
+Friend NotInheritable Class EDA
+    Friend Shared Function A(ByVal text As String, ByVal start As Integer, ByVal length As Integer) As String
+        Return Strings.Mid(text, start, length)
+    End Function
+End Class
+
+''' <summary>Trim.</summary>
+Friend NotInheritable Class YZA
+    Friend Shared Function A(ByVal text As String) As String
+        Return Strings.Trim(text)
+    End Function
+End Class
+
+''' <summary>Now.</summary>
+Friend NotInheritable Class AZA
+    Friend Shared Function A() As Date
+        Return DateAndTime.Now
+    End Function
+End Class
+
+''' <summary>DateTime.ToString.</summary>
+Friend NotInheritable Class RO
+    Friend Shared Function A(ByVal value As Date) As String
+        Return value.ToString()
+    End Function
+End Class
+
+''' <summary>CultureInfo.CurrentCulture.</summary>
+Friend NotInheritable Class PZ
+    Friend Shared Function A() As Globalization.CultureInfo
+        Return Globalization.CultureInfo.CurrentCulture
+    End Function
+End Class
+
+''' <summary>CultureInfo.NumberFormat.</summary>
+Friend NotInheritable Class XBA
+    Friend Shared Function A(ByVal culture As Globalization.CultureInfo) As Globalization.NumberFormatInfo
+        Return culture.NumberFormat
+    End Function
+End Class
+
+''' <summary>NumberFormatInfo.CurrencySymbol.</summary>
+Friend NotInheritable Class PBA
+    Friend Shared Function A(ByVal format As Globalization.NumberFormatInfo) As String
+        Return format.CurrencySymbol
+    End Function
+End Class
+
+''' <summary>A new TextBox array of the given length.</summary>
+Friend NotInheritable Class GSJ
+    Friend Shared Function C(ByVal length As Integer) As TextBox()
+        Return New TextBox(length - 1) {}
+    End Function
+End Class
+
+''' <summary>Array.Length.</summary>
+Friend NotInheritable Class TSJ
+    Friend Shared Function C(ByVal values As Array) As Integer
+        Return values.Length
+    End Function
+End Class
+
+''' <summary>New ArrayList.</summary>
+Friend NotInheritable Class RZA
+    Friend Shared Function A() As ArrayList
+        Return New ArrayList()
+    End Function
+End Class
+
+''' <summary>ArrayList.Add.</summary>
+Friend NotInheritable Class IZA
+    Friend Shared Function A(ByVal list As ArrayList, ByVal value As Object) As Integer
+        Return list.Add(value)
+    End Function
+End Class
+
+''' <summary>ArrayList.Clear.</summary>
+Friend NotInheritable Class DZA
+    Friend Shared Sub A(ByVal list As ArrayList)
+        list.Clear()
+    End Sub
+End Class
+
+''' <summary>ArrayList.Count.</summary>
+Friend NotInheritable Class NZA
+    Friend Shared Function A(ByVal list As ArrayList) As Integer
+        Return list.Count
+    End Function
+End Class
+
+' The products table of the inventory
+
+''' <summary>DataSet.Tables.</summary>
+Friend NotInheritable Class MZA
+    Friend Shared Function W(ByVal data As DataSet) As DataTableCollection
+        Return data.Tables
+    End Function
+End Class
+
+''' <summary>DataTableCollection.Item.</summary>
+Friend NotInheritable Class QZA
+    Friend Shared Function A(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
+        Return tables(name)
+    End Function
+End Class
+
+''' <summary>DataTable.Rows.</summary>
+Friend NotInheritable Class SZA
+    Friend Shared Function W(ByVal table As DataTable) As DataRowCollection
+        Return table.Rows
+    End Function
+End Class
+
+''' <summary>DataRowCollection.Count.</summary>
+Friend NotInheritable Class KZA
+    Friend Shared Function A(ByVal rows As DataRowCollection) As Integer
+        Return rows.Count
+    End Function
+End Class
+
+''' <summary>DataRowCollection.Item.</summary>
+Friend NotInheritable Class WZA
+    Friend Shared Function A(ByVal rows As DataRowCollection, ByVal index As Integer) As DataRow
+        Return rows(index)
+    End Function
+End Class
+
+''' <summary>DataRow.Item.</summary>
+Friend NotInheritable Class VZA
+    Friend Shared Function A(ByVal row As DataRow, ByVal column As String) As Object
+        Return row(column)
+    End Function
+End Class
+
+''' <summary>Sets DataRow.Item.</summary>
+Friend NotInheritable Class CZA
+    Friend Shared Sub A(ByVal row As DataRow, ByVal column As String, ByVal value As Object)
+        row(column) = value
+    End Sub
+End Class
+
+''' <summary>InvDBDataset.IngredientsInventory.</summary>
+Friend NotInheritable Class EVA
+    Friend Shared Function A(ByVal data As JuiceGrinder.InvDBDataset) As JuiceGrinder.InvDBDataset.IngredientsInventoryDataTable
+        Return data.IngredientsInventory
+    End Function
+End Class
+
+''' <summary>AM.InvDBDataset1.</summary>
+Friend NotInheritable Class PVA
+    Friend Shared Function A(ByVal form As AM) As JuiceGrinder.InvDBDataset
+        Return form.InvDBDataset1
+    End Function
+End Class
+
+''' <summary>AM.IngredientsInventoryTableAdapter1.</summary>
+Friend NotInheritable Class XVA
+    Friend Shared Function A(ByVal form As AM) As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
+        Return form.IngredientsInventoryTableAdapter1
+    End Function
+End Class
+
+''' <summary>AM.targetAmount.</summary>
+Friend NotInheritable Class PZA
+    Friend Shared Function A(ByVal form As AM) As TextBox
+        Return form.targetAmount
+    End Function
+End Class
+
+' The main window's result labels: the ml of each ingredient
+
+''' <summary>AM.rNicMl.</summary>
+Friend NotInheritable Class EOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rNicMl
+    End Function
+End Class
+
+''' <summary>AM.rPGMl.</summary>
+Friend NotInheritable Class HOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGMl
+    End Function
+End Class
+
+''' <summary>AM.rVGMl.</summary>
+Friend NotInheritable Class TOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rVGMl
+    End Function
+End Class
+
+''' <summary>AM.rPGAml.</summary>
+Friend NotInheritable Class GOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rPGAml
+    End Function
+End Class
+
+''' <summary>AM.rFlav1ml.</summary>
+Friend NotInheritable Class UOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav1ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav2Ml.</summary>
+Friend NotInheritable Class ROA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav2Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav3Ml.</summary>
+Friend NotInheritable Class BOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav3Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav4Ml.</summary>
+Friend NotInheritable Class DOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav4Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav5Ml.</summary>
+Friend NotInheritable Class KOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav5Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav6Ml.</summary>
+Friend NotInheritable Class YOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav6Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav7Ml.</summary>
+Friend NotInheritable Class JOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav7Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav8Ml.</summary>
+Friend NotInheritable Class FOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav8Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav9Ml.</summary>
+Friend NotInheritable Class IOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav9Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav10Ml.</summary>
+Friend NotInheritable Class NOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav10Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav11Ml.</summary>
+Friend NotInheritable Class LOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav11Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav12Ml.</summary>
+Friend NotInheritable Class OOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav12Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav13Ml.</summary>
+Friend NotInheritable Class ZOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav13Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav14Ml.</summary>
+Friend NotInheritable Class VOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav14Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav15Ml.</summary>
+Friend NotInheritable Class MOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav15Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav16Ml.</summary>
+Friend NotInheritable Class QOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav16Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav17Ml.</summary>
+Friend NotInheritable Class SOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav17Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav18Ml.</summary>
+Friend NotInheritable Class WOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav18Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav19Ml.</summary>
+Friend NotInheritable Class AOA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav19Ml
+    End Function
+End Class
+
+''' <summary>AM.rFlav20Ml.</summary>
+Friend NotInheritable Class COA
+    Friend Shared Function A(ByVal form As AM) As Label
+        Return form.rFlav20Ml
+    End Function
+End Class
+
+' The stock window IS (V.L.QS): the price per litre of each ingredient
+
+''' <summary>[IS].cNicL.</summary>
+Friend NotInheritable Class TBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cNicL
+    End Function
+End Class
+
+''' <summary>[IS].cPGL.</summary>
+Friend NotInheritable Class GBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cPGL
+    End Function
+End Class
+
+''' <summary>[IS].cVGL.</summary>
+Friend NotInheritable Class UBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cVGL
+    End Function
+End Class
+
+''' <summary>[IS].cPGAL.</summary>
+Friend NotInheritable Class RBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cPGAL
+    End Function
+End Class
+
+''' <summary>[IS].cFlav1L.</summary>
+Friend NotInheritable Class BBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav1L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav2L.</summary>
+Friend NotInheritable Class DBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav2L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav3L.</summary>
+Friend NotInheritable Class KBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav3L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav4L.</summary>
+Friend NotInheritable Class YBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav4L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav5L.</summary>
+Friend NotInheritable Class JBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav5L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav6L.</summary>
+Friend NotInheritable Class FBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav6L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav7L.</summary>
+Friend NotInheritable Class IBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav7L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav8L.</summary>
+Friend NotInheritable Class NBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav8L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav9L.</summary>
+Friend NotInheritable Class LBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav9L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav10L.</summary>
+Friend NotInheritable Class OBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav10L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav11L.</summary>
+Friend NotInheritable Class ZBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav11L
+    End Function
+End Class
+
+''' <summary>[IS].cFlav12l.</summary>
+Friend NotInheritable Class VBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav12l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav13l.</summary>
+Friend NotInheritable Class MBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav13l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav14l.</summary>
+Friend NotInheritable Class QBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav14l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav15l.</summary>
+Friend NotInheritable Class SBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav15l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav16l.</summary>
+Friend NotInheritable Class WBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav16l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav17l.</summary>
+Friend NotInheritable Class ABA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav17l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav18l.</summary>
+Friend NotInheritable Class CBA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav18l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav19l.</summary>
+Friend NotInheritable Class XDA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav19l
+    End Function
+End Class
+
+''' <summary>[IS].cFlav20l.</summary>
+Friend NotInheritable Class PDA
+    Friend Shared Function A(ByVal form As [IS]) As C1.Win.C1Input.C1NumericEdit
+        Return form.cFlav20l
+    End Function
+End Class
+
+' The batch cost and markup window D: its fields
+
+''' <summary>D.BatchItems.</summary>
+Friend NotInheritable Class GIA
+    Friend Shared Function A(ByVal form As D) As ListView
+        Return form.BatchItems
+    End Function
+End Class
+
+''' <summary>D.GroupBox1.</summary>
+Friend NotInheritable Class UIA
+    Friend Shared Function A(ByVal form As D) As GroupBox
+        Return form.GroupBox1
+    End Function
+End Class
+
+''' <summary>D.GroupBox2.</summary>
+Friend NotInheritable Class MIA
+    Friend Shared Function A(ByVal form As D) As GroupBox
+        Return form.GroupBox2
+    End Function
+End Class
+
+''' <summary>D.GroupBox3.</summary>
+Friend NotInheritable Class PNA
+    Friend Shared Function A(ByVal form As D) As GroupBox
+        Return form.GroupBox3
+    End Function
+End Class
+
+''' <summary>D.cInProcTesting.</summary>
+Friend NotInheritable Class RIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cInProcTesting
+    End Function
+End Class
+
+''' <summary>D.cShipCost.</summary>
+Friend NotInheritable Class BIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cShipCost
+    End Function
+End Class
+
+''' <summary>D.cQCCost.</summary>
+Friend NotInheritable Class YIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cQCCost
+    End Function
+End Class
+
+''' <summary>D.cCostDays.</summary>
+Friend NotInheritable Class JIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cCostDays
+    End Function
+End Class
+
+''' <summary>D.cDays.</summary>
+Friend NotInheritable Class FIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cDays
+    End Function
+End Class
+
+''' <summary>D.cPackage.</summary>
+Friend NotInheritable Class IIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cPackage
+    End Function
+End Class
+
+''' <summary>D.cMixingSupply.</summary>
+Friend NotInheritable Class OIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cMixingSupply
+    End Function
+End Class
+
+''' <summary>D.cOpCost.</summary>
+Friend NotInheritable Class ZIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cOpCost
+    End Function
+End Class
+
+''' <summary>D.cProdTime.</summary>
+Friend NotInheritable Class VIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.cProdTime
+    End Function
+End Class
+
+''' <summary>D.Markup.</summary>
+Friend NotInheritable Class AIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1NumericEdit
+        Return form.Markup
+    End Function
+End Class
+
+''' <summary>D.cFinishing.</summary>
+Friend NotInheritable Class DIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.cFinishing
+    End Function
+End Class
+
+''' <summary>D.cTotalOpsCost.</summary>
+Friend NotInheritable Class KIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.cTotalOpsCost
+    End Function
+End Class
+
+''' <summary>D.cBulkProd.</summary>
+Friend NotInheritable Class NIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.cBulkProd
+    End Function
+End Class
+
+''' <summary>D.cRawMat.</summary>
+Friend NotInheritable Class LIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.cRawMat
+    End Function
+End Class
+
+''' <summary>D.rTotalunits.</summary>
+Friend NotInheritable Class QIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.rTotalunits
+    End Function
+End Class
+
+''' <summary>D.rMarkupBottle.</summary>
+Friend NotInheritable Class SIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.rMarkupBottle
+    End Function
+End Class
+
+''' <summary>D.rMarkupBatch.</summary>
+Friend NotInheritable Class WIA
+    Friend Shared Function A(ByVal form As D) As C1.Win.C1Input.C1Label
+        Return form.rMarkupBatch
+    End Function
+End Class
+
+''' <summary>D.Label11.</summary>
+Friend NotInheritable Class CJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label11
+    End Function
+End Class
+
+''' <summary>D.Label12.</summary>
+Friend NotInheritable Class TFA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label12
+    End Function
+End Class
+
+''' <summary>D.Label13.</summary>
+Friend NotInheritable Class GFA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label13
+    End Function
+End Class
+
+''' <summary>D.Label14.</summary>
+Friend NotInheritable Class RFA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label14
+    End Function
+End Class
+
+''' <summary>D.filename.</summary>
+Friend NotInheritable Class FFA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.filename
+    End Function
+End Class
+
+''' <summary>D.Label17.</summary>
+Friend NotInheritable Class IFA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label17
+    End Function
+End Class
+
+''' <summary>D.Button8.</summary>
+Friend NotInheritable Class NFA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button8
+    End Function
+End Class
+
+''' <summary>D.Button9.</summary>
+Friend NotInheritable Class LFA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button9
+    End Function
+End Class
+
+''' <summary>D.Label16.</summary>
+Friend NotInheritable Class HIA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label16
+    End Function
+End Class
+
+''' <summary>D.Button1.</summary>
+Friend NotInheritable Class PIA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button1
+    End Function
+End Class
+
+''' <summary>D.Button2.</summary>
+Friend NotInheritable Class SFA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button2
+    End Function
+End Class
+
+''' <summary>D.Button3.</summary>
+Friend NotInheritable Class WFA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button3
+    End Function
+End Class
+
+''' <summary>D.Button4.</summary>
+Friend NotInheritable Class AFA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button4
+    End Function
+End Class
+
+''' <summary>D.Button5.</summary>
+Friend NotInheritable Class XIA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button5
+    End Function
+End Class
+
+''' <summary>D.Button6.</summary>
+Friend NotInheritable Class EIA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button6
+    End Function
+End Class
+
+''' <summary>D.Button7.</summary>
+Friend NotInheritable Class TIA
+    Friend Shared Function A(ByVal form As D) As Button
+        Return form.Button7
+    End Function
+End Class
+
+''' <summary>D.PrintStructuredCostReportToolStripMenuItem.</summary>
+Friend NotInheritable Class KFA
+    Friend Shared Function A(ByVal form As D) As ToolStripMenuItem
+        Return form.PrintStructuredCostReportToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>D.PrintWindowAsisToolStripMenuItem.</summary>
+Friend NotInheritable Class YFA
+    Friend Shared Function A(ByVal form As D) As ToolStripMenuItem
+        Return form.PrintWindowAsisToolStripMenuItem
+    End Function
+End Class
+
+''' <summary>D.PrintForm1.</summary>
+Friend NotInheritable Class JFA
+    Friend Shared Function A(ByVal form As D) As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+        Return form.PrintForm1
+    End Function
+End Class
+
+''' <summary>D.OpenFileDialog1.</summary>
+Friend NotInheritable Class OFA
+    Friend Shared Function A(ByVal form As D) As OpenFileDialog
+        Return form.OpenFileDialog1
+    End Function
+End Class
+
+''' <summary>D.BetterSplitButtonReporting.</summary>
+Friend NotInheritable Class QFA
+    Friend Shared Function A(ByVal form As D) As ComponentOwl.BetterSplitButton.BetterSplitButton
+        Return form.BetterSplitButtonReporting
+    End Function
+End Class
+
+''' <summary>D.chkAdjustInventoryOnCalculate.</summary>
+Friend NotInheritable Class MFA
+    Friend Shared Function A(ByVal form As D) As CheckBox
+        Return form.chkAdjustInventoryOnCalculate
+    End Function
+End Class
+
+''' <summary>D.LinkLabel2.</summary>
+Friend NotInheritable Class CFA
+    Friend Shared Function A(ByVal form As D) As LinkLabel
+        Return form.LinkLabel2
+    End Function
+End Class
+
+''' <summary>D.PictureBox2.</summary>
+Friend NotInheritable Class XNA
+    Friend Shared Function A(ByVal form As D) As PictureBox
+        Return form.PictureBox2
+    End Function
+End Class
+
+''' <summary>D.Resizer1.</summary>
+Friend NotInheritable Class ENA
+    Friend Shared Function A(ByVal form As D) As Softgroup.NetResize.NetResize
+        Return form.Resizer1
+    End Function
+End Class
+
+''' <summary>D.Separator1.</summary>
+Friend NotInheritable Class ZFA
+    Friend Shared Function A(ByVal form As D) As LineSeparator
+        Return form.Separator1
+    End Function
+End Class
+
+''' <summary>D.Separator2.</summary>
+Friend NotInheritable Class VFA
+    Friend Shared Function A(ByVal form As D) As LineSeparator
+        Return form.Separator2
+    End Function
+End Class
+
+''' <summary>D.ContextMenuStrip1.</summary>
+Friend NotInheritable Class CIA
+    Friend Shared Function A(ByVal form As D) As ContextMenuStrip
+        Return form.ContextMenuStrip1
+    End Function
+End Class
+
+''' <summary>D.ColumnHeader0.</summary>
+Friend NotInheritable Class TJA
+    Friend Shared Function A(ByVal form As D) As ColumnHeader
+        Return form.ColumnHeader0
+    End Function
+End Class
+
+''' <summary>D.ColumnHeader1.</summary>
+Friend NotInheritable Class GJA
+    Friend Shared Function A(ByVal form As D) As ColumnHeader
+        Return form.ColumnHeader1
+    End Function
+End Class
+
+''' <summary>D.ColumnHeader2.</summary>
+Friend NotInheritable Class UJA
+    Friend Shared Function A(ByVal form As D) As ColumnHeader
+        Return form.ColumnHeader2
+    End Function
+End Class
+
+''' <summary>D.ColumnHeader3.</summary>
+Friend NotInheritable Class RJA
+    Friend Shared Function A(ByVal form As D) As ColumnHeader
+        Return form.ColumnHeader3
+    End Function
+End Class
+
+''' <summary>D.ColumnHeader4.</summary>
+Friend NotInheritable Class BJA
+    Friend Shared Function A(ByVal form As D) As ColumnHeader
+        Return form.ColumnHeader4
+    End Function
+End Class
+
+''' <summary>D.Label1.</summary>
+Friend NotInheritable Class DJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label1
+    End Function
+End Class
+
+''' <summary>D.Label2.</summary>
+Friend NotInheritable Class KJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label2
+    End Function
+End Class
+
+''' <summary>D.Label3.</summary>
+Friend NotInheritable Class YJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label3
+    End Function
+End Class
+
+''' <summary>D.Label4.</summary>
+Friend NotInheritable Class JJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label4
+    End Function
+End Class
+
+''' <summary>D.Label5.</summary>
+Friend NotInheritable Class FJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label5
+    End Function
+End Class
+
+''' <summary>D.Label6.</summary>
+Friend NotInheritable Class IJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label6
+    End Function
+End Class
+
+''' <summary>D.Label7.</summary>
+Friend NotInheritable Class NJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label7
+    End Function
+End Class
+
+''' <summary>D.Label8.</summary>
+Friend NotInheritable Class LJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label8
+    End Function
+End Class
+
+''' <summary>D.Label9.</summary>
+Friend NotInheritable Class OJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label9
+    End Function
+End Class
+
+''' <summary>D.Label10.</summary>
+Friend NotInheritable Class ZJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label10
+    End Function
+End Class
+
+''' <summary>D.Label15.</summary>
+Friend NotInheritable Class MJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label15
+    End Function
+End Class
+
+''' <summary>D.Label18.</summary>
+Friend NotInheritable Class QJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label18
+    End Function
+End Class
+
+''' <summary>D.Label19.</summary>
+Friend NotInheritable Class SJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label19
+    End Function
+End Class
+
+''' <summary>D.Label20.</summary>
+Friend NotInheritable Class WJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.Label20
+    End Function
+End Class
+
+''' <summary>D.lblMixingSupplyCost.</summary>
+Friend NotInheritable Class AJA
+    Friend Shared Function A(ByVal form As D) As Label
+        Return form.lblMixingSupplyCost
+    End Function
+End Class
+
+''' <summary>Sets D.BatchItems.</summary>
+Friend NotInheritable Class DDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ListView)
+        form.BatchItems = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ColumnHeader0.</summary>
+Friend NotInheritable Class KDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ColumnHeader)
+        form.ColumnHeader0 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ColumnHeader1.</summary>
+Friend NotInheritable Class YDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ColumnHeader)
+        form.ColumnHeader1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ColumnHeader2.</summary>
+Friend NotInheritable Class JDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ColumnHeader)
+        form.ColumnHeader2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ColumnHeader3.</summary>
+Friend NotInheritable Class FDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ColumnHeader)
+        form.ColumnHeader3 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ColumnHeader4.</summary>
+Friend NotInheritable Class IDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ColumnHeader)
+        form.ColumnHeader4 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.GroupBox1.</summary>
+Friend NotInheritable Class NDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As GroupBox)
+        form.GroupBox1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.GroupBox2.</summary>
+Friend NotInheritable Class VKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As GroupBox)
+        form.GroupBox2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.GroupBox3.</summary>
+Friend NotInheritable Class ZYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As GroupBox)
+        form.GroupBox3 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cInProcTesting.</summary>
+Friend NotInheritable Class LDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cInProcTesting = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cCostDays.</summary>
+Friend NotInheritable Class ZDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cCostDays = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cDays.</summary>
+Friend NotInheritable Class XKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cDays = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cQCCost.</summary>
+Friend NotInheritable Class PKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cQCCost = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cOpCost.</summary>
+Friend NotInheritable Class EKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cOpCost = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cProdTime.</summary>
+Friend NotInheritable Class HKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cProdTime = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cPackage.</summary>
+Friend NotInheritable Class KKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cPackage = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Markup.</summary>
+Friend NotInheritable Class YKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.Markup = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cShipCost.</summary>
+Friend NotInheritable Class JKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cShipCost = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cMixingSupply.</summary>
+Friend NotInheritable Class PYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1NumericEdit)
+        form.cMixingSupply = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label5.</summary>
+Friend NotInheritable Class ODA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label5 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label4.</summary>
+Friend NotInheritable Class VDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label4 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label3.</summary>
+Friend NotInheritable Class QDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label3 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label2.</summary>
+Friend NotInheritable Class WDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label1.</summary>
+Friend NotInheritable Class ADA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label10.</summary>
+Friend NotInheritable Class CDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label10 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label9.</summary>
+Friend NotInheritable Class TKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label9 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label8.</summary>
+Friend NotInheritable Class GKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label8 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label7.</summary>
+Friend NotInheritable Class UKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label7 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label6.</summary>
+Friend NotInheritable Class RKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label6 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label13.</summary>
+Friend NotInheritable Class FKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label13 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label12.</summary>
+Friend NotInheritable Class IKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label12 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label11.</summary>
+Friend NotInheritable Class NKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label11 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label14.</summary>
+Friend NotInheritable Class LKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label14 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label16.</summary>
+Friend NotInheritable Class OKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label16 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label15.</summary>
+Friend NotInheritable Class QKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label15 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label19.</summary>
+Friend NotInheritable Class CKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label19 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label20.</summary>
+Friend NotInheritable Class XYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label20 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.filename.</summary>
+Friend NotInheritable Class EYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.filename = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label17.</summary>
+Friend NotInheritable Class HYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label17 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Label18.</summary>
+Friend NotInheritable Class VYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.Label18 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.lblMixingSupplyCost.</summary>
+Friend NotInheritable Class MYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Label)
+        form.lblMixingSupplyCost = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cBulkProd.</summary>
+Friend NotInheritable Class MDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.cBulkProd = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cRawMat.</summary>
+Friend NotInheritable Class SDA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.cRawMat = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cTotalOpsCost.</summary>
+Friend NotInheritable Class BKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.cTotalOpsCost = value
+    End Sub
+End Class
+
+''' <summary>Sets D.rMarkupBottle.</summary>
+Friend NotInheritable Class DKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.rMarkupBottle = value
+    End Sub
+End Class
+
+''' <summary>Sets D.rMarkupBatch.</summary>
+Friend NotInheritable Class MKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.rMarkupBatch = value
+    End Sub
+End Class
+
+''' <summary>Sets D.cFinishing.</summary>
+Friend NotInheritable Class SKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.cFinishing = value
+    End Sub
+End Class
+
+''' <summary>Sets D.rTotalunits.</summary>
+Friend NotInheritable Class AKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As C1.Win.C1Input.C1Label)
+        form.rTotalunits = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button1.</summary>
+Friend NotInheritable Class ZKA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button2.</summary>
+Friend NotInheritable Class TYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button3.</summary>
+Friend NotInheritable Class GYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button3 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button4.</summary>
+Friend NotInheritable Class DYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button4 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button5.</summary>
+Friend NotInheritable Class FYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button5 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button6.</summary>
+Friend NotInheritable Class IYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button6 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button7.</summary>
+Friend NotInheritable Class OYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button7 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button8.</summary>
+Friend NotInheritable Class QYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button8 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Button9.</summary>
+Friend NotInheritable Class SYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Button)
+        form.Button9 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.ContextMenuStrip1.</summary>
+Friend NotInheritable Class UYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ContextMenuStrip)
+        form.ContextMenuStrip1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.PrintStructuredCostReportToolStripMenuItem.</summary>
+Friend NotInheritable Class RYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ToolStripMenuItem)
+        form.PrintStructuredCostReportToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets D.PrintWindowAsisToolStripMenuItem.</summary>
+Friend NotInheritable Class BYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ToolStripMenuItem)
+        form.PrintWindowAsisToolStripMenuItem = value
+    End Sub
+End Class
+
+''' <summary>Sets D.PictureBox2.</summary>
+Friend NotInheritable Class KYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As PictureBox)
+        form.PictureBox2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.LinkLabel2.</summary>
+Friend NotInheritable Class YYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As LinkLabel)
+        form.LinkLabel2 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.PrintForm1.</summary>
+Friend NotInheritable Class JYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm)
+        form.PrintForm1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.PrintDocument1.</summary>
+Friend NotInheritable Class LYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As System.Drawing.Printing.PrintDocument)
+        form.PrintDocument1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.OpenFileDialog1.</summary>
+Friend NotInheritable Class WYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As OpenFileDialog)
+        form.OpenFileDialog1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.SaveFileDialog1.</summary>
+Friend NotInheritable Class AYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As SaveFileDialog)
+        form.SaveFileDialog1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Resizer1.</summary>
+Friend NotInheritable Class CYA
+    Friend Shared Sub A(ByVal form As D, ByVal value As Softgroup.NetResize.NetResize)
+        form.Resizer1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.BetterSplitButtonReporting.</summary>
+Friend NotInheritable Class XJA
+    Friend Shared Sub A(ByVal form As D, ByVal value As ComponentOwl.BetterSplitButton.BetterSplitButton)
+        form.BetterSplitButtonReporting = value
+    End Sub
+End Class
+
+''' <summary>Sets D.chkAdjustInventoryOnCalculate.</summary>
+Friend NotInheritable Class PJA
+    Friend Shared Sub A(ByVal form As D, ByVal value As CheckBox)
+        form.chkAdjustInventoryOnCalculate = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Separator1.</summary>
+Friend NotInheritable Class EJA
+    Friend Shared Sub A(ByVal form As D, ByVal value As LineSeparator)
+        form.Separator1 = value
+    End Sub
+End Class
+
+''' <summary>Sets D.Separator2.</summary>
+Friend NotInheritable Class HJA
+    Friend Shared Sub A(ByVal form As D, ByVal value As LineSeparator)
+        form.Separator2 = value
     End Sub
 End Class

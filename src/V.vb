@@ -67,5 +67,12 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The stock window, whose price per litre of each ingredient the batch cost window reads.</summary>
+        Public ReadOnly Property QS As [IS]
+            Get
+                Return My.Forms.IS
+            End Get
+        End Property
+
     End Class
 End Class

@@ -1,7 +1,7 @@
 ' Stand-in for ComponentOwl BetterSplitButton, which can't be had here: a button with a drop-down
 ' arrow at its right edge; a click on the arrow opens DropDownMenuStrip below the button, a click on
 ' the rest of the button is an ordinary Click.
-' Only the members the main window AM uses are here.
+' Only the members the program uses are here.
 Namespace ComponentOwl.BetterSplitButton
 
     Public Class BetterSplitButton
@@ -13,13 +13,16 @@ Namespace ComponentOwl.BetterSplitButton
         ''' <summary>The menu that the arrow opens.</summary>
         Public Property DropDownMenuStrip As ContextMenuStrip
 
+        ''' <summary>Whether a click anywhere on the button opens the menu.</summary>
+        Public Property AlwaysDropDown As Boolean
+
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _onArrow = e.X >= Width - ArrowWidth
             MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)
-            If _onArrow AndAlso DropDownMenuStrip IsNot Nothing Then
+            If (_onArrow OrElse AlwaysDropDown) AndAlso DropDownMenuStrip IsNot Nothing Then
                 _onArrow = False
                 DropDownMenuStrip.Show(Me, New Point(0, Height))
                 Return

@@ -25,6 +25,9 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         ''' <summary>The printer the window is printed on.</summary>
         Public Property PrinterSettings As New PrinterSettings()
 
+        ''' <summary>The file the printout goes to when PrintAction prints to a file.</summary>
+        Public Property PrintFileName As String = ""
+
         ''' <summary>
         ''' Prints the window as it is drawn on screen, on one page; does nothing when no printer is
         ''' installed.
