@@ -11,7 +11,7 @@ Partial Public NotInheritable Class AM
     ''' finally the preview or direct printing runs. A guard that fails returns before any file is
     ''' opened.
     ''' </summary>
-    Private Sub PWW(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PWW(ByVal sender As Object, ByVal e As EventArgs) Handles AsSimpleTextListToolStripMenuItem.Click, FullToolStripMenuItem.Click
         ' QOA must be True for the action to go on. The MsgBoxResult from HO.A is only stored in a
         ' local and never read, so the user's choice cannot change the flow: the method always
         ' returns here, before any settings are built or any file is opened.
@@ -1363,7 +1363,7 @@ Partial Public NotInheritable Class AM
                 ' Anything meant for the report must be passed to FD.A before this call.
                 Global.A.ND.A(writer)
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(246505), ex)
+                Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read, and the flow continues to the read-back.
                 Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), KWJ.C)
@@ -1374,7 +1374,7 @@ Partial Public NotInheritable Class AM
 
             ' The FileMode comes from XV.W(137308). This open and the read below sit outside any
             ' Catch. An exception here therefore leaves PWW to its caller instead of reaching
-            ' OV.QA and the HO.A message, unlike failures in the write and print stages. This can
+            ' Utilities.LogError and the HO.A message, unlike failures in the write and print stages. This can
             ' happen, for example, when the mode needs an existing file and the write stage never
             ' created one.
             reportStream = ZIZ.A(Global.A.TK.A(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), CType(Global.A.XV.W(137308), FileMode))
@@ -1398,7 +1398,7 @@ Partial Public NotInheritable Class AM
             CNA = Global.A.JL.A(Me.XQA)
 
             ' The print stage has its own Try. A preview or print failure goes through the same
-            ' OV.QA call and the same PV.A(246505) and PV.A(166899) strings as a write failure, so
+            ' Utilities.LogError call and the same PV.A(246505) and PV.A(166899) strings as a write failure, so
             ' only PO.A(ex) tells the two apart in the message.
             Try
                 ' UO.A(Me.VMA) chooses the preview path over direct printing. The two paths call
@@ -1406,9 +1406,9 @@ Partial Public NotInheritable Class AM
                 ' first for direct printing. Keep each order as it is unless the two calls are
                 ' known to be independent.
                 If Global.A.UO.A(Me.VMA) Then
-                    ' HAO.A(Me) is fully configured before IO.A is called: DAO.A(Me) first, then
+                    ' HAO.A(Me) is fully configured before ShowDialog is called: DAO.A(Me) first, then
                     ' window state, start position, the LN.S flag, the size from OV.QW() and the
-                    ' WIZ.A call on SIZ.A's result. Any new setting belongs before IO.A too.
+                    ' WIZ.A call on SIZ.A's result. Any new setting belongs before ShowDialog too.
                     CIZ.A(DAO.A(Me), AIZ.A())
                     TKM.A(DAO.A(Me), Global.A.ZD.A(Global.A.OD.A(Me)))
                     VVQ.A(HAO.A(Me), DAO.A(Me))
@@ -1417,9 +1417,9 @@ Partial Public NotInheritable Class AM
                     Global.A.LN.S(HAO.A(Me), Global.A.XV.W(137320) <> 0)
                     Global.A.PN.S(HAO.A(Me), CType(Global.A.OV.QW(), Size))
                     WIZ.A(SIZ.A(HAO.A(Me)), Global.A.XV.V(137324))
-                    ' previewResult is never read, so the method ends the same way whatever IO.A
+                    ' previewResult is never read, so the method ends the same way whatever ShowDialog
                     ' returns.
-                    Dim previewResult As DialogResult = Global.A.IO.A(HAO.A(Me))
+                    Dim previewResult As DialogResult = HAO.A(Me).ShowDialog()
                 Else
                     TKM.A(DAO.A(Me), Global.A.ZD.A(Global.A.OD.A(Me)))
                     CIZ.A(DAO.A(Me), AIZ.A())
@@ -1428,7 +1428,7 @@ Partial Public NotInheritable Class AM
                     GKM.A(DAO.A(Me))
                 End If
             Catch ex As Exception
-                Global.A.OV.QA(Global.A.PV.A(246505), ex)
+                Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read here either, and the method ends after this Catch.
                 Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), KWJ.C)

@@ -6,7 +6,7 @@ Partial Class AM
     ''' call receives the text built so far, and its result replaces it. The steps therefore run
     ''' strictly in sequence, and each one can build only on what came before it.
     ''' </summary>
-    Private Sub JSW(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JSW(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBCodeToolStripMenuItem.Click
         Try
             ' The opening text combines a fixed piece, a value read from the form through TY.A,
             ' and one more piece. Every later step adds onto this text.
@@ -58,7 +58,7 @@ Partial Class AM
             Dim total As Decimal = CSS.A(sum10, EBM.A(TY.A(DCZ.A(Me))))
             rtf = KO.A(rtf, PV.A(249484), UWS.A(total, PV.A(209233)), TK.A(PV.A(249406), String.Empty))
 
-            Dim fourthValue As Decimal = RIZ.A(TY.A(PZA.A(Me)))
+            Dim fourthValue As Decimal = RIZ.A(TY.A(Global.A.PZA.A(Me)))
             ' This figure uses a different format and row ending from the three figures and the
             ' total above, so it does not follow the same row pattern.
             rtf = KO.A(rtf, PV.A(249543), UWS.A(fourthValue, PV.A(209378)), TK.A(PV.A(249606), String.Empty))
@@ -80,7 +80,7 @@ Partial Class AM
             ' before it is written, so no value carries over from one section to the next.
             Dim firstCount As Decimal = RIZ.A(KY.A(IEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            Dim secondCount As Decimal = RIZ.A(KY.A(EOA.A(Me)))
+            Dim secondCount As Decimal = RIZ.A(KY.A(Global.A.EOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             Dim thirdCount As Decimal = RIZ.A(KY.A(JEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -102,9 +102,9 @@ Partial Class AM
 
             rtf = TK.A(rtf, PV.A(250052))
             rtf = TK.A(rtf, PV.A(250287))
-            firstCount = RIZ.A(KY.A(IEO.A(Me)))
+            firstCount = RIZ.A(KY.A(THO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(TOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.TOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(EHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -119,7 +119,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(KK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(MHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(UOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.UOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(ZHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -131,7 +131,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(YK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(ETO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(ROA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.ROA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(XTO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -143,7 +143,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(JK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(WHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(BOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.BOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(CHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -155,7 +155,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(FK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(IHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(DOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.DOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(LHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -167,7 +167,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(IK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(RHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(KOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.KOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(BHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -179,7 +179,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(NK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(CEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(YOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.YOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(PHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -191,7 +191,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(LK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(OEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(JOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.JOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(VEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -203,7 +203,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(OK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(FOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.FOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(YEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -215,7 +215,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(ZK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(UEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(IOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.IOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(REO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -227,7 +227,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(VK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(EEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(NOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.NOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(HEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -239,7 +239,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(MK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(FPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(LOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.LOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(IPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -251,7 +251,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(QK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(OOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.OOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(YPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -263,7 +263,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(SK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(RPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(ZOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.ZOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(BPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -275,7 +275,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(WK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(TPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(VOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.VOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(GPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -287,7 +287,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(AK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(PPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(MOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.MOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(EPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -299,7 +299,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(CK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(AXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(QOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.QOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(CXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -311,7 +311,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(XY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(QXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(SOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.SOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(SXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -323,7 +323,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(PY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(ZXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(WOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.WOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(VXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -335,7 +335,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(EY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(NXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(AOA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.AOA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(LXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -347,7 +347,7 @@ Partial Class AM
             rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(HY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
-            secondCount = RIZ.A(KY.A(COA.A(Me)))
+            secondCount = RIZ.A(KY.A(Global.A.COA.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(secondCount, PV.A(209378)), PV.A(250152))
             thirdCount = RIZ.A(KY.A(JXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
@@ -371,12 +371,12 @@ Partial Class AM
         Catch ex As Exception
             ' Catching Exception means a failure in any step ends here, including a failure while
             ' reading a form field. The exception is not rethrown. It goes to HZ.A and then to
-            ' OV.QA, the message box shows text that includes PO.A(failure), TZ.A runs last, and
+            ' Utilities.LogError, the message box shows text that includes PO.A(failure), TZ.A runs last, and
             ' the handler returns normally.
             HZ.A(ex)
 
             Dim failure As Exception = ex
-            OV.QA(PV.A(212898), failure)
+            Utilities.LogError(PV.A(212898), failure)
             ' The message text joins a fixed piece with the text PO.A produces for the caught
             ' exception.
             Dim result As MsgBoxResult = HO.A(TK.A(PV.A(212985), PO.A(failure)), XV.W(138064), KWJ.C)

@@ -27,7 +27,7 @@ Friend Module Helpers
     ''' <summary>
     ''' Puts the administrator shield on a button whose action needs raised rights.
     ''' </summary>
-    Friend Sub AddShieldIcon(button As Button)
+    Friend Sub AddShieldIcon(button As ButtonBase)
         button.Image = New Bitmap(SystemIcons.Shield.ToBitmap(), 16, 16)
         button.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
@@ -59,5 +59,15 @@ Friend Module Helpers
     Friend Function BytesToMegabytes(bytes As Double) As Double
         Return Math.Round(bytes / 1048576, 2)
     End Function
+
+    ''' <summary>
+    ''' Hides the program's splash screen if one is showing, so that it does not cover a message.
+    ''' The program sets no splash screen (My.Application.SplashScreen is Nothing): then this does
+    ''' nothing.
+    ''' </summary>
+    Friend Sub HideSplash()
+        Dim splash As Form = My.Application.SplashScreen
+        If splash IsNot Nothing AndAlso splash.IsHandleCreated Then splash.Invoke(New MethodInvoker(AddressOf splash.Hide))
+    End Sub
 
 End Module

@@ -7,52 +7,10 @@ Imports Microsoft.VisualBasic.CompilerServices
 
 ' Values, comparisons and conversions the compiler emits
 
-''' <summary>Operators.ConditionalCompareObjectEqual: two values compared as the = operator compares them.</summary>
-Friend NotInheritable Class BZA
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
-        Return Operators.ConditionalCompareObjectEqual(left, right, textCompare)
-    End Function
-End Class
-
-''' <summary>Operators.ConditionalCompareObjectLess: the &lt; operator on two values.</summary>
-Friend NotInheritable Class TCQ
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
-        Return Operators.ConditionalCompareObjectLess(left, right, textCompare)
-    End Function
-End Class
-
-''' <summary>Operators.DivideObject: the / operator on two values.</summary>
-Friend NotInheritable Class TZA
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
-        Return Operators.DivideObject(left, right)
-    End Function
-End Class
-
 ''' <summary>CInt of a value.</summary>
 Friend NotInheritable Class OB
     Friend Shared Function A(ByVal value As Object) As Integer
         Return Conversions.ToInteger(value)
-    End Function
-End Class
-
-''' <summary>Val: the number at the start of a text.</summary>
-Friend NotInheritable Class YY
-    Friend Shared Function A(ByVal text As String) As Double
-        Return Conversion.Val(text)
-    End Function
-End Class
-
-''' <summary>Type.GetTypeFromHandle, which the compiler puts where GetType(X) is written.</summary>
-Friend NotInheritable Class WL
-    Friend Shared Function A(ByVal handle As RuntimeTypeHandle) As Type
-        Return Type.GetTypeFromHandle(handle)
-    End Function
-End Class
-
-''' <summary>Object.GetType.</summary>
-Friend NotInheritable Class SZW
-    Friend Shared Function A(ByVal value As Object) As Type
-        Return value.GetType()
     End Function
 End Class
 
@@ -70,28 +28,9 @@ Friend NotInheritable Class QZJ
     End Function
 End Class
 
-''' <summary>A new Object array of the given length.</summary>
-Friend NotInheritable Class BSJ
-    Friend Shared Function C(ByVal length As Integer) As Object()
-        Return New Object(length - 1) {}
-    End Function
-End Class
-
-''' <summary>No copy-back flags for a late-bound call.</summary>
-Friend NotInheritable Class XSJ
-    Friend Shared ReadOnly C As Boolean() = Nothing
-End Class
-
 ''' <summary>No type arguments for a late-bound call.</summary>
 Friend NotInheritable Class CQJ
     Friend Shared ReadOnly C As Type() = Nothing
-End Class
-
-''' <summary>NewLateBinding.LateGet: reads a member by its name.</summary>
-Friend NotInheritable Class XRA
-    Friend Shared Function A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal copyBack As Boolean()) As Object
-        Return NewLateBinding.LateGet(instance, type, memberName, arguments, argumentNames, typeArguments, copyBack)
-    End Function
 End Class
 
 ''' <summary>NewLateBinding.LateSet: sets a member by its name.</summary>
@@ -126,13 +65,6 @@ End Class
 
 ' Forms, controls and messages
 
-''' <summary>MsgBox.</summary>
-Friend NotInheritable Class HO
-    Friend Shared Function A(ByVal prompt As Object, ByVal buttons As MsgBoxStyle, ByVal title As Object) As MsgBoxResult
-        Return Interaction.MsgBox(prompt, buttons, title)
-    End Function
-End Class
-
 ''' <summary>Form.Close.</summary>
 Friend NotInheritable Class CD
     Friend Shared Sub W(ByVal form As Form)
@@ -161,20 +93,6 @@ Friend NotInheritable Class DN
     End Function
     Friend Shared Function W(ByVal parent As Control) As Control.ControlCollection
         Return parent.Controls
-    End Function
-End Class
-
-''' <summary>Control.Text.</summary>
-Friend NotInheritable Class TY
-    Friend Shared Function A(ByVal control As Control) As String
-        Return control.Text
-    End Function
-End Class
-
-''' <summary>KeyPressEventArgs.KeyChar.</summary>
-Friend NotInheritable Class BX
-    Friend Shared Function A(ByVal e As KeyPressEventArgs) As Char
-        Return e.KeyChar
     End Function
 End Class
 
@@ -356,146 +274,6 @@ Friend NotInheritable Class QUV
 End Class
 
 ' The main window AM
-
-''' <summary>AM.flav1Pct.</summary>
-Friend NotInheritable Class LAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav1Pct
-    End Function
-End Class
-
-''' <summary>AM.flav2Pct.</summary>
-Friend NotInheritable Class OAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav2Pct
-    End Function
-End Class
-
-''' <summary>AM.flav3Pct.</summary>
-Friend NotInheritable Class ZAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav3Pct
-    End Function
-End Class
-
-''' <summary>AM.flav4Pct.</summary>
-Friend NotInheritable Class VAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav4Pct
-    End Function
-End Class
-
-''' <summary>AM.flav5Pct.</summary>
-Friend NotInheritable Class MAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav5Pct
-    End Function
-End Class
-
-''' <summary>AM.flav6Pct.</summary>
-Friend NotInheritable Class QAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav6Pct
-    End Function
-End Class
-
-''' <summary>AM.flav7Pct.</summary>
-Friend NotInheritable Class SAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav7Pct
-    End Function
-End Class
-
-''' <summary>AM.flav8Pct.</summary>
-Friend NotInheritable Class WAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav8Pct
-    End Function
-End Class
-
-''' <summary>AM.flav9Pct.</summary>
-Friend NotInheritable Class AAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav9Pct
-    End Function
-End Class
-
-''' <summary>AM.flav10Pct.</summary>
-Friend NotInheritable Class CAZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav10Pct
-    End Function
-End Class
-
-''' <summary>AM.flav11Pct.</summary>
-Friend NotInheritable Class XCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav11Pct
-    End Function
-End Class
-
-''' <summary>AM.flav12Pct.</summary>
-Friend NotInheritable Class PCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav12Pct
-    End Function
-End Class
-
-''' <summary>AM.flav13Pct.</summary>
-Friend NotInheritable Class ECZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav13Pct
-    End Function
-End Class
-
-''' <summary>AM.flav14Pct.</summary>
-Friend NotInheritable Class HCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav14Pct
-    End Function
-End Class
-
-''' <summary>AM.flav15Pct.</summary>
-Friend NotInheritable Class TCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav15Pct
-    End Function
-End Class
-
-''' <summary>AM.flav16Pct.</summary>
-Friend NotInheritable Class GCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav16Pct
-    End Function
-End Class
-
-''' <summary>AM.flav17Pct.</summary>
-Friend NotInheritable Class UCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav17Pct
-    End Function
-End Class
-
-''' <summary>AM.flav18Pct.</summary>
-Friend NotInheritable Class RCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav18Pct
-    End Function
-End Class
-
-''' <summary>AM.flav19Pct.</summary>
-Friend NotInheritable Class BCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav19Pct
-    End Function
-End Class
-
-''' <summary>AM.flav20Pct.</summary>
-Friend NotInheritable Class DCZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav20Pct
-    End Function
-End Class
 
 ' Creating the windows' parts (their designers' New calls)
 
@@ -718,13 +496,6 @@ Friend NotInheritable Class WI
     End Sub
 End Class
 
-''' <summary>Sets Control.Enabled.</summary>
-Friend NotInheritable Class XP
-    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
-        target.Enabled = value
-    End Sub
-End Class
-
 ''' <summary>Sets Control.Font.</summary>
 Friend NotInheritable Class FN
     Friend Shared Sub A(ByVal target As Control, ByVal value As Font)
@@ -757,20 +528,6 @@ End Class
 Friend NotInheritable Class AMA
     Friend Shared Sub A(ByVal target As Control, ByVal value As Object)
         target.Tag = value
-    End Sub
-End Class
-
-''' <summary>Sets Control.Visible.</summary>
-Friend NotInheritable Class FO
-    Friend Shared Sub A(ByVal target As Control, ByVal value As Boolean)
-        target.Visible = value
-    End Sub
-End Class
-
-''' <summary>ToolTip.SetToolTip.</summary>
-Friend NotInheritable Class PFW
-    Friend Shared Sub A(ByVal tip As ToolTip, ByVal target As Control, ByVal caption As String)
-        tip.SetToolTip(target, caption)
     End Sub
 End Class
 
@@ -850,13 +607,6 @@ End Class
 Friend NotInheritable Class GSA
     Friend Shared Sub A(ByVal target As Label, ByVal value As Boolean)
         target.AutoEllipsis = value
-    End Sub
-End Class
-
-''' <summary>Sets Label.Text.</summary>
-Friend NotInheritable Class AI
-    Friend Shared Sub A(ByVal target As Label, ByVal value As String)
-        target.Text = value
     End Sub
 End Class
 
@@ -1270,7 +1020,7 @@ Friend NotInheritable Class BK
 End Class
 
 ''' <summary>Sets Form.ClientSize.</summary>
-Friend NotInheritable Class PN
+Partial Friend NotInheritable Class PN
     Friend Shared Sub W(ByVal form As Form, ByVal value As Size)
         form.ClientSize = value
     End Sub
@@ -1326,7 +1076,7 @@ Friend NotInheritable Class WSA
 End Class
 
 ''' <summary>Sets Form.ShowIcon.</summary>
-Friend NotInheritable Class LN
+Partial Friend NotInheritable Class LN
     Friend Shared Sub W(ByVal form As Form, ByVal value As Boolean)
         form.ShowIcon = value
     End Sub
@@ -1422,13 +1172,6 @@ End Class
 
 ' Text, errors and conversions
 
-''' <summary>Exception.Message.</summary>
-Friend NotInheritable Class PO
-    Friend Shared Function A(ByVal ex As Exception) As String
-        Return ex.Message
-    End Function
-End Class
-
 ''' <summary>String.Equals.</summary>
 Friend NotInheritable Class EO
     Friend Shared Function A(ByVal left As String, ByVal right As String) As Boolean
@@ -1440,20 +1183,6 @@ End Class
 Friend NotInheritable Class OUF
     Friend Shared Function A(ByVal left As String, ByVal right As String, ByVal ignoreCase As Boolean) As Integer
         Return String.Compare(left, right, ignoreCase)
-    End Function
-End Class
-
-''' <summary>CBool of a value.</summary>
-Friend NotInheritable Class UO
-    Friend Shared Function A(ByVal value As Object) As Boolean
-        Return Conversions.ToBoolean(value)
-    End Function
-End Class
-
-''' <summary>CStr of a value.</summary>
-Friend NotInheritable Class ZZA
-    Friend Shared Function W(ByVal value As Object) As String
-        Return Conversions.ToString(value)
     End Function
 End Class
 
@@ -1496,13 +1225,6 @@ End Class
 Friend NotInheritable Class LUF
     Friend Shared Function A(ByVal target As ProcessModule) As String
         Return target.FileName
-    End Function
-End Class
-
-''' <summary>Path.GetFileName.</summary>
-Friend NotInheritable Class IIN
-    Friend Shared Function A(ByVal path As String) As String
-        Return IO.Path.GetFileName(path)
     End Function
 End Class
 
@@ -1549,27 +1271,6 @@ Friend NotInheritable Class WOW
 End Class
 
 ' The main window's base fields that the browser copies text into
-
-''' <summary>AM.baseNicPG.</summary>
-Friend NotInheritable Class DNZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.baseNicPG
-    End Function
-End Class
-
-''' <summary>AM.baseNicVG.</summary>
-Friend NotInheritable Class UNZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.baseNicVG
-    End Function
-End Class
-
-''' <summary>AM.baseNicPct.</summary>
-Friend NotInheritable Class RNZ
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.baseNicPct
-    End Function
-End Class
 
 ' The web browser NV: its fields
 
@@ -3586,167 +3287,6 @@ Friend NotInheritable Class SLA
     End Function
 End Class
 
-''' <summary>AM.totMl.</summary>
-Friend NotInheritable Class HZA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.totMl
-    End Function
-End Class
-
-''' <summary>AM.PrintDialog1.</summary>
-Friend NotInheritable Class OD
-    Friend Shared Function A(ByVal form As AM) As PrintDialog
-        Return form.PrintDialog1
-    End Function
-End Class
-
-''' <summary>AM.txtRecName.</summary>
-Friend NotInheritable Class SD
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.txtRecName
-    End Function
-End Class
-
-''' <summary>AM.flav1Name.</summary>
-Friend NotInheritable Class KK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav1Name
-    End Function
-End Class
-
-''' <summary>AM.flav2Name.</summary>
-Friend NotInheritable Class YK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav2Name
-    End Function
-End Class
-
-''' <summary>AM.flav3Name.</summary>
-Friend NotInheritable Class JK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav3Name
-    End Function
-End Class
-
-''' <summary>AM.flav4Name.</summary>
-Friend NotInheritable Class FK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav4Name
-    End Function
-End Class
-
-''' <summary>AM.flav5Name.</summary>
-Friend NotInheritable Class IK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav5Name
-    End Function
-End Class
-
-''' <summary>AM.flav6Name.</summary>
-Friend NotInheritable Class NK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav6Name
-    End Function
-End Class
-
-''' <summary>AM.flav7Name.</summary>
-Friend NotInheritable Class LK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav7Name
-    End Function
-End Class
-
-''' <summary>AM.flav8Name.</summary>
-Friend NotInheritable Class OK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav8Name
-    End Function
-End Class
-
-''' <summary>AM.flav9Name.</summary>
-Friend NotInheritable Class ZK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav9Name
-    End Function
-End Class
-
-''' <summary>AM.flav10Name.</summary>
-Friend NotInheritable Class VK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav10Name
-    End Function
-End Class
-
-''' <summary>AM.flav11Name.</summary>
-Friend NotInheritable Class MK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav11Name
-    End Function
-End Class
-
-''' <summary>AM.flav12Name.</summary>
-Friend NotInheritable Class QK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav12Name
-    End Function
-End Class
-
-''' <summary>AM.flav13Name.</summary>
-Friend NotInheritable Class SK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav13Name
-    End Function
-End Class
-
-''' <summary>AM.flav14Name.</summary>
-Friend NotInheritable Class WK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav14Name
-    End Function
-End Class
-
-''' <summary>AM.flav15Name.</summary>
-Friend NotInheritable Class AK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav15Name
-    End Function
-End Class
-
-''' <summary>AM.flav16Name.</summary>
-Friend NotInheritable Class CK
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav16Name
-    End Function
-End Class
-
-''' <summary>AM.flav17Name.</summary>
-Friend NotInheritable Class XY
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav17Name
-    End Function
-End Class
-
-''' <summary>AM.flav18Name.</summary>
-Friend NotInheritable Class PY
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav18Name
-    End Function
-End Class
-
-''' <summary>AM.flav19Name.</summary>
-Friend NotInheritable Class EY
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav19Name
-    End Function
-End Class
-
-''' <summary>AM.flav20Name.</summary>
-Friend NotInheritable Class HY
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.flav20Name
-    End Function
-End Class
-
 ' Windows, menu items, dialogs and printing
 
 ''' <summary>Control.Hide.</summary>
@@ -3756,46 +3296,11 @@ Friend NotInheritable Class QLA
     End Sub
 End Class
 
-''' <summary>Control.Visible.</summary>
-Friend NotInheritable Class LLA
-    Friend Shared Function A(ByVal target As Control) As Boolean
-        Return target.Visible
-    End Function
-End Class
-
-''' <summary>Form.Activate.</summary>
-Friend NotInheritable Class OLA
-    Friend Shared Sub A(ByVal form As Form)
-        form.Activate()
-    End Sub
-End Class
-
 ''' <summary>Control.Select.</summary>
 Friend NotInheritable Class CLA
     Friend Shared Sub A(ByVal target As Control)
         target.Select()
     End Sub
-End Class
-
-''' <summary>Sets Control.Cursor.</summary>
-Friend NotInheritable Class NCA
-    Friend Shared Sub W(ByVal target As Control, ByVal value As Cursor)
-        target.Cursor = value
-    End Sub
-End Class
-
-''' <summary>Cursors.WaitCursor.</summary>
-Friend NotInheritable Class HCA
-    Friend Shared Function A() As Cursor
-        Return Cursors.WaitCursor
-    End Function
-End Class
-
-''' <summary>Cursors.Default.</summary>
-Friend NotInheritable Class ICA
-    Friend Shared Function A() As Cursor
-        Return Cursors.Default
-    End Function
 End Class
 
 ''' <summary>Sets ToolStripItem.Enabled.</summary>
@@ -3837,62 +3342,6 @@ End Class
 Friend NotInheritable Class MLA
     Friend Shared Function A(ByVal dialog As DialogExtender.InputDialog) As String
         Return dialog.Input
-    End Function
-End Class
-
-''' <summary>MessageBox.Show.</summary>
-Friend NotInheritable Class AAA
-    Friend Shared Function A(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
-        Return MessageBox.Show(text, caption, buttons, icon)
-    End Function
-End Class
-
-''' <summary>Sets FileDialog.InitialDirectory.</summary>
-Friend NotInheritable Class GD
-    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
-        dialog.InitialDirectory = value
-    End Sub
-End Class
-
-''' <summary>Sets FileDialog.Title.</summary>
-Friend NotInheritable Class UD
-    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
-        dialog.Title = value
-    End Sub
-End Class
-
-''' <summary>FileDialog.FileName.</summary>
-Friend NotInheritable Class DD
-    Friend Shared Function A(ByVal dialog As FileDialog) As String
-        Return dialog.FileName
-    End Function
-End Class
-
-''' <summary>CommonDialog.ShowDialog.</summary>
-Friend NotInheritable Class RD
-    Friend Shared Function A(ByVal dialog As CommonDialog) As DialogResult
-        Return dialog.ShowDialog()
-    End Function
-End Class
-
-''' <summary>ApplicationBase.Info.</summary>
-Friend NotInheritable Class HD
-    Friend Shared Function A(ByVal application As Microsoft.VisualBasic.ApplicationServices.ApplicationBase) As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
-        Return application.Info
-    End Function
-End Class
-
-''' <summary>AssemblyInfo.DirectoryPath.</summary>
-Friend NotInheritable Class TD
-    Friend Shared Function A(ByVal info As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo) As String
-        Return info.DirectoryPath
-    End Function
-End Class
-
-''' <summary>PrintDialog.PrinterSettings.</summary>
-Friend NotInheritable Class ZD
-    Friend Shared Function A(ByVal dialog As PrintDialog) As System.Drawing.Printing.PrinterSettings
-        Return dialog.PrinterSettings
     End Function
 End Class
 
@@ -3963,76 +3412,6 @@ End Class
 
 ' Text and values
 
-''' <summary>Label.Text.</summary>
-Friend NotInheritable Class KY
-    Friend Shared Function A(ByVal label As Label) As String
-        Return label.Text
-    End Function
-End Class
-
-''' <summary>A new String array of the given length.</summary>
-Friend NotInheritable Class HWJ
-    Friend Shared Function C(ByVal length As Integer) As String()
-        Return New String(length - 1) {}
-    End Function
-End Class
-
-''' <summary>String.Concat of an array.</summary>
-Friend NotInheritable Class JD
-    Friend Shared Function A(ByVal values As String()) As String
-        Return String.Concat(values)
-    End Function
-End Class
-
-''' <summary>CStr of a number.</summary>
-Friend NotInheritable Class UZA
-    Friend Shared Function A(ByVal value As Object) As String
-        Return Conversions.ToString(value)
-    End Function
-End Class
-
-''' <summary>CStr of a value.</summary>
-Friend NotInheritable Class JL
-    Friend Shared Function A(ByVal value As Object) As String
-        Return Conversions.ToString(value)
-    End Function
-End Class
-
-''' <summary>Operators.ConcatenateObject: the &amp; operator on two values.</summary>
-Friend NotInheritable Class YL
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
-        Return Operators.ConcatenateObject(left, right)
-    End Function
-End Class
-
-''' <summary>TryCast to COMException.</summary>
-Friend NotInheritable Class RSJ
-    Friend Shared Function C(ByVal value As Object) As System.Runtime.InteropServices.COMException
-        Return TryCast(value, System.Runtime.InteropServices.COMException)
-    End Function
-End Class
-
-''' <summary>TryCast to UnauthorizedAccessException.</summary>
-Friend NotInheritable Class USJ
-    Friend Shared Function C(ByVal value As Object) As UnauthorizedAccessException
-        Return TryCast(value, UnauthorizedAccessException)
-    End Function
-End Class
-
-''' <summary>The message that Excel could not be started.</summary>
-Friend NotInheritable Class JLA
-    Friend Shared Function A() As String
-        Return My.Resources.ExcelNotStarted
-    End Function
-End Class
-
-''' <summary>The message that the workbook could not be saved there.</summary>
-Friend NotInheritable Class FLA
-    Friend Shared Function A() As String
-        Return My.Resources.ExcelSaveDenied
-    End Function
-End Class
-
 ' The licence
 
 ''' <summary>New CryptoLicense.</summary>
@@ -4058,175 +3437,7 @@ End Class
 
 ' Late binding
 
-''' <summary>NewLateBinding.LateCall: calls a member by its name.</summary>
-Friend NotInheritable Class QNA
-    Friend Shared Function A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal copyBack As Boolean(), ByVal ignoreReturn As Boolean) As Object
-        Return NewLateBinding.LateCall(instance, type, memberName, arguments, argumentNames, typeArguments, copyBack, ignoreReturn)
-    End Function
-End Class
-
-''' <summary>NewLateBinding.LateSetComplex: sets a member by its name.</summary>
-Friend NotInheritable Class ANA
-    Friend Shared Sub A(ByVal instance As Object, ByVal type As Type, ByVal memberName As String, ByVal arguments As Object(), ByVal argumentNames As String(), ByVal typeArguments As Type(), ByVal optimisticSet As Boolean, ByVal rValueBase As Boolean)
-        NewLateBinding.LateSetComplex(instance, type, memberName, arguments, argumentNames, typeArguments, optimisticSet, rValueBase)
-    End Sub
-End Class
-
 ' Excel (NetOffice)
-
-''' <summary>New Excel application.</summary>
-Friend NotInheritable Class LNA
-    Friend Shared Function A() As NetOffice.ExcelApi.Application
-        Return New NetOffice.ExcelApi.Application()
-    End Function
-End Class
-
-''' <summary>Sets Application.Visible.</summary>
-Friend NotInheritable Class ONA
-    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application, ByVal value As Boolean)
-        application.Visible = value
-    End Sub
-End Class
-
-''' <summary>Application.Workbooks.</summary>
-Friend NotInheritable Class ZNA
-    Friend Shared Function A(ByVal application As NetOffice.ExcelApi.Application) As NetOffice.ExcelApi.Workbooks
-        Return application.Workbooks
-    End Function
-End Class
-
-''' <summary>Workbooks.Add.</summary>
-Friend NotInheritable Class VNA
-    Friend Shared Function A(ByVal workbooks As NetOffice.ExcelApi.Workbooks) As NetOffice.ExcelApi.Workbook
-        Return workbooks.Add()
-    End Function
-End Class
-
-''' <summary>Workbook.Worksheets.</summary>
-Friend NotInheritable Class SNA
-    Friend Shared Function A(ByVal workbook As NetOffice.ExcelApi.Workbook) As NetOffice.ExcelApi.Sheets
-        Return workbook.Worksheets
-    End Function
-End Class
-
-''' <summary>Sheets.Item.</summary>
-Friend NotInheritable Class WNA
-    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets, ByVal index As Object) As Object
-        Return sheets(index)
-    End Function
-End Class
-
-''' <summary>Sheets.Count.</summary>
-Friend NotInheritable Class MNA
-    Friend Shared Function A(ByVal sheets As NetOffice.ExcelApi.Sheets) As Integer
-        Return sheets.Count
-    End Function
-End Class
-
-''' <summary>A cast to Worksheet.</summary>
-Friend NotInheritable Class DSJ
-    Friend Shared Function C(ByVal value As Object) As NetOffice.ExcelApi.Worksheet
-        Return CType(value, NetOffice.ExcelApi.Worksheet)
-    End Function
-End Class
-
-''' <summary>Worksheet.Range.</summary>
-Friend NotInheritable Class BLA
-    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet, ByVal cell As Object) As NetOffice.ExcelApi.Range
-        Return sheet.Range(cell)
-    End Function
-End Class
-
-''' <summary>Sets Range.Value.</summary>
-Friend NotInheritable Class HLA
-    Friend Shared Sub A(ByVal range As NetOffice.ExcelApi.Range, ByVal value As Object)
-        range.Value = value
-    End Sub
-End Class
-
-''' <summary>Range.Font.</summary>
-Friend NotInheritable Class PLA
-    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As NetOffice.ExcelApi.Font
-        Return range.Font
-    End Function
-End Class
-
-''' <summary>Sets Font.Name.</summary>
-Friend NotInheritable Class CNA
-    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
-        font.Name = value
-    End Sub
-End Class
-
-''' <summary>Sets Font.Size.</summary>
-Friend NotInheritable Class XLA
-    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
-        font.Size = value
-    End Sub
-End Class
-
-''' <summary>Sets Font.Bold.</summary>
-Friend NotInheritable Class ELA
-    Friend Shared Sub A(ByVal font As NetOffice.ExcelApi.Font, ByVal value As Object)
-        font.Bold = value
-    End Sub
-End Class
-
-''' <summary>Worksheet.Cells.</summary>
-Friend NotInheritable Class TLA
-    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
-        Return sheet.Cells
-    End Function
-End Class
-
-''' <summary>Worksheet.Columns.</summary>
-Friend NotInheritable Class GLA
-    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
-        Return sheet.Columns
-    End Function
-End Class
-
-''' <summary>Worksheet.Rows.</summary>
-Friend NotInheritable Class ULA
-    Friend Shared Function A(ByVal sheet As NetOffice.ExcelApi.Worksheet) As NetOffice.ExcelApi.Range
-        Return sheet.Rows
-    End Function
-End Class
-
-''' <summary>Range.Select.</summary>
-Friend NotInheritable Class DLA
-    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
-        Return range.Select()
-    End Function
-End Class
-
-''' <summary>Range.AutoFit.</summary>
-Friend NotInheritable Class RLA
-    Friend Shared Function A(ByVal range As NetOffice.ExcelApi.Range) As Object
-        Return range.AutoFit()
-    End Function
-End Class
-
-''' <summary>Workbook.SaveAs.</summary>
-Friend NotInheritable Class YLA
-    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook, ByVal fileName As Object)
-        workbook.SaveAs(fileName)
-    End Sub
-End Class
-
-''' <summary>Workbook.Close.</summary>
-Friend NotInheritable Class ILA
-    Friend Shared Sub A(ByVal workbook As NetOffice.ExcelApi.Workbook)
-        workbook.Close()
-    End Sub
-End Class
-
-''' <summary>Application.Quit.</summary>
-Friend NotInheritable Class NLA
-    Friend Shared Sub A(ByVal application As NetOffice.ExcelApi.Application)
-        application.Quit()
-    End Sub
-End Class
 
 ' The batch cost window D: creating its parts
 
@@ -4528,27 +3739,6 @@ Friend NotInheritable Class VJA
     End Sub
 End Class
 
-''' <summary>CheckBox.Checked.</summary>
-Friend NotInheritable Class QB
-    Friend Shared Function A(ByVal box As CheckBox) As Boolean
-        Return box.Checked
-    End Function
-End Class
-
-''' <summary>Control.Name.</summary>
-Friend NotInheritable Class FZA
-    Friend Shared Function A(ByVal target As Control) As String
-        Return target.Name
-    End Function
-End Class
-
-''' <summary>Sets FileDialog.FileName.</summary>
-Friend NotInheritable Class JSA
-    Friend Shared Sub A(ByVal dialog As FileDialog, ByVal value As String)
-        dialog.FileName = value
-    End Sub
-End Class
-
 ' Printing the window, and the split button
 
 ''' <summary>Sets PrintForm.Form.</summary>
@@ -4572,10 +3762,10 @@ Friend NotInheritable Class LI
     End Sub
 End Class
 
-''' <summary>Sets BetterSplitButton.AlwaysDropDown.</summary>
+''' <summary>Sets BetterSplitButton.AllowFocus.</summary>
 Friend NotInheritable Class VF
     Friend Shared Sub A(ByVal button As ComponentOwl.BetterSplitButton.BetterSplitButton, ByVal value As Boolean)
-        button.AlwaysDropDown = value
+        button.AllowFocus = value
     End Sub
 End Class
 
@@ -4609,27 +3799,6 @@ End Class
 
 ' Arithmetic and conversions of the cost calculation
 
-''' <summary>Operators.MultiplyObject: the * operator on two values.</summary>
-Friend NotInheritable Class XZA
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
-        Return Operators.MultiplyObject(left, right)
-    End Function
-End Class
-
-''' <summary>Operators.AddObject: the + operator on two values.</summary>
-Friend NotInheritable Class AWA
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
-        Return Operators.AddObject(left, right)
-    End Function
-End Class
-
-''' <summary>Operators.OrObject: the Or operator on two values.</summary>
-Friend NotInheritable Class HBA
-    Friend Shared Function A(ByVal left As Object, ByVal right As Object) As Object
-        Return Operators.OrObject(left, right)
-    End Function
-End Class
-
 ''' <summary>Operators.CompareObjectLess: the &lt; operator on two values.</summary>
 Friend NotInheritable Class EBA
     Friend Shared Function A(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
@@ -4637,73 +3806,10 @@ Friend NotInheritable Class EBA
     End Function
 End Class
 
-''' <summary>Operators.NotObject: the Not operator on a value.</summary>
-Friend NotInheritable Class GO
-    Friend Shared Function A(ByVal value As Object) As Object
-        Return Operators.NotObject(value)
-    End Function
-End Class
-
-''' <summary>IsNothing.</summary>
-Friend NotInheritable Class XOA
-    Friend Shared Function A(ByVal value As Object) As Boolean
-        Return Information.IsNothing(value)
-    End Function
-End Class
-
-''' <summary>CDec of a value.</summary>
-Friend NotInheritable Class GZA
-    Friend Shared Function A(ByVal value As Object) As Decimal
-        Return Conversions.ToDecimal(value)
-    End Function
-End Class
-
-''' <summary>CDbl of a value.</summary>
-Friend NotInheritable Class JZA
-    Friend Shared Function A(ByVal value As Object) As Double
-        Return Conversions.ToDouble(value)
-    End Function
-End Class
-
-''' <summary>Operators.CompareString: two texts compared as the = operator compares them.</summary>
-Friend NotInheritable Class DY
-    Friend Shared Function A(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
-        Return Operators.CompareString(left, right, textCompare)
-    End Function
-End Class
-
-''' <summary>String.Concat of three texts.</summary>
-Friend NotInheritable Class OX
-    Friend Shared Function A(ByVal first As String, ByVal second As String, ByVal third As String) As String
-        Return String.Concat(first, second, third)
-    End Function
-End Class
-
 ''' <summary>Mid: part of a text.</summary>
 Friend NotInheritable Class EDA
     Friend Shared Function A(ByVal text As String, ByVal start As Integer, ByVal length As Integer) As String
         Return Strings.Mid(text, start, length)
-    End Function
-End Class
-
-''' <summary>Trim.</summary>
-Friend NotInheritable Class YZA
-    Friend Shared Function A(ByVal text As String) As String
-        Return Strings.Trim(text)
-    End Function
-End Class
-
-''' <summary>Now.</summary>
-Friend NotInheritable Class AZA
-    Friend Shared Function A() As Date
-        Return DateAndTime.Now
-    End Function
-End Class
-
-''' <summary>DateTime.ToString.</summary>
-Friend NotInheritable Class RO
-    Friend Shared Function A(ByVal value As Date) As String
-        Return value.ToString()
     End Function
 End Class
 
@@ -4742,282 +3848,9 @@ Friend NotInheritable Class TSJ
     End Function
 End Class
 
-''' <summary>New ArrayList.</summary>
-Friend NotInheritable Class RZA
-    Friend Shared Function A() As ArrayList
-        Return New ArrayList()
-    End Function
-End Class
-
-''' <summary>ArrayList.Add.</summary>
-Friend NotInheritable Class IZA
-    Friend Shared Function A(ByVal list As ArrayList, ByVal value As Object) As Integer
-        Return list.Add(value)
-    End Function
-End Class
-
-''' <summary>ArrayList.Clear.</summary>
-Friend NotInheritable Class DZA
-    Friend Shared Sub A(ByVal list As ArrayList)
-        list.Clear()
-    End Sub
-End Class
-
-''' <summary>ArrayList.Count.</summary>
-Friend NotInheritable Class NZA
-    Friend Shared Function A(ByVal list As ArrayList) As Integer
-        Return list.Count
-    End Function
-End Class
-
 ' The products table of the inventory
 
-''' <summary>DataSet.Tables.</summary>
-Friend NotInheritable Class MZA
-    Friend Shared Function W(ByVal data As DataSet) As DataTableCollection
-        Return data.Tables
-    End Function
-End Class
-
-''' <summary>DataTableCollection.Item.</summary>
-Friend NotInheritable Class QZA
-    Friend Shared Function A(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
-        Return tables(name)
-    End Function
-End Class
-
-''' <summary>DataTable.Rows.</summary>
-Friend NotInheritable Class SZA
-    Friend Shared Function W(ByVal table As DataTable) As DataRowCollection
-        Return table.Rows
-    End Function
-End Class
-
-''' <summary>DataRowCollection.Count.</summary>
-Friend NotInheritable Class KZA
-    Friend Shared Function A(ByVal rows As DataRowCollection) As Integer
-        Return rows.Count
-    End Function
-End Class
-
-''' <summary>DataRowCollection.Item.</summary>
-Friend NotInheritable Class WZA
-    Friend Shared Function A(ByVal rows As DataRowCollection, ByVal index As Integer) As DataRow
-        Return rows(index)
-    End Function
-End Class
-
-''' <summary>DataRow.Item.</summary>
-Friend NotInheritable Class VZA
-    Friend Shared Function A(ByVal row As DataRow, ByVal column As String) As Object
-        Return row(column)
-    End Function
-End Class
-
-''' <summary>Sets DataRow.Item.</summary>
-Friend NotInheritable Class CZA
-    Friend Shared Sub A(ByVal row As DataRow, ByVal column As String, ByVal value As Object)
-        row(column) = value
-    End Sub
-End Class
-
-''' <summary>InvDBDataset.IngredientsInventory.</summary>
-Friend NotInheritable Class EVA
-    Friend Shared Function A(ByVal data As JuiceGrinder.InvDBDataset) As JuiceGrinder.InvDBDataset.IngredientsInventoryDataTable
-        Return data.IngredientsInventory
-    End Function
-End Class
-
-''' <summary>AM.InvDBDataset1.</summary>
-Friend NotInheritable Class PVA
-    Friend Shared Function A(ByVal form As AM) As JuiceGrinder.InvDBDataset
-        Return form.InvDBDataset1
-    End Function
-End Class
-
-''' <summary>AM.IngredientsInventoryTableAdapter1.</summary>
-Friend NotInheritable Class XVA
-    Friend Shared Function A(ByVal form As AM) As JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
-        Return form.IngredientsInventoryTableAdapter1
-    End Function
-End Class
-
-''' <summary>AM.targetAmount.</summary>
-Friend NotInheritable Class PZA
-    Friend Shared Function A(ByVal form As AM) As TextBox
-        Return form.targetAmount
-    End Function
-End Class
-
 ' The main window's result labels: the ml of each ingredient
-
-''' <summary>AM.rNicMl.</summary>
-Friend NotInheritable Class EOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rNicMl
-    End Function
-End Class
-
-''' <summary>AM.rPGMl.</summary>
-Friend NotInheritable Class HOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rPGMl
-    End Function
-End Class
-
-''' <summary>AM.rVGMl.</summary>
-Friend NotInheritable Class TOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rVGMl
-    End Function
-End Class
-
-''' <summary>AM.rPGAml.</summary>
-Friend NotInheritable Class GOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rPGAml
-    End Function
-End Class
-
-''' <summary>AM.rFlav1ml.</summary>
-Friend NotInheritable Class UOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav1ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav2Ml.</summary>
-Friend NotInheritable Class ROA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav2Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav3Ml.</summary>
-Friend NotInheritable Class BOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav3Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav4Ml.</summary>
-Friend NotInheritable Class DOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav4Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav5Ml.</summary>
-Friend NotInheritable Class KOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav5Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav6Ml.</summary>
-Friend NotInheritable Class YOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav6Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav7Ml.</summary>
-Friend NotInheritable Class JOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav7Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav8Ml.</summary>
-Friend NotInheritable Class FOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav8Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav9Ml.</summary>
-Friend NotInheritable Class IOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav9Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav10Ml.</summary>
-Friend NotInheritable Class NOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav10Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav11Ml.</summary>
-Friend NotInheritable Class LOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav11Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav12Ml.</summary>
-Friend NotInheritable Class OOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav12Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav13Ml.</summary>
-Friend NotInheritable Class ZOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav13Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav14Ml.</summary>
-Friend NotInheritable Class VOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav14Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav15Ml.</summary>
-Friend NotInheritable Class MOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav15Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav16Ml.</summary>
-Friend NotInheritable Class QOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav16Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav17Ml.</summary>
-Friend NotInheritable Class SOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav17Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav18Ml.</summary>
-Friend NotInheritable Class WOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav18Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav19Ml.</summary>
-Friend NotInheritable Class AOA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav19Ml
-    End Function
-End Class
-
-''' <summary>AM.rFlav20Ml.</summary>
-Friend NotInheritable Class COA
-    Friend Shared Function A(ByVal form As AM) As Label
-        Return form.rFlav20Ml
-    End Function
-End Class
 
 ' The stock window IS (V.L.QS): the price per litre of each ingredient
 

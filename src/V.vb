@@ -53,6 +53,13 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The large notes window, which the main window's Show Big Notes opens.</summary>
+        Public ReadOnly Property PQ As PQ
+            Get
+                Return My.Forms.PQ
+            End Get
+        End Property
+
         ''' <summary>The flavour cost table, which the main window shows as a dialog.</summary>
         Public ReadOnly Property KQ As KQ
             Get

@@ -1,6 +1,7 @@
 ' Stand-in for ComponentOwl BetterSplitButton, which can't be had here: a button with a drop-down
-' arrow at its right edge; a click on the arrow opens DropDownMenuStrip below the button, a click on
-' the rest of the button is an ordinary Click.
+' arrow at its right edge. A click on the arrow opens DropDownMenuStrip below the button; a click
+' on the rest of the button is an ordinary Click, after which a button with no DropDownMenuStrip
+' opens its ContextMenuStrip below itself.
 ' Only the members the program uses are here.
 Namespace ComponentOwl.BetterSplitButton
 
@@ -13,8 +14,15 @@ Namespace ComponentOwl.BetterSplitButton
         ''' <summary>The menu that the arrow opens.</summary>
         Public Property DropDownMenuStrip As ContextMenuStrip
 
-        ''' <summary>Whether a click anywhere on the button opens the menu.</summary>
-        Public Property AlwaysDropDown As Boolean
+        ''' <summary>Whether the button takes the focus when clicked.</summary>
+        Public Property AllowFocus As Boolean
+            Get
+                Return GetStyle(ControlStyles.Selectable)
+            End Get
+            Set(value As Boolean)
+                SetStyle(ControlStyles.Selectable, value)
+            End Set
+        End Property
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _onArrow = e.X >= Width - ArrowWidth
@@ -22,12 +30,13 @@ Namespace ComponentOwl.BetterSplitButton
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)
-            If (_onArrow OrElse AlwaysDropDown) AndAlso DropDownMenuStrip IsNot Nothing Then
+            If _onArrow AndAlso DropDownMenuStrip IsNot Nothing Then
                 _onArrow = False
                 DropDownMenuStrip.Show(Me, New Point(0, Height))
                 Return
             End If
             MyBase.OnClick(e)
+            If DropDownMenuStrip Is Nothing Then ContextMenuStrip?.Show(Me, New Point(0, Height))
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
