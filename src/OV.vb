@@ -102,4 +102,9 @@ Friend Module OV
         End Try
     End Function
 
+    ''' <summary>Whether the user the program runs as is an administrator of this computer.</summary>
+    Friend Function B() As Object
+        Return My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator)
+    End Function
+
 End Module

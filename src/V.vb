@@ -95,6 +95,27 @@ Friend NotInheritable Class V
             End Get
         End Property
 
+        ''' <summary>The flavour cost table, which the main window shows as a dialog.</summary>
+        Public ReadOnly Property KQ As KQ
+            Get
+                Return My.Forms.KQ
+            End Get
+        End Property
+
+        ''' <summary>The batch production sheet, whose batch size the batch cost window reads.</summary>
+        Public ReadOnly Property WS As Y
+            Get
+                Return My.Forms.Y
+            End Get
+        End Property
+
+        ''' <summary>The stock window, whose price per litre of each ingredient the batch cost window reads.</summary>
+        Public ReadOnly Property QS As [IS]
+            Get
+                Return My.Forms.IS
+            End Get
+        End Property
+
         ''' <summary>The help notice, shown at the first run.</summary>
         Public ReadOnly Property NM As PM
             Get
