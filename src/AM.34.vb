@@ -329,7 +329,7 @@ Partial Public NotInheritable Class AM
         Global.A.RLW.W(Me, Global.A.XV.W(145500))
     End Sub
 
-    Private Sub ShowOptions_Click(sender As Object, e As EventArgs) Handles ProgramOptionsToolStripMenuItem.Click
+    Private Sub ShowOptions_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
         ' myResult is never read, so the outcome of ZLA.A has no effect on what this handler
         ' does.
         Dim myResult As DialogResult = Global.A.ZLA.A(Global.A.V.L.US, Me)
