@@ -655,7 +655,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Shows the visible columns in the grid, in their order.</summary>
         Friend Overrides Sub LayoutChanged()
             If _grid Is Nothing Then Return
-            Dim fields As PropertyDescriptorCollection = If(_grid.DataSource Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(_grid.DataSource))
+            Dim fields As PropertyDescriptorCollection = _grid.Fields()
             _grid.Table.Columns.Clear()
             For Each c As DxGridColumn In VisibleColumns()
                 Dim field As PropertyDescriptor = If(fields Is Nothing, Nothing, fields.Find(c.FieldName, False))
@@ -688,24 +688,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Shows only the rows that hold the text in a visible column; no text shows all.</summary>
         Friend Sub ApplyFindFilter(text As String)
             If _grid Is Nothing Then Return
-            Dim view As IBindingListView = TryCast(If(TryCast(_grid.DataSource, DataTable)?.DefaultView, _grid.DataSource), IBindingListView)
+            Dim view As IBindingListView = TryCast(Manager()?.List, IBindingListView)
             If view Is Nothing Then Return
-            Dim fields As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(_grid.DataSource)
+            Dim fields As PropertyDescriptorCollection = _grid.Fields()
             Dim pattern As String = New String(text.SelectMany(Function(ch) If("[]*%".Contains(ch), "[" & ch & "]", If(ch = "'"c, "''", ch.ToString()))).ToArray())
             Dim terms = VisibleColumns().Where(Function(c) fields.Find(c.FieldName, False) IsNot Nothing).
                 Select(Function(c) "CONVERT([" & c.FieldName.Replace("]", "\]") & "], 'System.String') LIKE '%" & pattern & "%'")
-            If text = "" OrElse Not terms.Any() Then
-                view.RemoveFilter()
-            Else
-                view.Filter = String.Join(" OR ", terms)
-            End If
+            SetFindFilter(view, If(text = "" OrElse Not terms.Any(), "", String.Join(" OR ", terms)))
         End Sub
 
         Friend Function Manager() As CurrencyManager
             If _grid Is Nothing OrElse _grid.DataSource Is Nothing Then Return Nothing
             Dim provider As ICurrencyManagerProvider = TryCast(_grid.DataSource, ICurrencyManagerProvider)
             If provider IsNot Nothing Then Return provider.CurrencyManager
-            Return DirectCast(_grid.BindingContext(_grid.DataSource), CurrencyManager)
+            Return DirectCast(_grid.BindingContext(_grid.DataSource, _grid.DataMember), CurrencyManager)
         End Function
 
         Private Function List() As IList

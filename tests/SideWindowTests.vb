@@ -151,4 +151,26 @@ Public Class SideWindowTests
             Assert.Equal({"Vanilla", "Mango", "Apple"}, Column(f.lstFlavors, 0).Take(3))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub InventoryPickListKeepsItsFixedRowsAndNeedsARow()
+        Using f As New UA()
+            ' Opening fills the list from the database the main window names, which can't be made
+            ' here (and the inventory's SQL is in the encoded tables).
+            Assert.IsType(Of InvalidOperationException)(OpeningFailure(f))
+            Assert.Equal("Error. Cannot insert record without selecting a record to start from first",
+                         MessageBoxWatcher.TextShownBy(Sub() f.btnInsert.PerformClick()))
+            For Each name In {"Lemon", "Tartaric Acid Powder 25kg", "Lime"}
+                Dim row = f.InvDBDataset1.IngredientsInventory.NewRow()
+                row("IngredientName") = name
+                row("AmountAvailable") = 1
+                row("LastUsedOn") = ""
+                f.InvDBDataset1.IngredientsInventory.Rows.Add(row)
+            Next
+            f.SearchControl1.Text = "lem"
+            Assert.Equal({"Lemon", "Tartaric Acid Powder 25kg"}, {0, 1}.Select(Function(h) f.GridView1.GetRowCellDisplayText(h, "IngredientName")))
+            Assert.Equal(-1, f.GridView1.GetDataSourceRowIndex(2))
+            Assert.Equal(1, f.GridView1.GetDataSourceRowIndex(1))
+        End Using
+    End Sub
 End Class

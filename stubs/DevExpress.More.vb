@@ -1,0 +1,240 @@
+' More of the stand-in for DevExpress WinForms (DevExpress.vb): the members that the inventory
+' pick-list (UA), the sales records (AA) and the inventory (InventoryForm) call beyond the Batches
+' window's.
+' - A grid's DataSource may be a DataSet with the table named by DataMember.
+' - The view's CustomRowFilter event is asked about each row of the bound list whenever the find
+'   box filters the rows, and can show or hide a row whatever the find text says. The rows it
+'   overrules are named in the list's filter by their unique column (the table's primary key or a
+'   column that is unique), which the stand-in needs for it.
+' - A row handle stays the row's place in the rows shown; GetDataSourceRowIndex gives the row's
+'   place in its table.
+' - The grid's clicks, double-clicks, key and mouse events reach the grid and its view, as in
+'   DevExpress, where the grid is one control.
+Imports System.Collections
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Globalization
+Imports System.Linq
+Imports DxGridColumn = DevExpress.XtraGrid.Columns.GridColumn
+
+Namespace DevExpress.XtraGrid
+
+    Partial Public Class GridControl
+
+        Private _dataMember As String = ""
+        Private _eventsJoined As Boolean
+
+        ''' <summary>The table of a DataSet data source that the grid shows.</summary>
+        Public Property DataMember As String
+            Get
+                Return _dataMember
+            End Get
+            Set(value As String)
+                _dataMember = If(value, "")
+                Table.DataMember = _dataMember
+                MainView?.LayoutChanged()
+            End Set
+        End Property
+
+        ''' <summary>The fields of the rows the grid shows, or Nothing while it has no data source.</summary>
+        Friend Function Fields() As PropertyDescriptorCollection
+            If DataSource Is Nothing Then Return Nothing
+            If _dataMember = "" Then Return ListBindingHelper.GetListItemProperties(DataSource)
+            Return ListBindingHelper.GetListItemProperties(ListBindingHelper.GetList(DataSource, _dataMember))
+        End Function
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If _eventsJoined Then Return
+            _eventsJoined = True
+            AddHandler Table.Click, Sub(sender, args) OnClick(args)
+            AddHandler Table.DoubleClick,
+                Sub(sender, args)
+                    OnDoubleClick(args)
+                    TryCast(MainView, Views.Grid.GridView)?.OnDoubleClick(args)
+                End Sub
+            AddHandler Table.KeyUp, Sub(sender, args) OnKeyUp(args)
+            AddHandler Table.MouseUp,
+                Sub(sender, args)
+                    OnMouseUp(args)
+                    TryCast(MainView, Views.Grid.GridView)?.OnMouseUp(args)
+                End Sub
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    ''' <summary>
+    ''' Asks whether one row of the view's DataSource (its index ListSourceRow) is shown. Setting
+    ''' Handled makes Visible the answer, whatever the find text says.
+    ''' </summary>
+    Public Class RowFilterEventArgs
+        Inherits EventArgs
+
+        Public Sub New(listSourceRow As Integer, visible As Boolean)
+            Me.ListSourceRow = listSourceRow
+            Me.Visible = visible
+        End Sub
+
+        Public ReadOnly Property ListSourceRow As Integer
+        Public Property Visible As Boolean
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub RowFilterEventHandler(sender As Object, e As RowFilterEventArgs)
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Enum DrawFocusRectStyle
+        [Default]
+        None
+        CellFocus
+        RowFocus
+        RowFullFocus
+    End Enum
+
+    Public Class GridOptionsMenu
+        Public Property EnableColumnMenu As Boolean = True
+    End Class
+
+    Partial Public Class GridOptionsView
+        ''' <summary>The stand-in has no row for filtering by column; the find box filters.</summary>
+        Public Property ShowAutoFilterRow As Boolean
+    End Class
+
+    Partial Public Class GridView
+
+        Public ReadOnly Property OptionsMenu As New GridOptionsMenu()
+        Public Property FocusRectStyle As DrawFocusRectStyle
+
+        ''' <summary>Raised for each row of the bound list as the find box filters the rows.</summary>
+        Public Event CustomRowFilter As Base.RowFilterEventHandler
+        Public Event DoubleClick As EventHandler
+        Public Event MouseUp As MouseEventHandler
+
+        ''' <summary>The list the grid shows: for a table, a DataView of it.</summary>
+        Public ReadOnly Property DataSource As Object
+            Get
+                Return Manager()?.List
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The rows selected: with MultiSelect, the rows holding a selected cell; otherwise the
+        ''' focused row, if there is one.
+        ''' </summary>
+        Public ReadOnly Property SelectedRowsCount As Integer
+            Get
+                If _grid Is Nothing Then Return 0
+                If OptionsSelection.MultiSelect Then
+                    Return _grid.Table.SelectedCells.Cast(Of DataGridViewCell)().Select(Function(c) c.RowIndex).Distinct().Count()
+                End If
+                Return If(FocusedRowHandle >= 0, 1, 0)
+            End Get
+        End Property
+
+        ''' <summary>The row's index in its table (its place in the unfiltered list), or -1 for no row.</summary>
+        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
+            Dim row As DataRowView = RowOf(rowHandle)
+            If row Is Nothing Then Return -1
+            Return row.Row.Table.Rows.IndexOf(row.Row)
+        End Function
+
+        ''' <summary>The text the row's field shows, in its column's format; "" for no row or field.</summary>
+        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
+            Dim row As DataRowView = RowOf(rowHandle)
+            If row Is Nothing OrElse Not row.Row.Table.Columns.Contains(fieldName) Then Return ""
+            Dim column As DxGridColumn = Columns.FirstOrDefault(Function(c) c.FieldName = fieldName)
+            If column IsNot Nothing Then Return column.DisplayFormat.Format(row(fieldName))
+            Return Convert.ToString(row(fieldName), CultureInfo.CurrentCulture)
+        End Function
+
+        Friend Sub OnDoubleClick(e As EventArgs)
+            RaiseEvent DoubleClick(Me, e)
+        End Sub
+
+        Friend Sub OnMouseUp(e As MouseEventArgs)
+            RaiseEvent MouseUp(Me, e)
+        End Sub
+
+        ''' <summary>
+        ''' Filters the list by the find box's expression ("" for all rows), then lets
+        ''' CustomRowFilter show or hide each row.
+        ''' </summary>
+        Friend Sub SetFindFilter(view As IBindingListView, expression As String)
+            If CustomRowFilterEvent Is Nothing Then
+                If expression = "" Then view.RemoveFilter() Else view.Filter = expression
+                Return
+            End If
+            Dim passing As New HashSet(Of DataRow)
+            If expression <> "" Then view.Filter = expression
+            For Each shown As Object In DirectCast(view, IList)
+                passing.Add(DirectCast(shown, DataRowView).Row)
+            Next
+            view.RemoveFilter()
+            Dim rows As IList = view
+            Dim overruled As New List(Of DataRow)
+            For i As Integer = 0 To rows.Count - 1
+                Dim row As DataRow = DirectCast(rows(i), DataRowView).Row
+                Dim e As New Base.RowFilterEventArgs(i, passing.Contains(row))
+                RaiseEvent CustomRowFilter(Me, e)
+                If e.Handled AndAlso e.Visible <> passing.Contains(row) Then overruled.Add(row)
+            Next
+            If overruled.Count = 0 Then
+                If expression <> "" Then view.Filter = expression
+                Return
+            End If
+            Dim table As DataTable = overruled(0).Table
+            Dim key As DataColumn = If(table.PrimaryKey.Length = 1, table.PrimaryKey(0), table.Columns.Cast(Of DataColumn)().FirstOrDefault(Function(c) c.Unique))
+            If key Is Nothing Then Throw New NotSupportedException("CustomRowFilter overrules rows of a table with no unique column: " & table.TableName)
+            Dim name As String = "[" & key.ColumnName.Replace("]", "\]") & "]"
+            Dim shownRows As String = String.Join(", ", overruled.Where(Function(r) Not passing.Contains(r)).Select(Function(r) Literal(r(key))))
+            Dim hiddenRows As String = String.Join(", ", overruled.Where(Function(r) passing.Contains(r)).Select(Function(r) Literal(r(key))))
+            Dim filter As String = If(expression = "", "true", "(" & expression & ")")
+            If hiddenRows <> "" Then filter = "(" & filter & " AND NOT " & name & " IN (" & hiddenRows & "))"
+            If shownRows <> "" Then filter = filter & " OR " & name & " IN (" & shownRows & ")"
+            view.Filter = filter
+        End Sub
+
+        ''' <summary>A value as a filter expression writes it.</summary>
+        Private Shared Function Literal(value As Object) As String
+            If TypeOf value Is String Then Return "'" & CStr(value).Replace("'", "''") & "'"
+            If TypeOf value Is Date Then Return "#" & CDate(value).ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
+            Return Convert.ToString(value, CultureInfo.InvariantCulture)
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    Public Enum ShowDefaultButtonsMode
+        [Default]
+        Always
+        AutoShowClear
+        AutoChangeSearchToClear
+    End Enum
+
+    Partial Public Class ClearButton
+        Public Sub New()
+            MyBase.New(Controls.ButtonPredefines.Clear)
+        End Sub
+    End Class
+
+    Partial Public Class SearchButton
+        Public Sub New()
+            MyBase.New(Controls.ButtonPredefines.Search)
+        End Sub
+    End Class
+
+    Partial Public Class RepositoryItemSearchControl
+        ''' <summary>Milliseconds between typing and finding; the stand-in finds at once.</summary>
+        Public Property FindDelay As Integer = 1000
+        Public Property ShowDefaultButtonsMode As ShowDefaultButtonsMode
+    End Class
+
+End Namespace
