@@ -51,7 +51,7 @@ Public NotInheritable Class FW
             If LabelWriterCmb.Items.Count > 0 Then LabelWriterCmb.SelectedIndex = 0
 
         Catch ex As Exception
-            Tools.LogError("Error setting up the label printers", ex)
+            Utilities.LogError("Error setting up the label printers", ex)
             Dim Response As MsgBoxResult = MsgBox("There is a problem seting up your printer software " & vbNewLine & vbNewLine _
                 & ex.Message, MsgBoxStyle.Exclamation)
             ' setupPrinters runs from Load, so an error here closes the form before it is shown.
@@ -90,44 +90,43 @@ Public NotInheritable Class FW
         End If
 
         ' Groups fill lines in order: recorder, PGVG, date, then custom text. A later group
-        ' overwrites an earlier one that picked the same line. Line1–Line4 are fields that are
-        ' never reset, so a line whose group is set to None keeps its value from the previous
-        ' print.
-        If RecLine1.Checked = True Then Line1 = My.Forms.MainForm.RecorderText.Text
-        If RecLine2.Checked = True Then Line2 = My.Forms.MainForm.RecorderText.Text
-        If RecLine3.Checked = True Then Line3 = My.Forms.MainForm.RecorderText.Text
-        If RecLine4.Checked = True Then Line4 = My.Forms.MainForm.RecorderText.Text
+        ' overwrites an earlier one that picked the same line; a line no group picks is empty.
+        Line1 = "" : Line2 = "" : Line3 = "" : Line4 = ""
+        If RecLine1.Checked = True Then Line1 = My.Forms.AM.txtRecName.Text
+        If RecLine2.Checked = True Then Line2 = My.Forms.AM.txtRecName.Text
+        If RecLine3.Checked = True Then Line3 = My.Forms.AM.txtRecName.Text
+        If RecLine4.Checked = True Then Line4 = My.Forms.AM.txtRecName.Text
 
         '--------------------------
         If PGVGLine1.Checked = True Then
             If PGVGAddLabel.Checked = True Then
-                ' With PText "12", GText "3", VText "4" and GText2 "5", this gives "12 PG, 3 VG, 4
+                ' With target PG "12", VG "3", nicotine "4" and amount "5", this gives "12 PG, 3 VG, 4
                 ' / 5 ". Without Add, the line is "12/3 - 4 / 5 ". The trailing space is removed
                 ' by Trim before printing.
-                Line1 = My.Forms.MainForm.PText.Text & " PG, " & My.Forms.MainForm.GText.Text & " VG, " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line1 = My.Forms.AM.targetPctPG.Text & " PG, " & My.Forms.AM.targetPctVG.Text & " VG, " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             Else
-                Line1 = My.Forms.MainForm.PText.Text & "/" & My.Forms.MainForm.GText.Text & " - " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line1 = My.Forms.AM.targetPctPG.Text & "/" & My.Forms.AM.targetPctVG.Text & " - " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             End If
         End If
         If PGVGLine2.Checked = True Then
             If PGVGAddLabel.Checked = True Then
-                Line2 = My.Forms.MainForm.PText.Text & " PG, " & My.Forms.MainForm.GText.Text & " VG, " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line2 = My.Forms.AM.targetPctPG.Text & " PG, " & My.Forms.AM.targetPctVG.Text & " VG, " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             Else
-                Line2 = My.Forms.MainForm.PText.Text & "/" & My.Forms.MainForm.GText.Text & " - " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line2 = My.Forms.AM.targetPctPG.Text & "/" & My.Forms.AM.targetPctVG.Text & " - " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             End If
         End If
         If PGVGLine3.Checked = True Then
             If PGVGAddLabel.Checked = True Then
-                Line3 = My.Forms.MainForm.PText.Text & " PG, " & My.Forms.MainForm.GText.Text & " VG, " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line3 = My.Forms.AM.targetPctPG.Text & " PG, " & My.Forms.AM.targetPctVG.Text & " VG, " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             Else
-                Line3 = My.Forms.MainForm.PText.Text & "/" & My.Forms.MainForm.GText.Text & " - " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line3 = My.Forms.AM.targetPctPG.Text & "/" & My.Forms.AM.targetPctVG.Text & " - " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             End If
         End If
         If PGVGLine4.Checked = True Then
             If PGVGAddLabel.Checked = True Then
-                Line4 = My.Forms.MainForm.PText.Text & " PG, " & My.Forms.MainForm.GText.Text & " VG, " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line4 = My.Forms.AM.targetPctPG.Text & " PG, " & My.Forms.AM.targetPctVG.Text & " VG, " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             Else
-                Line4 = My.Forms.MainForm.PText.Text & "/" & My.Forms.MainForm.GText.Text & " - " & My.Forms.MainForm.VText.Text & " / " & My.Forms.MainForm.GText2.Text & " "
+                Line4 = My.Forms.AM.targetPctPG.Text & "/" & My.Forms.AM.targetPctVG.Text & " - " & My.Forms.AM.targetNicMg.Text & " / " & My.Forms.AM.targetAmount.Text & " "
             End If
         End If
 
@@ -207,10 +206,15 @@ Public NotInheritable Class FW
 
             Dim Response As MsgBoxResult = MsgBox("Labels Printed Sucessfully", MsgBoxStyle.Information)
         Catch ex As Exception
-            Tools.LogError("Error printing labels", ex)
+            Utilities.LogError("Error printing labels", ex)
             Dim Response As MsgBoxResult = MsgBox("Error printing your labels - Check labels printer is turned on and try again " & vbNewLine & vbNewLine _
                                                                   & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+    End Sub
+
+    ''' <summary>Selects the first label printer of the list, as setupPrinters does, when there is one.</summary>
+    Sub firstPrinter()
+        If LabelWriterCmb.Items.Count > 0 Then LabelWriterCmb.SelectedIndex = 0
     End Sub
 
     Sub CheckMultiAdd()
@@ -229,11 +233,11 @@ Public NotInheritable Class FW
 
         Next
 
-        ' If the template has any object named Text1 to Text4, multiAdd is set. That blocks
-        ' PrintLabelBtn until a different template is opened.
-        If txtL1 = True Or txtL2 = True Or txtL3 = True Or txtL4 = True Then
+        ' The print fills the objects Text1 to Text4: a template that lacks one of them sets
+        ' multiAdd, which blocks PrintLabelBtn until a different template is opened.
+        If txtL1 = False Or txtL2 = False Or txtL3 = False Or txtL4 = False Then
             multiAdd = True
-            Tools.LogMessage("Label template has multiple addresses")
+            Helpers.LogInfo("Label template has multiple addresses")
             Dim Response As MsgBoxResult = MsgBox("Have Multiple Addresses, check Administrator. Labels Will NOT print", MsgBoxStyle.Exclamation)
         End If
     End Sub
@@ -244,8 +248,8 @@ Public NotInheritable Class FW
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Tools.TechMail("Need label asistance", Me, "Label Writer")
-        Tools.ShowAsWindow(New Rectangle(50, 250, 1000, 600))
+        Utilities.ShowHelp("Need label asistance", Me, "Label Writer")
+        Cursor.Clip = New Rectangle(50, 250, 1000, 600)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
@@ -261,7 +265,7 @@ Public NotInheritable Class FW
                 Try
                     Dim proc As Process = Process.Start("disiseasesinas", """" & FileNameEdit.Text & """")
                 Catch ex As Exception
-                    Tools.LogMessage("Could not open the label template viewer")
+                    Helpers.LogInfo("Could not open the label template viewer")
                     Dim Response As MsgBoxResult = MsgBox("Sorry there is no template pdf for your name. Contact Administrator" & vbNewLine & vbNewLine _
                       & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
@@ -269,7 +273,7 @@ Public NotInheritable Class FW
                 Try
                     Dim proc As Process = Process.Start("DIDyn", """" & FileNameEdit.Text & """")
                 Catch ex As Exception
-                    Tools.LogMessage("Could not open the label template viewer")
+                    Helpers.LogInfo("Could not open the label template viewer")
                     Dim Response As MsgBoxResult = MsgBox("Sorry there is no template pdf for your name. Contact Administrator" & vbNewLine & vbNewLine _
                       & ex.Message, MsgBoxStyle.Exclamation)
                 End Try

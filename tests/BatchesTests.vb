@@ -120,7 +120,7 @@ Public Class BatchesTests
     ''' Runs an action, answering what it shows: a message box with Yes where it has one, else it is
     ''' closed; the file dialog with the file name. Returns the texts of the message boxes.
     ''' </summary>
-    Private Shared Function Answer(action As Action, Optional dialog As FileDialog = Nothing, Optional fileName As String = Nothing) As List(Of String)
+    Friend Shared Function Answer(action As Action, Optional dialog As FileDialog = Nothing, Optional fileName As String = Nothing) As List(Of String)
         Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         MessageBoxWatcher.QuietProgramThreadHandler()
         Dim shown As New List(Of String)

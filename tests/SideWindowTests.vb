@@ -173,4 +173,31 @@ Public Class SideWindowTests
             Assert.Equal(1, f.GridView1.GetDataSourceRowIndex(1))
         End Using
     End Sub
+    ' A DYMO label file with a text object for each name.
+    Private Shared Function LabelFile(ParamArray names As String()) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "fw-" & Guid.NewGuid().ToString("N") & ".label")
+        IO.File.WriteAllText(path, "<DieCutLabel Version=""8.0"">" & String.Concat(names.Select(Function(n) "<ObjectInfo><TextObject><Name>" & n & "</Name><StyledText><Element><String>?</String></Element></StyledText></TextObject><Bounds X=""0"" /></ObjectInfo>")) & "</DieCutLabel>")
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub LabelWriterFillsTheFourLinesOfTheLabel()
+        Using f As New FW()
+            f.Show()
+            ' The label printers are the DYMO LabelWriters installed here: none.
+            Assert.Equal(0, f.LabelWriterCmb.Items.Count)
+            Assert.Equal("Where template?", MessageBoxWatcher.TextShownBy(Sub() f.PrintLabelBtn.PerformClick()))
+            Dim shown = BatchesTests.Answer(Sub() f.Button7.PerformClick(), f.OpenFileDialog1, LabelFile("Text1", "Address"))
+            Assert.Equal("Have Multiple Addresses, check Administrator. Labels Will NOT print", shown.Single())
+            BatchesTests.Answer(Sub() f.Button7.PerformClick(), f.OpenFileDialog1, LabelFile("Text1", "Text2", "Text3", "Text4"))
+            ' The recipe name and PG/VG lines read the main window, which can't be made here.
+            f.RecLineNone.Checked = True
+            f.PGVGLineNone.Checked = True
+            f.TextLine1.Checked = True
+            f.TextLineText.Text = "  Batch 7 "
+            Assert.Equal("Labels Printed Sucessfully", MessageBoxWatcher.TextShownBy(Sub() f.PrintLabelBtn.PerformClick()))
+            Dim label = CType(GetType(FW).GetField("mLabel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DYMO.Label.Framework.ILabel)
+            Assert.Equal({"Batch 7", "", CStr(Today), ""}, label.GetObjectNames().Select(Function(n) label.GetObjectText(n)))
+        End Using
+    End Sub
 End Class
