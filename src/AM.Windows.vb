@@ -86,4 +86,9 @@ Partial Public NotInheritable Class AM
         My.Forms.Dialog_InventoryItemPicker.ShowDialog(Me)
     End Sub
 
+    ''' <summary>Opens the label writer.</summary>
+    Private Sub PrintDymoBottleLabelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintDymoBottleLabelToolStripMenuItem.Click
+        My.Forms.FW.ShowDialog(Me)
+    End Sub
+
 End Class
