@@ -25,7 +25,7 @@ Partial Class AA
         Me.components = New System.ComponentModel.Container()
         Dim GridLevelNode1 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AA))
-        Me.Separator1 = New FM()
+        Me.Separator1 = New LineSeparator()
         Me.SearchControl1 = New DevExpress.XtraEditors.SearchControl()
         Me.grid = New DevExpress.XtraGrid.GridControl()
         Me.JlSales1 = New JuiceGrinder.JLSalesSet()
@@ -164,7 +164,7 @@ Partial Class AA
         '
         'colFlavorName
         '
-        Me.colFlavorName.FieldName = "flavor"
+        Me.colFlavorName.FieldName = "Flavor_Name"
         Me.colFlavorName.Name = "colFlavorName"
         Me.colFlavorName.Visible = True
         Me.colFlavorName.VisibleIndex = 0
@@ -172,7 +172,7 @@ Partial Class AA
         '
         'colNicLevel
         '
-        Me.colNicLevel.FieldName = "nic level"
+        Me.colNicLevel.FieldName = "Nic_Level"
         Me.colNicLevel.Name = "colNicLevel"
         Me.colNicLevel.Visible = True
         Me.colNicLevel.VisibleIndex = 1
@@ -180,7 +180,7 @@ Partial Class AA
         '
         'colBatchNumber
         '
-        Me.colBatchNumber.FieldName = "BatchNumber"
+        Me.colBatchNumber.FieldName = "Batch_Number"
         Me.colBatchNumber.Name = "colBatchNumber"
         Me.colBatchNumber.Visible = True
         Me.colBatchNumber.VisibleIndex = 2
@@ -189,10 +189,10 @@ Partial Class AA
         'GridColumn1
         '
         Me.GridColumn1.ColumnEdit = Me.RepositoryItemDateEdit1
-        Me.GridColumn1.DisplayFormat.FormatString = "Date"
+        Me.GridColumn1.DisplayFormat.FormatString = "d"
         Me.GridColumn1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.GridColumn1.FieldName = "soldtimedate"
-        Me.GridColumn1.GroupFormat.FormatString = "Date"
+        Me.GridColumn1.FieldName = "_Date_Time"
+        Me.GridColumn1.GroupFormat.FormatString = "d"
         Me.GridColumn1.GroupFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsFilter.AllowFilterModeChanging = DevExpress.Utils.DefaultBoolean.[True]
@@ -212,7 +212,7 @@ Partial Class AA
         '
         'colSoldBy
         '
-        Me.colSoldBy.FieldName = "SoldBy"
+        Me.colSoldBy.FieldName = "Sold_By"
         Me.colSoldBy.Name = "colSoldBy"
         Me.colSoldBy.Visible = True
         Me.colSoldBy.VisibleIndex = 4
@@ -559,7 +559,7 @@ Partial Class AA
 
     End Sub
 
-    Friend WithEvents Separator1 As FM
+    Friend WithEvents Separator1 As LineSeparator
     Friend WithEvents SearchControl1 As DevExpress.XtraEditors.SearchControl
     Friend WithEvents ControlNavigator1 As DevExpress.XtraEditors.ControlNavigator
     Friend WithEvents Label2 As System.Windows.Forms.Label

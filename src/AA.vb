@@ -11,33 +11,35 @@ Imports DevExpress.XtraReports.UserDesigner
 
 ''' <summary>
 ''' Archived sales list bound to JlSales1.JuiceSales. The data comes from JuiceSales.vdb5 under
-''' Common.Globals.DataFolder or OQ.NFA depending on OQ.LFA, and is reloaded on a timer.
+''' Common.Globals.DataFolder or AM.NFA depending on AM.LFA, and is reloaded on a timer.
 ''' </summary>
 Public NotInheritable Class AA
 
     Public ReadOnlyMode As Object = False
     ''' <summary>
     ''' Starts as Nothing, and late-bound Nothing + 1 gives 1, so no initial value is needed. It
-    ''' counts 1000 ms timer ticks. With OQ.JFA = 30, a reload starts about every 30 seconds.
+    ''' counts 1000 ms timer ticks. With AM.JFA = 30, a reload starts about every 30 seconds.
     ''' </summary>
     Public RefreshTicks As Object
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.OQ.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.AM.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
-        ' Only LicenseStatus.Valid passes without a message. Any other status shows a message and
-        ' closes the form.
+        ' Only LicenseStatus.Valid passes without a message. Any other status shows a message,
+        ' closes the form and saves nothing.
         Select Case licenseStatus
             Case LicenseStatus.Valid
-            Case LicenseStatus.InvalidSignature
+            Case LicenseStatus.SignatureInvalid
                 MsgBox(strInvalidLicense, MsgBoxStyle.OkOnly)
                 Me.Close()
+                Exit Sub
             Case Else
                 MsgBox(strTrialMode, MsgBoxStyle.OkOnly)
                 Me.Close()
+                Exit Sub
         End Select
 
         Try
@@ -53,14 +55,15 @@ Public NotInheritable Class AA
 
     Private Sub ArchivedSalesList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Saved on every close and read back at load, so column order, widths and grouping persist
-        ' between sessions.
+        ' between sessions. The Datasets folder is made the first time.
+        My.Computer.FileSystem.CreateDirectory(CStr(Common.Globals.DataFolder & "\Datasets"))
         grid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\Datasets\ArchivedSchema.dat"))
         JuiceSalesTableAdapter.Connection.Close()
     End Sub
 
     Private Sub ArchivedSalesList_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
-        If My.Forms.OQ.SZA Then
-            ' KeyPreview is on, so this sees keys before the focused control. When OQ.SZA is set,
+        If My.Forms.AM.SZA Then
+            ' KeyPreview is on, so this sees keys before the focused control. When AM.SZA is set,
             ' every comma typed anywhere on the form arrives as a point.
             If e.KeyChar = ","c Then e.KeyChar = "."c
         End If
@@ -73,12 +76,12 @@ Public NotInheritable Class AA
         CheckForIllegalCrossThreadCalls = False
         ' Escape runs Button5_Click, which stops the refresh timer before closing.
         Me.CancelButton = Button5
-        ReadOnlyMode = IsArchiveReadOnly()
+        ReadOnlyMode = Common.Globals.ReadOnlyAccess
 
         ' LFA 1 reads the file under Common.Globals.DataFolder, made from the shipped schema the
-        ' first time, and 2 and 3 read the one under OQ.NFA. Any other value skips this check and
+        ' first time, and 2 and 3 read the one under AM.NFA. Any other value skips this check and
         ' the connection setup below.
-        Select Case My.Forms.OQ.LFA
+        Select Case My.Forms.AM.LFA
             Case 1
                 DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceSales.vdb5")
                 If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5")) Then
@@ -87,13 +90,13 @@ Public NotInheritable Class AA
                     Exit Sub
                 End If
             Case 2
-                If Not My.Computer.FileSystem.FileExists(My.Forms.OQ.NFA & "\JuiceSales.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\JuiceSales.vdb5") Then
                     MsgBox(strLevel4Message, vbExclamation + vbOKOnly)
                     Me.Close()
                     Exit Sub
                 End If
             Case 3
-                If Not My.Computer.FileSystem.FileExists(My.Forms.OQ.NFA & "\JuiceSales.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\JuiceSales.vdb5") Then
                     MsgBox(strLevel4Message, vbExclamation + vbOKOnly)
                     Me.Close()
                     Exit Sub
@@ -101,18 +104,18 @@ Public NotInheritable Class AA
         End Select
 
         Try
-            Select Case My.Forms.OQ.LFA
+            Select Case My.Forms.AM.LFA
                 Case 1
                     JuiceSalesTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite")
                     JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                 Case 2
-                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
+                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
                     JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                 Case 3
                     ' Level 3 opens the file NonexclusiveReadOnly and locks the grid and commit
                     ' controls. Unlike the ReadOnlyMode block below, it leaves Button1 and Button2
                     ' enabled.
-                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.OQ.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadOnly"
+                    JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadOnly"
                     JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                     GridView1.OptionsBehavior.AllowAddRows = DefaultBoolean.False
                     GridView1.OptionsBehavior.AllowDeleteRows = DefaultBoolean.False
@@ -130,18 +133,18 @@ Public NotInheritable Class AA
 
         NetworkUpdateTimer.Start()
 
-        ' When OQ.WMA is set, the form is resizable with an 800x600 minimum. Otherwise it is fixed
+        ' When AM.WMA is set, the form is resizable with an 800x600 minimum. Otherwise it is fixed
         ' and sizes to its content.
-        If My.Forms.OQ.WMA Then
+        If My.Forms.AM.WMA Then
             Me.AutoSize = False
             Resizer1.MinimumSize = New Size(800, 600)
             Resizer1.Enabled = True
             Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
             Me.MaximizeBox = True
-            If My.Forms.OQ.FIA Then
+            If My.Forms.AM.FIA Then
                 Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-                OV.OW(Me)
+                Utilities.ApplyDpiScaling(Me)
             End If
         Else
             Me.AutoSize = True
@@ -187,14 +190,14 @@ Public NotInheritable Class AA
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.OQ.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.AM.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
         Select Case licenseStatus
             Case LicenseStatus.Valid
                 ' If MS is already shown, it is brought forward and this form is only hidden.
-                ' Otherwise MS opens modally, owned by OQ. In both cases this form is hidden, not
+                ' Otherwise MS opens modally, owned by AM. In both cases this form is hidden, not
                 ' closed.
                 If My.Forms.MS.Visible Then
                     Me.Hide()
@@ -202,8 +205,8 @@ Public NotInheritable Class AA
                     Exit Sub
                 End If
                 Me.Hide()
-                Dim result As System.Windows.Forms.DialogResult = My.Forms.MS.ShowDialog(My.Forms.OQ)
-            Case LicenseStatus.InvalidSignature
+                Dim result As System.Windows.Forms.DialogResult = My.Forms.MS.ShowDialog(My.Forms.AM)
+            Case LicenseStatus.SignatureInvalid
                 MsgBox(strInvalidLicense, MsgBoxStyle.OkOnly)
                 Me.Close()
             Case Else
@@ -219,11 +222,11 @@ Public NotInheritable Class AA
             ' reports it.
             If ctl.Name = "grid" Then
                 With GridView1
-                    .SetRowCellValue(.FocusedRowHandle, .FocusedColumn, My.Forms.OQ.txtRecipeName.Text)
+                    .SetRowCellValue(.FocusedRowHandle, .FocusedColumn, My.Forms.AM.txtRecName.Text)
                 End With
             End If
         Catch ex As Exception
-            OV.QA("Insert value into the selected cell", ex)
+            Utilities.LogError("Insert value into the selected cell", ex)
             MsgBox("Unable to insert the value into the selected cell.", MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -232,8 +235,8 @@ Public NotInheritable Class AA
         Dim resp As MsgBoxResult = MsgBox("Warning: this has the potential to overwrite the current master database. Do you want to continue", MsgBoxStyle.YesNo)
 
         If resp = vbYes Then
-            If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
-                VistaFolderBrowserDialog1.SelectedPath = My.Forms.OQ.NFA
+            If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                VistaFolderBrowserDialog1.SelectedPath = My.Forms.AM.NFA
             Else
                 VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
             End If
@@ -241,15 +244,15 @@ Public NotInheritable Class AA
             Dim result As System.Windows.Forms.DialogResult = VistaFolderBrowserDialog1.ShowDialog()
             If result = System.Windows.Forms.DialogResult.OK Then
                 Try
-                    If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
+                    If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                         ' Overwrite is True, so a JuiceSales.vdb5 already in the chosen folder is
                         ' replaced with no further prompt.
-                        My.Computer.FileSystem.CopyFile(My.Forms.OQ.NFA & "\JuiceSales.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
+                        My.Computer.FileSystem.CopyFile(My.Forms.AM.NFA & "\JuiceSales.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     Else
                         My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     End If
                 Catch ex As Exception
-                    OV.QA("Backup database", ex)
+                    Utilities.LogError("Backup database", ex)
                     MsgBox("Unable to back up the database" + vbNewLine + ex.Message, MsgBoxStyle.OkOnly)
                 End Try
             End If
@@ -262,14 +265,14 @@ Public NotInheritable Class AA
 
         Try
             Using conOverload As IVistaDBDDA = VistaDBEngine.Connections.OpenDDA()
-                If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
-                    conOverload.PackDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5")
+                If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                    conOverload.PackDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5")
                 Else
                     conOverload.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
                 End If
             End Using
         Catch ex As Exception
-            OV.QA("Pack database", ex)
+            Utilities.LogError("Pack database", ex)
             MsgBox("error" + vbNewLine + ex.Message, MsgBoxStyle.OkOnly)
             Exit Sub
         End Try
@@ -287,14 +290,14 @@ Public NotInheritable Class AA
                     ' against the repaired file.
                     btnSave.Enabled = False
                     BetterSplitButtonReporting.Enabled = False
-                    If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
-                        conOverload.RepairDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5")
+                    If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                        conOverload.RepairDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5")
                     Else
                         conOverload.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
                     End If
                 End Using
             Catch ex As Exception
-                OV.QA("Repair database", ex)
+                Utilities.LogError("Repair database", ex)
                 MsgBox("error" & vbNewLine & ex.Message, MsgBoxStyle.OkOnly)
                 Exit Sub
             End Try
@@ -312,10 +315,10 @@ Public NotInheritable Class AA
         If resp = System.Windows.Forms.DialogResult.OK Then
             xmlfilename = SaveFileDialog2.FileName
             Try
-                If My.Forms.OQ.LFA = 2 Or My.Forms.OQ.LFA = 3 Then
+                If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                     ' An exclusive open cannot succeed while another connection holds the file.
                     ' That error goes to the catch.
-                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(My.Forms.OQ.NFA & "\JuiceSales.vdb5", VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
+                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5", VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 Else
                     schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 End If
@@ -336,7 +339,7 @@ Public NotInheritable Class AA
                 MsgBox("database exported to xml", MsgBoxStyle.OkOnly)
                 Exit Sub
             Catch ex As Exception
-                OV.QA("Export database to XML", ex)
+                Utilities.LogError("Export database to XML", ex)
                 MsgBox("error" + vbNewLine + ex.Message, MsgBoxStyle.OkOnly)
                 Exit Sub
             Finally
@@ -350,7 +353,7 @@ Public NotInheritable Class AA
         End If
     End Sub
 
-    Private Sub SearchControl1_BeforeShowMenu(sender As Object, e As DevExpress.XtraEditors.Controls.BeforeShowMenuEventArgs)
+    Private Sub SearchControl1_BeforeShowMenu(sender As Object, e As DevExpress.XtraEditors.Controls.BeforeShowMenuEventArgs) Handles SearchControl1.BeforeShowMenu
 
     End Sub
 
@@ -359,7 +362,7 @@ Public NotInheritable Class AA
         CType(GridView1.ActiveEditor, DateEdit).Text = CStr(Now)
     End Sub
 
-    Private Sub TimeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TimeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TimeToolStripMenuItem.Click
         Dim ctl As Control = Me.ActiveControl
         Try
             If ctl.Name = "grid" Then
@@ -368,7 +371,7 @@ Public NotInheritable Class AA
                 End With
             End If
         Catch ex As Exception
-            OV.QA("Insert value into the selected cell", ex)
+            Utilities.LogError("Insert value into the selected cell", ex)
             MsgBox("Unable to insert the value into the selected cell.", MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -378,14 +381,14 @@ Public NotInheritable Class AA
         Try
             CType(GridView1.ActiveEditor, DateEdit).Text = Now.ToShortDateString()
         Catch ex As Exception
-            OV.QA("Insert date into the active editor", ex)
+            Utilities.LogError("Insert date into the active editor", ex)
             MsgBox("Unable to insert the date into the active editor.", MsgBoxStyle.OkOnly)
         End Try
     End Sub
 
     Private Sub PrintAsSeenOnScreenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintAsSeenOnScreenToolStripMenuItem.Click
         ' Uses the main window's printer choice. PrintForm prints the form as drawn on screen.
-        PrintForm1.PrinterSettings = My.Forms.OQ.PrintDialog1.PrinterSettings
+        PrintForm1.PrinterSettings = My.Forms.AM.PrintDialog1.PrinterSettings
         PrintForm1.Print()
     End Sub
 
@@ -476,11 +479,11 @@ Public NotInheritable Class AA
             Me.Cursor = Cursors.WaitCursor
             If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 ' LFA 0 or 1 reads SalesList.doc from Common.Globals.DataFolder, and any other value reads it from
-                ' OQ.NFA.
-                If My.Forms.OQ.LFA = 0 Or My.Forms.OQ.LFA = 1 Then
+                ' AM.NFA.
+                If My.Forms.AM.LFA = 0 Or My.Forms.AM.LFA = 1 Then
                     doc = wordApp.Documents.Open(Common.Globals.DataFolder & "\SalesList.doc")
                 Else
-                    doc = wordApp.Documents.Open(My.Forms.OQ.NFA & "\SalesList.doc")
+                    doc = wordApp.Documents.Open(My.Forms.AM.NFA & "\SalesList.doc")
                 End If
                 wordApp.ActivePrinter = dlg.PrinterSettings.PrinterName
                 ' PrintOut is called once per requested copy. Copies = 3 gives three separate
@@ -504,7 +507,7 @@ Public NotInheritable Class AA
     End Sub
 
     Private Sub ExportSalesRecordsToCSVToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportSalesRecordsToCSVToolStripMenuItem.Click
-        Dim resp As System.Windows.Forms.DialogResult = MessageBox.Show("Export the sales records to a CSV file?", My.Application.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim resp As System.Windows.Forms.DialogResult = MessageBox.Show("Export the sales records to a CSV file?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If resp <> System.Windows.Forms.DialogResult.Yes Then
             Exit Sub
         End If
@@ -532,7 +535,7 @@ Public NotInheritable Class AA
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            OV.QA("Export sales records to CSV", ex)
+            Utilities.LogError("Export sales records to CSV", ex)
             MsgBox("Unable to export the sales records" + vbNewLine + ex.Message, MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -555,7 +558,7 @@ Public NotInheritable Class AA
 
     Private Sub NetworkUpdateTimer_Tick(sender As Object, e As EventArgs) Handles NetworkUpdateTimer.Tick
         RefreshTicks = RefreshTicks + 1
-        If RefreshTicks >= My.Forms.OQ.JFA Then
+        If RefreshTicks >= My.Forms.AM.JFA Then
             Me.Cursor = Cursors.WaitCursor
             Try
                 If Not GridView1.IsEditing Then
@@ -569,7 +572,7 @@ Public NotInheritable Class AA
                     RefreshTicks = 0
                 End If
             Catch ex As Exception
-                OV.QA("Network update timer", ex)
+                Utilities.LogError("Network update timer", ex)
                 Me.Cursor = Cursors.Default
             End Try
         End If

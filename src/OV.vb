@@ -53,4 +53,16 @@ Friend Module OV
         End Using
     End Function
 
+    ''' <summary>
+    ''' Whether Microsoft Word is installed (its automation class Word.Application is registered).
+    ''' The sales records window prints its list through Word and enables that button only then.
+    ''' </summary>
+    Friend Function EA() As Boolean
+        Try
+            Return Type.GetTypeFromProgID("Word.Application") IsNot Nothing
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
 End Module

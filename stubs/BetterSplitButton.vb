@@ -50,3 +50,12 @@ Namespace ComponentOwl.BetterSplitButton
     End Class
 
 End Namespace
+
+Namespace ComponentOwl.BetterSplitButton
+
+    Partial Public Class BetterSplitButton
+        ''' <summary>Whether a click checks the button; the stand-in's button has no checked state.</summary>
+        Public Property AllowCheckOnClick As Boolean
+    End Class
+
+End Namespace

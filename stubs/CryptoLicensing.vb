@@ -111,3 +111,14 @@ Namespace LogicNP.CryptoLicensing
     End Class
 
 End Namespace
+
+Namespace LogicNP.CryptoLicensing
+
+    Partial Public Class CryptoLicense
+        ' No licence's signature is verified: none is taken as valid.
+        Public Function ValidateSignature() As Boolean
+            Return False
+        End Function
+    End Class
+
+End Namespace

@@ -238,3 +238,231 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
 
 End Namespace
+
+Namespace DevExpress.XtraGrid
+
+    ''' <summary>A level of a grid's detail tree; the stand-in shows the top level only.</summary>
+    Public Class GridLevelNode
+        Public Property RelationName As String = ""
+        Public ReadOnly Property Nodes As New GridLevelNodeCollection()
+    End Class
+
+    Public Class GridLevelNodeCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridLevelNode)
+
+        Public Sub AddRange(nodes As GridLevelNode())
+            For Each node As GridLevelNode In nodes
+                Add(node)
+            Next
+        End Sub
+    End Class
+
+    Partial Public Class GridControl
+        ''' <summary>The detail levels under the grid's rows.</summary>
+        Public ReadOnly Property LevelTree As New GridLevelNode()
+        ''' <summary>The editors the grid's columns use.</summary>
+        Public ReadOnly Property RepositoryItems As New XtraEditors.Repository.RepositoryItemCollection()
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Columns
+
+    Public Class OptionsColumnFilter
+        Public Property AllowFilterModeChanging As Utils.DefaultBoolean = Utils.DefaultBoolean.Default
+    End Class
+
+    Partial Public Class GridColumn
+        ''' <summary>The editor of the column's cells; the stand-in edits every cell as text.</summary>
+        Public Property ColumnEdit As XtraEditors.Repository.RepositoryItem
+        Public ReadOnly Property OptionsFilter As New OptionsColumnFilter()
+
+        ''' <summary>
+        ''' The header the column shows: its Caption, or without one its field name in words
+        ''' ("Flavor_Name" and "FlavorName" show "Flavor Name").
+        ''' </summary>
+        Friend Function ShownCaption() As String
+            If Caption <> "" Then Return Caption
+            Dim words As New Text.StringBuilder()
+            For i As Integer = 0 To FieldName.Length - 1
+                Dim ch As Char = FieldName(i)
+                If ch = "_"c Then
+                    words.Append(" "c)
+                Else
+                    If Char.IsUpper(ch) AndAlso i > 0 AndAlso Char.IsLower(FieldName(i - 1)) Then words.Append(" "c)
+                    words.Append(ch)
+                End If
+            Next
+            Return String.Join(" ", words.ToString().Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Partial Public Class GridOptionsBehavior
+        Public Property AllowFixedGroups As Utils.DefaultBoolean = Utils.DefaultBoolean.Default
+        Public Property AllowIncrementalSearch As Boolean
+    End Class
+
+    Partial Public Class GridOptionsSelection
+        Public Property ShowCheckBoxSelectorInColumnHeader As Utils.DefaultBoolean = Utils.DefaultBoolean.Default
+        Public Property ShowCheckBoxSelectorInGroupRow As Utils.DefaultBoolean = Utils.DefaultBoolean.Default
+        Public Property ShowCheckBoxSelectorInPrintExport As Utils.DefaultBoolean = Utils.DefaultBoolean.Default
+    End Class
+
+    Partial Public Class GridView
+        ''' <summary>Where the column chooser opens; the stand-in has none.</summary>
+        Public Property CustomizationFormBounds As Rectangle
+
+        ''' <summary>The editor of the cell being edited, or Nothing.</summary>
+        Public ReadOnly Property ActiveEditor As Control
+            Get
+                Return _grid?.Table.EditingControl
+            End Get
+        End Property
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors
+
+    ''' <summary>A date box: a text box holding a date.</summary>
+    Public Class DateEdit
+        Inherits TextEdit
+    End Class
+
+    Partial Public Class SearchControl
+        ''' <summary>Raised as the box's menu is about to open (on a right click).</summary>
+        Public Event BeforeShowMenu As Controls.BeforeShowMenuEventHandler
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            If e.Button = MouseButtons.Right Then RaiseEvent BeforeShowMenu(Me, New Controls.BeforeShowMenuEventArgs(e.Location))
+            MyBase.OnMouseDown(e)
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Controls
+
+    Public Class BeforeShowMenuEventArgs
+        Inherits EventArgs
+
+        Public Sub New(point As Point)
+            Me.Point = point
+        End Sub
+
+        ''' <summary>Where the menu opens, in the box's coordinates.</summary>
+        Public ReadOnly Property Point As Point
+    End Class
+
+    Public Delegate Sub BeforeShowMenuEventHandler(sender As Object, e As BeforeShowMenuEventArgs)
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    ''' <summary>The settings of an editor that a grid's columns share.</summary>
+    Public Class RepositoryItem
+        Inherits Component
+        Implements ISupportInitialize
+
+        Public Property Name As String = ""
+        Public Property AutoHeight As Boolean = True
+        Public ReadOnly Property Buttons As New Controls.EditorButtonCollection()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class RepositoryItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
+
+        Public Sub AddRange(items As RepositoryItem())
+            For Each item As RepositoryItem In items
+                Add(item)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>The input mask of an editor.</summary>
+    Public Class MaskProperties
+        Public Property EditMask As String = ""
+    End Class
+
+    ''' <summary>The settings of a date editor and of its calendar's time part.</summary>
+    Public Class RepositoryItemDateEdit
+        Inherits RepositoryItem
+
+        Public ReadOnly Property Mask As New MaskProperties()
+        Public ReadOnly Property CalendarTimeProperties As New RepositoryItem()
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid
+
+    Partial Public Class GridControl
+        ''' <summary>
+        ''' Writes the view's visible columns of all its rows as comma-separated values, a header row
+        ''' of captions first; a value holding a comma, quote or line break is quoted.
+        ''' </summary>
+        Public Sub ExportToCsv(filePath As String)
+            Dim quoted As Func(Of String, String) =
+                Function(t) If(t.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0, """" & t.Replace("""", """""") & """", t)
+            IO.File.WriteAllLines(GridExport.PathOf(filePath),
+                                  GridExport.Cells(DirectCast(MainView, Views.Grid.GridView)).Select(Function(r) String.Join(",", r.Select(quoted))))
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Partial Public Class GridView
+        ''' <summary>The stand-in doesn't group rows: there is no grouping to clear.</summary>
+        Public Sub ClearGrouping()
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraReports.UI
+
+    Partial Public Class ReportDesignTool
+        ''' <summary>The designer's standard (non-ribbon) window.</summary>
+        Public ReadOnly Property DesignForm As New UserDesigner.XRDesignForm()
+
+        ''' <summary>
+        ''' Opens the standard designer on the report: the designer is a host program, so this
+        ''' raises DesignPanelLoaded with the report and shows nothing.
+        ''' </summary>
+        Public Sub ShowDesigner()
+            DesignForm.DesignMdiController.OnDesignPanelLoaded(New UserDesigner.XRDesignPanel(Report))
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraReports.UserDesigner
+
+    Public Class XRDesignForm
+        Public ReadOnly Property DesignMdiController As New XRDesignMdiController()
+    End Class
+
+    Partial Public Class XRDesignMdiController
+        ''' <summary>Raised as a report is loaded into a panel of the designer.</summary>
+        Public Event DesignPanelLoaded As DesignerLoadedEventHandler
+
+        Friend Sub OnDesignPanelLoaded(panel As XRDesignPanel)
+            RaiseEvent DesignPanelLoaded(panel, New DesignerLoadedEventArgs())
+        End Sub
+    End Class
+
+End Namespace

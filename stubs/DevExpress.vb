@@ -187,7 +187,7 @@ Namespace DevExpress.XtraGrid
         Friend Shared Function Cells(view As Views.Grid.GridView) As List(Of String())
             Dim columns As List(Of DxGridColumn) = view.VisibleColumns()
             Dim result As New List(Of String())
-            result.Add(columns.Select(Function(c) c.Caption).ToArray())
+            result.Add(columns.Select(Function(c) c.ShownCaption()).ToArray())
             For row As Integer = 0 To view.RowCount - 1
                 Dim handle As Integer = row
                 result.Add(columns.Select(Function(c) c.DisplayFormat.Format(view.GetRowCellValue(handle, c))).ToArray())
@@ -212,7 +212,7 @@ Namespace DevExpress.XtraGrid
                 w.WriteStartElement("ss", "Table", ss)
                 w.WriteStartElement("ss", "Row", ss)
                 For Each c As DxGridColumn In columns
-                    WriteCell(w, "String", c.Caption)
+                    WriteCell(w, "String", c.ShownCaption())
                 Next
                 w.WriteEndElement()
                 For row As Integer = 0 To view.RowCount - 1
@@ -666,7 +666,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     shown = New DataGridViewTextBoxColumn()
                 End If
                 shown.DataPropertyName = c.FieldName
-                shown.HeaderText = c.Caption
+                shown.HeaderText = c.ShownCaption()
                 shown.Width = Math.Max(c.Width, 5)
                 shown.Tag = c
                 If c.DisplayFormat.FormatType <> Utils.FormatType.None Then shown.DefaultCellStyle.Format = c.DisplayFormat.FormatString

@@ -1,0 +1,90 @@
+Imports System.IO
+Imports A
+Imports JuiceGrinder
+Imports JuiceGrinder.JLSalesSetTableAdapters
+
+''' <summary>
+''' The sales records window AA on a JuiceSales.vdb5 made in a temporary data folder. Opening reads
+''' the main window's database mode, which can't be had here, so the test fills the grid from the
+''' file as opening does in the local mode.
+''' </summary>
+Public Class SalesTests
+    Implements IDisposable
+
+    Private ReadOnly _folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+    Private ReadOnly _window As New AA()
+
+    Public Sub New()
+        Directory.CreateDirectory(_folder)
+        Global.A.Common.Globals.DataFolder = _folder
+        DatabaseSchema.CreateIfMissing(_folder & "JuiceSales.vdb5")
+        Dim sales As New JuiceSalesTableAdapter()
+        sales.Connection.ConnectionString = "Data Source=" & _folder & "JuiceSales.vdb5"
+        Dim data As New JLSalesSet()
+        data.JuiceSales.AddJuiceSalesRow("Apple, green", "6", "B-7", #3/4/2024#, "Ann")
+        data.JuiceSales.AddJuiceSalesRow("Mango", "3", "B-8", #3/5/2024#, "Bob")
+        sales.Update(data.JuiceSales)
+
+        MessageBoxWatcher.QuietProgramThreadHandler()
+        Dim failure As Exception = Nothing
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            _window.Show()
+        Catch ex As Exception
+            failure = ex
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.IsType(Of InvalidOperationException)(failure)
+        _window.JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & _folder & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
+        _window.JuiceSalesTableAdapter.Fill(_window.JlSales1.JuiceSales)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _window.Dispose()
+        Directory.Delete(_folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub TheGridShowsTheSalesAndClosingSavesItsLayout()
+        Assert.Equal({"Apple, green", "Mango"}, {0, 1}.Select(Function(h) _window.GridView1.GetRowCellDisplayText(h, "Flavor_Name")))
+        Assert.Equal("B-8", _window.GridView1.GetRowCellDisplayText(1, "Batch_Number"))
+        _window.colBatchNumber.Width = 222
+        _window.Close()
+        Dim layout As New Xml.XmlDocument()
+        layout.Load(_folder & "Datasets/ArchivedSchema.dat")
+        Assert.Equal("222", CType(layout.SelectSingleNode("//Column[@FieldName='Batch_Number']"), Xml.XmlElement).GetAttribute("Width"))
+    End Sub
+
+    <Fact>
+    Public Sub TheSalesAreExportedAsExcelTextPdfAndCsv()
+        BatchesTests.Answer(Sub() _window.ExportToExcelWorkbookxlsToolStripMenuItem.PerformClick(), _window.SaveFileDialog1, _folder & "sales.xls")
+        Dim sheet As New Xml.XmlDocument()
+        sheet.Load(_folder & "sales.xls")
+        Assert.Equal(3, sheet.GetElementsByTagName("Row", "urn:schemas-microsoft-com:office:spreadsheet").Count)
+        ' The text list is the comma-separated export, header row first.
+        BatchesTests.Answer(Sub() _window.SaveAsTextListToolStripMenuItem.PerformClick(), _window.SaveFileDialog1, _folder & "sales.txt")
+        Dim text As String() = File.ReadAllLines(_folder & "sales.txt")
+        Assert.Equal("Flavor Name,Nic Level,Batch Number,Date Time,Sold By", text(0))
+        Assert.Equal("""Apple, green"",6,B-7," & #3/4/2024#.ToShortDateString() & ",Ann", text(1))
+        BatchesTests.Answer(Sub() _window.ExportToPDFToolStripMenuItem.PerformClick(), _window.SaveFileDialog1, _folder & "sales.pdf")
+        Assert.Contains("(Mango ", File.ReadAllText(_folder & "sales.pdf"))
+        ' The CSV export asks first, and leaves the header row out.
+        Dim shown = BatchesTests.Answer(Sub() _window.ExportSalesRecordsToCSVToolStripMenuItem.PerformClick(), _window.SaveFileDialog3, _folder & "sales.csv")
+        Assert.Equal("Export the sales records to a CSV file?", shown(0))
+        Assert.Equal(2, File.ReadAllLines(_folder & "sales.csv").Length)
+        Assert.StartsWith("Mango,3,B-8,", File.ReadAllLines(_folder & "sales.csv")(1))
+    End Sub
+
+    <Fact>
+    Public Sub InsertTimePutsTheTimeInTheFocusedCell()
+        _window.ActiveControl = _window.grid
+        _window.GridView1.FocusedRowHandle = 1
+        Dim before As String = Now.ToShortTimeString()
+        _window.TimeToolStripMenuItem.PerformClick()
+        Assert.Contains(_window.JlSales1.JuiceSales(1).Flavor_Name, {before, Now.ToShortTimeString()})
+        Assert.Equal("Apple, green", _window.JlSales1.JuiceSales(0).Flavor_Name)
+    End Sub
+
+End Class
