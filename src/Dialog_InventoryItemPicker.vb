@@ -205,7 +205,8 @@ Public NotInheritable Class Dialog_InventoryItemPicker
     End Sub
 
     Private Sub AddInventoryItemToShoppingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddInventoryItemToShoppingListToolStripMenuItem.Click
-        Common.Globals.AddInventoryItemDialog.ShowDialog()
+        ' "Add product to inventory" opens the inventory window.
+        My.Forms.InventoryForm.ShowDialog()
     End Sub
 
     Private Sub ManuallyTypeItemForShoppingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManuallyTypeItemForShoppingListToolStripMenuItem.Click

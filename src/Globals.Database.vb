@@ -30,12 +30,6 @@ Namespace Common
         Friend Shared RecipeName As String = ""
         ''' <summary>The main window's printer settings (MainWindow.PrintDocument1.PrinterSettings).</summary>
         Friend Shared PrinterSettings As New Printing.PrinterSettings()
-        ''' <summary>
-        ''' The dialog that adds an inventory product to the shopping list
-        ''' (My.Application.AddInventoryItemDialog). No window of the program is it under any name:
-        ''' Nothing unless set.
-        ''' </summary>
-        Friend Shared AddInventoryItemDialog As Form
 
     End Class
 

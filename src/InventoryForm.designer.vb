@@ -75,7 +75,7 @@ Partial Class InventoryForm
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Resizer1 = New Softgroup.NetResize.NetResize(Me.components)
         Me.SplitButton1 = New ComponentOwl.BetterSplitButton.BetterSplitButton()
-        Me.IngredientsInventoryTableAdapter1 = New Global.A.IngredientsInventoryTableAdapter()
+        Me.IngredientsInventoryTableAdapter1 = New Global.JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter()
         Me.ImportDialog = New DialogExtender.TaskDialog(Me.components)
         Me.tbtnOK = New DialogExtender.TaskDialogButton(Me.components)
         Me.tbtnCancel = New DialogExtender.TaskDialogButton(Me.components)
@@ -220,7 +220,7 @@ Partial Class InventoryForm
         Me.SearchControl1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Repository.ClearButton(), New DevExpress.XtraEditors.Repository.SearchButton()})
         Me.SearchControl1.Properties.Client = Me.InvGrid
         Me.SearchControl1.Properties.FindDelay = 100
-        Me.SearchControl1.Properties.ShowDefaultButtons = DevExpress.XtraEditors.Repository.ShowDefaultButtonsMode.AutoShowClear
+        Me.SearchControl1.Properties.ShowDefaultButtonsMode = DevExpress.XtraEditors.Repository.ShowDefaultButtonsMode.AutoShowClear
         Me.SearchControl1.Size = New System.Drawing.Size(200, 24)
         Me.SearchControl1.TabIndex = 36
         '
@@ -610,9 +610,9 @@ Partial Class InventoryForm
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents VistaFolderBrowserDialog1 As DialogExtender.VistaFolderBrowserDialog
     Friend WithEvents InvDBDataset1 As Global.JuiceGrinder.InvDBDataset
-    Friend WithEvents IngredientsInventoryTableAdapter1 As Global.A.IngredientsInventoryTableAdapter
+    Friend WithEvents IngredientsInventoryTableAdapter1 As Global.JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
     Friend WithEvents InvDBDataset As Global.JuiceGrinder.InvDBDataset
-    Friend WithEvents IngredientsInventoryTableAdapter As Global.A.IngredientsInventoryTableAdapter
+    Friend WithEvents IngredientsInventoryTableAdapter As Global.JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
     Friend WithEvents ctxRightClick As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -629,7 +629,7 @@ Partial Class InventoryForm
     Friend WithEvents ReusePreviousLayoutOnLoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetSortingGroupingToDefaultToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitButton1 As ComponentOwl.BetterSplitButton.BetterSplitButton
-    Friend WithEvents IngredientsInventoryTableAdapter2 As Global.A.IngredientsInventoryTableAdapter
+    Friend WithEvents IngredientsInventoryTableAdapter2 As Global.JuiceGrinder.InvDBDatasetTableAdapters.IngredientsInventoryTableAdapter
     Friend WithEvents InvDBDataset2 As Global.JuiceGrinder.InvDBDataset
     Friend WithEvents colLocation As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colExpiration As DevExpress.XtraGrid.Columns.GridColumn

@@ -35,8 +35,8 @@ Public NotInheritable Class InventoryForm
         Try
             GridView2.AddNewRow()
         Catch ex As Exception
-            LogError("Error", ex)
-            Dim errorResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error", ex)
+            Dim errorResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -44,7 +44,7 @@ Public NotInheritable Class InventoryForm
         Dim cells() As GridCell = GridView2.GetSelectedCells()
         Try
             If GridView2.SelectedRowsCount = 0 Then
-                Dim noneResult As MsgBoxResult = MsgBox("No ingredient is selected.", MsgBoxStyle.Exclamation, AppTitle)
+                Dim noneResult As MsgBoxResult = MsgBox("No ingredient is selected.", MsgBoxStyle.Exclamation, Application.ProductName)
             ElseIf GridView2.SelectedRowsCount >= 1 Then
                 Dim selectedCells() As GridCell = GridView2.GetSelectedCells()
                 Dim selectedRows() As Integer = GridView2.GetSelectedRows()
@@ -54,7 +54,7 @@ Public NotInheritable Class InventoryForm
                         ' The bulk path refuses the whole selection if view row handles 0 to 3
                         ' are in it; nothing is deleted in that case.
                         If rowHandle = 0 Or rowHandle = 1 Or rowHandle = 2 Or rowHandle = 3 Then
-                            Dim multiResult As MsgBoxResult = MsgBox("Base ingredients cannot be removed. Please change your selection.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim multiResult As MsgBoxResult = MsgBox("Base ingredients cannot be removed. Please change your selection.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                     Next
@@ -63,15 +63,15 @@ Public NotInheritable Class InventoryForm
                     ' The single-cell path refuses when the focused value is a base ingredient
                     ' name or the focused column is ID.
                     If CStr(GridView2.FocusedValue) = "PG" Or CStr(GridView2.FocusedValue) = "VG" Or CStr(GridView2.FocusedValue) = "Distilled Water" Or CStr(GridView2.FocusedValue) = "Nicotine" Or CStr(GridView2.FocusedValue) = "(Not Applicable)" Or GridView2.FocusedColumn.Caption = "ID" Then
-                        Dim inUseResult As MsgBoxResult = MsgBox("This ingredient cannot be removed.", MsgBoxStyle.Exclamation, AppTitle)
+                        Dim inUseResult As MsgBoxResult = MsgBox("This ingredient cannot be removed.", MsgBoxStyle.Exclamation, Application.ProductName)
                         Exit Sub
                     End If
-                    ConfirmDeleteRows(GridView2, AppTitle)
+                    ConfirmDeleteRows(GridView2, Application.ProductName)
                 End If
             End If
         Catch ex As Exception
-            LogError("Error Deleting", ex)
-            Dim errorResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Deleting", ex)
+            Dim errorResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -106,8 +106,8 @@ Public NotInheritable Class InventoryForm
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            LogError("Error Before/While Export", ex)
-            Dim errorResult As MsgBoxResult = MsgBox("An error occurred while exporting: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Before/While Export", ex)
+            Dim errorResult As MsgBoxResult = MsgBox("An error occurred while exporting: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -125,24 +125,24 @@ Public NotInheritable Class InventoryForm
     ''' <summary>
     ''' Nothing is written unless every checked row has a name, both amounts and a Deactivated
     ''' value. The first failure shows a message and stops. After saving, the main window's
-    ''' dataset is reloaded from the file chosen by NetworkMode, so it shows what was saved.
+    ''' dataset is reloaded from the file chosen by the database mode, so it shows what was saved.
     ''' </summary>
     Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
         For iX As Integer = 0 To GridView2.RowCount - 1
             If CStr(GridView2.GetRowCellValue(iX, "IngredientName")) = "" Then
-                Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
             If CStr(GridView2.GetRowCellValue(iX, "AmountAvailable")) = "" Then
-                Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
             If CStr(GridView2.GetRowCellValue(iX, "NotifyAmount")) = "" Then
-                Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
             If GridView2.GetRowCellValue(iX, "Deactivated") Is DBNull.Value Then
-                Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, AppTitle)
+                Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Exit Sub
             End If
             ' An empty Price becomes DBNull so it can be stored. Any other non-numeric text
@@ -152,7 +152,7 @@ Public NotInheritable Class InventoryForm
                     If GridView2.GetRowCellValue(iX, "Price") = "" Then
                         GridView2.SetRowCellValue(iX, "Price", DBNull.Value)
                     Else
-                        Dim priceResult As MsgBoxResult = MsgBox("Prices must be numbers.", MsgBoxStyle.Exclamation, AppTitle)
+                        Dim priceResult As MsgBoxResult = MsgBox("Prices must be numbers.", MsgBoxStyle.Exclamation, Application.ProductName)
                         Exit Sub
                     End If
                 End If
@@ -160,87 +160,88 @@ Public NotInheritable Class InventoryForm
         Next
         Try
             ' Mode 2 opens the shared file read-only, so no write is attempted.
-            If My.Forms.MainForm.NetworkMode <> 2 Then
+            If (My.Forms.AM.LFA - 1) <> 2 Then
                 Dim updated As Integer = IngredientsInventoryTableAdapter1.Update(InvDBDataset1.IngredientsInventory)
                 IngredientsInventoryTableAdapter1.Connection.Close()
             End If
         Catch ex As Exception
-            LogError("Primary Commit Error", ex)
-            Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Primary Commit Error", ex)
+            Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
             ' Execution continues after Close, so the reload below still runs after a failed
             ' save.
             Me.Close()
         End Try
         Try
-            My.Forms.MainForm.IngredientsInventoryTableAdapter.Connection.Close()
+            My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.Close()
             ' Each mode points the main adapter at its own file before Fill. Mode 0 uses the
-            ' local DataFolder copy, 1 the shared copy in NetworkFolder, and 2 the shared copy
+            ' local Common.Globals.DataFolder copy, 1 the shared copy in AM.NFA, and 2 the shared copy
             ' opened read-only.
-            Select Case My.Forms.MainForm.NetworkMode
+            Select Case (My.Forms.AM.LFA - 1)
                 Case 0
-                    My.Forms.MainForm.IngredientsInventoryTableAdapter.Connection.ConnectionString = CStr("Data Source=" & DataFolder & "\InvDB.vdb5")
-                    Dim localRows As Integer = My.Forms.MainForm.IngredientsInventoryTableAdapter.Fill(My.Forms.MainForm.InvDBDataset.IngredientsInventory)
+                    My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
+                    Dim localRows As Integer = My.Forms.AM.IngredientsInventoryTableAdapter1.Fill(My.Forms.AM.InvDBDataset1.IngredientsInventory)
                 Case 1
-                    My.Forms.MainForm.IngredientsInventoryTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5"
-                    Dim sharedRows As Integer = My.Forms.MainForm.IngredientsInventoryTableAdapter.Fill(My.Forms.MainForm.InvDBDataset.IngredientsInventory)
+                    My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5"
+                    Dim sharedRows As Integer = My.Forms.AM.IngredientsInventoryTableAdapter1.Fill(My.Forms.AM.InvDBDataset1.IngredientsInventory)
                 Case 2
-                    My.Forms.MainForm.IngredientsInventoryTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadOnly"
-                    Dim readOnlyRows As Integer = My.Forms.MainForm.IngredientsInventoryTableAdapter.Fill(My.Forms.MainForm.InvDBDataset.IngredientsInventory)
+                    My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5;Open Mode=NonexclusiveReadOnly"
+                    Dim readOnlyRows As Integer = My.Forms.AM.IngredientsInventoryTableAdapter1.Fill(My.Forms.AM.InvDBDataset1.IngredientsInventory)
             End Select
             ' These two flags are written back only on OK. Cancel leaves the main window's
             ' settings as they were.
-            My.Forms.MainForm.NotifyLowInventory = chkNotify.Checked
-            My.Forms.MainForm.WarnOnExpiration = chkExpired.Checked
+            My.Forms.AM.NotifyLowInventory = chkNotify.Checked
+            My.Forms.AM.WarnOnExpiration = chkExpired.Checked
             Me.Close()
         Catch ex As Exception
-            LogError("Secondary Commit Error", ex)
-            Dim reloadResult As MsgBoxResult = MsgBox("An error occurred while reloading: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Secondary Commit Error", ex)
+            Dim reloadResult As MsgBoxResult = MsgBox("An error occurred while reloading: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
             Me.Close()
         End Try
     End Sub
 
     Private Sub InventoryForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If Not My.Forms.MainForm.HighResolutionWarningShown Then
+        If Not My.Forms.AM.HighResolutionWarningShown Then
             ' This is shown at most once per session, and only when the primary screen is
             ' wider than 2048 pixels.
             If Screen.PrimaryScreen.Bounds.Width > 2048 Then
-                Dim resolutionResult As MsgBoxResult = MsgBox("Your screen resolution is very high. Some windows may not display correctly.", MsgBoxStyle.Information, AppTitle)
-                My.Forms.MainForm.HighResolutionWarningShown = True
+                Dim resolutionResult As MsgBoxResult = MsgBox("Your screen resolution is very high. Some windows may not display correctly.", MsgBoxStyle.Information, Application.ProductName)
+                My.Forms.AM.HighResolutionWarningShown = True
             End If
         End If
         SplitButton1.ContextMenuStrip = ActionsStrip
 
-        ' Modes 1 and 2 need the shared file. Mode 0, and use without a network database, need
-        ' the local one.
-        If My.Forms.MainForm.UseNetworkDatabase Then
-            If My.Forms.MainForm.NetworkMode = 1 Or My.Forms.MainForm.NetworkMode = 2 Then
-                If Not My.Computer.FileSystem.FileExists(My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5") Then
-                    Dim sharedMissing As MsgBoxResult = MsgBox("The shared ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, AppTitle)
+        ' This window counts the database modes from 0 (AM.LFA - 1): 0 local, 1 shared, 2 shared
+        ' read-only. Modes 1 and 2 need the shared file. Mode 0, and use without a network
+        ' database, need the local one.
+        If Common.Globals.UseNetworkDatabase Then
+            If (My.Forms.AM.LFA - 1) = 1 Or (My.Forms.AM.LFA - 1) = 2 Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\InvDB.vdb5") Then
+                    Dim sharedMissing As MsgBoxResult = MsgBox("The shared ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
                     ' Close does not end this handler, so Exit Sub is what stops the load.
                     Me.Close()
                     Exit Sub
                 End If
-            ElseIf Not My.Computer.FileSystem.FileExists(CStr(DataFolder & "\InvDB.vdb5")) Then
-                Dim localMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, AppTitle)
+            ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+                Dim localMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Me.Close()
                 Exit Sub
             End If
-        ElseIf Not My.Computer.FileSystem.FileExists(CStr(DataFolder & "\InvDB.vdb5")) Then
-            Dim fileMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, AppTitle)
+        ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+            Dim fileMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
             Me.Close()
             Exit Sub
         End If
         Try
-            If My.Forms.MainForm.UseNetworkDatabase Then
-                Select Case My.Forms.MainForm.NetworkMode
+            If Common.Globals.UseNetworkDatabase Then
+                Select Case (My.Forms.AM.LFA - 1)
                     Case 0
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & DataFolder & "\InvDB.vdb5")
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
                         Dim localRows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 1
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5"
                         Dim sharedRows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 2
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadOnly"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5;Open Mode=NonexclusiveReadOnly"
                         Dim readOnlyRows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                         ' Read-only mode blocks every edit path: grid editing, add, delete,
                         ' import, pack, cut and paste. Copy, export, backup and print stay
@@ -257,42 +258,42 @@ Public NotInheritable Class InventoryForm
                         PasteToolStripMenuItem.Enabled = False
                 End Select
             Else
-                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & DataFolder & "\InvDB.vdb5")
+                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
                 Dim rows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
             End If
         Catch ex As Exception
-            LogError("Data Initialization Error", ex)
-            Dim loadResult As MsgBoxResult = MsgBox("An error occurred while loading the inventory: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Data Initialization Error", ex)
+            Dim loadResult As MsgBoxResult = MsgBox("An error occurred while loading the inventory: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
             ' If loading fails the form is closed, but the rest of this handler still runs.
             Me.Close()
         End Try
         ' The refresh timer runs in every mode, not only when a network database is used.
         NetworkUpdateTimer.Start()
-        If My.Forms.MainForm.NotifyLowInventory Then
+        If My.Forms.AM.NotifyLowInventory Then
             chkNotify.Checked = True
         Else
             chkNotify.Checked = False
         End If
-        If My.Forms.MainForm.WarnOnExpiration Then
+        If My.Forms.AM.WarnOnExpiration Then
             chkExpired.Checked = True
         Else
             chkExpired.Checked = False
         End If
-        If My.Forms.MainForm.ReuseInventoryLayout Then
+        If My.Forms.AM.ReuseInventoryLayout Then
             ReusePreviousLayoutOnLoadToolStripMenuItem.Checked = True
             ' This file is written by FormClosing while the same setting is on.
-            InvGrid.MainView.RestoreLayoutFromXml(CStr(DataFolder & "\InventoryLayout.xml"))
+            InvGrid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\InventoryLayout.xml"))
         End If
         ' Resizable windows are scaled by NetResize. Fixed windows size themselves to their
         ' controls.
-        If My.Forms.MainForm.AllowResize Then
+        If My.Forms.AM.WMA Then
             Me.AutoSize = False
             Me.AutoSizeMode = AutoSizeMode.GrowOnly
             Me.FormBorderStyle = FormBorderStyle.Sizable
             Me.MaximizeBox = True
             Resizer1.MinimumSize = New Size(45, 41)
             Resizer1.Enabled = True
-            ApplyFormScaling(Me)
+            Utilities.ApplyDpiScaling(Me)
         Else
             Me.AutoSize = True
             Resizer1.Enabled = False
@@ -310,8 +311,8 @@ Public NotInheritable Class InventoryForm
         Try
             InvGrid.ShowPrintPreview()
         Catch ex As Exception
-            LogError("Error Printing", ex)
-            Dim printResult As MsgBoxResult = MsgBox("An error occurred while printing: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Printing", ex)
+            Dim printResult As MsgBoxResult = MsgBox("An error occurred while printing: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -365,11 +366,11 @@ Public NotInheritable Class InventoryForm
     ''' </summary>
     Private Sub InventoryForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            If My.Forms.MainForm.ReuseInventoryLayout Then
-                InvGrid.MainView.SaveLayoutToXml(CStr(DataFolder & "\InventoryLayout.xml"))
+            If My.Forms.AM.ReuseInventoryLayout Then
+                InvGrid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\InventoryLayout.xml"))
             End If
         Catch ex As Exception
-            Dim layoutResult As MsgBoxResult = MsgBox("The grid layout could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, AppTitle)
+            Dim layoutResult As MsgBoxResult = MsgBox("The grid layout could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Application.ProductName)
         End Try
         Try
             IngredientsInventoryTableAdapter1.Connection.Close()
@@ -378,8 +379,8 @@ Public NotInheritable Class InventoryForm
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        OpenLink("Disclaimer", Me, "Opening the disclaimer...")
-        MessageDialog.Show(New Rectangle(340, 323, 24, 70))
+        Utilities.ShowHelp("Disclaimer", Me, "Opening the disclaimer...")
+        Cursor.Clip = New Rectangle(340, 323, 24, 70)
     End Sub
 
     ''' <summary>
@@ -424,27 +425,27 @@ Public NotInheritable Class InventoryForm
             End Select
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            LogError("Error Backing Up", ex)
-            Dim backupResult As MsgBoxResult = MsgBox("An error occurred while backing up: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Backing Up", ex)
+            Dim backupResult As MsgBoxResult = MsgBox("An error occurred while backing up: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
     ''' <summary>
-    ''' This always copies the local DataFolder file, whatever NetworkMode is, to "InvDB
+    ''' This always copies the local Common.Globals.DataFolder file, whatever the database mode is, to "InvDB
     ''' Backup.vdb5" in the chosen folder, replacing a backup already there.
     ''' </summary>
     Public Sub BackupInventory(BackupPath As String)
         Try
             Me.Cursor = Cursors.AppStarting
-            My.Computer.FileSystem.CopyFile(CStr(DataFolder & "\InvDB.vdb5"), BackupPath & "\InvDB Backup.vdb5", True)
+            My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"), BackupPath & "\InvDB Backup.vdb5", True)
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            LogError("Error Backing Up", ex)
-            Dim backupResult As MsgBoxResult = MsgBox("An error occurred while backing up: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Backing Up", ex)
+            Dim backupResult As MsgBoxResult = MsgBox("An error occurred while backing up: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
             Exit Sub
         End Try
         Me.Cursor = Cursors.Default
-        Dim dr As MsgBoxResult = MsgBox("The backup is complete.", MsgBoxStyle.Information, AppTitle)
+        Dim dr As MsgBoxResult = MsgBox("The backup is complete.", MsgBoxStyle.Information, Application.ProductName)
     End Sub
 
     ''' <summary>
@@ -489,7 +490,7 @@ Public NotInheritable Class InventoryForm
         Try
             If BB.Name = "InvGrid" Then
                 If CStr(GridView2.FocusedValue) = "PG" Or CStr(GridView2.FocusedValue) = "VG" Or CStr(GridView2.FocusedValue) = "Nicotine" Or CStr(GridView2.FocusedValue) = "(Not Applicable)" Then
-                    Dim cannotEdit As MsgBoxResult = MsgBox("This ingredient cannot be edited.", MsgBoxStyle.Exclamation, AppTitle)
+                    Dim cannotEdit As MsgBoxResult = MsgBox("This ingredient cannot be edited.", MsgBoxStyle.Exclamation, Application.ProductName)
                     Exit Sub
                 End If
                 With GridView2
@@ -500,8 +501,8 @@ Public NotInheritable Class InventoryForm
                 End With
             End If
         Catch ex As Exception
-            LogError("Clipboard Error", ex)
-            Dim clipboardResult As MsgBoxResult = MsgBox("The clipboard operation could not be completed.", MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Clipboard Error", ex)
+            Dim clipboardResult As MsgBoxResult = MsgBox("The clipboard operation could not be completed.", MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -516,24 +517,24 @@ Public NotInheritable Class InventoryForm
             If BB.Name = "InvGrid" Then
                 If BB.Name = "InvGrid" Then
                     If CStr(GridView2.FocusedValue) = "PG" Or CStr(GridView2.FocusedValue) = "VG" Or CStr(GridView2.FocusedValue) = "Nicotine" Or CStr(GridView2.FocusedValue) = "(Not Applicable)" Then
-                        Dim cannotEdit As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, AppTitle)
+                        Dim cannotEdit As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, Application.ProductName)
                         Exit Sub
                     End If
                     If Trim(GridView2.FocusedColumn.FieldName) = "VGPct" Or Trim(GridView2.FocusedColumn.FieldName) = "PGPct" Or Trim(GridView2.FocusedColumn.FieldName) = "Percent" Then
                         If GridView2.FocusedRowHandle = 0 Then
-                            Dim firstRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim firstRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If GridView2.FocusedRowHandle = 1 Then
-                            Dim secondRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim secondRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If GridView2.FocusedRowHandle = 2 Then
-                            Dim thirdRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim thirdRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If GridView2.FocusedRowHandle = 3 Then
-                            Dim fourthRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim fourthRow As MsgBoxResult = MsgBox("This value cannot be changed.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                     Else
@@ -544,8 +545,8 @@ Public NotInheritable Class InventoryForm
                 End If
             End If
         Catch ex As Exception
-            LogError("Clipboard Error", ex)
-            Dim clipboardResult As MsgBoxResult = MsgBox("The clipboard operation could not be completed.", MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Clipboard Error", ex)
+            Dim clipboardResult As MsgBoxResult = MsgBox("The clipboard operation could not be completed.", MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -559,7 +560,7 @@ Public NotInheritable Class InventoryForm
 
     ''' <summary>
     ''' This compacts the database file for the current mode; modes 1 and 2 both pack the shared
-    ''' file in NetworkFolder.
+    ''' file in AM.NFA.
     ''' </summary>
     Public Sub PackInventory()
         SyncLock packLock
@@ -567,27 +568,27 @@ Public NotInheritable Class InventoryForm
                 Me.Cursor = Cursors.WaitCursor
                 ' The Using block disposes the DDA connection even when packing fails.
                 Using cn As VistaDB.DDA.IVistaDBDDA = VistaDB.DDA.VistaDBEngine.Connections.OpenDDA()
-                    If My.Forms.MainForm.UseNetworkDatabase Then
-                        Select Case My.Forms.MainForm.NetworkMode
+                    If Common.Globals.UseNetworkDatabase Then
+                        Select Case (My.Forms.AM.LFA - 1)
                             Case 0
-                                cn.PackDatabase(CStr(DataFolder & "\InvDB.vdb5"))
+                                cn.PackDatabase(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"))
                             Case 1
-                                cn.PackDatabase(My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5")
+                                cn.PackDatabase(My.Forms.AM.NFA & "\InvDB.vdb5")
                             Case 2
-                                cn.PackDatabase(My.Forms.MainForm.NetworkFolder & "\InvDB.vdb5")
+                                cn.PackDatabase(My.Forms.AM.NFA & "\InvDB.vdb5")
                         End Select
                     Else
-                        cn.PackDatabase(CStr(DataFolder & "\InvDB.vdb5"))
+                        cn.PackDatabase(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"))
                     End If
                 End Using
             Catch ex As Exception
-                LogError("Error Packing", ex)
-                Dim packResult As MsgBoxResult = MsgBox("An error occurred while packing the inventory file: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                Utilities.LogError("Error Packing", ex)
+                Dim packResult As MsgBoxResult = MsgBox("An error occurred while packing the inventory file: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End Try
             Me.Cursor = Cursors.Default
-            Dim dr As MsgBoxResult = MsgBox("The inventory file was packed successfully.", MsgBoxStyle.Information, AppTitle)
+            Dim dr As MsgBoxResult = MsgBox("The inventory file was packed successfully.", MsgBoxStyle.Information, Application.ProductName)
         End SyncLock
     End Sub
 
@@ -614,8 +615,8 @@ Public NotInheritable Class InventoryForm
                         ' IID of 57 and three CSV lines, the rows get 58, 59 and 60.
                         i = MH
                     Catch ex As Exception
-                        LogError("Error Reading Inventory", ex)
-                        Dim readResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                        Utilities.LogError("Error Reading Inventory", ex)
+                        Dim readResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                         Exit Sub
                     End Try
                     While Not CSVInput.EndOfData
@@ -629,7 +630,7 @@ Public NotInheritable Class InventoryForm
                             ' from earlier lines stay in InputTable and are still merged by
                             ' the caller, because this Sub returns nothing to say it stopped.
                             If CurrentLine(0) = "" Then
-                                Dim emptyResult As MsgBoxResult = MsgBox("The CSV file could not be read.", MsgBoxStyle.Critical, AppTitle)
+                                Dim emptyResult As MsgBoxResult = MsgBox("The CSV file could not be read.", MsgBoxStyle.Critical, Application.ProductName)
                                 Exit Sub
                             End If
                             ' Fields are positional. Field 0 becomes IngredientName, 1
@@ -644,12 +645,12 @@ Public NotInheritable Class InventoryForm
                             'Remember, the first entry in the array should be column 0.
                             Dim addedRow As DataRow = InputTable.Rows.Add(New Object() {i, CurrentLine(0), CurrentLine(1), CurrentLine(2), CurrentLine(3), CurrentLine(4), CurrentLine(5), CurrentLine(6), CurrentLine(7), CurrentLine(8), CurrentLine(9), CurrentLine(10), CurrentLine(11)})
                         Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
-                            LogError("Malformed CSV Line", ex)
-                            Dim malformedResult As MsgBoxResult = MsgBox("The CSV file could not be imported: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                            Utilities.LogError("Malformed CSV Line", ex)
+                            Dim malformedResult As MsgBoxResult = MsgBox("The CSV file could not be imported: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         Catch ex As Exception
-                            LogError("Error Importing CSV", ex)
-                            Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing the CSV file: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                            Utilities.LogError("Error Importing CSV", ex)
+                            Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing the CSV file: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         End Try
                     End While
@@ -668,8 +669,8 @@ Public NotInheritable Class InventoryForm
                         Next
                         i = MH
                     Catch ex As Exception
-                        LogError("Error Reading Inventory", ex)
-                        Dim readResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                        Utilities.LogError("Error Reading Inventory", ex)
+                        Dim readResult As MsgBoxResult = MsgBox("An error occurred: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                         Exit Sub
                     End Try
                     While Not CSVInput.EndOfData
@@ -678,7 +679,7 @@ Public NotInheritable Class InventoryForm
                             i = i + 1
                             Dim CurrentLine() As String = CSVInput.ReadFields()
                             If CurrentLine(0) = "" Then
-                                Dim emptyResult As MsgBoxResult = MsgBox("The CSV file could not be read.", MsgBoxStyle.Critical, AppTitle)
+                                Dim emptyResult As MsgBoxResult = MsgBox("The CSV file could not be read.", MsgBoxStyle.Critical, Application.ProductName)
                                 Exit Sub
                             End If
                             ' In this layout field 11 goes to PurchaseDate, 12 to Price, 13 to
@@ -691,12 +692,12 @@ Public NotInheritable Class InventoryForm
                             'Remember, the first entry in the array should be column 0.
                             Dim addedRow As DataRow = InputTable.Rows.Add(New Object() {i, CurrentLine(0), CurrentLine(1), CurrentLine(2), CurrentLine(3), CurrentLine(4), CurrentLine(5), CurrentLine(6), CurrentLine(7), CurrentLine(8), CurrentLine(9), CurrentLine(10), CurrentLine(11), CurrentLine(12), CurrentLine(13), CurrentLine(14)})
                         Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
-                            LogError("Malformed CSV Line", ex)
-                            Dim malformedResult As MsgBoxResult = MsgBox("The CSV file is not in the expected format: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                            Utilities.LogError("Malformed CSV Line", ex)
+                            Dim malformedResult As MsgBoxResult = MsgBox("The CSV file is not in the expected format: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         Catch ex As Exception
-                            LogError("Error Importing CSV", ex)
-                            Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing the CSV file (new format): " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                            Utilities.LogError("Error Importing CSV", ex)
+                            Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing the CSV file (new format): " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         End Try
                     End While
@@ -725,7 +726,7 @@ Public NotInheritable Class InventoryForm
                     Case DialogResult.OK
                         sFile = OpenFileDialog1.FileName
                         If Path.GetExtension(OpenFileDialog1.FileName) = ".vdb5" Then
-                            Dim wrongFile As MsgBoxResult = MsgBox("The selected file is a database file and cannot be imported.", MsgBoxStyle.Critical, AppTitle)
+                            Dim wrongFile As MsgBoxResult = MsgBox("The selected file is a database file and cannot be imported.", MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         End If
                     Case DialogResult.Cancel
@@ -832,19 +833,19 @@ Public NotInheritable Class InventoryForm
                     ' stops here and the merged rows are not written by this handler.
                     For k As Integer = 0 To GridView2.RowCount - 1
                         If CStr(GridView2.GetRowCellValue(k, "IngredientName")) = "" Then
-                            Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If CStr(GridView2.GetRowCellValue(k, "AmountAvailable")) = "" Then
-                            Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If CStr(GridView2.GetRowCellValue(k, "NotifyAmount")) = "" Then
-                            Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If GridView2.GetRowCellValue(k, "Deactivated") Is DBNull.Value Then
-                            Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                     Next
@@ -855,8 +856,8 @@ Public NotInheritable Class InventoryForm
                         Dim updated As Integer = IngredientsInventoryTableAdapter1.Update(InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
                         Me.Cursor = Cursors.Default
-                        LogError("Primary Commit Error", ex)
-                        Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                        Utilities.LogError("Primary Commit Error", ex)
+                        Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                     Finally
                         Me.Cursor = Cursors.Default
                     End Try
@@ -864,8 +865,8 @@ Public NotInheritable Class InventoryForm
                     Me.Cursor = Cursors.Default
                 Catch ex As Exception
                     Me.Cursor = Cursors.Default
-                    LogError("Error Importing Old Format", ex)
-                    Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                    Utilities.LogError("Error Importing Old Format", ex)
+                    Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                     Exit Sub
                 End Try
             End If
@@ -875,7 +876,7 @@ Public NotInheritable Class InventoryForm
                     Case DialogResult.OK
                         sFile = OpenFileDialog1.FileName
                         If Path.GetExtension(OpenFileDialog1.FileName) = ".vdb5" Then
-                            Dim wrongFile As MsgBoxResult = MsgBox("The selected file is a database file and cannot be imported.", MsgBoxStyle.Critical, AppTitle)
+                            Dim wrongFile As MsgBoxResult = MsgBox("The selected file is a database file and cannot be imported.", MsgBoxStyle.Critical, Application.ProductName)
                             Exit Sub
                         End If
                     Case DialogResult.Cancel
@@ -977,19 +978,19 @@ Public NotInheritable Class InventoryForm
                     End If
                     For k As Integer = 0 To GridView2.RowCount - 1
                         If CStr(GridView2.GetRowCellValue(k, "IngredientName")) = "" Then
-                            Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim nameResult As MsgBoxResult = MsgBox("Ingredient names cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If CStr(GridView2.GetRowCellValue(k, "AmountAvailable")) = "" Then
-                            Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim amountResult As MsgBoxResult = MsgBox("Available amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If CStr(GridView2.GetRowCellValue(k, "NotifyAmount")) = "" Then
-                            Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim notifyResult As MsgBoxResult = MsgBox("Notify amounts cannot be empty.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                         If GridView2.GetRowCellValue(k, "Deactivated") Is DBNull.Value Then
-                            Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, AppTitle)
+                            Dim deactivatedResult As MsgBoxResult = MsgBox("Please complete the Deactivated column.", MsgBoxStyle.Exclamation, Application.ProductName)
                             Exit Sub
                         End If
                     Next
@@ -998,8 +999,8 @@ Public NotInheritable Class InventoryForm
                         Dim updated As Integer = IngredientsInventoryTableAdapter1.Update(InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
                         Me.Cursor = Cursors.Default
-                        LogError("Primary Commit Error", ex)
-                        Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                        Utilities.LogError("Primary Commit Error", ex)
+                        Dim commitResult As MsgBoxResult = MsgBox("An error occurred while saving: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                     Finally
                         Me.Cursor = Cursors.Default
                     End Try
@@ -1007,8 +1008,8 @@ Public NotInheritable Class InventoryForm
                     Me.Cursor = Cursors.Default
                 Catch ex As Exception
                     Me.Cursor = Cursors.Default
-                    LogError("Error Importing Old Format", ex)
-                    Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+                    Utilities.LogError("Error Importing Old Format", ex)
+                    Dim importResult As MsgBoxResult = MsgBox("An error occurred while importing: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
                 End Try
             End If
         End If
@@ -1028,14 +1029,14 @@ Public NotInheritable Class InventoryForm
     End Sub
 
     Private Sub ReusePreviousLayoutOnLoadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReusePreviousLayoutOnLoadToolStripMenuItem.Click
-        ' The menu check and the MainForm setting are kept equal. FormClosing and Load read
+        ' The menu check and the main window's setting are kept equal. FormClosing and Load read
         ' the setting to save and restore the layout.
         If ReusePreviousLayoutOnLoadToolStripMenuItem.Checked Then
             ReusePreviousLayoutOnLoadToolStripMenuItem.Checked = False
-            My.Forms.MainForm.ReuseInventoryLayout = False
+            My.Forms.AM.ReuseInventoryLayout = False
         Else
             ReusePreviousLayoutOnLoadToolStripMenuItem.Checked = True
-            My.Forms.MainForm.ReuseInventoryLayout = True
+            My.Forms.AM.ReuseInventoryLayout = True
         End If
     End Sub
 
@@ -1050,10 +1051,10 @@ Public NotInheritable Class InventoryForm
             GridView2.ClearSorting()
             GridView2.ClearGrouping()
             GridView2.ClearColumnsFilter()
-            InvGrid.MainView.RestoreLayoutFromXml(CStr(DataFolder & "\DefaultInventoryLayout.xml"))
+            InvGrid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\DefaultInventoryLayout.xml"))
         Catch ex As Exception
-            LogError("Error Resetting Layout", ex)
-            Dim resetResult As MsgBoxResult = MsgBox("The layout could not be reset: " & ex.Message, MsgBoxStyle.Critical, AppTitle)
+            Utilities.LogError("Error Resetting Layout", ex)
+            Dim resetResult As MsgBoxResult = MsgBox("The layout could not be reset: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -1062,10 +1063,10 @@ Public NotInheritable Class InventoryForm
 
     Private Sub NetworkUpdateTimer_Tick(sender As Object, e As EventArgs) Handles NetworkUpdateTimer.Tick
         ' NetworkUpdateCounter starts as Nothing, which late binding treats as 0, and counts
-        ' 500 ms timer ticks. With NetworkUpdateInterval at 20, a refresh starts about every
+        ' 500 ms timer ticks. With AM.JFA at 20, a refresh starts about every
         ' 10 seconds.
         NetworkUpdateCounter += 1
-        If NetworkUpdateCounter >= My.Forms.MainForm.NetworkUpdateInterval Then
+        If NetworkUpdateCounter >= My.Forms.AM.JFA Then
             Me.Cursor = Cursors.AppStarting
             Try
                 ' The counter is reset only when a refresh actually starts. While the worker
@@ -1075,7 +1076,7 @@ Public NotInheritable Class InventoryForm
                     Me.NetworkUpdateCounter = 0
                 End If
             Catch ex As Exception
-                LogError("Error", ex)
+                Utilities.LogError("Error", ex)
                 Me.Cursor = Cursors.Default
             End Try
         End If
@@ -1086,12 +1087,12 @@ Public NotInheritable Class InventoryForm
             ' With ClearBeforeFill off, Fill keeps the rows already in the table and refreshes
             ' those whose primary key it reads again. Rows removed from the file are not
             ' dropped.
-            Me.IngredientsInventoryTableAdapter.ClearBeforeFill = False
-            Dim filled As Integer = Me.IngredientsInventoryTableAdapter.Fill(Me.InvDBDataset.IngredientsInventory)
+            Me.IngredientsInventoryTableAdapter1.ClearBeforeFill = False
+            Dim filled As Integer = Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
             InvGrid.RefreshDataSource()
             InvGrid.Refresh()
         Catch ex As Exception
-            Dim refreshResult As MsgBoxResult = MsgBox("The inventory could not be refreshed: " & ex.ToString, MsgBoxStyle.Critical, AppTitle)
+            Dim refreshResult As MsgBoxResult = MsgBox("The inventory could not be refreshed: " & ex.ToString, MsgBoxStyle.Critical, Application.ProductName)
         End Try
     End Sub
 
@@ -1108,6 +1109,13 @@ Public NotInheritable Class InventoryForm
     ''' </summary>
     Private Sub StartBackup(fPath As Object)
         BackupInventory(CStr(fPath))
+    End Sub
+
+    ''' <summary>Asks whether to delete the view's selected rows, and deletes them on Yes.</summary>
+    Private Shared Sub ConfirmDeleteRows(view As GridView, title As String)
+        If MsgBox("Delete the selected ingredient?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, title) = MsgBoxResult.Yes Then
+            view.DeleteSelectedRows()
+        End If
     End Sub
 
 End Class

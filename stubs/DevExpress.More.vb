@@ -16,6 +16,7 @@ Imports System.Data
 Imports System.Globalization
 Imports System.Linq
 Imports DxGridColumn = DevExpress.XtraGrid.Columns.GridColumn
+Imports DxGridControl = DevExpress.XtraGrid.GridControl
 
 Namespace DevExpress.XtraGrid
 
@@ -54,6 +55,7 @@ Namespace DevExpress.XtraGrid
                     TryCast(MainView, Views.Grid.GridView)?.OnDoubleClick(args)
                 End Sub
             AddHandler Table.KeyUp, Sub(sender, args) OnKeyUp(args)
+            TryCast(MainView, Views.Grid.GridView)?.JoinTableEvents(Table)
             AddHandler Table.MouseUp,
                 Sub(sender, args)
                     OnMouseUp(args)
@@ -463,6 +465,287 @@ Namespace DevExpress.XtraReports.UserDesigner
         Friend Sub OnDesignPanelLoaded(panel As XRDesignPanel)
             RaiseEvent DesignPanelLoaded(panel, New DesignerLoadedEventArgs())
         End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.LookAndFeel
+
+    Partial Public Class UserLookAndFeel
+        ''' <summary>The look that controls use by default.</summary>
+        Public Shared ReadOnly Property [Default] As New UserLookAndFeel()
+    End Class
+
+End Namespace
+
+Namespace DevExpress.Skins
+
+    ''' <summary>The colours of a skin; the stand-in draws with the system's colours.</summary>
+    Public Class SkinColors
+    End Class
+
+    Public Class Skin
+        Public ReadOnly Property Colors As New SkinColors()
+    End Class
+
+    Public NotInheritable Class CommonSkins
+        Private Sub New()
+        End Sub
+
+        Public Shared Function GetSkin(lookAndFeel As LookAndFeel.UserLookAndFeel) As Skin
+            Return New Skin()
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Columns
+
+    Partial Public Class GridColumnCollection
+        ''' <summary>The column showing the field, or Nothing.</summary>
+        Public Function ColumnByFieldName(fieldName As String) As GridColumn
+            Return Me.FirstOrDefault(Function(c) c.FieldName = fieldName)
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    ''' <summary>A cell of a view: its row and column.</summary>
+    Public Class GridCell
+        Public Sub New(rowHandle As Integer, column As DxGridColumn)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As DxGridColumn
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+    ''' <summary>What lies at a point of a grid: a row cell, with its row and column, or nothing.</summary>
+    Public Class GridHitInfo
+        Public Property InRowCell As Boolean
+        Public Property RowHandle As Integer = DxGridControl.InvalidRowHandle
+        Public Property Column As DxGridColumn
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Class InitNewRowEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer)
+            Me.RowHandle = rowHandle
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+    End Class
+
+    Public Delegate Sub InitNewRowEventHandler(sender As Object, e As InitNewRowEventArgs)
+
+    ''' <summary>How a cell is drawn.</summary>
+    Public Class AppearanceObject
+        Public Property BackColor As Color
+        Public Property ForeColor As Color
+    End Class
+
+    Public Class RowCellStyleEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, column As DxGridColumn, appearance As AppearanceObject)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.Appearance = appearance
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As DxGridColumn
+        Public ReadOnly Property Appearance As AppearanceObject
+    End Class
+
+    Public Delegate Sub RowCellStyleEventHandler(sender As Object, e As RowCellStyleEventArgs)
+
+    Public Class GridOptionsCustomization
+        ''' <summary>Whether a click on a column header sorts the rows by it.</summary>
+        Public Property AllowSort As Boolean = True
+    End Class
+
+    Partial Public Class GridView
+
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization()
+
+        ''' <summary>Raised before a cell is edited; Cancel keeps it from being edited.</summary>
+        Public Event ShowingEditor As CancelEventHandler
+        ''' <summary>Raised when a cell's editing ends.</summary>
+        Public Event HiddenEditor As EventHandler
+        ''' <summary>Raised for a row added by AddNewRow, to give it its first values.</summary>
+        Public Event InitNewRow As InitNewRowEventHandler
+        ''' <summary>Raised as each cell is drawn, to give it its colours.</summary>
+        Public Event RowCellStyle As RowCellStyleEventHandler
+        ''' <summary>Raised when rows are added to or removed from those shown.</summary>
+        Public Event RowCountChanged As EventHandler
+
+        ''' <summary>The rows shown.</summary>
+        Public ReadOnly Property DataRowCount As Integer
+            Get
+                Return RowCount
+            End Get
+        End Property
+
+        ''' <summary>The value of the focused cell, or Nothing.</summary>
+        Public ReadOnly Property FocusedValue As Object
+            Get
+                Dim column As DxGridColumn = FocusedColumn
+                If column Is Nothing Then Return Nothing
+                Return GetRowCellValue(FocusedRowHandle, column)
+            End Get
+        End Property
+
+        Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
+            Dim row As DataRowView = RowOf(rowHandle)
+            If row Is Nothing OrElse Not row.Row.Table.Columns.Contains(fieldName) Then Return Nothing
+            Return row(fieldName)
+        End Function
+
+        Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
+            Dim column As DxGridColumn = Columns.ColumnByFieldName(fieldName)
+            If column Is Nothing Then column = New DxGridColumn() With {.FieldName = fieldName}
+            SetRowCellValue(rowHandle, column, value)
+        End Sub
+
+        Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
+            SetRowCellValue(FocusedRowHandle, fieldName, value)
+        End Sub
+
+        ''' <summary>Adds a row to the bound list, focuses it and raises InitNewRow for it.</summary>
+        Public Sub AddNewRow()
+            Dim current As CurrencyManager = Manager()
+            If current Is Nothing Then Return
+            current.AddNew()
+            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(FocusedRowHandle))
+        End Sub
+
+        ''' <summary>Whether the row is one just added and not yet ended (the stand-in's new item row).</summary>
+        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
+            Dim row As DataRowView = RowOf(rowHandle)
+            Return row IsNot Nothing AndAlso row.IsNew
+        End Function
+
+        ''' <summary>Gives up the edit of the focused row.</summary>
+        Public Sub CancelUpdateCurrentRow()
+            Manager()?.CancelCurrentEdit()
+        End Sub
+
+        ''' <summary>The selected cells; without any, the focused cell.</summary>
+        Public Function GetSelectedCells() As Base.GridCell()
+            If _grid Is Nothing Then Return New Base.GridCell() {}
+            Dim cells = _grid.Table.SelectedCells.Cast(Of DataGridViewCell)().
+                Select(Function(c) New Base.GridCell(c.RowIndex, TryCast(_grid.Table.Columns(c.ColumnIndex).Tag, DxGridColumn))).ToList()
+            If cells.Count = 0 AndAlso FocusedRowHandle >= 0 Then cells.Add(New Base.GridCell(FocusedRowHandle, FocusedColumn))
+            Return cells.OrderBy(Function(c) c.RowHandle).ToArray()
+        End Function
+
+        ''' <summary>The handles of the rows that hold a selected cell (or the focused row).</summary>
+        Public Function GetSelectedRows() As Integer()
+            Return GetSelectedCells().Select(Function(c) c.RowHandle).Distinct().ToArray()
+        End Function
+
+        ''' <summary>Removes the selected rows from the bound list.</summary>
+        Public Sub DeleteSelectedRows()
+            Dim rows As List(Of DataRowView) = GetSelectedRows().Select(Function(h) RowOf(h)).Where(Function(r) r IsNot Nothing).ToList()
+            For Each row As DataRowView In rows
+                row.Delete()
+            Next
+        End Sub
+
+        ''' <summary>Selects every cell.</summary>
+        Public Sub SelectAll()
+            _grid?.Table.SelectAll()
+        End Sub
+
+        ''' <summary>The stand-in filters only through the find box: there is no column filter to clear.</summary>
+        Public Sub ClearColumnsFilter()
+        End Sub
+
+        ''' <summary>Shows the rows in the bound list's own order again.</summary>
+        Public Sub ClearSorting()
+            Dim list As IBindingList = TryCast(Manager()?.List, IBindingList)
+            If list IsNot Nothing AndAlso list.SupportsSorting Then list.RemoveSort()
+        End Sub
+
+        ''' <summary>The row cell (if any) at a point of the grid.</summary>
+        Public Function CalcHitInfo(point As Point) As ViewInfo.GridHitInfo
+            Dim info As New ViewInfo.GridHitInfo()
+            If _grid Is Nothing Then Return info
+            Dim hit As DataGridView.HitTestInfo = _grid.Table.HitTest(point.X, point.Y)
+            If hit.Type = DataGridViewHitTestType.Cell Then
+                info.InRowCell = True
+                info.RowHandle = hit.RowIndex
+                info.Column = TryCast(_grid.Table.Columns(hit.ColumnIndex).Tag, DxGridColumn)
+            End If
+            Return info
+        End Function
+
+        ''' <summary>Makes the column's cell of the focused row the grid's current cell.</summary>
+        Private Sub FocusColumn(column As DxGridColumn)
+            If _grid Is Nothing OrElse column Is Nothing Then Return
+            Dim shown As DataGridViewColumn = _grid.Table.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Tag Is column)
+            Dim row As Integer = If(_grid.Table.CurrentCell Is Nothing, 0, _grid.Table.CurrentCell.RowIndex)
+            If shown IsNot Nothing AndAlso row < _grid.Table.Rows.Count Then _grid.Table.CurrentCell = _grid.Table(shown.Index, row)
+        End Sub
+
+        ''' <summary>Joins the grid's editing, drawing and row events to the view's.</summary>
+        Friend Sub JoinTableEvents(table As DataGridView)
+            AddHandler table.CellBeginEdit,
+                Sub(sender, e)
+                    Dim args As New CancelEventArgs()
+                    RaiseEvent ShowingEditor(Me, args)
+                    e.Cancel = args.Cancel
+                End Sub
+            AddHandler table.CellEndEdit, Sub(sender, e) RaiseEvent HiddenEditor(Me, EventArgs.Empty)
+            AddHandler table.CellFormatting,
+                Sub(sender, e)
+                    If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+                    Dim appearance As New AppearanceObject() With {.BackColor = e.CellStyle.BackColor, .ForeColor = e.CellStyle.ForeColor}
+                    RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(e.RowIndex, TryCast(table.Columns(e.ColumnIndex).Tag, DxGridColumn), appearance))
+                    e.CellStyle.BackColor = appearance.BackColor
+                    e.CellStyle.ForeColor = appearance.ForeColor
+                End Sub
+            AddHandler table.RowsAdded, Sub(sender, e) RaiseEvent RowCountChanged(Me, EventArgs.Empty)
+            AddHandler table.RowsRemoved, Sub(sender, e) RaiseEvent RowCountChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Class GridOptionsFind
+        ''' <summary>Whether the view shows its own find panel; the stand-in finds through a SearchControl.</summary>
+        Public Property AllowFindPanel As Boolean = True
+    End Class
+
+    Public Class GridOptionsNavigation
+        ''' <summary>Whether a new row is focused when it is added (AddNewRow always focuses it).</summary>
+        Public Property AutoFocusNewRow As Boolean
+    End Class
+
+    Partial Public Class GridOptionsPrint
+        Public Property PrintFilterInfo As Boolean
+    End Class
+
+    Partial Public Class GridView
+        Public ReadOnly Property OptionsFind As New GridOptionsFind()
+        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation()
+        ''' <summary>The title of the view, printed above it.</summary>
+        Public Property ViewCaption As String = ""
     End Class
 
 End Namespace

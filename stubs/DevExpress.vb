@@ -552,12 +552,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         ''' <summary>The column of the grid's current cell, else the first visible column.</summary>
-        Public ReadOnly Property FocusedColumn As DxGridColumn
+        Public Property FocusedColumn As DxGridColumn
             Get
                 Dim cell As DataGridViewCell = If(_grid Is Nothing, Nothing, _grid.Table.CurrentCell)
                 If cell IsNot Nothing Then Return TryCast(_grid.Table.Columns(cell.ColumnIndex).Tag, DxGridColumn)
                 Return VisibleColumns().FirstOrDefault()
             End Get
+            Set(value As DxGridColumn)
+                FocusColumn(value)
+            End Set
         End Property
 
         ''' <summary>Whether a cell of the grid is being edited.</summary>
@@ -567,14 +570,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Friend ReadOnly Property RowCount As Integer
+        Public ReadOnly Property RowCount As Integer
             Get
                 Dim rows As IList = List()
                 Return If(rows Is Nothing, 0, rows.Count)
             End Get
         End Property
 
-        Friend Function GetRowCellValue(rowHandle As Integer, column As DxGridColumn) As Object
+        Public Function GetRowCellValue(rowHandle As Integer, column As DxGridColumn) As Object
             Dim row As DataRowView = RowOf(rowHandle)
             If row Is Nothing OrElse Not row.Row.Table.Columns.Contains(column.FieldName) Then Return Nothing
             Return row(column.FieldName)

@@ -1,5 +1,6 @@
 ' Stand-in for DialogExtender, which can't be had here: its Vista-style folder browser, which
-' hands the work on to the framework's FolderBrowserDialog, and its input dialog component.
+' hands the work on to the framework's FolderBrowserDialog, its input dialog component and its task
+' dialog (a small window with the instruction, choices and buttons).
 ' Only the members the program uses are here.
 Namespace DialogExtender
 
@@ -90,6 +91,116 @@ Namespace DialogExtender
             End Using
         End Function
 
+    End Class
+
+End Namespace
+
+Namespace DialogExtender
+
+    Public Enum TaskDialogIcon
+        None
+        Information
+        Warning
+        [Error]
+        Shield
+    End Enum
+
+    Public Enum ButtonType
+        Custom
+        Ok
+        Yes
+        No
+        Cancel
+        Retry
+        Close
+    End Enum
+
+    ' A push button of a task dialog.
+    Public Class TaskDialogButton
+        Inherits System.ComponentModel.Component
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property ButtonType As ButtonType
+        Public Property Text As String = ""
+    End Class
+
+    ' A choice of a task dialog; the one checked when the dialog closes is the answer.
+    Public Class TaskDialogRadioButton
+        Inherits System.ComponentModel.Component
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property Text As String = ""
+        Public Property Checked As Boolean
+    End Class
+
+    ' A dialog with an instruction, a text, choices, more information and buttons, shown as a
+    ' small window. ShowDialog gives back the button pressed (a Cancel button when the window is
+    ' closed otherwise) and leaves the choice made in the radio buttons' Checked.
+    Public Class TaskDialog
+        Inherits System.ComponentModel.Component
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property Buttons As New List(Of TaskDialogButton)
+        Public ReadOnly Property RadioButtons As New List(Of TaskDialogRadioButton)
+        Public Property Text As String = ""
+        Public Property InstructionText As String = ""
+        Public Property Content As String = ""
+        Public Property ExpandedInformation As String = ""
+        Public Property Icon As TaskDialogIcon
+
+        Public Function ShowDialog(owner As IWin32Window) As TaskDialogButton
+            Using box As New Form With {.Text = Text, .FormBorderStyle = FormBorderStyle.FixedDialog, .MinimizeBox = False, .MaximizeBox = False,
+                                        .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterParent, .AutoSize = True,
+                                        .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+                Dim panel As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True, .Padding = New Padding(10), .WrapContents = False}
+                panel.Controls.Add(New Label With {.Text = InstructionText, .AutoSize = True, .MaximumSize = New Size(400, 0), .Font = New Font(SystemFonts.DialogFont, FontStyle.Bold)})
+                panel.Controls.Add(New Label With {.Text = Content, .AutoSize = True, .MaximumSize = New Size(400, 0)})
+                Dim choices As New List(Of RadioButton)
+                For Each choice As TaskDialogRadioButton In RadioButtons
+                    Dim shown As New RadioButton With {.Text = choice.Text, .Checked = choice.Checked, .AutoSize = True}
+                    choices.Add(shown)
+                    panel.Controls.Add(shown)
+                Next
+                If ExpandedInformation <> "" Then panel.Controls.Add(New Label With {.Text = ExpandedInformation, .AutoSize = True, .MaximumSize = New Size(400, 0)})
+                Dim row As New FlowLayoutPanel With {.FlowDirection = FlowDirection.LeftToRight, .AutoSize = True}
+                Dim pressed As TaskDialogButton = System.Linq.Enumerable.FirstOrDefault(Buttons, Function(b) b.ButtonType = ButtonType.Cancel)
+                For Each button As TaskDialogButton In Buttons
+                    Dim shown As New Button With {.Text = button.Text}
+                    Dim answer As TaskDialogButton = button
+                    AddHandler shown.Click,
+                        Sub()
+                            pressed = answer
+                            box.DialogResult = If(answer.ButtonType = ButtonType.Cancel, DialogResult.Cancel, DialogResult.OK)
+                        End Sub
+                    row.Controls.Add(shown)
+                Next
+                panel.Controls.Add(row)
+                box.Controls.Add(panel)
+                box.ShowDialog(owner)
+                For i As Integer = 0 To choices.Count - 1
+                    RadioButtons(i).Checked = choices(i).Checked
+                Next
+                Return If(pressed, New TaskDialogButton With {.ButtonType = ButtonType.Cancel})
+            End Using
+        End Function
     End Class
 
 End Namespace

@@ -200,4 +200,14 @@ Public Class SideWindowTests
             Assert.Equal({"Batch 7", "", CStr(Today), ""}, label.GetObjectNames().Select(Function(n) label.GetObjectText(n)))
         End Using
     End Sub
+    <Fact>
+    Public Sub ShoppingListOpensTheInventoryWhichStopsAtItsEncodedQuery()
+        ' "Add product to inventory" opens the inventory window, whose constructor fills its grid
+        ' through the inventory adapter; the adapter's connection and query are encoded.
+        Using picker As New Dialog_InventoryItemPicker()
+            Dim failure = Record.Exception(Sub() picker.AddInventoryItemToShoppingListToolStripMenuItem.PerformClick())
+            Assert.IsType(Of InvalidOperationException)(failure)
+            Assert.Contains("The table is encoded", failure.ToString())
+        End Using
+    End Sub
 End Class
