@@ -91,4 +91,9 @@ Partial Public NotInheritable Class AM
         My.Forms.FW.ShowDialog(Me)
     End Sub
 
+    ''' <summary>Opens the sales records.</summary>
+    Private Sub SalesLogbookToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SalesLogbookToolStripMenuItem.Click
+        My.Forms.AA.ShowDialog(Me)
+    End Sub
+
 End Class

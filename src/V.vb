@@ -88,10 +88,10 @@ Friend NotInheritable Class V
             End Get
         End Property
 
-        ''' <summary>The stock quantities window, a licensed window.</summary>
-        Public ReadOnly Property [IS] As [IS]
+        ''' <summary>The ingredient inventory, a licensed window, opened from the menu item Inventory.</summary>
+        Public ReadOnly Property [IS] As InventoryForm
             Get
-                Return My.Forms.IS
+                Return My.Forms.InventoryForm
             End Get
         End Property
 
