@@ -59,7 +59,7 @@ Partial Friend NotInheritable Class AppInfo
     ''' <summary>The folder, ending in a separator, that the changelog and the installer are downloaded to.</summary>
     Friend Shared ReadOnly Property UpdateFolder As String
         Get
-            Dim folder As String = Path.Combine(Path.GetTempPath(), "Juice Grinder Update")
+            Dim folder As String = Path.Combine(Path.GetTempPath(), Application.ProductName & " Update")
             Directory.CreateDirectory(folder)
             Return folder & Path.DirectorySeparatorChar
         End Get

@@ -1139,7 +1139,7 @@ Friend NotInheritable Class WFW
     End Function
 End Class
 
-''' <summary>The message that a file is no Juice Grinder file.</summary>
+''' <summary>The message that a file is not one of the program's recipe files.</summary>
 Friend NotInheritable Class CFN
     Friend Shared Function A() As String
         Return My.Resources.FILENOTJUICEGRINDER
