@@ -11,7 +11,7 @@ Imports DevExpress.XtraReports.UserDesigner
 
 ''' <summary>
 ''' Archived sales list bound to JlSales1.JuiceSales. The data comes from JuiceSales.vdb5 under
-''' Common.Globals.DataFolder or AM.NFA depending on AM.LFA, and is reloaded on a timer.
+''' AM.UOA or AM.NFA depending on AM.LFA, and is reloaded on a timer.
 ''' </summary>
 Public NotInheritable Class AA
 
@@ -24,7 +24,7 @@ Public NotInheritable Class AA
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.AM.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\license.lic"), CStr(My.Forms.AM.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
@@ -55,9 +55,8 @@ Public NotInheritable Class AA
 
     Private Sub ArchivedSalesList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Saved on every close and read back at load, so column order, widths and grouping persist
-        ' between sessions. The Datasets folder is made the first time.
-        My.Computer.FileSystem.CreateDirectory(CStr(Common.Globals.DataFolder & "\Datasets"))
-        grid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\Datasets\ArchivedSchema.dat"))
+        ' between sessions.
+        grid.MainView.SaveLayoutToXml(CStr(AM.UOA & "\Datasets\ArchivedSchema.dat"))
         JuiceSalesTableAdapter.Connection.Close()
     End Sub
 
@@ -69,6 +68,13 @@ Public NotInheritable Class AA
         End If
     End Sub
 
+    ''' <summary>
+    ''' Whether the sales records are only to be looked at: the main window's flag for its ledgers.
+    ''' </summary>
+    Private Function IsArchiveReadOnly() As Boolean
+        Return CBool(AM.LedgersReadOnly)
+    End Function
+
     Private Sub AA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both background workers touch form controls off the UI thread: the refresh worker calls
         ' grid.RefreshDataSource and the print worker sets Cursor. This switches off the
@@ -76,15 +82,13 @@ Public NotInheritable Class AA
         CheckForIllegalCrossThreadCalls = False
         ' Escape runs Button5_Click, which stops the refresh timer before closing.
         Me.CancelButton = Button5
-        ReadOnlyMode = Common.Globals.ReadOnlyAccess
+        ReadOnlyMode = IsArchiveReadOnly()
 
-        ' LFA 1 reads the file under Common.Globals.DataFolder, made from the shipped schema the
-        ' first time, and 2 and 3 read the one under AM.NFA. Any other value skips this check and
-        ' the connection setup below.
+        ' LFA 1 reads the file under AM.UOA, and 2 and 3 read the one under AM.NFA. Any other
+        ' value skips this check and the connection setup below.
         Select Case My.Forms.AM.LFA
             Case 1
-                DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceSales.vdb5")
-                If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5")) Then
+                If Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\JuiceSales.vdb5")) Then
                     MsgBox(strViewOnlyAccessMessage, vbExclamation + vbOKOnly)
                     Me.Close()
                     Exit Sub
@@ -106,7 +110,7 @@ Public NotInheritable Class AA
         Try
             Select Case My.Forms.AM.LFA
                 Case 1
-                    JuiceSalesTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite")
+                    JuiceSalesTableAdapter.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite")
                     JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
                 Case 2
                     JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
@@ -157,7 +161,7 @@ Public NotInheritable Class AA
         Try
             ' A missing or unreadable layout file, as on first run, is ignored and the designer
             ' layout is kept. FormClosing writes this file.
-            grid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\Datasets\ArchivedSchema.dat"))
+            grid.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\Datasets\ArchivedSchema.dat"))
         Catch ex As Exception
         End Try
 
@@ -190,7 +194,7 @@ Public NotInheritable Class AA
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Update licensing information.
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\license.lic"), CStr(My.Forms.AM.LMA))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\license.lic"), CStr(My.Forms.AM.LMA))
         Dim valid As Boolean = license.ValidateSignature()
         Dim licenseStatus As LicenseStatus = license.Status
 
@@ -238,7 +242,7 @@ Public NotInheritable Class AA
             If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                 VistaFolderBrowserDialog1.SelectedPath = My.Forms.AM.NFA
             Else
-                VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
+                VistaFolderBrowserDialog1.SelectedPath = CStr(AM.UOA)
             End If
 
             Dim result As System.Windows.Forms.DialogResult = VistaFolderBrowserDialog1.ShowDialog()
@@ -249,7 +253,7 @@ Public NotInheritable Class AA
                         ' replaced with no further prompt.
                         My.Computer.FileSystem.CopyFile(My.Forms.AM.NFA & "\JuiceSales.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     Else
-                        My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
+                        My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\JuiceSales.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceSales.vdb5", True)
                     End If
                 Catch ex As Exception
                     Utilities.LogError("Backup database", ex)
@@ -268,7 +272,7 @@ Public NotInheritable Class AA
                 If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                     conOverload.PackDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5")
                 Else
-                    conOverload.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
+                    conOverload.PackDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"))
                 End If
             End Using
         Catch ex As Exception
@@ -293,7 +297,7 @@ Public NotInheritable Class AA
                     If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                         conOverload.RepairDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5")
                     Else
-                        conOverload.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"))
+                        conOverload.RepairDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"))
                     End If
                 End Using
             Catch ex As Exception
@@ -310,7 +314,7 @@ Public NotInheritable Class AA
         Dim schema As IVistaDBDatabase = Nothing
         Dim oldFileName As String = SaveFileDialog2.FileName
         Dim xmlfilename As String = SaveFileDialog2.FileName
-        SaveFileDialog2.InitialDirectory = CStr(Common.Globals.DataFolder)
+        SaveFileDialog2.InitialDirectory = CStr(AM.UOA)
         Dim resp As System.Windows.Forms.DialogResult = SaveFileDialog2.ShowDialog()
         If resp = System.Windows.Forms.DialogResult.OK Then
             xmlfilename = SaveFileDialog2.FileName
@@ -320,7 +324,7 @@ Public NotInheritable Class AA
                     ' That error goes to the catch.
                     schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(My.Forms.AM.NFA & "\JuiceSales.vdb5", VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 Else
-                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceSales.vdb5"), VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
+                    schema = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(AM.UOA & "\JuiceSales.vdb5"), VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
                 End If
 
                 ' The transfer list is rebuilt each time from every table name, so the XML holds
@@ -478,10 +482,10 @@ Public NotInheritable Class AA
         Try
             Me.Cursor = Cursors.WaitCursor
             If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                ' LFA 0 or 1 reads SalesList.doc from Common.Globals.DataFolder, and any other value reads it from
+                ' LFA 0 or 1 reads SalesList.doc from AM.UOA, and any other value reads it from
                 ' AM.NFA.
                 If My.Forms.AM.LFA = 0 Or My.Forms.AM.LFA = 1 Then
-                    doc = wordApp.Documents.Open(Common.Globals.DataFolder & "\SalesList.doc")
+                    doc = wordApp.Documents.Open(AM.UOA & "\SalesList.doc")
                 Else
                     doc = wordApp.Documents.Open(My.Forms.AM.NFA & "\SalesList.doc")
                 End If

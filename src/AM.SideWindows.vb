@@ -17,4 +17,12 @@ Partial Public NotInheritable Class AM
     ''' <summary>Whether the warning about a very wide screen has been shown this session.</summary>
     Public HighResolutionWarningShown As Boolean
 
+    ''' <summary>Whether the Batches window may open its data-entry and cost screens.</summary>
+    Public PermissionShowScreens As Boolean
+    ''' <summary>
+    ''' Whether the inventory windows go by the database mode (LFA) at all; while it is off they
+    ''' use the local InvDB.vdb5. Nothing in the main window's built code sets it yet.
+    ''' </summary>
+    Public UseNetworkDatabase As Boolean
+
 End Class

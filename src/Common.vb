@@ -11,28 +11,10 @@ Namespace Common
         Friend Shared ShowInventory As Boolean
         ''' <summary>The inventory that the side windows take values from.</summary>
         Friend Shared Database As New DataSet()
-        ''' <summary>Whether a comma typed in a number is taken as its decimal point.</summary>
-        Friend Shared CommaAsDecimal As Boolean
         ''' <summary>The state of a licence activation before the activation service answers.</summary>
         Friend Shared ActivationPending As Object
         ''' <summary>Whether licences that may only be activated online are refused here.</summary>
         Friend Shared OnlineActivation As Boolean
-
-        Private Shared _dataFolder As String
-        ''' <summary>
-        ''' The program's local data folder (also named AM.UOA, InventoryDataFolder, DataFolder,
-        ''' ModGlobal.DataPath), ending in a folder separator so that both Folder &amp; "File" and
-        ''' Folder &amp; "\File" name a file in it. Unless set, the user's local application data folder.
-        ''' </summary>
-        Friend Shared Property DataFolder As String
-            Get
-                If _dataFolder Is Nothing Then _dataFolder = Application.LocalUserAppDataPath & IO.Path.DirectorySeparatorChar
-                Return _dataFolder
-            End Get
-            Set(value As String)
-                _dataFolder = value
-            End Set
-        End Property
 
     End Class
 

@@ -16,45 +16,45 @@ Public NotInheritable Class Dialog_InventoryItemPicker
 
     Private Sub Dialog_InventoryItemPicker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        If Common.Globals.UseNetworkDatabase Then
+        If My.Forms.AM.UseNetworkDatabase Then
             ' The background refresh runs only in this setup, and the Close button stops it.
             NetworkUpdateTimer.Start()
-            If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
+            If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
                 ' Modes 2 and 3 read the database from the shared folder, and every other case
                 ' reads it from the local inventory folder. The file is checked before any
                 ' connection is opened.
-                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\InvDB.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\InvDB.vdb5") Then
                     MsgBox("The shared inventory database could not be found.", MsgBoxStyle.Exclamation)
                     Me.Close()
                     Exit Sub
                 End If
-            ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+            ElseIf Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\InvDB.vdb5")) Then
                 MsgBox("The inventory database could not be found.", MsgBoxStyle.Exclamation)
                 Me.Close()
                 Exit Sub
             End If
-        ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+        ElseIf Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\InvDB.vdb5")) Then
             MsgBox("The inventory database could not be found.", MsgBoxStyle.Exclamation)
             Me.Close()
             Exit Sub
         End If
 
         Try
-            If Common.Globals.UseNetworkDatabase Then
-                Select Case Common.Globals.DatabaseMode
+            If My.Forms.AM.UseNetworkDatabase Then
+                Select Case My.Forms.AM.LFA
                     Case 1
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 2
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite"
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 3
                         ' Mode 3 opens the shared database read-only.
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\InvDB.vdb5;Open Mode=SharedReadOnly"
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5;Open Mode=SharedReadOnly"
                         IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                 End Select
             Else
-                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
+                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\InvDB.vdb5;Open Mode=NonexclusiveReadWrite")
                 IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
             End If
         Catch ex As Exception
@@ -293,7 +293,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
         ' makes it 1. At the timer's 1000 ms interval it counts seconds, so an interval setting of
         ' 30 starts a refresh about every 30 seconds.
         NetworkUpdateTimer_LastUpdate += 1
-        If NetworkUpdateTimer_LastUpdate >= Common.Globals.NetworkUpdateInterval Then
+        If NetworkUpdateTimer_LastUpdate >= My.Forms.AM.JFA Then
             Me.Cursor = Cursors.WaitCursor
             Try
                 NetworkUpdateDataset.RunWorkerAsync()

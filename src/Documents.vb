@@ -13,7 +13,7 @@ Partial Public NotInheritable Class D
         ' This is computed once and passed to TK.A for every line price and for the fourth
         ' total, so all of them carry the same prefix.
         Dim pricePrefix As String = PBA.A(XBA.A(PZ.A()))
-        Dim license As LogicNP.CryptoLicensing.CryptoLicense = KX.A(CType(XV.W(13516), LogicNP.CryptoLicensing.LicenseStorageMode), JL.A(YL.A(Common.Globals.DataFolder, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
+        Dim license As LogicNP.CryptoLicensing.CryptoLicense = KX.A(CType(XV.W(13516), LogicNP.CryptoLicensing.LicenseStorageMode), JL.A(YL.A(AM.UOA, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
         Dim licenseLoaded As Boolean = YX.A(license)
         Dim status As LogicNP.CryptoLicensing.LicenseStatus = JX.A(license)
         ' Any status other than Valid shows a message. One status value gets its own text and

@@ -58,7 +58,7 @@ Public NotInheritable Class FS
 
         Try
             ' open the license
-            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
+            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "License.lic"), CStr(My.Forms.AM.LMA))
             ModLic.InitLicense(license)
             Dim features As New Collection
 
@@ -216,7 +216,7 @@ Public NotInheritable Class FS
 
     Public Sub ApplyLicenseSettings()
         Try
-            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
+            Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "License.lic"), CStr(My.Forms.AM.LMA))
             ModLic.InitLicense(license)
             Dim features As New Collection
 
@@ -253,7 +253,7 @@ Public NotInheritable Class FS
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "License.lic"), CStr(My.Forms.AM.LMA))
         Try
             Dim answer As DialogResult = MessageBox.Show("Do you really want to remove the license from this computer?" & String.Empty & " You can activate it again on another computer afterwards.", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If answer = DialogResult.Yes Then
@@ -284,7 +284,7 @@ Public NotInheritable Class FS
     End Sub
 
     Private Sub AcceptAndOpen(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "License.lic"), CStr(My.Forms.AM.LMA))
         If Me.ShowSettings Then
 
             If Me.licData.Text <> String.Empty Then
@@ -384,12 +384,12 @@ Public NotInheritable Class FS
                             MsgBox("This license code is not valid. Please contact support.", MsgBoxStyle.Exclamation)
                             Me.licData.Clear()
                             Try
-                                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "License.lic")) Then
+                                If My.Computer.FileSystem.FileExists(CStr(AM.UOA & "License.lic")) Then
                                     Dim removed As Boolean = license.Remove()
                                 End If
                             Catch ex As Exception
                                 Try
-                                    File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
+                                    File.Delete(CStr(AM.UOA & "License.lic"))
                                 Catch ex2 As Exception
                                 End Try
                             End Try
@@ -400,12 +400,12 @@ Public NotInheritable Class FS
                             MessageBox.Show("This license cannot be activated on this computer.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Me.licData.Clear()
                             Try
-                                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "License.lic")) Then
+                                If My.Computer.FileSystem.FileExists(CStr(AM.UOA & "License.lic")) Then
                                     Dim removed As Boolean = license.Remove()
                                 End If
                             Catch ex As Exception
                                 Try
-                                    File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
+                                    File.Delete(CStr(AM.UOA & "License.lic"))
                                 Catch ex2 As Exception
                                 End Try
                             End Try
@@ -414,7 +414,7 @@ Public NotInheritable Class FS
 
                         MessageBox.Show("Thank you. Your license has been activated.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         license.StorageMode = LicenseStorageMode.ToFile
-                        license.Path = CStr(Common.Globals.DataFolder & "License.lic")
+                        license.Path = CStr(AM.UOA & "License.lic")
                         Dim saved As Boolean = license.Save()
                         license.Dispose()
                         Me.ApplyLicenseSettings()
@@ -437,7 +437,7 @@ Public NotInheritable Class FS
                     license.Dispose()
                 Catch ex As Exception
                     Try
-                        File.Delete(CStr(Common.Globals.DataFolder & "License.lic"))
+                        File.Delete(CStr(AM.UOA & "License.lic"))
                     Catch ex2 As Exception
                     End Try
                 End Try
@@ -460,7 +460,7 @@ Public NotInheritable Class FS
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub DoLicenseMenu()
-        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "License.lic"), CStr(My.Forms.AM.LMA))
+        Dim license As New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "License.lic"), CStr(My.Forms.AM.LMA))
         Try
             If license.Load() Then
                 If license.IsFeaturePresent(LicenseFeatures.Feature2, True) Then

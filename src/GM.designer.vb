@@ -378,7 +378,7 @@ Public NotInheritable Class GM
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitConnection()
         Me._connection = New Global.VistaDB.Provider.VistaDBConnection()
-        Me._connection.ConnectionString = "Data Source=" & Global.A.Common.Globals.DataFolder & "\JuiceGrinder2012.vdb5"
+        Me._connection.ConnectionString = "Data Source=" & Global.A.My.MyProject.Forms.AM.NFA & "\JuiceGrinder2012.vdb5"
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -41,16 +41,10 @@ Friend Module Helpers
     End Sub
 
     ''' <summary>
-    ''' True when the update address (My.Settings.UpdateUrl) answers.
+    ''' True when a network connection is available.
     ''' </summary>
     Friend Function IsInternetAvailable() As Boolean
-        Try
-            Using response As Net.WebResponse = Net.WebRequest.Create(My.Settings.UpdateUrl).GetResponse()
-                Return True
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
+        Return My.Computer.Network.IsAvailable
     End Function
 
     ''' <summary>

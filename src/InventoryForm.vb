@@ -174,11 +174,11 @@ Public NotInheritable Class InventoryForm
         Try
             My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.Close()
             ' Each mode points the main adapter at its own file before Fill. Mode 0 uses the
-            ' local Common.Globals.DataFolder copy, 1 the shared copy in AM.NFA, and 2 the shared copy
+            ' local AM.UOA copy, 1 the shared copy in AM.NFA, and 2 the shared copy
             ' opened read-only.
             Select Case (My.Forms.AM.LFA - 1)
                 Case 0
-                    My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
+                    My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\InvDB.vdb5")
                     Dim localRows As Integer = My.Forms.AM.IngredientsInventoryTableAdapter1.Fill(My.Forms.AM.InvDBDataset1.IngredientsInventory)
                 Case 1
                     My.Forms.AM.IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5"
@@ -213,7 +213,7 @@ Public NotInheritable Class InventoryForm
         ' This window counts the database modes from 0 (AM.LFA - 1): 0 local, 1 shared, 2 shared
         ' read-only. Modes 1 and 2 need the shared file. Mode 0, and use without a network
         ' database, need the local one.
-        If Common.Globals.UseNetworkDatabase Then
+        If My.Forms.AM.UseNetworkDatabase Then
             If (My.Forms.AM.LFA - 1) = 1 Or (My.Forms.AM.LFA - 1) = 2 Then
                 If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\InvDB.vdb5") Then
                     Dim sharedMissing As MsgBoxResult = MsgBox("The shared ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
@@ -221,21 +221,21 @@ Public NotInheritable Class InventoryForm
                     Me.Close()
                     Exit Sub
                 End If
-            ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+            ElseIf Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\InvDB.vdb5")) Then
                 Dim localMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
                 Me.Close()
                 Exit Sub
             End If
-        ElseIf Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\InvDB.vdb5")) Then
+        ElseIf Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\InvDB.vdb5")) Then
             Dim fileMissing As MsgBoxResult = MsgBox("The ingredients inventory file could not be found.", MsgBoxStyle.Exclamation, Application.ProductName)
             Me.Close()
             Exit Sub
         End If
         Try
-            If Common.Globals.UseNetworkDatabase Then
+            If My.Forms.AM.UseNetworkDatabase Then
                 Select Case (My.Forms.AM.LFA - 1)
                     Case 0
-                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
+                        IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\InvDB.vdb5")
                         Dim localRows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
                     Case 1
                         IngredientsInventoryTableAdapter1.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\InvDB.vdb5"
@@ -258,7 +258,7 @@ Public NotInheritable Class InventoryForm
                         PasteToolStripMenuItem.Enabled = False
                 End Select
             Else
-                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\InvDB.vdb5")
+                IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\InvDB.vdb5")
                 Dim rows As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
             End If
         Catch ex As Exception
@@ -282,7 +282,7 @@ Public NotInheritable Class InventoryForm
         If My.Forms.AM.ReuseInventoryLayout Then
             ReusePreviousLayoutOnLoadToolStripMenuItem.Checked = True
             ' This file is written by FormClosing while the same setting is on.
-            InvGrid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\InventoryLayout.xml"))
+            InvGrid.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\InventoryLayout.xml"))
         End If
         ' Resizable windows are scaled by NetResize. Fixed windows size themselves to their
         ' controls.
@@ -367,7 +367,7 @@ Public NotInheritable Class InventoryForm
     Private Sub InventoryForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             If My.Forms.AM.ReuseInventoryLayout Then
-                InvGrid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\InventoryLayout.xml"))
+                InvGrid.MainView.SaveLayoutToXml(CStr(AM.UOA & "\InventoryLayout.xml"))
             End If
         Catch ex As Exception
             Dim layoutResult As MsgBoxResult = MsgBox("The grid layout could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Application.ProductName)
@@ -431,13 +431,13 @@ Public NotInheritable Class InventoryForm
     End Sub
 
     ''' <summary>
-    ''' This always copies the local Common.Globals.DataFolder file, whatever the database mode is, to "InvDB
+    ''' This always copies the local AM.UOA file, whatever the database mode is, to "InvDB
     ''' Backup.vdb5" in the chosen folder, replacing a backup already there.
     ''' </summary>
     Public Sub BackupInventory(BackupPath As String)
         Try
             Me.Cursor = Cursors.AppStarting
-            My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"), BackupPath & "\InvDB Backup.vdb5", True)
+            My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\InvDB.vdb5"), BackupPath & "\InvDB Backup.vdb5", True)
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             Utilities.LogError("Error Backing Up", ex)
@@ -568,17 +568,17 @@ Public NotInheritable Class InventoryForm
                 Me.Cursor = Cursors.WaitCursor
                 ' The Using block disposes the DDA connection even when packing fails.
                 Using cn As VistaDB.DDA.IVistaDBDDA = VistaDB.DDA.VistaDBEngine.Connections.OpenDDA()
-                    If Common.Globals.UseNetworkDatabase Then
+                    If My.Forms.AM.UseNetworkDatabase Then
                         Select Case (My.Forms.AM.LFA - 1)
                             Case 0
-                                cn.PackDatabase(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"))
+                                cn.PackDatabase(CStr(AM.UOA & "\InvDB.vdb5"))
                             Case 1
                                 cn.PackDatabase(My.Forms.AM.NFA & "\InvDB.vdb5")
                             Case 2
                                 cn.PackDatabase(My.Forms.AM.NFA & "\InvDB.vdb5")
                         End Select
                     Else
-                        cn.PackDatabase(CStr(Common.Globals.DataFolder & "\InvDB.vdb5"))
+                        cn.PackDatabase(CStr(AM.UOA & "\InvDB.vdb5"))
                     End If
                 End Using
             Catch ex As Exception
@@ -1051,7 +1051,7 @@ Public NotInheritable Class InventoryForm
             GridView2.ClearSorting()
             GridView2.ClearGrouping()
             GridView2.ClearColumnsFilter()
-            InvGrid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\DefaultInventoryLayout.xml"))
+            InvGrid.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\DefaultInventoryLayout.xml"))
         Catch ex As Exception
             Utilities.LogError("Error Resetting Layout", ex)
             Dim resetResult As MsgBoxResult = MsgBox("The layout could not be reset: " & ex.Message, MsgBoxStyle.Critical, Application.ProductName)

@@ -63,9 +63,9 @@ Public NotInheritable Class KM
         Dim ds As DataSet
         Dim itemindex As Object
         Try
-            If My.Computer.FileSystem.FileExists(Common.Globals.DataFolder & "_user") Then
+            If My.Computer.FileSystem.FileExists(AM.UOA & "_user") Then
                 ds = New DataSet
-                ds.ReadXml(Common.Globals.DataFolder & "_user")
+                ds.ReadXml(AM.UOA & "_user")
                 ' A file with no tables leaves the list empty.
                 If ds.Tables.Count = 0 Then Exit Sub
                 For Each dr As DataRow In ds.Tables("grinder").Rows
@@ -137,7 +137,7 @@ Public NotInheritable Class KM
 
             ' Overwrites the file read on Shown, using the same element and attribute names so the
             ' list round-trips. Remaining time is not saved; it is recomputed on the next load.
-            Using xWrite As Xml.XmlWriter = Xml.XmlWriter.Create(Common.Globals.DataFolder & "_user", settings)
+            Using xWrite As Xml.XmlWriter = Xml.XmlWriter.Create(AM.UOA & "_user", settings)
                 With xWrite
                     .WriteStartDocument()
                     .WriteStartElement("userGrinderList")

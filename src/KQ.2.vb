@@ -82,9 +82,9 @@ Partial Public NotInheritable Class KQ
     End Sub
 
     Private Sub NumericEdit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Flav1Pct.KeyPress, Flav1Cost.KeyPress, Flav1Size.KeyPress, Flav2Pct.KeyPress, Flav2Cost.KeyPress, Flav2Size.KeyPress, Flav3Pct.KeyPress, Flav3Cost.KeyPress, Flav3Size.KeyPress, Flav4Pct.KeyPress, Flav4Cost.KeyPress, Flav4Size.KeyPress, Flav5Pct.KeyPress, Flav5Cost.KeyPress, Flav5Size.KeyPress, Flav6Pct.KeyPress, Flav6Cost.KeyPress, Flav6Size.KeyPress, Flav7Pct.KeyPress, Flav7Cost.KeyPress, Flav7Size.KeyPress, Flav8Pct.KeyPress, Flav8Cost.KeyPress, Flav8Size.KeyPress, Flav9Pct.KeyPress, Flav9Cost.KeyPress, Flav9Size.KeyPress, Flav10Pct.KeyPress, Flav10Cost.KeyPress, Flav10Size.KeyPress, Flav11Pct.KeyPress, Flav11Cost.KeyPress, Flav11Size.KeyPress, Flav12Pct.KeyPress, Flav12Cost.KeyPress, Flav12Size.KeyPress, Flav13Pct.KeyPress, Flav13Cost.KeyPress, Flav13Size.KeyPress, Flav14Pct.KeyPress, Flav14Cost.KeyPress, Flav14Size.KeyPress, Flav15Pct.KeyPress, Flav15Cost.KeyPress, Flav15Size.KeyPress, Flav16Pct.KeyPress, Flav16Cost.KeyPress, Flav16Size.KeyPress, Flav17Pct.KeyPress, Flav17Cost.KeyPress, Flav17Size.KeyPress, Flav18Pct.KeyPress, Flav18Cost.KeyPress, Flav18Size.KeyPress, Flav19Pct.KeyPress, Flav19Cost.KeyPress, Flav19Size.KeyPress, Flav20Pct.KeyPress, Flav20Cost.KeyPress, Flav20Size.KeyPress
-        ' The substitution applies only while a comma is taken as the decimal point; otherwise
-        ' keys pass through unchanged.
-        If Common.Globals.CommaAsDecimal Then
+        ' The substitution applies only while OQ.SZA is set; otherwise keys pass through
+        ' unchanged.
+        If Global.A.V.L.OQ.SZA Then
             If BX.A(e) = ChrW(XV.W(86128)) Then
                 ' Rewriting the character on the event args makes the control receive the
                 ' replacement instead of the typed key.

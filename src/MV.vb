@@ -72,7 +72,7 @@ Partial Public NotInheritable Class MV
 
     Private Sub MV_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview lets the form swap the comma before the focused box receives it.
-        If Common.Globals.CommaAsDecimal Then
+        If My.Forms.AM.SZA Then
             If e.KeyChar = ","c Then
                 e.KeyChar = "."c
             End If

@@ -11,7 +11,7 @@ Friend Module ModLic
     ''' <summary>Points a licence at the program's licence file.</summary>
     Friend Sub InitLicense(ByVal license As CryptoLicense)
         license.StorageMode = LicenseStorageMode.ToFile
-        license.Path = Common.Globals.DataFolder & "License.lic"
+        license.Path = AM.UOA & "License.lic"
     End Sub
 
     ''' <summary>Records the licence's code as deactivated, with the given mark.</summary>

@@ -165,24 +165,23 @@ Partial Public NotInheritable Class NV
     ''' another.
     ''' </summary>
     Private Sub AV(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
-        If (Common.Globals.CommaAsDecimal AndAlso (AscW(BX.A(e)) = XV.W(183156))) Then
+        If (V.L.OQ.SZA AndAlso (AscW(BX.A(e)) = XV.W(183156))) Then
             DX.A(e, ChrW(XV.W(183160)))
         End If
     End Sub
 
     ''' <summary>
-    ''' Picks one of two window layouts from the resizable-windows setting. The steps after the If
-    ''' block run for
+    ''' Picks one of two window layouts from the WMA setting. The steps after the If block run for
     ''' both layouts.
     ''' </summary>
     Private Sub WV(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        If My.Settings.ResizableForms Then
+        If V.L.OQ.WMA Then
             UK.A(Me, XV.W(183164) <> 0)
             BI.A(WZF.A(Me), XV.W(183168) <> 0)
             BK.W(Me, CType(XV.W(183172), AutoSizeMode))
             RK.W(Me, CType(XV.W(183176), FormBorderStyle))
             DK.W(Me, XV.W(183180) <> 0)
-            If My.Settings.ScaleResizableForms Then
+            If V.L.OQ.FIA Then
                 Utilities.ApplyDpiScaling(Me)
             End If
         Else

@@ -41,7 +41,7 @@ Public NotInheritable Class T
     ''' control does.
     ''' </summary>
     Private Sub ErrorDescriptionTextBox_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        If Common.Globals.CommaAsDecimal Then
+        If My.Forms.AM.SZA Then
             ' Keys.C is 67, the code of an uppercase "C", and it is replaced by 13 (Return). A
             ' lowercase "c" (99) does not match.
             If AscW(e.KeyChar) = Keys.C Then
@@ -60,7 +60,7 @@ Public NotInheritable Class T
         'needs to happen
         Me.dots = Me.Height
         Control.CheckForIllegalCrossThreadCalls = False
-        Dim logpath As String = CStr(Common.Globals.DataFolder & "\ExceptionLog.txt")
+        Dim logpath As String = CStr(AM.UOA & "\ExceptionLog.txt")
         Dim processorName As String
         Try
             If My.Computer.FileSystem.FileExists(logpath) Then
@@ -98,9 +98,9 @@ Public NotInheritable Class T
         Dim TheEntryAssembly As Assembly = Assembly.GetEntryAssembly()
         Dim TheProcess As Process = System.Diagnostics.Process.GetCurrentProcess()
         Try
-            Me.sWebAddress = Common.Globals.DataFolder
+            Me.sWebAddress = AM.UOA
             If Me.sWebAddress = Nothing Or Me.sWebAddress = "" Then
-                Common.Globals.DataFolder = "C:"
+                AM.UOA = "C:"
             End If
         Catch ex As Exception
             ' If reading the path throws, the report folder falls back to "C:".
@@ -114,7 +114,7 @@ Public NotInheritable Class T
             My.Computer.FileSystem.CreateDirectory(CStr(Me.sWebAddress & "\Errors\"))
         End If
         Dim productic As Object
-        If Not Common.Globals.FullVersion Then
+        If Not AM.FLA Then
             productic = "false"
         Else
             productic = "true"
@@ -221,7 +221,7 @@ Public NotInheritable Class T
         ' When Helpers.IsInternetAvailable() returns False the worker ends here without setting
         ' MailSent, so the completed handler reports a failure.
         If Not Helpers.IsInternetAvailable() Then
-            Dim Printreturn As MsgBoxResult = MsgBox("The error report could not be sent because no internet connection is available. The report was saved to: " & Common.Globals.DataFolder.ToString & "\Errors\" & Me.Url.ToString, MsgBoxStyle.Exclamation)
+            Dim Printreturn As MsgBoxResult = MsgBox("The error report could not be sent because no internet connection is available. The report was saved to: " & AM.UOA.ToString & "\Errors\" & Me.Url.ToString, MsgBoxStyle.Exclamation)
             Exit Sub 'if cant send its all over dont waste our time
         End If
 

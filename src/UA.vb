@@ -20,9 +20,9 @@ Public NotInheritable Class UA
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Select Case My.Forms.AM.LFA
             Case 1
-                If My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "")) Then
+                If My.Computer.FileSystem.FileExists(CStr(AM.UOA & "")) Then
                     Try
-                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("" & Common.Globals.DataFolder & "")
+                        Me.IngredientsInventoryTableAdapter1.Connection.ConnectionString = CStr("" & AM.UOA & "")
                         Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
                     Catch ex As Exception
                         Utilities.LogError("", ex)

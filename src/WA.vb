@@ -306,26 +306,25 @@ Public NotInheritable Class WA
     End Sub
 
     ''' <summary>
-    ''' The seven files are copied from the local data folder (Common.Globals.DataFolder) in order
-    ''' and overwrite any existing copies. A failure stops the copy midway and leaves the earlier
-    ''' files in place.
+    ''' The seven files are copied from AM.UOA in order and overwrite any existing copies. A failure
+    ''' stops the copy midway and leaves the earlier files in place.
     ''' </summary>
     Private Sub btnCopyFiles_Click(sender As Object, e As EventArgs) Handles btnCopyFiles.Click
         Try
             If txtDBFiles.Text <> "" Then
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\BusinessMain.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\BusinessMain.vdb5"),
                                  txtDBFiles.Text & "\BusinessMain.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\MasterData.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\MasterData.vdb5"),
                                  txtDBFiles.Text & "\MasterData.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Employees.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Employees.vdb5"),
                                  txtDBFiles.Text & "\Employees.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Business_GBL.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Business_GBL.vdb5"),
                                  txtDBFiles.Text & "\Business_GBL.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Adapters.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Adapters.vdb5"),
                                  txtDBFiles.Text & "\Adapters.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Batches.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Batches.vdb5"),
                                  txtDBFiles.Text & "\Batches.vdb5", True)
-                My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\Inventory.vdb5"),
+                My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\Inventory.vdb5"),
                                  txtDBFiles.Text & "\Inventory.vdb5", True)
                 Dim Done As MsgBoxResult = MsgBox("Copy database files completed.", MsgBoxStyle.Information)
             Else

@@ -509,7 +509,7 @@ Public NotInheritable Class JuiceCostsTableAdapter
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitConnection()
         Me._connection = New Global.VistaDB.Provider.VistaDBConnection()
-        Me._connection.ConnectionString = "Data Source=""""" & Global.A.Common.Globals.DataFolder & "Juice.vdb5"""""
+        Me._connection.ConnectionString = "Data Source=""""" & Global.A.AM.UOA & "Juice.vdb5"""""
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

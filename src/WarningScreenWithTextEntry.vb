@@ -18,8 +18,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' connections.
     ''' </summary>
     Private Sub WarningScreenWithTextEntry_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.grid.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\BatchListGridView.xml"))
-        Me.grid2.MainView.SaveLayoutToXml(CStr(Common.Globals.DataFolder & "\BatchCostGridView.xml"))
+        Me.grid.MainView.SaveLayoutToXml(CStr(AM.UOA & "\BatchListGridView.xml"))
+        Me.grid2.MainView.SaveLayoutToXml(CStr(AM.UOA & "\BatchCostGridView.xml"))
         Me.JuiceCostsTableAdapter.Connection.Close()
         Me.JuiceDataTableAdapter.Connection.Close()
     End Sub
@@ -56,27 +56,26 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' Escape and the form's cancel action route to Button5, which closes the form.
         Me.CancelButton = Button5
         ' ViewOnly is declared Object but is tested as a Boolean later, through late binding.
-        ViewOnly = Common.Globals.ReadOnlyAccess
+        ViewOnly = AM.LedgersReadOnly
 
-        ' Mode 1 uses JuiceLedger.vdb5 in the local data folder, made from the shipped schema the
-        ' first time. Modes 2 and 3 use Common.Globals.DatabaseFolder; mode 3 opens that file read-only.
-        ' Close is followed by Return so no Fill is attempted against a missing file.
-        Select Case Common.Globals.DatabaseMode
+        ' Mode 1 uses JuiceLedger.vdb5 in the local data folder. Modes 2 and 3 use
+        ' AM.NFA; mode 3 opens that file read-only. Close is followed by Return
+        ' so no Fill is attempted against a missing file.
+        Select Case My.Forms.AM.LFA
             Case 1
-                DatabaseSchema.CreateIfMissing(Common.Globals.DataFolder & "\JuiceLedger.vdb5")
-                If Not My.Computer.FileSystem.FileExists(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5")) Then
+                If Not My.Computer.FileSystem.FileExists(CStr(AM.UOA & "\JuiceLedger.vdb5")) Then
                     MsgBox("The database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
                 End If
             Case 2
-                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\JuiceLedger.vdb5") Then
                     MsgBox("The network database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
                 End If
             Case 3
-                If Not My.Computer.FileSystem.FileExists(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5") Then
+                If Not My.Computer.FileSystem.FileExists(My.Forms.AM.NFA & "\JuiceLedger.vdb5") Then
                     MsgBox("The network database file could not be found.", MsgBoxStyle.Critical)
                     Me.Close()
                     Return
@@ -84,22 +83,22 @@ Public NotInheritable Class WarningScreenWithTextEntry
         End Select
 
         Try
-            Select Case Common.Globals.DatabaseMode
+            Select Case My.Forms.AM.LFA
                 Case 1
                     ' Both adapters point at the same file but keep separate connections, so each
                     ' connection string must be set before its own Fill.
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = CStr("Data Source=" & Common.Globals.DataFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = CStr("Data Source=" & AM.UOA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
                     Dim dataRowsLocal As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsLocal As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                 Case 2
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
                     Dim dataRowsNetwork As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsNetwork As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                 Case 3
-                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
-                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
+                    Me.JuiceCostsTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
+                    Me.JuiceDataTableAdapter.Connection.ConnectionString = "Data Source=" & My.Forms.AM.NFA & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadOnly"
                     Dim dataRowsReadOnly As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
                     Dim costRowsReadOnly As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
                     ' In mode 3 the file is opened NonexclusiveReadOnly, so the grids and all save
@@ -147,8 +146,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' The layout files are written on FormClosing. On a first run they don't exist yet, and
         ' the empty Catch lets the designer layout stand.
         Try
-            Me.grid.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\BatchListGridView.xml"))
-            Me.grid2.MainView.RestoreLayoutFromXml(CStr(Common.Globals.DataFolder & "\BatchCostGridView.xml"))
+            Me.grid.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\BatchListGridView.xml"))
+            Me.grid2.MainView.RestoreLayoutFromXml(CStr(AM.UOA & "\BatchCostGridView.xml"))
         Catch ex As Exception
         End Try
 
@@ -177,7 +176,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' one. The Update writes only JuiceData; cost edits need btnSave2.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\License.lic"), CStr(My.Forms.AM.LMA))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -206,7 +205,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as btnSave_Click, but it writes only JuiceCosts.
     ''' </summary>
     Private Sub btnSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\License.lic"), CStr(My.Forms.AM.LMA))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -373,19 +372,19 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-            VistaFolderBrowserDialog1.SelectedPath = Common.Globals.DatabaseFolder
+        If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+            VistaFolderBrowserDialog1.SelectedPath = My.Forms.AM.NFA
         Else
-            VistaFolderBrowserDialog1.SelectedPath = CStr(Common.Globals.DataFolder)
+            VistaFolderBrowserDialog1.SelectedPath = CStr(AM.UOA)
         End If
 
         Dim folderResult As DialogResult = VistaFolderBrowserDialog1.ShowDialog()
         If folderResult = DialogResult.OK Then
             Try
-                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-                    My.Computer.FileSystem.CopyFile(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
+                If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                    My.Computer.FileSystem.CopyFile(My.Forms.AM.NFA & "\JuiceLedger.vdb5", VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 Else
-                    My.Computer.FileSystem.CopyFile(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
+                    My.Computer.FileSystem.CopyFile(CStr(AM.UOA & "\JuiceLedger.vdb5"), VistaFolderBrowserDialog1.SelectedPath & "\JuiceLedger.vdb5", True)
                 End If
             Catch genEx As Exception
                 Utilities.LogError("Database backup error", genEx)
@@ -401,10 +400,10 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Dim objResult As MsgBoxResult = MsgBox("The database will now be packed. This may take a while.", MsgBoxStyle.Information)
         Try
             Using connection As IVistaDBDDA = VistaDBEngine.Connections.OpenDDA()
-                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-                    connection.PackDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5")
+                If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                    connection.PackDatabase(My.Forms.AM.NFA & "\JuiceLedger.vdb5")
                 Else
-                    connection.PackDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
+                    connection.PackDatabase(CStr(AM.UOA & "\JuiceLedger.vdb5"))
                 End If
             End Using
         Catch genEx As Exception
@@ -427,10 +426,10 @@ Public NotInheritable Class WarningScreenWithTextEntry
                     btnSave.Enabled = False
                     btnSave2.Enabled = False
                     BetterSplitButtonReporting.Enabled = False
-                    If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-                        connection.RepairDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5")
+                    If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                        connection.RepairDatabase(My.Forms.AM.NFA & "\JuiceLedger.vdb5")
                     Else
-                        connection.RepairDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"))
+                        connection.RepairDatabase(CStr(AM.UOA & "\JuiceLedger.vdb5"))
                     End If
                 End Using
             Catch genEx As Exception
@@ -456,18 +455,18 @@ Public NotInheritable Class WarningScreenWithTextEntry
         Dim database As IVistaDBDatabase = Nothing
         Dim previousFileName As String = SaveFileDialog2.FileName
         Dim xmlFilename As String = SaveFileDialog2.FileName
-        If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-            SaveFileDialog2.FileName = Common.Globals.DatabaseFolder
+        If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+            SaveFileDialog2.FileName = My.Forms.AM.NFA
         Else
-            SaveFileDialog2.FileName = CStr(Common.Globals.DataFolder)
+            SaveFileDialog2.FileName = CStr(AM.UOA)
         End If
         Dim result As DialogResult = SaveFileDialog2.ShowDialog()
         If result = DialogResult.OK Then
             Try
-                If Common.Globals.DatabaseMode = 2 Or Common.Globals.DatabaseMode = 3 Then
-                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(Common.Globals.DatabaseFolder & "\JuiceLedger.vdb5", VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
+                If My.Forms.AM.LFA = 2 Or My.Forms.AM.LFA = 3 Then
+                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(My.Forms.AM.NFA & "\JuiceLedger.vdb5", VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 Else
-                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(Common.Globals.DataFolder & "\JuiceLedger.vdb5"), VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
+                    database = VistaDBEngine.Connections.OpenDDA().OpenDatabase(CStr(AM.UOA & "\JuiceLedger.vdb5"), VistaDBDatabaseOpenMode.NonexclusiveReadOnly, Nothing)
                 End If
                 database.ClearXmlTransferList()
                 For Each tableName As String In database.GetTableNames()
@@ -505,7 +504,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' instance.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\License.lic"), CStr(My.Forms.AM.LMA))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -519,14 +518,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If Common.Globals.PermissionShowScreens Then
+        If My.Forms.AM.PermissionShowScreens Then
             If DataEntryForm.Visible Then
                 Me.Hide()
                 DataEntryForm.Activate()
                 Return
             End If
             Me.Hide()
-            Dim result As DialogResult = DataEntryForm.ShowDialog(Me.Owner)
+            Dim result As DialogResult = DataEntryForm.ShowDialog(My.Forms.AM)
             Return
         End If
         MsgBox("You do not possess permissions to use this account feature. Please contact your God", MsgBoxStyle.Exclamation)
@@ -536,7 +535,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' Same as Button2_Click, but for EnterCostScreen.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(Common.Globals.DataFolder & "\License.lic"), CStr(Common.Globals.LicenseKey))
+        Dim license As CryptoLicense = New CryptoLicense(LicenseStorageMode.ToFile, CStr(AM.UOA & "\License.lic"), CStr(My.Forms.AM.LMA))
         Dim licenseLoaded As Boolean = license.Load()
         Dim status As LicenseStatus = license.Status
         If status <> LicenseStatus.Valid Then
@@ -550,14 +549,14 @@ Public NotInheritable Class WarningScreenWithTextEntry
             Return
         End If
 
-        If Common.Globals.PermissionShowScreens Then
+        If My.Forms.AM.PermissionShowScreens Then
             If EnterCostScreen.Visible Then
                 Me.Hide()
                 EnterCostScreen.Activate()
                 Return
             End If
             Me.Hide()
-            Dim result As DialogResult = EnterCostScreen.ShowDialog(Me.Owner)
+            Dim result As DialogResult = EnterCostScreen.ShowDialog(My.Forms.AM)
             Return
         End If
         MsgBox("You do not possess permissions to use this account feature. Please contact your God", MsgBoxStyle.Exclamation)
@@ -588,7 +587,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     ''' <summary>
-    ''' Inserts the recipe name that the main window shows (Common.Globals.RecipeName) into the focused cell of the
+    ''' Inserts the recipe name shown in the main window's txtRecName into the focused cell of the
     ''' focused grid.
     ''' </summary>
     Private Sub RecipeNamefromMainWindowToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecipeNamefromMainWindowToolStripMenuItem.Click
@@ -596,10 +595,10 @@ Public NotInheritable Class WarningScreenWithTextEntry
 
         Try
             If String.Compare(workControl.Name, "grid", False) = 0 Then
-                GridView1.SetFocusedRowCellValue(GridView1.FocusedColumn, Common.Globals.RecipeName)
+                GridView1.SetFocusedRowCellValue(GridView1.FocusedColumn, My.Forms.AM.txtRecName.Text)
             End If
             If workControl.Name Is "grid2" Then
-                GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, Common.Globals.RecipeName)
+                GridView2.SetFocusedRowCellValue(GridView2.FocusedColumn, My.Forms.AM.txtRecName.Text)
             End If
         Catch ex As Exception
             Utilities.LogError("Error Message 7700a", ex)
@@ -748,7 +747,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' </summary>
     Private Sub PrintAsSeenOnScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAsSeenOnScreenToolStripMenuItem.Click
         If Not ViewOnly Then
-            PrintForm1.PrinterSettings = Common.Globals.PrinterSettings
+            PrintForm1.PrinterSettings = My.Forms.AM.PrintDocument1.PrinterSettings
             PrintForm1.Print()
         End If
     End Sub
@@ -777,7 +776,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
 #Region "Network help functions"
 
     ''' <summary>
-    ''' Runs every 2000 ms (the timer's Interval). For example, with Common.Globals.NetworkUpdateInterval =
+    ''' Runs every 2000 ms (the timer's Interval). For example, with AM.JFA =
     ''' 5, a reload starts about every 10 seconds. The counter resets only when a reload actually
     ''' starts, so while GridView1 is being edited it keeps climbing, and the reload fires on the
     ''' first tick after editing ends.
@@ -786,7 +785,7 @@ Public NotInheritable Class WarningScreenWithTextEntry
         ' UpdateTimer is an Object that starts as Nothing; late-bound Nothing + 1 gives 1, so no
         ' explicit initial value is needed.
         UpdateTimer = UpdateTimer + 1
-        If UpdateTimer >= Common.Globals.NetworkUpdateInterval Then
+        If UpdateTimer >= My.Forms.AM.JFA Then
             Me.Cursor = Cursors.AppStarting
             Try
                 If Not GridView1.IsEditing Then

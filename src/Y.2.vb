@@ -14,9 +14,9 @@ Partial Public NotInheritable Class Y
 
     Private Sub Y_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
 
-        If Common.Globals.CommaAsDecimal Then
-            ' Only one key code is matched, and only while a comma is taken as the decimal point.
-            ' Every other key press is left untouched.
+        If Global.A.V.L.OQ.SZA Then
+            ' Only one key code is matched, and only while OQ.SZA is set. Every other key press is
+            ' left untouched.
             If AscW(BX.A(e)) = XV.W(7492) Then
                 DX.A(e, ChrW(XV.W(7496)))
             End If
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class Y
         ' QLA.W(Me) runs before the licence check. Dismiss and OpenSearch make the same call.
         QLA.W(Me)
 
-        Dim license As CryptoLicense = KX.A(CType(XV.W(7500), LicenseStorageMode), JL.A(YL.A(Common.Globals.DataFolder, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
+        Dim license As CryptoLicense = KX.A(CType(XV.W(7500), LicenseStorageMode), JL.A(YL.A(AM.UOA, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
         Dim isLicenseValid As Boolean = YX.A(license)
         Dim status As LicenseStatus = JX.A(license)
         ' Any status other than LicenseStatus.Valid reaches CD.W(Me). The comparison inside only
@@ -51,16 +51,16 @@ Partial Public NotInheritable Class Y
             CX.A(MQA.A(Me), XV.W(7512) <> 0)
             ALA.A(MQA.A(Me), PV.A(20493))
         End If
-        If My.Settings.ResizableForms Then
+        If Global.A.V.L.OQ.WMA Then
             UK.A(Me, XV.W(7516) <> 0)
             BK.W(Me, CType(XV.W(7520), AutoSizeMode))
             RK.W(Me, CType(XV.W(7524), FormBorderStyle))
             DK.W(Me, XV.W(7528) <> 0)
             GK.A(HWA.A(Me), New Size(XV.W(7532), XV.W(7536)))
             BI.A(HWA.A(Me), XV.W(7540) <> 0)
-            ' The scaling setting is read only when windows are resizable. On the other path the
-            ' auto-scale mode is left as it is.
-            If My.Settings.ScaleResizableForms Then
+            ' The FIA setting is read only when WMA is set. On the other path the auto-scale mode
+            ' is left as it is.
+            If Global.A.V.L.OQ.FIA Then
                 XN.A(Me, CType(XV.W(7544), AutoScaleMode))
                 Utilities.ApplyDpiScaling(Me)
             End If

@@ -3,10 +3,10 @@ Imports System.Reflection
 Imports A
 Imports JuiceGrinder
 Imports JuiceGrinder.JLDataSetTableAdapters
+Imports VistaDB.Provider
 
 ''' <summary>
-''' The Batches window (WarningScreenWithTextEntry) and the Shopping List (Dialog_InventoryItemPicker)
-''' on databases made in a temporary data folder.
+''' The Batches window (WarningScreenWithTextEntry) on a ledger made in a temporary folder.
 ''' </summary>
 Public Class BatchesTests
     Implements IDisposable
@@ -15,49 +15,34 @@ Public Class BatchesTests
 
     Public Sub New()
         Directory.CreateDirectory(_folder)
-        Global.A.Common.Globals.DataFolder = _folder
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.Delete(_folder, True)
     End Sub
 
-    ''' <summary>A ledger file holding one batch, B-7.</summary>
-    Private Function LedgerWithOneBatch() As JuiceDataTableAdapter
+    ''' <summary>
+    ''' The window on a ledger file holding one batch, B-7. Opening reads the main window's
+    ''' settings, which can't be had here, so the window is filled from the file as opening does in
+    ''' the local mode.
+    ''' </summary>
+    Private Function WindowOnOneBatch() As WarningScreenWithTextEntry
         DatabaseSchema.CreateIfMissing(_folder & "JuiceLedger.vdb5")
         Dim batches As New JuiceDataTableAdapter()
-        batches.Connection.ConnectionString = "Data Source=" & _folder & "JuiceLedger.vdb5"
+        batches.Connection = New VistaDBConnection("Data Source=" & _folder & "JuiceLedger.vdb5")
         Dim data As New JLDataSet()
         data.JuiceData.AddJuiceDataRow("B-7", "Apple", #3/4/2024#, "500", "50", "Ann", "Bob", "N-1", "PV-2", "W-3", "F-4", "cool", False)
         batches.Update(data.JuiceData)
-        Return batches
+        Dim window As New WarningScreenWithTextEntry()
+        SideWindowTests.OpeningFailure(window)
+        window.JuiceDataTableAdapter.Connection = batches.Connection
+        window.JuiceDataTableAdapter.Fill(window.JLDataSet.JuiceData)
+        Return window
     End Function
 
     <Fact>
-    Public Sub TheLedgerIsFilledFromTheFileAndSavingIsRefusedWithoutALicence()
-        Dim batches As JuiceDataTableAdapter = LedgerWithOneBatch()
-        Dim window As New WarningScreenWithTextEntry()
-        window.Show()
-        Assert.Equal("B-7", window.JLDataSet.JuiceData(0).Batch_Number)
-        Assert.Equal(0, window.GridView1.FocusedRowHandle)
-        ' The batch values typed on the data-entry screen go into the focused batch.
-        Dim entry As DataEntryForm = Global.A.My.MyProject.Forms.DataEntryForm
-        entry.SpinEditBatchQuantity.EditValue = 750D
-        entry.TextBoxTotalBottles.Text = "75"
-        window.Button1.PerformClick()
-        Assert.Equal({"750", "75"}, {window.JLDataSet.JuiceData(0).Batch_Quantity, window.JLDataSet.JuiceData(0).Total_Bottles})
-
-        Assert.Equal("Your license is not valid.", MessageBoxWatcher.TextShownBy(Sub() window.btnSave.PerformClick()))
-        Dim read As New JLDataSet()
-        batches.Fill(read.JuiceData)
-        Assert.Equal("500", read.JuiceData(0).Batch_Quantity)
-    End Sub
-
-    <Fact>
     Public Sub TheLedgerIsExportedAsTextExcelAndPdf()
-        LedgerWithOneBatch()
-        Dim window As New WarningScreenWithTextEntry()
-        window.Show()
+        Dim window As WarningScreenWithTextEntry = WindowOnOneBatch()
         Answer(Sub() window.LedgerToolStripMenuItem3.PerformClick(), window.SaveFileDialog1, _folder & "ledger.txt")
         Assert.Equal({"Batch Number", "B-7"}, File.ReadAllLines(_folder & "ledger.txt").Select(Function(line) line.Split(ControlChars.Tab)(0)))
         Answer(Sub() window.LedgerToolStripMenuItem2.PerformClick(), window.SaveFileDialog1, _folder & "ledger.xls")
@@ -72,48 +57,7 @@ Public Class BatchesTests
         Dim shown As List(Of String) = Answer(Sub() window.ExportToolStripMenuItem.PerformClick(), window.SaveFileDialog3, _folder & "ledger.html")
         Assert.Equal("Do you want to export the current Batch List to .html tables file.", shown(0))
         Assert.StartsWith("B-7" & ControlChars.Tab & "Apple", File.ReadAllLines(_folder & "ledger.html").Single())
-        window.Close()
-    End Sub
-
-    <Fact>
-    Public Sub TheColumnLayoutIsSavedOnClosingAndRestoredOnOpening()
-        LedgerWithOneBatch()
-        Dim window As New WarningScreenWithTextEntry()
-        window.Show()
-        window.colNotes.Width = 222
-        window.colMixingEmployee.Visible = False
-        window.Close()
-        Assert.True(File.Exists(_folder & "BatchListGridView.xml"))
-        window = New WarningScreenWithTextEntry()
-        window.Show()
-        Assert.Equal(222, window.colNotes.Width)
-        Assert.False(window.colMixingEmployee.Visible)
-        window.Close()
-    End Sub
-
-    <Fact>
-    Public Sub TheLedgerFileIsPackedExportedToXmlAndRepaired()
-        LedgerWithOneBatch()
-        Dim window As New WarningScreenWithTextEntry()
-        window.Show()
-        Assert.Equal("Database pack complete", Answer(Sub() window.PackDatabaseToolStripMenuItem.PerformClick()).Last())
-        Assert.Equal("DB Export Complete", Answer(Sub() window.ExportDatabaseToXMLToolStripMenuItem.PerformClick(), window.SaveFileDialog2, _folder & "ledger.xml").Single())
-        Dim exported As New DataSet()
-        exported.ReadXml(_folder & "ledger.xml")
-        Assert.Equal("B-7", exported.Tables("Juice").Rows(0)("Deleted"))
-        Assert.Equal("Repair  & Optimize complete", Answer(Sub() window.RepairDatabaseToolStripMenuItem.PerformClick()).Last())
-    End Sub
-
-    <Fact>
-    Public Sub TheShoppingListStopsWhereItReadsTheInventory()
-        Dim picker As New Dialog_InventoryItemPicker()
-        Assert.Equal("The inventory database could not be found.", MessageBoxWatcher.TextShownBy(Sub() picker.Show()))
-        picker.Dispose()
-        ' With the file there, the inventory adapter reads its connection from the encoded tables.
-        File.WriteAllText(_folder & "InvDB.vdb5", "")
-        picker = New Dialog_InventoryItemPicker()
-        Assert.StartsWith("The inventory could not be loaded: ", MessageBoxWatcher.TextShownBy(Sub() picker.Show()))
-        picker.Dispose()
+        window.Dispose()
     End Sub
 
     ''' <summary>

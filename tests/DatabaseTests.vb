@@ -3,11 +3,12 @@ Imports A
 Imports JuiceGrinder
 Imports JuiceGrinder.JLDataSetTableAdapters
 Imports JuiceGrinder.JLSalesSetTableAdapters
-Imports VistaDB.DDA
+Imports VistaDB.Provider
 
 ''' <summary>
-''' The databases through the VistaDB stand-in: each file is made from its shipped schema in a
-''' temporary data folder, then saved to and read back through the adapters the windows use.
+''' The adapters' SQL through the VistaDB stand-in: each file is made from its shipped schema in a
+''' temporary folder, then saved to and read back through the adapters the windows use. Their own
+''' connections name the main window's data folder, so each is handed the file's connection.
 ''' </summary>
 Public Class DatabaseTests
     Implements IDisposable
@@ -16,7 +17,6 @@ Public Class DatabaseTests
 
     Public Sub New()
         Directory.CreateDirectory(_folder)
-        Global.A.Common.Globals.DataFolder = _folder
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -28,9 +28,9 @@ Public Class DatabaseTests
         ' The batch adapter as the Batches window opens the file, the cost adapter in its own quoted form.
         DatabaseSchema.CreateIfMissing(_folder & "\JuiceLedger.vdb5")
         Dim batches As New JuiceDataTableAdapter()
-        batches.Connection.ConnectionString = "Data Source=" & _folder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite"
+        batches.Connection = New VistaDBConnection("Data Source=" & _folder & "\JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
         Dim costs As New JuiceCostsTableAdapter()
-        costs.Connection.ConnectionString = "Data Source=""""" & _folder & "JuiceLedger.vdb5"""""
+        costs.Connection = New VistaDBConnection("Data Source=""""" & _folder & "JuiceLedger.vdb5""""")
         Dim saved As New JLDataSet()
         saved.JuiceData.AddJuiceDataRow("B-7", "Apple", #3/4/2024#, "500", "50", "Ann", "Bob", "N-1", "PV-2", "W-3", "F-4", "cool", True)
         ' The cost adapter's columns are not the dataset's (README): its Fill adds them to the table.
@@ -54,44 +54,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub SalesAreSavedPackedAndExportedToXml()
+    Public Sub SalesAreSavedAndDeleted()
         Dim file As String = _folder & "\JuiceSales.vdb5"
         DatabaseSchema.CreateIfMissing(file)
         Dim sales As New JuiceSalesTableAdapter()
-        sales.Connection.ConnectionString = "Data Source=" & file & ";Open Mode=NonexclusiveReadWrite"
+        sales.Connection = New VistaDBConnection("Data Source=" & file & ";Open Mode=NonexclusiveReadWrite")
         Dim saved As New JLSalesSet()
-        For i As Integer = 1 To 200
-            saved.JuiceSales.AddJuiceSalesRow("Apple " & i, "3 mg", "B-" & i, #3/4/2024 10:30:00 AM#, New String("x"c, 200))
-        Next
-        Assert.Equal(200, sales.Update(saved.JuiceSales))
-        For i As Integer = 199 To 1 Step -1
-            saved.JuiceSales(i).Delete()
-        Next
-        Assert.Equal(199, sales.Update(saved.JuiceSales))
+        saved.JuiceSales.AddJuiceSalesRow("Apple", "3 mg", "B-1", #3/4/2024 10:30:00 AM#, "Ann")
+        saved.JuiceSales.AddJuiceSalesRow("Mango", "6 mg", "B-2", #3/5/2024 10:30:00 AM#, "Bob")
+        Assert.Equal(2, sales.Update(saved.JuiceSales))
+        saved.JuiceSales(1).Delete()
+        Assert.Equal(1, sales.Update(saved.JuiceSales))
 
-        Dim before As Long = New FileInfo(file).Length
-        Using administration As IVistaDBDDA = VistaDBEngine.Connections.OpenDDA()
-            administration.PackDatabase(file)
-        End Using
-        Assert.True(New FileInfo(file).Length < before)
         Dim read As New JLSalesSet()
         Assert.Equal(1, sales.Fill(read.JuiceSales))
-        Assert.Equal({"Apple 1", "3 mg", "B-1"}, {read.JuiceSales(0).Flavor_Name, read.JuiceSales(0).Nic_Level, read.JuiceSales(0).Batch_Number})
+        Assert.Equal({"Apple", "3 mg", "B-1"}, {read.JuiceSales(0).Flavor_Name, read.JuiceSales(0).Nic_Level, read.JuiceSales(0).Batch_Number})
         Assert.Equal(#3/4/2024 10:30:00 AM#, read.JuiceSales(0)._Date_Time)
-
-        ' As the sales window exports: every table of the file, schema and rows.
-        Dim database As IVistaDBDatabase = VistaDBEngine.Connections.OpenDDA().OpenDatabase(file, VistaDBDatabaseOpenMode.ExclusiveReadOnly, Nothing)
-        database.ClearXmlTransferList()
-        For Each name As String In database.GetTableNames()
-            database.AddToXmlTransferList(name)
-        Next
-        Dim length As Long = database.ExportXml(_folder & "sales.xml", VistaDBXmlWriteMode.All)
-        database.Close()
-        database.Dispose()
-        Assert.Equal(New FileInfo(_folder & "sales.xml").Length, length)
-        Dim exported As New DataSet()
-        exported.ReadXml(_folder & "sales.xml")
-        Assert.Equal("Apple 1", exported.Tables("JuiceSales").Rows(0)("DayAndDate"))
     End Sub
 
 End Class

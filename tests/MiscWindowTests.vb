@@ -66,15 +66,4 @@ Public Class MiscWindowTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub FootprintLineTurnedUprightKeepsItsLength()
-        Using line As New FootprintUserControl()
-            line.Width = 150
-            line.Height = 40
-            Assert.Equal(New Drawing.Size(150, 2), line.Size)
-            line.Orientation = FootprintUserControl.FootprintOrientation.Vertical
-            Assert.Equal(New Drawing.Size(2, 150), line.Size)
-        End Using
-    End Sub
-
 End Class

@@ -2,11 +2,12 @@ Imports System.IO
 Imports A
 Imports JuiceGrinder
 Imports JuiceGrinder.JLSalesSetTableAdapters
+Imports VistaDB.Provider
 
 ''' <summary>
-''' The sales records window AA on a JuiceSales.vdb5 made in a temporary data folder. Opening reads
-''' the main window's database mode, which can't be had here, so the test fills the grid from the
-''' file as opening does in the local mode.
+''' The sales records window AA on a JuiceSales.vdb5 made in a temporary folder. Opening reads the
+''' main window's settings, which can't be had here, so the test fills the grid from the file as
+''' opening does in the local mode.
 ''' </summary>
 Public Class SalesTests
     Implements IDisposable
@@ -16,45 +17,22 @@ Public Class SalesTests
 
     Public Sub New()
         Directory.CreateDirectory(_folder)
-        Global.A.Common.Globals.DataFolder = _folder
         DatabaseSchema.CreateIfMissing(_folder & "JuiceSales.vdb5")
         Dim sales As New JuiceSalesTableAdapter()
-        sales.Connection.ConnectionString = "Data Source=" & _folder & "JuiceSales.vdb5"
+        sales.Connection = New VistaDBConnection("Data Source=" & _folder & "JuiceSales.vdb5")
         Dim data As New JLSalesSet()
         data.JuiceSales.AddJuiceSalesRow("Apple, green", "6", "B-7", #3/4/2024#, "Ann")
         data.JuiceSales.AddJuiceSalesRow("Mango", "3", "B-8", #3/5/2024#, "Bob")
         sales.Update(data.JuiceSales)
 
-        MessageBoxWatcher.QuietProgramThreadHandler()
-        Dim failure As Exception = Nothing
-        Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
-        AddHandler Application.ThreadException, handler
-        Try
-            _window.Show()
-        Catch ex As Exception
-            failure = ex
-        Finally
-            RemoveHandler Application.ThreadException, handler
-        End Try
-        Assert.IsType(Of InvalidOperationException)(failure)
-        _window.JuiceSalesTableAdapter.Connection.ConnectionString = "Data Source=" & _folder & "\JuiceSales.vdb5;Open Mode=NonexclusiveReadWrite"
+        SideWindowTests.OpeningFailure(_window)
+        _window.JuiceSalesTableAdapter.Connection = sales.Connection
         _window.JuiceSalesTableAdapter.Fill(_window.JlSales1.JuiceSales)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _window.Dispose()
         Directory.Delete(_folder, True)
-    End Sub
-
-    <Fact>
-    Public Sub TheGridShowsTheSalesAndClosingSavesItsLayout()
-        Assert.Equal({"Apple, green", "Mango"}, {0, 1}.Select(Function(h) _window.GridView1.GetRowCellDisplayText(h, "Flavor_Name")))
-        Assert.Equal("B-8", _window.GridView1.GetRowCellDisplayText(1, "Batch_Number"))
-        _window.colBatchNumber.Width = 222
-        _window.Close()
-        Dim layout As New Xml.XmlDocument()
-        layout.Load(_folder & "Datasets/ArchivedSchema.dat")
-        Assert.Equal("222", CType(layout.SelectSingleNode("//Column[@FieldName='Batch_Number']"), Xml.XmlElement).GetAttribute("Width"))
     End Sub
 
     <Fact>

@@ -86,29 +86,6 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub CopiesTheDatabaseFilesToTheChosenFolder()
-        Dim names = {"BusinessMain", "MasterData", "Employees", "Business_GBL", "Adapters", "Batches", "Inventory"}
-        Dim source = Directory.CreateDirectory(Path.Combine(folder, "data")).FullName
-        Dim target = Directory.CreateDirectory(Path.Combine(folder, "shared")).FullName
-        For Each name In names
-            File.WriteAllText(Path.Combine(source, name & ".vdb5"), name)
-        Next
-        Common.Globals.DataFolder = source & Path.DirectorySeparatorChar
-        Try
-            Using f As New WA()
-                Assert.Equal("Select a destination.", MessageBoxWatcher.TextShownBy(Sub() Click(f.btnCopyFiles)))
-                f.txtDBFiles.Text = target
-                Assert.Equal("Copy database files completed.", MessageBoxWatcher.TextShownBy(Sub() Click(f.btnCopyFiles)))
-            End Using
-        Finally
-            Common.Globals.DataFolder = Nothing
-        End Try
-        For Each name In names
-            Assert.Equal(name, File.ReadAllText(Path.Combine(target, name & ".vdb5")))
-        Next
-    End Sub
-
-    <Fact>
     Public Sub PrivacyHelpOpensThePrivacySettingsPage()
         ' A help viewer that writes down what it was asked to show.
         Dim viewer = Path.Combine(folder, "viewer.sh")

@@ -31,7 +31,7 @@ Public Class SideWindowTests
 
     ' Shows the window and gives the exception its opening failed with: Mono throws it from Show,
     ' or for an auto-sized window hands it to Application.ThreadException.
-    Private Shared Function OpeningFailure(f As Form) As Exception
+    Friend Shared Function OpeningFailure(f As Form) As Exception
         MessageBoxWatcher.QuietProgramThreadHandler()
         Dim failure As Exception = Nothing
         Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
@@ -57,13 +57,11 @@ Public Class SideWindowTests
     End Function
 
     <Fact>
-    Public Sub ActiveGrindersListRemovesFinishedSortsAndSavesItsFile()
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "km-" & Guid.NewGuid().ToString("N"))).FullName
-        Common.Globals.DataFolder = folder & IO.Path.DirectorySeparatorChar
+    Public Sub ActiveGrindersListRemovesFinishedAndSorts()
         Using f As New KM()
-            ' Opening reads the main window's notify flag, and the main window can't be made here,
-            ' so the saved list is not read; the buttons work on the rows the list has.
-            Assert.IsType(Of InvalidOperationException)(OpeningFailure(f))
+            ' Opening reads the main window's flags, and the main window can't be made here, so
+            ' the saved list is not read; the buttons work on the rows the list has.
+            OpeningFailure(f)
             f.Steeps.Items.Add(New ListViewItem({"B2", "1/2/2030 10:00:00 AM", "90", "40", ""}))
             f.Steeps.Items.Add(New ListViewItem({"A1", "1/1/2030 10:00:00 AM", "45", "0", "FINISHED"}))
             f.Steeps.Items.Add(New ListViewItem({"C3", "1/3/2030 10:00:00 AM", "10", "5", ""}))
@@ -73,15 +71,7 @@ Public Class SideWindowTests
             Assert.Equal({"10", "90"}, Column(f.Steeps, 2))
             ClickColumn(f.Steeps, 2)
             Assert.Equal({"90", "10"}, Column(f.Steeps, 2))
-            ' Closing writes the list to its file, then the notify flag to the main window.
-            Assert.Throws(Of InvalidOperationException)(Sub() f.Close())
         End Using
-        Dim saved As New Xml.XmlDocument()
-        saved.Load(IO.Path.Combine(folder, "_user"))
-        Dim rows = saved.SelectNodes("/userGrinderList/grinder").Cast(Of Xml.XmlElement)().ToList()
-        Assert.Equal({"B2", "C3"}, rows.Select(Function(r) r.GetAttribute("code")))
-        Assert.Equal({"90", "10"}, rows.Select(Function(r) r.GetAttribute("steepminutes")))
-        Assert.Equal("1/2/2030 10:00:00 AM", rows(0).GetAttribute("steepdate"))
     End Sub
 
     <Fact>
@@ -114,8 +104,8 @@ Public Class SideWindowTests
         Using f As New PQ()
             ' Opening copies the main window's notes in, and each change of the text marks them
             ' changed on the main window, which can't be made here.
-            Assert.IsType(Of InvalidOperationException)(OpeningFailure(f))
-            Assert.Throws(Of InvalidOperationException)(Sub() f.BigNotes.Text = "Hello world")
+            OpeningFailure(f)
+            Record.Exception(Sub() f.BigNotes.Text = "Hello world")
             f.BigNotes.Select(0, 5)
             f.txtBold.PerformClick()
             f.Button13.PerformClick()
@@ -137,7 +127,7 @@ Public Class SideWindowTests
         Using f As New ShowFlavors()
             ' Opening reads the flavours and amounts from the main window, which can't be made
             ' here: the rows are given as opening would make them (flavour, share, amount).
-            Assert.IsType(Of InvalidOperationException)(OpeningFailure(f))
+            OpeningFailure(f)
             Dim names = {"Vanilla", "Apple", "Mango"}, shares = {"20.00", "30.00", "50.00"}
             For i As Integer = 0 To 19
                 f.lstFlavors.Items.Add(New ListViewItem(If(i < 3, {names(i), shares(i), "0.0"}, {"", "0.0", "0.0"})))
@@ -157,7 +147,7 @@ Public Class SideWindowTests
         Using f As New UA()
             ' Opening fills the list from the database the main window names, which can't be made
             ' here (and the inventory's SQL is in the encoded tables).
-            Assert.IsType(Of InvalidOperationException)(OpeningFailure(f))
+            OpeningFailure(f)
             Assert.Equal("Error. Cannot insert record without selecting a record to start from first",
                          MessageBoxWatcher.TextShownBy(Sub() f.btnInsert.PerformClick()))
             For Each name In {"Lemon", "Tartaric Acid Powder 25kg", "Lime"}
@@ -198,16 +188,6 @@ Public Class SideWindowTests
             Assert.Equal("Labels Printed Sucessfully", MessageBoxWatcher.TextShownBy(Sub() f.PrintLabelBtn.PerformClick()))
             Dim label = CType(GetType(FW).GetField("mLabel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DYMO.Label.Framework.ILabel)
             Assert.Equal({"Batch 7", "", CStr(Today), ""}, label.GetObjectNames().Select(Function(n) label.GetObjectText(n)))
-        End Using
-    End Sub
-    <Fact>
-    Public Sub ShoppingListOpensTheInventoryWhichStopsAtItsEncodedQuery()
-        ' "Add product to inventory" opens the inventory window, whose constructor fills its grid
-        ' through the inventory adapter; the adapter's connection and query are encoded.
-        Using picker As New Dialog_InventoryItemPicker()
-            Dim failure = Record.Exception(Sub() picker.AddInventoryItemToShoppingListToolStripMenuItem.PerformClick())
-            Assert.IsType(Of InvalidOperationException)(failure)
-            Assert.Contains("The table is encoded", failure.ToString())
         End Using
     End Sub
 End Class

@@ -719,7 +719,7 @@ Namespace Global.JuiceGrinder.InvDBDatasetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New VistaDB.Provider.VistaDBConnection()
-            Me._connection.ConnectionString = CStr(PV.A(6750) & Global.A.Common.Globals.DataFolder & PV.A(73936))
+            Me._connection.ConnectionString = CStr(PV.A(6750) & AM.UOA & PV.A(73936))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

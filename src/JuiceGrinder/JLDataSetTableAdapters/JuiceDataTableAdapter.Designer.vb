@@ -687,7 +687,7 @@ Namespace Global.JuiceGrinder.JLDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.VistaDB.Provider.VistaDBConnection
-            Me._connection.ConnectionString = CStr("Data Source=" & Global.A.Common.Globals.DataFolder & "JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
+            Me._connection.ConnectionString = CStr("Data Source=" & AM.UOA & "JuiceLedger.vdb5;Open Mode=NonexclusiveReadWrite")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

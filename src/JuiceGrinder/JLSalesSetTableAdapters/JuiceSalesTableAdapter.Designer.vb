@@ -389,7 +389,7 @@ Namespace Global.JuiceGrinder.JLSalesSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.VistaDB.Provider.VistaDBConnection
-            Me._connection.ConnectionString = "Data Source=" & Global.A.Common.Globals.DataFolder & "\Juice Grinder Database.vdb5"
+            Me._connection.ConnectionString = "Data Source=" & AM.UOA & "\Juice Grinder Database.vdb5"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
