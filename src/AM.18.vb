@@ -3,129 +3,130 @@ Option Compare Text
 Partial Public NotInheritable Class AM
     Inherits System.Windows.Forms.Form
 
-    Private Sub NumberEstimatedProfit_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub flav12VGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav12VGPct.TextChanged
         ' Coercing non-numeric text to "0" first stops the CInt calls below from raising
         ' InvalidCastException. Text beyond the Integer range still passes IsNumeric, and CInt
         ' then raises OverflowException.
-        If Not IsNumeric(NumberEstimatedProfit.Text) Then
-            NumberEstimatedProfit.Text = "0"
+        If Not IsNumeric(flav12VGPct.Text) Then
+            flav12VGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberEstimatedProfit.Text) Then
-            ' A zero profit resets AlternativeTextEditPriceEstimated, and its sign follows
-            ' RadioBuy: 85 on a buy, -85 otherwise.
-            If CInt(NumberEstimatedProfit.Text) = 0 Then
-                If RadioBuy.Checked Then
-                    AlternativeTextEditPriceEstimated.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav12VGPct.Text) Then
+            ' A zero here resets flav12PGPct, and its sign follows flav12Check: 85 when ticked,
+            ' -85 otherwise.
+            If CInt(flav12VGPct.Text) = 0 Then
+                If flav12Check.Checked Then
+                    flav12PGPct.Text = CStr(85)
                 Else
-                    AlternativeTextEditPriceEstimated.Text = CStr(-85)
+                    flav12PGPct.Text = CStr(-85)
                 End If
             End If
             ' The cap tests the rounded value. So 100.4 rounds to 100 and stays as typed, while
             ' 100.6 is replaced by 100.
-            If CInt(NumberEstimatedProfit.Text) > 100 Then
-                NumberEstimatedProfit.Text = CStr(100)
+            If CInt(flav12VGPct.Text) > 100 Then
+                flav12VGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfit_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Help hints are set only while ActionV is NewRecord. In other modes the control keeps
+    Private Sub flav12VGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav12VGPct.MouseEnter
+        ' Help hints are set only while PLA is 1. At other help levels the control keeps
         ' whatever hint it was last given.
-        If Me.ActionV = Modes.NewRecord Then
-            ' ToolTipTitle belongs to the whole HelpToolTip component, not to one control, so each
-            ' Enter handler sets it again before its own text.
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberEstimatedProfit, "")
+        If Me.PLA = 1 Then
+            ' ToolTipTitle belongs to the whole ToolTip1 component, not to one control, so each
+            ' MouseEnter handler sets it again before its own text.
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav12VGPct, "")
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfit_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberEstimatedProfit.Text <> "" Then
-            If IsNumeric(NumberEstimatedProfit.Text) Then
-                If CInt(NumberEstimatedProfit.Text) <> 0 Then
-                    ' On a buy the price is fixed at 85 whatever the profit. Only the other side
-                    ' completes to 100, so a profit of 30 gives 70.
-                    If RadioBuy.Checked Then
-                        AlternativeTextEditPriceEstimated.Text = CStr(85)
+    Private Sub flav12VGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav12VGPct.Leave
+        If flav12VGPct.Text <> "" Then
+            If IsNumeric(flav12VGPct.Text) Then
+                If CInt(flav12VGPct.Text) <> 0 Then
+                    ' With flav12Check ticked, flav12PGPct is set to 85 whatever this value. Only
+                    ' the unticked side completes to 100, so 30 here gives 70.
+                    If flav12Check.Checked Then
+                        flav12PGPct.Text = CStr(85)
                     Else
-                        AlternativeTextEditPriceEstimated.Text = CStr(100 - CDbl(NumberEstimatedProfit.Text))
+                        flav12PGPct.Text = CStr(100 - CDbl(flav12VGPct.Text))
                     End If
                 End If
-                ' ChangeAlways is raised only for non-empty numeric text, so empty or non-numeric
+                ' FNA is set only for non-empty numeric text, so empty or non-numeric
                 ' input leaves it as it was.
-                Me.ChangeAlways = True
+                Me.FNA = True
             End If
         End If
     End Sub
 
-#Region "Farmer"
+#Region "Row 13"
 
-    Private Sub CheckFarmer_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Checked zeroes and disables both fields of the pair. Unchecked re-enables them with
-        ' profit empty and price "0". An indeterminate state matches neither test and only raises
-        ' ChangeAlways.
-        If CheckFarmer.CheckState = CheckState.Checked Then
-            NumberEstimatedProfitFarmer.Text = "0"
-            NumberEstimatedProfitFarmer.Enabled = False
-            NumberPriceFarmer.Text = "0"
-            NumberPriceFarmer.Enabled = False
+    Private Sub flav13Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Check.CheckedChanged
+        ' Checked writes "0" to both boxes of the row and disables them. Unchecked re-enables
+        ' them, writing "" to flav13PGPct and "0" to flav13VGPct. The two boxes' TextChanged
+        ' handlers then leave 85 (ticked) or -85 (unticked) in flav13PGPct and "0" in flav13VGPct.
+        ' An indeterminate state matches neither test and only sets FNA.
+        If flav13Check.CheckState = CheckState.Checked Then
+            flav13PGPct.Text = "0"
+            flav13PGPct.Enabled = False
+            flav13VGPct.Text = "0"
+            flav13VGPct.Enabled = False
         End If
-        If CheckFarmer.CheckState = CheckState.Unchecked Then
-            ' The price is set back to "0", which its TextChanged handler ignores, so the emptied
-            ' profit is not refilled from it.
-            NumberEstimatedProfitFarmer.Text = ""
-            NumberEstimatedProfitFarmer.Enabled = True
-            NumberPriceFarmer.Text = "0"
-            NumberPriceFarmer.Enabled = True
+        If flav13Check.CheckState = CheckState.Unchecked Then
+            ' flav13PGPct_TextChanged turns this "" into "0" at once, so the box does not stay
+            ' empty.
+            flav13PGPct.Text = ""
+            flav13PGPct.Enabled = True
+            flav13VGPct.Text = "0"
+            flav13VGPct.Enabled = True
         End If
-        Me.ChangeAlways = True
+        Me.FNA = True
     End Sub
 
-    Private Sub CheckFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CheckFarmer, "")
+    Private Sub flav13Check_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Check.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav13Check, "")
         End If
     End Sub
 
-    Private Sub CustSupplyFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CustSupplyFarmer, "")
+    Private Sub flav13Name_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Name.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav13Name, "")
         End If
-        ' InfoToolTip is shown on every entry whatever the mode. The Tag is appended only when
-        ' ShowTagInfo is on and the Tag is not empty.
-        If Me.ShowTagInfo Then
+        ' IngTooltip is shown on every entry whatever the help level. The Tag is appended only when
+        ' WIA is on and the Tag is not empty.
+        If Me.WIA Then
             ' And evaluates both sides. A Tag of Nothing already fails the first test, because VB
             ' compares Nothing as "" here.
-            If CustSupplyFarmer.Tag <> "" And CustSupplyFarmer.Tag <> Nothing Then
-                InfoToolTip.Show("" & CustSupplyFarmer.Text & "" & CustSupplyFarmer.Tag, CustSupplyFarmer)
+            If flav13Name.Tag <> "" And flav13Name.Tag <> Nothing Then
+                IngTooltip.Show("" & flav13Name.Text & "" & flav13Name.Tag, flav13Name)
             Else
-                InfoToolTip.Show("" & CustSupplyFarmer.Text, CustSupplyFarmer)
+                IngTooltip.Show("" & flav13Name.Text, flav13Name)
             End If
         Else
-            InfoToolTip.Show("" & CustSupplyFarmer.Text, CustSupplyFarmer)
+            IngTooltip.Show("" & flav13Name.Text, flav13Name)
         End If
     End Sub
 
-    Private Sub Farmer_AlignRemarks(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' ChangeAlways is raised before the alignment branch, so it is set even if reading
+    Private Sub flav13Name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Name.TextChanged
+        ' FNA is set before the alignment branch, so it is set even if reading
         ' sender.RightToLeft then fails.
-        Me.ChangeAlways = True
+        Me.FNA = True
         ' sender is late-bound, so it must expose RightToLeft or the access fails at run time. The
         ' value 1 is RightToLeft.Yes; Inherit (2) falls to Left even under a right-to-left parent.
         If sender.RightToLeft = 1 Then
-            TextRemarks.TextAlign = HorizontalAlignment.Right
+            flav1Name.TextAlign = HorizontalAlignment.Right
         Else
-            TextRemarks.TextAlign = HorizontalAlignment.Left
+            flav1Name.TextAlign = HorizontalAlignment.Left
         End If
     End Sub
 
-    Private Sub NumberExVatFarmer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' A key is discarded unless one of these tests lets it through: IsTabKey, ASCII giving
+    Private Sub flav13Pct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav13Pct.KeyPress
+        ' A key is discarded unless one of these tests lets it through: Char.IsDigit, CStr giving
         ' "|", carriage return, or Tab.
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -135,97 +136,96 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberExVatFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Leaving always ends with a value. Non-numeric text, or text IsEmptyNumber reports as
-        ' empty, becomes 0, then anything over 100 is capped. There is no lower bound, so -5
+    Private Sub flav13Pct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Pct.TextChanged
+        ' Every change ends with a value. Non-numeric text, or text String.IsNullOrEmpty reports
+        ' as empty, becomes 0, then anything over 100 is capped. There is no lower bound, so -5
         ' stays.
-        If Not IsNumeric(NumberExVatFarmer.Text) Then
-            NumberExVatFarmer.Text = "0"
+        If Not IsNumeric(flav13Pct.Text) Then
+            flav13Pct.Text = "0"
         End If
-        If IsEmptyNumber(NumberExVatFarmer.Text) Then
-            NumberExVatFarmer.Text = CStr(0)
+        If String.IsNullOrEmpty(flav13Pct.Text) Then
+            flav13Pct.Text = CStr(0)
         End If
-        If CInt(NumberExVatFarmer.Text) > 100 Then
-            NumberExVatFarmer.Text = CStr(100)
-        End If
-    End Sub
-
-    Private Sub NumberExVatFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberExVatFarmer, "")
+        If CInt(flav13Pct.Text) > 100 Then
+            flav13Pct.Text = CStr(100)
         End If
     End Sub
 
-    Private Sub NumberExVatFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Only the Farmer ExVat box coerces on each change, so an empty box turns into "0" at
-        ' once. The NoFarmer and Buyer ExVat boxes only raise ChangeAlways.
-        If Not IsNumeric(NumberExVatFarmer.Text) Then
-            NumberExVatFarmer.Text = "0"
+    Private Sub flav13Pct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Pct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav13Pct, "")
         End If
-        Me.ChangeAlways = True
     End Sub
 
-    Private Sub NumberEstimatedProfitFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberEstimatedProfitFarmer.Text) Then
-            NumberEstimatedProfitFarmer.Text = "0"
+    Private Sub flav13Pct_ModifiedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13Pct.ModifiedChanged
+        ' Only row 13's percentage box coerces here too, when its modified flag changes. Those
+        ' of rows 14 and 15 only set FNA.
+        If Not IsNumeric(flav13Pct.Text) Then
+            flav13Pct.Text = "0"
         End If
-        ' Unlike the ExVat boxes, text IsEmptyNumber reports as empty is left as it is here, with
-        ' no default and no cap.
-        If Not IsEmptyNumber(NumberEstimatedProfitFarmer.Text) Then
-            If CInt(NumberEstimatedProfitFarmer.Text) = 0 Then
-                ' The price default follows CheckFarmer, not RadioBuy: 85 when ticked, -85 when
-                ' not.
-                If CheckFarmer.Checked Then
-                    NumberPriceFarmer.Text = CStr(85)
+        Me.FNA = True
+    End Sub
+
+    Private Sub flav13PGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13PGPct.TextChanged
+        If Not IsNumeric(flav13PGPct.Text) Then
+            flav13PGPct.Text = "0"
+        End If
+        ' Unlike the percentage boxes, text String.IsNullOrEmpty reports as empty is left as it
+        ' is here, with no default and no cap.
+        If Not String.IsNullOrEmpty(flav13PGPct.Text) Then
+            If CInt(flav13PGPct.Text) = 0 Then
+                ' The default for flav13VGPct follows flav13Check, not flav12Check: 85 when
+                ' ticked, -85 when not.
+                If flav13Check.Checked Then
+                    flav13VGPct.Text = CStr(85)
                 Else
-                    NumberPriceFarmer.Text = CStr(-85)
+                    flav13VGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberEstimatedProfitFarmer.Text) > 100 Then
-                NumberEstimatedProfitFarmer.Text = CStr(100)
+            If CInt(flav13PGPct.Text) > 100 Then
+                flav13PGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberEstimatedProfitFarmer, "")
+    Private Sub flav13PGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13PGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav13PGPct, "")
         End If
     End Sub
 
     ''' <summary>
     ''' This handler has no empty-text guard. An empty box counts as non-numeric and is rewritten to
-    ''' "0" at once, so clearing this field leaves "0", including the "" that unticking CheckFarmer
-    ''' writes.
+    ''' "0" when it is left.
     ''' </summary>
-    Private Sub NumberEstimatedProfitFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Writing "0" raises TextChanged on this box again. The second pass sees 0 and writes
-        ' nothing more.
-        If Not IsNumeric(NumberEstimatedProfitFarmer.Text) Then
-            NumberEstimatedProfitFarmer.Text = "0"
+    Private Sub flav13PGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13PGPct.Leave
+        ' Writing "0" raises this box's TextChanged, whose zero check fills flav13VGPct with 85
+        ' or -85 by flav13Check.
+        If Not IsNumeric(flav13PGPct.Text) Then
+            flav13PGPct.Text = "0"
         End If
-        ' CInt rounds half to even, so "0.4" or "0.5" counts as zero here and the partner is left
-        ' untouched.
-        If CInt(NumberEstimatedProfitFarmer.Text) <> 0 Then
-            If CheckFarmer.Checked Then
-                ' When CheckFarmer is ticked, 85 goes to this profit box itself rather than to the
-                ' price, unlike the unticked branch.
-                NumberEstimatedProfitFarmer.Text = CStr(85)
+        ' CInt rounds half to even, so "0.4" or "0.5" counts as zero here and this handler leaves
+        ' the partner untouched.
+        If CInt(flav13PGPct.Text) <> 0 Then
+            If flav13Check.Checked Then
+                ' When flav13Check is ticked, 85 goes to this box itself rather than to
+                ' flav13VGPct, unlike the unticked branch.
+                flav13PGPct.Text = CStr(85)
             Else
-                ' Completes the pair to 100. A profit of 30 writes 70 to NumberPriceFarmer, and
+                ' Completes the pair to 100. A value of 30 writes 70 to flav13VGPct, and
                 ' 12.5 writes 87.5 because CDbl keeps the fraction that CInt dropped in the test
                 ' above.
-                NumberPriceFarmer.Text = CStr(100 - CDbl(NumberEstimatedProfitFarmer.Text))
+                flav13VGPct.Text = CStr(100 - CDbl(flav13PGPct.Text))
             End If
         End If
-        Me.ChangeAlways = True
+        Me.FNA = True
     End Sub
 
-    Private Sub NumberPriceFarmer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav13VGPct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav13VGPct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -235,108 +235,108 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberPriceFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberPriceFarmer.Text) Then
-            NumberPriceFarmer.Text = "0"
+    Private Sub flav13VGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13VGPct.TextChanged
+        If Not IsNumeric(flav13VGPct.Text) Then
+            flav13VGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberPriceFarmer.Text) Then
-            ' This mirrors the profit Leave: a zero price defaults the profit to 85 or -85 by the
-            ' check box, then the price itself is capped at 100.
-            If CInt(NumberPriceFarmer.Text) = 0 Then
-                If CheckFarmer.Checked Then
-                    NumberEstimatedProfitFarmer.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav13VGPct.Text) Then
+            ' This mirrors flav13PGPct_TextChanged: a zero here defaults flav13PGPct to 85 or -85
+            ' by the check box, then this box itself is capped at 100.
+            If CInt(flav13VGPct.Text) = 0 Then
+                If flav13Check.Checked Then
+                    flav13PGPct.Text = CStr(85)
                 Else
-                    NumberEstimatedProfitFarmer.Text = CStr(-85)
+                    flav13PGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberPriceFarmer.Text) > 100 Then
-                NumberPriceFarmer.Text = CStr(100)
+            If CInt(flav13VGPct.Text) > 100 Then
+                flav13VGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberPriceFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberPriceFarmer, "")
+    Private Sub flav13VGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13VGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav13VGPct, "")
         End If
     End Sub
 
-    Private Sub NumberPriceFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberPriceFarmer.Text <> "" Then
-            If IsNumeric(NumberPriceFarmer.Text) Then
-                If CInt(NumberPriceFarmer.Text) <> 0 Then
-                    If CheckFarmer.Checked Then
-                        NumberEstimatedProfitFarmer.Text = CStr(85)
+    Private Sub flav13VGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav13VGPct.Leave
+        If flav13VGPct.Text <> "" Then
+            If IsNumeric(flav13VGPct.Text) Then
+                If CInt(flav13VGPct.Text) <> 0 Then
+                    If flav13Check.Checked Then
+                        flav13PGPct.Text = CStr(85)
                     Else
-                        ' When the partner's handler runs in turn, 100 - (100 - x) gives back x,
-                        ' so the pair settles. For example, price 30 writes profit 70, and profit
-                        ' 70 writes price 30 again.
-                        NumberEstimatedProfitFarmer.Text = CStr(100 - CDbl(NumberPriceFarmer.Text))
+                        ' Writing flav13PGPct runs only its TextChanged, which keeps a nonzero
+                        ' value up to 100, so the pair settles at once. For example, 30 here
+                        ' writes 70 there.
+                        flav13PGPct.Text = CStr(100 - CDbl(flav13VGPct.Text))
                     End If
                 End If
-                Me.ChangeAlways = True
+                Me.FNA = True
             End If
         End If
     End Sub
 
 #End Region
 
-#Region "NoFarmer"
+#Region "Row 14"
 
-    Private Sub CheckNoFarmer_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CheckNoFarmer.CheckState = CheckState.Checked Then
-            NumberEstimatedProfitNoFarmer.Text = "0"
-            NumberEstimatedProfitNoFarmer.Enabled = False
-            NumberPriceNoFarmer.Text = "0"
-            NumberPriceNoFarmer.Enabled = False
+    Private Sub flav14Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Check.CheckedChanged
+        If flav14Check.CheckState = CheckState.Checked Then
+            flav14PGPct.Text = "0"
+            flav14PGPct.Enabled = False
+            flav14VGPct.Text = "0"
+            flav14VGPct.Enabled = False
         End If
-        If CheckNoFarmer.CheckState = CheckState.Unchecked Then
-            ' NumberEstimatedProfitNoFarmer_TextChanged skips empty text, so the "" written here
-            ' stays empty.
-            NumberEstimatedProfitNoFarmer.Text = ""
-            NumberEstimatedProfitNoFarmer.Enabled = True
-            NumberPriceNoFarmer.Text = "0"
-            NumberPriceNoFarmer.Enabled = True
+        If flav14Check.CheckState = CheckState.Unchecked Then
+            ' flav14PGPct_TextChanged turns this "" into "0" at once, so the box does not stay
+            ' empty.
+            flav14PGPct.Text = ""
+            flav14PGPct.Enabled = True
+            flav14VGPct.Text = "0"
+            flav14VGPct.Enabled = True
         End If
-        Me.ChangeAlways = True
+        Me.FNA = True
     End Sub
 
-    Private Sub CheckNoFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CheckNoFarmer, "")
+    Private Sub flav14Check_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Check.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav14Check, "")
         End If
     End Sub
 
-    Private Sub CustSupplyNoFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CustSupplyNoFarmer, "")
+    Private Sub flav14Name_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Name.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav14Name, "")
         End If
-        If Me.ShowTagInfo Then
-            If CustSupplyNoFarmer.Tag <> "" And CustSupplyNoFarmer.Tag <> Nothing Then
-                InfoToolTip.Show("" & CustSupplyNoFarmer.Text & "" & CustSupplyNoFarmer.Tag, CustSupplyNoFarmer)
+        If Me.WIA Then
+            If flav14Name.Tag <> "" And flav14Name.Tag <> Nothing Then
+                IngTooltip.Show("" & flav14Name.Text & "" & flav14Name.Tag, flav14Name)
             Else
-                InfoToolTip.Show("" & CustSupplyNoFarmer.Text, CustSupplyNoFarmer)
+                IngTooltip.Show("" & flav14Name.Text, flav14Name)
             End If
         Else
-            InfoToolTip.Show("" & CustSupplyNoFarmer.Text, CustSupplyNoFarmer)
+            IngTooltip.Show("" & flav14Name.Text, flav14Name)
         End If
     End Sub
 
-    Private Sub NoFarmer_AlignRemarks(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ChangeAlways = True
+    Private Sub flav14Name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Name.TextChanged
+        Me.FNA = True
         If sender.RightToLeft = 1 Then
-            TextRemarks.TextAlign = HorizontalAlignment.Right
+            flav1Name.TextAlign = HorizontalAlignment.Right
         Else
-            TextRemarks.TextAlign = HorizontalAlignment.Left
+            flav1Name.TextAlign = HorizontalAlignment.Left
         End If
     End Sub
 
-    Private Sub NumberExVatNoFarmer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav14Pct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav14Pct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -346,32 +346,32 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberExVatNoFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberExVatNoFarmer.Text) Then
-            NumberExVatNoFarmer.Text = "0"
+    Private Sub flav14Pct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Pct.TextChanged
+        If Not IsNumeric(flav14Pct.Text) Then
+            flav14Pct.Text = "0"
         End If
-        If IsEmptyNumber(NumberExVatNoFarmer.Text) Then
-            NumberExVatNoFarmer.Text = CStr(0)
+        If String.IsNullOrEmpty(flav14Pct.Text) Then
+            flav14Pct.Text = CStr(0)
         End If
-        If CInt(NumberExVatNoFarmer.Text) > 100 Then
-            NumberExVatNoFarmer.Text = CStr(100)
-        End If
-    End Sub
-
-    Private Sub NumberExVatNoFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberExVatNoFarmer, "")
+        If CInt(flav14Pct.Text) > 100 Then
+            flav14Pct.Text = CStr(100)
         End If
     End Sub
 
-    Private Sub NumberExVatNoFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ChangeAlways = True
+    Private Sub flav14Pct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Pct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav14Pct, "")
+        End If
     End Sub
 
-    Private Sub NumberEstimatedProfitNoFarmer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav14Pct_ModifiedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14Pct.ModifiedChanged
+        Me.FNA = True
+    End Sub
+
+    Private Sub flav14PGPct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav14PGPct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -381,53 +381,53 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitNoFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberEstimatedProfitNoFarmer.Text) Then
-            NumberEstimatedProfitNoFarmer.Text = "0"
+    Private Sub flav14PGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14PGPct.TextChanged
+        If Not IsNumeric(flav14PGPct.Text) Then
+            flav14PGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberEstimatedProfitNoFarmer.Text) Then
-            If CInt(NumberEstimatedProfitNoFarmer.Text) = 0 Then
-                If CheckNoFarmer.Checked Then
-                    NumberPriceNoFarmer.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav14PGPct.Text) Then
+            If CInt(flav14PGPct.Text) = 0 Then
+                If flav14Check.Checked Then
+                    flav14VGPct.Text = CStr(85)
                 Else
-                    NumberPriceNoFarmer.Text = CStr(-85)
+                    flav14VGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberEstimatedProfitNoFarmer.Text) > 100 Then
-                NumberEstimatedProfitNoFarmer.Text = CStr(100)
+            If CInt(flav14PGPct.Text) > 100 Then
+                flav14PGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitNoFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberEstimatedProfitNoFarmer, "")
+    Private Sub flav14PGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14PGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav14PGPct, "")
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitNoFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberEstimatedProfitNoFarmer.Text <> "" Then
-            If IsNumeric(NumberEstimatedProfitNoFarmer.Text) Then
-                If CInt(NumberEstimatedProfitNoFarmer.Text) <> 0 Then
-                    If CheckNoFarmer.Checked Then
-                        ' When CheckNoFarmer is ticked, 85 goes to this profit box itself rather
-                        ' than to the price.
-                        NumberEstimatedProfitNoFarmer.Text = CStr(85)
+    Private Sub flav14PGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14PGPct.Leave
+        If flav14PGPct.Text <> "" Then
+            If IsNumeric(flav14PGPct.Text) Then
+                If CInt(flav14PGPct.Text) <> 0 Then
+                    If flav14Check.Checked Then
+                        ' When flav14Check is ticked, 85 goes to this box itself rather than to
+                        ' flav14VGPct.
+                        flav14PGPct.Text = CStr(85)
                     Else
-                        NumberPriceNoFarmer.Text = CStr(100 - CDbl(NumberEstimatedProfitNoFarmer.Text))
+                        flav14VGPct.Text = CStr(100 - CDbl(flav14PGPct.Text))
                     End If
                 End If
             End If
-            ' Unlike the price handlers, this raises ChangeAlways for any non-empty text, numeric
-            ' or not.
-            Me.ChangeAlways = True
+            ' Unlike flav14VGPct_Leave, this sets FNA for any non-empty text, numeric or
+            ' not.
+            Me.FNA = True
         End If
     End Sub
 
-    Private Sub NumberPriceNoFarmer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav14VGPct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav14VGPct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -437,105 +437,105 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberPriceNoFarmer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberPriceNoFarmer.Text) Then
-            NumberPriceNoFarmer.Text = "0"
+    Private Sub flav14VGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14VGPct.TextChanged
+        If Not IsNumeric(flav14VGPct.Text) Then
+            flav14VGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberPriceNoFarmer.Text) Then
-            If CInt(NumberPriceNoFarmer.Text) = 0 Then
-                If CheckNoFarmer.Checked Then
-                    NumberEstimatedProfitNoFarmer.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav14VGPct.Text) Then
+            If CInt(flav14VGPct.Text) = 0 Then
+                If flav14Check.Checked Then
+                    flav14PGPct.Text = CStr(85)
                 Else
-                    NumberEstimatedProfitNoFarmer.Text = CStr(-85)
+                    flav14PGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberPriceNoFarmer.Text) > 100 Then
-                NumberPriceNoFarmer.Text = CStr(100)
+            If CInt(flav14VGPct.Text) > 100 Then
+                flav14VGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberPriceNoFarmer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberPriceNoFarmer, "")
+    Private Sub flav14VGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14VGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav14VGPct, "")
         End If
     End Sub
 
-    Private Sub NumberPriceNoFarmer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberPriceNoFarmer.Text <> "" Then
-            If IsNumeric(NumberPriceNoFarmer.Text) Then
-                If CInt(NumberPriceNoFarmer.Text) <> 0 Then
-                    If CheckNoFarmer.Checked Then
-                        NumberEstimatedProfitNoFarmer.Text = CStr(85)
+    Private Sub flav14VGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav14VGPct.Leave
+        If flav14VGPct.Text <> "" Then
+            If IsNumeric(flav14VGPct.Text) Then
+                If CInt(flav14VGPct.Text) <> 0 Then
+                    If flav14Check.Checked Then
+                        flav14PGPct.Text = CStr(85)
                     Else
-                        ' A price of 40 writes 60 to the profit, so the NoFarmer pair sums to 100
-                        ' while CheckNoFarmer is unticked.
-                        NumberEstimatedProfitNoFarmer.Text = CStr(100 - CDbl(NumberPriceNoFarmer.Text))
+                        ' A value of 40 writes 60 to flav14PGPct, so the row's pair sums to 100
+                        ' while flav14Check is unticked.
+                        flav14PGPct.Text = CStr(100 - CDbl(flav14VGPct.Text))
                     End If
                 End If
-                Me.ChangeAlways = True
+                Me.FNA = True
             End If
         End If
     End Sub
 
 #End Region
 
-#Region "Buyer"
+#Region "Row 15"
 
-    Private Sub CheckBuyer_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CheckBuyer.CheckState = CheckState.Checked Then
-            NumberEstimatedProfitBuyer.Text = "0"
-            NumberEstimatedProfitBuyer.Enabled = False
-            NumberPriceBuyer.Text = "0"
-            NumberPriceBuyer.Enabled = False
+    Private Sub flav15Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Check.CheckedChanged
+        If flav15Check.CheckState = CheckState.Checked Then
+            flav15PGPct.Text = "0"
+            flav15PGPct.Enabled = False
+            flav15VGPct.Text = "0"
+            flav15VGPct.Enabled = False
         End If
-        If CheckBuyer.CheckState = CheckState.Unchecked Then
-            ' NumberEstimatedProfitBuyer_TextChanged skips empty text, so the "" written here
-            ' stays empty.
-            NumberEstimatedProfitBuyer.Text = ""
-            NumberEstimatedProfitBuyer.Enabled = True
-            NumberPriceBuyer.Text = "0"
-            NumberPriceBuyer.Enabled = True
+        If flav15Check.CheckState = CheckState.Unchecked Then
+            ' flav15PGPct_TextChanged turns this "" into "0" at once, so the box does not stay
+            ' empty.
+            flav15PGPct.Text = ""
+            flav15PGPct.Enabled = True
+            flav15VGPct.Text = "0"
+            flav15VGPct.Enabled = True
         End If
-        Me.ChangeAlways = True
+        Me.FNA = True
     End Sub
 
-    Private Sub CheckBuyer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CheckBuyer, "")
+    Private Sub flav15Check_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Check.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav15Check, "")
         End If
     End Sub
 
-    Private Sub CustSupplyBuyer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(CustSupplyBuyer, "")
+    Private Sub flav15Name_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Name.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav15Name, "")
         End If
-        If Me.ShowTagInfo Then
-            If CustSupplyBuyer.Tag <> "" And CustSupplyBuyer.Tag <> Nothing Then
-                InfoToolTip.Show("" & CustSupplyBuyer.Text & "" & CustSupplyBuyer.Tag, CustSupplyBuyer)
+        If Me.WIA Then
+            If flav15Name.Tag <> "" And flav15Name.Tag <> Nothing Then
+                IngTooltip.Show("" & flav15Name.Text & "" & flav15Name.Tag, flav15Name)
             Else
-                InfoToolTip.Show("" & CustSupplyBuyer.Text, CustSupplyBuyer)
+                IngTooltip.Show("" & flav15Name.Text, flav15Name)
             End If
         Else
-            InfoToolTip.Show("" & CustSupplyBuyer.Text, CustSupplyBuyer)
+            IngTooltip.Show("" & flav15Name.Text, flav15Name)
         End If
     End Sub
 
-    Private Sub Buyer_AlignRemarks(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ChangeAlways = True
+    Private Sub flav15Name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Name.TextChanged
+        Me.FNA = True
         If sender.RightToLeft = 1 Then
-            TextRemarks.TextAlign = HorizontalAlignment.Right
+            flav1Name.TextAlign = HorizontalAlignment.Right
         Else
-            TextRemarks.TextAlign = HorizontalAlignment.Left
+            flav1Name.TextAlign = HorizontalAlignment.Left
         End If
     End Sub
 
-    Private Sub NumberExVatBuyer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav15Pct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav15Pct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -545,32 +545,32 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberExVatBuyer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberExVatBuyer.Text) Then
-            NumberExVatBuyer.Text = "0"
+    Private Sub flav15Pct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Pct.TextChanged
+        If Not IsNumeric(flav15Pct.Text) Then
+            flav15Pct.Text = "0"
         End If
-        If IsEmptyNumber(NumberExVatBuyer.Text) Then
-            NumberExVatBuyer.Text = CStr(0)
+        If String.IsNullOrEmpty(flav15Pct.Text) Then
+            flav15Pct.Text = CStr(0)
         End If
-        If CInt(NumberExVatBuyer.Text) > 100 Then
-            NumberExVatBuyer.Text = CStr(100)
-        End If
-    End Sub
-
-    Private Sub NumberExVatBuyer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberExVatBuyer, "")
+        If CInt(flav15Pct.Text) > 100 Then
+            flav15Pct.Text = CStr(100)
         End If
     End Sub
 
-    Private Sub NumberExVatBuyer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ChangeAlways = True
+    Private Sub flav15Pct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Pct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav15Pct, "")
+        End If
     End Sub
 
-    Private Sub NumberEstimatedProfitBuyer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav15Pct_ModifiedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15Pct.ModifiedChanged
+        Me.FNA = True
+    End Sub
+
+    Private Sub flav15PGPct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav15PGPct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -580,51 +580,51 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitBuyer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberEstimatedProfitBuyer.Text) Then
-            NumberEstimatedProfitBuyer.Text = "0"
+    Private Sub flav15PGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15PGPct.TextChanged
+        If Not IsNumeric(flav15PGPct.Text) Then
+            flav15PGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberEstimatedProfitBuyer.Text) Then
-            If CInt(NumberEstimatedProfitBuyer.Text) = 0 Then
-                If CheckBuyer.Checked Then
-                    NumberPriceBuyer.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav15PGPct.Text) Then
+            If CInt(flav15PGPct.Text) = 0 Then
+                If flav15Check.Checked Then
+                    flav15VGPct.Text = CStr(85)
                 Else
-                    NumberPriceBuyer.Text = CStr(-85)
+                    flav15VGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberEstimatedProfitBuyer.Text) > 100 Then
-                NumberEstimatedProfitBuyer.Text = CStr(100)
+            If CInt(flav15PGPct.Text) > 100 Then
+                flav15PGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitBuyer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberEstimatedProfitBuyer, "")
+    Private Sub flav15PGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15PGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav15PGPct, "")
         End If
     End Sub
 
-    Private Sub NumberEstimatedProfitBuyer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberEstimatedProfitBuyer.Text <> "" Then
-            If IsNumeric(NumberEstimatedProfitBuyer.Text) Then
-                If CInt(NumberEstimatedProfitBuyer.Text) <> 0 Then
-                    If CheckBuyer.Checked Then
-                        ' When CheckBuyer is ticked, 85 goes to this profit box itself rather than
-                        ' to the price.
-                        NumberEstimatedProfitBuyer.Text = CStr(85)
+    Private Sub flav15PGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15PGPct.Leave
+        If flav15PGPct.Text <> "" Then
+            If IsNumeric(flav15PGPct.Text) Then
+                If CInt(flav15PGPct.Text) <> 0 Then
+                    If flav15Check.Checked Then
+                        ' When flav15Check is ticked, 85 goes to this box itself rather than to
+                        ' flav15VGPct.
+                        flav15PGPct.Text = CStr(85)
                     Else
-                        NumberPriceBuyer.Text = CStr(100 - CDbl(NumberEstimatedProfitBuyer.Text))
+                        flav15VGPct.Text = CStr(100 - CDbl(flav15PGPct.Text))
                     End If
                 End If
             End If
-            Me.ChangeAlways = True
+            Me.FNA = True
         End If
     End Sub
 
-    Private Sub NumberPriceBuyer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not IsTabKey(e.KeyChar) Then
-            If ASCII(e.KeyChar) <> "|" Then
+    Private Sub flav15VGPct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flav15VGPct.KeyPress
+        If Not Char.IsDigit(e.KeyChar) Then
+            If CStr(e.KeyChar) <> "|" Then
                 If e.KeyChar <> ControlChars.Cr Then
                     If e.KeyChar <> ControlChars.Tab Then
                         e.Handled = True
@@ -634,44 +634,44 @@ Partial Public NotInheritable Class AM
         End If
     End Sub
 
-    Private Sub NumberPriceBuyer_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not IsNumeric(NumberPriceBuyer.Text) Then
-            NumberPriceBuyer.Text = "0"
+    Private Sub flav15VGPct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15VGPct.TextChanged
+        If Not IsNumeric(flav15VGPct.Text) Then
+            flav15VGPct.Text = "0"
         End If
-        If Not IsEmptyNumber(NumberPriceBuyer.Text) Then
-            If CInt(NumberPriceBuyer.Text) = 0 Then
-                If CheckBuyer.Checked Then
-                    NumberEstimatedProfitBuyer.Text = CStr(85)
+        If Not String.IsNullOrEmpty(flav15VGPct.Text) Then
+            If CInt(flav15VGPct.Text) = 0 Then
+                If flav15Check.Checked Then
+                    flav15PGPct.Text = CStr(85)
                 Else
-                    NumberEstimatedProfitBuyer.Text = CStr(-85)
+                    flav15PGPct.Text = CStr(-85)
                 End If
             End If
-            If CInt(NumberPriceBuyer.Text) > 100 Then
-                NumberPriceBuyer.Text = CStr(100)
+            If CInt(flav15VGPct.Text) > 100 Then
+                flav15VGPct.Text = CStr(100)
             End If
         End If
     End Sub
 
-    Private Sub NumberPriceBuyer_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Me.ActionV = Modes.NewRecord Then
-            HelpToolTip.ToolTipTitle = ""
-            HelpToolTip.SetToolTip(NumberPriceBuyer, "")
+    Private Sub flav15VGPct_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15VGPct.MouseEnter
+        If Me.PLA = 1 Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.SetToolTip(flav15VGPct, "")
         End If
     End Sub
 
-    Private Sub NumberPriceBuyer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If NumberPriceBuyer.Text <> "" Then
-            If IsNumeric(NumberPriceBuyer.Text) Then
-                If CInt(NumberPriceBuyer.Text) <> 0 Then
-                    If CheckBuyer.Checked Then
-                        NumberEstimatedProfitBuyer.Text = CStr(85)
+    Private Sub flav15VGPct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav15VGPct.Leave
+        If flav15VGPct.Text <> "" Then
+            If IsNumeric(flav15VGPct.Text) Then
+                If CInt(flav15VGPct.Text) <> 0 Then
+                    If flav15Check.Checked Then
+                        flav15PGPct.Text = CStr(85)
                     Else
-                        ' A price of 40 writes 60 to the profit, so the Buyer pair sums to 100
-                        ' while CheckBuyer is unticked.
-                        NumberEstimatedProfitBuyer.Text = CStr(100 - CDbl(NumberPriceBuyer.Text))
+                        ' A value of 40 writes 60 to flav15PGPct, so the row's pair sums to 100
+                        ' while flav15Check is unticked.
+                        flav15PGPct.Text = CStr(100 - CDbl(flav15VGPct.Text))
                     End If
                 End If
-                Me.ChangeAlways = True
+                Me.FNA = True
             End If
         End If
     End Sub
@@ -679,23 +679,24 @@ Partial Public NotInheritable Class AM
 #End Region
 
     ''' <summary>
-    ''' Same tick rule as the other groups: ticking zeroes and disables the Transport pair, and
-    ''' unticking reopens it with profit empty and price "0".
+    ''' Same tick rule as rows 13 to 15: ticking writes "0" to flav16PGPct and flav16VGPct and
+    ''' disables them, and unticking re-enables them, writing "" and "0". Their TextChanged handlers
+    ''' then correct the texts.
     ''' </summary>
-    Private Sub CheckTransport_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CheckTransport.CheckState = CheckState.Checked Then
-            NumberEstimatedProfitTransport.Text = "0"
-            NumberEstimatedProfitTransport.Enabled = False
-            NumberPriceTransport.Text = "0"
-            NumberPriceTransport.Enabled = False
+    Private Sub flav16Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles flav16Check.CheckedChanged
+        If flav16Check.CheckState = CheckState.Checked Then
+            flav16PGPct.Text = "0"
+            flav16PGPct.Enabled = False
+            flav16VGPct.Text = "0"
+            flav16VGPct.Enabled = False
         End If
-        If CheckTransport.CheckState = CheckState.Unchecked Then
-            NumberEstimatedProfitTransport.Text = ""
-            NumberEstimatedProfitTransport.Enabled = True
-            NumberPriceTransport.Text = "0"
-            NumberPriceTransport.Enabled = True
+        If flav16Check.CheckState = CheckState.Unchecked Then
+            flav16PGPct.Text = ""
+            flav16PGPct.Enabled = True
+            flav16VGPct.Text = "0"
+            flav16VGPct.Enabled = True
         End If
-        Me.ChangeAlways = True
+        Me.FNA = True
     End Sub
 
 End Class
