@@ -45,13 +45,6 @@ Public NotInheritable Class ZQ
 
         End If
 
-        ' A size of 1000 ml, the control's maximum, always shows zero, whatever the branch above
-        ' chose.
-        If ExistingSizeMl = 1000 Then
-            A2bp = True
-
-        End If
-
         If SmallBottle = False Then
             If A2bp = False Then
 

@@ -22,6 +22,9 @@ Public Class SideWindowTests
             Assert.Equal("Amount to Add to Base:", f.AddWhat.Text)
             Assert.Equal("6.82ml", f.AddThis.Text)
             Assert.Equal("6.82mg", f.AddThisG.Text)
+            f.ExistingSizeMl.Value = 1000
+            f.Button1.PerformClick()
+            Assert.Equal("68.18ml", f.AddThis.Text)
             f.ExistingBaseMg.Value = 10
             Assert.Equal("This Product requires a Large Bottle and Small Bottle to achieve this change. Please call out factory",
                          MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
