@@ -295,7 +295,6 @@ Partial Class ZQ
         Me.AutoSize = True
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(346, 507)
-        Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.NumericUpDown1)
@@ -317,6 +316,7 @@ Partial Class ZQ
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.ExistingNicMg)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.PictureBox2)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.KeyPreview = True
