@@ -66,7 +66,7 @@ Partial Class ModelSizing
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(306, 19)
+        Me.Label2.Location = New System.Drawing.Point(205, 19)
         Me.Label2.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(123, 15)
@@ -132,7 +132,7 @@ Partial Class ModelSizing
         '
         'DesiredPct
         '
-        Me.DesiredPct.Location = New System.Drawing.Point(331, 14)
+        Me.DesiredPct.Location = New System.Drawing.Point(332, 66)
         Me.DesiredPct.Margin = New System.Windows.Forms.Padding(2)
         Me.DesiredPct.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.DesiredPct.Name = "DesiredPct"
@@ -144,7 +144,7 @@ Partial Class ModelSizing
         'AddWhat
         '
         Me.AddWhat.Font = New System.Drawing.Font("MS Sans Serif", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddWhat.Location = New System.Drawing.Point(126, 18)
+        Me.AddWhat.Location = New System.Drawing.Point(136, 18)
         Me.AddWhat.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me.AddWhat.Name = "AddWhat"
         Me.AddWhat.Size = New System.Drawing.Size(39, 15)
@@ -164,7 +164,7 @@ Partial Class ModelSizing
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(127, 6)
+        Me.Button1.Location = New System.Drawing.Point(127, 95)
         Me.Button1.Margin = New System.Windows.Forms.Padding(2)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(86, 29)
@@ -174,7 +174,7 @@ Partial Class ModelSizing
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(7, 6)
+        Me.Button2.Location = New System.Drawing.Point(7, 95)
         Me.Button2.Margin = New System.Windows.Forms.Padding(2)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(99, 29)
@@ -207,7 +207,7 @@ Partial Class ModelSizing
         'AddThisG
         '
         Me.AddThisG.Font = New System.Drawing.Font("MS Sans Serif", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddThisG.Location = New System.Drawing.Point(118, 136)
+        Me.AddThisG.Location = New System.Drawing.Point(222, 136)
         Me.AddThisG.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me.AddThisG.Name = "AddThisG"
         Me.AddThisG.Size = New System.Drawing.Size(38, 15)
@@ -257,7 +257,6 @@ Partial Class ModelSizing
         Me.AutoSize = True
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(450, 523)
-        Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.AddThisG)
@@ -276,6 +275,7 @@ Partial Class ModelSizing
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.ExistingMl)
+        Me.Controls.Add(Me.PictureBox2)
         Me.Font = New System.Drawing.Font("MS Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.KeyPreview = True
