@@ -77,7 +77,7 @@ Partial Class Main
         '
         'btnCalculate
         '
-        Me.btnCalculate.Location = New System.Drawing.Point(11, 142)
+        Me.btnCalculate.Location = New System.Drawing.Point(24, 261)
         Me.btnCalculate.Name = "btnCalculate"
         Me.btnCalculate.Size = New System.Drawing.Size(127, 22)
         Me.btnCalculate.TabIndex = 8
@@ -86,7 +86,7 @@ Partial Class Main
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(144, 142)
+        Me.Button1.Location = New System.Drawing.Point(157, 261)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(114, 22)
         Me.Button1.TabIndex = 7
@@ -209,12 +209,12 @@ Partial Class Main
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(295, 510)
-        Me.Controls.Add(Me.PictureBox)
         Me.Controls.Add(Me.grpResults)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.grpJuiceInfo)
         Me.Controls.Add(Me.lblInfo)
+        Me.Controls.Add(Me.PictureBox)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
