@@ -98,7 +98,7 @@ Partial Class HS
         Me.Label8.AutoSize = True
         Me.Label8.Enabled = False
         Me.Label8.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.Location = New System.Drawing.Point(14, 302)
+        Me.Label8.Location = New System.Drawing.Point(14, 250)
         Me.Label8.Margin = New System.Windows.Forms.Padding(4, 7, 4, 7)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(99, 20)
@@ -198,7 +198,7 @@ Partial Class HS
         Me.Label4.AutoSize = True
         Me.Label4.Enabled = False
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(7, 627)
+        Me.Label4.Location = New System.Drawing.Point(415, 638)
         Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(66, 25)
@@ -210,7 +210,7 @@ Partial Class HS
         Me.Label3.AutoSize = True
         Me.Label3.Enabled = False
         Me.Label3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(7, 583)
+        Me.Label3.Location = New System.Drawing.Point(415, 592)
         Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(75, 25)
@@ -222,7 +222,7 @@ Partial Class HS
         Me.Label2.AutoSize = True
         Me.Label2.Enabled = False
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(7, 538)
+        Me.Label2.Location = New System.Drawing.Point(415, 546)
         Me.Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(68, 25)
@@ -234,7 +234,7 @@ Partial Class HS
         Me.Label1.AutoSize = True
         Me.Label1.Enabled = False
         Me.Label1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(7, 494)
+        Me.Label1.Location = New System.Drawing.Point(415, 500)
         Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(52, 25)
@@ -257,7 +257,7 @@ Partial Class HS
         Me.LinkLabel2.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinkLabel2.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
         Me.LinkLabel2.LinkColor = System.Drawing.Color.White
-        Me.LinkLabel2.Location = New System.Drawing.Point(179, 57)
+        Me.LinkLabel2.Location = New System.Drawing.Point(640, 40)
         Me.LinkLabel2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.LinkLabel2.Name = "LinkLabel2"
         Me.LinkLabel2.Size = New System.Drawing.Size(121, 34)
@@ -304,7 +304,7 @@ Partial Class HS
         Me.rWeek.BackColor = System.Drawing.Color.LightGray
         Me.rWeek.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rWeek.ForeColor = System.Drawing.Color.Black
-        Me.rWeek.Location = New System.Drawing.Point(909, 534)
+        Me.rWeek.Location = New System.Drawing.Point(660, 540)
         Me.rWeek.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rWeek.Name = "rWeek"
         Me.rWeek.Size = New System.Drawing.Size(26, 27)
@@ -317,7 +317,7 @@ Partial Class HS
         Me.rMonth.BackColor = System.Drawing.Color.LightGray
         Me.rMonth.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rMonth.ForeColor = System.Drawing.Color.Black
-        Me.rMonth.Location = New System.Drawing.Point(909, 574)
+        Me.rMonth.Location = New System.Drawing.Point(660, 586)
         Me.rMonth.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rMonth.Name = "rMonth"
         Me.rMonth.Size = New System.Drawing.Size(26, 27)
@@ -330,7 +330,7 @@ Partial Class HS
         Me.rYear.BackColor = System.Drawing.Color.LightGray
         Me.rYear.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rYear.ForeColor = System.Drawing.Color.Black
-        Me.rYear.Location = New System.Drawing.Point(909, 616)
+        Me.rYear.Location = New System.Drawing.Point(660, 632)
         Me.rYear.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rYear.Name = "rYear"
         Me.rYear.Size = New System.Drawing.Size(26, 27)
@@ -343,7 +343,7 @@ Partial Class HS
         Me.cWeekRet.BackColor = System.Drawing.Color.LightGray
         Me.cWeekRet.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.cWeekRet.ForeColor = System.Drawing.Color.Black
-        Me.cWeekRet.Location = New System.Drawing.Point(1047, 534)
+        Me.cWeekRet.Location = New System.Drawing.Point(515, 540)
         Me.cWeekRet.Margin = New System.Windows.Forms.Padding(4, 8, 4, 8)
         Me.cWeekRet.Name = "cWeekRet"
         Me.cWeekRet.Size = New System.Drawing.Size(26, 27)
@@ -356,7 +356,7 @@ Partial Class HS
         Me.cMonthRet.BackColor = System.Drawing.Color.LightGray
         Me.cMonthRet.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.cMonthRet.ForeColor = System.Drawing.Color.Black
-        Me.cMonthRet.Location = New System.Drawing.Point(1047, 574)
+        Me.cMonthRet.Location = New System.Drawing.Point(515, 586)
         Me.cMonthRet.Margin = New System.Windows.Forms.Padding(4, 8, 4, 8)
         Me.cMonthRet.Name = "cMonthRet"
         Me.cMonthRet.Size = New System.Drawing.Size(26, 27)
@@ -369,7 +369,7 @@ Partial Class HS
         Me.cYearRet.BackColor = System.Drawing.Color.LightGray
         Me.cYearRet.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.cYearRet.ForeColor = System.Drawing.Color.Black
-        Me.cYearRet.Location = New System.Drawing.Point(1047, 616)
+        Me.cYearRet.Location = New System.Drawing.Point(515, 632)
         Me.cYearRet.Margin = New System.Windows.Forms.Padding(4, 8, 4, 8)
         Me.cYearRet.Name = "cYearRet"
         Me.cYearRet.Size = New System.Drawing.Size(26, 27)
@@ -434,7 +434,7 @@ Partial Class HS
         Me.rDay.BackColor = System.Drawing.Color.LightGray
         Me.rDay.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rDay.ForeColor = System.Drawing.Color.Black
-        Me.rDay.Location = New System.Drawing.Point(909, 494)
+        Me.rDay.Location = New System.Drawing.Point(660, 494)
         Me.rDay.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rDay.Name = "rDay"
         Me.rDay.Size = New System.Drawing.Size(26, 27)
@@ -468,7 +468,7 @@ Partial Class HS
         Me.Label14.AutoSize = True
         Me.Label14.Enabled = False
         Me.Label14.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.Location = New System.Drawing.Point(7, 666)
+        Me.Label14.Location = New System.Drawing.Point(7, 592)
         Me.Label14.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(177, 25)
@@ -510,7 +510,7 @@ Partial Class HS
         Me.rcDay.BackColor = System.Drawing.Color.LightGray
         Me.rcDay.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rcDay.ForeColor = System.Drawing.Color.Black
-        Me.rcDay.Location = New System.Drawing.Point(1008, 494)
+        Me.rcDay.Location = New System.Drawing.Point(909, 494)
         Me.rcDay.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rcDay.Name = "rcDay"
         Me.rcDay.Size = New System.Drawing.Size(26, 27)
@@ -535,7 +535,7 @@ Partial Class HS
         Me.rcYear.BackColor = System.Drawing.Color.LightGray
         Me.rcYear.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rcYear.ForeColor = System.Drawing.Color.Black
-        Me.rcYear.Location = New System.Drawing.Point(1008, 616)
+        Me.rcYear.Location = New System.Drawing.Point(909, 632)
         Me.rcYear.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rcYear.Name = "rcYear"
         Me.rcYear.Size = New System.Drawing.Size(26, 27)
@@ -548,7 +548,7 @@ Partial Class HS
         Me.rcMonth.BackColor = System.Drawing.Color.LightGray
         Me.rcMonth.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rcMonth.ForeColor = System.Drawing.Color.Black
-        Me.rcMonth.Location = New System.Drawing.Point(1008, 574)
+        Me.rcMonth.Location = New System.Drawing.Point(909, 586)
         Me.rcMonth.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rcMonth.Name = "rcMonth"
         Me.rcMonth.Size = New System.Drawing.Size(26, 27)
@@ -561,7 +561,7 @@ Partial Class HS
         Me.rcWeek.BackColor = System.Drawing.Color.LightGray
         Me.rcWeek.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte))
         Me.rcWeek.ForeColor = System.Drawing.Color.Black
-        Me.rcWeek.Location = New System.Drawing.Point(1008, 534)
+        Me.rcWeek.Location = New System.Drawing.Point(909, 540)
         Me.rcWeek.Margin = New System.Windows.Forms.Padding(4, 8, 10, 8)
         Me.rcWeek.Name = "rcWeek"
         Me.rcWeek.Size = New System.Drawing.Size(26, 27)
