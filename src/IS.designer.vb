@@ -196,13 +196,13 @@ Partial NotInheritable Class [IS]
         Me.Label4.Location = New System.Drawing.Point(3, 90)
         Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(98, 17)
+        Me.Label4.Size = New System.Drawing.Size(98, 25)
         Me.Label4.TabIndex = 0
         Me.Label4.Text = "Total Amount"
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(707, 2)
+        Me.Button1.Location = New System.Drawing.Point(707, 150)
         Me.Button1.Margin = New System.Windows.Forms.Padding(4)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(200, 30)
@@ -232,7 +232,7 @@ Partial NotInheritable Class [IS]
         Me.cNicMl.Location = New System.Drawing.Point(111, 31)
         Me.cNicMl.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cNicMl.Name = "cNicMl"
-        Me.cNicMl.Size = New System.Drawing.Size(162, 23)
+        Me.cNicMl.Size = New System.Drawing.Size(162, 27)
         Me.cNicMl.TabIndex = 2
         Me.cNicMl.Tag = Nothing
         Me.cNicMl.Text = "cNicMl"
@@ -247,7 +247,7 @@ Partial NotInheritable Class [IS]
         Me.cPGMl.Location = New System.Drawing.Point(111, 59)
         Me.cPGMl.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cPGMl.Name = "cPGMl"
-        Me.cPGMl.Size = New System.Drawing.Size(162, 23)
+        Me.cPGMl.Size = New System.Drawing.Size(162, 27)
         Me.cPGMl.TabIndex = 2
         Me.cPGMl.Tag = Nothing
         Me.cPGMl.Text = "cPGMl"
@@ -273,7 +273,7 @@ Partial NotInheritable Class [IS]
         Me.Label5.Location = New System.Drawing.Point(314, 6)
         Me.Label5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(85, 17)
+        Me.Label5.Size = New System.Drawing.Size(85, 25)
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "Quantity (L)"
         '
@@ -284,7 +284,7 @@ Partial NotInheritable Class [IS]
         Me.cVGMl.Location = New System.Drawing.Point(422, 31)
         Me.cVGMl.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cVGMl.Name = "cVGMl"
-        Me.cVGMl.Size = New System.Drawing.Size(162, 23)
+        Me.cVGMl.Size = New System.Drawing.Size(162, 27)
         Me.cVGMl.TabIndex = 2
         Me.cVGMl.Tag = Nothing
         Me.cVGMl.Text = "cVGMl"
@@ -310,7 +310,7 @@ Partial NotInheritable Class [IS]
         Me.Label6.Location = New System.Drawing.Point(314, 34)
         Me.Label6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(100, 17)
+        Me.Label6.Size = New System.Drawing.Size(100, 25)
         Me.Label6.TabIndex = 0
         Me.Label6.Text = "Price/Unit (L)"
         '
@@ -321,7 +321,7 @@ Partial NotInheritable Class [IS]
         Me.cPGAMl.Location = New System.Drawing.Point(422, 59)
         Me.cPGAMl.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cPGAMl.Name = "cPGAMl"
-        Me.cPGAMl.Size = New System.Drawing.Size(162, 23)
+        Me.cPGAMl.Size = New System.Drawing.Size(162, 27)
         Me.cPGAMl.TabIndex = 2
         Me.cPGAMl.Tag = Nothing
         Me.cPGAMl.Text = "cPGAMl"
@@ -347,7 +347,7 @@ Partial NotInheritable Class [IS]
         Me.Label7.Location = New System.Drawing.Point(625, 6)
         Me.Label7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(85, 17)
+        Me.Label7.Size = New System.Drawing.Size(85, 25)
         Me.Label7.TabIndex = 0
         Me.Label7.Text = "Quantity (L)"
         '
@@ -358,7 +358,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav1Ml.Location = New System.Drawing.Point(733, 31)
         Me.cFlav1Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav1Ml.Name = "cFlav1Ml"
-        Me.cFlav1Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav1Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav1Ml.TabIndex = 2
         Me.cFlav1Ml.Tag = Nothing
         Me.cFlav1Ml.Text = "cFlav1Ml"
@@ -385,7 +385,7 @@ Partial NotInheritable Class [IS]
         Me.Label8.Location = New System.Drawing.Point(625, 34)
         Me.Label8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(100, 17)
+        Me.Label8.Size = New System.Drawing.Size(100, 25)
         Me.Label8.TabIndex = 0
         Me.Label8.Text = "Price/Unit (L)"
         '
@@ -396,7 +396,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav2Ml.Location = New System.Drawing.Point(733, 59)
         Me.cFlav2Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav2Ml.Name = "cFlav2Ml"
-        Me.cFlav2Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav2Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav2Ml.TabIndex = 2
         Me.cFlav2Ml.Tag = Nothing
         Me.cFlav2Ml.Text = "cFlav2Ml"
@@ -420,10 +420,10 @@ Partial NotInheritable Class [IS]
         'Label9
         '
         Me.Label9.AutoEllipsis = True
-        Me.Label9.Location = New System.Drawing.Point(936, 6)
+        Me.Label9.Location = New System.Drawing.Point(625, 62)
         Me.Label9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(85, 17)
+        Me.Label9.Size = New System.Drawing.Size(85, 25)
         Me.Label9.TabIndex = 0
         Me.Label9.Text = "Quantity (L)"
         '
@@ -434,7 +434,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav3Ml.Location = New System.Drawing.Point(1044, 31)
         Me.cFlav3Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav3Ml.Name = "cFlav3Ml"
-        Me.cFlav3Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav3Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav3Ml.TabIndex = 2
         Me.cFlav3Ml.Tag = Nothing
         Me.cFlav3Ml.Text = "cFlav3Ml"
@@ -461,7 +461,7 @@ Partial NotInheritable Class [IS]
         Me.Label10.Location = New System.Drawing.Point(936, 34)
         Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 17)
+        Me.Label10.Size = New System.Drawing.Size(100, 25)
         Me.Label10.TabIndex = 0
         Me.Label10.Text = "Price/Unit (L)"
         '
@@ -472,7 +472,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav4Ml.Location = New System.Drawing.Point(1044, 59)
         Me.cFlav4Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav4Ml.Name = "cFlav4Ml"
-        Me.cFlav4Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav4Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav4Ml.TabIndex = 2
         Me.cFlav4Ml.Tag = Nothing
         Me.cFlav4Ml.Text = "cFlav4Ml"
@@ -496,10 +496,10 @@ Partial NotInheritable Class [IS]
         'Label11
         '
         Me.Label11.AutoEllipsis = True
-        Me.Label11.Location = New System.Drawing.Point(1247, 6)
+        Me.Label11.Location = New System.Drawing.Point(936, 62)
         Me.Label11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(85, 17)
+        Me.Label11.Size = New System.Drawing.Size(85, 25)
         Me.Label11.TabIndex = 0
         Me.Label11.Text = "Quantity (L)"
         '
@@ -510,7 +510,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav5Ml.Location = New System.Drawing.Point(1355, 31)
         Me.cFlav5Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav5Ml.Name = "cFlav5Ml"
-        Me.cFlav5Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav5Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav5Ml.TabIndex = 2
         Me.cFlav5Ml.Tag = Nothing
         Me.cFlav5Ml.Text = "cFlav5Ml"
@@ -537,7 +537,7 @@ Partial NotInheritable Class [IS]
         Me.Label12.Location = New System.Drawing.Point(1247, 34)
         Me.Label12.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(100, 17)
+        Me.Label12.Size = New System.Drawing.Size(100, 25)
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "Price/Unit (L)"
         '
@@ -548,7 +548,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav6Ml.Location = New System.Drawing.Point(1355, 59)
         Me.cFlav6Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav6Ml.Name = "cFlav6Ml"
-        Me.cFlav6Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav6Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav6Ml.TabIndex = 2
         Me.cFlav6Ml.Tag = Nothing
         Me.cFlav6Ml.Text = "cFlav6Ml"
@@ -572,10 +572,10 @@ Partial NotInheritable Class [IS]
         'Label13
         '
         Me.Label13.AutoEllipsis = True
-        Me.Label13.Location = New System.Drawing.Point(1558, 6)
+        Me.Label13.Location = New System.Drawing.Point(1247, 62)
         Me.Label13.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(85, 17)
+        Me.Label13.Size = New System.Drawing.Size(85, 25)
         Me.Label13.TabIndex = 0
         Me.Label13.Text = "Quantity (L)"
         '
@@ -586,7 +586,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav7Ml.Location = New System.Drawing.Point(1666, 31)
         Me.cFlav7Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav7Ml.Name = "cFlav7Ml"
-        Me.cFlav7Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav7Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav7Ml.TabIndex = 2
         Me.cFlav7Ml.Tag = Nothing
         Me.cFlav7Ml.Text = "cFlav7Ml"
@@ -613,7 +613,7 @@ Partial NotInheritable Class [IS]
         Me.Label14.Location = New System.Drawing.Point(1558, 34)
         Me.Label14.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(100, 17)
+        Me.Label14.Size = New System.Drawing.Size(100, 25)
         Me.Label14.TabIndex = 0
         Me.Label14.Text = "Price/Unit (L)"
         '
@@ -624,7 +624,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav8Ml.Location = New System.Drawing.Point(1666, 59)
         Me.cFlav8Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav8Ml.Name = "cFlav8Ml"
-        Me.cFlav8Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav8Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav8Ml.TabIndex = 2
         Me.cFlav8Ml.Tag = Nothing
         Me.cFlav8Ml.Text = "cFlav8Ml"
@@ -648,10 +648,10 @@ Partial NotInheritable Class [IS]
         'Label15
         '
         Me.Label15.AutoEllipsis = True
-        Me.Label15.Location = New System.Drawing.Point(1869, 6)
+        Me.Label15.Location = New System.Drawing.Point(1558, 62)
         Me.Label15.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(85, 17)
+        Me.Label15.Size = New System.Drawing.Size(85, 25)
         Me.Label15.TabIndex = 0
         Me.Label15.Text = "Quantity (L)"
         '
@@ -662,7 +662,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav9Ml.Location = New System.Drawing.Point(1977, 31)
         Me.cFlav9Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav9Ml.Name = "cFlav9Ml"
-        Me.cFlav9Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav9Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav9Ml.TabIndex = 2
         Me.cFlav9Ml.Tag = Nothing
         Me.cFlav9Ml.Text = "cFlav9Ml"
@@ -689,7 +689,7 @@ Partial NotInheritable Class [IS]
         Me.Label16.Location = New System.Drawing.Point(1869, 34)
         Me.Label16.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 17)
+        Me.Label16.Size = New System.Drawing.Size(100, 25)
         Me.Label16.TabIndex = 0
         Me.Label16.Text = "Price/Unit (L)"
         '
@@ -700,7 +700,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav10Ml.Location = New System.Drawing.Point(1977, 59)
         Me.cFlav10Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav10Ml.Name = "cFlav10Ml"
-        Me.cFlav10Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav10Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav10Ml.TabIndex = 2
         Me.cFlav10Ml.Tag = Nothing
         Me.cFlav10Ml.Text = "cFlav10Ml"
@@ -724,16 +724,16 @@ Partial NotInheritable Class [IS]
         'Label17
         '
         Me.Label17.AutoEllipsis = True
-        Me.Label17.Location = New System.Drawing.Point(315, 118)
+        Me.Label17.Location = New System.Drawing.Point(1869, 62)
         Me.Label17.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(93, 17)
+        Me.Label17.Size = New System.Drawing.Size(93, 25)
         Me.Label17.TabIndex = 0
         Me.Label17.Text = "Extra Flavors:"
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(955, 2)
+        Me.Button2.Location = New System.Drawing.Point(955, 150)
         Me.Button2.Margin = New System.Windows.Forms.Padding(4)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(200, 30)
@@ -756,7 +756,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav20Ml.Location = New System.Drawing.Point(1978, 259)
         Me.cFlav20Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav20Ml.Name = "cFlav20Ml"
-        Me.cFlav20Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav20Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav20Ml.TabIndex = 183
         Me.cFlav20Ml.Tag = Nothing
         Me.cFlav20Ml.Text = "NA"
@@ -783,7 +783,7 @@ Partial NotInheritable Class [IS]
         Me.Label18.Location = New System.Drawing.Point(1870, 234)
         Me.Label18.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(93, 17)
+        Me.Label18.Size = New System.Drawing.Size(93, 25)
         Me.Label18.TabIndex = 182
         Me.Label18.Text = "Price/Unit (L)"
         '
@@ -794,7 +794,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav19Ml.Location = New System.Drawing.Point(1667, 259)
         Me.cFlav19Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav19Ml.Name = "cFlav19Ml"
-        Me.cFlav19Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav19Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav19Ml.TabIndex = 174
         Me.cFlav19Ml.Tag = Nothing
         Me.cFlav19Ml.Text = "NA"
@@ -821,7 +821,7 @@ Partial NotInheritable Class [IS]
         Me.Label19.Location = New System.Drawing.Point(1559, 234)
         Me.Label19.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(85, 17)
+        Me.Label19.Size = New System.Drawing.Size(85, 25)
         Me.Label19.TabIndex = 176
         Me.Label19.Text = "Quantity (L)"
         '
@@ -832,7 +832,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav18Ml.Location = New System.Drawing.Point(1355, 259)
         Me.cFlav18Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav18Ml.Name = "cFlav18Ml"
-        Me.cFlav18Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav18Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav18Ml.TabIndex = 165
         Me.cFlav18Ml.Tag = Nothing
         Me.cFlav18Ml.Text = "NA"
@@ -859,7 +859,7 @@ Partial NotInheritable Class [IS]
         Me.Label20.Location = New System.Drawing.Point(1247, 234)
         Me.Label20.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(93, 17)
+        Me.Label20.Size = New System.Drawing.Size(93, 25)
         Me.Label20.TabIndex = 167
         Me.Label20.Text = "Price/Unit (L)"
         '
@@ -870,7 +870,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav17Ml.Location = New System.Drawing.Point(1044, 259)
         Me.cFlav17Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav17Ml.Name = "cFlav17Ml"
-        Me.cFlav17Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav17Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav17Ml.TabIndex = 156
         Me.cFlav17Ml.Tag = Nothing
         Me.cFlav17Ml.Text = "NA"
@@ -897,7 +897,7 @@ Partial NotInheritable Class [IS]
         Me.Label21.Location = New System.Drawing.Point(936, 234)
         Me.Label21.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(85, 17)
+        Me.Label21.Size = New System.Drawing.Size(85, 25)
         Me.Label21.TabIndex = 158
         Me.Label21.Text = "Quantity (L)"
         '
@@ -908,7 +908,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav16Ml.Location = New System.Drawing.Point(733, 259)
         Me.cFlav16Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav16Ml.Name = "cFlav16Ml"
-        Me.cFlav16Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav16Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav16Ml.TabIndex = 147
         Me.cFlav16Ml.Tag = Nothing
         Me.cFlav16Ml.Text = "NA"
@@ -935,7 +935,7 @@ Partial NotInheritable Class [IS]
         Me.Label22.Location = New System.Drawing.Point(625, 234)
         Me.Label22.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(100, 17)
+        Me.Label22.Size = New System.Drawing.Size(100, 25)
         Me.Label22.TabIndex = 149
         Me.Label22.Text = "Price/Unit (L)"
         '
@@ -946,7 +946,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav15Ml.Location = New System.Drawing.Point(422, 259)
         Me.cFlav15Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav15Ml.Name = "cFlav15Ml"
-        Me.cFlav15Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav15Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav15Ml.TabIndex = 138
         Me.cFlav15Ml.Tag = Nothing
         Me.cFlav15Ml.Text = "NA"
@@ -973,7 +973,7 @@ Partial NotInheritable Class [IS]
         Me.Label23.Location = New System.Drawing.Point(314, 234)
         Me.Label23.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(85, 17)
+        Me.Label23.Size = New System.Drawing.Size(85, 25)
         Me.Label23.TabIndex = 140
         Me.Label23.Text = "Quantity (L)"
         '
@@ -984,7 +984,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav14Ml.Location = New System.Drawing.Point(111, 259)
         Me.cFlav14Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav14Ml.Name = "cFlav14Ml"
-        Me.cFlav14Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav14Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav14Ml.TabIndex = 129
         Me.cFlav14Ml.Tag = Nothing
         Me.cFlav14Ml.Text = "NA"
@@ -1011,7 +1011,7 @@ Partial NotInheritable Class [IS]
         Me.Label24.Location = New System.Drawing.Point(3, 234)
         Me.Label24.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(93, 17)
+        Me.Label24.Size = New System.Drawing.Size(93, 25)
         Me.Label24.TabIndex = 131
         Me.Label24.Text = "Price/Unit (L)"
         '
@@ -1022,7 +1022,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav13Ml.Location = New System.Drawing.Point(1977, 146)
         Me.cFlav13Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav13Ml.Name = "cFlav13Ml"
-        Me.cFlav13Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav13Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav13Ml.TabIndex = 138
         Me.cFlav13Ml.Tag = Nothing
         Me.cFlav13Ml.Text = "NA"
@@ -1049,7 +1049,7 @@ Partial NotInheritable Class [IS]
         Me.Label25.Location = New System.Drawing.Point(1869, 121)
         Me.Label25.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(85, 17)
+        Me.Label25.Size = New System.Drawing.Size(85, 25)
         Me.Label25.TabIndex = 140
         Me.Label25.Text = "Quantity (L)"
         '
@@ -1060,7 +1060,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav12Ml.Location = New System.Drawing.Point(1667, 146)
         Me.cFlav12Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav12Ml.Name = "cFlav12Ml"
-        Me.cFlav12Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav12Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav12Ml.TabIndex = 129
         Me.cFlav12Ml.Tag = Nothing
         Me.cFlav12Ml.Text = "NA"
@@ -1087,7 +1087,7 @@ Partial NotInheritable Class [IS]
         Me.Label26.Location = New System.Drawing.Point(1559, 121)
         Me.Label26.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(93, 17)
+        Me.Label26.Size = New System.Drawing.Size(93, 25)
         Me.Label26.TabIndex = 131
         Me.Label26.Text = "Price/Unit (L)"
         '
@@ -1098,7 +1098,7 @@ Partial NotInheritable Class [IS]
         Me.cFlav11Ml.Location = New System.Drawing.Point(1355, 146)
         Me.cFlav11Ml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.cFlav11Ml.Name = "cFlav11Ml"
-        Me.cFlav11Ml.Size = New System.Drawing.Size(162, 23)
+        Me.cFlav11Ml.Size = New System.Drawing.Size(162, 27)
         Me.cFlav11Ml.TabIndex = 156
         Me.cFlav11Ml.Tag = Nothing
         Me.cFlav11Ml.Text = "NA"
@@ -1125,7 +1125,7 @@ Partial NotInheritable Class [IS]
         Me.Label27.Location = New System.Drawing.Point(1247, 121)
         Me.Label27.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(85, 17)
+        Me.Label27.Size = New System.Drawing.Size(85, 25)
         Me.Label27.TabIndex = 158
         Me.Label27.Text = "Quantity (L)"
         '
@@ -1133,7 +1133,7 @@ Partial NotInheritable Class [IS]
         '
         Me.Label28.AutoSize = True
         Me.Label28.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label28.Location = New System.Drawing.Point(1247, 274)
+        Me.Label28.Location = New System.Drawing.Point(1247, 290)
         Me.Label28.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(93, 17)
@@ -1144,7 +1144,7 @@ Partial NotInheritable Class [IS]
         '
         Me.Label29.AutoSize = True
         Me.Label29.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label29.Location = New System.Drawing.Point(936, 274)
+        Me.Label29.Location = New System.Drawing.Point(936, 290)
         Me.Label29.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(85, 17)
@@ -1155,7 +1155,7 @@ Partial NotInheritable Class [IS]
         '
         Me.Label30.AutoSize = True
         Me.Label30.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label30.Location = New System.Drawing.Point(625, 274)
+        Me.Label30.Location = New System.Drawing.Point(625, 290)
         Me.Label30.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(100, 17)
@@ -1210,7 +1210,6 @@ Partial NotInheritable Class [IS]
         Me.Controls.Add(Me.cFlav11L)
         Me.Controls.Add(Me.Label27)
         Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Separator1)
         Me.Controls.Add(Me.cFlav10Ml)
         Me.Controls.Add(Me.cFlav10L)
         Me.Controls.Add(Me.Label17)
@@ -1257,6 +1256,7 @@ Partial NotInheritable Class [IS]
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Separator1)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.KeyPreview = True
