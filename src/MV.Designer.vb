@@ -219,7 +219,7 @@ Partial Public NotInheritable Class MV
         Me.resultmg.Location = New System.Drawing.Point(356, 100)
         Me.resultmg.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.resultmg.Name = "resultmg"
-        Me.resultmg.Size = New System.Drawing.Size(115, 18)
+        Me.resultmg.Size = New System.Drawing.Size(115, 22)
         Me.resultmg.TabIndex = 19
         Me.resultmg.Text = "-"
         Me.resultmg.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class MV
         Me.resultml.Location = New System.Drawing.Point(356, 127)
         Me.resultml.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.resultml.Name = "resultml"
-        Me.resultml.Size = New System.Drawing.Size(115, 18)
+        Me.resultml.Size = New System.Drawing.Size(115, 22)
         Me.resultml.TabIndex = 20
         Me.resultml.Text = "-"
         Me.resultml.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class MV
         Me.resultPG.Location = New System.Drawing.Point(356, 153)
         Me.resultPG.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.resultPG.Name = "resultPG"
-        Me.resultPG.Size = New System.Drawing.Size(115, 18)
+        Me.resultPG.Size = New System.Drawing.Size(115, 22)
         Me.resultPG.TabIndex = 21
         Me.resultPG.Text = "-"
         Me.resultPG.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class MV
         Me.resultvg.Location = New System.Drawing.Point(356, 201)
         Me.resultvg.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.resultvg.Name = "resultvg"
-        Me.resultvg.Size = New System.Drawing.Size(115, 18)
+        Me.resultvg.Size = New System.Drawing.Size(115, 22)
         Me.resultvg.TabIndex = 22
         Me.resultvg.Text = "-"
         Me.resultvg.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class MV
         'Button4
         '
         Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Location = New System.Drawing.Point(19, -1)
+        Me.Button4.Location = New System.Drawing.Point(1100, -1)
         Me.Button4.Margin = New System.Windows.Forms.Padding(0)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(175, 36)
