@@ -89,7 +89,7 @@ Partial Class SM
         '
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Checked = True
-        Me.RadioButton1.Location = New System.Drawing.Point(11, 119)
+        Me.RadioButton1.Location = New System.Drawing.Point(300, 49)
         Me.RadioButton1.Margin = New System.Windows.Forms.Padding(2)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(120, 24)
@@ -101,7 +101,7 @@ Partial Class SM
         'RadioButton2
         '
         Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(11, 84)
+        Me.RadioButton2.Location = New System.Drawing.Point(170, 49)
         Me.RadioButton2.Margin = New System.Windows.Forms.Padding(2)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(120, 24)
