@@ -33,7 +33,7 @@ Partial Public NotInheritable Class AM
         Next
     End Sub
 
-    Private Sub HelpToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem2.Click
+    Private Sub HelpToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem3.Click
         Try
             ' The bare file name resolves against the current working directory and opens in the
             ' PDF viewer Windows associates with the file, so a missing file or no associated

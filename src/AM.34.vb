@@ -329,7 +329,9 @@ Partial Public NotInheritable Class AM
         Global.A.RLW.W(Me, Global.A.XV.W(145500))
     End Sub
 
-    Private Sub ShowOptions_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+    ' Joined to no item: Tools > Options opens a submenu, and its leaf Program Options already
+    ' shows this window through ShowLayoutDialog (AM.13).
+    Private Sub ShowOptions_Click(sender As Object, e As EventArgs)
         ' myResult is never read, so the outcome of ZLA.A has no effect on what this handler
         ' does.
         Dim myResult As DialogResult = Global.A.ZLA.A(Global.A.V.L.US, Me)

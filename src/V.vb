@@ -67,7 +67,7 @@ Friend NotInheritable Class V
             End Get
         End Property
 
-        ''' <summary>The program options, opened from the menu item Program Options.</summary>
+        ''' <summary>The program options, which AM.34's ShowOptions_Click shows.</summary>
         Public ReadOnly Property US As Options
             Get
                 Return My.Forms.Options
@@ -113,6 +113,13 @@ Friend NotInheritable Class V
         Public ReadOnly Property QS As [IS]
             Get
                 Return My.Forms.IS
+            End Get
+        End Property
+
+        ''' <summary>The chart of the current record's five values.</summary>
+        Public ReadOnly Property YQ As YQ
+            Get
+                Return My.Forms.YQ
             End Get
         End Property
 
