@@ -70,6 +70,16 @@ Namespace DialogExtender
             Return _dialog.ShowDialog()
         End Function
 
+        ' Whether the dialog offers to make a new folder.
+        Public Property ShowNewFolderButton As Boolean
+            Get
+                Return _dialog.ShowNewFolderButton
+            End Get
+            Set(value As Boolean)
+                _dialog.ShowNewFolderButton = value
+            End Set
+        End Property
+
     End Class
 
     ' Asking for the line of text: a small window with a text box, OK and Cancel; OK keeps the
