@@ -963,17 +963,17 @@ Partial Public NotInheritable Class AM
         'ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem
         '
         Me.ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem.Name = "ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem"
-        Me.ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem.Text = "Convert Older Juice Grinder Files To New Format"
+        Me.ConvertOlderJuiceGrinderFilesToNewFormatToolStripMenuItem.Text = "Convert Older Recipe Files To New Format"
         '
         'MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem
         '
         Me.MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem.Name = "MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem"
-        Me.MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem.Text = "Mass Convert eJuiceMeUp Files To Juice Grinder Format"
+        Me.MassConvertEJuiceMeUpFilesToJuiceGrinderFormatToolStripMenuItem.Text = "Mass Convert eJuiceMeUp Files To Recipe Files"
         '
         'MassConvertOldVersionJuiceGrinderFilesToCurrentFormatToolStripMenuItem
         '
         Me.MassConvertOldVersionJuiceGrinderFilesToCurrentFormatToolStripMenuItem.Name = "MassConvertOldVersionJuiceGrinderFilesToCurrentFormatToolStripMenuItem"
-        Me.MassConvertOldVersionJuiceGrinderFilesToCurrentFormatToolStripMenuItem.Text = "Mass Convert Old Version Juice Grinder Files To Current Format"
+        Me.MassConvertOldVersionJuiceGrinderFilesToCurrentFormatToolStripMenuItem.Text = "Mass Convert Old Version Recipe Files To Current Format"
         '
         'ToolStripMenuItem2
         '
