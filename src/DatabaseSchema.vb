@@ -5,7 +5,7 @@ Imports VistaDB.Provider
 ''' <summary>
 ''' Makes a database file that doesn't exist yet from the schema shipped with the program:
 ''' Schema\&lt;file name&gt;.sql, embedded as the resource Schema.&lt;file name&gt;.sql (JuiceLedger,
-''' JuiceSales, JuiceGrinder2012). A window calls it for its local database before it opens it.
+''' JuiceSales, JuiceGrinder2012), so that the adapters' SQL has the tables it reads and writes.
 ''' </summary>
 Friend NotInheritable Class DatabaseSchema
 
