@@ -69,7 +69,7 @@ Partial Public NotInheritable Class AM
         End Try
     End Sub
 
-    Private Sub OpenRecipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenRecipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenRecipeToolStripMenuItem.Click, OpenRecipeToolStripMenuItem1.Click
         Dim lgc As CryptoLicense = Global.A.KX.A(Global.A.XV.W(152160), Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(11755))), Global.A.JL.A(Me.LMA))
 
         ' When the shared FLA flag is set, a message is shown and the method returns before any

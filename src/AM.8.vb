@@ -7,7 +7,8 @@ Partial Public NotInheritable Class AM
     Public WithEvents mruList As MRUCollection
 
     ''' <summary>
-    ''' Opens the recipe chosen in the recent-files list through the program's open command.
+    ''' Stores the path chosen in the recent-files list as CurrentFile and calls OpenFile, which
+    ''' nothing sets, so no recipe opens.
     ''' </summary>
     Private Sub mruList_ItemSelected(ByVal mruPath As String) Handles mruList.ItemSelected
         Common.Globals.CurrentFile = mruPath

@@ -5,7 +5,7 @@ Namespace Common
     ''' </summary>
     Friend NotInheritable Class Globals
 
-        ''' <summary>The options the main window sets for the side windows.</summary>
+        ''' <summary>The flavour names the side windows show; nothing in the program sets them, so they stay empty.</summary>
         Friend Shared ReadOnly Options As New GlobalOptions()
         ''' <summary>Whether the side windows offer to take values from the inventory.</summary>
         Friend Shared ShowInventory As Boolean

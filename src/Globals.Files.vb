@@ -13,7 +13,7 @@ Namespace Common
         Friend Shared CurrentFile As String = ""
         ''' <summary>True while the main window is busy; a window that hands it a file clears it.</summary>
         Friend Shared Busy As Boolean
-        ''' <summary>Opens CurrentFile in the main window; the main window sets it.</summary>
+        ''' <summary>Meant to open CurrentFile; nothing sets it, as the main window has no command that opens a recipe by its path.</summary>
         Friend Shared OpenFile As Action
 
     End Class

@@ -47,7 +47,7 @@ Public Class MiscWindowTests
             Assert.Equal({"cream.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
             Assert.Equal("Match", f.ListView1.Items(0).SubItems(1).Text)
             Assert.Equal("Total file: 1", f.count.Text)
-            ' Picking the file hands it to the main window to open.
+            ' Picking the file stores its path and calls OpenFile, which only this test sets.
             Dim opened As String = Nothing
             Common.Globals.OpenFile = Sub() opened = Common.Globals.CurrentFile
             f.ListView1.Items(0).Selected = True
