@@ -115,7 +115,7 @@ Partial Public NotInheritable Class AM
 
             script = script & TextTable.Read(212599)
             script = script & TextTable.Read(212834)
-            col1Value = CDec(Me.txtR1C1.Text)
+            col1Value = CDec(Me.txtR3C1.Text)
             script = script & TextTable.Read(212643) & col1Value.ToString(TextTable.Read(209233)) & TextTable.Read(212668)
             col2Value = CDec(Me.txtR3C2.Text)
             script = script & TextTable.Read(212643) & col2Value.ToString(TextTable.Read(209378)) & TextTable.Read(212699)
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class AM
             script = script & (TextTable.Read(212796) & String.Empty)
 
             script = script & TextTable.Read(212599)
-            script = script & (TextTable.Read(212857) & Me.lblRow4.Text & TextTable.Read(212866))
+            script = script & (TextTable.Read(212857) & Me.lblRow22.Text & TextTable.Read(212866))
             col1Value = CDec(Me.txtR22C1.Text)
             script = script & TextTable.Read(212643) & col1Value.ToString(TextTable.Read(209233)) & TextTable.Read(212668)
             col2Value = CDec(Me.txtR22C2.Text)
