@@ -69,10 +69,12 @@ Partial Public NotInheritable Class AM
             Dim result As DialogResult = Global.A.ZLA.A(V.L.KQ, Me)
             Return
         Catch ex As InvalidOperationException
-            ' Only an InvalidOperationException whose message equals this fixed text gets a
-            ' message box. Any other InvalidOperationException ends the handler silently.
+            ' Only an InvalidOperationException whose message equals this fixed text gets this
+            ' message box. Any other one shows its own message and ends the handler.
             If EO.A(PO.A(ex), PV.A(211331)) Then
                 Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124020), MsgBoxStyle), KWJ.C)
+            Else
+                Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
             End If
             Return
         Catch ex As FormatException
@@ -117,6 +119,8 @@ Partial Public NotInheritable Class AM
             Catch ex As InvalidOperationException
                 If EO.A(PO.A(ex), PV.A(211331)) Then
                     Dim answer As MsgBoxResult = HO.A(BLN.A(), CType(XV.W(124036), MsgBoxStyle), KWJ.C)
+                Else
+                    Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
                 End If
                 Return
             Finally
@@ -152,6 +156,8 @@ Partial Public NotInheritable Class AM
                     Catch ex As InvalidOperationException
                         If EO.A(PO.A(ex), PV.A(211331)) Then
                             Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124060), MsgBoxStyle), KWJ.C)
+                        Else
+                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
                         End If
                     End Try
                 Else
@@ -160,6 +166,8 @@ Partial Public NotInheritable Class AM
                     Catch ex As InvalidOperationException
                         If EO.A(PO.A(ex), PV.A(211331)) Then
                             Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124064), MsgBoxStyle), KWJ.C)
+                        Else
+                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
                         End If
                     End Try
                 End If
@@ -213,6 +221,7 @@ Partial Public NotInheritable Class AM
             EWM.A(JL.A(YL.A(UOA, PV.A(43574))))
             Dim message As MsgBoxResult = HO.A(PV.A(217110), CType(XV.W(124104), MsgBoxStyle), KWJ.C)
         Catch ex As UnauthorizedAccessException
+            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), KWJ.C)
         Catch ex As Exception
             ' Any other failure is shown with the exception's message appended.
             Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), KWJ.C)
