@@ -547,6 +547,7 @@ Partial Public NotInheritable Class AM
         ' sequence, or every later field shifts. The base layout is 49 lines including the
         ' version. The three blocks that apply only to the PV.A(241526) version add 30 more,
         ' for 79.
+        Dim labelFile As System.IO.StreamReader = Nothing
         Try
             Dim labelFilePath As String
             ' VLA chooses between the stored LNA path and the default file under UOA. The
@@ -556,7 +557,7 @@ Partial Public NotInheritable Class AM
             Else
                 labelFilePath = Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(240917)))
             End If
-            Dim labelFile As System.IO.StreamReader = PXM.A(Global.A.XD.A(Global.A.V.bf), labelFilePath)
+            labelFile = PXM.A(Global.A.XD.A(Global.A.V.bf), labelFilePath)
             Dim labelFileVersion As String = EXM.A(labelFile)
 
             ' Any of these three versions ends the load with a message. Exit Try skips the
@@ -689,6 +690,10 @@ Partial Public NotInheritable Class AM
                 Global.A.HO.A(ZIN.A(), CType(Global.A.XV.W(132668), MsgBoxStyle), KWJ.C)
                 Global.A.TSA.A(HXZ.A(Me), VIN.A())
                 Global.A.OV.E()
+            End If
+        Finally
+            If labelFile IsNot Nothing Then
+                labelFile.Close()
             End If
         End Try
 
