@@ -62,9 +62,9 @@ Partial Public NotInheritable Class AM
                 ' A cell that returns Nothing becomes 0, so a missing start time is treated the
                 ' same as a start of zero in the test below. The cell value is an Object, so this
                 ' comparison is late bound and needs Option Strict Off.
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 ' Both values are zero here when the cells held zero or nothing at all. For
                 ' example, start 0 and duration 45 does not tick the box and fills in "0" and
@@ -109,9 +109,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor3oAStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor3oADuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 ' The same zero test applies here: two zero or empty cells tick this activity's
                 ' no-time box and leave its time fields unchanged.
@@ -141,9 +141,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor4WStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor4WDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     Instructor4WNoTimeCheckBox.Checked = True
@@ -171,9 +171,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor5WStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor5WDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     Instructor5WNoTimeCheckBox.Checked = True
@@ -201,9 +201,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor6WStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor6WDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     Instructor6WNoTimeCheckBox.Checked = True
@@ -232,9 +232,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor7WStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Instructor7WDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     Instructor7WNoTimeCheckBox.Checked = True
@@ -263,9 +263,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSlideStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSlideDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorSlideNoTimeCheckBox.Checked = True
@@ -294,9 +294,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorVertStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorVertDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorVertNoTimeCheckBox.Checked = True
@@ -325,9 +325,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorLockbackStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorLockbackDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorLockbackNoTimeCheckBox.Checked = True
@@ -356,9 +356,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorFCStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorFCDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorFCNoTimeCheckBox.Checked = True
@@ -387,9 +387,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorMakeLockStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorMakeLockDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorMakeLockNoTimeCheckBox.Checked = True
@@ -418,9 +418,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorMDStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorMDDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorMDNoTimeCheckBox.Checked = True
@@ -449,9 +449,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSRCBStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSRCBDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorSRCBNoTimeCheckBox.Checked = True
@@ -480,9 +480,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBikeStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBikeDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorBikeNoTimeCheckBox.Checked = True
@@ -509,9 +509,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBikeGoStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBikeGoDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorBikeGoNoTimeCheckBox.Checked = True
@@ -539,9 +539,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorStraightStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorStraightDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorStraightNoTimeCheckBox.Checked = True
@@ -570,9 +570,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSeatStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorSeatDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorSeatNoTimeCheckBox.Checked = True
@@ -601,9 +601,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorChallengeStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorChallengeDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorChallengeNoTimeCheckBox.Checked = True
@@ -632,9 +632,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorThreadStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorThreadDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     ' As in every case, ticking the box here leaves this activity's start and
@@ -665,9 +665,9 @@ Partial Public NotInheritable Class AM
                 Dim StartA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBoatStartTime")
                 Dim DurationA = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "InstructorBoatDuration")
 
-                If StartA = Nothing Then StartA = 0
+                If IsDBNull(StartA) OrElse StartA = Nothing Then StartA = 0
 
-                If DurationA = Nothing Then DurationA = 0
+                If IsDBNull(DurationA) OrElse DurationA = Nothing Then DurationA = 0
 
                 If StartA = 0 And DurationA = 0 Then
                     InstructorBoatNoTimeCheckBox.Checked = True
