@@ -154,7 +154,7 @@ Partial Public NotInheritable Class AM
                         If UO.A(GO.A(EBA.A(Me.ZLA, Nothing, XV.W(137476) <> 0))) Then
                             SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), VL.A(Me.ZLA))
                         End If
-                        If UO.A(GO.A(EBA.A(Me.ZLA, Nothing, XV.W(137480) <> 0))) Then
+                        If UO.A(GO.A(EBA.A(Me.NLA, Nothing, XV.W(137480) <> 0))) Then
                             SHW.A(QHW.A(V.bf), registryPath, PV.A(247317), VL.A(Me.NLA))
                         End If
                     Else
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class AM
                 ' copy fails, the later ones are skipped.
                 If Me.SIA AndAlso Me.QFA Then
                     Try
-                        If Me.MFA IsNot PV.A(18246) Then
+                        If Me.MFA <> PV.A(18246) Then
                             QCQ.A(JL.A(YL.A(UOA, PV.A(35659))), TK.A(Me.MFA, PV.A(247777)), XV.W(137572) <> 0)
                             QCQ.A(JL.A(YL.A(UOA, PV.A(12769))), TK.A(Me.MFA, PV.A(247828)), XV.W(137576) <> 0)
                             QCQ.A(JL.A(YL.A(UOA, PV.A(11056))), TK.A(Me.MFA, PV.A(247879)), XV.W(137580) <> 0)
