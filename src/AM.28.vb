@@ -237,7 +237,7 @@ Partial Public NotInheritable Class AM
                 ControlHelper.SetForeColor(otherVgControl, JuiceGrinderColors.ColorExp())
             Else
                 ControlHelper.SetFont(thisControl, FontHelper.Derive(ControlHelper.GetFont(thisControl), CType(RecipeNumbers.GetInteger(137920), FontStyle)))
-                ControlHelper.SetForeColor(targetControl, RecipeFeatures.GetFlavorColor(Me.IFA))
+                ControlHelper.SetForeColor(thisControl, RecipeFeatures.GetFlavorColor(Me.IFA))
                 ControlHelper.SetFont(targetControl, FontHelper.Derive(ControlHelper.GetFont(targetControl), CType(RecipeNumbers.GetInteger(137924), FontStyle)))
                 ControlHelper.SetForeColor(targetControl, RecipeFeatures.GetFlavorColor(Me.IFA))
                 ControlHelper.SetFont(allVgControl, FontHelper.Derive(ControlHelper.GetFont(allVgControl), CType(RecipeNumbers.GetInteger(137928), FontStyle)))
