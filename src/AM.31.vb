@@ -33,8 +33,8 @@ Partial Public NotInheritable Class AM
         ' This moves the start to the first character not yet printed. For example, from 1 with
         ' 1200 characters fitting per page, later pages start at 1201 and 2401.
         CMA += n
-        ' Another page is requested only while the position is still below the text length.
-        e.HasMorePages = CMA < Len(CNA)
+        ' Another page is requested only while the position is still at or below the text length.
+        e.HasMorePages = CMA <= Len(CNA)
 
     End Sub
 
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AM
                                 e.MarginBounds.Height)
         e.Graphics.DrawString(Mid(CNA, CInt(CMA), n), drawFont, Brushes.Black, r, fmt)
         CMA += n
-        e.HasMorePages = CMA < Len(CNA)
+        e.HasMorePages = CMA <= Len(CNA)
 
     End Sub
 
