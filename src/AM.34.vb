@@ -361,7 +361,7 @@ Partial Public NotInheritable Class AM
 
                 Dim files As String() = Global.A.HVW.A(sourceFolder, Global.A.PV.A(32504), CType(Global.A.XV.W(145536), SearchOption))
                 For Each sourceFile As String In files
-                    Dim targetFile As String = MFZ.A(targetFolder, IIN.A(sourceFile))
+                    Dim targetFile As String = MFZ.A(destinationPath, IIN.A(sourceFile))
                     QCQ.A(sourceFile, targetFile, Global.A.XV.W(145544) <> 0)
                     ' The count rises only after the copy call for that file returns, so a
                     ' file whose copy throws is never counted.
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class AM
                     If WQJ.C(Global.A.HVW.A(subFolder, Global.A.PV.A(32504), CType(Global.A.XV.W(145560), SearchOption))) = 0 Then
                         Continue For
                     End If
-                    Dim targetSubFolder As String = MFZ.A(targetFolder, IIN.A(subFolder))
+                    Dim targetSubFolder As String = MFZ.A(destinationPath, IIN.A(subFolder))
                     WKN.A(subFolder, targetSubFolder, Global.A.XV.W(145564) <> 0)
                     ' foldersCopied counts only subfolders that passed the check above and
                     ' whose copy call returned.
