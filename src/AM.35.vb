@@ -143,7 +143,8 @@ Partial Public NotInheritable Class AM
 
         Try
             If ViewMode = RecipeStore.RecipeMode.PG50vg Or ViewMode = RecipeStore.RecipeMode.PG93vg Then
-                Dim p As Process = Process.Start(FILENAMEWITHPATH & "")
+                Using p As Process = Process.Start(FILENAMEWITHPATH & "")
+                End Using
 
             Else
 
