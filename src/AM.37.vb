@@ -188,9 +188,9 @@ Partial Public NotInheritable Class AM
                     ' The fourth total is optional. It is written only when its caption has text,
                     ' and it is then followed by the same separator as the other totals.
                     If lblTotalCaption4.Text <> "" Then
-                        ' In the detail layout the fourth total row carries its caption and detail
-                        ' label and closes with 262148.
-                        ReportWriter.WriteLine(ResourceText(246325) & lblTotalCaption4.Text & ResourceText(246256) & lblTotalDetail4.Text & ResourceText(262148))
+                        ' In the detail layout the fourth total row carries its caption, detail
+                        ' label and amount, like the other totals.
+                        ReportWriter.WriteLine(ResourceText(246325) & lblTotalCaption4.Text & ResourceText(246256) & lblTotalDetail4.Text & ResourceText(262126) & lblTotal4.Text & ResourceText(262133))
                         ReportWriter.WriteLine(ResourceText(451))
                     End If
                     If lblItem1.Text <> "" Then
@@ -236,9 +236,9 @@ Partial Public NotInheritable Class AM
                         ReportWriter.WriteLine(ResourceText(451))
                     End If
                     If lblItem5.Text <> "" Then
-                        ' This row uses the plain-layout separators and the lblAmount label,
-                        ' unlike its neighbours in the detail layout.
-                        ReportWriter.WriteLine(Quantity5 & ResourceText(97496) & lblItem5.Text & ResourceText(262169) & lblAmount5.Text & ResourceText(262133))
+                        ' This row uses the detail-layout separators and the lblDetailAmount label,
+                        ' like its neighbours in the detail layout.
+                        ReportWriter.WriteLine(Quantity5 & ResourceText(97496) & lblItem5.Text & ResourceText(246256) & lblDetailAmount5.Text & ResourceText(262148))
                         If PrintItemNotes(4) Then
                             If txtQuantity5.Tag <> "" Then
                                 ReportWriter.WriteLine(ResourceText(246170) & CStr(txtQuantity5.Tag))
@@ -328,9 +328,9 @@ Partial Public NotInheritable Class AM
                         ReportWriter.WriteLine(ResourceText(451))
                     End If
                     If lblItem15.Text <> "" Then
-                        ' This row uses the plain-layout separators and the lblAmount label,
-                        ' unlike its neighbours in the detail layout.
-                        ReportWriter.WriteLine(Quantity15 & ResourceText(97496) & lblItem15.Text & ResourceText(262169) & lblAmount15.Text & ResourceText(262133))
+                        ' This row uses the detail-layout separators and the lblDetailAmount label,
+                        ' like its neighbours in the detail layout.
+                        ReportWriter.WriteLine(Quantity15 & ResourceText(97496) & lblItem15.Text & ResourceText(246256) & lblDetailAmount15.Text & ResourceText(262148))
                         If PrintItemNotes(14) Then
                             If txtQuantity15.Tag <> "" Then
                                 ReportWriter.WriteLine(ResourceText(246170) & CStr(txtQuantity15.Tag))
