@@ -144,8 +144,8 @@ Partial Public NotInheritable Class AM
     Private Sub FirstShareTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If FirstShareTextBox.Text <> String.Empty Then
             ' Zero is skipped because Validating already sets the other field to 100.
-            If CInt(FirstShareTextBox.Text) <> 0 Then
-                SecondShareTextBox.Text = CStr(100 - CDbl(FirstShareTextBox.Text))
+            If IsNumeric(FirstShareTextBox.Text) AndAlso CInt(FirstShareTextBox.Text) <> 0 Then
+                SecondShareTextBox.Text = CStr(100 - Math.Min(CDbl(FirstShareTextBox.Text), 100))
             End If
             Me.FieldChanged = True
         End If
@@ -194,8 +194,8 @@ Partial Public NotInheritable Class AM
     ''' </summary>
     Private Sub SecondShareTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If SecondShareTextBox.Text <> String.Empty Then
-            If CInt(SecondShareTextBox.Text) <> 0 Then
-                FirstShareTextBox.Text = CStr(100 - CDbl(SecondShareTextBox.Text))
+            If IsNumeric(SecondShareTextBox.Text) AndAlso CInt(SecondShareTextBox.Text) <> 0 Then
+                FirstShareTextBox.Text = CStr(100 - Math.Min(CDbl(SecondShareTextBox.Text), 100))
             End If
             Me.FieldChanged = True
         End If
@@ -338,6 +338,7 @@ Partial Public NotInheritable Class AM
         ' base font is toggled.
         If NotesRichTextBox.SelectionLength > 0 Then
             With NotesRichTextBox
+                If .SelectionFont Is Nothing Then Exit Sub
                 If .SelectionFont.Bold Then
                     ' Xor is used only after the Bold check, so it always clears Bold, and Or
                     ' always adds it. Other styles such as Italic are kept.
@@ -470,6 +471,9 @@ Partial Public NotInheritable Class AM
                         Dim answer As MsgBoxResult = MsgBox("" & ex.Message & "" & response.StatusCode.ToString(), MsgBoxStyle.Exclamation)
                         SiAuto.Main.LogException("", ex)
                     End If
+                Else
+                    Dim answer As MsgBoxResult = MsgBox("" & ex.Message, MsgBoxStyle.Exclamation)
+                    SiAuto.Main.LogException("", ex)
                 End If
             Else
                 SiAuto.Main.LogException("", ex)
