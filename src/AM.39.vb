@@ -44,14 +44,20 @@ Partial Public NotInheritable Class AM
         ' ImageAlign. The icon is square and 8 pixels shorter than the control, so a 32-pixel
         ' button gets a 24x24 image.
         Dim Resized As Bitmap = ResizeImage(Original, CInt(sender.Height - 8), CInt(sender.Height - 8))
+        Original.Dispose()
+        Dim PreviousImage As Image = sender.Image
         sender.Image = Resized
+        If PreviousImage IsNot Nothing Then PreviousImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 
     Private Sub FitAnalyticsButtonImage(sender As Object, e As EventArgs)
         Dim Original As Bitmap = New Bitmap(My.Resources.AnalyticsImage)
         Dim Resized As Bitmap = ResizeImage(Original, CInt(sender.Height - 8), CInt(sender.Height - 8))
+        Original.Dispose()
+        Dim PreviousImage As Image = sender.Image
         sender.Image = Resized
+        If PreviousImage IsNot Nothing Then PreviousImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 
@@ -60,14 +66,20 @@ Partial Public NotInheritable Class AM
         ' The Activate and License buttons use a 10-pixel inset instead of 8, so a 32-pixel button
         ' gets a 22x22 image.
         Dim Resized As Bitmap = ResizeImage(Original, CInt(sender.Height - 10.0), CInt(sender.Height - 10.0))
+        Original.Dispose()
+        Dim PreviousImage As Image = sender.Image
         sender.Image = Resized
+        If PreviousImage IsNot Nothing Then PreviousImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 
     Private Sub FitLicenseButtonImage(sender As Object, e As EventArgs)
         Dim Original As Bitmap = New Bitmap(My.Resources.LicenseImage)
         Dim Resized As Bitmap = ResizeImage(Original, CInt(sender.Height - 10.0), CInt(sender.Height - 10.0))
+        Original.Dispose()
+        Dim PreviousImage As Image = sender.Image
         sender.Image = Resized
+        If PreviousImage IsNot Nothing Then PreviousImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 
@@ -172,6 +184,8 @@ Partial Public NotInheritable Class AM
             Catch ex As InvalidOperationException
                 If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                     MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+                Else
+                    MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
                 End If
             Finally
                 FormDispose(FileRenamer)
@@ -188,13 +202,15 @@ Partial Public NotInheritable Class AM
     Private Sub OptionAnalytics(sender As Object, e As EventArgs)
         Me.OptionDialogResult = padForm.CommandEnum.AnalyticsForm
         Try
-            ' Only an InvalidOperationException whose message contains cErrorNotEnoughMemory
-            ' produces a message. Other InvalidOperationExceptions end here silently, and other
-            ' exception types propagate after FileRenamer is disposed.
+            ' An InvalidOperationException whose message contains cErrorNotEnoughMemory
+            ' produces the low memory message. Other InvalidOperationExceptions show the error
+            ' message, and other exception types propagate after FileRenamer is disposed.
             ShowFormDialog(FileRenamer, Me)
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -208,6 +224,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -221,6 +239,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -234,6 +254,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -247,6 +269,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -260,6 +284,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -273,6 +299,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -286,6 +314,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -299,6 +329,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -312,6 +344,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -325,6 +359,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -338,6 +374,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -351,6 +389,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -364,6 +404,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -377,6 +419,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -390,6 +434,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -403,6 +449,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -416,6 +464,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -429,6 +479,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(FileRenamer)
@@ -442,6 +494,8 @@ Partial Public NotInheritable Class AM
         Catch ex As InvalidOperationException
             If ErrorMessage(ex).Contains(cErrorNotEnoughMemory) Then
                 MsgBox(NotEnoughMemoryMessage(), MsgBoxStyle.Exclamation)
+            Else
+                MsgBox("An unexpected error occurred:" & ErrorMessage(ex), MsgBoxStyle.Critical)
             End If
         Finally
             FormDispose(MainActivationForm)
