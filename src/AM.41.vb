@@ -27,11 +27,13 @@ Partial Public NotInheritable Class AM
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 ' Only an InvalidOperationException whose message matches the
-                                ' fixed text leads to a notice. Any other
-                                ' InvalidOperationException is caught with no notice, and other
-                                ' exception types pass on to the caller.
+                                ' fixed text leads to this notice. Any other
+                                ' InvalidOperationException is caught and shows its own message,
+                                ' and other exception types pass on to the caller.
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                     answer = HO.A(ALN.A(), XV.W(152644), KWJ.C)
+                                Else
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                                 End If
                             End Try
                         Else
@@ -43,6 +45,8 @@ Partial Public NotInheritable Class AM
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                     answer = HO.A(ALN.A(), XV.W(152648), KWJ.C)
+                                Else
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                                 End If
                             End Try
                         End If
@@ -60,6 +64,8 @@ Partial Public NotInheritable Class AM
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                 answer = HO.A(ALN.A(), XV.W(152656), KWJ.C)
+                            Else
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                             End If
                         End Try
                     Else
@@ -69,6 +75,8 @@ Partial Public NotInheritable Class AM
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                 answer = HO.A(ALN.A(), XV.W(152660), KWJ.C)
+                            Else
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                             End If
                         End Try
                     End If
@@ -92,6 +100,8 @@ Partial Public NotInheritable Class AM
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                     answer = HO.A(ALN.A(), XV.W(152620), KWJ.C)
+                                Else
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                                 End If
                             End Try
                         Else
@@ -101,6 +111,8 @@ Partial Public NotInheritable Class AM
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                     answer = HO.A(ALN.A(), XV.W(152624), KWJ.C)
+                                Else
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                                 End If
                             End Try
                         End If
@@ -118,6 +130,8 @@ Partial Public NotInheritable Class AM
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                 answer = HO.A(ALN.A(), XV.W(152632), KWJ.C)
+                            Else
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                             End If
                         End Try
                     Else
@@ -127,6 +141,8 @@ Partial Public NotInheritable Class AM
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
                                 answer = HO.A(ALN.A(), XV.W(152636), KWJ.C)
+                            Else
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                             End If
                         End Try
                     End If
@@ -512,7 +528,7 @@ Partial Public NotInheritable Class AM
 
         Select Case JX.A(license)
             Case LogicNP.CryptoLicensing.LicenseStatus.Valid
-                If LLA.A(V.L.WS) Then
+                If LLA.A(V.L.NS) Then
                     Try
                         OLA.A(V.L.NS)
                     Catch ioExc As System.InvalidOperationException
@@ -520,6 +536,8 @@ Partial Public NotInheritable Class AM
 
                         If EO.A(PO.A(ioExc), PV.A(211331)) Then
                             answer = HO.A(ALN.A(), XV.W(152808), KWJ.C)
+                        Else
+                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                         End If
                     Finally
                         ' The Finally makes MDQ.S run on V.L.NS whether or not the open succeeds.
@@ -534,6 +552,8 @@ Partial Public NotInheritable Class AM
 
                         If EO.A(PO.A(ioExc), PV.A(211331)) Then
                             answer = HO.A(ALN.A(), XV.W(152812), KWJ.C)
+                        Else
+                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
                         End If
                     Finally
                         MDQ.S(V.L.NS)
