@@ -84,7 +84,7 @@ Partial Public NotInheritable Class AM
 
             labelText = labelText & "shipper contains  of"
 
-            quantity = CDec(Shipper1QuantityTextBox.Text)
+            quantity = CDec(Shipper3QuantityTextBox.Text)
             labelText = labelText & String.Empty & quantity.ToString("") & ", "
 
             count = CDec(Shipper3CountTextBox.Text)
