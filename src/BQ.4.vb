@@ -9,6 +9,7 @@ Partial Public Class BQ
     Public CSVData
     Public CurrentView
     Public PreviousValue
+    Private CSVFullText As String
 
     Private Sub PercentSpecies(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Empty text is not checked. Bad values only show a message; the text is not cleared or
@@ -48,8 +49,8 @@ Partial Public Class BQ
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' When CurrentView is 1, the form is not printed and only the ListView message is shown.
-        If CurrentView <> 1 Then
+        ' When CurrentView is True, the form is not printed and only the ListView message is shown.
+        If CurrentView <> True Then
             'Print Current View
             Dim printResult As DialogResult = PrintDialog1.ShowDialog()
             If printResult <> DialogResult.OK Then
@@ -81,6 +82,9 @@ Partial Public Class BQ
 
                 ' The printer settings chosen here are copied onto PageToPrint further down.
                 folderresult = PrintDialog1.ShowDialog()
+                If folderresult <> DialogResult.OK Then
+                    Exit Sub
+                End If
                 ExportFilename = My.Computer.FileSystem.SpecialDirectories.Temp & "\Record.csv"
 
                 ' Passing False overwrites any Record.csv left in Temp rather than appending to
@@ -154,6 +158,7 @@ Partial Public Class BQ
                     Dim myReader As New StreamReader(myFileStream)
                     Try
                         CSVData = myReader.ReadToEnd()
+                        CSVFullText = CSVData
                     Finally
                         myReader.Close()
                         myReader.Dispose()
@@ -220,7 +225,7 @@ Partial Public Class BQ
         ' Data to the PrintPage and returns the values of charactersonPage
         ' and linesPerPage to tell us how many characters and lines will fit.
 
-        Dim SizeF As SizeF = e.Graphics.MeasureString(CSVData, Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, charactersOnPage, linesPerPage)
+        Dim SizeF As SizeF = e.Graphics.MeasureString(CSVData, myFont, e.MarginBounds.Size, StringFormat.GenericTypographic, charactersOnPage, linesPerPage)
 
         ' Now that the Graphics.MeasureString method has returned the
         ' values we wanted for charactersOnPage and linesPerPage, print the
@@ -229,8 +234,8 @@ Partial Public Class BQ
         e.Graphics.DrawString(CSVData, myFont, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
 
         ' CSVData is used up page by page. Each page drops the characters that fit, so after a
-        ' full print or preview pass it is empty and must be reloaded before PageToPrint can
-        ' produce output again.
+        ' full print or preview pass it is empty and is restored from CSVFullText so PageToPrint
+        ' can produce output again.
         CSVData = CSVData.Substring(charactersOnPage)
 
         ' When e.HasMorePages is set to true, the PrintDocument thinks there's more to print
@@ -239,6 +244,10 @@ Partial Public Class BQ
 
         ' When e.HasMorePages is set to false, then the event stops firing and the printing stops.
         e.HasMorePages = (CSVData.Length > 0)
+        If Not e.HasMorePages Then
+            CSVData = CSVFullText
+        End If
+        myFont.Dispose()
 
     End Sub
 
@@ -269,9 +278,9 @@ Partial Public Class BQ
                 PreviousValue = FMGERepeatTarget.Value
                 FMGERepeatTarget.Value = 0
                 FMGERepeatTarget.Enabled = False
-            Else
-                ' Any nonzero target within range puts back the value saved when the target last
-                ' went to zero, and re-enables the repeat field.
+            ElseIf Not FMGERepeatTarget.Enabled Then
+                ' A nonzero target within range, while the repeat field is disabled, puts back the
+                ' value saved when the target last went to zero, and re-enables the repeat field.
                 FMGERepeatTarget.Value = PreviousValue
                 FMGERepeatTarget.Enabled = True
             End If
