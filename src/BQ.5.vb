@@ -23,7 +23,7 @@ Partial Public NotInheritable Class BQ
                 If saveResult <> DialogResult.OK Then Exit Sub
 
                 ' False overwrites any existing file rather than appending.
-                Dim writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Me.SaveReportDialog.FileName, False)
+                Using writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Me.SaveReportDialog.FileName, False)
 
                 writer.WriteLine(EX())
                 writer.WriteLine(yW())
@@ -118,8 +118,11 @@ Partial Public NotInheritable Class BQ
                 writer.WriteLine(lB() & Me.ChckBoxTempPower.Text)
 
                 writer.Close()
+                End Using
 
             Catch ex As Exception
+                ErrorLog.Write(ex.Message, ex)
+                Dim st2 As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             Dim st2 As MsgBoxResult = MsgBox(dJ(), MsgBoxStyle.Information)
@@ -149,7 +152,7 @@ Partial Public NotInheritable Class BQ
     End Sub
 
     ''' <summary>
-    ''' With MainOptions.AllowFractions off, any positive entry is reported and replaced by A4().
+    ''' With MainOptions.AllowFractions off, any positive fractional entry is reported and replaced by A4().
     ''' </summary>
     Private Sub TxtCurrentMachines_Leave(sender As Object, e As EventArgs)
 
@@ -158,7 +161,7 @@ Partial Public NotInheritable Class BQ
 
                 Me.TxtCurrentMachines.Text = fO()
 
-            ElseIf CDbl(Me.TxtCurrentMachines.Text) > 0 Then
+            ElseIf CDbl(Me.TxtCurrentMachines.Text) > 0 AndAlso CDbl(Me.TxtCurrentMachines.Text) <> Fix(CDbl(Me.TxtCurrentMachines.Text)) Then
 
                 If Not My.Forms.MainOptions.AllowFractions Then
                     Dim st2 As MsgBoxResult = MsgBox(F3(), MsgBoxStyle.Information)
@@ -260,8 +263,11 @@ Partial Public NotInheritable Class BQ
         ' 30x30 image. A value of 10 or less gives a non-positive size, which the Bitmap
         ' constructor rejects with ArgumentException.
         Dim scaled As Bitmap = New Bitmap(original, CInt(CallByName(sender, hG(), CallType.Get) - 10), CInt(CallByName(sender, hG(), CallType.Get) - 10))
+        original.Dispose()
         ' Late binding lets any control exposing the iM() and iA() properties share this handler.
+        Dim previous As Object = CallByName(sender, iM(), CallType.Get)
         CallByName(sender, iM(), CallType.Let, scaled)
+        If TypeOf previous Is IDisposable Then DirectCast(previous, IDisposable).Dispose()
         CallByName(sender, iA(), CallType.Let, ContentAlignment.MiddleLeft)
 
     End Sub
@@ -270,7 +276,10 @@ Partial Public NotInheritable Class BQ
 
         Dim original As Bitmap = New Bitmap(My.Resources.ButtonImageTwo)
         Dim scaled As Bitmap = New Bitmap(original, CInt(CallByName(sender, hG(), CallType.Get) - 10), CInt(CallByName(sender, hG(), CallType.Get) - 10))
+        original.Dispose()
+        Dim previous As Object = CallByName(sender, iM(), CallType.Get)
         CallByName(sender, iM(), CallType.Let, scaled)
+        If TypeOf previous Is IDisposable Then DirectCast(previous, IDisposable).Dispose()
         CallByName(sender, iA(), CallType.Let, ContentAlignment.MiddleLeft)
 
     End Sub
@@ -279,7 +288,10 @@ Partial Public NotInheritable Class BQ
 
         Dim original As Bitmap = New Bitmap(My.Resources.ButtonImageThree)
         Dim scaled As Bitmap = New Bitmap(original, CInt(CallByName(sender, hG(), CallType.Get) - 10), CInt(CallByName(sender, hG(), CallType.Get) - 10))
+        original.Dispose()
+        Dim previous As Object = CallByName(sender, iM(), CallType.Get)
         CallByName(sender, iM(), CallType.Let, scaled)
+        If TypeOf previous Is IDisposable Then DirectCast(previous, IDisposable).Dispose()
         CallByName(sender, iA(), CallType.Let, ContentAlignment.MiddleLeft)
 
     End Sub
