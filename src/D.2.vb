@@ -16,9 +16,10 @@ Partial Public NotInheritable Class D
             ' Keys.Return has the value 13, the same code as the carriage-return character, so
             ' comparing the character code with the Keys value matches Enter.
             If AscW(e.KeyChar) = Keys.Return Then
-                ' Only the character is replaced and the event is not marked handled, so the
-                ' control receives a Tab character in place of the Enter.
-                e.KeyChar = CChar(vbTab)
+                ' The event is marked handled so the control receives no character, and focus
+                ' moves to the next control in tab order.
+                e.Handled = True
+                Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             End If
         End If
     End Sub
