@@ -17,7 +17,7 @@ Partial Public NotInheritable Class D
         ' Runs before the WMA, FIA and LFA checks below, which all read Forms0.OQ.
         GoodsInfoView.GetFormState(Forms0.OQ)
         If Forms0.OQ.WMA Then
-            Me.TopLevel = IIf(My.Settings.GoodsReception_TopLevel = True, True, True)
+            Me.TopLevel = IIf(My.Settings.GoodsReception_TopLevel = True, True, False)
             Me.SplitButton.Size = My.Settings.GoodsReception_Size
             Me.SplitButton.Checked = My.Settings.GoodsReception_Split1
             Me.AutoSizeMode = My.Settings.GoodsReception_style1
