@@ -4,6 +4,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
     Public InventoryItemSelected, Too
     Private lastColumnSorted As Integer = 9
     Public NetworkUpdateTimer_LastUpdate As Object
+    Private ReadOnly inventoryTableLock As New Object
 
     Public Sub New()
 
@@ -90,23 +91,25 @@ Public NotInheritable Class Dialog_InventoryItemPicker
     Private Sub btnAddAll_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddAll.Click
         Dim InventoryReorderPoint As Double
 
+        SyncLock inventoryTableLock
         For towerrofsubs = 0 To InvDBDataset1.Tables("IngredientsInventory").Rows.Count - 1
             Dim prodname = InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product")
-            ' FindItemWithText matches items whose text begins with the name, ignoring case, so
-            ' already listed products are not added twice.
-            If ListView1.FindItemWithText(prodname) Is Nothing Then
+            ' FindItemWithText with prefix search off matches the whole name, ignoring case, so
+            ' already listed products are not added twice. It throws on an empty list, which has
+            ' nothing to match.
+            If ListView1.Items.Count = 0 OrElse ListView1.FindItemWithText(prodname, True, 0, False) Is Nothing Then
                 Dim Inventorynumrows As Double = InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("SRQ")
                 InventoryReorderPoint = InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("ReOrderPoint")
                 ' A product is listed when its stock is at or below its reorder point. With SRQ 2
                 ' and ReOrderPoint 5 it is added, and at 5 and 5 it is added too.
                 If Inventorynumrows <= InventoryReorderPoint Then
-                    ' The index is taken before Add, so it points at the row about to be added and
-                    ' its unit goes on that row.
+                    ' The index is read back from the added item, so it points at that row even
+                    ' after a sorter moves it, and its unit goes on that row.
                     Dim newIndex As Integer = ListView1.Items.Count
                     ' Active is read as text and parsed by CBool. Inactive products are skipped
                     ' even when they are low.
                     If CBool(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Active").ToString) Then
-                        ListView1.Items.Add(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product"))
+                        newIndex = ListView1.Items.Add(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product")).Index
                         If IsDBNull(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Units")) Then
                             ListView1.Items(newIndex).SubItems.Add("")
                         Else
@@ -116,6 +119,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                 End If
             End If
         Next
+        End SyncLock
     End Sub
 
     Private Sub RemoveSelected(sender As Object, e As EventArgs) Handles Button1.Click
@@ -219,9 +223,9 @@ Public NotInheritable Class Dialog_InventoryItemPicker
             dgitemunit = InputBox("Unit", "Shopping List", "")
             ' These placeholder answers are treated as no item. The unit may be left empty.
             If Not (dgitemname = "" Or dgitemname = "0" Or dgitemname = "-" Or dgitemname = "?" Or dgitemname = "none") Then
-                If ListView1.FindItemWithText(dgitemname) Is Nothing Then
-                    ListView1.Items.Add(Trim(dgitemname))
-                    ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Trim(dgitemunit))
+                If ListView1.Items.Count = 0 OrElse ListView1.FindItemWithText(Trim(dgitemname), True, 0, False) Is Nothing Then
+                    Dim newItem As ListViewItem = ListView1.Items.Add(Trim(dgitemname))
+                    newItem.SubItems.Add(Trim(dgitemunit))
                     Exit Sub
                 End If
                 MsgBox("Error, ingredient already in the ingredientlist", MsgBoxStyle.Exclamation)
@@ -243,9 +247,10 @@ Public NotInheritable Class Dialog_InventoryItemPicker
     Private Sub btnAddAllExpired_Click(sender As Object, e As EventArgs) Handles btnAddAllExpired.Click
         Dim expirationDate As Object
 
+        SyncLock inventoryTableLock
         For towerrofsubs = 0 To InvDBDataset1.Tables("IngredientsInventory").Rows.Count - 1
             Dim prodname = InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product")
-            If ListView1.FindItemWithText(prodname) Is Nothing Then
+            If ListView1.Items.Count = 0 OrElse ListView1.FindItemWithText(prodname, True, 0, False) Is Nothing Then
                 expirationDate = InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("ExpirationDate")
                 If Not IsDBNull(expirationDate) Then
                     ' Converting through the short date string drops the time of day, so an item
@@ -254,7 +259,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                     If CDate(Now.ToShortDateString) >= CDate(expirationDate) Then
                         Dim newIndex As Integer = ListView1.Items.Count
                         If CBool(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Active").ToString) Then
-                            ListView1.Items.Add(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product"))
+                            newIndex = ListView1.Items.Add(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Product")).Index
                             If IsDBNull(InvDBDataset1.Tables("IngredientsInventory").Rows(towerrofsubs)("Units")) Then
                                 ListView1.Items(newIndex).SubItems.Add("")
                             Else
@@ -265,6 +270,7 @@ Public NotInheritable Class Dialog_InventoryItemPicker
                 End If
             End If
         Next
+        End SyncLock
     End Sub
 
     Private Sub ResultsList_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles ListView1.ColumnClick
@@ -313,7 +319,9 @@ Public NotInheritable Class Dialog_InventoryItemPicker
             ' copies of them.
             IngredientsInventoryTableAdapter1.ClearBeforeFill = True
 
-            Dim tmpsuccess As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
+            SyncLock inventoryTableLock
+                Dim tmpsuccess As Integer = IngredientsInventoryTableAdapter1.Fill(InvDBDataset1.IngredientsInventory)
+            End SyncLock
         Catch ex As Exception
             MsgBox("The inventory could not be refreshed: " & ex.ToString, MsgBoxStyle.RetryCancel)
         End Try
