@@ -290,19 +290,19 @@ Partial Public NotInheritable Class D
                 Dim itemCount As Integer
                 Dim remaining As Integer
                 Dim listedItem As Object
-                ' The body runs before the condition is tested, so at least one row is always
-                ' processed. lastIndex only decides on which pass the below-cost message
-                ' appears.
-                Do
+                ' The condition is tested before each pass, so an empty table processes no
+                ' rows. lastIndex also decides on which pass the below-cost message appears.
+                Do While rowIndex <= lastIndex
                     itemNumber = VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18837))
                     currentPrice = JZA.A(VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18866)))
                     Dim cavity As Double = JZA.A(VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18897)))
                     selectedName = itemNumber
+                    Dim matchedItem As Boolean = True
                     ' The four item numbers matched here are the captions of the first four
                     ' list items, and they use row0 to row3. newPrice is declared for the
-                    ' whole method. An item that matches none of them, or an AM.SFA value
-                    ' other than 0, 1 or 2, leaves newPrice as it was from the previous
-                    ' assignment.
+                    ' whole method. An AM.SFA value other than 0, 1 or 2 leaves newPrice as it
+                    ' was from the previous assignment. An item that matches none of them is
+                    ' neither listed nor written.
                     If BZA.A(selectedName, PV.A(16487), XV.W(15132) <> 0) Then
                         ' AM.SFA chooses which constant subitem index and which second OV.SA
                         ' argument are used. The subtraction itself is the same in all three
@@ -367,12 +367,14 @@ Partial Public NotInheritable Class D
                                 End If
                             Case Else
                         End Select
+                    Else
+                        matchedItem = False
                     End If
                     ' This test runs on the result before the floor below is applied, so it
                     ' sees the unclamped value. An item goes into belowCostItems only when
                     ' noCost is not set and the same UO.A test that guards the write below
                     ' also holds.
-                    If newPrice <= XV.V(15340) AndAlso Not noCost Then
+                    If matchedItem AndAlso newPrice <= XV.V(15340) AndAlso Not noCost Then
                         If UO.A(GO.A(VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
                             IZA.A(belowCostItems, ZZA.W(itemNumber))
                         End If
@@ -388,7 +390,7 @@ Partial Public NotInheritable Class D
                     ' The price and the change date are written together, and only when this
                     ' test holds. Rows that fail it keep both of their old values in this
                     ' pass.
-                    If UO.A(GO.A(VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
+                    If matchedItem AndAlso UO.A(GO.A(VZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18922)))) Then
                         CZA.A(WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex), PV.A(18866), newPrice)
                         Dim priceRow As DataRow = WZA.A(SZA.W(QZA.A(MZA.W(PVA.A(Global.A.V.L.OQ)), PV.A(18796))), rowIndex)
                         Dim dateColumn As String = PV.A(18945)
@@ -438,7 +440,7 @@ Partial Public NotInheritable Class D
                         End If
                     End If
                     rowIndex = rowIndex + XV.W(15396)
-                Loop While rowIndex <= XV.W(15400)
+                Loop
 
                 'Update the database
                 Try
@@ -694,7 +696,7 @@ Partial Public NotInheritable Class D
                             If newPrice <= XV.V(15992) Then
                                 IZA.A(belowCostItems, ZZA.W(rowItem))
                             End If
-                            If rowIndex = lastIndex Then
+                            If rowNumber = lastRow Then
                                 If NZA.A(belowCostItems) <> 0 Then
                                     Dim belowCostText As String = String.Empty
                                     Dim belowCount As Integer = NZA.A(belowCostItems)
@@ -703,7 +705,11 @@ Partial Public NotInheritable Class D
                                         If belowCount = XV.W(16000) Then
                                             belowCostText = JL.A(belowItem)
                                         ElseIf belowCount = XV.W(16004) Then
-                                            belowCostText = OX.A(belowCostText, PV.A(18966), ZZA.W(belowItem))
+                                            If belowCostText.Length = 0 Then
+                                                belowCostText = ZZA.W(belowItem)
+                                            Else
+                                                belowCostText = OX.A(belowCostText, PV.A(18966), ZZA.W(belowItem))
+                                            End If
                                         ElseIf remainingCount = belowCount Then
                                             belowCostText = JL.A(belowItem)
                                         ElseIf remainingCount = XV.W(16008) Then
