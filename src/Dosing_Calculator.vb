@@ -17,6 +17,8 @@ Public NotInheritable Class Dosing_Calculator
         l1 = l2Mg.Value
         n1 = desiredMl.Value
         des = DesiredNic.Value
+        AddThisG.Text = 0D
+        AddThis2G.Text = 0D
 
 
         ' Decimal division by zero throws, so equal stock concentrations stop here.
@@ -50,7 +52,7 @@ Public NotInheritable Class Dosing_Calculator
         AddThis1.Text = (n2).ToDecString(2)
         AddThis2.Text = (BrightGreen).ToDecString(2)
 
-        ' The scaled labels are set only on this path, so early exits leave their previous text.
+        ' The scaled labels are set only on this path, so early exits leave them at zero.
         AddThisG.Text = (n2 * NumericUpDown1.Value).ToDecString(2)
         AddThis2G.Text = (BrightGreen * NumericUpDown2.Value).ToDecString(2)
 
