@@ -31,7 +31,7 @@ Public NotInheritable Class DownloadForm
         percentage = bytesIn / totalBytes * 100
         Dim bytesPerSecond As Double = Stats.BytesReceived / Me.downloadWatch.Elapsed.TotalSeconds
         speed = FormatSpeed(CLng(bytesPerSecond.ToString()))
-        percent.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then percent.Value = Integer.Parse(Math.Truncate(percentage).ToString())
         If Date.Now.Subtract(Me.lastUpdate).TotalSeconds >= 3 Then
             txtDown.Text = "Version " & totalSize & " Downloaded at " + speed + " (" & Integer.Parse(Math.Truncate(percentage).ToString()) & "%)"
             Me.lastUpdate = Date.Now
@@ -49,6 +49,8 @@ Public NotInheritable Class DownloadForm
         If MessageBoxResult = MsgBoxResult.Yes Then
             Try
                 btnYes.Enabled = False
+                RemoveHandler Downloader.DownloadProgressChanged, AddressOf Download_ProgressChanged
+                RemoveHandler Downloader.DownloadFileCompleted, AddressOf Completed
                 AddHandler Downloader.DownloadProgressChanged, AddressOf Download_ProgressChanged
                 AddHandler Downloader.DownloadFileCompleted, AddressOf Completed
                 txtDown.Visible = True 'show the dialog
@@ -163,7 +165,7 @@ Public NotInheritable Class DownloadForm
                 Return (CDbl(i) / CDbl(kB)).ToString("0.00") & " KB"
             End If
             If d < 10000000.0# Then
-                Return (CDbl(i) / CDbl(kB)).ToString("0.00") & " KB"
+                Return (CDbl(i) / CDbl(mB)).ToString("0.00") & " MB"
             End If
             If d < 1000000000.0# Then
                 Return (CDbl(i) / CDbl(mB)).ToString("0.00") & " MB"
@@ -172,7 +174,7 @@ Public NotInheritable Class DownloadForm
                 Return (CDbl(i) / CDbl(mB) / kB).ToString("0.00") & " GB"
             End If
             If d < 100000000000000.0# Then
-                Return (CDbl(i) / CDbl(GB) / mB / kB).ToString("0.00") & " TB"
+                Return (CDbl(i) / CDbl(GB) / kB).ToString("0.00") & " TB"
             End If
             Return i.ToString() & " KB"
         Catch ex As Exception
@@ -261,7 +263,10 @@ Public NotInheritable Class DownloadForm
     Private Sub downCancel_MouseLeave(sender As Object, e As EventArgs) Handles downCancel.MouseLeave
         Dim original As Bitmap = New Bitmap(My.Resources.CancelNormal)
         Dim resized As Bitmap = New Bitmap(original, CInt(sender.Height - 10), CInt(sender.Height - 10))
+        original.Dispose()
+        Dim oldImage As Image = CType(sender.Image, Image)
         sender.Image = resized
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 End Class
