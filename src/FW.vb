@@ -60,12 +60,18 @@ Public NotInheritable Class FW
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
-        ' CheckMultiAdd only ever sets the flag to True, so it is cleared here before a new
-        ' template is checked.
-        multiAdd = False
-
         If Me.OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            mLabel = Framework.OpenLabelFile(OpenFileDialog1.FileName)
+            Try
+                mLabel = Framework.OpenLabelFile(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                Utilities.LogError("Error opening the label template", ex)
+                Dim Response As MsgBoxResult = MsgBox("There is a problem opening your label template " & vbNewLine & vbNewLine _
+                    & ex.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
+            ' CheckMultiAdd only ever sets the flag to True, so it is cleared here before a new
+            ' template is checked.
+            multiAdd = False
             FileNameEdit.Text = OpenFileDialog1.FileName
             CheckMultiAdd()
             firstPrinter()
