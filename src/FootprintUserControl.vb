@@ -40,6 +40,7 @@ Public Sub New()
 		End Get
 		Set(ByVal value As Color)
 			Me.f_ForeColor0 = value
+			Me.Invalidate()
 		End Set
 	End Property
 
@@ -53,6 +54,7 @@ Public Sub New()
 		End Get
 		Set(ByVal value As Color)
 			Me.f_ForeColor100 = value
+			Me.Invalidate()
 		End Set
 	End Property
 
@@ -107,17 +109,19 @@ Public Sub New()
 		' so it never shows.
 		MyBase.OnPaintBackground(e)
 
-		If Orientation = FootprintOrientation.Horizontal Then
-			' Horizontal rendering
-			e.Graphics.FillRectangle(New SolidBrush(Me.ForeColor0), 0, 0, Me.Width, 1)
-			' Each color gets one pixel row: ForeColor0 on top or left, ForeColor100 below or
-			' right.
-			e.Graphics.FillRectangle(New SolidBrush(Me.ForeColor100), 0, 1, Me.Width, 1)
-		Else
-			' Vertical rendering
-			e.Graphics.FillRectangle(New SolidBrush(Me.ForeColor0), 0, 0, 1, Me.Height)
-			e.Graphics.FillRectangle(New SolidBrush(Me.ForeColor100), 1, 0, 1, Me.Height)
-		End If
+		Using brush0 As New SolidBrush(Me.ForeColor0), brush100 As New SolidBrush(Me.ForeColor100)
+			If Orientation = FootprintOrientation.Horizontal Then
+				' Horizontal rendering
+				e.Graphics.FillRectangle(brush0, 0, 0, Me.Width, 1)
+				' Each color gets one pixel row: ForeColor0 on top or left, ForeColor100 below or
+				' right.
+				e.Graphics.FillRectangle(brush100, 0, 1, Me.Width, 1)
+			Else
+				' Vertical rendering
+				e.Graphics.FillRectangle(brush0, 0, 0, 1, Me.Height)
+				e.Graphics.FillRectangle(brush100, 1, 0, 1, Me.Height)
+			End If
+		End Using
 
 	End Sub
 
@@ -163,7 +167,7 @@ Public NotInheritable Class FootprintUserControlDesigner
 				Return w_hostControl.ForeColor0
 			End Get
 			Set(ByVal value As Color)
-				w_hostControl.ForeColor0 = value
+				SetHostProperty("ForeColor0", value)
 			End Set
 		End Property
 
@@ -172,7 +176,7 @@ Public NotInheritable Class FootprintUserControlDesigner
 				Return w_hostControl.ForeColor100
 			End Get
 			Set(ByVal value As Color)
-				w_hostControl.ForeColor100 = value
+				SetHostProperty("ForeColor100", value)
 			End Set
 		End Property
 
@@ -181,9 +185,13 @@ Public NotInheritable Class FootprintUserControlDesigner
 				Return w_hostControl.Orientation
 			End Get
 			Set(ByVal value As FootprintUserControl.FootprintOrientation)
-				w_hostControl.Orientation = value
+				SetHostProperty("Orientation", value)
 			End Set
 		End Property
+
+		Private Sub SetHostProperty(ByVal name As String, ByVal value As Object)
+			TypeDescriptor.GetProperties(w_hostControl)(name).SetValue(w_hostControl, value)
+		End Sub
 
 #End Region
 
@@ -193,8 +201,8 @@ Public NotInheritable Class FootprintUserControlDesigner
 		''' </summary>
 		Public Sub InvertColors()
 			Dim temporaryColor As Color = w_hostControl.ForeColor0
-			w_hostControl.ForeColor0 = w_hostControl.ForeColor100
-			w_hostControl.ForeColor100 = temporaryColor
+			SetHostProperty("ForeColor0", w_hostControl.ForeColor100)
+			SetHostProperty("ForeColor100", temporaryColor)
 			' Refreshes the smart-tag panel so the swapped colors appear at once.
 			w_designerActionUISvc.Refresh(w_hostControl)
 		End Sub
