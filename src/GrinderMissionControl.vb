@@ -10,7 +10,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
         If Me.TipsEnabled Then
             ' Or does not short-circuit, so both comparisons always run. Under late binding,
             ' Nothing compares equal to an empty string.
-            If Me.FieldLabel1.Tag = "" Or Me.FieldLabel1.Tag = Nothing Then
+            If Not (Me.FieldLabel1.Tag = "" Or Me.FieldLabel1.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel1.Text & "" & Me.FieldLabel1.Tag), Me.FieldBox1)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel1.Text, Me.FieldBox1)
@@ -22,7 +22,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint2(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel2.Tag = "" Or Me.FieldLabel2.Tag = Nothing Then
+            If Not (Me.FieldLabel2.Tag = "" Or Me.FieldLabel2.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel2.Text & "" & Me.FieldLabel2.Tag), Me.FieldBox2)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel2.Text, Me.FieldBox2)
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint3(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel3.Tag = "" Or Me.FieldLabel3.Tag = Nothing Then
+            If Not (Me.FieldLabel3.Tag = "" Or Me.FieldLabel3.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel3.Text & "" & Me.FieldLabel3.Tag), Me.FieldBox3)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel3.Text, Me.FieldBox3)
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint4(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel4.Tag = "" Or Me.FieldLabel4.Tag = Nothing Then
+            If Not (Me.FieldLabel4.Tag = "" Or Me.FieldLabel4.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel4.Text & "" & Me.FieldLabel4.Tag), Me.FieldBox4)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel4.Text, Me.FieldBox4)
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint5(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel5.Tag = "" Or Me.FieldLabel5.Tag = Nothing Then
+            If Not (Me.FieldLabel5.Tag = "" Or Me.FieldLabel5.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel5.Text & "" & Me.FieldLabel5.Tag), Me.FieldBox5)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel5.Text, Me.FieldBox5)
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint6(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel6.Tag = "" Or Me.FieldLabel6.Tag = Nothing Then
+            If Not (Me.FieldLabel6.Tag = "" Or Me.FieldLabel6.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel6.Text & "" & Me.FieldLabel6.Tag), Me.FieldBox6)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel6.Text, Me.FieldBox6)
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint7(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel7.Tag = "" Or Me.FieldLabel7.Tag = Nothing Then
+            If Not (Me.FieldLabel7.Tag = "" Or Me.FieldLabel7.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel7.Text & "" & Me.FieldLabel7.Tag), Me.FieldBox7)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel7.Text, Me.FieldBox7)
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint8(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel8.Tag = "" Or Me.FieldLabel8.Tag = Nothing Then
+            If Not (Me.FieldLabel8.Tag = "" Or Me.FieldLabel8.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel8.Text & "" & Me.FieldLabel8.Tag), Me.FieldBox8)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel8.Text, Me.FieldBox8)
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint9(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel9.Tag = "" Or Me.FieldLabel9.Tag = Nothing Then
+            If Not (Me.FieldLabel9.Tag = "" Or Me.FieldLabel9.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel9.Text & "" & Me.FieldLabel9.Tag), Me.FieldBox9)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel9.Text, Me.FieldBox9)
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint10(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel10.Tag = "" Or Me.FieldLabel10.Tag = Nothing Then
+            If Not (Me.FieldLabel10.Tag = "" Or Me.FieldLabel10.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel10.Text & "" & Me.FieldLabel10.Tag), Me.FieldBox10)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel10.Text, Me.FieldBox10)
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint11(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel11.Tag = "" Or Me.FieldLabel11.Tag = Nothing Then
+            If Not (Me.FieldLabel11.Tag = "" Or Me.FieldLabel11.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel11.Text & "" & Me.FieldLabel11.Tag), Me.FieldBox11)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel11.Text, Me.FieldBox11)
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint12(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel12.Tag = "" Or Me.FieldLabel12.Tag = Nothing Then
+            If Not (Me.FieldLabel12.Tag = "" Or Me.FieldLabel12.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel12.Text & "" & Me.FieldLabel12.Tag), Me.FieldBox12)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel12.Text, Me.FieldBox12)
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint13(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel13.Tag = "" Or Me.FieldLabel13.Tag = Nothing Then
+            If Not (Me.FieldLabel13.Tag = "" Or Me.FieldLabel13.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel13.Text & "" & Me.FieldLabel13.Tag), Me.FieldBox13)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel13.Text, Me.FieldBox13)
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint14(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel14.Tag = "" Or Me.FieldLabel14.Tag = Nothing Then
+            If Not (Me.FieldLabel14.Tag = "" Or Me.FieldLabel14.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel14.Text & "" & Me.FieldLabel14.Tag), Me.FieldBox14)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel14.Text, Me.FieldBox14)
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint15(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel15.Tag = "" Or Me.FieldLabel15.Tag = Nothing Then
+            If Not (Me.FieldLabel15.Tag = "" Or Me.FieldLabel15.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel15.Text & "" & Me.FieldLabel15.Tag), Me.FieldBox15)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel15.Text, Me.FieldBox15)
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint16(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel16.Tag = "" Or Me.FieldLabel16.Tag = Nothing Then
+            If Not (Me.FieldLabel16.Tag = "" Or Me.FieldLabel16.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel16.Text & "" & Me.FieldLabel16.Tag), Me.FieldBox16)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel16.Text, Me.FieldBox16)
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint17(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel17.Tag = "" Or Me.FieldLabel17.Tag = Nothing Then
+            If Not (Me.FieldLabel17.Tag = "" Or Me.FieldLabel17.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel17.Text & "" & Me.FieldLabel17.Tag), Me.FieldBox17)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel17.Text, Me.FieldBox17)
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint18(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel18.Tag = "" Or Me.FieldLabel18.Tag = Nothing Then
+            If Not (Me.FieldLabel18.Tag = "" Or Me.FieldLabel18.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel18.Text & "" & Me.FieldLabel18.Tag), Me.FieldBox18)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel18.Text, Me.FieldBox18)
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint19(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel19.Tag = "" Or Me.FieldLabel19.Tag = Nothing Then
+            If Not (Me.FieldLabel19.Tag = "" Or Me.FieldLabel19.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel19.Text & "" & Me.FieldLabel19.Tag), Me.FieldBox19)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel19.Text, Me.FieldBox19)
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
 
     Private Sub ShowFieldHint20(ByVal sender As Object, ByVal e As EventArgs)
         If Me.TipsEnabled Then
-            If Me.FieldLabel20.Tag = "" Or Me.FieldLabel20.Tag = Nothing Then
+            If Not (Me.FieldLabel20.Tag = "" Or Me.FieldLabel20.Tag = Nothing) Then
                 Me.HintToolTip.Show(CStr("" & Me.FieldLabel20.Text & "" & Me.FieldLabel20.Tag), Me.FieldBox20)
             Else
                 Me.HintToolTip.Show("" & Me.FieldLabel20.Text, Me.FieldBox20)
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class GrinderMissionControl : Inherits Form
             End If
             ' Yes opens the builds view through its menu item, the same as clicking it.
             If popupMessage = MsgBoxResult.Yes Then
-                Me.BuildsMenuItem.PerformClick()
+                Me.Invoke(New MethodInvoker(AddressOf Me.BuildsMenuItem.PerformClick))
             End If
         End If
     End Sub
