@@ -32,8 +32,9 @@ Public NotInheritable Class HS
 
             If rcPackCost.Value = 0 Or rcPerDay.Value = 0 Then
                 rcSavings.Value = 0
+            Else
+                rcSavings.Value = rcYear.Value - rYear.Value
             End If
-            rcSavings.Value = rcYear.Value - rYear.Value
 
             If rcSavings.Text.Contains("$") Then
                 rcSavings.ForeColor = Color.Red
