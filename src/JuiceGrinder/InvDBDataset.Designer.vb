@@ -605,6 +605,7 @@ Public Class InvDBDataset
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIID}, true))
             Me.columnIID.AutoIncrement = true
             Me.columnIID.AutoIncrementSeed = -1
+            Me.columnIID.AutoIncrementStep = -1
             Me.columnIID.AllowDBNull = false
             Me.columnIID.Unique = true
             Me.columnIngredientName.AllowDBNull = false
