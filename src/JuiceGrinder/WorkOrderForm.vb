@@ -91,9 +91,9 @@ Namespace Global.JuiceGrinder
                         report = report & ""
 
                         report = report & "Section 3: "
-                        ' This row reads Section1PriceLabel, so it shows the same price as the
-                        ' Section 1 row.
-                        report = report & "" & CDec(Section1PriceLabel.Text).ToString("C2") & " | "
+                        ' This row reads Section3PriceLabel, so it shows the price of the
+                        ' Section 3 row.
+                        report = report & "" & CDec(Section3PriceLabel.Text).ToString("C2") & " | "
                         report = report & "" & CDec(Section3QuantityLabel.Text).ToString("N2") & " | qty "
                         report = report & "" & CDec(Section3RateLabel.Text).ToString("N1") & ("" & "% | ")
                         report = report & "" & CDec(Section3TotalLabel.Text).ToString("N2") & " total"
@@ -278,11 +278,14 @@ Namespace Global.JuiceGrinder
                         ' UTF-8 encoding. Because it runs only after every field has parsed, a
                         ' parse failure leaves any existing file as it was.
                         Dim writer As StreamWriter = New StreamWriter(SaveFileDialog1.FileName)
-                        writer.Write(report)
-                        writer.Flush()
-                        ' Close releases the file handle. If Write or Flush throws first,
-                        ' execution jumps to the Catch and this line is skipped.
-                        writer.Close()
+                        Try
+                            writer.Write(report)
+                            writer.Flush()
+                        Finally
+                            ' Close releases the file handle, even when Write or Flush throws
+                            ' and execution then goes on to the Catch.
+                            writer.Close()
+                        End Try
                 End Select
 
                 ' On a normal save or a fall-through, this restores the cursor that was set to
