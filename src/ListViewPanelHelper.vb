@@ -28,10 +28,13 @@ Public NotInheritable Class ListViewPanelHelper
         Me._heading = heading
         ' An empty heading takes no height. Otherwise the heading is measured in a 10-point font
         ' of the list's family, which needs listView.Parent to be set.
-        Me._headingHeight = If(heading = "",
-                               0,
-                               listView.Parent.CreateGraphics.MeasureString(heading,
-                                                                            New Font(listView.Font.FontFamily, 10)).ToSize.Height)
+        If heading = "" Then
+            Me._headingHeight = 0
+        Else
+            Using g As Graphics = listView.Parent.CreateGraphics, headingFont As New Font(listView.Font.FontFamily, 10)
+                Me._headingHeight = g.MeasureString(heading, headingFont).ToSize.Height
+            End Using
+        End If
     End Sub
 #End Region
 
@@ -39,12 +42,14 @@ Public NotInheritable Class ListViewPanelHelper
 
     Public Sub Print(ByVal fontSize As Int32)
 
-        Dim p As Windows.Forms.PrintPreviewDialog = New Windows.Forms.PrintPreviewDialog
+        Using p As Windows.Forms.PrintPreviewDialog = New Windows.Forms.PrintPreviewDialog
 
         p.Document = Me.pd
         p.WindowState = FormWindowState.Maximized
 
         Dim dr As Windows.Forms.DialogResult = p.ShowDialog()
+
+        End Using
 
     End Sub
 
@@ -53,12 +58,14 @@ Public NotInheritable Class ListViewPanelHelper
     Private _rowPages As Int32
 
     Private _items As ListViewItem()
+    Private _restartPanels As Boolean
 
     Private Sub pd_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles pd.BeginPrint
 
         ' With OriginAtMargins False, the margins set here do not move the graphics origin.
         ' Drawing uses _startingPageLocation directly.
         Me.pd.OriginAtMargins = False
+        Me._restartPanels = True
         Me.pd.DefaultPageSettings.Margins = New Margins(Me._startingPageLocation.X, 20, Me._startingPageLocation.Y, 20)
         Me._panels = New Dictionary(Of Int32, PanelInfo)
 
@@ -77,13 +84,13 @@ Public NotInheritable Class ListViewPanelHelper
         columnCount = 0
         usedWidth = 0
 
-        ' Greedy packing: a column joins the current panel while the total stays strictly below
-        ' maxWidth. Example with maxWidth 787 and widths 300, 300, 300: panel 0 takes columns 0-1
-        ' (600), and column 2 starts panel 1 because 900 >= 787. A column wider than maxWidth
-        ' still gets a panel of its own.
+        ' Greedy packing: a column, with its 6 units of cell padding, joins the current panel while
+        ' the total stays strictly below maxWidth. Example with maxWidth 787 and widths 300, 300,
+        ' 300: panel 0 takes columns 0-1 (612), and column 2 starts panel 1 because 918 >= 787. A
+        ' column wider than maxWidth still gets a panel of its own.
         For columnIndex As Int32 = 0 To Me._listView.Columns.Count - 1
-            If usedWidth + Me._listView.Columns(columnIndex).Width < maxWidth Then
-                usedWidth = usedWidth + Me._listView.Columns(columnIndex).Width
+            If usedWidth + Me._listView.Columns(columnIndex).Width + 6 < maxWidth Then
+                usedWidth = usedWidth + Me._listView.Columns(columnIndex).Width + 6
                 columnCount = columnCount + 1
             Else
                 ' PanelInfo is a structure, so a dictionary entry cannot be changed in place. The
@@ -92,7 +99,7 @@ Public NotInheritable Class ListViewPanelHelper
                                                              .RowCount = 0,
                                                              .ColumnFrom = Me._panels(panelIndex).ColumnFrom,
                                                              .GroupStarts = Me._panels(panelIndex).GroupStarts}
-                usedWidth = Me._listView.Columns(columnIndex).Width
+                usedWidth = Me._listView.Columns(columnIndex).Width + 6
                 columnCount = 1
                 panelIndex = panelIndex + 1
                 Me._panels.Add(panelIndex, New PanelInfo With {.ColumnFrom = columnIndex,
@@ -115,8 +122,9 @@ Public NotInheritable Class ListViewPanelHelper
         panelIndex = 0
         rowCount = 0
         rowIndex = 0
-        ' Row height comes from the first item, so the list must hold at least one item.
-        rowHeight = Me._listView.GetItemRect(0).Height
+        ' Row height comes from the first item, or the font for an empty list, plus the 4 units of
+        ' print padding.
+        rowHeight = If(Me._listView.Items.Count > 0, Me._listView.GetItemRect(0).Height, Me._listView.Font.Height) + 4
         ' Starts with one row for the column caption row.
         usedHeight = rowHeight
 
@@ -174,7 +182,7 @@ Public NotInheritable Class ListViewPanelHelper
 
                     ' After the last item, panels of the final row page that are still open take
                     ' the running count.
-                    If rowIndex = Me._listView.Items.Count Then
+                    If rowIndex = Me._listView.Groups.Cast(Of ListViewGroup).Sum(Function(listGroup) listGroup.Items.Count) Then
                         For panelOffset As Int32 = 0 To Me._panelsAcross - 1
                             If Me._panels(panelIndex + panelOffset).RowCount = 0 Then
                                 Me._panels(panelIndex + panelOffset) = New PanelInfo With {.ColumnCount = Me._panels(panelIndex + panelOffset).ColumnCount,
@@ -270,7 +278,9 @@ Public NotInheritable Class ListViewPanelHelper
                                          New Size(Me._listView.Columns.Cast(Of ColumnHeader).Skip(Me._panels(0).ColumnFrom).Take(Me._panels(0).ColumnCount).Sum(Function(column) column.Width),
                                                   Me._headingHeight))
 
-        e.Graphics.DrawString(Me._heading, New Font(captionFont.FontFamily, 10), Brushes.Black, headingRect, sf)
+        Using headingFont As New Font(captionFont.FontFamily, 10)
+            e.Graphics.DrawString(Me._heading, headingFont, Brushes.Black, headingRect, sf)
+        End Using
 
         ' Captions and cells are left-aligned from here on, while vertical centring is kept.
         With sf
@@ -281,9 +291,13 @@ Public NotInheritable Class ListViewPanelHelper
         Dim yPosition As Int32 = Me._startingPageLocation.Y + Me._headingHeight + 20
 
         Static currentPanel As Int32 = 0
+        If Me._restartPanels Then
+            currentPanel = 0
+            Me._restartPanels = False
+        End If
 
         ' Printed rows get 4 units of padding over the on-screen row height.
-        Dim rowHeight As Int32 = Me._listView.GetItemRect(0).Height + 4
+        Dim rowHeight As Int32 = If(Me._listView.Items.Count > 0, Me._listView.GetItemRect(0).Height, Me._listView.Font.Height) + 4
 
         For panel As Int32 = currentPanel To Me._panels.Count - 1
             xPosition = Me._startingPageLocation.X
@@ -292,7 +306,7 @@ Public NotInheritable Class ListViewPanelHelper
             ' Caption cells are column width + 6, the same as data cells, so the columns line up.
             For columnIndex As Int32 = Me._panels(panel).ColumnFrom To Me._panels(panel).ColumnFrom + Me._panels(panel).ColumnCount - 1
                 cellRect = New Rectangle(xPosition, yPosition, Me._listView.Columns(columnIndex).Width + 6, rowHeight)
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), cellRect)
+                e.Graphics.FillRectangle(Brushes.LightGray, cellRect)
                 e.Graphics.DrawRectangle(Pens.Black, cellRect)
                 e.Graphics.DrawString(Me._listView.Columns(columnIndex).Text, captionFont, Brushes.Black, cellRect, sf)
                 xPosition = xPosition + (Me._listView.Columns(columnIndex).Width + 6)
@@ -312,21 +326,23 @@ Public NotInheritable Class ListViewPanelHelper
                                                  yPosition + 5,
                                                  Me._listView.Columns.Cast(Of ColumnHeader).Skip(Me._panels(panel).ColumnFrom).Take(Me._panels(panel).ColumnCount).Sum(Function(column) column.Width),
                                                  rowHeight)
-                        e.Graphics.DrawString(Me._items(rowNumber).Group.Header, New Font(captionFont, FontStyle.Bold), Brushes.DarkBlue, cellRect, sf)
-                        ' The rule runs from 5 units past the header text to 5 short of the
-                        ' panel's right edge, just below the cell's vertical middle.
-                        e.Graphics.DrawLine(New Pen(Color.DarkBlue, 1),
-                                            xPosition + 5 + e.Graphics.MeasureString(Me._items(rowNumber).Group.Header, New Font(captionFont, FontStyle.Bold)).Width + 5,
-                                            cellRect.Y + 2 + cellRect.Height \ 2,
-                                            cellRect.Right - 5,
-                                            cellRect.Y + 2 + cellRect.Height \ 2)
+                        Using headerFont As New Font(captionFont, FontStyle.Bold), headerPen As New Pen(Color.DarkBlue, 1)
+                            e.Graphics.DrawString(Me._items(rowNumber).Group.Header, headerFont, Brushes.DarkBlue, cellRect, sf)
+                            ' The rule runs from 5 units past the header text to 5 short of the
+                            ' panel's right edge, just below the cell's vertical middle.
+                            e.Graphics.DrawLine(headerPen,
+                                                xPosition + 5 + e.Graphics.MeasureString(Me._items(rowNumber).Group.Header, headerFont).Width + 5,
+                                                cellRect.Y + 2 + cellRect.Height \ 2,
+                                                cellRect.Right - 5,
+                                                cellRect.Y + 2 + cellRect.Height \ 2)
+                        End Using
                         yPosition = yPosition + (rowHeight + 10)
                     End If
                 End If
 
                 For columnIndex As Int32 = Me._panels(panel).ColumnFrom To Me._panels(panel).ColumnFrom + Me._panels(panel).ColumnCount - 1
                     cellRect = New Rectangle(xPosition, yPosition, Me._listView.Columns(columnIndex).Width + 6, rowHeight)
-                    e.Graphics.DrawString(Me._items(rowNumber).SubItems(columnIndex).Text, captionFont, Brushes.Black, cellRect, sf)
+                    e.Graphics.DrawString(If(columnIndex < Me._items(rowNumber).SubItems.Count, Me._items(rowNumber).SubItems(columnIndex).Text, ""), captionFont, Brushes.Black, cellRect, sf)
                     If Me._listView.GridLines Then
                         e.Graphics.DrawRectangle(Pens.Black, cellRect)
                     End If
@@ -352,12 +368,16 @@ Public NotInheritable Class ListViewPanelHelper
             If panel <> Me._panels.Count - 1 Then
                 currentPanel = panel + 1
                 e.HasMorePages = True
+                captionFont.Dispose()
+                sf.Dispose()
                 Return
             End If
 
             ' Reset so a later print run of the same document starts from the first panel.
             currentPanel = 0
         Next
+        captionFont.Dispose()
+        sf.Dispose()
 
     End Sub
 
