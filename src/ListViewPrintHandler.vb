@@ -16,6 +16,7 @@ Public NotInheritable Class ListViewPrintHandler
     Private columnPageCount As Integer
     Private rowPageCount As Integer
     Private items As ListViewItem()
+    Private restartPages As Boolean
 
     ''' <summary>
     ''' Prints an ListView in DetailViews
@@ -33,21 +34,29 @@ Public NotInheritable Class ListViewPrintHandler
         Me.caption = caption
         ' With no caption, a fixed height of 50 is reserved. Otherwise the caption is measured at
         ' 12 pt in the list's font family.
-        Me.captionHeight = If(caption = "", 50, listViewToPrint.CreateGraphics().MeasureString(caption, New Font(listViewToPrint.Font.FontFamily, 12)).ToSize().Height)
+        If caption = "" Then
+            Me.captionHeight = 50
+        Else
+            Using g As Graphics = listViewToPrint.CreateGraphics(), captionFont As New Font(listViewToPrint.Font.FontFamily, 12)
+                Me.captionHeight = g.MeasureString(caption, captionFont).ToSize().Height
+            End Using
+        End If
     End Sub
 
     ''' <summary>
     ''' The dialog raises BeginPrint, which works out the page layout again each time it renders.
     ''' </summary>
     Public Sub PrintPreview(ByVal page As Integer)
-        Dim PP As PrintPreviewDialog = New PrintPreviewDialog()
-        PP.Document = pd
-        PP.WindowState = FormWindowState.Maximized
-        PP.ShowDialog()
+        Using PP As PrintPreviewDialog = New PrintPreviewDialog()
+            PP.Document = pd
+            PP.WindowState = FormWindowState.Maximized
+            PP.ShowDialog()
+        End Using
     End Sub
 
     Private Sub pd_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles pd.BeginPrint
         pd.OriginAtMargins = False
+        Me.restartPages = True
         ' OriginAtMargins is False, so drawing coordinates are page-absolute and location is added
         ' to every position by hand.
         pd.DefaultPageSettings.Margins = New Margins(Me.location.X, 0, Me.location.Y, 0)
@@ -60,16 +69,16 @@ Public NotInheritable Class ListViewPrintHandler
         Dim Counter As Integer = 0
         Dim y As Integer = 0
 
-        ' A column starts a new page when adding it would reach maxWidth. Example: with widths
-        ' 300, 300 and 300 and maxWidth 795, page 0 gets columns 0 and 1 (600), and page 1 starts
-        ' at column 2 with y = 300.
+        ' A column, with its 4 units of cell padding, starts a new page when adding it would reach
+        ' maxWidth. Example: with widths 300, 300 and 300 and maxWidth 795, page 0 gets columns 0
+        ' and 1 (608), and page 1 starts at column 2 with y = 304.
         For col As Integer = 0 To Me.listViewToPrint.Columns.Count - 1
-            If y + Me.listViewToPrint.Columns(col).Width < maxWidth Then
-                y += Me.listViewToPrint.Columns(col).Width
+            If y + Me.listViewToPrint.Columns(col).Width + 4 < maxWidth Then
+                y += Me.listViewToPrint.Columns(col).Width + 4
                 Counter += 1
             Else
                 Me.pages(pageIndex) = New PageInfo() With {.ColumnCount = Counter, .RowCount = 0, .FirstColumn = Me.pages(pageIndex).FirstColumn, .GroupStarts = Me.pages(pageIndex).GroupStarts}
-                y = Me.listViewToPrint.Columns(col).Width
+                y = Me.listViewToPrint.Columns(col).Width + 4
                 Counter = 1
                 pageIndex += 1
                 Me.pages.Add(pageIndex, New PageInfo() With {.FirstColumn = col, .GroupStarts = New List(Of Integer)})
@@ -90,13 +99,13 @@ Public NotInheritable Class ListViewPrintHandler
         Dim rowCounter As Integer = 0
         Dim itemCounter As Integer = 0
 
-        ' Every row is sized by the first item's height. The header row is counted from the start.
-        Dim Center As Integer = Me.listViewToPrint.GetItemRect(0).Height
+        ' Every row is sized by the first item's height plus 5, as drawn. The header row is counted from the start.
+        Dim Center As Integer = If(Me.listViewToPrint.Items.Count > 0, Me.listViewToPrint.GetItemRect(0).Height, Me.listViewToPrint.Font.Height) + 5
         Dim HGroups As Integer = Center
         If Me.printGroups Then
             For G As Integer = 0 To Me.listViewToPrint.Groups.Count - 1
-                ' Each group heading uses one row height plus 5.
-                HGroups += Center + 5
+                ' Each group heading uses one row height plus 10.
+                HGroups += Center + 10
                 Me.pages(pageIndex).GroupStarts.Add(itemCounter)
 
                 For R As Integer = 0 To Me.listViewToPrint.Groups(G).Items.Count - 1
@@ -125,13 +134,13 @@ Public NotInheritable Class ListViewPrintHandler
 
                         ' A new page holds the header row, the repeated group heading and the row
                         ' that moved over.
-                        HGroups = Center * 2 + Center + 5
+                        HGroups = Center * 2 + Center + 10
                         rowCounter = 1
                     End If
 
                     ' At the last item, column pages of the final band that still have no row
                     ' count get the rows counted so far.
-                    If itemCounter = Me.listViewToPrint.Items.Count Then
+                    If itemCounter = Me.listViewToPrint.Groups.Cast(Of ListViewGroup)().Sum(Function(grpItem) grpItem.Items.Count) Then
                         For k As Integer = 0 To Me.columnPageCount - 1
                             If Me.pages(pageIndex + k).RowCount = 0 Then
                                 Me.pages(pageIndex + k) = New PageInfo() With {.ColumnCount = Me.pages(pageIndex + k).ColumnCount, .RowCount = rowCounter, .FirstColumn = Me.pages(pageIndex + k).FirstColumn, .FirstRow = Me.pages(pageIndex + k).FirstRow, .GroupStarts = Me.pages(pageIndex).GroupStarts}
@@ -205,7 +214,9 @@ Public NotInheritable Class ListViewPrintHandler
         ' The caption is centred over the width of the columns on page 0. It is drawn on every
         ' page.
         Dim captionRect As Rectangle = New Rectangle(Me.location, New Size(Me.listViewToPrint.Columns.Cast(Of ColumnHeader)().Skip(Me.pages(0).FirstColumn).Take(Me.pages(0).ColumnCount).Sum(Function(g) g.Width), Me.captionHeight))
-        e.Graphics.DrawString(Me.caption, New Font(fnt.FontFamily, 14), Brushes.Black, captionRect, sf)
+        Using captionFont As New Font(fnt.FontFamily, 14)
+            e.Graphics.DrawString(Me.caption, captionFont, Brushes.Black, captionRect, sf)
+        End Using
         sf.Alignment = StringAlignment.Near
 
         Dim nx As Integer = Me.location.X
@@ -213,8 +224,12 @@ Public NotInheritable Class ListViewPrintHandler
         ' Keeps its value between PrintPage calls and marks the next page key to print. It is
         ' reset to 0 after the last page, so a later print run starts again from the first page.
         Static startPage As Integer = 0
+        If Me.restartPages Then
+            startPage = 0
+            Me.restartPages = False
+        End If
 
-        Dim rowHeight As Integer = Me.listViewToPrint.GetItemRect(0).Height + 5
+        Dim rowHeight As Integer = If(Me.listViewToPrint.Items.Count > 0, Me.listViewToPrint.GetItemRect(0).Height, Me.listViewToPrint.Font.Height) + 5
 
         For i As Integer = startPage To Me.pages.Count - 1
             nx = Me.location.X
@@ -222,7 +237,7 @@ Public NotInheritable Class ListViewPrintHandler
 
             For c As Integer = Me.pages(i).FirstColumn To (Me.pages(i).FirstColumn + Me.pages(i).ColumnCount) - 1
                 Dim r As New Rectangle(nx, cy, Me.listViewToPrint.Columns(c).Width + 4, rowHeight)
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), r)
+                e.Graphics.FillRectangle(Brushes.LightGray, r)
                 e.Graphics.DrawRectangle(Pens.Black, r)
                 e.Graphics.DrawString(Me.listViewToPrint.Columns(c).Text, fnt, Brushes.Black, r, sf)
                 nx += Me.listViewToPrint.Columns(c).Width + 4
@@ -241,10 +256,12 @@ Public NotInheritable Class ListViewPrintHandler
                     ' a group that runs onto a new page gets its heading again.
                     If ig = Me.pages(i).FirstRow Or Me.pages(i).GroupStarts.Contains(ig) Then
                         Dim r As New Rectangle(nx + 5, cy + 5, Me.listViewToPrint.Columns.Cast(Of ColumnHeader)().Skip(Me.pages(i).FirstColumn).Take(Me.pages(i).ColumnCount).Sum(Function(g) g.Width), rowHeight)
-                        e.Graphics.DrawString(Me.items(ig).Group.Header, New Font(fnt, FontStyle.Bold), Brushes.DarkBlue, r, sf)
+                        Using boldFont As New Font(fnt, FontStyle.Bold), linePen As New Pen(Color.DarkBlue, 2)
+                            e.Graphics.DrawString(Me.items(ig).Group.Header, boldFont, Brushes.DarkBlue, r, sf)
 
-                        Dim headerSize As SizeF = e.Graphics.MeasureString(Me.items(ig).Group.Header, New Font(fnt, FontStyle.Bold))
-                        e.Graphics.DrawLine(New Pen(Color.DarkBlue, 2), nx + 20 + headerSize.Width + 5, r.Top + r.Height \ 2, r.Right - 20, r.Top + r.Height \ 2)
+                            Dim headerSize As SizeF = e.Graphics.MeasureString(Me.items(ig).Group.Header, boldFont)
+                            e.Graphics.DrawLine(linePen, nx + 20 + headerSize.Width + 5, r.Top + r.Height \ 2, r.Right - 20, r.Top + r.Height \ 2)
+                        End Using
 
                         cy += rowHeight + 10
                     End If
@@ -252,7 +269,7 @@ Public NotInheritable Class ListViewPrintHandler
 
                 For i2 As Integer = Me.pages(i).FirstColumn To (Me.pages(i).FirstColumn + Me.pages(i).ColumnCount) - 1
                     Dim r As New Rectangle(nx, cy, Me.listViewToPrint.Columns(i2).Width + 4, rowHeight)
-                    e.Graphics.DrawString(Me.items(ig).SubItems(i2).Text, fnt, Brushes.Black, r, sf)
+                    e.Graphics.DrawString(If(i2 < Me.items(ig).SubItems.Count, Me.items(ig).SubItems(i2).Text, ""), fnt, Brushes.Black, r, sf)
 
                     If Me.listViewToPrint.GridLines Then
                         e.Graphics.DrawRectangle(Pens.Black, r)
@@ -282,11 +299,15 @@ Public NotInheritable Class ListViewPrintHandler
             If i <> Me.pages.Count - 1 Then
                 startPage = i + 1
                 e.HasMorePages = True
+                fnt.Dispose()
+                sf.Dispose()
                 Return
             End If
 
             startPage = 0
         Next
+        fnt.Dispose()
+        sf.Dispose()
     End Sub
 
 End Class
