@@ -20,6 +20,7 @@ Public NotInheritable Class ListViewPrinter
     Private segmentsPerRow As Int32
     Private pageCount As Int32
     Private printItems() As ListViewItem
+    Private restartSegments As Boolean
 #End Region
 
 #Region "Initializer"
@@ -41,7 +42,9 @@ Public NotInheritable Class ListViewPrinter
         If title = "" Then
             Me.titleHeight = 0
         Else
-            Me.titleHeight = Graphics.FromHwnd(list.Handle).MeasureString(title, New Font(list.Font.Name, 14)).ToSize().Height
+            Using g As Graphics = Graphics.FromHwnd(list.Handle), titleFont As New Font(list.Font.Name, 14)
+                Me.titleHeight = g.MeasureString(title, titleFont).ToSize().Height
+            End Using
         End If
 
     End Sub
@@ -54,13 +57,14 @@ Public NotInheritable Class ListViewPrinter
     ''' </summary>
     Public Sub ShowPreview(ByVal copies As Int32)
 
-        Dim tx As New PrintPreviewDialog
+        Using tx As New PrintPreviewDialog
         tx.Document = Me.pd
         tx.WindowState = FormWindowState.Maximized
 
         ' Showing the preview raises BeginPrint and PrintPage, so segments are recomputed each
         ' time the document is rendered.
         Dim r As DialogResult = tx.ShowDialog()
+        End Using
 
     End Sub
 
@@ -69,7 +73,8 @@ Public NotInheritable Class ListViewPrinter
     Private Sub pd_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles pd.BeginPrint
 
         Me.pd.OriginAtMargins = True
-        Me.pd.DefaultPageSettings.Margins = New Margins(Me.printLocation.X, 0, Me.printLocation.Y, 0)
+        Me.restartSegments = True
+        Me.pd.DefaultPageSettings.Margins = New Margins(0, 0, 0, 0)
         Me.segments = New Dictionary(Of Int32, PageSegment)
         Dim availableWidth, availableHeight As Int32
         availableWidth = CInt(Me.pd.DefaultPageSettings.PrintableArea.Width) - 100
@@ -85,17 +90,17 @@ Public NotInheritable Class ListViewPrinter
 
         For column As Int32 = 0 To Me.sourceList.Columns.Count - 1
 
-            ' Strict comparison: a column that would make the slice reach availableWidth starts a
-            ' new segment.
-            If segmentWidth + Me.sourceList.Columns(column).Width < availableWidth Then
-                segmentWidth += Me.sourceList.Columns(column).Width
+            ' Strict comparison: a column, with its 5 units of cell padding, that would make the
+            ' slice reach availableWidth starts a new segment.
+            If segmentWidth + Me.sourceList.Columns(column).Width + 5 < availableWidth Then
+                segmentWidth += Me.sourceList.Columns(column).Width + 5
                 segmentColumns += 1
             Else
                 ' PageSegment is a Structure, so a dictionary entry cannot be changed field by
                 ' field. The whole value is rebuilt and stored back, carrying over the fields that
                 ' must survive.
                 Me.segments(page) = New PageSegment With {.ColumnCount = segmentColumns, .RowCount = 0, .FirstColumn = Me.segments(page).FirstColumn, .GroupStarts = Me.segments(page).GroupStarts}
-                segmentWidth = Me.sourceList.Columns(column).Width
+                segmentWidth = Me.sourceList.Columns(column).Width + 5
                 segmentColumns = 1
                 page += 1
                 Me.segments.Add(page, New PageSegment With {.FirstColumn = column, .GroupStarts = New List(Of Int32)})
@@ -120,7 +125,7 @@ Public NotInheritable Class ListViewPrinter
         Dim itemIndex As Int32 = 0
 
         ' Calculate the sizes of each page
-        Dim rowHeight As Int32 = Me.sourceList.GetItemRect(0).Height
+        Dim rowHeight As Int32 = If(Me.sourceList.Items.Count > 0, Me.sourceList.GetItemRect(0).Height, Me.sourceList.Font.Height) + 4
         ' Starts with one row already used for the column header row.
         Dim usedHeight As Int32 = rowHeight
 
@@ -128,7 +133,7 @@ Public NotInheritable Class ListViewPrinter
 
             For groupIndex As Int32 = 0 To Me.sourceList.Groups.Count - 1
 
-                usedHeight += rowHeight + 2
+                usedHeight += rowHeight + 8
                 ' itemIndex has not yet been incremented for this group, so it is the printItems
                 ' index of the group's first item.
                 Me.segments(page).GroupStarts.Add(itemIndex)
@@ -164,13 +169,12 @@ Public NotInheritable Class ListViewPrinter
                         rowsOnPage = 1
                     End If
 
-                    ' Only the last item closes the final band, and this matches only when every
-                    ' item of the list belongs to one of its groups. Segments whose RowCount is
+                    ' Only the last grouped item closes the final band. Segments whose RowCount is
                     ' still 0 belong to the open band.
-                    If itemIndex = Me.sourceList.Items.Count Then
+                    If itemIndex = Me.sourceList.Groups.Cast(Of ListViewGroup)().Sum(Function(listGroup) listGroup.Items.Count) Then
                         For segment As Int32 = 0 To Me.segmentsPerRow - 1
                             If Me.segments(page + segment).RowCount = 0 Then
-                                Me.segments(page + segment) = New PageSegment With {.ColumnCount = Me.segments(page + segment).ColumnCount, .RowCount = rowsOnPage, .FirstColumn = Me.segments(page + segment).FirstColumn, .FirstRow = Me.segments(page + segment).FirstRow, .GroupStarts = Me.segments(page + segment).GroupStarts}
+                                Me.segments(page + segment) = New PageSegment With {.ColumnCount = Me.segments(page + segment).ColumnCount, .RowCount = rowsOnPage, .FirstColumn = Me.segments(page + segment).FirstColumn, .FirstRow = Me.segments(page).FirstRow, .GroupStarts = Me.segments(page).GroupStarts}
                             End If
                         Next
                     End If
@@ -239,12 +243,12 @@ Public NotInheritable Class ListViewPrinter
         format.Alignment = StringAlignment.Near
         format.LineAlignment = StringAlignment.Near
 
-        Dim printFont As New Font("Microsoft Sans Serif", 9.25F)
+        Using printFont As New Font("Microsoft Sans Serif", 9.25F), titleFont As New Font("Microsoft Sans Serif", 11), boldFont As New Font("Microsoft Sans Serif", 9.25F, FontStyle.Bold)
 
         ' The title area is as wide as the first segment's columns on every page.
         titleArea = New Rectangle(Me.printLocation, New Size(Me.sourceList.Columns.Cast(Of ColumnHeader)().Skip(Me.segments(0).FirstColumn).Take(Me.segments(0).ColumnCount).Sum(Function(header) header.Width), Me.titleHeight))
 
-        e.Graphics.DrawString(Me.title, New Font(printFont.Name, 11), Brushes.Black, titleArea, format)
+        e.Graphics.DrawString(Me.title, titleFont, Brushes.Black, titleArea, format)
 
         format.Alignment = StringAlignment.Far
 
@@ -255,9 +259,13 @@ Public NotInheritable Class ListViewPrinter
         ' Resetting it to 0 after the last segment lets the same document be printed again from
         ' the start.
         Static startSegment As Int32 = 0
+        If Me.restartSegments Then
+            startSegment = 0
+            Me.restartSegments = False
+        End If
 
-        ' Printed rows are 4 units taller than the row height used to paginate in BeginPrint.
-        Dim rowHeight As Int32 = Me.sourceList.GetItemRect(0).Height + 4
+        ' Printed rows include 4 units of padding, as does the row height used to paginate in BeginPrint.
+        Dim rowHeight As Int32 = If(Me.sourceList.Items.Count > 0, Me.sourceList.GetItemRect(0).Height, Me.sourceList.Font.Height) + 4
 
         ' The body runs once per call: it either exits after setting HasMorePages or resets
         ' startSegment on the last segment.
@@ -273,7 +281,7 @@ Public NotInheritable Class ListViewPrinter
                     ' Set the location and print the ListView column text.
                     cell = New Rectangle(x, y, Me.sourceList.Columns(column).Width + 5, rowHeight)
 
-                    e.Graphics.FillRectangle(New SolidBrush(Color.White), cell)
+                    e.Graphics.FillRectangle(Brushes.White, cell)
 
                     e.Graphics.DrawRectangle(Pens.Black, cell)
 
@@ -303,10 +311,10 @@ Public NotInheritable Class ListViewPrinter
                             cell = New Rectangle(x + 5, y + 4, Me.sourceList.Columns.Cast(Of ColumnHeader)().Skip(.FirstColumn).Take(.ColumnCount).Sum(Function(header) header.Width), rowHeight)
 
                             ' Print the group header.
-                            e.Graphics.DrawString(Me.printItems(row).Group.Header, New Font(printFont, FontStyle.Bold), Brushes.SteelBlue, cell, format)
+                            e.Graphics.DrawString(Me.printItems(row).Group.Header, boldFont, Brushes.SteelBlue, cell, format)
 
-                            Dim headerSize As SizeF = e.Graphics.MeasureString(Me.printItems(row).Group.Header, New Font(printFont, FontStyle.Bold))
-                            e.Graphics.DrawLine(New Pen(Color.SteelBlue, 1.0F), CSng(x + 5) + headerSize.Width + 1.0F, (cell.Y + 8) + cell.Height \ 2, cell.Right - 7, (cell.Y + 8) + cell.Height \ 2)
+                            Dim headerSize As SizeF = e.Graphics.MeasureString(Me.printItems(row).Group.Header, boldFont)
+                            e.Graphics.DrawLine(Pens.SteelBlue, CSng(x + 5) + headerSize.Width + 1.0F, (cell.Y + 8) + cell.Height \ 2, cell.Right - 7, (cell.Y + 8) + cell.Height \ 2)
 
                             y += rowHeight + 8
 
@@ -318,9 +326,8 @@ Public NotInheritable Class ListViewPrinter
 
                         cell = New Rectangle(x, y, Me.sourceList.Columns(column).Width + 5, rowHeight)
 
-                        ' Each item needs a subitem for every printed column index, or the indexer
-                        ' throws.
-                        e.Graphics.DrawString(Me.printItems(row).SubItems(column).Text, printFont, Brushes.Black, cell, format)
+                        ' An item with fewer subitems than columns prints its missing cells empty.
+                        e.Graphics.DrawString(If(column < Me.printItems(row).SubItems.Count, Me.printItems(row).SubItems(column).Text, ""), printFont, Brushes.Black, cell, format)
 
                         If Me.sourceList.GridLines Then
                             e.Graphics.DrawRectangle(Pens.Black, cell)
@@ -350,6 +357,7 @@ Public NotInheritable Class ListViewPrinter
 
                 startSegment = segment + 1
                 e.HasMorePages = True
+                format.Dispose()
 
                 Exit Sub
 
@@ -358,6 +366,9 @@ Public NotInheritable Class ListViewPrinter
             startSegment = 0
 
         Next
+
+        End Using
+        format.Dispose()
 
     End Sub
 
