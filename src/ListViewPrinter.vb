@@ -33,6 +33,7 @@ Public NotInheritable Class ListViewPrinter
     Private mColumnPageCount As Integer
     Private mRowPageCount As Integer
     Private mItems As ListViewItem()
+    Private mRestartPages As Boolean
 
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles pd.PrintPage
 
@@ -47,7 +48,9 @@ Public NotInheritable Class ListViewPrinter
         ' widths without the 15 padding per cell.
         Dim titleRect As New Rectangle(mStartPosition, _
             New Size(mListView.Columns.Cast(Of ColumnHeader).Skip(ItemIndexDictionary(0).StartColumn).Take(ItemIndexDictionary(0).EndColumn).Sum(Function(X) X.Width), mTitleHeight))
-        e.Graphics.DrawString(mTitle, New Font(printFont.FontFamily, 10), Brushes.Black, titleRect, sf)
+        Using titleFont As New Font(printFont.FontFamily, 10)
+            e.Graphics.DrawString(mTitle, titleFont, Brushes.Black, titleRect, sf)
+        End Using
         sf.Alignment = StringAlignment.Near
 
         Dim CurrentX As Integer = mStartPosition.X
@@ -59,13 +62,18 @@ Public NotInheritable Class ListViewPrinter
         ' Static locals keep their value between PrintPage calls, one call per page. This is how
         ' the next page number survives between calls.
         Static currentItemIndex As Integer = 0
+        If mRestartPages Then
+            currentItemIndex = 0
+            mRestartPages = False
+        End If
 
         Static currentItemDrawingIndex As Integer = 0
 
         If currentItemDrawingIndex = 0 Then
 
-            ' GetItemRect(0) needs at least one item in the list, here and in BeginPrint.
-            Dim itemHeight As Integer = mListView.GetItemRect(0).Height + 2
+            ' An empty list has no item to measure, so its font height is used instead, here and
+            ' in BeginPrint.
+            Dim itemHeight As Integer = If(mListView.Items.Count > 0, mListView.GetItemRect(0).Height, mListView.Font.Height) + 2
 
             For pageIndex As Integer = currentItemIndex To ItemIndexDictionary.Count - 1
 
@@ -79,7 +87,7 @@ Public NotInheritable Class ListViewPrinter
                     ' Each cell is the column width plus 15, and CurrentX advances by the same
                     ' amount so cells stay aligned with their headings.
                     Dim headerRect As New Rectangle(CurrentX, CurrentY, mListView.Columns(j).Width + 15, itemHeight)
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), headerRect)
+                    e.Graphics.FillRectangle(Brushes.LightGray, headerRect)
                     e.Graphics.DrawRectangle(Pens.Black, headerRect)
                     e.Graphics.DrawString(mListView.Columns(j).Text, printFont, Brushes.Black, headerRect, sf)
                     CurrentX += mListView.Columns(j).Width + 15
@@ -100,8 +108,10 @@ Public NotInheritable Class ListViewPrinter
                         If i = ItemIndexDictionary(pageIndex).StartRow Or ItemIndexDictionary(pageIndex).SubRows.Contains(i) Then
 
                             Dim GroupHeaderRect As New Rectangle(CurrentX + 15, CurrentY + 5, mListView.Columns.Cast(Of ColumnHeader).Skip(ItemIndexDictionary(pageIndex).StartColumn).Take(ItemIndexDictionary(pageIndex).EndColumn).Sum(Function(X) X.Width), itemHeight)
-                            e.Graphics.DrawString(mItems(i).Group.Header, New Font(printFont, FontStyle.Underline), Brushes.Navy, GroupHeaderRect, sf)
-                            e.Graphics.DrawLine(New Pen(Color.Gray, 1), CurrentX + 15 + e.Graphics.MeasureString(mItems(i).Group.Header, New Font(printFont, FontStyle.Underline)).Width + 5, GroupHeaderRect.Y + 2 + GroupHeaderRect.Height \ 2, GroupHeaderRect.Right - 5, GroupHeaderRect.Y + 2 + GroupHeaderRect.Height \ 2)
+                            Using underlineFont As New Font(printFont, FontStyle.Underline)
+                                e.Graphics.DrawString(mItems(i).Group.Header, underlineFont, Brushes.Navy, GroupHeaderRect, sf)
+                                e.Graphics.DrawLine(Pens.Gray, CurrentX + 15 + e.Graphics.MeasureString(mItems(i).Group.Header, underlineFont).Width + 5, GroupHeaderRect.Y + 2 + GroupHeaderRect.Height \ 2, GroupHeaderRect.Right - 5, GroupHeaderRect.Y + 2 + GroupHeaderRect.Height \ 2)
+                            End Using
 
                             ' The +5 matches the +5 per group heading reserved in BeginPrint.
                             ' Changing one without the other shifts where pages break.
@@ -114,8 +124,8 @@ Public NotInheritable Class ListViewPrinter
                     For j As Integer = ItemIndexDictionary(pageIndex).StartColumn To (ItemIndexDictionary(pageIndex).StartColumn + ItemIndexDictionary(pageIndex).EndColumn) - 1
 
                         Dim itemBoundingRectangle As New Rectangle(CurrentX, CurrentY, mListView.Columns(j).Width + 15, itemHeight)
-                        ' Every item needs a subitem for each printed column.
-                        e.Graphics.DrawString(mItems(i).SubItems(j).Text, printFont, Brushes.Black, itemBoundingRectangle, sf)
+                        ' An item with fewer subitems than columns prints its missing cells empty.
+                        e.Graphics.DrawString(If(j < mItems(i).SubItems.Count, mItems(i).SubItems(j).Text, ""), printFont, Brushes.Black, itemBoundingRectangle, sf)
 
                         If mListView.GridLines Then
 
@@ -151,6 +161,10 @@ Public NotInheritable Class ListViewPrinter
 
                     currentItemIndex = pageIndex + 1
                     e.HasMorePages = True
+                    sf.Dispose()
+                    printFont.Dispose()
+                    iHeaderItemFont.Dispose()
+                    iGroupHeaderFont.Dispose()
                     Exit Sub
 
                 End If
@@ -163,6 +177,10 @@ Public NotInheritable Class ListViewPrinter
 
             e.HasMorePages = False
             currentItemDrawingIndex = 0
+            sf.Dispose()
+            printFont.Dispose()
+            iHeaderItemFont.Dispose()
+            iGroupHeaderFont.Dispose()
 
             Exit Sub
 
@@ -205,6 +223,10 @@ Public NotInheritable Class ListViewPrinter
         e.HasMorePages = False
 
         currentItemDrawingIndex = 0
+        sf.Dispose()
+        printFont.Dispose()
+        iHeaderItemFont.Dispose()
+        iGroupHeaderFont.Dispose()
 
     End Sub
 
@@ -213,6 +235,7 @@ Public NotInheritable Class ListViewPrinter
         ' With OriginAtMargins off, drawing coordinates start at the page corner, so
         ' mStartPosition is used directly as the top-left.
         pd.OriginAtMargins = False
+        mRestartPages = True
         pd.DefaultPageSettings.Margins = New Margins(mStartPosition.X, 50, mStartPosition.Y, 50)
         ItemIndexDictionary = New Dictionary(Of Integer, ItemBoundary)
 
@@ -226,14 +249,15 @@ Public NotInheritable Class ListViewPrinter
         columnCount = 0
         pageWidth = 0
 
-        ' Columns are packed left to right while the running width stays below availableWidth.
-        ' Example: with availableWidth 777 and widths 300, 300, 300, the third column gives 900,
+        ' Columns are packed left to right while the running width, each column plus its 15 cell
+        ' padding, stays below availableWidth.
+        ' Example: with availableWidth 777 and widths 300, 300, 300, the third column gives 945,
         ' so page 0 gets 2 columns and page 1 starts at column 2 with 1.
         For c As Integer = 0 To mListView.Columns.Count - 1
 
-            If pageWidth + mListView.Columns(c).Width < availableWidth Then
+            If pageWidth + mListView.Columns(c).Width + 15 < availableWidth Then
 
-                pageWidth += mListView.Columns(c).Width
+                pageWidth += mListView.Columns(c).Width + 15
                 columnCount += 1
 
             Else
@@ -242,7 +266,7 @@ Public NotInheritable Class ListViewPrinter
                 ' change therefore replaces the whole entry and carries over the fields that must
                 ' stay.
                 ItemIndexDictionary(pageIndex) = New ItemBoundary With {.EndColumn = columnCount, .EndRow = 0, .StartColumn = ItemIndexDictionary(pageIndex).StartColumn, .SubRows = ItemIndexDictionary(pageIndex).SubRows}
-                pageWidth = mListView.Columns(c).Width
+                pageWidth = mListView.Columns(c).Width + 15
                 columnCount = 1
                 pageIndex += 1
                 ItemIndexDictionary.Add(pageIndex, New ItemBoundary With {.StartColumn = c, .SubRows = New List(Of Integer)})
@@ -268,7 +292,7 @@ Public NotInheritable Class ListViewPrinter
         pageIndex = 0
         rowCount = 0
         itemCount = 0
-        itemHeight = mListView.GetItemRect(0).Height
+        itemHeight = If(mListView.Items.Count > 0, mListView.GetItemRect(0).Height, mListView.Font.Height) + 2
         ' The page starts with one row height already used by the column headings.
         pageHeight = itemHeight
 
@@ -323,13 +347,13 @@ Public NotInheritable Class ListViewPrinter
 
                     ' After the last item, pages of the final band that never reached a break
                     ' still have EndRow 0 and get the remaining count.
-                    If itemCount = mListView.Items.Count Then
+                    If itemCount = mListView.Groups.Cast(Of ListViewGroup).Sum(Function(grp) grp.Items.Count) Then
 
                         For k As Integer = 0 To mColumnPageCount - 1
 
                             If ItemIndexDictionary(pageIndex + k).EndRow = 0 Then
 
-                                ItemIndexDictionary(pageIndex + k) = New ItemBoundary With {.EndColumn = ItemIndexDictionary(pageIndex + k).EndColumn, .EndRow = rowCount, .StartColumn = ItemIndexDictionary(pageIndex + k).StartColumn, .StartRow = ItemIndexDictionary(pageIndex + k).StartRow, .SubRows = ItemIndexDictionary(pageIndex + k).SubRows}
+                                ItemIndexDictionary(pageIndex + k) = New ItemBoundary With {.EndColumn = ItemIndexDictionary(pageIndex + k).EndColumn, .EndRow = rowCount, .StartColumn = ItemIndexDictionary(pageIndex + k).StartColumn, .StartRow = ItemIndexDictionary(pageIndex + k).StartRow, .SubRows = ItemIndexDictionary(pageIndex).SubRows}
 
                             End If
 
@@ -432,7 +456,9 @@ Public NotInheritable Class ListViewPrinter
 
             ' The title band height is measured with a 13 point font of the list's family. In VB,
             ' Nothing compares equal to "", so a missing title also reserves 15.
-            mTitleHeight = Graphics.FromHwnd(listViewToPrint.Handle).MeasureString(title, New Font(listViewToPrint.Font.FontFamily, 13)).ToSize.Height
+            Using titleGraphics As Graphics = Graphics.FromHwnd(listViewToPrint.Handle), titleFont As New Font(listViewToPrint.Font.FontFamily, 13)
+                mTitleHeight = titleGraphics.MeasureString(title, titleFont).ToSize.Height
+            End Using
 
         End If
 
@@ -450,6 +476,7 @@ Public NotInheritable Class ListViewPrinter
         ppv.Document = Me.pd
         ppv.WindowState = FormWindowState.Maximized
         ppv.ShowDialog()
+        ppv.Dispose()
 
     End Sub
 
