@@ -208,9 +208,9 @@ Partial Public NotInheritable Class NV
     End Sub
 
     Private Sub QV(ByVal sender As Object, ByVal e As KeyEventArgs) Handles urlbox.KeyDown
-        ' Navigates on one key without the address check that SV makes.
+        ' Navigates on one key through the same address check that SV makes.
         If (QQW.A(e) = CType(XV.W(183212), Keys)) Then
-            JUF.A(ZZF.A(Me), DUF.A(MZF.A(Me)))
+            SV(sender, e)
         End If
     End Sub
 
