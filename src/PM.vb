@@ -14,11 +14,17 @@ Public NotInheritable Class PM
         Me.CancelButton = Button2
 
         Dim sREGPATH As String = V.UXC
-        V.L.OQ.PVA = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sREGPATH, False).GetValue(E.BWG)
+        Using oReadKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sREGPATH, False)
+            V.L.OQ.PVA = oReadKey.GetValue(E.BWG)
+        End Using
 
         ' The first handle is read-only, so the key is reopened writable; False means no error if
         ' the value is already gone.
-        If V.L.OQ.PVA = 0 Then Microsoft.Win32.Registry.CurrentUser.OpenSubKey(V.UXC, True).DeleteValue(E.BWG, False)
+        If V.L.OQ.PVA = 0 Then
+            Using oWriteKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(V.UXC, True)
+                oWriteKey.DeleteValue(E.BWG, False)
+            End Using
+        End If
     End Sub
 
 End Class
