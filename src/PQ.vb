@@ -262,8 +262,10 @@ Public Class PQ
             If OpenNotesImg.ShowDialog() = DialogResult.OK Then
                 ' Multiselect is switched off above, so FileNames holds a single path.
                 For Each ImgFile As String In OpenNotesImg.FileNames
-                    Clipboard.SetImage(Image.FromFile(ImgFile))
-                    BigNotes.Paste()
+                    Using Img As Image = Image.FromFile(ImgFile)
+                        Clipboard.SetImage(Img)
+                        BigNotes.Paste()
+                    End Using
                 Next
             End If
         Catch ex As Exception
@@ -276,7 +278,8 @@ Public Class PQ
     Private Sub InsertDateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertDateToolStripMenuItem.Click
         Dim i As Integer = BigNotes.SelectionStart
         Dim F As String = DateTime.Now.ToShortDateString
-        BigNotes.Text = BigNotes.Text.Insert(i, F)
+        BigNotes.Select(i, 0)
+        BigNotes.SelectedText = F
         ' This moves the caret past the inserted text. For example, a caret at 5 and a
         ' 10-character date leave it at 15.
         BigNotes.SelectionStart = i + Len(F)
@@ -285,21 +288,24 @@ Public Class PQ
     Private Sub InsertTimeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertTimeToolStripMenuItem.Click
         Dim i As Integer = BigNotes.SelectionStart
         Dim F As String = DateTime.Now.ToShortTimeString
-        BigNotes.Text = BigNotes.Text.Insert(i, F)
+        BigNotes.Select(i, 0)
+        BigNotes.SelectedText = F
         BigNotes.SelectionStart = i + Len(F)
     End Sub
 
     Private Sub InsertDateTimeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertDateTimeToolStripMenuItem.Click
         Dim i As Integer = BigNotes.SelectionStart
         Dim F As String = CStr(DateTime.Now)
-        BigNotes.Text = BigNotes.Text.Insert(i, F)
+        BigNotes.Select(i, 0)
+        BigNotes.SelectedText = F
         BigNotes.SelectionStart = i + Len(F)
     End Sub
 
     Private Sub InsertRecipeNameToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertRecipeNameToolStripMenuItem.Click
         Dim i As Integer = BigNotes.SelectionStart
         Dim F As String = My.Forms.AM.txtRecName.Text
-        BigNotes.Text = BigNotes.Text.Insert(i, F)
+        BigNotes.Select(i, 0)
+        BigNotes.SelectedText = F
         BigNotes.SelectionStart = i + Len(F)
 
     End Sub
