@@ -169,12 +169,15 @@ Partial Public NotInheritable Class Main
                 If CBool(Me.ShowPreview) Then
                     Me.PrintFormMain.PrintAction = PrintAction.PrintToPreview
                     Me.PrintFormMain.Form.AutoScroll = False
-                    ' This writes to the dialog's shared settings and is not reverted in this
-                    ' branch. Later document prints that assign PrintDialogMain.PrinterSettings
-                    ' will then also be landscape.
+                    ' This writes to the dialog's shared settings. The user's orientation, saved
+                    ' here, is put back after Print returns.
+                    Dim currentLandscape As Boolean = Me.PrintDialogMain.PrinterSettings.DefaultPageSettings.Landscape
                     Me.PrintDialogMain.PrinterSettings.DefaultPageSettings.Landscape = True
                     Me.PrintFormMain.PrinterSettings = Me.PrintDialogMain.PrinterSettings
                     Me.PrintFormMain.Print()
+
+                    ' Revert the orientation selected by the user
+                    Me.PrintDialogMain.PrinterSettings.DefaultPageSettings.Landscape = currentLandscape
 
                 Else
 
@@ -239,7 +242,7 @@ Partial Public NotInheritable Class Main
         End If
 
         ' Disable the shares when there is no count
-        If CInt(Me.txtCount.Text) = 0 Then
+        If String.IsNullOrEmpty(Me.txtCount.Text) OrElse CInt(Me.txtCount.Text) = 0 Then
             ' A count of zero disables and clears the share inputs, then returns before the upper
             ' limit check.
             Me.txtSecondShare.Enabled = False
