@@ -100,7 +100,7 @@ Public NotInheritable Class T
         Try
             Me.sWebAddress = AM.UOA
             If Me.sWebAddress = Nothing Or Me.sWebAddress = "" Then
-                AM.UOA = "C:"
+                Me.sWebAddress = "C:"
             End If
         Catch ex As Exception
             ' If reading the path throws, the report folder falls back to "C:".
@@ -178,13 +178,13 @@ Public NotInheritable Class T
                 fs.WriteLine("Files in Application Folder")
                 fs.WriteLine("------------------------------------------------------------------------------")
                 ' Contains matches any substring of ".dll.exe". So ".dll" and ".exe" pass, a
-                ' file with no extension passes because its extension is empty, ".txt" fails,
-                ' and ".DLL" fails because the match is case-sensitive.
+                ' file with no extension is skipped, ".txt" fails, and ".DLL" passes because
+                ' the extension is lower-cased first.
                 testString = ".dll.exe"
                 Dim files() As String = Directory.GetFiles(My.Application.Info.DirectoryPath, "*.*", SearchOption.TopDirectoryOnly)
                 Array.Sort(files)
                 For Each filename As String In files
-                    If testString.Contains(Path.GetExtension(filename)) Then
+                    If Path.GetExtension(filename) <> "" AndAlso testString.Contains(Path.GetExtension(filename).ToLowerInvariant()) Then
                         fs.WriteLine(filename)
                     End If
                 Next
@@ -221,7 +221,7 @@ Public NotInheritable Class T
         ' When Helpers.IsInternetAvailable() returns False the worker ends here without setting
         ' MailSent, so the completed handler reports a failure.
         If Not Helpers.IsInternetAvailable() Then
-            Dim Printreturn As MsgBoxResult = MsgBox("The error report could not be sent because no internet connection is available. The report was saved to: " & AM.UOA.ToString & "\Errors\" & Me.Url.ToString, MsgBoxStyle.Exclamation)
+            Dim Printreturn As MsgBoxResult = MsgBox("The error report could not be sent because no internet connection is available. The report was saved to: " & Me.sWebAddress.ToString & "\Errors\" & Me.Url.ToString, MsgBoxStyle.Exclamation)
             Exit Sub 'if cant send its all over dont waste our time
         End If
 
@@ -293,6 +293,7 @@ Public NotInheritable Class T
             Utilities.LogError("Error while preparing the error report e-mail", ex)
             ErrorTitle1 = ex.Message
             Me.MailSent = False
+            Exit Sub
         End Try
 
         Try
