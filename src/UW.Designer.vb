@@ -347,9 +347,9 @@ Public NotInheritable Class UW
             MyBase.New
             Me._relation = relation
             If childFirst Then
-                Me._childFirst = 1
-            Else
                 Me._childFirst = -1
+            Else
+                Me._childFirst = 1
             End If
         End Sub
 
