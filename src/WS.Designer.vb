@@ -520,8 +520,7 @@ Public NotInheritable Class JuiceCostsTableAdapter
         Me._commandCollection(0).Connection = Me.Connection
         Me._commandCollection(0).CommandText = "SELECT JuiceCosts.JuiceCostID, JuiceCosts.CostAdjustment, JuiceCosts.CostAdjustme"& _ 
             "ntPercent, JuiceCosts.Min, JuiceCosts.Max, JuiceCosts.Deviation, JuiceCosts.From"& _ 
-            "Date, CASE WHEN JuiceCosts.ToDate IS NOT NULL THEN JuiceCosts.ToDate ELSE CURDAT"& _ 
-            "E END ToDate FROM JuiceCosts"
+            "Date, JuiceCosts.ToDate, JuiceCosts.A FROM JuiceCosts"
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
     End Sub
 
