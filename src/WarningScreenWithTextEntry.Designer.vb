@@ -300,7 +300,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         '
         'btnSave2
         '
-        Me.btnSave2.Location = New System.Drawing.Point(41, 913)
+        Me.btnSave2.Location = New System.Drawing.Point(742, 912)
         Me.btnSave2.Margin = New System.Windows.Forms.Padding(10)
         Me.btnSave2.Name = "btnSave2"
         Me.btnSave2.Size = New System.Drawing.Size(100, 32)
@@ -615,7 +615,7 @@ Partial Public NotInheritable Class WarningScreenWithTextEntry
         'SearchControl1
         '
         Me.SearchControl1.Client = Me.grid
-        Me.SearchControl1.Location = New System.Drawing.Point(860, 77)
+        Me.SearchControl1.Location = New System.Drawing.Point(421, 77)
         Me.SearchControl1.Margin = New System.Windows.Forms.Padding(5)
         Me.SearchControl1.Name = "SearchControl1"
         Me.SearchControl1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Repository.ClearButton(), New DevExpress.XtraEditors.Repository.SearchButton(), New DevExpress.XtraEditors.Repository.MRUButton()})
