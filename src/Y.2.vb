@@ -145,16 +145,18 @@ Partial Public NotInheritable Class Y
         Dim saveChoice As DialogResult = RD.A(KLA.A(Me))
         If CInt(saveChoice) <> XV.W(7644) Then
             If CInt(saveChoice) = XV.W(7648) Then
+                Dim xlApp As NetOffice.ExcelApi.Application = Nothing
+                Dim xlWorkBook As NetOffice.ExcelApi.Workbook = Nothing
                 Try
                     ' This call is paired with NCA.W(Me, ICA.A()), which every exit path below
                     ' makes, including the outer catch and the line after the save-choice check.
                     ' Any new early return has to make the same call.
                     NCA.W(Me, HCA.A())
 
-                    Dim xlApp As NetOffice.ExcelApi.Application = LNA.A()
+                    xlApp = LNA.A()
                     ONA.A(xlApp, XV.W(7652) <> 0)
 
-                    Dim xlWorkBook As NetOffice.ExcelApi.Workbook = VNA.A(ZNA.A(xlApp))
+                    xlWorkBook = VNA.A(ZNA.A(xlApp))
 
                     Dim xlWorkSheet As NetOffice.ExcelApi.Worksheet = DSJ.C(WNA.A(SNA.A(xlWorkBook), XV.W(7656)))
 
@@ -434,6 +436,7 @@ Partial Public NotInheritable Class Y
                         ILA.A(xlWorkBook)
                         NLA.A(xlApp)
                         NCA.W(Me, ICA.A())
+                        Return
                     End Try
 
                     ILA.A(xlWorkBook)
@@ -442,6 +445,8 @@ Partial Public NotInheritable Class Y
 
                 Catch ex As Exception
                     HO.A(TK.A(PV.A(22658), PO.A(ex)), CType(XV.W(8328), MsgBoxStyle), KWJ.C)
+                    If xlWorkBook IsNot Nothing Then ILA.A(xlWorkBook)
+                    If xlApp IsNot Nothing Then NLA.A(xlApp)
                     NCA.W(Me, ICA.A())
                 End Try
             End If
