@@ -31,7 +31,7 @@ Public NotInheritable Class ZQ
         ElseIf (DesiredNicMg > ExistingNicMg) And (ExistingBaseMg <= DesiredNicMg) Then
             SmallBottle = True
 
-        ElseIf (DesiredNicMg = 18) And (ExistingNicMg <> 18) Then
+        ElseIf (DesiredNicMg = 18) And (ExistingNicMg < 18) Then
             SmallBottle = True
 
         ElseIf (DesiredNicMg > ExistingNicMg) And (ExistingBaseMg <= ExistingNicMg) Then
@@ -49,6 +49,11 @@ Public NotInheritable Class ZQ
             If A2bp = False Then
 
                 If LargeBottle = True Then
+                    If DesiredNicMg = 0 Then
+                        RequestError = MsgBox("A desired strength of 0 cannot be reached by adding nic.", MsgBoxStyle.OkOnly, KWJ.C)
+                        AddThis.Text = CDec(0) & "ml"
+                        Exit Sub
+                    End If
                     ' Example: 18 mg/ml, 100 ml, desired 12 gives (1800 - 1200) / 12 = 50 ml.
                     CurrentMg = ((ExistingNicMg * ExistingSizeMl) - (ExistingSizeMl * DesiredNicMg)) / DesiredNicMg
                 Else
