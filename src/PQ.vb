@@ -35,6 +35,7 @@ Public Class PQ
         ' on the whole box's base font.
         If BigNotes.SelectionLength > 0 Then
             With BigNotes
+                If .SelectionFont Is Nothing Then Exit Sub
                 If .SelectionFont.Bold Then
                     ' Xor is used only when the bit is known to be set, so it clears just that
                     ' style. For example, Bold Or Italic, Xor Bold, leaves Italic.
@@ -57,6 +58,7 @@ Public Class PQ
     Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
         If BigNotes.SelectionLength > 0 Then
             With BigNotes
+                If .SelectionFont Is Nothing Then Exit Sub
                 If .SelectionFont.Italic Then
                     .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style Xor FontStyle.Italic)
                 Else
@@ -77,6 +79,7 @@ Public Class PQ
     Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         If BigNotes.SelectionLength > 0 Then
             With BigNotes
+                If .SelectionFont Is Nothing Then Exit Sub
                 If .SelectionFont.Strikeout Then
                     .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style Xor FontStyle.Strikeout)
                 Else
