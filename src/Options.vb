@@ -513,6 +513,8 @@ Public NotInheritable Class Options
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
+            Dim failAnswer As MsgBoxResult = MsgBox("" & ex.Message, MsgBoxStyle.Critical)
+            Utilities.LogError("", ex)
         Catch ex As Exception
             If TypeOf ex Is IO.IOException Then
                 Dim ioAnswer As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical)
