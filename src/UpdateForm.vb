@@ -71,7 +71,7 @@ Public Class UpdateForm
         totalBytes = Double.Parse(e.TotalBytesToReceive.ToString())
         percentage = bytesIn / totalBytes * 100
         speed = BytesToString(CLng((e.BytesReceived / downloadStopwatch.Elapsed.TotalSeconds).ToString()))
-        percent.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then percent.Value = Integer.Parse(Math.Truncate(percentage).ToString())
 
         If DateTime.Now.Subtract(BytesCurrent).TotalSeconds >= 0.5 Then
             txtDown.Text = "Downloading " & totalSize & (" MB at " & speed & "/s - ") & Integer.Parse(Math.Truncate(percentage).ToString()) & "% done"
@@ -262,7 +262,10 @@ Public Class UpdateForm
     Private Sub downCancel_MouseEnter(sender As Object, e As EventArgs) Handles downCancel.MouseEnter
         Dim hoverImage As Bitmap = New Bitmap(My.Resources.CancelHover)
         Dim resized As Bitmap = New Bitmap(hoverImage, CInt(sender.Height - 10), CInt(sender.Height - 10))
+        hoverImage.Dispose()
+        Dim oldImage As Image = CType(sender.Image, Image)
         sender.Image = resized
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         sender.ImageAlign = ContentAlignment.MiddleLeft
     End Sub
 
@@ -270,6 +273,8 @@ Public Class UpdateForm
         Try
             btnYes.Enabled = False
 
+            RemoveHandler client.DownloadProgressChanged, AddressOf Client_DownloadProgressChanged
+            RemoveHandler client.DownloadFileCompleted, AddressOf Client_DownloadFileCompleted
             AddHandler client.DownloadProgressChanged, AddressOf Client_DownloadProgressChanged
             AddHandler client.DownloadFileCompleted, AddressOf Client_DownloadFileCompleted
 
@@ -371,6 +376,8 @@ Public Class UpdateForm
         Try
             btnYes.Enabled = False
 
+            RemoveHandler client.DownloadProgressChanged, AddressOf Client_DownloadProgressChanged
+            RemoveHandler client.DownloadFileCompleted, AddressOf Client_DownloadFileCompleted
             AddHandler client.DownloadProgressChanged, AddressOf Client_DownloadProgressChanged
             AddHandler client.DownloadFileCompleted, AddressOf Client_DownloadFileCompleted
 
