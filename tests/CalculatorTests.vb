@@ -46,6 +46,7 @@ Public Class CalculatorTests
             f.l2Mg.Value = 12
             Assert.Equal("Division by Zero", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
             Assert.Equal("0", f.AddThis1.Text)
+            Assert.Equal("0", f.AddThisG.Text)
         End Using
     End Sub
 
@@ -103,6 +104,10 @@ Public Class CalculatorTests
             Assert.Equal("30", f.cMonthRet.Text)
             Assert.Equal("370", f.cYearRet.Text)
             Assert.Equal(365D, Math.Round(CDec(f.rYear.Value), 2))
+            ' No pack cost: nothing is saved.
+            f.rcPackCost.Value = 0
+            f.Button1.PerformClick()
+            Assert.Equal(0D, CDec(f.rcSavings.Value))
             f.cBotSize.Value = 0
             Assert.StartsWith("error:::", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
         End Using

@@ -38,6 +38,7 @@ Public Class DatabaseTests
         Dim cost = saved.JuiceCosts.NewJuiceCostsRow()
         cost("CostAdjustment") = 12.5
         cost("FromDate") = #3/1/2024#
+        cost("A") = True
         saved.JuiceCosts.AddJuiceCostsRow(cost)
         Assert.Equal(1, batches.Update(saved.JuiceData))
         Assert.Equal(1, costs.Update(saved.JuiceCosts))
@@ -50,7 +51,13 @@ Public Class DatabaseTests
         Assert.Equal(#3/4/2024#, batch.Date_Created)
         Assert.True(batch.Destroyed)
         Assert.Equal(12.5, read.JuiceCosts(0)("CostAdjustment"))
-        Assert.Equal(Date.Today, CDate(read.JuiceCosts(0)("ToDate")))
+        ' A cost with no end date reads back without one, so an edit of it saves and keeps A.
+        Assert.True(IsDBNull(read.JuiceCosts(0)("ToDate")))
+        read.JuiceCosts(0)("CostAdjustment") = 14
+        Assert.Equal(1, costs.Update(read.JuiceCosts))
+        Dim again As New JLDataSet()
+        costs.Fill(again.JuiceCosts)
+        Assert.Equal({14.0, True}, {again.JuiceCosts(0)("CostAdjustment"), again.JuiceCosts(0)("A")})
     End Sub
 
     <Fact>

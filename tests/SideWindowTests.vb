@@ -15,6 +15,13 @@ Public Class SideWindowTests
             f.Button1.PerformClick()
             Assert.Equal("Amount of Nic", f.AddWhat.Text)
             Assert.Equal("50ml", f.AddThis.Text)
+            f.ExistingNicMg.Value = 24
+            f.DesiredNicMg.Value = 18
+            Assert.Null(MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
+            Assert.Equal("33.33ml", f.AddThis.Text)
+            f.DesiredNicMg.Value = 0
+            Assert.Equal("A desired strength of 0 cannot be reached by adding nic.", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
+            f.DesiredNicMg.Value = 12
             f.ExistingNicMg.Value = 6
             f.ExistingBaseMg.Value = 100
             f.NumericUpDown1.Value = 1
@@ -120,6 +127,11 @@ Public Class SideWindowTests
             Assert.False(f.BigNotes.SelectionFont.Italic)
             f.Button14.PerformClick()
             Assert.True(f.BigNotes.SelectionFont.Strikeout)
+            ' A date put in keeps the styles around it.
+            f.BigNotes.Select(5, 0)
+            Record.Exception(Sub() f.InsertDateToolStripMenuItem.PerformClick())
+            f.BigNotes.Select(1, 1)
+            Assert.True(f.BigNotes.SelectionFont.Italic)
             f.Button12.PerformClick()
             Assert.True(f.BigNotes.ReadOnly)
         End Using
@@ -182,6 +194,8 @@ Public Class SideWindowTests
             Assert.Equal("Where template?", MessageBoxWatcher.TextShownBy(Sub() f.PrintLabelBtn.PerformClick()))
             Dim shown = BatchesTests.Answer(Sub() f.Button7.PerformClick(), f.OpenFileDialog1, LabelFile("Text1", "Address"))
             Assert.Equal("Have Multiple Addresses, check Administrator. Labels Will NOT print", shown.Single())
+            Dim notALabel = IO.Path.GetTempFileName()
+            Assert.StartsWith("There is a problem opening your label template", BatchesTests.Answer(Sub() f.Button7.PerformClick(), f.OpenFileDialog1, notALabel).Single())
             BatchesTests.Answer(Sub() f.Button7.PerformClick(), f.OpenFileDialog1, LabelFile("Text1", "Text2", "Text3", "Text4"))
             ' The recipe name and PG/VG lines read the main window, which can't be made here.
             f.RecLineNone.Checked = True
