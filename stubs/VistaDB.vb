@@ -5,15 +5,13 @@
 '   command, data adapter, parameter, transaction) on System.Data.Common. The connection string's
 '   Data Source is the database file (quotes around it, doubled or not, are dropped, and a
 '   backslash is a folder separator); an Open Mode ending in ReadOnly opens it read-only. Opening
-'   a file that doesn't exist fails, as in VistaDB. The SQL goes to SQLite as written, except
-'   CURDATE, which SQLite spells CURRENT_DATE.
+'   a file that doesn't exist fails, as in VistaDB. The SQL goes to SQLite as written.
 ' - VistaDB.DDA: the administration calls the program makes: create, pack (VACUUM), repair
 '   (integrity check, REINDEX), open a database, list its tables and export them to XML.
 Imports System.Collections
 Imports System.Data
 Imports System.Data.Common
 Imports System.IO
-Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace VistaDB.Provider
@@ -216,7 +214,7 @@ Namespace VistaDB.Provider
         Private Function ToSqlite() As SqliteCommand
             If _connection Is Nothing Then Throw New InvalidOperationException("The command has no connection.")
             If CommandType <> CommandType.Text Then Throw New NotSupportedException("Only SQL text commands are run.")
-            Dim command As New SqliteCommand(Regex.Replace(CommandText, "\bCURDATE\b(\s*\(\s*\))?", "CURRENT_DATE", RegexOptions.IgnoreCase), _connection.Inner)
+            Dim command As New SqliteCommand(CommandText, _connection.Inner)
             If _transaction IsNot Nothing Then command.Transaction = _transaction.Inner
             command.CommandTimeout = CommandTimeout
             For Each parameter As VistaDBParameter In _parameters
