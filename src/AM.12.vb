@@ -25,7 +25,7 @@ Partial Public NotInheritable Class AM
             Catch ex As Exception
                 HZ.A(ex)
                 Utilities.LogError(PV.A(213192), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(213291), PO.A(ex)), XV.W(119084), KWJ.C)
+                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(213291), PO.A(ex)), XV.W(119084), Nothing)
                 TZ.A()
             End Try
         End If
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class AM
         ' controls keep what the previous run left in them.
         If YY.A(TY.A(ADQ.A(Me))) <> XV.V(119092) Then
             If YY.A(TY.A(RNZ.A(Me))) = XV.V(119100) Then
-                Dim Msg As MsgBoxResult = HO.A(KLN.A(), XV.W(119108), KWJ.C)
+                Dim Msg As MsgBoxResult = HO.A(KLN.A(), XV.W(119108), Nothing)
                 LCL.A(JXZ.A(Me), ADQ.A(Me), XV.W(119112))
                 VLN.A(JXZ.A(Me), ADQ.A(Me), PV.A(213394))
                 Return
@@ -123,17 +123,17 @@ Partial Public NotInheritable Class AM
                 ' copies just above have already been made by then, so they stay even when the
                 ' run stops here.
                 If Not RVM.A(linedImageDataLength) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119420), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119420), Nothing)
                     Exit Sub
                 End If
                 Dim saveValue As Double = YY.A(TY.A(RNZ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119424), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119424), Nothing)
                     Exit Sub
                 End If
                 Dim tMultiplier As Double = YY.A(TY.A(ADQ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119428), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119428), Nothing)
                     Exit Sub
                 End If
                 ' This override has to stay ahead of the ratio below, which is the only later
@@ -143,12 +143,12 @@ Partial Public NotInheritable Class AM
                 End If
                 Dim srcRatio As Double = YY.A(TY.A(SDQ.A(Me))) / XV.V(119448)
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119456), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119456), Nothing)
                     Exit Sub
                 End If
                 Dim destRatio As Double = YY.A(TY.A(WDQ.A(Me))) / XV.V(119460)
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119468), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119468), Nothing)
                     Exit Sub
                 End If
 
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class AM
                 Dim TCHT As Double = linedImageDataLength * YY.A(TY.A(BNZ.A(Me))) / XV.V(119632)
 
                 If Not RVM.A(TY.A(DNZ.A(Me))) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119640), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119640), Nothing)
                     Exit Sub
                 End If
                 ' Both ratios read DNZ and SDQ, but only DNZ has its own check here. SDQ is
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class AM
                 Dim SROdestRibbonHeightToPrintedTextHeightRatioBDM As Double = YY.A(TY.A(SDQ.A(Me))) / XV.V(119652)
 
                 If Not RVM.A(TY.A(UNZ.A(Me))) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119660), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(119660), Nothing)
                     Exit Sub
                 End If
                 Dim SROsourceBackgroundHeightToPrintedTextHeightRatioBDM As Double = YY.A(TY.A(UNZ.A(Me))) / XV.V(119664)
@@ -985,7 +985,7 @@ Partial Public NotInheritable Class AM
                 ' subtotals, the stamping and saving under WIA, and the KMA step.
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(121512) Then
                     If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(121520) Then
-                        Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(121528), KWJ.C)
+                        Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(121528), Nothing)
                         VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                         VLN.A(JXZ.A(Me), XHO.A(Me), msg)
                         Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
@@ -1002,7 +1002,7 @@ Partial Public NotInheritable Class AM
                 ' HOA alone is below its constant, so only the four HOA-side controls are
                 ' marked and only msgStr is passed to VLN.A.
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(121532) Then
-                    Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(121540), KWJ.C)
+                    Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(121540), Nothing)
                     VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                     Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
                     Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
@@ -1013,7 +1013,7 @@ Partial Public NotInheritable Class AM
                 ' TOA alone is below its constant, so only the four TOA-side controls are
                 ' marked and only msg is passed to VLN.A.
                 If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(121544) Then
-                    Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(121552), KWJ.C)
+                    Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(121552), Nothing)
                     VLN.A(JXZ.A(Me), XHO.A(Me), msg)
                     Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
                     Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
@@ -1028,7 +1028,7 @@ Partial Public NotInheritable Class AM
                 ' saving, using whatever controls were written before the exception.
                 HZ.A(ex)
                 Utilities.LogError(PV.A(214500), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(121556), KWJ.C)
+                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(121556), Nothing)
                 TZ.A()
             End Try
             dontLeave = XV.W(121560) <> 0
@@ -1062,27 +1062,27 @@ Partial Public NotInheritable Class AM
                 Dim tgt As String = YLN.A()
                 Dim linedImageDataLength As Double = YY.A(TY.A(Global.A.PZA.A(Me)))
                 If Not RVM.A(linedImageDataLength) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121564), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121564), Nothing)
                     Exit Sub
                 End If
                 Dim saveValue As Double = YY.A(TY.A(RNZ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121568), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121568), Nothing)
                     Exit Sub
                 End If
                 Dim diamVers1 As Double = YY.A(TY.A(ADQ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121572), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121572), Nothing)
                     Exit Sub
                 End If
                 Dim sourceContent As Double = YY.A(TY.A(SDQ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121576), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121576), Nothing)
                     Exit Sub
                 End If
                 Dim destContent As Double = YY.A(TY.A(WDQ.A(Me)))
                 If Not RVM.A(saveValue) Then
-                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121580), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(tgt, XV.W(121580), Nothing)
                     Exit Sub
                 End If
 
@@ -1908,7 +1908,7 @@ Partial Public NotInheritable Class AM
                 ' with its own constants. Each path exits before the subtotals and the save.
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(123380) Then
                     If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(123388) Then
-                        Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(123396), KWJ.C)
+                        Dim wtop As MsgBoxResult = HO.A(LLN.A(), XV.W(123396), Nothing)
                         VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                         VLN.A(JXZ.A(Me), XHO.A(Me), msg)
                         Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
@@ -1923,7 +1923,7 @@ Partial Public NotInheritable Class AM
                     End If
                 End If
                 If YY.A(KY.A(HOA.A(Me))) < XV.V(123400) Then
-                    Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(123408), KWJ.C)
+                    Dim wtop As MsgBoxResult = HO.A(OLN.A(), XV.W(123408), Nothing)
                     VLN.A(JXZ.A(Me), ZEO.A(Me), msgStr)
                     Global.A.UGA.A(HOA.A(Me), Global.A.XGA.A())
                     Global.A.UGA.A(AEO.A(Me), Global.A.XGA.A())
@@ -1932,7 +1932,7 @@ Partial Public NotInheritable Class AM
                     Exit Sub
                 End If
                 If YY.A(KY.A(Global.A.TOA.A(Me))) < XV.V(123412) Then
-                    Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(123420), KWJ.C)
+                    Dim wtop As MsgBoxResult = HO.A(ZLN.A(), XV.W(123420), Nothing)
                     VLN.A(JXZ.A(Me), XHO.A(Me), msg)
                     Global.A.UGA.A(Global.A.TOA.A(Me), Global.A.XGA.A())
                     Global.A.UGA.A(UHO.A(Me), Global.A.XGA.A())
@@ -1947,7 +1947,7 @@ Partial Public NotInheritable Class AM
                 ' stamped and saved.
                 HZ.A(ex)
                 Utilities.LogError(PV.A(214776), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(123424), KWJ.C)
+                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(123424), Nothing)
                 TZ.A()
             End Try
 
@@ -1957,7 +1957,7 @@ Partial Public NotInheritable Class AM
         ' turns the flag into 1 or 0 for the integer compare, and the Or evaluates both sides.
         If (If(Me.TMA, 1, 0) = XV.W(123428)) Or (XV.W(123432) <> 0) Then
             If YY.A(TY.A(ADQ.A(Me))) >= XV.V(123436) Then
-                Dim msg As MsgBoxResult = HO.A(PV.A(214895), XV.W(123444), KWJ.C)
+                Dim msg As MsgBoxResult = HO.A(PV.A(214895), XV.W(123444), Nothing)
             End If
         End If
 
@@ -2075,7 +2075,7 @@ Partial Public NotInheritable Class AM
                             End If
                             Qi = Qi - XV.W(123612)
                         Next
-                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(215207), trstr, PV.A(215244)), XV.W(123616), KWJ.C)
+                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(215207), trstr, PV.A(215244)), XV.W(123616), Nothing)
                     End If
 
                 Catch ex As Exception
@@ -2083,7 +2083,7 @@ Partial Public NotInheritable Class AM
                     ' the stamping under FWM.A.
                     HZ.A(ex)
                     Utilities.LogError(PV.A(215347), ex)
-                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(215434), PO.A(ex)), XV.W(123620), KWJ.C)
+                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(215434), PO.A(ex)), XV.W(123620), Nothing)
                     TZ.A()
                 End Try
             End If
@@ -2091,7 +2091,7 @@ Partial Public NotInheritable Class AM
             If QB.A(FWM.A(Me)) Then
                 ' AndAlso keeps HO.A from being called unless BIA is set. Leaving here skips
                 ' the stamping, both saves and the KMA step.
-                If Me.BIA AndAlso CInt(HO.A(PV.A(215598), XV.W(123624), KWJ.C)) = XV.W(123628) Then
+                If Me.BIA AndAlso CInt(HO.A(PV.A(215598), XV.W(123624), Nothing)) = XV.W(123628) Then
                     Exit Sub
                 End If
                 Try
@@ -2186,7 +2186,7 @@ Partial Public NotInheritable Class AM
                             End If
                             Qi = Qi - XV.W(123760)
                         Next
-                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(18982), trstr, PV.A(215820)), XV.W(123764), KWJ.C)
+                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(18982), trstr, PV.A(215820)), XV.W(123764), Nothing)
                     End If
 
                     ' sofix picks one of two PV.A texts depending on whether the list size
@@ -2223,7 +2223,7 @@ Partial Public NotInheritable Class AM
                         Else
                             sofix = PV.A(215987)
                         End If
-                        Dim Result As MsgBoxResult = HO.A(YL.A(YL.A(OX.A(PV.A(215996), trstr, PV.A(216043)), sofix), PV.A(216128)), XV.W(123796), KWJ.C)
+                        Dim Result As MsgBoxResult = HO.A(YL.A(YL.A(OX.A(PV.A(215996), trstr, PV.A(216043)), sofix), PV.A(216128)), XV.W(123796), Nothing)
                     End If
 
                     ' First save, covering the rows changed by the fixed-range pass. A failure
@@ -2319,7 +2319,7 @@ Partial Public NotInheritable Class AM
                                             End If
                                             Qi = Qi - XV.W(123948)
                                         Next
-                                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(18982), trstr, PV.A(215820)), XV.W(123952), KWJ.C)
+                                        Dim Result As MsgBoxResult = HO.A(OX.A(PV.A(18982), trstr, PV.A(215820)), XV.W(123952), Nothing)
                                     End If
 
                                     If Global.A.NZA.A(warnList) <> 0 AndAlso Me.ENA Then
@@ -2346,7 +2346,7 @@ Partial Public NotInheritable Class AM
                                         Else
                                             sofix = PV.A(215987)
                                         End If
-                                        Dim Result As MsgBoxResult = HO.A(YL.A(YL.A(OX.A(PV.A(215996), trstr, PV.A(216043)), sofix), PV.A(216128)), XV.W(123976), KWJ.C)
+                                        Dim Result As MsgBoxResult = HO.A(YL.A(YL.A(OX.A(PV.A(215996), trstr, PV.A(216043)), sofix), PV.A(216128)), XV.W(123976), Nothing)
                                     End If
 
                                     ' Same floor as in the first pass, again placed after the
@@ -2375,13 +2375,13 @@ Partial Public NotInheritable Class AM
                         Catch ex As DBConcurrencyException
                             HZ.A(ex)
                             Utilities.LogError(PV.A(19183), ex)
-                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216187), PO.A(ex)), XV.W(124004), KWJ.C)
+                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216187), PO.A(ex)), XV.W(124004), Nothing)
                             TZ.A()
                             Return
                         Catch ex As Exception
                             HZ.A(ex)
                             Utilities.LogError(PV.A(19667), ex)
-                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(19768), PO.A(ex)), XV.W(124008), KWJ.C)
+                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(19768), PO.A(ex)), XV.W(124008), Nothing)
                             TZ.A()
                             Return
                         End Try
@@ -2390,7 +2390,7 @@ Partial Public NotInheritable Class AM
                 Catch ex As Exception
                     HZ.A(ex)
                     Utilities.LogError(PV.A(216497), ex)
-                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216594), UAA.A(ex)), XV.W(124012), KWJ.C)
+                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216594), UAA.A(ex)), XV.W(124012), Nothing)
                     TZ.A()
                     Return
                 End Try

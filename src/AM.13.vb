@@ -72,9 +72,9 @@ Partial Public NotInheritable Class AM
             ' Only an InvalidOperationException whose message equals this fixed text gets this
             ' message box. Any other one shows its own message and ends the handler.
             If EO.A(PO.A(ex), PV.A(211331)) Then
-                Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124020), MsgBoxStyle), KWJ.C)
+                Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124020), MsgBoxStyle), Nothing)
             Else
-                Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
+                Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, Nothing)
             End If
             Return
         Catch ex As FormatException
@@ -118,16 +118,16 @@ Partial Public NotInheritable Class AM
                 Return
             Catch ex As InvalidOperationException
                 If EO.A(PO.A(ex), PV.A(211331)) Then
-                    Dim answer As MsgBoxResult = HO.A(BLN.A(), CType(XV.W(124036), MsgBoxStyle), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(BLN.A(), CType(XV.W(124036), MsgBoxStyle), Nothing)
                 Else
-                    Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, Nothing)
                 End If
                 Return
             Finally
                 MDQ.S(V.L.LQ)
             End Try
         End If
-        Dim message As MsgBoxResult = HO.A(PV.A(216836), CType(XV.W(124040), MsgBoxStyle), KWJ.C)
+        Dim message As MsgBoxResult = HO.A(PV.A(216836), CType(XV.W(124040), MsgBoxStyle), Nothing)
     End Sub
 
     Private Sub ApplyModeText2(sender As Object, e As EventArgs) Handles Notes.Enter
@@ -155,9 +155,9 @@ Partial Public NotInheritable Class AM
                         Global.A.OLA.A(V.L.SS)
                     Catch ex As InvalidOperationException
                         If EO.A(PO.A(ex), PV.A(211331)) Then
-                            Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124060), MsgBoxStyle), KWJ.C)
+                            Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124060), MsgBoxStyle), Nothing)
                         Else
-                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
+                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, Nothing)
                         End If
                     End Try
                 Else
@@ -165,19 +165,19 @@ Partial Public NotInheritable Class AM
                         Dim result As DialogResult = Global.A.ZLA.A(V.L.SS, Me)
                     Catch ex As InvalidOperationException
                         If EO.A(PO.A(ex), PV.A(211331)) Then
-                            Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124064), MsgBoxStyle), KWJ.C)
+                            Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124064), MsgBoxStyle), Nothing)
                         Else
-                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, KWJ.C)
+                            Dim answer As MsgBoxResult = HO.A(PO.A(ex), MsgBoxStyle.Critical, Nothing)
                         End If
                     End Try
                 End If
             ElseIf CInt(status) = XV.W(124052) Then
-                Dim message As MsgBoxResult = HO.A(PV.A(11780), CType(XV.W(124056), MsgBoxStyle), KWJ.C)
+                Dim message As MsgBoxResult = HO.A(PV.A(11780), CType(XV.W(124056), MsgBoxStyle), Nothing)
             Else
-                Dim message As MsgBoxResult = HO.A(PV.A(11893), CType(XV.W(124068), MsgBoxStyle), KWJ.C)
+                Dim message As MsgBoxResult = HO.A(PV.A(11893), CType(XV.W(124068), MsgBoxStyle), Nothing)
             End If
         Else
-            Dim message As MsgBoxResult = HO.A(PV.A(211425), CType(XV.W(124072), MsgBoxStyle), KWJ.C)
+            Dim message As MsgBoxResult = HO.A(PV.A(211425), CType(XV.W(124072), MsgBoxStyle), Nothing)
         End If
     End Sub
 
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class AM
         Catch ex As Exception
             Utilities.LogError(PV.A(217057), ex)
             ' The exception is passed to Utilities.LogError before the message box, and it is not rethrown.
-            Dim message As MsgBoxResult = HO.A(PV.A(139082), CType(XV.W(124076), MsgBoxStyle), KWJ.C)
+            Dim message As MsgBoxResult = HO.A(PV.A(139082), CType(XV.W(124076), MsgBoxStyle), Nothing)
         End Try
     End Sub
 
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class AM
         ' it does not.
         If (If(OMA, 1, 0) = XV.W(124080)) Or (XV.W(124084) <> 0) Then
             If Not Helpers.IsInternetAvailable() Then
-                Dim message As MsgBoxResult = HO.A(PV.A(157311), CType(XV.W(124088), MsgBoxStyle), KWJ.C)
+                Dim message As MsgBoxResult = HO.A(PV.A(157311), CType(XV.W(124088), MsgBoxStyle), Nothing)
                 Return
             End If
         ElseIf Not Helpers.IsInternetAvailable() Then
@@ -219,12 +219,12 @@ Partial Public NotInheritable Class AM
                 index += XV.W(124100)
             Loop
             EWM.A(JL.A(YL.A(UOA, PV.A(43574))))
-            Dim message As MsgBoxResult = HO.A(PV.A(217110), CType(XV.W(124104), MsgBoxStyle), KWJ.C)
+            Dim message As MsgBoxResult = HO.A(PV.A(217110), CType(XV.W(124104), MsgBoxStyle), Nothing)
         Catch ex As UnauthorizedAccessException
-            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), KWJ.C)
+            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
         Catch ex As Exception
             ' Any other failure is shown with the exception's message appended.
-            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), KWJ.C)
+            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
         End Try
     End Sub
 

@@ -880,13 +880,13 @@ Partial Public NotInheritable Class AM
                     If RSJ.C(ex) IsNot Nothing AndAlso OV.R(ex) Then
                         ' Each branch logs through Utilities.LogError with its own PV.A key before showing a
                         ' message. The returned results are not used.
-                        Utilities.LogError(PV.A(22290), ex) : Dim res As MsgBoxResult = HO.A(Global.A.JLA.A(), CType(XV.W(127224), MsgBoxStyle), KWJ.C)
+                        Utilities.LogError(PV.A(22290), ex) : Dim res As MsgBoxResult = HO.A(Global.A.JLA.A(), CType(XV.W(127224), MsgBoxStyle), Nothing)
                     ElseIf USJ.C(ex) IsNot Nothing Then
                         Utilities.LogError(PV.A(22393), ex) : Dim res As DialogResult = AAA.A(Global.A.FLA.A(), PV.A(20695), CType(XV.W(127228), MessageBoxButtons), CType(XV.W(127232), MessageBoxIcon))
                     Else
                         ' Only this branch puts the exception's own text, from PO.A(ex), into the
                         ' message.
-                        Utilities.LogError(PV.A(22480), ex) : Dim res As MsgBoxResult = HO.A(TK.A(PV.A(217338), PO.A(ex)), CType(XV.W(127236), MsgBoxStyle), KWJ.C)
+                        Utilities.LogError(PV.A(22480), ex) : Dim res As MsgBoxResult = HO.A(TK.A(PV.A(217338), PO.A(ex)), CType(XV.W(127236), MsgBoxStyle), Nothing)
                     End If
                 Finally
                     ' Finally repeats the ICA.A() call already made on success and in Catch. It

@@ -701,7 +701,7 @@ Partial Public NotInheritable Class AM
 							' REP056, REP057 and REP058 each mark one branch, so a log entry shows
 							' which path was taken.
 							Utilities.LogError("REP056 - Create MFD000 Excel", ex)
-							Dim comErrorResult As MsgBoxResult = HO.A(Global.A.JLA.A(), vbCritical, KWJ.C)
+							Dim comErrorResult As MsgBoxResult = HO.A(Global.A.JLA.A(), vbCritical, Nothing)
 
 							' This is paired with the NCA.W(Me, HCA.A()) call made before the
 							' workbook was created. Each exit path reaches an ICA.A call.
@@ -721,7 +721,7 @@ Partial Public NotInheritable Class AM
 						Exit Sub
 					End If
 					Utilities.LogError("REP058 - MFD000 Excel", ex)
-					Dim unhandledResult As MsgBoxResult = HO.A(TK.A("Unhandled exception creating Excel document, error: ", PO.A(ex)), vbCritical, KWJ.C)
+					Dim unhandledResult As MsgBoxResult = HO.A(TK.A("Unhandled exception creating Excel document, error: ", PO.A(ex)), vbCritical, Nothing)
 					NCA.W(Me, ICA.A())
 
 				Finally
@@ -749,13 +749,13 @@ Partial Public NotInheritable Class AM
 				If BAQ.A(TIO.A(Me)) = True Then
 					Dim myProc As Process = QLW.A(DD.A(RLN.A(Me)))
 				Else
-					Dim fileLocationResult As MsgBoxResult = HO.A("File Loaction chosen incorrect", vbCritical, KWJ.C)
+					Dim fileLocationResult As MsgBoxResult = HO.A("File Loaction chosen incorrect", vbCritical, Nothing)
 				End If
 
 			Catch ex As Exception
 				' This catches anything the inner handlers did not, including failures before the
 				' save step, and shows the exception text to the user.
-				Dim errorResult As MsgBoxResult = HO.A(TK.A("Error printing the report, error: ", PO.A(ex)), vbCritical, KWJ.C)
+				Dim errorResult As MsgBoxResult = HO.A(TK.A("Error printing the report, error: ", PO.A(ex)), vbCritical, Nothing)
 				NCA.W(Me, ICA.A())
 
 			End Try

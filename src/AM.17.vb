@@ -7,7 +7,7 @@ Partial Public NotInheritable Class AM
     ''' QDA runs after the prompt on every path; nothing here branches on the reply held in message.
     ''' </summary>
     Private Sub DateTicketBegin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftExcelWorkbookxlsxToolStripMenuItem.Click, ExcelWorkbookxlsToolStripMenuItem.Click
-        Dim message As MsgBoxResult = HO.A(PV.A(218897), CType(XV.W(127484), MsgBoxStyle), KWJ.C)
+        Dim message As MsgBoxResult = HO.A(PV.A(218897), CType(XV.W(127484), MsgBoxStyle), Nothing)
         Me.QDA(XV.W(127488))
     End Sub
 

@@ -98,7 +98,7 @@ Partial Public NotInheritable Class AM
 #End Region
 
     Public HVA As Boolean = XV.W(153000) <> 0
-    Public EVA As Object = KWJ.C
+    Public EVA As Object = Nothing
     Public PVA As Object = XV.W(153004) <> 0
     ''' <summary>
     ''' Each window owns its own folder dialog, created with the form rather than on first use.

@@ -33,7 +33,7 @@ Partial Public NotInheritable Class AM
             UOA = Global.A.TK.A(XXM.A(CType(Global.A.XV.W(131964), Environment.SpecialFolder)), Global.A.PV.A(237286))
             ' The value is written only when BHW.A returns Nothing, so an existing value is
             ' never overwritten.
-            If BHW.A(QHW.A(Global.A.V.bf), Global.A.PV.A(237315), Global.A.PV.A(237412), KWJ.C) Is Nothing Then
+            If BHW.A(QHW.A(Global.A.V.bf), Global.A.PV.A(237315), Global.A.PV.A(237412), Nothing) Is Nothing Then
                 RHW.A(QHW.A(Global.A.V.bf), Global.A.PV.A(237315), Global.A.PV.A(237412), Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), CType(Global.A.XV.W(131968), RegistryValueKind))
             End If
         End If
@@ -71,7 +71,7 @@ Partial Public NotInheritable Class AM
             End If
             If Not licenseHandled Then
                 If CInt(Global.A.JX.A(license)) = Global.A.XV.W(132040) Then
-                    Global.A.HO.A(Global.A.PV.A(237843), CType(Global.A.XV.W(132044), MsgBoxStyle), KWJ.C)
+                    Global.A.HO.A(Global.A.PV.A(237843), CType(Global.A.XV.W(132044), MsgBoxStyle), Nothing)
                     Global.A.[TO].A()
                 End If
                 If MMQ.A(license) Then
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class AM
                 If Global.A.WFW.A(fieldName, Global.A.PV.A(238075), CType(Global.A.XV.W(132276), CompareMethod)) Then
                     If Not SIA Then
                         If Not WIA Then
-                            Global.A.HO.A(Global.A.PV.A(238094), CType(Global.A.XV.W(132280), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.PV.A(238094), CType(Global.A.XV.W(132280), MsgBoxStyle), Nothing)
                         Else
                             KIA = Global.A.XV.W(132284) <> 0
                             Global.A.JSA.A(GIM.A(Me), fieldName)
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class AM
         ' other, for example AZA here and CFA, XIA, LFA and NFA in the file branch.
         If Not FLA Then
             Try
-                ZOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222189), KWJ.C))
+                ZOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222189), Nothing))
                 ' This test and its two calls are repeated in the settings-file branch.
                 If Not ZOA Then
                     Global.A.QLA.W(Me)
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class AM
                     Dim counterKeyName As String = Global.A.PV.A(238383)
                     ' IOA keeps the stored count before the increment. This lets the first-run
                     ' test below see the original value, while QNA is what gets written back.
-                    IOA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), counterKeyName, Global.A.PV.A(238502), KWJ.C))
+                    IOA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), counterKeyName, Global.A.PV.A(238502), Nothing))
                     QNA = IOA
                     QNA += Global.A.XV.W(132300)
                     If Global.A.OV.I(QNA, Global.A.XV.W(132304)) Then
@@ -223,66 +223,66 @@ Partial Public NotInheritable Class AM
                         JJV.S(Me, CType(Global.A.XV.W(132312), FormWindowState))
                     End If
                 End If
-                MNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222214), KWJ.C))
-                VOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222369), KWJ.C))
-                DNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238517), KWJ.C))
-                BMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222489), KWJ.C))
-                UMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222512), KWJ.C))
-                HVA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238568), KWJ.C))
-                TMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238621), KWJ.C))
-                ELA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222239), KWJ.C))
-                HLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222402), KWJ.C))
-                RMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222611), KWJ.C))
-                MMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222431), KWJ.C))
-                EOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222669), KWJ.C))
-                JOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222704), KWJ.C))
-                FOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222743), KWJ.C))
-                POA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222784), KWJ.C))
-                WLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222809), KWJ.C))
-                INA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222836), KWJ.C))
-                GMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222859), KWJ.C))
-                TLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222886), KWJ.C))
-                VLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222923), KWJ.C))
-                LNA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222282), KWJ.C))
-                WMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222964), KWJ.C))
-                ONA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222987), KWJ.C))
-                BLA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222315), KWJ.C))
-                LOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223071), KWJ.C))
-                OOA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223096), KWJ.C))
-                TOA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238654), KWJ.C))
-                SZA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223154), KWJ.C))
+                MNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222214), Nothing))
+                VOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222369), Nothing))
+                DNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238517), Nothing))
+                BMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222489), Nothing))
+                UMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222512), Nothing))
+                HVA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238568), Nothing))
+                TMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238621), Nothing))
+                ELA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222239), Nothing))
+                HLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222402), Nothing))
+                RMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222611), Nothing))
+                MMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222431), Nothing))
+                EOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222669), Nothing))
+                JOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222704), Nothing))
+                FOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222743), Nothing))
+                POA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222784), Nothing))
+                WLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222809), Nothing))
+                INA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222836), Nothing))
+                GMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222859), Nothing))
+                TLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222886), Nothing))
+                VLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222923), Nothing))
+                LNA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222282), Nothing))
+                WMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222964), Nothing))
+                ONA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222987), Nothing))
+                BLA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222315), Nothing))
+                LOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223071), Nothing))
+                OOA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223096), Nothing))
+                TOA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238654), Nothing))
+                SZA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223154), Nothing))
                 ' Only a false result is replaced by the XV.W flag, so a stored true always
                 ' survives.
                 If Not SZA Then
                     SZA = Global.A.XV.W(132316) <> 0
                 End If
                 Dim fontConverter As FontConverter = ONN.A()
-                Dim storedFont As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223031), KWJ.C))
+                Dim storedFont As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223031), Nothing))
                 ' The font string is converted only when LQW.A passes, so CZA keeps its
                 ' previous font otherwise.
                 If Global.A.LQW.A(storedFont, Nothing, Global.A.XV.W(132320) <> 0) Then
                     CZA = HZJ.C(JIN.A(fontConverter, Global.A.JL.A(storedFont)))
                 End If
-                CLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223006), KWJ.C))
-                VMA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222344), KWJ.C))
-                NNA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238675), KWJ.C))
-                Dim loadCopyPath As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(99718), KWJ.C))
+                CLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223006), Nothing))
+                VMA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222344), Nothing))
+                NNA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238675), Nothing))
+                Dim loadCopyPath As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(99718), Nothing))
                 If Global.A.LQW.A(loadCopyPath, Nothing, Global.A.XV.W(132324) <> 0) Then
                     YLA = Global.A.SA.C(FIN.A(loadCopyPath))
                 End If
-                BNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223179), KWJ.C))
-                RNA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223196), KWJ.C))
-                TNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223225), KWJ.C))
-                XNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223248), KWJ.C))
-                ENA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223269), KWJ.C))
-                QIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223288), KWJ.C))
-                MIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223309), KWJ.C))
-                ZIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223334), KWJ.C))
-                IIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223378), KWJ.C))
-                FIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223361), KWJ.C))
-                DIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223403), KWJ.C))
+                BNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223179), Nothing))
+                RNA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223196), Nothing))
+                TNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223225), Nothing))
+                XNA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223248), Nothing))
+                ENA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223269), Nothing))
+                QIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223288), Nothing))
+                MIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223309), Nothing))
+                ZIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223334), Nothing))
+                IIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223378), Nothing))
+                FIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223361), Nothing))
+                DIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223403), Nothing))
                 ' These reads pass an explicit fallback as the last argument where the others
-                ' pass KWJ.C. A missing value therefore yields that constant.
+                ' pass Nothing. A missing value therefore yields that constant.
                 RIA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238694), Global.A.XV.W(132328)))
                 UIA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238709), Global.A.XV.W(132332)))
                 GIA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238724), Global.A.XV.W(132336)))
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class AM
                 MFA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238953), Global.A.PV.A(18246)))
                 VFA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53431), Global.A.XV.W(132372) <> 0))
                 ZFA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53450), Global.A.XV.W(132376) <> 0))
-                OFA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53422), KWJ.C))
+                OFA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53422), Nothing))
                 LFA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53469), Global.A.XV.W(132380)))
                 NFA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(53505), ""))
                 ' This fallback is the same one the settings-file branch uses when IFA comes
@@ -308,11 +308,11 @@ Partial Public NotInheritable Class AM
                 ' JMA comes from the entry loop above and takes precedence over the stored
                 ' option.
                 If Not JMA Then
-                    KMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222650), KWJ.C))
+                    KMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222650), Nothing))
                 End If
 
                 'Retrieve last window location used from Registry
-                Dim savedScreenIndex As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239025), KWJ.C))
+                Dim savedScreenIndex As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239025), Nothing))
                 Dim targetScreen As Screen = XIN.A()(Global.A.XV.W(132388))
                 ' When the saved index is far enough below the screen count, a fixed screen is
                 ' used instead of the saved one.
@@ -333,8 +333,8 @@ Partial Public NotInheritable Class AM
                         End If
                     End Try
                 End If
-                Dim savedX As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239044), KWJ.C))
-                Dim savedY As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239059), KWJ.C))
+                Dim savedX As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239044), Nothing))
+                Dim savedY As Integer = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(239059), Nothing))
                 ' Either coordinate equal to its XV.W value counts as having no saved
                 ' position. Both sides are always evaluated because Or does not short-circuit.
                 If savedX = Global.A.XV.W(132408) Or savedY = Global.A.XV.W(132412) Then
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class AM
                 Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(239242), String.Empty, Global.A.PV.A(239436)), Application.ProductName, CType(Global.A.XV.W(132440), MessageBoxButtons), CType(Global.A.XV.W(132444), MessageBoxIcon))
             Catch ex As Exception
                 Utilities.LogError(Global.A.PV.A(239529), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239656), Global.A.PO.A(ex)), CType(Global.A.XV.W(132448), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239656), Global.A.PO.A(ex)), CType(Global.A.XV.W(132448), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             End Try
 
@@ -491,15 +491,15 @@ Partial Public NotInheritable Class AM
 
             Catch ex As System.NullReferenceException
                 Utilities.LogError(Global.A.PV.A(239777), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239951), Global.A.PO.A(ex)), CType(Global.A.XV.W(132500), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239951), Global.A.PO.A(ex)), CType(Global.A.XV.W(132500), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             Catch ex As System.IO.FileNotFoundException
                 Utilities.LogError(Global.A.PV.A(240255), ex)
-                Global.A.HO.A(Global.A.PV.A(240401), CType(Global.A.XV.W(132504), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(240401), CType(Global.A.XV.W(132504), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             Catch ex As Exception
                 Utilities.LogError(Global.A.PV.A(240627), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(240767), Global.A.PO.A(ex)), CType(Global.A.XV.W(132508), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(240767), Global.A.PO.A(ex)), CType(Global.A.XV.W(132508), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             End Try
 
@@ -563,18 +563,18 @@ Partial Public NotInheritable Class AM
             ' Any of these three versions ends the load with a message. Exit Try skips the
             ' remaining reads, the ZOW.A call and the status text at the end of this block.
             If Global.A.DY.A(labelFileVersion, Global.A.PV.A(240946), Global.A.XV.W(132588) <> 0) = Global.A.XV.W(132592) Or Global.A.DY.A(labelFileVersion, Global.A.PV.A(240967), Global.A.XV.W(132596) <> 0) = Global.A.XV.W(132600) Or Global.A.DY.A(labelFileVersion, Global.A.PV.A(240986), Global.A.XV.W(132604) <> 0) = Global.A.XV.W(132608) Then
-                Global.A.HO.A(Global.A.PV.A(241007), CType(Global.A.XV.W(132612), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(241007), CType(Global.A.XV.W(132612), MsgBoxStyle), Nothing)
                 Exit Try
             End If
             ' This version only triggers a message. The load then carries on with the shorter
             ' layout.
             If Global.A.DY.A(labelFileVersion, Global.A.PV.A(241197), Global.A.XV.W(132616) <> 0) = 0 Then
-                Global.A.HO.A(Global.A.PV.A(241218), CType(Global.A.XV.W(132620), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(241218), CType(Global.A.XV.W(132620), MsgBoxStyle), Nothing)
             End If
             ' A version that matches none of the three known values is rejected the same way,
             ' with nothing after the version line consumed.
             If Global.A.DY.A(labelFileVersion, Global.A.PV.A(240986), Global.A.XV.W(132624) <> 0) <> 0 AndAlso Global.A.DY.A(labelFileVersion, Global.A.PV.A(241197), Global.A.XV.W(132628) <> 0) <> 0 AndAlso Global.A.DY.A(labelFileVersion, Global.A.PV.A(241526), Global.A.XV.W(132632) <> 0) <> 0 Then
-                Global.A.HO.A(Global.A.PV.A(241547), CType(Global.A.XV.W(132636), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(241547), CType(Global.A.XV.W(132636), MsgBoxStyle), Nothing)
                 Helpers.LogInfo(Global.A.PV.A(241687))
                 Exit Try
             End If
@@ -674,20 +674,20 @@ Partial Public NotInheritable Class AM
             Utilities.LogError(Global.A.PV.A(241811), ex)
             If If(VLA, 1, 0) = Global.A.XV.W(132652) Then
                 If DWJ.C(ex) IsNot Nothing Then
-                    Global.A.HO.A(NIN.A(), CType(Global.A.XV.W(132656), MsgBoxStyle), KWJ.C)
+                    Global.A.HO.A(NIN.A(), CType(Global.A.XV.W(132656), MsgBoxStyle), Nothing)
                     Global.A.TSA.A(HXZ.A(Me), VIN.A())
                     Global.A.OV.E()
                 Else
-                    Global.A.HO.A(LIN.A(), CType(Global.A.XV.W(132660), MsgBoxStyle), KWJ.C)
+                    Global.A.HO.A(LIN.A(), CType(Global.A.XV.W(132660), MsgBoxStyle), Nothing)
                     Global.A.TSA.A(HXZ.A(Me), VIN.A())
                     Global.A.OV.E()
                 End If
             ElseIf DWJ.C(ex) IsNot Nothing Then
-                Global.A.HO.A(OIN.A(), CType(Global.A.XV.W(132664), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(OIN.A(), CType(Global.A.XV.W(132664), MsgBoxStyle), Nothing)
                 Global.A.TSA.A(HXZ.A(Me), VIN.A())
                 Global.A.OV.E()
             Else
-                Global.A.HO.A(ZIN.A(), CType(Global.A.XV.W(132668), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(ZIN.A(), CType(Global.A.XV.W(132668), MsgBoxStyle), Nothing)
                 Global.A.TSA.A(HXZ.A(Me), VIN.A())
                 Global.A.OV.E()
             End If
@@ -759,17 +759,17 @@ Partial Public NotInheritable Class AM
                             ' reaches XRA.A below.
                             managementObject = Global.A.VL.A(AIN.A(WIN.A(SIN.A(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))), Global.A.PV.A(242008))))
                         Catch ex As Exception
-                            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(242037), Global.A.UAA.A(ex)), CType(Global.A.XV.W(132788), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(242037), Global.A.UAA.A(ex)), CType(Global.A.XV.W(132788), MsgBoxStyle), Nothing)
                         End Try
                         If Global.A.BZA.A(Global.A.VL.A(Global.A.XRA.A(managementObject, Nothing, Global.A.PV.A(242142), BSJ.C(Global.A.XV.W(132792)), Nothing, Nothing, XSJ.C)), Global.A.XV.W(132796) <> 0, Global.A.XV.W(132800) <> 0) Then
-                            Global.A.HO.A(Global.A.PV.A(242157), CType(Global.A.XV.W(132804), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.PV.A(242157), CType(Global.A.XV.W(132804), MsgBoxStyle), Nothing)
                             IJV.A(VOO.A(Me), Global.A.XV.W(132808) <> 0)
                         Else
                             ' The CryptoLicense built at the top of this method has already
                             ' been created, so this new LMA does not affect it.
                             LMA = Global.A.OV.J(Global.A.JL.A(Global.A.XRA.A(managementObject, Nothing, Global.A.PV.A(242409), BSJ.C(Global.A.XV.W(132812)), Nothing, Nothing, XSJ.C)), Global.A.PV.A(42738))
                             If Global.A.BZA.A(LMA, Nothing, Global.A.XV.W(132816) <> 0) Then
-                                Global.A.HO.A(Global.A.PV.A(242426), CType(Global.A.XV.W(132820), MsgBoxStyle), KWJ.C)
+                                Global.A.HO.A(Global.A.PV.A(242426), CType(Global.A.XV.W(132820), MsgBoxStyle), Nothing)
                                 IJV.A(VOO.A(Me), Global.A.XV.W(132824) <> 0)
                             ElseIf SIA Then
                                 IJV.A(VOO.A(Me), Global.A.XV.W(132828) <> 0)
@@ -780,11 +780,11 @@ Partial Public NotInheritable Class AM
                                 End If
                                 ' This is read from the registry with settingsKeyName and only
                                 ' on this path, so BIA keeps its earlier value otherwise.
-                                BIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(242682), KWJ.C))
+                                BIA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(242682), Nothing))
                             End If
                         End If
                     Else
-                        Global.A.HO.A(Global.A.PV.A(242719), CType(Global.A.XV.W(132840), MsgBoxStyle), KWJ.C)
+                        Global.A.HO.A(Global.A.PV.A(242719), CType(Global.A.XV.W(132840), MsgBoxStyle), Nothing)
                         IJV.A(VOO.A(Me), Global.A.XV.W(132844) <> 0)
                     End If
                 Else
@@ -820,15 +820,15 @@ Partial Public NotInheritable Class AM
             ' The two pairs of exception tests share a message each. Any other exception shows
             ' its own text via PO.A.
             If USJ.C(ex) IsNot Nothing Then
-                Global.A.HO.A(Global.A.PV.A(243144), CType(Global.A.XV.W(132880), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(243144), CType(Global.A.XV.W(132880), MsgBoxStyle), Nothing)
             ElseIf MQJ.C(ex) IsNot Nothing Then
-                Global.A.HO.A(Global.A.PV.A(243144), CType(Global.A.XV.W(132884), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(243144), CType(Global.A.XV.W(132884), MsgBoxStyle), Nothing)
             ElseIf QOJ.C(ex) IsNot Nothing Then
-                Global.A.HO.A(Global.A.PV.A(243452), CType(Global.A.XV.W(132888), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(243452), CType(Global.A.XV.W(132888), MsgBoxStyle), Nothing)
             ElseIf DWJ.C(ex) IsNot Nothing Then
-                Global.A.HO.A(Global.A.PV.A(243452), CType(Global.A.XV.W(132892), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.PV.A(243452), CType(Global.A.XV.W(132892), MsgBoxStyle), Nothing)
             Else
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(243644), Global.A.PO.A(ex)), CType(Global.A.XV.W(132896), MsgBoxStyle), KWJ.C)
+                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(243644), Global.A.PO.A(ex)), CType(Global.A.XV.W(132896), MsgBoxStyle), Nothing)
             End If
         End Try
 
@@ -909,7 +909,7 @@ Partial Public NotInheritable Class AM
         End If
         ' This value is read from the registry even when the options came from the settings
         ' file.
-        If Global.A.UO.A(Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(243864), KWJ.C))) Then
+        If Global.A.UO.A(Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(243864), Nothing))) Then
             Global.A.SWA.A(Me, Global.A.XV.W(132992) <> 0)
             JJV.S(Me, CType(Global.A.XV.W(132996), FormWindowState))
         End If
@@ -1039,11 +1039,11 @@ Partial Public NotInheritable Class AM
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(244058), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244165), Global.A.PO.A(ex)), CType(Global.A.XV.W(133252), MsgBoxStyle), KWJ.C)
+                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244165), Global.A.PO.A(ex)), CType(Global.A.XV.W(133252), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
-                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133256), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133256), MsgBoxStyle), Nothing)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133260) <> 0)
                         End If
                     Case 1
@@ -1053,11 +1053,11 @@ Partial Public NotInheritable Class AM
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(78955), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133264), MsgBoxStyle), KWJ.C)
+                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133264), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
-                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133268), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133268), MsgBoxStyle), Nothing)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133272) <> 0)
                         End If
                     Case 2
@@ -1067,11 +1067,11 @@ Partial Public NotInheritable Class AM
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(78955), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133276), MsgBoxStyle), KWJ.C)
+                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133276), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
-                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133280), MsgBoxStyle), KWJ.C)
+                            Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133280), MsgBoxStyle), Nothing)
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133284) <> 0)
                         End If
                 End Select
@@ -1082,11 +1082,11 @@ Partial Public NotInheritable Class AM
                         Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                     Catch ex As Exception
                         Utilities.LogError(Global.A.PV.A(78955), ex)
-                        Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133288), MsgBoxStyle), KWJ.C)
+                        Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133288), MsgBoxStyle), Nothing)
                     End Try
                 Else
                     Helpers.LogInfo(Global.A.PV.A(79062))
-                    Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133292), MsgBoxStyle), KWJ.C)
+                    Global.A.HO.A(Global.A.PV.A(76712), CType(Global.A.XV.W(133292), MsgBoxStyle), Nothing)
                     Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133296) <> 0)
                 End If
             End If
@@ -1155,7 +1155,7 @@ Partial Public NotInheritable Class AM
             End If
         Catch ex As Exception
             Utilities.LogError(Global.A.PV.A(244524), ex)
-            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244611), Global.A.PO.A(ex)), CType(Global.A.XV.W(133368), MsgBoxStyle), KWJ.C)
+            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244611), Global.A.PO.A(ex)), CType(Global.A.XV.W(133368), MsgBoxStyle), Nothing)
         End Try
 
         ' These four calls run last, after all options and flags are in place.

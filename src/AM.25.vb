@@ -16,7 +16,7 @@ Partial Public NotInheritable Class AM
         ' local and never read, so the user's choice cannot change the flow: the method always
         ' returns here, before any settings are built or any file is opened.
         If Not Me.QOA Then
-            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(209784), CType(Global.A.XV.W(134216), MsgBoxStyle), KWJ.C)
+            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(209784), CType(Global.A.XV.W(134216), MsgBoxStyle), Nothing)
             Exit Sub
         End If
         ' Exactly zero from RON.A ends the action with the second message. Any other value goes
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class AM
         ' fails.
         If RON.A(UON.A()) = 0 Then
             ' As with the first guard, the result is ignored and the method returns.
-            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(209877), CType(Global.A.XV.W(134220), MsgBoxStyle), KWJ.C)
+            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(209877), CType(Global.A.XV.W(134220), MsgBoxStyle), Nothing)
             Exit Sub
         End If
         Dim settings As PrinterSettings = BON.A()
@@ -1366,7 +1366,7 @@ Partial Public NotInheritable Class AM
                 Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read, and the flow continues to the read-back.
-                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), KWJ.C)
+                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), Nothing)
             End Try
 
             ' DAO.A(Me) gets the path that was just written, before the file is read back.
@@ -1431,12 +1431,12 @@ Partial Public NotInheritable Class AM
                 Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read here either, and the method ends after this Catch.
-                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), KWJ.C)
+                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), Nothing)
             End Try
         Else
             ' This is reached only when KON.A rejects settings. No file is opened, and the result
             ' of HO.A is not used.
-            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(210175), CType(Global.A.XV.W(137336), MsgBoxStyle), KWJ.C)
+            Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(210175), CType(Global.A.XV.W(137336), MsgBoxStyle), Nothing)
         End If
     End Sub
 

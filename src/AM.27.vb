@@ -35,7 +35,7 @@ Partial Public NotInheritable Class AM
                 WQW.A(Global.A.XVA.A(Me).Connection)
             Catch ex As Exception
                 Utilities.LogError(PV.A(246639), ex)
-                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(246734), PO.A(ex)), CType(XV.W(137400), MsgBoxStyle), KWJ.C)
+                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(246734), PO.A(ex)), CType(XV.W(137400), MsgBoxStyle), Nothing)
             End Try
         End If
 
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class AM
             XNN.A(Me).Persist()
         Catch ex As Exception
             Utilities.LogError(PV.A(247111), ex)
-            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), KWJ.C)
+            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), Nothing)
         End Try
 
         ' Every step below runs inside one Try. Its Finally still runs when the code returns early
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class AM
                     Else
                         ' This message box is used when JFN.A() is False. Its first answer stops
                         ' the close. Its second calls MCQ before saving.
-                        Dim answer As MsgBoxResult = HO.A(LFN.A(), CType(XV.W(137436), MsgBoxStyle), KWJ.C)
+                        Dim answer As MsgBoxResult = HO.A(LFN.A(), CType(XV.W(137436), MsgBoxStyle), Nothing)
                         If answer = XV.W(137440) Then
                             MNW.A(e, XV.W(137448) <> 0)
                             Return
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class AM
                     XNN.A(Me).Persist()
                 Catch ex As Exception
                     Utilities.LogError(PV.A(247336), ex)
-                    Dim result As MsgBoxResult = HO.A(PV.A(247383), CType(XV.W(137496), MsgBoxStyle), KWJ.C)
+                    Dim result As MsgBoxResult = HO.A(PV.A(247383), CType(XV.W(137496), MsgBoxStyle), Nothing)
                 End Try
 
                 If NSM.A(XJV.A(osVersion)) >= XV.W(137500) Then
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class AM
                             Try
                                 QCQ.A(JL.A(YL.A(UOA, PV.A(26586))), TK.A(Me.XIA, PV.A(247494)), XV.W(137560) <> 0)
                             Catch ex As Exception
-                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137564), MsgBoxStyle), KWJ.C)
+                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137564), MsgBoxStyle), Nothing)
                             End Try
                         Case XV.W(137556)
                             Try
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class AM
                                 Dim stamp As String = OX.A(dayText, separator, GZW.A(currentDate, PV.A(247721)))
                                 BFN.A(JL.A(YL.A(UOA, PV.A(26586))), KO.A(Me.XIA, PV.A(247734), stamp, PV.A(88392)))
                             Catch ex As Exception
-                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137568), MsgBoxStyle), KWJ.C)
+                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137568), MsgBoxStyle), Nothing)
                             End Try
                     End Select
                 End If
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class AM
                             QCQ.A(JL.A(YL.A(UOA, PV.A(11056))), TK.A(Me.MFA, PV.A(247879)), XV.W(137580) <> 0)
                         End If
                     Catch ex As Exception
-                        Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247940), PO.A(ex)), CType(XV.W(137584), MsgBoxStyle), KWJ.C)
+                        Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247940), PO.A(ex)), CType(XV.W(137584), MsgBoxStyle), Nothing)
                     End Try
                 End If
 
@@ -307,10 +307,10 @@ Partial Public NotInheritable Class AM
 
             Catch ex As System.Security.SecurityException
                 Utilities.LogError(PV.A(248108), ex)
-                Dim result As MsgBoxResult = HO.A(DFN.A(), CType(XV.W(137588), MsgBoxStyle), KWJ.C)
+                Dim result As MsgBoxResult = HO.A(DFN.A(), CType(XV.W(137588), MsgBoxStyle), Nothing)
             Catch ex As Exception
                 Utilities.LogError(PV.A(248108), ex)
-                Dim result As MsgBoxResult = HO.A(TK.A(KFN.A(), PO.A(ex)), CType(XV.W(137592), MsgBoxStyle), KWJ.C)
+                Dim result As MsgBoxResult = HO.A(TK.A(KFN.A(), PO.A(ex)), CType(XV.W(137592), MsgBoxStyle), Nothing)
             Finally
                 ' This Finally runs on success, on a caught error and on the early return. So SNW
                 ' and the ZFN.A(e) check run on every exit.
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class AM
                         Me.BMA = XV.W(137624) <> 0
                     End If
                 Else
-                    Dim answer As MsgBoxResult = HO.A(LFN.A(), CType(XV.W(137628), MsgBoxStyle), KWJ.C)
+                    Dim answer As MsgBoxResult = HO.A(LFN.A(), CType(XV.W(137628), MsgBoxStyle), Nothing)
                     If answer = XV.W(137632) Then
                         MNW.A(e, XV.W(137640) <> 0)
                         Return
@@ -477,7 +477,7 @@ Partial Public NotInheritable Class AM
 
         Catch ex As Exception
             Utilities.LogError(PV.A(248213), ex)
-            Dim result As MsgBoxResult = HO.A(TK.A(OFN.A(), PO.A(ex)), CType(XV.W(137668), MsgBoxStyle), KWJ.C)
+            Dim result As MsgBoxResult = HO.A(TK.A(OFN.A(), PO.A(ex)), CType(XV.W(137668), MsgBoxStyle), Nothing)
         Finally
             If NSM.A(XJV.A(osVersion)) >= XV.W(137672) Then
                 Dim restoredOnExit As Boolean = SNW(RMQ.S(Me))

@@ -379,7 +379,7 @@ Partial Class AM
             Utilities.LogError(PV.A(212898), failure)
             ' The message text joins a fixed piece with the text PO.A produces for the caught
             ' exception.
-            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(212985), PO.A(failure)), XV.W(138064), KWJ.C)
+            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(212985), PO.A(failure)), XV.W(138064), Nothing)
 
             TZ.A()
         End Try

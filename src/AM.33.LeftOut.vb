@@ -17,7 +17,7 @@ Partial Public NotInheritable Class AM
             ' Detection depends on the exception text containing this resource string, so editing
             ' the resource changes which errors get the capacity warning.
             If ioe.Message.Contains(My.Resources.VGFlavorOverCapacity) Then
-                MsgBox(DAW.VGIsOverCapacity, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, KWJ.C)
+                MsgBox(DAW.VGIsOverCapacity, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Nothing)
             End If
         Finally
             ' MDQ.S runs whether the dialog returned, was cancelled or threw. Only
@@ -63,12 +63,12 @@ Partial Public NotInheritable Class AM
         'Check that the print flavorvation was set
         If Not flavorvationPrintReady Then
             ' The field defaults to False, so printing is refused until something sets it True.
-            MsgBox(My.Resources.NoPrintFlavorvation, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, KWJ.C)
+            MsgBox(My.Resources.NoPrintFlavorvation, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, Nothing)
             Exit Sub
         End If
         'Check for a valid printer
         If PrinterSettings.InstalledPrinters.Count = 0 Then
-            MsgBox(My.Resources.NoPrinters, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, KWJ.C)
+            MsgBox(My.Resources.NoPrinters, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, Nothing)
             Exit Sub
         End If
         'Grab the printer chosen in the printer setup
@@ -103,14 +103,14 @@ Partial Public NotInheritable Class AM
                 ' OV.QA receives the exception only when detailed errors are off. With details on,
                 ' only the raw message is shown.
                 If showErrorDetails Then
-                    MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, KWJ.C)
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, Nothing)
                 Else
                     OV.QA(My.Resources.ErrorPrint, ex)
-                    MsgBox(My.Resources.ErrorPrintDetailed, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, KWJ.C)
+                    MsgBox(My.Resources.ErrorPrintDetailed, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, Nothing)
                 End If
             End Try
         Else
-            MsgBox(My.Resources.ErrorPrinterInit, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, KWJ.C)
+            MsgBox(My.Resources.ErrorPrinterInit, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, Nothing)
         End If
     End Sub
 

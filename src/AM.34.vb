@@ -304,7 +304,7 @@ Partial Public NotInheritable Class AM
             ' Any exception from reading, formatting or writing ends up here. The report built
             ' so far is discarded.
             Utilities.LogError(Global.A.PV.A(257132), ex)
-            Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(212985), Global.A.PO.A(ex)), CType(Global.A.XV.W(145484), MsgBoxStyle), KWJ.C)
+            Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(212985), Global.A.PO.A(ex)), CType(Global.A.XV.W(145484), MsgBoxStyle), Nothing)
         End Try
     End Sub
 
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class AM
         ' the first one already decides the result. This early exit happens before the lock is
         ' taken.
         If Global.A.DY.A(targetFolder, String.Empty, Global.A.XV.W(145504) <> 0) = Global.A.XV.W(145508) Or Global.A.DY.A(sourceFolder, String.Empty, Global.A.XV.W(145512) <> 0) = Global.A.XV.W(145516) Then
-            Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(257223), CType(Global.A.XV.W(145520), MsgBoxStyle), KWJ.C)
+            Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(257223), CType(Global.A.XV.W(145520), MsgBoxStyle), Nothing)
             Exit Sub
         End If
 
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class AM
                 ' Exit Sub still releases the lock, because SyncLock releases it on every way
                 ' out of its block.
                 Utilities.LogError(Global.A.PV.A(257361), ex)
-                Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(257450), Global.A.PO.A(ex)), CType(Global.A.XV.W(145576), MsgBoxStyle), KWJ.C)
+                Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(257450), Global.A.PO.A(ex)), CType(Global.A.XV.W(145576), MsgBoxStyle), Nothing)
                 Exit Sub
             End Try
         End SyncLock
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class AM
         messageParts(Global.A.XV.W(145592)) = Global.A.PV.A(257629)
         messageParts(Global.A.XV.W(145596)) = Global.A.CRA.A(foldersCopied)
         messageParts(Global.A.XV.W(145600)) = Global.A.PV.A(257644)
-        Dim myResult2 As MsgBoxResult = Global.A.HO.A(Global.A.JD.A(messageParts), CType(Global.A.XV.W(145604), MsgBoxStyle), KWJ.C)
+        Dim myResult2 As MsgBoxResult = Global.A.HO.A(Global.A.JD.A(messageParts), CType(Global.A.XV.W(145604), MsgBoxStyle), Nothing)
     End Sub
 
 End Class

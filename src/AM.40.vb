@@ -75,7 +75,7 @@ Partial Public NotInheritable Class AM
         ' When the shared FLA flag is set, a message is shown and the method returns before any
         ' licence status is read, so no recipe window opens.
         If FLA = True Then
-            Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(266126), Global.A.XV.W(152164), KWJ.C)
+            Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(266126), Global.A.XV.W(152164), Nothing)
             Exit Sub
         End If
 
@@ -108,13 +108,13 @@ Partial Public NotInheritable Class AM
                         Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265020), String.Empty, Global.A.PV.A(265133)), Application.ProductName, Global.A.XV.W(152196), Global.A.XV.W(152200))
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152204) Then
-                        Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91095), Global.A.XV.W(152208), KWJ.C)
+                        Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91095), Global.A.XV.W(152208), Nothing)
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152212) Or Global.A.JX.A(lgc) = Global.A.XV.W(152216) Or Global.A.JX.A(lgc) = Global.A.XV.W(152220) Then
                         Dim ee As DialogResult = Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(265351), String.Empty, Global.A.PV.A(265575)), Application.ProductName, Global.A.XV.W(152224), Global.A.XV.W(152228))
 
                     ElseIf Global.A.JX.A(lgc) = Global.A.XV.W(152232) Then
-                        Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91317), Global.A.XV.W(152236), KWJ.C)
+                        Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.PV.A(91317), Global.A.XV.W(152236), Nothing)
 
                     ElseIf Global.A.JX.A(lgc) = LicenseStatus.Valid Then
 
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class AM
 
         Catch ex As Exception
             Utilities.LogError(Global.A.PV.A(266320), ex)
-            Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(265822), Global.A.PO.A(ex)), Global.A.XV.W(152248), KWJ.C)
+            Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(265822), Global.A.PO.A(ex)), Global.A.XV.W(152248), Nothing)
         End Try
 
     End Sub

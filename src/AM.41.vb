@@ -16,7 +16,7 @@ Partial Public NotInheritable Class AM
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
-                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), KWJ.C))
+                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing))
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152640) <> 0) = 0) Then
                         ' MDQ.S runs on UCO.A(Me) whichever way the comparison goes, before the
                         ' window opens or the sub exits.
@@ -31,9 +31,9 @@ Partial Public NotInheritable Class AM
                                 ' InvalidOperationException is caught and shows its own message,
                                 ' and other exception types pass on to the caller.
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                    answer = HO.A(ALN.A(), XV.W(152644), KWJ.C)
+                                    answer = HO.A(ALN.A(), XV.W(152644), Nothing)
                                 Else
-                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                                 End If
                             End Try
                         Else
@@ -44,15 +44,15 @@ Partial Public NotInheritable Class AM
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                    answer = HO.A(ALN.A(), XV.W(152648), KWJ.C)
+                                    answer = HO.A(ALN.A(), XV.W(152648), Nothing)
                                 Else
-                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                                 End If
                             End Try
                         End If
                     Else
                         Dim answer As MsgBoxResult
-                        answer = HO.A(PV.A(211354), XV.W(152652), KWJ.C)
+                        answer = HO.A(PV.A(211354), XV.W(152652), Nothing)
                         Call MDQ.S(UCO.A(Me))
                         Exit Sub
                     End If
@@ -63,9 +63,9 @@ Partial Public NotInheritable Class AM
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                answer = HO.A(ALN.A(), XV.W(152656), KWJ.C)
+                                answer = HO.A(ALN.A(), XV.W(152656), Nothing)
                             Else
-                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                             End If
                         End Try
                     Else
@@ -74,9 +74,9 @@ Partial Public NotInheritable Class AM
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                answer = HO.A(ALN.A(), XV.W(152660), KWJ.C)
+                                answer = HO.A(ALN.A(), XV.W(152660), Nothing)
                             Else
-                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                             End If
                         End Try
                     End If
@@ -85,12 +85,12 @@ Partial Public NotInheritable Class AM
             ' notice. Keep the branches below in step with the Valid branches above.
             Case XV.W(152604)
                 Dim noticeResult As MsgBoxResult
-                noticeResult = HO.A(PV.A(211137), XV.W(152608), KWJ.C)
+                noticeResult = HO.A(PV.A(211137), XV.W(152608), Nothing)
                 WLN.A(XV.W(152612) <> 0)
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
-                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), KWJ.C))
+                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing))
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152616) <> 0) = 0) Then
                         Call MDQ.S(UCO.A(Me))
                         If LLA.A(V.L.[IS]) Then
@@ -99,9 +99,9 @@ Partial Public NotInheritable Class AM
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                    answer = HO.A(ALN.A(), XV.W(152620), KWJ.C)
+                                    answer = HO.A(ALN.A(), XV.W(152620), Nothing)
                                 Else
-                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                                 End If
                             End Try
                         Else
@@ -110,15 +110,15 @@ Partial Public NotInheritable Class AM
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                    answer = HO.A(ALN.A(), XV.W(152624), KWJ.C)
+                                    answer = HO.A(ALN.A(), XV.W(152624), Nothing)
                                 Else
-                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                    answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                                 End If
                             End Try
                         End If
                     Else
                         Dim answer As MsgBoxResult
-                        answer = HO.A(PV.A(211354), XV.W(152628), KWJ.C)
+                        answer = HO.A(PV.A(211354), XV.W(152628), Nothing)
                         Call MDQ.S(UCO.A(Me))
                         Exit Sub
                     End If
@@ -129,9 +129,9 @@ Partial Public NotInheritable Class AM
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                answer = HO.A(ALN.A(), XV.W(152632), KWJ.C)
+                                answer = HO.A(ALN.A(), XV.W(152632), Nothing)
                             Else
-                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                             End If
                         End Try
                     Else
@@ -140,16 +140,16 @@ Partial Public NotInheritable Class AM
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                                answer = HO.A(ALN.A(), XV.W(152636), KWJ.C)
+                                answer = HO.A(ALN.A(), XV.W(152636), Nothing)
                             Else
-                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                                answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                             End If
                         End Try
                     End If
                 End If
             Case Else
                 Dim answer As MsgBoxResult
-                answer = HO.A(PV.A(11893), XV.W(152664), KWJ.C)
+                answer = HO.A(PV.A(11893), XV.W(152664), Nothing)
         End Select
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public NotInheritable Class AM
             Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152668) <> 0
             Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
-            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152672), KWJ.C)
+            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152672), Nothing)
         End Try
     End Sub
 
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class AM
             Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152704) <> 0
             Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
-            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152708), KWJ.C)
+            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152708), Nothing)
         End Try
     End Sub
 
@@ -535,9 +535,9 @@ Partial Public NotInheritable Class AM
                         Dim answer As MsgBoxResult
 
                         If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                            answer = HO.A(ALN.A(), XV.W(152808), KWJ.C)
+                            answer = HO.A(ALN.A(), XV.W(152808), Nothing)
                         Else
-                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                         End If
                     Finally
                         ' The Finally makes MDQ.S run on V.L.NS whether or not the open succeeds.
@@ -551,9 +551,9 @@ Partial Public NotInheritable Class AM
                         Dim answer As MsgBoxResult
 
                         If EO.A(PO.A(ioExc), PV.A(211331)) Then
-                            answer = HO.A(ALN.A(), XV.W(152812), KWJ.C)
+                            answer = HO.A(ALN.A(), XV.W(152812), Nothing)
                         Else
-                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, KWJ.C)
+                            answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                         End If
                     Finally
                         MDQ.S(V.L.NS)
@@ -563,10 +563,10 @@ Partial Public NotInheritable Class AM
             Case XV.W(152800)
                 Dim answer As MsgBoxResult
 
-                answer = HO.A(PV.A(11780), XV.W(152804), KWJ.C)
+                answer = HO.A(PV.A(11780), XV.W(152804), Nothing)
             Case Else
                 Dim answer2 As MsgBoxResult
-                answer2 = HO.A(PV.A(11893), XV.W(152816), KWJ.C)
+                answer2 = HO.A(PV.A(11893), XV.W(152816), Nothing)
         End Select
     End Sub
 End Class

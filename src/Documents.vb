@@ -21,10 +21,10 @@ Partial Public NotInheritable Class D
         ' returns, control continues into the checks below.
         If status <> LogicNP.CryptoLicensing.LicenseStatus.Valid Then
             If CInt(status) = XV.W(13520) Then
-                MsgBox(PV.A(11780), CType(XV.W(13524), MsgBoxStyle), KWJ.C)
+                MsgBox(PV.A(11780), CType(XV.W(13524), MsgBoxStyle), Nothing)
                 CD.W(Me)
             Else
-                MsgBox(PV.A(11893), CType(XV.W(13528), MsgBoxStyle), KWJ.C)
+                MsgBox(PV.A(11893), CType(XV.W(13528), MsgBoxStyle), Nothing)
                 CD.W(Me)
             End If
         End If
@@ -32,13 +32,13 @@ Partial Public NotInheritable Class D
         ' When Global.A.V.L.OQ.QOA is False, nothing is recalculated or saved and only the
         ' message is shown.
         If Not Global.A.V.L.OQ.QOA Then
-            MsgBox(PV.A(18499), CType(XV.W(13532), MsgBoxStyle), KWJ.C)
+            MsgBox(PV.A(18499), CType(XV.W(13532), MsgBoxStyle), Nothing)
             Exit Sub
         End If
 
         ' A True result from UO.A here also ends the method before the list is touched.
         If UO.A(HBA.A(XOA.A(EZA.A(ASA.A(Global.A.V.L.WS))), EBA.A(EZA.A(ASA.A(Global.A.V.L.WS)), XV.W(13536), XV.W(13540) <> 0))) Then
-            MsgBox(PV.A(26617), CType(XV.W(13544), MsgBoxStyle), KWJ.C)
+            MsgBox(PV.A(26617), CType(XV.W(13544), MsgBoxStyle), Nothing)
             Exit Sub
         End If
 
@@ -436,7 +436,7 @@ Partial Public NotInheritable Class D
                                 ' remaining counts down once per item, whichever branch ran.
                                 remaining = remaining - XV.W(15388)
                             Next
-                            MsgBox(OX.A(PV.A(18982), itemListText, PV.A(19023)), CType(XV.W(15392), MsgBoxStyle), KWJ.C)
+                            MsgBox(OX.A(PV.A(18982), itemListText, PV.A(19023)), CType(XV.W(15392), MsgBoxStyle), Nothing)
                         End If
                     End If
                     rowIndex = rowIndex + XV.W(15396)
@@ -452,11 +452,11 @@ Partial Public NotInheritable Class D
                     ' handler. DBConcurrencyException derives from Exception, so placed after
                     ' it this handler could never run.
                     Utilities.LogError(PV.A(19183), concurrencyError)
-                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(15404), MsgBoxStyle), KWJ.C)
+                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(15404), MsgBoxStyle), Nothing)
                     Exit Sub
                 Catch saveError As System.Exception
                     Utilities.LogError(PV.A(19667), saveError)
-                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(15408), MsgBoxStyle), KWJ.C)
+                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(15408), MsgBoxStyle), Nothing)
                     ' Both kinds of save failure end the method here.
                     Exit Sub
                 End Try
@@ -719,7 +719,7 @@ Partial Public NotInheritable Class D
                                         End If
                                         remainingCount = remainingCount - XV.W(16012)
                                     Next
-                                    MsgBox(OX.A(PV.A(18982), belowCostText, PV.A(19023)), CType(XV.W(16016), MsgBoxStyle), KWJ.C)
+                                    MsgBox(OX.A(PV.A(18982), belowCostText, PV.A(19023)), CType(XV.W(16016), MsgBoxStyle), Nothing)
                                     ' Returning here leaves both loops and skips the save that
                                     ' follows.
                                     Exit Sub
@@ -753,11 +753,11 @@ Partial Public NotInheritable Class D
                     ' The concurrency handler stays ahead of the general Exception handler for
                     ' the same reason as in the first save.
                     Utilities.LogError(PV.A(19183), concurrencyError)
-                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(16044), MsgBoxStyle), KWJ.C)
+                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(16044), MsgBoxStyle), Nothing)
                     Exit Sub
                 Catch saveError As System.Exception
                     Utilities.LogError(PV.A(19667), saveError)
-                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(16048), MsgBoxStyle), KWJ.C)
+                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(16048), MsgBoxStyle), Nothing)
                     Exit Sub
                 End Try
             End If
@@ -765,7 +765,7 @@ Partial Public NotInheritable Class D
             ' This catches anything thrown outside the two save blocks, passes it to OV.QA and
             ' shows one message. Nothing is saved on this path.
             Utilities.LogError(PV.A(20295), ex)
-            MsgBox(TK.A(PV.A(20368), PO.A(ex)), CType(XV.W(16052), MsgBoxStyle), KWJ.C)
+            MsgBox(TK.A(PV.A(20368), PO.A(ex)), CType(XV.W(16052), MsgBoxStyle), Nothing)
         End Try
     End Sub
 End Class

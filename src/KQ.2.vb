@@ -11,7 +11,7 @@ Partial Public NotInheritable Class KQ
                 For Each ctl As Control In DN.S(KBV.A(Me))
                     If SZW.A(ctl) Is WL.A(SZJ.C()) Then
                         If TCQ.A(EZA.A(QZJ.C(ctl)), XV.W(85900), XV.W(85904) <> 0) Then
-                            HO.A(PV.A(161611), CType(XV.W(85908), MsgBoxStyle), KWJ.C)
+                            HO.A(PV.A(161611), CType(XV.W(85908), MsgBoxStyle), Nothing)
                             Exit Sub
                         End If
                     End If
@@ -21,7 +21,7 @@ Partial Public NotInheritable Class KQ
                 For Each ctl As Control In DN.S(KBV.A(Me))
                     If SZW.A(ctl) Is WL.A(SZJ.C()) Then
                         If TCQ.A(EZA.A(QZJ.C(ctl)), XV.W(85920), XV.W(85924) <> 0) Then
-                            HO.A(PV.A(161611), CType(XV.W(85928), MsgBoxStyle), KWJ.C)
+                            HO.A(PV.A(161611), CType(XV.W(85928), MsgBoxStyle), Nothing)
                             Exit Sub
                         End If
                     End If

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class NV
                         VUF.A(key, valueName, value, CType(XV.W(182980), RegistryValueKind))
                     End Using
                 Catch ex As Exception
-                    Dim msgBoxResult As MsgBoxResult = HO.A(ex, CType(XV.W(182984), MsgBoxStyle), KWJ.C)
+                    Dim msgBoxResult As MsgBoxResult = HO.A(ex, CType(XV.W(182984), MsgBoxStyle), Nothing)
                 End Try
             End If
         End If
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class NV
                 VUF.A(key, valueName, value, CType(XV.W(182992), RegistryValueKind))
             End Using
         Catch ex2 As Exception
-            Dim msgBoxResult2 As MsgBoxResult = HO.A(TK.A(PV.A(306327), PO.A(ex2)), CType(XV.W(182996), MsgBoxStyle), KWJ.C)
+            Dim msgBoxResult2 As MsgBoxResult = HO.A(TK.A(PV.A(306327), PO.A(ex2)), CType(XV.W(182996), MsgBoxStyle), Nothing)
         End Try
     End Sub
 
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class NV
     Private Sub SV(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         ' When the address text matches this value, a message is shown and nothing is navigated.
         If EO.A(DUF.A(MZF.A(Me)), PV.A(308224)) Then
-            Dim msgBoxResult As MsgBoxResult = HO.A(PV.A(308237), CType(XV.W(183208), MsgBoxStyle), KWJ.C)
+            Dim msgBoxResult As MsgBoxResult = HO.A(PV.A(308237), CType(XV.W(183208), MsgBoxStyle), Nothing)
         Else
             JUF.A(ZZF.A(Me), DUF.A(MZF.A(Me)))
         End If

@@ -263,7 +263,7 @@ Partial Public NotInheritable Class NV
         YFF.A(MZF.A(Me), XV.W(180804) <> 0)
         SI.W(MZF.A(Me), New System.Drawing.Size(XV.W(180808), XV.W(180812)))
         WI.A(MZF.A(Me), XV.W(180816))
-        AMA.A(MZF.A(Me), KWJ.C)
+        AMA.A(MZF.A(Me), Nothing)
         JFF.A(MZF.A(Me), XV.W(180820) <> 0)
         ' The casts to C1.Win.C1Input enum types mark MZF as the ComponentOne C1Input control
         ' among these members. As with the other enum casts, an undefined number is not rejected

@@ -32,11 +32,6 @@ Friend NotInheritable Class MO
     End Sub
 End Class
 
-''' <summary>Nothing.</summary>
-Friend NotInheritable Class KWJ
-    Friend Shared ReadOnly C As Object = Nothing
-End Class
-
 ''' <summary>The empty string.</summary>
 Friend NotInheritable Class QSJ
     Friend Shared ReadOnly C As String = String.Empty

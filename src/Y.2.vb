@@ -131,15 +131,15 @@ Partial Public NotInheritable Class Y
                 preview.PrintPreview()
             Catch ex As Exception
                 Utilities.LogError(PV.A(20722), ex)
-                HO.A(TK.A(PV.A(20803), PO.A(ex)), CType(XV.W(7632), MsgBoxStyle), KWJ.C)
+                HO.A(TK.A(PV.A(20803), PO.A(ex)), CType(XV.W(7632), MsgBoxStyle), Nothing)
             End Try
         Else
-            HO.A(PV.A(20939), CType(XV.W(7636), MsgBoxStyle), KWJ.C)
+            HO.A(PV.A(20939), CType(XV.W(7636), MsgBoxStyle), Nothing)
         End If
     End Sub
 
     Private Sub ExportExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportToExcelSpreadsheetToolStripMenuItem.Click
-        HO.A(PV.A(21077), CType(XV.W(7640), MsgBoxStyle), KWJ.C)
+        HO.A(PV.A(21077), CType(XV.W(7640), MsgBoxStyle), Nothing)
         GD.A(KLA.A(Me), TD.A(HD.A(Global.A.V.Z)))
         UD.A(KLA.A(Me), PV.A(21154))
         Dim saveChoice As DialogResult = RD.A(KLA.A(Me))
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class Y
                         If RSJ.C(ex) IsNot Nothing Then
                             If OV.R(ex) Then
                                 Utilities.LogError(PV.A(22290), ex)
-                                HO.A(JLA.A(), CType(XV.W(8312), MsgBoxStyle), KWJ.C)
+                                HO.A(JLA.A(), CType(XV.W(8312), MsgBoxStyle), Nothing)
                                 ' Each failure path calls ILA.A on the workbook before NLA.A on
                                 ' the application, the same order as the normal path. Keep that
                                 ' order when adding a path.
@@ -432,7 +432,7 @@ Partial Public NotInheritable Class Y
                             Return
                         End If
                         Utilities.LogError(PV.A(22480), ex)
-                        HO.A(TK.A(PV.A(22551), PO.A(ex)), CType(XV.W(8324), MsgBoxStyle), KWJ.C)
+                        HO.A(TK.A(PV.A(22551), PO.A(ex)), CType(XV.W(8324), MsgBoxStyle), Nothing)
                         ILA.A(xlWorkBook)
                         NLA.A(xlApp)
                         NCA.W(Me, ICA.A())
@@ -444,7 +444,7 @@ Partial Public NotInheritable Class Y
                     NCA.W(Me, ICA.A())
 
                 Catch ex As Exception
-                    HO.A(TK.A(PV.A(22658), PO.A(ex)), CType(XV.W(8328), MsgBoxStyle), KWJ.C)
+                    HO.A(TK.A(PV.A(22658), PO.A(ex)), CType(XV.W(8328), MsgBoxStyle), Nothing)
                     If xlWorkBook IsNot Nothing Then ILA.A(xlWorkBook)
                     If xlApp IsNot Nothing Then NLA.A(xlApp)
                     NCA.W(Me, ICA.A())

@@ -50,7 +50,7 @@ Public NotInheritable Class ZQ
 
                 If LargeBottle = True Then
                     If DesiredNicMg = 0 Then
-                        RequestError = MsgBox("A desired strength of 0 cannot be reached by adding nic.", MsgBoxStyle.OkOnly, KWJ.C)
+                        RequestError = MsgBox("A desired strength of 0 cannot be reached by adding nic.", MsgBoxStyle.OkOnly, Nothing)
                         AddThis.Text = CDec(0) & "ml"
                         Exit Sub
                     End If
@@ -77,7 +77,7 @@ Public NotInheritable Class ZQ
 
         If SmallBottle = True Then
 
-            RequestError = MsgBox("This Product requires a Large Bottle and Small Bottle to achieve this change. Please call out factory", MsgBoxStyle.OkOnly, KWJ.C)
+            RequestError = MsgBox("This Product requires a Large Bottle and Small Bottle to achieve this change. Please call out factory", MsgBoxStyle.OkOnly, Nothing)
             AddThis.Text = CDec(0) & "ml"
             Exit Sub
         End If
