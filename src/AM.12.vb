@@ -1411,9 +1411,9 @@ Partial Public NotInheritable Class AM
                     roundFlags(XV.W(122180)) = XV.W(122184) <> 0
                     Dim rounded As Object = XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), roundArgs, Nothing, Nothing, roundFlags)
                     If roundFlags(XV.W(122188)) Then
-                        divZero = VL.A(roundArgs(XV.W(122192)))
+                        divZero = roundArgs(XV.W(122192))
                     End If
-                    AI.A(Global.A.EOA.A(Me), JL.A(VL.A(rounded)))
+                    AI.A(Global.A.EOA.A(Me), JL.A(rounded))
                 End If
 
                 Dim lengthMinusBG As Object
@@ -1451,7 +1451,7 @@ Partial Public NotInheritable Class AM
                 ' passes the ratio × BVA through FLN.A.
                 marginArgs(XV.W(122300)) = Global.A.XZA.A(divZero, Me.BVA)
                 marginArgs(XV.W(122304)) = XV.W(122308)
-                AI.A(JEO.A(Me), JL.A(VL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), marginArgs, Nothing, Nothing, XSJ.C))))
+                AI.A(JEO.A(Me), JL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), marginArgs, Nothing, Nothing, XSJ.C)))
 
                 ' From here down to the last item, the per-item blocks match the Double branch
                 ' block for block; change them together.
@@ -1780,9 +1780,9 @@ Partial Public NotInheritable Class AM
                 headerFlags(XV.W(122920)) = XV.W(122924) <> 0
                 Dim headerRounded As Object = XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), headerArgs, Nothing, Nothing, headerFlags)
                 If headerFlags(XV.W(122928)) Then
-                    headerRemainder = VL.A(headerArgs(XV.W(122932)))
+                    headerRemainder = headerArgs(XV.W(122932))
                 End If
-                AI.A(HOA.A(Me), JL.A(VL.A(headerRounded)))
+                AI.A(HOA.A(Me), JL.A(headerRounded))
                 If Me.QZA = XV.W(122936) Then
                     If Me.MZA = XV.W(122940) Then
                         AI.A(AEO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(HOA.A(Me))) * Me.AOA, XV.W(122944))))
@@ -1805,9 +1805,9 @@ Partial Public NotInheritable Class AM
                 labelFlags(XV.W(122980)) = XV.W(122984) <> 0
                 Dim labelRounded As Object = XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), labelArgs, Nothing, Nothing, labelFlags)
                 If labelFlags(XV.W(122988)) Then
-                    labelRemainder = VL.A(labelArgs(XV.W(122992)))
+                    labelRemainder = labelArgs(XV.W(122992))
                 End If
-                AI.A(Global.A.TOA.A(Me), JL.A(VL.A(labelRounded)))
+                AI.A(Global.A.TOA.A(Me), JL.A(labelRounded))
                 If Me.QZA = XV.W(122996) Then
                     If Me.MZA = XV.W(123000) Then
                         AI.A(UHO.A(Me), Global.A.UZA.A(Utilities.RoundUp(YY.A(KY.A(Global.A.TOA.A(Me))) * Me.SOA, XV.W(123004))))
@@ -1826,11 +1826,11 @@ Partial Public NotInheritable Class AM
                 Dim headerShareArgs As Object() = BSJ.C(XV.W(123020))
                 headerShareArgs(XV.W(123024)) = Global.A.XZA.A(headerRemainder, Me.RVA)
                 headerShareArgs(XV.W(123028)) = XV.W(123032)
-                AI.A(MEO.A(Me), JL.A(VL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), headerShareArgs, Nothing, Nothing, XSJ.C))))
+                AI.A(MEO.A(Me), JL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), headerShareArgs, Nothing, Nothing, XSJ.C)))
                 Dim labelShareArgs As Object() = BSJ.C(XV.W(123036))
                 labelShareArgs(XV.W(123040)) = Global.A.XZA.A(labelRemainder, Me.GVA)
                 labelShareArgs(XV.W(123044)) = XV.W(123048)
-                AI.A(EHO.A(Me), JL.A(VL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), labelShareArgs, Nothing, Nothing, XSJ.C))))
+                AI.A(EHO.A(Me), JL.A(XRA.A(Nothing, WL.A(LOJ.C()), PV.A(214765), labelShareArgs, Nothing, Nothing, XSJ.C)))
 
                 AI.A(MHO.A(Me), Global.A.UZA.A(FLN.A(tR / linedImageDataLength * XV.V(123052), XV.W(123060))))
                 AI.A(ETO.A(Me), Global.A.UZA.A(FLN.A(gR / linedImageDataLength * XV.V(123064), XV.W(123072))))
@@ -1999,13 +1999,13 @@ Partial Public NotInheritable Class AM
                     ' present, passes Global.A.XOA.A and DXS.A, and GKS.A of it against RO.A(Global.A.AZA.A())
                     ' reaches the constant.
                     For rowIndex = XV.W(123544) To XV.W(123556)
-                        Dim entryKey As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
-                        Dim entryDate As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(65728)))
-                        ' The Nothing test has to come first because VL.A, Global.A.XOA.A and DXS.A are
+                        Dim entryKey As Object = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837))
+                        Dim entryDate As Object = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(65728))
+                        ' The Nothing test has to come first because Global.A.XOA.A and DXS.A are
                         ' applied to entryDate only once it is known to be present.
                         If entryDate IsNot Nothing Then
-                            If Not Global.A.XOA.A(VL.A(entryDate)) Then
-                                If DXS.A(VL.A(entryDate)) Then
+                            If Not Global.A.XOA.A(entryDate) Then
+                                If DXS.A(entryDate) Then
                                     If GKS.A(HKS.A(RO.A(Global.A.AZA.A())), TKS.A(entryDate)) >= XV.W(123548) Then
                                         Global.A.IZA.A(expiredList, Global.A.ZZA.W(entryKey))
                                     End If
@@ -2020,9 +2020,9 @@ Partial Public NotInheritable Class AM
                     ' twice.
                     For Each numberBox As TextBox In numbers
                         For rowNumber As Integer = XV.W(123568) To Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123564)
-                            Dim rowKey As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
-                            Dim rowDate As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(65728)))
-                            Dim rowFlag As Object = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922)))
+                            Dim rowKey As Object = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837))
+                            Dim rowDate As Object = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(65728))
+                            Dim rowFlag As Object = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18922))
                             If DY.A(Global.A.YZA.A(Global.A.ZZA.W(rowKey)), Global.A.YZA.A(TY.A(numberBox)), XV.W(123572) <> 0) = 0 Then
                                 ' Exit For leaves only the inner row loop. The scan moves on
                                 ' to the next number box, so later rows with the same key are
@@ -2030,8 +2030,8 @@ Partial Public NotInheritable Class AM
                                 If rowDate Is Nothing Then
                                     Exit For
                                 End If
-                                If Not Global.A.XOA.A(VL.A(rowDate)) Then
-                                    If DXS.A(VL.A(rowDate)) Then
+                                If Not Global.A.XOA.A(rowDate) Then
+                                    If DXS.A(rowDate) Then
                                         If GKS.A(HKS.A(RO.A(Global.A.AZA.A())), TKS.A(rowDate)) >= XV.W(123576) Then
                                             If UO.A(GO.A(rowFlag)) Then
                                                 Global.A.IZA.A(expiredList, Global.A.ZZA.W(rowKey))
@@ -2099,7 +2099,7 @@ Partial Public NotInheritable Class AM
                     ' First stamping pass, over a fixed row range. The row's key decides which
                     ' summary amount is taken off its stored level: EOA, HOA, TOA or GOA.
                     For rowIndex = XV.W(123636) To XV.W(123736)
-                        storeKey = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837)))
+                        storeKey = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowIndex), PV.A(18837))
                         ' storeLevel comes from the PV.A(18866) column, which is the column
                         ' rewritten with remainingDays further down. storeThreshold comes from
                         ' PV.A(18897).
@@ -2238,7 +2238,7 @@ Partial Public NotInheritable Class AM
                         Global.A.DZA.A(alertList)
                         For Each numberBox As TextBox In numbers
                             For rowNumber As Integer = XV.W(123816) To Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796)))) - XV.W(123812)
-                                matchKey = VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837)))
+                                matchKey = Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), PV.A(18796))), rowNumber), PV.A(18837))
                                 ' Rows are matched to number boxes by key under Global.A.YZA.A. The
                                 ' box's name from Global.A.FZA.A then picks which of the twenty item
                                 ' amounts is taken off the stored level.

@@ -207,7 +207,7 @@ Partial Public NotInheritable Class AM
     ''' Also typed Object; it is built from a fresh Object for each window, so forms do not share
     ''' it.
     ''' </summary>
-    Private ULA = VL.A(New Object)
+    Private ULA = New Object
     Public TLA As Boolean = XV.W(153288) <> 0
     Public HLA As Boolean = XV.W(153292) <> 0
     Public ELA As Boolean = XV.W(153296) <> 0

@@ -246,7 +246,7 @@ Partial Public NotInheritable Class AM
                 LNA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222282), Nothing))
                 WMA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222964), Nothing))
                 ONA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222987), Nothing))
-                BLA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222315), Nothing))
+                BLA = BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222315), Nothing)
                 LOA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223071), Nothing))
                 OOA = Global.A.OB.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223096), Nothing))
                 TOA = Global.A.JL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238654), Nothing))
@@ -257,16 +257,16 @@ Partial Public NotInheritable Class AM
                     SZA = Global.A.XV.W(132316) <> 0
                 End If
                 Dim fontConverter As FontConverter = ONN.A()
-                Dim storedFont As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223031), Nothing))
+                Dim storedFont As Object = BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223031), Nothing)
                 ' The font string is converted only when LQW.A passes, so CZA keeps its
                 ' previous font otherwise.
                 If Global.A.LQW.A(storedFont, Nothing, Global.A.XV.W(132320) <> 0) Then
                     CZA = HZJ.C(JIN.A(fontConverter, Global.A.JL.A(storedFont)))
                 End If
                 CLA = Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(223006), Nothing))
-                VMA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222344), Nothing))
-                NNA = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238675), Nothing))
-                Dim loadCopyPath As Object = Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(99718), Nothing))
+                VMA = BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(222344), Nothing)
+                NNA = BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(238675), Nothing)
+                Dim loadCopyPath As Object = BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(99718), Nothing)
                 If Global.A.LQW.A(loadCopyPath, Nothing, Global.A.XV.W(132324) <> 0) Then
                     YLA = Global.A.SA.C(FIN.A(loadCopyPath))
                 End If
@@ -757,11 +757,11 @@ Partial Public NotInheritable Class AM
                         Try
                             ' If this lookup throws, managementObject is still Nothing when it
                             ' reaches XRA.A below.
-                            managementObject = Global.A.VL.A(AIN.A(WIN.A(SIN.A(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))), Global.A.PV.A(242008))))
+                            managementObject = AIN.A(WIN.A(SIN.A(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))), Global.A.PV.A(242008)))
                         Catch ex As Exception
                             Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(242037), Global.A.UAA.A(ex)), CType(Global.A.XV.W(132788), MsgBoxStyle), Nothing)
                         End Try
-                        If Global.A.BZA.A(Global.A.VL.A(Global.A.XRA.A(managementObject, Nothing, Global.A.PV.A(242142), BSJ.C(Global.A.XV.W(132792)), Nothing, Nothing, XSJ.C)), Global.A.XV.W(132796) <> 0, Global.A.XV.W(132800) <> 0) Then
+                        If Global.A.BZA.A(Global.A.XRA.A(managementObject, Nothing, Global.A.PV.A(242142), BSJ.C(Global.A.XV.W(132792)), Nothing, Nothing, XSJ.C), Global.A.XV.W(132796) <> 0, Global.A.XV.W(132800) <> 0) Then
                             Global.A.HO.A(Global.A.PV.A(242157), CType(Global.A.XV.W(132804), MsgBoxStyle), Nothing)
                             IJV.A(VOO.A(Me), Global.A.XV.W(132808) <> 0)
                         Else
@@ -909,7 +909,7 @@ Partial Public NotInheritable Class AM
         End If
         ' This value is read from the registry even when the options came from the settings
         ' file.
-        If Global.A.UO.A(Global.A.VL.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(243864), Nothing))) Then
+        If Global.A.UO.A(BHW.A(QHW.A(Global.A.V.bf), settingsKeyName, Global.A.PV.A(243864), Nothing)) Then
             Global.A.SWA.A(Me, Global.A.XV.W(132992) <> 0)
             JJV.S(Me, CType(Global.A.XV.W(132996), FormWindowState))
         End If

@@ -142,20 +142,20 @@ Partial Public NotInheritable Class AM
                 ' BLA is written only when BZA accepts it. When BZA rejects it, the earlier
                 ' registry value stays as it was.
                 If Global.A.BZA.A(BLA, XV.W(137456) <> 0, XV.W(137460) <> 0) Then
-                    SHW.A(QHW.A(V.bf), registryPath, PV.A(222315), VL.A(BLA))
+                    SHW.A(QHW.A(V.bf), registryPath, PV.A(222315), BLA)
                 End If
                 If Global.A.BZA.A(Me.VMA, XV.W(137464) <> 0, XV.W(137468) <> 0) Then
-                    SHW.A(QHW.A(V.bf), registryPath, PV.A(222344), VL.A(Me.VMA))
+                    SHW.A(QHW.A(V.bf), registryPath, PV.A(222344), Me.VMA)
                 End If
                 If Me.WMA Then
                     ' When YJV.S(Me) matches, ZLA and NLA are stored. Otherwise Width and FLW.W
                     ' supply the two values.
                     If YJV.S(Me) = XV.W(137472) Then
                         If UO.A(GO.A(EBA.A(Me.ZLA, Nothing, XV.W(137476) <> 0))) Then
-                            SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), VL.A(Me.ZLA))
+                            SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), Me.ZLA)
                         End If
                         If UO.A(GO.A(EBA.A(Me.NLA, Nothing, XV.W(137480) <> 0))) Then
-                            SHW.A(QHW.A(V.bf), registryPath, PV.A(247317), VL.A(Me.NLA))
+                            SHW.A(QHW.A(V.bf), registryPath, PV.A(247317), Me.NLA)
                         End If
                     Else
                         SHW.A(QHW.A(V.bf), registryPath, PV.A(247296), Me.Width)
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AM
                 SHW.A(QHW.A(V.bf), registryPath, PV.A(223006), CLA)
                 Dim selectedValue As Object = SA.A(Me.YLA)
                 If LQW.A(selectedValue, Nothing, XV.W(137492) <> 0) Then
-                    SHW.A(QHW.A(V.bf), registryPath, PV.A(99718), VL.A(selectedValue))
+                    SHW.A(QHW.A(V.bf), registryPath, PV.A(99718), selectedValue)
                 End If
                 SHW.A(QHW.A(V.bf), registryPath, PV.A(238654), TOA)
                 SHW.A(QHW.A(V.bf), registryPath, PV.A(223154), Me.SZA)
@@ -394,8 +394,8 @@ Partial Public NotInheritable Class AM
             If Me.VLA Then
                 settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222282)).Value = Me.LNA
             End If
-            ' Here BLA and VMA are stored as the two flag strings. On the registry path, VL.A of
-            ' the value is stored instead.
+            ' Here BLA and VMA are stored as the two flag strings. On the registry path, the
+            ' value is stored instead.
             If Global.A.BZA.A(BLA, XV.W(137648) <> 0, XV.W(137652) <> 0) Then
                 settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(222315)).Value = PV.A(145690)
             Else

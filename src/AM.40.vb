@@ -60,7 +60,7 @@ Partial Public NotInheritable Class AM
                 ' data during the loop are not visited.
                 For dumb2 As Integer = Global.A.XV.W(152144) To Global.A.KZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), Global.A.PV.A(18796)))) - Global.A.XV.W(152140) Step Global.A.XV.W(152152)
                     If Global.A.BZA.A(Global.A.YZA.A(Global.A.TY.A(exj)), Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), Global.A.PV.A(18796))), dumb2), Global.A.PV.A(18837)), Global.A.XV.W(152148) <> 0) Then
-                        VRS.A(exj, Global.A.VL.A(Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), Global.A.PV.A(18796))), dumb2), Global.A.PV.A(65611))))
+                        VRS.A(exj, Global.A.VZA.A(Global.A.WZA.A(Global.A.SZA.W(Global.A.QZA.A(Global.A.MZA.W(Global.A.PVA.A(Me)), Global.A.PV.A(18796))), dumb2), Global.A.PV.A(65611)))
                     End If
                 Next
             Next

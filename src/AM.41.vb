@@ -16,7 +16,7 @@ Partial Public NotInheritable Class AM
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
-                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing))
+                    Dim settingValue As Object = BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing)
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152640) <> 0) = 0) Then
                         ' MDQ.S runs on UCO.A(Me) whichever way the comparison goes, before the
                         ' window opens or the sub exits.
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class AM
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
-                    Dim settingValue As Object = VL.A(BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing))
+                    Dim settingValue As Object = BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing)
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152616) <> 0) = 0) Then
                         Call MDQ.S(UCO.A(Me))
                         If LLA.A(V.L.[IS]) Then

@@ -7,9 +7,9 @@ Partial Class AM
     ''' </summary>
     Public Sub XFA(sender As Object, e As System.UnhandledExceptionEventArgs) Handles ProgramDomain.UnhandledException
         If WON.A(e) Then
-            ' AON.A(e) goes through VL.A twice and is stored in T.ExceptionObject before the dialog
+            ' AON.A(e) is stored in T.ExceptionObject before the dialog
             ' opens, so T.ExceptionObject already holds it while the dialog is shown.
-            Global.A.T.ExceptionObject = Global.A.VL.A(Global.A.VL.A(AON.A(e)))
+            Global.A.T.ExceptionObject = AON.A(e)
 
             ' The form itself is passed along with V.L.YS.
             Dim result As DialogResult = Global.A.ZLA.A(Global.A.V.L.YS, Me)

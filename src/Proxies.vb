@@ -58,13 +58,6 @@ Friend NotInheritable Class XXM
     End Function
 End Class
 
-''' <summary>RuntimeHelpers.GetObjectValue, which the compiler puts where an Object is copied.</summary>
-Friend NotInheritable Class VL
-    Friend Shared Function A(ByVal value As Object) As Object
-        Return RuntimeHelpers.GetObjectValue(value)
-    End Function
-End Class
-
 ''' <summary>The window colour: the starting back colour of a box that can be marked.</summary>
 Friend NotInheritable Class GGA
     Friend Shared Function A() As Color
