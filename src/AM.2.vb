@@ -179,7 +179,7 @@ Partial Public NotInheritable Class AM
     ''' Shared, so this is evaluated once per process, before any window is constructed.
     ''' </summary>
     Public Shared UOA As Object = TK.A(XXM.A(XV.W(152848)), PV.A(237286))
-    Public Shared TOA As String = QSJ.C
+    Public Shared TOA As String = String.Empty
     Public EOA As Boolean = XV.W(153256) <> 0
     Public POA As Boolean = XV.W(153260) <> 0
     Public Shared CLA As Boolean = XV.W(152852) <> 0
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class AM
     Public ZIA As Boolean = XV.W(153388) <> 0
     Public IIA As Boolean = XV.W(153392) <> 0
     Public FIA As Boolean = XV.W(153396) <> 0
-    Public JIA As String = QSJ.C
+    Public JIA As String = String.Empty
     Public KIA As Boolean = XV.W(153400) <> 0
     Public DIA As Boolean = XV.W(153404) <> 0
     Public RIA As Integer = XV.W(153412)

@@ -1101,7 +1101,7 @@ Partial Public NotInheritable Class AM
             ' is renewed only once the elapsed time passes the KNN.A test.
             If Global.A.DY.A(TOA, Nothing, Global.A.XV.W(133312) <> 0) = 0 Then
                 OMA = Global.A.XV.W(133316) <> 0
-                Dim stampDate As Date = Global.A.BO.A()
+                Dim stampDate As Date = DateTime.Now
                 TOA = Global.A.GZW.A(stampDate, Global.A.PV.A(9967))
                 Global.A.HAA.A(YNN.A(Me))
             Else
@@ -1110,7 +1110,7 @@ Partial Public NotInheritable Class AM
                 Dim lastDate As Date = RNN.A(TOA, UNN.A(Global.A.PV.A(1), Global.A.XV.W(133320) <> 0))
                 If KNN.A(BNN.A(currentDate, lastDate), DNN.A(Global.A.XV.V(133324))) Then
                     OMA = Global.A.XV.W(133332) <> 0
-                    Dim newStampDate As Date = Global.A.BO.A()
+                    Dim newStampDate As Date = DateTime.Now
                     TOA = Global.A.GZW.A(newStampDate, Global.A.PV.A(9967))
                     Global.A.HAA.A(YNN.A(Me))
                 End If

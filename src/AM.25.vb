@@ -1354,9 +1354,9 @@ Partial Public NotInheritable Class AM
                 End If
 
                 ' The footer is always passed. Its text PV.A(246392) and the year VFN.A returns
-                ' for BO.A() go together to TK.A, with the Integer passed through UY.A.
+                ' for DateTime.Now go together to TK.A, with the Integer passed through UY.A.
                 Dim footerText As String = Global.A.PV.A(246392)
-                Dim currentDate As DateTime = Global.A.BO.A()
+                Dim currentDate As DateTime = DateTime.Now
                 Dim currentYear As Integer = VFN.A(currentDate)
                 Global.A.FD.A(writer, Global.A.TK.A(footerText, Global.A.UY.A(currentYear)))
                 ' ND.A(writer) is reached only when every step above ran without an exception.

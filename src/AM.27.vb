@@ -272,13 +272,13 @@ Partial Public NotInheritable Class AM
                             End Try
                         Case XV.W(137556)
                             Try
-                                ' The date and the time parts come from two separate BO.A() reads
+                                ' The date and the time parts come from two separate DateTime.Now reads
                                 ' and are joined with the separator into the stamp used in the
                                 ' file name.
-                                Dim currentDate As Date = BO.A()
+                                Dim currentDate As Date = DateTime.Now
                                 Dim dayText As String = GZW.A(currentDate, PV.A(247701))
                                 Dim separator As String = PV.A(247718)
-                                currentDate = BO.A()
+                                currentDate = DateTime.Now
                                 Dim stamp As String = OX.A(dayText, separator, GZW.A(currentDate, PV.A(247721)))
                                 BFN.A(JL.A(YL.A(UOA, PV.A(26586))), KO.A(Me.XIA, PV.A(247734), stamp, PV.A(88392)))
                             Catch ex As Exception

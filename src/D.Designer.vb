@@ -798,7 +798,7 @@ Partial Class D
         JI.A(JFA.A(Me), CType(XV.W(12876), System.Drawing.Printing.PrintAction))
         Dim formPrinter As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm = JFA.A(Me)
         II.A(formPrinter, SSJ.C(FI.A(resources, PV.A(7679))))
-        LI.A(JFA.A(Me), QSJ.C)
+        LI.A(JFA.A(Me), String.Empty)
         QI.A(AFA.A(Me), New System.Drawing.Point(XV.W(12880), XV.W(12884)))
         BR.W(AFA.A(Me), New System.Windows.Forms.Padding(XV.W(12888)))
         NN.S(AFA.A(Me), PV.A(10017))

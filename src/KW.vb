@@ -9,7 +9,7 @@ Public NotInheritable Class KW
     ''' <summary>
     ''' Set once when the type loads, so the first event-driven trim waits a full interval.
     ''' </summary>
-    Public Shared C As Long = AUQ.A(BO.A())
+    Public Shared C As Long = AUQ.A(DateTime.Now)
 
     Friend Sub New()
         WUQ.A(Sub(sender As Object, args As EventArgs) S())
@@ -31,7 +31,7 @@ Public NotInheritable Class KW
     Public Shared Function S() As Object
         Try
             Dim stamp As Long
-            Dim current As DateTime = BO.A()
+            Dim current As DateTime = DateTime.Now
             stamp = AUQ.A(current)
             ' C moves only when a trim runs, so the interval counts from the last trim. The
             ' comparison is strict, so a gap exactly equal to the interval does not trigger one.

@@ -32,11 +32,6 @@ Friend NotInheritable Class MO
     End Sub
 End Class
 
-''' <summary>The empty string.</summary>
-Friend NotInheritable Class QSJ
-    Friend Shared ReadOnly C As String = String.Empty
-End Class
-
 ''' <summary>New Font(family, size, style).</summary>
 Friend NotInheritable Class IDS
     Friend Shared Function A(ByVal family As String, ByVal size As Single, ByVal style As Integer) As Font
@@ -97,13 +92,6 @@ End Class
 Friend NotInheritable Class AUQ
     Friend Shared Function A(ByVal value As DateTime) As Long
         Return value.Ticks
-    End Function
-End Class
-
-''' <summary>DateTime.Now.</summary>
-Friend NotInheritable Class BO
-    Friend Shared Function A() As DateTime
-        Return DateTime.Now
     End Function
 End Class
 
