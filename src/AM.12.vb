@@ -25,7 +25,7 @@ Partial Public NotInheritable Class AM
             Catch ex As Exception
                 HZ.A(ex)
                 Utilities.LogError(PV.A(213192), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(213291), PO.A(ex)), XV.W(119084), Nothing)
+                Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(213291), PO.A(ex)), XV.W(119084), Nothing)
                 TZ.A()
             End Try
         End If
@@ -1028,7 +1028,7 @@ Partial Public NotInheritable Class AM
                 ' saving, using whatever controls were written before the exception.
                 HZ.A(ex)
                 Utilities.LogError(PV.A(214500), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(121556), Nothing)
+                Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(214623), PO.A(ex)), XV.W(121556), Nothing)
                 TZ.A()
             End Try
             dontLeave = XV.W(121560) <> 0
@@ -1947,7 +1947,7 @@ Partial Public NotInheritable Class AM
                 ' stamped and saved.
                 HZ.A(ex)
                 Utilities.LogError(PV.A(214776), ex)
-                Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(214623), PO.A(ex)), XV.W(123424), Nothing)
+                Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(214623), PO.A(ex)), XV.W(123424), Nothing)
                 TZ.A()
             End Try
 
@@ -2068,10 +2068,10 @@ Partial Public NotInheritable Class AM
                                 If DY.A(trstr, String.Empty, XV.W(123608) <> 0) = 0 Then
                                     trstr = JL.A(listItem)
                                 Else
-                                    trstr = JL.A(YL.A(TK.A(trstr, PV.A(18966)), listItem))
+                                    trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18966)), listItem))
                                 End If
                             ElseIf Qi <> QuiJ Then
-                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18977)), listItem))
+                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18977)), listItem))
                             End If
                             Qi = Qi - XV.W(123612)
                         Next
@@ -2083,7 +2083,7 @@ Partial Public NotInheritable Class AM
                     ' the stamping under FWM.A.
                     HZ.A(ex)
                     Utilities.LogError(PV.A(215347), ex)
-                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(215434), PO.A(ex)), XV.W(123620), Nothing)
+                    Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(215434), PO.A(ex)), XV.W(123620), Nothing)
                     TZ.A()
                 End Try
             End If
@@ -2179,10 +2179,10 @@ Partial Public NotInheritable Class AM
                                 If DY.A(trstr, String.Empty, XV.W(123756) <> 0) = 0 Then
                                     trstr = JL.A(listItem)
                                 Else
-                                    trstr = JL.A(YL.A(TK.A(trstr, PV.A(18966)), listItem))
+                                    trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18966)), listItem))
                                 End If
                             ElseIf Qi <> QuiJ Then
-                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18977)), listItem))
+                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18977)), listItem))
                             End If
                             Qi = Qi - XV.W(123760)
                         Next
@@ -2211,10 +2211,10 @@ Partial Public NotInheritable Class AM
                                 If DY.A(trstr, String.Empty, XV.W(123784) <> 0) = 0 Then
                                     trstr = JL.A(listItem)
                                 Else
-                                    trstr = JL.A(YL.A(TK.A(trstr, PV.A(18966)), listItem))
+                                    trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18966)), listItem))
                                 End If
                             ElseIf Qi <> QuiJ Then
-                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18977)), listItem))
+                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18977)), listItem))
                             End If
                             Qi = Qi - XV.W(123788)
                         Next
@@ -2313,9 +2313,9 @@ Partial Public NotInheritable Class AM
                                             ElseIf Qi = QuiJ Then
                                                 trstr = JL.A(listItem)
                                             ElseIf Qi = XV.W(123944) Then
-                                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18966)), listItem))
+                                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18966)), listItem))
                                             ElseIf Qi <> QuiJ Then
-                                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18977)), listItem))
+                                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18977)), listItem))
                                             End If
                                             Qi = Qi - XV.W(123948)
                                         Next
@@ -2335,9 +2335,9 @@ Partial Public NotInheritable Class AM
                                             ElseIf Qi = QuiJ Then
                                                 trstr = JL.A(listItem)
                                             ElseIf Qi = XV.W(123964) Then
-                                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18966)), listItem))
+                                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18966)), listItem))
                                             ElseIf Qi <> QuiJ Then
-                                                trstr = JL.A(YL.A(TK.A(trstr, PV.A(18977)), listItem))
+                                                trstr = JL.A(YL.A(String.Concat(trstr, PV.A(18977)), listItem))
                                             End If
                                             Qi = Qi - XV.W(123968)
                                         Next
@@ -2375,13 +2375,13 @@ Partial Public NotInheritable Class AM
                         Catch ex As DBConcurrencyException
                             HZ.A(ex)
                             Utilities.LogError(PV.A(19183), ex)
-                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216187), PO.A(ex)), XV.W(124004), Nothing)
+                            Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(216187), PO.A(ex)), XV.W(124004), Nothing)
                             TZ.A()
                             Return
                         Catch ex As Exception
                             HZ.A(ex)
                             Utilities.LogError(PV.A(19667), ex)
-                            Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(19768), PO.A(ex)), XV.W(124008), Nothing)
+                            Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(19768), PO.A(ex)), XV.W(124008), Nothing)
                             TZ.A()
                             Return
                         End Try
@@ -2390,7 +2390,7 @@ Partial Public NotInheritable Class AM
                 Catch ex As Exception
                     HZ.A(ex)
                     Utilities.LogError(PV.A(216497), ex)
-                    Dim Msg As MsgBoxResult = HO.A(TK.A(PV.A(216594), UAA.A(ex)), XV.W(124012), Nothing)
+                    Dim Msg As MsgBoxResult = HO.A(String.Concat(PV.A(216594), UAA.A(ex)), XV.W(124012), Nothing)
                     TZ.A()
                     Return
                 End Try

@@ -183,7 +183,7 @@ Partial Public NotInheritable Class AM
 
     Private Sub OpenManual(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem1.Click
         Try
-            Dim manual As Process = QLW.A(TK.A(HVM.A(EVM.A()), PV.A(138980)))
+            Dim manual As Process = QLW.A(String.Concat(HVM.A(EVM.A()), PV.A(138980)))
         Catch ex As Exception
             Utilities.LogError(PV.A(217057), ex)
             ' The exception is passed to Utilities.LogError before the message box, and it is not rethrown.
@@ -221,10 +221,10 @@ Partial Public NotInheritable Class AM
             EWM.A(JL.A(YL.A(UOA, PV.A(43574))))
             Dim message As MsgBoxResult = HO.A(PV.A(217110), CType(XV.W(124104), MsgBoxStyle), Nothing)
         Catch ex As UnauthorizedAccessException
-            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
+            Dim message As MsgBoxResult = HO.A(String.Concat(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
         Catch ex As Exception
             ' Any other failure is shown with the exception's message appended.
-            Dim message As MsgBoxResult = HO.A(TK.A(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
+            Dim message As MsgBoxResult = HO.A(String.Concat(PV.A(217173), PO.A(ex)), CType(XV.W(124108), MsgBoxStyle), Nothing)
         End Try
     End Sub
 

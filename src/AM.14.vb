@@ -886,7 +886,7 @@ Partial Public NotInheritable Class AM
                     Else
                         ' Only this branch puts the exception's own text, from PO.A(ex), into the
                         ' message.
-                        Utilities.LogError(PV.A(22480), ex) : Dim res As MsgBoxResult = HO.A(TK.A(PV.A(217338), PO.A(ex)), CType(XV.W(127236), MsgBoxStyle), Nothing)
+                        Utilities.LogError(PV.A(22480), ex) : Dim res As MsgBoxResult = HO.A(String.Concat(PV.A(217338), PO.A(ex)), CType(XV.W(127236), MsgBoxStyle), Nothing)
                     End If
                 Finally
                     ' Finally repeats the ICA.A() call already made on success and in Catch. It

@@ -102,7 +102,7 @@ Partial Public NotInheritable Class AM
 				Global.A.ELA.A(Global.A.PLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21266))), True)
 				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21282)), "Sale Date")
 				Global.A.ELA.A(Global.A.PLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21282))), True)
-				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(219273)), TK.A("Amount - ", strAmountdescription))
+				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(219273)), String.Concat("Amount - ", strAmountdescription))
 				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21312)), "Location")
 				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21475)), TY.A(RNZ.A(Me)))
 				Global.A.HLA.A(Global.A.BLA.A(object_WorkSheet1, PV.A(21317)), "Location2")
@@ -721,7 +721,7 @@ Partial Public NotInheritable Class AM
 						Exit Sub
 					End If
 					Utilities.LogError("REP058 - MFD000 Excel", ex)
-					Dim unhandledResult As MsgBoxResult = HO.A(TK.A("Unhandled exception creating Excel document, error: ", PO.A(ex)), vbCritical, Nothing)
+					Dim unhandledResult As MsgBoxResult = HO.A(String.Concat("Unhandled exception creating Excel document, error: ", PO.A(ex)), vbCritical, Nothing)
 					NCA.W(Me, ICA.A())
 
 				Finally
@@ -755,7 +755,7 @@ Partial Public NotInheritable Class AM
 			Catch ex As Exception
 				' This catches anything the inner handlers did not, including failures before the
 				' save step, and shows the exception text to the user.
-				Dim errorResult As MsgBoxResult = HO.A(TK.A("Error printing the report, error: ", PO.A(ex)), vbCritical, Nothing)
+				Dim errorResult As MsgBoxResult = HO.A(String.Concat("Error printing the report, error: ", PO.A(ex)), vbCritical, Nothing)
 				NCA.W(Me, ICA.A())
 
 			End Try

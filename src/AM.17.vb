@@ -156,10 +156,10 @@ Partial Public NotInheritable Class AM
             If UO.A(HBA.A(MRS.A(FNN.A(VK.A(Me)), "", XV.W(127752) <> 0), MRS.A(FNN.A(VK.A(Me)), Nothing, XV.W(127756) <> 0))) Then
                 INN.A(DCO.A(Me), JL.A(YL.A(OX.A(PV.A(224295), TY.A(VK.A(Me)), PV.A(224348)), FNN.A(VK.A(Me)))), VK.A(Me))
             Else
-                INN.A(DCO.A(Me), TK.A(PV.A(224295), TY.A(VK.A(Me))), VK.A(Me))
+                INN.A(DCO.A(Me), String.Concat(PV.A(224295), TY.A(VK.A(Me))), VK.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), TK.A(PV.A(224399), TY.A(VK.A(Me))), VK.A(Me))
+            INN.A(DCO.A(Me), String.Concat(PV.A(224399), TY.A(VK.A(Me))), VK.A(Me))
         End If
     End Sub
 
@@ -384,10 +384,10 @@ Partial Public NotInheritable Class AM
             If UO.A(HBA.A(MRS.A(FNN.A(MK.A(Me)), "", XV.W(127964) <> 0), MRS.A(FNN.A(MK.A(Me)), Nothing, XV.W(127968) <> 0))) Then
                 INN.A(DCO.A(Me), JL.A(YL.A(OX.A(PV.A(224295), TY.A(MK.A(Me)), PV.A(224348)), FNN.A(MK.A(Me)))), MK.A(Me))
             Else
-                INN.A(DCO.A(Me), TK.A(PV.A(224295), TY.A(MK.A(Me))), MK.A(Me))
+                INN.A(DCO.A(Me), String.Concat(PV.A(224295), TY.A(MK.A(Me))), MK.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), TK.A(PV.A(224399), TY.A(MK.A(Me))), MK.A(Me))
+            INN.A(DCO.A(Me), String.Concat(PV.A(224399), TY.A(MK.A(Me))), MK.A(Me))
         End If
     End Sub
 
@@ -588,10 +588,10 @@ Partial Public NotInheritable Class AM
             If UO.A(HBA.A(MRS.A(FNN.A(QK.A(Me)), "", XV.W(128176) <> 0), MRS.A(FNN.A(QK.A(Me)), Nothing, XV.W(128180) <> 0))) Then
                 INN.A(DCO.A(Me), JL.A(YL.A(OX.A(PV.A(224295), TY.A(QK.A(Me)), PV.A(224348)), FNN.A(QK.A(Me)))), QK.A(Me))
             Else
-                INN.A(DCO.A(Me), TK.A(PV.A(224295), TY.A(QK.A(Me))), QK.A(Me))
+                INN.A(DCO.A(Me), String.Concat(PV.A(224295), TY.A(QK.A(Me))), QK.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), TK.A(PV.A(224399), TY.A(QK.A(Me))), QK.A(Me))
+            INN.A(DCO.A(Me), String.Concat(PV.A(224399), TY.A(QK.A(Me))), QK.A(Me))
         End If
     End Sub
 

@@ -24,14 +24,14 @@ Partial Public NotInheritable Class AM
         End If
         If Me.WIA Then
             ' Only this branch folds FNN of CK into the value passed to INN. The other two
-            ' branches pass CK's text through TK, each with a different PV entry in front.
+            ' branches pass CK's text through String.Concat, each with a different PV entry in front.
             If Global.A.UO.A(Global.A.HBA.A(MRS.A(FNN.A(Global.A.CK.A(Me)), "", Global.A.XV.W(129004)), MRS.A(FNN.A(Global.A.CK.A(Me)), Nothing, Global.A.XV.W(129008)))) Then
                 INN.A(DCO.A(Me), Global.A.JL.A(Global.A.YL.A(Global.A.OX.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.CK.A(Me)), Global.A.PV.A(224348)), FNN.A(Global.A.CK.A(Me)))), Global.A.CK.A(Me))
             Else
-                INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.CK.A(Me))), Global.A.CK.A(Me))
+                INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224295), Global.A.TY.A(Global.A.CK.A(Me))), Global.A.CK.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224399), Global.A.TY.A(Global.A.CK.A(Me))), Global.A.CK.A(Me))
+            INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224399), Global.A.TY.A(Global.A.CK.A(Me))), Global.A.CK.A(Me))
         End If
     End Sub
 
@@ -254,10 +254,10 @@ Partial Public NotInheritable Class AM
             If Global.A.UO.A(Global.A.HBA.A(MRS.A(FNN.A(Global.A.XY.A(Me)), "", Global.A.XV.W(129216)), MRS.A(FNN.A(Global.A.XY.A(Me)), Nothing, Global.A.XV.W(129220)))) Then
                 INN.A(DCO.A(Me), Global.A.JL.A(Global.A.YL.A(Global.A.OX.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.XY.A(Me)), Global.A.PV.A(224348)), FNN.A(Global.A.XY.A(Me)))), Global.A.XY.A(Me))
             Else
-                INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.XY.A(Me))), Global.A.XY.A(Me))
+                INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224295), Global.A.TY.A(Global.A.XY.A(Me))), Global.A.XY.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224399), Global.A.TY.A(Global.A.XY.A(Me))), Global.A.XY.A(Me))
+            INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224399), Global.A.TY.A(Global.A.XY.A(Me))), Global.A.XY.A(Me))
         End If
     End Sub
 
@@ -464,10 +464,10 @@ Partial Public NotInheritable Class AM
             If Global.A.UO.A(Global.A.HBA.A(MRS.A(FNN.A(Global.A.PY.A(Me)), "", Global.A.XV.W(129428)), MRS.A(FNN.A(Global.A.PY.A(Me)), Nothing, Global.A.XV.W(129432)))) Then
                 INN.A(DCO.A(Me), Global.A.JL.A(Global.A.YL.A(Global.A.OX.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.PY.A(Me)), Global.A.PV.A(224348)), FNN.A(Global.A.PY.A(Me)))), Global.A.PY.A(Me))
             Else
-                INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.PY.A(Me))), Global.A.PY.A(Me))
+                INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224295), Global.A.TY.A(Global.A.PY.A(Me))), Global.A.PY.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224399), Global.A.TY.A(Global.A.PY.A(Me))), Global.A.PY.A(Me))
+            INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224399), Global.A.TY.A(Global.A.PY.A(Me))), Global.A.PY.A(Me))
         End If
     End Sub
 
@@ -668,10 +668,10 @@ Partial Public NotInheritable Class AM
             If Global.A.UO.A(Global.A.HBA.A(MRS.A(FNN.A(Global.A.EY.A(Me)), "", Global.A.XV.W(129640)), MRS.A(FNN.A(Global.A.EY.A(Me)), Nothing, Global.A.XV.W(129644)))) Then
                 INN.A(DCO.A(Me), Global.A.JL.A(Global.A.YL.A(Global.A.OX.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.EY.A(Me)), Global.A.PV.A(224348)), FNN.A(Global.A.EY.A(Me)))), Global.A.EY.A(Me))
             Else
-                INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224295), Global.A.TY.A(Global.A.EY.A(Me))), Global.A.EY.A(Me))
+                INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224295), Global.A.TY.A(Global.A.EY.A(Me))), Global.A.EY.A(Me))
             End If
         Else
-            INN.A(DCO.A(Me), Global.A.TK.A(Global.A.PV.A(224399), Global.A.TY.A(Global.A.EY.A(Me))), Global.A.EY.A(Me))
+            INN.A(DCO.A(Me), String.Concat(Global.A.PV.A(224399), Global.A.TY.A(Global.A.EY.A(Me))), Global.A.EY.A(Me))
         End If
     End Sub
 

@@ -178,7 +178,7 @@ Partial Public NotInheritable Class AM
     ''' <summary>
     ''' Shared, so this is evaluated once per process, before any window is constructed.
     ''' </summary>
-    Public Shared UOA As Object = TK.A(XXM.A(XV.W(152848)), PV.A(237286))
+    Public Shared UOA As Object = String.Concat(XXM.A(XV.W(152848)), PV.A(237286))
     Public Shared TOA As String = String.Empty
     Public EOA As Boolean = XV.W(153256) <> 0
     Public POA As Boolean = XV.W(153260) <> 0

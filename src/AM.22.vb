@@ -22,7 +22,7 @@ Partial Public NotInheritable Class AM
         If Not YIN.A() Then
             ' The settings file is looked for only when YIN.A() is false. Finding it sets FLA
             ' and points UOA at the same folder the file was found in.
-            If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249))) Then
+            If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249))) Then
                 FLA = Global.A.XV.W(131960) <> 0
                 UOA = Global.A.TD.A(Global.A.HD.A(Global.A.V.Z))
             End If
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class AM
         ' This test runs after FLA may have been set just above, so a settings file found
         ' there skips both the UOA assignment and the registry write.
         If Not FLA Then
-            UOA = Global.A.TK.A(XXM.A(CType(Global.A.XV.W(131964), Environment.SpecialFolder)), Global.A.PV.A(237286))
+            UOA = String.Concat(XXM.A(CType(Global.A.XV.W(131964), Environment.SpecialFolder)), Global.A.PV.A(237286))
             ' The value is written only when BHW.A returns Nothing, so an existing value is
             ' never overwritten.
             If BHW.A(QHW.A(Global.A.V.bf), Global.A.PV.A(237315), Global.A.PV.A(237412), Nothing) Is Nothing Then
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class AM
                 End If
                 ' The counter is read only when the PV.A(238356) file is missing and AIA is
                 ' false.
-                If Not Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))) AndAlso Not AIA Then
+                If Not Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))) AndAlso Not AIA Then
                     Dim counterKeyName As String = Global.A.PV.A(238383)
                     ' IOA keeps the stored count before the increment. This lets the first-run
                     ' test below see the original value, while QNA is what gets written back.
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class AM
                 Global.A.AAA.A(Global.A.OX.A(Global.A.PV.A(239242), String.Empty, Global.A.PV.A(239436)), Application.ProductName, CType(Global.A.XV.W(132440), MessageBoxButtons), CType(Global.A.XV.W(132444), MessageBoxIcon))
             Catch ex As Exception
                 Utilities.LogError(Global.A.PV.A(239529), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239656), Global.A.PO.A(ex)), CType(Global.A.XV.W(132448), MsgBoxStyle), Nothing)
+                Global.A.HO.A(String.Concat(Global.A.PV.A(239656), Global.A.PO.A(ex)), CType(Global.A.XV.W(132448), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             End Try
 
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class AM
             Try
                 ' Any exception from here on ends in TO.A through one of the catches below.
                 Dim licenseIni As New IniFile()
-                licenseIni.Load(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249)), Global.A.XV.W(132464) <> 0)
+                licenseIni.Load(String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(237249)), Global.A.XV.W(132464) <> 0)
                 ZOA = ABQ.A(licenseIni.GetSection(Global.A.PV.A(222157)).GetKey(Global.A.PV.A(222189)).GetValue())
                 If Not ZOA Then
                     Global.A.QLA.W(Me)
@@ -491,7 +491,7 @@ Partial Public NotInheritable Class AM
 
             Catch ex As System.NullReferenceException
                 Utilities.LogError(Global.A.PV.A(239777), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(239951), Global.A.PO.A(ex)), CType(Global.A.XV.W(132500), MsgBoxStyle), Nothing)
+                Global.A.HO.A(String.Concat(Global.A.PV.A(239951), Global.A.PO.A(ex)), CType(Global.A.XV.W(132500), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             Catch ex As System.IO.FileNotFoundException
                 Utilities.LogError(Global.A.PV.A(240255), ex)
@@ -499,7 +499,7 @@ Partial Public NotInheritable Class AM
                 Global.A.[TO].A()
             Catch ex As Exception
                 Utilities.LogError(Global.A.PV.A(240627), ex)
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(240767), Global.A.PO.A(ex)), CType(Global.A.XV.W(132508), MsgBoxStyle), Nothing)
+                Global.A.HO.A(String.Concat(Global.A.PV.A(240767), Global.A.PO.A(ex)), CType(Global.A.XV.W(132508), MsgBoxStyle), Nothing)
                 Global.A.[TO].A()
             End Try
 
@@ -668,7 +668,7 @@ Partial Public NotInheritable Class AM
             MZA = Global.A.CLW.A(EXM.A(labelFile))
             ' ZOW.A is reached only after every line has been read without error.
             Global.A.ZOW.A(labelFile)
-            Global.A.TSA.A(HXZ.A(Me), Global.A.TK.A(Global.A.PV.A(241792), IIN.A(labelFilePath)))
+            Global.A.TSA.A(HXZ.A(Me), String.Concat(Global.A.PV.A(241792), IIN.A(labelFilePath)))
 
         Catch ex As Exception
             Utilities.LogError(Global.A.PV.A(241811), ex)
@@ -752,14 +752,14 @@ Partial Public NotInheritable Class AM
         ' This is the same comparison on AFW.A(OV.L()) used in the license checks above.
         If Global.A.DY.A(Global.A.AFW.A(Global.A.OV.L()), Global.A.PV.A(237454), Global.A.XV.W(132784) <> 0) <> 0 Then
             If Not FLA Then
-                If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(241924))) Then
-                    If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(241951))) Then
+                If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(241924))) Then
+                    If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(241951))) Then
                         Try
                             ' If this lookup throws, managementObject is still Nothing when it
                             ' reaches XRA.A below.
-                            managementObject = AIN.A(WIN.A(SIN.A(Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))), Global.A.PV.A(242008)))
+                            managementObject = AIN.A(WIN.A(SIN.A(String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(238356))), Global.A.PV.A(242008)))
                         Catch ex As Exception
-                            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(242037), Global.A.UAA.A(ex)), CType(Global.A.XV.W(132788), MsgBoxStyle), Nothing)
+                            Global.A.HO.A(String.Concat(Global.A.PV.A(242037), Global.A.UAA.A(ex)), CType(Global.A.XV.W(132788), MsgBoxStyle), Nothing)
                         End Try
                         If Global.A.BZA.A(Global.A.XRA.A(managementObject, Nothing, Global.A.PV.A(242142), BSJ.C(Global.A.XV.W(132792)), Nothing, Nothing, XSJ.C), Global.A.XV.W(132796) <> 0, Global.A.XV.W(132800) <> 0) Then
                             Global.A.HO.A(Global.A.PV.A(242157), CType(Global.A.XV.W(132804), MsgBoxStyle), Nothing)
@@ -798,7 +798,7 @@ Partial Public NotInheritable Class AM
         ' The configuration path follows FLA, in the same way the option source does.
         CIN.A(Me, New MRUCollection(JIO.A(Me), Me))
         If FLA Then
-            XNN.A(Me).FilePath = Global.A.TK.A(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(243005))
+            XNN.A(Me).FilePath = String.Concat(Global.A.TD.A(Global.A.HD.A(Global.A.V.Z)), Global.A.PV.A(243005))
         Else
             XNN.A(Me).FilePath = Global.A.JL.A(Global.A.YL.A(UOA, Global.A.PV.A(243005)))
         End If
@@ -828,7 +828,7 @@ Partial Public NotInheritable Class AM
             ElseIf DWJ.C(ex) IsNot Nothing Then
                 Global.A.HO.A(Global.A.PV.A(243452), CType(Global.A.XV.W(132892), MsgBoxStyle), Nothing)
             Else
-                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(243644), Global.A.PO.A(ex)), CType(Global.A.XV.W(132896), MsgBoxStyle), Nothing)
+                Global.A.HO.A(String.Concat(Global.A.PV.A(243644), Global.A.PO.A(ex)), CType(Global.A.XV.W(132896), MsgBoxStyle), Nothing)
             End If
         End Try
 
@@ -1039,7 +1039,7 @@ Partial Public NotInheritable Class AM
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(244058), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244165), Global.A.PO.A(ex)), CType(Global.A.XV.W(133252), MsgBoxStyle), Nothing)
+                                Global.A.HO.A(String.Concat(Global.A.PV.A(244165), Global.A.PO.A(ex)), CType(Global.A.XV.W(133252), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
@@ -1047,13 +1047,13 @@ Partial Public NotInheritable Class AM
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133260) <> 0)
                         End If
                     Case 1
-                        If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(NFA, Global.A.PV.A(26586))) Then
+                        If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(NFA, Global.A.PV.A(26586))) Then
                             Try
                                 Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(73936)))
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(78955), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133264), MsgBoxStyle), Nothing)
+                                Global.A.HO.A(String.Concat(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133264), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
@@ -1061,13 +1061,13 @@ Partial Public NotInheritable Class AM
                             Global.A.XP.A(FWM.A(Me), Global.A.XV.W(133272) <> 0)
                         End If
                     Case 2
-                        If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(NFA, Global.A.PV.A(26586))) Then
+                        If Global.A.LX.A(Global.A.XD.A(Global.A.V.bf), String.Concat(NFA, Global.A.PV.A(26586))) Then
                             Try
                                 Global.A.ZX.A(Global.A.XVA.A(Me).Connection, Global.A.OX.A(Global.A.PV.A(6750), NFA, Global.A.PV.A(76944)))
                                 Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                             Catch ex As Exception
                                 Utilities.LogError(Global.A.PV.A(78955), ex)
-                                Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133276), MsgBoxStyle), Nothing)
+                                Global.A.HO.A(String.Concat(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133276), MsgBoxStyle), Nothing)
                             End Try
                         Else
                             Helpers.LogInfo(Global.A.PV.A(79062))
@@ -1082,7 +1082,7 @@ Partial Public NotInheritable Class AM
                         Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
                     Catch ex As Exception
                         Utilities.LogError(Global.A.PV.A(78955), ex)
-                        Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133288), MsgBoxStyle), Nothing)
+                        Global.A.HO.A(String.Concat(Global.A.PV.A(78696), Global.A.PO.A(ex)), CType(Global.A.XV.W(133288), MsgBoxStyle), Nothing)
                     End Try
                 Else
                     Helpers.LogInfo(Global.A.PV.A(79062))
@@ -1155,7 +1155,7 @@ Partial Public NotInheritable Class AM
             End If
         Catch ex As Exception
             Utilities.LogError(Global.A.PV.A(244524), ex)
-            Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(244611), Global.A.PO.A(ex)), CType(Global.A.XV.W(133368), MsgBoxStyle), Nothing)
+            Global.A.HO.A(String.Concat(Global.A.PV.A(244611), Global.A.PO.A(ex)), CType(Global.A.XV.W(133368), MsgBoxStyle), Nothing)
         End Try
 
         ' These four calls run last, after all options and flags are in place.

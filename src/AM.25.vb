@@ -40,12 +40,12 @@ Partial Public NotInheritable Class AM
             ' that Try ends, whether or not the write succeeded.
             Dim reportStream As FileStream
             Try
-                ' The file path is the expression TK.A(UTA.A(PD.A(XD.A(V.bf))), PV.A(245756)). The
+                ' The file path is the expression String.Concat(UTA.A(PD.A(XD.A(V.bf))), PV.A(245756)). The
                 ' same expression is built twice more: once where the path is handed to DAO.A(Me)
                 ' and once where the file is opened for reading. All three must stay identical, or
                 ' the read-back and the print use a different file from the one just written. The
                 ' third argument is True whenever XV.W(134224) returns anything other than zero.
-                Dim writer As StreamWriter = LIZ.A(Global.A.XD.A(Global.A.V.bf), Global.A.TK.A(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), Global.A.XV.W(134224) <> 0)
+                Dim writer As StreamWriter = LIZ.A(Global.A.XD.A(Global.A.V.bf), String.Concat(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), Global.A.XV.W(134224) <> 0)
                 ' The report opens with TY.A(SD.A(Me)) followed by String.Empty. Sections are
                 ' separated throughout by passing String.Empty to FD.A.
                 Global.A.FD.A(writer, Global.A.TY.A(Global.A.SD.A(Me)))
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class AM
                 If SBQ.A(Me.YLA, Global.A.XV.W(134268)) Then
                     ' Unlike its neighbours, this line reads the form member BVA through CRA.A,
                     ' and its value is not passed through TY.A.
-                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246046), Global.A.CRA.A(Me.BVA)))
+                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246046), Global.A.CRA.A(Me.BVA)))
                 End If
                 ' There are entry rows for twenty items, each gated by its own SBQ.A key and each
                 ' built the same way. A String array comes from HWJ.C, and seven slots are filled
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class AM
                     ' for the text, so the text uses the value from the second call.
                     If SBQ.A(Me.YLA, Global.A.XV.W(134308)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.KK.A(Me)), String.Empty, Global.A.XV.W(134312) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.KK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.KK.A(Me)))))
                         End If
                     End If
                 End If
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134352)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.YK.A(Me)), String.Empty, Global.A.XV.W(134356) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.YK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.YK.A(Me)))))
                         End If
                     End If
                 End If
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134396)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.JK.A(Me)), String.Empty, Global.A.XV.W(134400) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.JK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.JK.A(Me)))))
                         End If
                     End If
                 End If
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134440)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.FK.A(Me)), String.Empty, Global.A.XV.W(134444) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.FK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.FK.A(Me)))))
                         End If
                     End If
                 End If
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134484)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.IK.A(Me)), String.Empty, Global.A.XV.W(134488) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.IK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.IK.A(Me)))))
                         End If
                     End If
                 End If
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134528)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.NK.A(Me)), String.Empty, Global.A.XV.W(134532) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.NK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.NK.A(Me)))))
                         End If
                     End If
                 End If
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134572)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.LK.A(Me)), String.Empty, Global.A.XV.W(134576) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.LK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.LK.A(Me)))))
                         End If
                     End If
                 End If
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134616)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.OK.A(Me)), String.Empty, Global.A.XV.W(134620) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.OK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.OK.A(Me)))))
                         End If
                     End If
                 End If
@@ -262,7 +262,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134660)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.ZK.A(Me)), String.Empty, Global.A.XV.W(134664) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.ZK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.ZK.A(Me)))))
                         End If
                     End If
                 End If
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134704)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.VK.A(Me)), String.Empty, Global.A.XV.W(134708) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.VK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.VK.A(Me)))))
                         End If
                     End If
                 End If
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134748)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.MK.A(Me)), String.Empty, Global.A.XV.W(134752) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.MK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.MK.A(Me)))))
                         End If
                     End If
                 End If
@@ -316,7 +316,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134792)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.QK.A(Me)), String.Empty, Global.A.XV.W(134796) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.QK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.QK.A(Me)))))
                         End If
                     End If
                 End If
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134836)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.SK.A(Me)), String.Empty, Global.A.XV.W(134840) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.SK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.SK.A(Me)))))
                         End If
                     End If
                 End If
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134880)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.WK.A(Me)), String.Empty, Global.A.XV.W(134884) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.WK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.WK.A(Me)))))
                         End If
                     End If
                 End If
@@ -370,7 +370,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134924)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.AK.A(Me)), String.Empty, Global.A.XV.W(134928) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.AK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.AK.A(Me)))))
                         End If
                     End If
                 End If
@@ -387,7 +387,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(134968)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.CK.A(Me)), String.Empty, Global.A.XV.W(134972) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.CK.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.CK.A(Me)))))
                         End If
                     End If
                 End If
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(135012)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.XY.A(Me)), String.Empty, Global.A.XV.W(135016) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.XY.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.XY.A(Me)))))
                         End If
                     End If
                 End If
@@ -423,7 +423,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(135056)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.PY.A(Me)), String.Empty, Global.A.XV.W(135060) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.PY.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.PY.A(Me)))))
                         End If
                     End If
                 End If
@@ -440,7 +440,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(135100)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.EY.A(Me)), String.Empty, Global.A.XV.W(135104) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.EY.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.EY.A(Me)))))
                         End If
                     End If
                 End If
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class AM
                     Global.A.FD.A(writer, Global.A.JD.A(parts))
                     If SBQ.A(Me.YLA, Global.A.XV.W(135144)) Then
                         If Global.A.LQW.A(FNN.A(Global.A.HY.A(Me)), String.Empty, Global.A.XV.W(135148) <> 0) Then
-                            Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.HY.A(Me)))))
+                            Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.HY.A(Me)))))
                         End If
                     End If
                 End If
@@ -684,7 +684,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135380)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.KK.A(Me)), String.Empty, Global.A.XV.W(135384) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.KK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.KK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -703,7 +703,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135436)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.YK.A(Me)), String.Empty, Global.A.XV.W(135440) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.YK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.YK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -722,7 +722,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135492)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.JK.A(Me)), String.Empty, Global.A.XV.W(135496) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.JK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.JK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -741,7 +741,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135548)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.FK.A(Me)), String.Empty, Global.A.XV.W(135552) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.FK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.FK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -762,7 +762,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135596)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.IK.A(Me)), String.Empty, Global.A.XV.W(135600) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.IK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.IK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -779,7 +779,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135644)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.NK.A(Me)), String.Empty, Global.A.XV.W(135648) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.NK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.NK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -798,7 +798,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135692)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.LK.A(Me)), String.Empty, Global.A.XV.W(135696) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.LK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.LK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -815,7 +815,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135740)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.OK.A(Me)), String.Empty, Global.A.XV.W(135744) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.OK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.OK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -832,7 +832,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135788)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.ZK.A(Me)), String.Empty, Global.A.XV.W(135792) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.ZK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.ZK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -849,7 +849,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135836)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.VK.A(Me)), String.Empty, Global.A.XV.W(135840) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.VK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.VK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -870,7 +870,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135892)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.MK.A(Me)), String.Empty, Global.A.XV.W(135896) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.MK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.MK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -889,7 +889,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(135948)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.QK.A(Me)), String.Empty, Global.A.XV.W(135952) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.QK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.QK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -908,7 +908,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136004)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.SK.A(Me)), String.Empty, Global.A.XV.W(136008) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.SK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.SK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -927,7 +927,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136060)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.WK.A(Me)), String.Empty, Global.A.XV.W(136064) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.WK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.WK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -945,7 +945,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136108)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.AK.A(Me)), String.Empty, Global.A.XV.W(136112) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.AK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.AK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -962,7 +962,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136156)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.CK.A(Me)), String.Empty, Global.A.XV.W(136160) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.CK.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.CK.A(Me)))))
                                 End If
                             End If
                         End If
@@ -979,7 +979,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136204)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.XY.A(Me)), String.Empty, Global.A.XV.W(136208) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.XY.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.XY.A(Me)))))
                                 End If
                             End If
                         End If
@@ -996,7 +996,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136252)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.PY.A(Me)), String.Empty, Global.A.XV.W(136256) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.PY.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.PY.A(Me)))))
                                 End If
                             End If
                         End If
@@ -1013,7 +1013,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136300)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.EY.A(Me)), String.Empty, Global.A.XV.W(136304) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.EY.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.EY.A(Me)))))
                                 End If
                             End If
                         End If
@@ -1030,7 +1030,7 @@ Partial Public NotInheritable Class AM
                             Global.A.FD.A(writer, Global.A.JD.A(parts))
                             If SBQ.A(Me.YLA, Global.A.XV.W(136348)) Then
                                 If Global.A.LQW.A(FNN.A(Global.A.HY.A(Me)), String.Empty, Global.A.XV.W(136352) <> 0) Then
-                                    Global.A.FD.A(writer, Global.A.TK.A(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.HY.A(Me)))))
+                                    Global.A.FD.A(writer, String.Concat(Global.A.PV.A(246170), Global.A.ZZA.W(FNN.A(Global.A.HY.A(Me)))))
                                 End If
                             End If
                         End If
@@ -1354,11 +1354,11 @@ Partial Public NotInheritable Class AM
                 End If
 
                 ' The footer is always passed. Its text PV.A(246392) and the year VFN.A returns
-                ' for DateTime.Now go together to TK.A, with the Integer passed through UY.A.
+                ' for DateTime.Now go together to String.Concat, with the Integer passed through UY.A.
                 Dim footerText As String = Global.A.PV.A(246392)
                 Dim currentDate As DateTime = DateTime.Now
                 Dim currentYear As Integer = VFN.A(currentDate)
-                Global.A.FD.A(writer, Global.A.TK.A(footerText, Global.A.UY.A(currentYear)))
+                Global.A.FD.A(writer, String.Concat(footerText, Global.A.UY.A(currentYear)))
                 ' ND.A(writer) is reached only when every step above ran without an exception.
                 ' Anything meant for the report must be passed to FD.A before this call.
                 Global.A.ND.A(writer)
@@ -1366,18 +1366,18 @@ Partial Public NotInheritable Class AM
                 Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read, and the flow continues to the read-back.
-                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), Nothing)
+                Dim answer As MsgBoxResult = Global.A.HO.A(String.Concat(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137304), MsgBoxStyle), Nothing)
             End Try
 
             ' DAO.A(Me) gets the path that was just written, before the file is read back.
-            OIZ.A(DAO.A(Me), Global.A.TK.A(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)))
+            OIZ.A(DAO.A(Me), String.Concat(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)))
 
             ' The FileMode comes from XV.W(137308). This open and the read below sit outside any
             ' Catch. An exception here therefore leaves PWW to its caller instead of reaching
             ' Utilities.LogError and the HO.A message, unlike failures in the write and print stages. This can
             ' happen, for example, when the mode needs an existing file and the write stage never
             ' created one.
-            reportStream = ZIZ.A(Global.A.TK.A(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), CType(Global.A.XV.W(137308), FileMode))
+            reportStream = ZIZ.A(String.Concat(Global.A.UTA.A(Global.A.PD.A(Global.A.XD.A(Global.A.V.bf))), Global.A.PV.A(245756)), CType(Global.A.XV.W(137308), FileMode))
             ' In this nested Try/Finally, reader goes to VIZ.A before reportStream goes to MIZ.A.
             ' Both calls run even when OOW.A throws, and the exception then keeps going up,
             ' because no Catch encloses this block.
@@ -1431,7 +1431,7 @@ Partial Public NotInheritable Class AM
                 Utilities.LogError(Global.A.PV.A(246505), ex)
 
                 ' answer is not read here either, and the method ends after this Catch.
-                Dim answer As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), Nothing)
+                Dim answer As MsgBoxResult = Global.A.HO.A(String.Concat(Global.A.PV.A(166899), Global.A.PO.A(ex)), CType(Global.A.XV.W(137332), MsgBoxStyle), Nothing)
             End Try
         Else
             ' This is reached only when KON.A rejects settings. No file is opened, and the result

@@ -35,7 +35,7 @@ Partial Public NotInheritable Class AM
                 WQW.A(Global.A.XVA.A(Me).Connection)
             Catch ex As Exception
                 Utilities.LogError(PV.A(246639), ex)
-                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(246734), PO.A(ex)), CType(XV.W(137400), MsgBoxStyle), Nothing)
+                Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(246734), PO.A(ex)), CType(XV.W(137400), MsgBoxStyle), Nothing)
             End Try
         End If
 
@@ -50,10 +50,10 @@ Partial Public NotInheritable Class AM
         Try
             ' The second HTA call is reached only when the first ETA check succeeds. Both sit in
             ' one Try, so an exception in either is logged and the close carries on.
-            If Global.A.ETA.A(TK.A(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246930))) Then
-                Global.A.HTA.A(XD.A(V.bf), TK.A(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246930)))
-                If Global.A.ETA.A(TK.A(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246963))) Then
-                    Global.A.HTA.A(XD.A(V.bf), TK.A(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246963)))
+            If Global.A.ETA.A(String.Concat(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246930))) Then
+                Global.A.HTA.A(XD.A(V.bf), String.Concat(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246930)))
+                If Global.A.ETA.A(String.Concat(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246963))) Then
+                    Global.A.HTA.A(XD.A(V.bf), String.Concat(Global.A.UTA.A(PD.A(XD.A(V.bf))), PV.A(246963)))
                 End If
             End If
         Catch ex As Exception
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class AM
             XNN.A(Me).Persist()
         Catch ex As Exception
             Utilities.LogError(PV.A(247111), ex)
-            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), Nothing)
+            Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(247162), PO.A(ex)), CType(XV.W(137404), MsgBoxStyle), Nothing)
         End Try
 
         ' Every step below runs inside one Try. Its Finally still runs when the code returns early
@@ -266,9 +266,9 @@ Partial Public NotInheritable Class AM
                     Select Case Me.AFA
                         Case XV.W(137552)
                             Try
-                                QCQ.A(JL.A(YL.A(UOA, PV.A(26586))), TK.A(Me.XIA, PV.A(247494)), XV.W(137560) <> 0)
+                                QCQ.A(JL.A(YL.A(UOA, PV.A(26586))), String.Concat(Me.XIA, PV.A(247494)), XV.W(137560) <> 0)
                             Catch ex As Exception
-                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137564), MsgBoxStyle), Nothing)
+                                Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(247545), PO.A(ex)), CType(XV.W(137564), MsgBoxStyle), Nothing)
                             End Try
                         Case XV.W(137556)
                             Try
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class AM
                                 Dim stamp As String = OX.A(dayText, separator, GZW.A(currentDate, PV.A(247721)))
                                 BFN.A(JL.A(YL.A(UOA, PV.A(26586))), KO.A(Me.XIA, PV.A(247734), stamp, PV.A(88392)))
                             Catch ex As Exception
-                                Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247545), PO.A(ex)), CType(XV.W(137568), MsgBoxStyle), Nothing)
+                                Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(247545), PO.A(ex)), CType(XV.W(137568), MsgBoxStyle), Nothing)
                             End Try
                     End Select
                 End If
@@ -292,12 +292,12 @@ Partial Public NotInheritable Class AM
                 If Me.SIA AndAlso Me.QFA Then
                     Try
                         If Me.MFA <> PV.A(18246) Then
-                            QCQ.A(JL.A(YL.A(UOA, PV.A(35659))), TK.A(Me.MFA, PV.A(247777)), XV.W(137572) <> 0)
-                            QCQ.A(JL.A(YL.A(UOA, PV.A(12769))), TK.A(Me.MFA, PV.A(247828)), XV.W(137576) <> 0)
-                            QCQ.A(JL.A(YL.A(UOA, PV.A(11056))), TK.A(Me.MFA, PV.A(247879)), XV.W(137580) <> 0)
+                            QCQ.A(JL.A(YL.A(UOA, PV.A(35659))), String.Concat(Me.MFA, PV.A(247777)), XV.W(137572) <> 0)
+                            QCQ.A(JL.A(YL.A(UOA, PV.A(12769))), String.Concat(Me.MFA, PV.A(247828)), XV.W(137576) <> 0)
+                            QCQ.A(JL.A(YL.A(UOA, PV.A(11056))), String.Concat(Me.MFA, PV.A(247879)), XV.W(137580) <> 0)
                         End If
                     Catch ex As Exception
-                        Dim result As MsgBoxResult = HO.A(TK.A(PV.A(247940), PO.A(ex)), CType(XV.W(137584), MsgBoxStyle), Nothing)
+                        Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(247940), PO.A(ex)), CType(XV.W(137584), MsgBoxStyle), Nothing)
                     End Try
                 End If
 
@@ -310,7 +310,7 @@ Partial Public NotInheritable Class AM
                 Dim result As MsgBoxResult = HO.A(DFN.A(), CType(XV.W(137588), MsgBoxStyle), Nothing)
             Catch ex As Exception
                 Utilities.LogError(PV.A(248108), ex)
-                Dim result As MsgBoxResult = HO.A(TK.A(KFN.A(), PO.A(ex)), CType(XV.W(137592), MsgBoxStyle), Nothing)
+                Dim result As MsgBoxResult = HO.A(String.Concat(KFN.A(), PO.A(ex)), CType(XV.W(137592), MsgBoxStyle), Nothing)
             Finally
                 ' This Finally runs on success, on a caught error and on the early return. So SNW
                 ' and the ZFN.A(e) check run on every exit.
@@ -462,7 +462,7 @@ Partial Public NotInheritable Class AM
             settingsFile.GetSection(PV.A(222157)).GetKey(PV.A(223050)).Value = secondaryFontText
             ' The file is written once, after every key has been set. A new key must be assigned
             ' before this line to be saved.
-            settingsFile.Save(TK.A(TD.A(HD.A(V.Z)), PV.A(223645)))
+            settingsFile.Save(String.Concat(TD.A(HD.A(V.Z)), PV.A(223645)))
 
             ' Unlike the registry path, this call has no Try of its own. A failure jumps to the
             ' outer Catch after the file has been saved.
@@ -477,7 +477,7 @@ Partial Public NotInheritable Class AM
 
         Catch ex As Exception
             Utilities.LogError(PV.A(248213), ex)
-            Dim result As MsgBoxResult = HO.A(TK.A(OFN.A(), PO.A(ex)), CType(XV.W(137668), MsgBoxStyle), Nothing)
+            Dim result As MsgBoxResult = HO.A(String.Concat(OFN.A(), PO.A(ex)), CType(XV.W(137668), MsgBoxStyle), Nothing)
         Finally
             If NSM.A(XJV.A(osVersion)) >= XV.W(137672) Then
                 Dim restoredOnExit As Boolean = SNW(RMQ.S(Me))

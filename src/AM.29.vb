@@ -10,9 +10,9 @@ Partial Class AM
         Try
             ' The opening text combines a fixed piece, a value read from the form through TY.A,
             ' and one more piece. Every later step adds onto this text.
-            Dim rtf As String = OX.A(PV.A(249182), TY.A(SD.A(Me)), TK.A(PV.A(249191), String.Empty))
+            Dim rtf As String = OX.A(PV.A(249182), TY.A(SD.A(Me)), String.Concat(PV.A(249191), String.Empty))
 
-            rtf = TK.A(rtf, TK.A(PV.A(249206), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(249206), String.Empty))
 
             Dim firstValue As Decimal = RIZ.A(TY.A(RNZ.A(Me)))
             ' previousRtf holds the text as it stands before the first figure. KO.A receives it as
@@ -35,10 +35,10 @@ Partial Class AM
             Dim secondValue As Decimal = RIZ.A(TY.A(SDQ.A(Me)))
             ' The second and third figures share the format of the first figure and a common row
             ' ending, so they line up as rows of one kind.
-            rtf = KO.A(rtf, PV.A(249355), UWS.A(secondValue, PV.A(209233)), TK.A(PV.A(249406), String.Empty))
+            rtf = KO.A(rtf, PV.A(249355), UWS.A(secondValue, PV.A(209233)), String.Concat(PV.A(249406), String.Empty))
 
             Dim thirdValue As Decimal = RIZ.A(TY.A(WDQ.A(Me)))
-            rtf = KO.A(rtf, PV.A(249433), UWS.A(thirdValue, PV.A(209233)), TK.A(PV.A(249406), String.Empty))
+            rtf = KO.A(rtf, PV.A(249433), UWS.A(thirdValue, PV.A(209233)), String.Concat(PV.A(249406), String.Empty))
 
             ' The total folds in twenty form fields through CSS.A, starting from LAZ.A and ending
             ' with DCZ.A, two fields per line. These fields are read through EBM.A, while the
@@ -56,26 +56,26 @@ Partial Class AM
             Dim sum9 As Decimal = CSS.A(CSS.A(sum8, EBM.A(TY.A(GCZ.A(Me)))), EBM.A(TY.A(UCZ.A(Me))))
             Dim sum10 As Decimal = CSS.A(CSS.A(sum9, EBM.A(TY.A(RCZ.A(Me)))), EBM.A(TY.A(BCZ.A(Me))))
             Dim total As Decimal = CSS.A(sum10, EBM.A(TY.A(DCZ.A(Me))))
-            rtf = KO.A(rtf, PV.A(249484), UWS.A(total, PV.A(209233)), TK.A(PV.A(249406), String.Empty))
+            rtf = KO.A(rtf, PV.A(249484), UWS.A(total, PV.A(209233)), String.Concat(PV.A(249406), String.Empty))
 
             Dim fourthValue As Decimal = RIZ.A(TY.A(Global.A.PZA.A(Me)))
             ' This figure uses a different format and row ending from the three figures and the
             ' total above, so it does not follow the same row pattern.
-            rtf = KO.A(rtf, PV.A(249543), UWS.A(fourthValue, PV.A(209378)), TK.A(PV.A(249606), String.Empty))
+            rtf = KO.A(rtf, PV.A(249543), UWS.A(fourthValue, PV.A(209378)), String.Concat(PV.A(249606), String.Empty))
 
             ' The first piece appended here is appended again after the last section. The second
             ' is the same piece that follows the opening text at the top.
-            rtf = TK.A(rtf, TK.A(PV.A(249637), String.Empty))
-            rtf = TK.A(rtf, TK.A(PV.A(249206), String.Empty))
-            rtf = TK.A(rtf, TK.A(PV.A(249658), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(249637), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(249206), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(249658), String.Empty))
 
             ' Each section below has the same shape: an opening piece, a heading, four rows, then
             ' a closing piece. All four rows share one row prefix. Each position keeps its own
             ' format and suffix: the first row uses the same format as the single figures above,
             ' the second and fourth share another format, and the third has its own. A change to
             ' the layout of one section has to be made in all of them.
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, PV.A(250061))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, PV.A(250061))
             ' These count variables are reused by every section. Each one is reassigned right
             ' before it is written, so no value carries over from one section to the next.
             Dim firstCount As Decimal = RIZ.A(KY.A(IEO.A(Me)))
@@ -86,10 +86,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             Dim fourthCount As Decimal = RIZ.A(KY.A(LEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, PV.A(250264))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, PV.A(250264))
             firstCount = RIZ.A(KY.A(SEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(HOA.A(Me)))
@@ -98,10 +98,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(AEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, PV.A(250287))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, PV.A(250287))
             firstCount = RIZ.A(KY.A(THO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.TOA.A(Me)))
@@ -110,13 +110,13 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(UHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
             ' From here on, the heading is built from fixed pieces placed around a label read from
             ' the form. Each of these sections is therefore titled by whatever the form currently
             ' holds.
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(KK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(KK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(MHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.UOA.A(Me)))
@@ -125,10 +125,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(SHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(YK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(YK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(ETO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.ROA.A(Me)))
@@ -137,10 +137,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(HTO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(JK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(JK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(WHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.BOA.A(Me)))
@@ -149,10 +149,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(QHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(FK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(FK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(IHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.DOA.A(Me)))
@@ -161,10 +161,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(JHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(IK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(IK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(RHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.KOA.A(Me)))
@@ -173,10 +173,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(GHO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(NK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(NK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(CEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.YOA.A(Me)))
@@ -185,10 +185,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(WEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(LK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(LK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(OEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.JOA.A(Me)))
@@ -197,10 +197,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(NEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(OK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(OK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.FOA.A(Me)))
@@ -209,10 +209,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(DEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(ZK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(ZK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(UEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.IOA.A(Me)))
@@ -221,10 +221,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(GEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(VK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(VK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(EEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.NOA.A(Me)))
@@ -233,10 +233,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(PEO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(MK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(MK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(FPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.LOA.A(Me)))
@@ -245,10 +245,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(JPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(QK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(QK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.OOA.A(Me)))
@@ -257,10 +257,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(DPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(SK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(SK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(RPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.ZOA.A(Me)))
@@ -269,10 +269,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(UPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(WK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(WK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(TPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.VOA.A(Me)))
@@ -281,10 +281,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(HPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(AK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(AK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(PPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.MOA.A(Me)))
@@ -293,10 +293,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(XPO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(CK.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(CK.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(AXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.QOA.A(Me)))
@@ -305,10 +305,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(WXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(XY.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(XY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(QXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.SOA.A(Me)))
@@ -317,10 +317,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(MXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(PY.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(PY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(ZXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.WOA.A(Me)))
@@ -329,10 +329,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(OXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(EY.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(EY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(NXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.AOA.A(Me)))
@@ -341,10 +341,10 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(IXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, PV.A(250052))
-            rtf = TK.A(rtf, OX.A(PV.A(250310), TY.A(HY.A(Me)), PV.A(250319)))
+            rtf = String.Concat(rtf, PV.A(250052))
+            rtf = String.Concat(rtf, OX.A(PV.A(250310), TY.A(HY.A(Me)), PV.A(250319)))
             firstCount = RIZ.A(KY.A(KXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(firstCount, PV.A(209233)), PV.A(250121))
             secondCount = RIZ.A(KY.A(Global.A.COA.A(Me)))
@@ -353,9 +353,9 @@ Partial Class AM
             rtf = KO.A(rtf, PV.A(250096), UWS.A(thirdCount, PV.A(209526)), PV.A(250187))
             fourthCount = RIZ.A(KY.A(BXO.A(Me)))
             rtf = KO.A(rtf, PV.A(250096), UWS.A(fourthCount, PV.A(209378)), PV.A(250216))
-            rtf = TK.A(rtf, TK.A(PV.A(250249), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(250249), String.Empty))
 
-            rtf = TK.A(rtf, TK.A(PV.A(249637), String.Empty))
+            rtf = String.Concat(rtf, String.Concat(PV.A(249637), String.Empty))
 
             ' The extra text from OUZ.A(MUZ.A(Me)) is appended after the closing piece only when
             ' DY.A, checking it against String.Empty, returns nonzero. Otherwise the summary goes
@@ -379,7 +379,7 @@ Partial Class AM
             Utilities.LogError(PV.A(212898), failure)
             ' The message text joins a fixed piece with the text PO.A produces for the caught
             ' exception.
-            Dim result As MsgBoxResult = HO.A(TK.A(PV.A(212985), PO.A(failure)), XV.W(138064), Nothing)
+            Dim result As MsgBoxResult = HO.A(String.Concat(PV.A(212985), PO.A(failure)), XV.W(138064), Nothing)
 
             TZ.A()
         End Try

@@ -10,8 +10,8 @@ Partial Public NotInheritable Class AM
             ' down skips the write and goes straight to the handler, so no partial report is
             ' ever saved.
             Dim report As String = Global.A.OX.A(Global.A.PV.A(256788), Global.A.TY.A(Global.A.SD.A(Me)), Global.A.KO.A(Global.A.PV.A(256793), String.Empty, Global.A.PV.A(8358), String.Empty))
-            report = Global.A.TK.A(report, Global.A.TK.A(Global.A.PV.A(256802), String.Empty))
-            report = Global.A.TK.A(report, Global.A.TK.A(Global.A.PV.A(256815), String.Empty))
+            report = String.Concat(report, String.Concat(Global.A.PV.A(256802), String.Empty))
+            report = String.Concat(report, String.Concat(Global.A.PV.A(256815), String.Empty))
             ' The amount lines, the total and every row's first column share the format
             ' argument PV.A(209233). Change them together, or those figures will be formatted
             ' differently from each other.
@@ -26,9 +26,9 @@ Partial Public NotInheritable Class AM
             parts(Global.A.XV.W(145476)) = String.Empty
             report = Global.A.KO.A(report, Global.A.PV.A(256840), amountText, Global.A.JD.A(parts))
             Dim secondAmount As Decimal = RIZ.A(Global.A.TY.A(SDQ.A(Me)))
-            report = Global.A.KO.A(report, Global.A.PV.A(256877), UWS.A(secondAmount, Global.A.PV.A(209233)), Global.A.TK.A(Global.A.PV.A(209294), String.Empty))
+            report = Global.A.KO.A(report, Global.A.PV.A(256877), UWS.A(secondAmount, Global.A.PV.A(209233)), String.Concat(Global.A.PV.A(209294), String.Empty))
             Dim thirdAmount As Decimal = RIZ.A(Global.A.TY.A(WDQ.A(Me)))
-            report = Global.A.KO.A(report, Global.A.PV.A(256896), UWS.A(thirdAmount, Global.A.PV.A(209233)), Global.A.TK.A(Global.A.PV.A(209294), String.Empty))
+            report = Global.A.KO.A(report, Global.A.PV.A(256896), UWS.A(thirdAmount, Global.A.PV.A(209233)), String.Concat(Global.A.PV.A(209294), String.Empty))
             ' Subtotal folds eleven field values through ten nested CSS.A calls, starting with
             ' the innermost pair LAZ and OAZ. Adding a field takes one more wrapping CSS.A
             ' call and one more trailing argument. Dropping either one breaks the nesting.
@@ -37,15 +37,15 @@ Partial Public NotInheritable Class AM
             ' folds in nine more, so it covers twenty values in all. Any change to the terms
             ' of subtotal carries into total as well.
             Dim total As Decimal = CSS.A(CSS.A(CSS.A(CSS.A(CSS.A(CSS.A(CSS.A(CSS.A(CSS.A(subtotal, EBM.A(Global.A.TY.A(PCZ.A(Me)))), EBM.A(Global.A.TY.A(ECZ.A(Me)))), EBM.A(Global.A.TY.A(HCZ.A(Me)))), EBM.A(Global.A.TY.A(TCZ.A(Me)))), EBM.A(Global.A.TY.A(GCZ.A(Me)))), EBM.A(Global.A.TY.A(UCZ.A(Me)))), EBM.A(Global.A.TY.A(RCZ.A(Me)))), EBM.A(Global.A.TY.A(BCZ.A(Me)))), EBM.A(Global.A.TY.A(DCZ.A(Me))))
-            report = Global.A.KO.A(report, Global.A.PV.A(256915), UWS.A(total, Global.A.PV.A(209233)), Global.A.TK.A(Global.A.PV.A(209294), String.Empty))
+            report = Global.A.KO.A(report, Global.A.PV.A(256915), UWS.A(total, Global.A.PV.A(209233)), String.Concat(Global.A.PV.A(209294), String.Empty))
             ' The percentage uses its own format argument, PV.A(209378), and its own trailing
             ' piece, PV.A(209395). Every row's second column repeats both, and every row's
             ' third column shares the format argument.
             Dim percentage As Decimal = RIZ.A(Global.A.TY.A(Global.A.PZA.A(Me)))
-            report = Global.A.KO.A(report, Global.A.PV.A(256942), UWS.A(percentage, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
-            report = Global.A.TK.A(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
-            report = Global.A.TK.A(report, Global.A.TK.A(Global.A.PV.A(256973), String.Empty))
-            report = Global.A.TK.A(report, Global.A.TK.A(Global.A.PV.A(257064), String.Empty))
+            report = Global.A.KO.A(report, Global.A.PV.A(256942), UWS.A(percentage, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
+            report = String.Concat(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
+            report = String.Concat(report, String.Concat(Global.A.PV.A(256973), String.Empty))
+            report = String.Concat(report, String.Concat(Global.A.PV.A(257064), String.Empty))
 
             ' Each of the 23 row blocks below has the same shape: a label, the separator
             ' PV.A(257117), then four column values. Each value is read into a shared column
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class AM
             Dim firstColumn As Decimal = RIZ.A(Global.A.KY.A(IEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             Dim secondColumn As Decimal = RIZ.A(Global.A.KY.A(Global.A.EOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             Dim fourthColumn As Decimal
             Dim thirdColumn As Decimal = RIZ.A(Global.A.KY.A(LEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(SEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.HOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(AEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(MEO.A(Me)))
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(THO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.TOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(UHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(EHO.A(Me)))
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(MHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.UOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(SHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(ZHO.A(Me)))
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(ETO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.ROA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(HTO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(XTO.A(Me)))
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(WHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.BOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(QHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(CHO.A(Me)))
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(IHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.DOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(JHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(LHO.A(Me)))
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(RHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.KOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(GHO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(BHO.A(Me)))
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(CEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.YOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(WEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(PHO.A(Me)))
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(OEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.JOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(NEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(VEO.A(Me)))
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(KEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.FOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(DEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(YEO.A(Me)))
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(UEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.IOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(GEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(REO.A(Me)))
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(EEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.NOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(PEO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(HEO.A(Me)))
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(FPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.LOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(JPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(IPO.A(Me)))
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(KPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.OOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(DPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(YPO.A(Me)))
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(RPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.ZOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(UPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(BPO.A(Me)))
@@ -224,7 +224,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(TPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.VOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(HPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(GPO.A(Me)))
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(PPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.MOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(XPO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(EPO.A(Me)))
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(AXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.QOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(WXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(CXO.A(Me)))
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(QXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.SOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(MXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(SXO.A(Me)))
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(ZXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.WOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(OXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(VXO.A(Me)))
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(NXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.AOA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(IXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(LXO.A(Me)))
@@ -284,19 +284,19 @@ Partial Public NotInheritable Class AM
             firstColumn = RIZ.A(Global.A.KY.A(KXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(firstColumn, Global.A.PV.A(209233)), Global.A.PV.A(257120))
             secondColumn = RIZ.A(Global.A.KY.A(Global.A.COA.A(Me)))
-            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), Global.A.TK.A(Global.A.PV.A(209395), String.Empty))
+            report = Global.A.OX.A(report, UWS.A(secondColumn, Global.A.PV.A(209378)), String.Concat(Global.A.PV.A(209395), String.Empty))
             thirdColumn = RIZ.A(Global.A.KY.A(BXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(thirdColumn, Global.A.PV.A(209378)), Global.A.PV.A(257125))
             fourthColumn = RIZ.A(Global.A.KY.A(JXO.A(Me)))
             report = Global.A.OX.A(report, UWS.A(fourthColumn, Global.A.PV.A(209526)), Global.A.PV.A(257117))
 
-            report = Global.A.TK.A(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
+            report = String.Concat(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
             ' OUZ.A(MUZ.A(Me)) is read once for this check against String.Empty and read again
             ' for the append below.
             If Global.A.DY.A(OUZ.A(MUZ.A(Me)), String.Empty, Global.A.XV.W(145480) <> 0) <> 0 Then
                 report = Global.A.OX.A(report, OUZ.A(MUZ.A(Me)), Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
             End If
-            report = Global.A.TK.A(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
+            report = String.Concat(report, Global.A.OX.A(String.Empty, Global.A.PV.A(8358), String.Empty))
             ' This write is the last statement in the Try block, so it runs only after every
             ' field has been read and formatted without an exception.
             YCQ.A(DCQ.A(Global.A.V.bf), report)
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class AM
             ' Any exception from reading, formatting or writing ends up here. The report built
             ' so far is discarded.
             Utilities.LogError(Global.A.PV.A(257132), ex)
-            Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(212985), Global.A.PO.A(ex)), CType(Global.A.XV.W(145484), MsgBoxStyle), Nothing)
+            Dim myResult As MsgBoxResult = Global.A.HO.A(String.Concat(Global.A.PV.A(212985), Global.A.PO.A(ex)), CType(Global.A.XV.W(145484), MsgBoxStyle), Nothing)
         End Try
     End Sub
 
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class AM
         SyncLock Me.ULA
             Try
                 Dim folderName As String = YIM.A(sourceFolder, GHW.A(QKN.A(sourceFolder)))
-                Dim destinationPath As String = Global.A.TK.A(QKN.A(targetFolder), folderName)
+                Dim destinationPath As String = String.Concat(QKN.A(targetFolder), folderName)
                 If Not Global.A.PTA.A(destinationPath) Then
                     Dim createdFolder As DirectoryInfo = SKN.A(destinationPath)
                 End If
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class AM
                 ' Exit Sub still releases the lock, because SyncLock releases it on every way
                 ' out of its block.
                 Utilities.LogError(Global.A.PV.A(257361), ex)
-                Dim myResult As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(257450), Global.A.PO.A(ex)), CType(Global.A.XV.W(145576), MsgBoxStyle), Nothing)
+                Dim myResult As MsgBoxResult = Global.A.HO.A(String.Concat(Global.A.PV.A(257450), Global.A.PO.A(ex)), CType(Global.A.XV.W(145576), MsgBoxStyle), Nothing)
                 Exit Sub
             End Try
         End SyncLock

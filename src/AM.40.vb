@@ -151,7 +151,7 @@ Partial Public NotInheritable Class AM
 
         Catch ex As Exception
             Utilities.LogError(Global.A.PV.A(266320), ex)
-            Dim ee As MsgBoxResult = Global.A.HO.A(Global.A.TK.A(Global.A.PV.A(265822), Global.A.PO.A(ex)), Global.A.XV.W(152248), Nothing)
+            Dim ee As MsgBoxResult = Global.A.HO.A(String.Concat(Global.A.PV.A(265822), Global.A.PO.A(ex)), Global.A.XV.W(152248), Nothing)
         End Try
 
     End Sub

@@ -372,7 +372,7 @@ Partial Public NotInheritable Class AM
             Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152668) <> 0
             Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
-            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152672), Nothing)
+            Dim answer As MsgBoxResult = HO.A(String.Concat(PV.A(15833), UAA.A(ex)), XV.W(152672), Nothing)
         End Try
     End Sub
 
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class AM
             Global.A.XVA.A(Me).ClearBeforeFill = XV.W(152704) <> 0
             Dim i As Integer = Global.A.XVA.A(Me).Fill(Global.A.EVA.A(Global.A.PVA.A(Me)))
         Catch ex As Exception
-            Dim answer As MsgBoxResult = HO.A(TK.A(PV.A(15833), UAA.A(ex)), XV.W(152708), Nothing)
+            Dim answer As MsgBoxResult = HO.A(String.Concat(PV.A(15833), UAA.A(ex)), XV.W(152708), Nothing)
         End Try
     End Sub
 
@@ -459,7 +459,7 @@ Partial Public NotInheritable Class AM
         ' Nothing. It is either the box text alone, or the text followed by FNN.A placed between
         ' two fixed strings.
         If UO.A(HBA.A(MRS.A(FNN.A(tbTARE), "", XV.W(152724) <> 0), MRS.A(FNN.A(tbTARE), Nothing, XV.W(152728) <> 0))) Then
-            result = JL.A(YL.A(YL.A(TK.A(TY.A(tbTARE), PV.A(155856)), FNN.A(tbTARE)), PV.A(155861)))
+            result = JL.A(YL.A(YL.A(String.Concat(TY.A(tbTARE), PV.A(155856)), FNN.A(tbTARE)), PV.A(155861)))
         Else
             result = TY.A(tbTARE)
         End If
@@ -492,19 +492,19 @@ Partial Public NotInheritable Class AM
             Dim args As Object() = BSJ.C(XV.W(152736))
             args(XV.W(152740)) = OX.A(PV.A(268779), TY.A(tbDEPT), PV.A(138273))
             args(XV.W(152744)) = OX.A(PV.A(268788), TY.A(tbNote), PV.A(138273))
-            args(XV.W(152748)) = TK.A(KY.A(lblAudioNote), PV.A(93497))
-            args(XV.W(152752)) = TK.A(KY.A(lblAudioNotePlaceholder), PV.A(268797))
-            args(XV.W(152756)) = TK.A(KY.A(lblNotePlaceHolder), PV.A(268810))
-            args(XV.W(152760)) = TK.A(KY.A(lblNoteLabel), PV.A(268823))
+            args(XV.W(152748)) = String.Concat(KY.A(lblAudioNote), PV.A(93497))
+            args(XV.W(152752)) = String.Concat(KY.A(lblAudioNotePlaceholder), PV.A(268797))
+            args(XV.W(152756)) = String.Concat(KY.A(lblNotePlaceHolder), PV.A(268810))
+            args(XV.W(152760)) = String.Concat(KY.A(lblNoteLabel), PV.A(268823))
             result = JDN.A(format, args)
         Else
             Dim format As String = PV.A(268838)
             Dim args As Object() = BSJ.C(XV.W(152764))
             args(XV.W(152768)) = OX.A(PV.A(268779), TY.A(tbDEPT), PV.A(138273))
             args(XV.W(152772)) = OX.A(PV.A(268788), TY.A(tbNote), PV.A(138273))
-            args(XV.W(152776)) = TK.A(KY.A(lblAudioNote), PV.A(93497))
-            args(XV.W(152780)) = TK.A(KY.A(lblAudioNotePlaceholder), PV.A(268797))
-            args(XV.W(152784)) = TK.A(KY.A(lblNoteLabel), PV.A(268823))
+            args(XV.W(152776)) = String.Concat(KY.A(lblAudioNote), PV.A(93497))
+            args(XV.W(152780)) = String.Concat(KY.A(lblAudioNotePlaceholder), PV.A(268797))
+            args(XV.W(152784)) = String.Concat(KY.A(lblNoteLabel), PV.A(268823))
             result = JDN.A(format, args)
         End If
         Return result

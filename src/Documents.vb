@@ -10,7 +10,7 @@ Partial Public NotInheritable Class D
     Private Sub ApplyBaseWholeToPricesAtExtendedToolStripMenuItems_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim newPrice As Double
         Dim noCost As Boolean
-        ' This is computed once and passed to TK.A for every line price and for the fourth
+        ' This is computed once and passed to String.Concat for every line price and for the fourth
         ' total, so all of them carry the same prefix.
         Dim pricePrefix As String = PBA.A(XBA.A(PZ.A()))
         Dim license As LogicNP.CryptoLicensing.CryptoLicense = KX.A(CType(XV.W(13516), LogicNP.CryptoLicensing.LicenseStorageMode), JL.A(YL.A(AM.UOA, PV.A(11755))), JL.A(Global.A.V.L.OQ.LMA))
@@ -116,99 +116,99 @@ Partial Public NotInheritable Class D
             Dim extendedCost0 As ListViewItem.ListViewSubItem = LY.A(NY.A(row0), UZA.A(YY.A(EK.A(PK.A(NY.A(row0), XV.W(13668)))) * XV.V(13672)))
             ' Each row's price uses its own member of Global.A.V.L.QS, from TBA.A for row0
             ' through PDA.A for row23. Moving a row means moving its QS member with it.
-            Dim price0 As ListViewItem.ListViewSubItem = LY.A(NY.A(row0), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row0), XV.W(13680))), EZA.A(TBA.A(Global.A.V.L.QS)))), XV.W(13684)))))
+            Dim price0 As ListViewItem.ListViewSubItem = LY.A(NY.A(row0), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row0), XV.W(13680))), EZA.A(TBA.A(Global.A.V.L.QS)))), XV.W(13684)))))
             Dim cost1 As ListViewItem.ListViewSubItem = LY.A(NY.A(row1), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(HOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13688))))
             Dim unitCost1 As ListViewItem.ListViewSubItem = LY.A(NY.A(row1), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row1), XV.W(13692)))) / XV.V(13696)), XV.W(13704))))
             Dim extendedCost1 As ListViewItem.ListViewSubItem = LY.A(NY.A(row1), UZA.A(YY.A(EK.A(PK.A(NY.A(row1), XV.W(13708)))) * XV.V(13712)))
-            Dim price1 As ListViewItem.ListViewSubItem = LY.A(NY.A(row1), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row1), XV.W(13720))), EZA.A(GBA.A(Global.A.V.L.QS)))), XV.W(13724)))))
+            Dim price1 As ListViewItem.ListViewSubItem = LY.A(NY.A(row1), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row1), XV.W(13720))), EZA.A(GBA.A(Global.A.V.L.QS)))), XV.W(13724)))))
             Dim cost2 As ListViewItem.ListViewSubItem = LY.A(NY.A(row2), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(TOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13728))))
             Dim unitCost2 As ListViewItem.ListViewSubItem = LY.A(NY.A(row2), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row2), XV.W(13732)))) / XV.V(13736)), XV.W(13744))))
             Dim extendedCost2 As ListViewItem.ListViewSubItem = LY.A(NY.A(row2), UZA.A(YY.A(EK.A(PK.A(NY.A(row2), XV.W(13748)))) * XV.V(13752)))
-            Dim price2 As ListViewItem.ListViewSubItem = LY.A(NY.A(row2), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row2), XV.W(13760))), EZA.A(UBA.A(Global.A.V.L.QS)))), XV.W(13764)))))
+            Dim price2 As ListViewItem.ListViewSubItem = LY.A(NY.A(row2), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row2), XV.W(13760))), EZA.A(UBA.A(Global.A.V.L.QS)))), XV.W(13764)))))
             Dim cost3 As ListViewItem.ListViewSubItem = LY.A(NY.A(row3), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(GOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13768))))
             Dim unitCost3 As ListViewItem.ListViewSubItem = LY.A(NY.A(row3), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row3), XV.W(13772)))) / XV.V(13776)), XV.W(13784))))
             Dim extendedCost3 As ListViewItem.ListViewSubItem = LY.A(NY.A(row3), UZA.A(YY.A(EK.A(PK.A(NY.A(row3), XV.W(13788)))) * XV.V(13792)))
-            Dim price3 As ListViewItem.ListViewSubItem = LY.A(NY.A(row3), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row3), XV.W(13800))), EZA.A(RBA.A(Global.A.V.L.QS)))), XV.W(13804)))))
+            Dim price3 As ListViewItem.ListViewSubItem = LY.A(NY.A(row3), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row3), XV.W(13800))), EZA.A(RBA.A(Global.A.V.L.QS)))), XV.W(13804)))))
             Dim cost4 As ListViewItem.ListViewSubItem = LY.A(NY.A(row4), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(UOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13808))))
             Dim unitCost4 As ListViewItem.ListViewSubItem = LY.A(NY.A(row4), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row4), XV.W(13812)))) / XV.V(13816)), XV.W(13824))))
             Dim extendedCost4 As ListViewItem.ListViewSubItem = LY.A(NY.A(row4), UZA.A(YY.A(EK.A(PK.A(NY.A(row4), XV.W(13828)))) * XV.V(13832)))
-            Dim price4 As ListViewItem.ListViewSubItem = LY.A(NY.A(row4), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row4), XV.W(13840))), EZA.A(BBA.A(Global.A.V.L.QS)))), XV.W(13844)))))
+            Dim price4 As ListViewItem.ListViewSubItem = LY.A(NY.A(row4), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row4), XV.W(13840))), EZA.A(BBA.A(Global.A.V.L.QS)))), XV.W(13844)))))
             Dim cost5 As ListViewItem.ListViewSubItem = LY.A(NY.A(row5), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(ROA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13848))))
             Dim unitCost5 As ListViewItem.ListViewSubItem = LY.A(NY.A(row5), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row5), XV.W(13852)))) / XV.V(13856)), XV.W(13864))))
             Dim extendedCost5 As ListViewItem.ListViewSubItem = LY.A(NY.A(row5), UZA.A(YY.A(EK.A(PK.A(NY.A(row5), XV.W(13868)))) * XV.V(13872)))
-            Dim price5 As ListViewItem.ListViewSubItem = LY.A(NY.A(row5), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row5), XV.W(13880))), EZA.A(DBA.A(Global.A.V.L.QS)))), XV.W(13884)))))
+            Dim price5 As ListViewItem.ListViewSubItem = LY.A(NY.A(row5), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row5), XV.W(13880))), EZA.A(DBA.A(Global.A.V.L.QS)))), XV.W(13884)))))
             Dim cost6 As ListViewItem.ListViewSubItem = LY.A(NY.A(row6), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(BOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13888))))
             Dim unitCost6 As ListViewItem.ListViewSubItem = LY.A(NY.A(row6), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row6), XV.W(13892)))) / XV.V(13896)), XV.W(13904))))
             Dim extendedCost6 As ListViewItem.ListViewSubItem = LY.A(NY.A(row6), UZA.A(YY.A(EK.A(PK.A(NY.A(row6), XV.W(13908)))) * XV.V(13912)))
-            Dim price6 As ListViewItem.ListViewSubItem = LY.A(NY.A(row6), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row6), XV.W(13920))), EZA.A(KBA.A(Global.A.V.L.QS)))), XV.W(13924)))))
+            Dim price6 As ListViewItem.ListViewSubItem = LY.A(NY.A(row6), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row6), XV.W(13920))), EZA.A(KBA.A(Global.A.V.L.QS)))), XV.W(13924)))))
             Dim cost7 As ListViewItem.ListViewSubItem = LY.A(NY.A(row7), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(DOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13928))))
             Dim unitCost7 As ListViewItem.ListViewSubItem = LY.A(NY.A(row7), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row7), XV.W(13932)))) / XV.V(13936)), XV.W(13944))))
             Dim extendedCost7 As ListViewItem.ListViewSubItem = LY.A(NY.A(row7), UZA.A(YY.A(EK.A(PK.A(NY.A(row7), XV.W(13948)))) * XV.V(13952)))
-            Dim price7 As ListViewItem.ListViewSubItem = LY.A(NY.A(row7), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row7), XV.W(13960))), EZA.A(YBA.A(Global.A.V.L.QS)))), XV.W(13964)))))
+            Dim price7 As ListViewItem.ListViewSubItem = LY.A(NY.A(row7), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row7), XV.W(13960))), EZA.A(YBA.A(Global.A.V.L.QS)))), XV.W(13964)))))
             Dim cost8 As ListViewItem.ListViewSubItem = LY.A(NY.A(row8), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(KOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(13968))))
             Dim unitCost8 As ListViewItem.ListViewSubItem = LY.A(NY.A(row8), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row8), XV.W(13972)))) / XV.V(13976)), XV.W(13984))))
             Dim extendedCost8 As ListViewItem.ListViewSubItem = LY.A(NY.A(row8), UZA.A(YY.A(EK.A(PK.A(NY.A(row8), XV.W(13988)))) * XV.V(13992)))
-            Dim price8 As ListViewItem.ListViewSubItem = LY.A(NY.A(row8), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row8), XV.W(14000))), EZA.A(JBA.A(Global.A.V.L.QS)))), XV.W(14004)))))
+            Dim price8 As ListViewItem.ListViewSubItem = LY.A(NY.A(row8), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row8), XV.W(14000))), EZA.A(JBA.A(Global.A.V.L.QS)))), XV.W(14004)))))
             Dim cost9 As ListViewItem.ListViewSubItem = LY.A(NY.A(row9), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(YOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14008))))
             Dim unitCost9 As ListViewItem.ListViewSubItem = LY.A(NY.A(row9), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row9), XV.W(14012)))) / XV.V(14016)), XV.W(14024))))
             Dim extendedCost9 As ListViewItem.ListViewSubItem = LY.A(NY.A(row9), UZA.A(YY.A(EK.A(PK.A(NY.A(row9), XV.W(14028)))) * XV.V(14032)))
-            Dim price9 As ListViewItem.ListViewSubItem = LY.A(NY.A(row9), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row9), XV.W(14040))), EZA.A(FBA.A(Global.A.V.L.QS)))), XV.W(14044)))))
+            Dim price9 As ListViewItem.ListViewSubItem = LY.A(NY.A(row9), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row9), XV.W(14040))), EZA.A(FBA.A(Global.A.V.L.QS)))), XV.W(14044)))))
             Dim cost10 As ListViewItem.ListViewSubItem = LY.A(NY.A(row10), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(JOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14048))))
             Dim unitCost10 As ListViewItem.ListViewSubItem = LY.A(NY.A(row10), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row10), XV.W(14052)))) / XV.V(14056)), XV.W(14064))))
             Dim extendedCost10 As ListViewItem.ListViewSubItem = LY.A(NY.A(row10), UZA.A(YY.A(EK.A(PK.A(NY.A(row10), XV.W(14068)))) * XV.V(14072)))
-            Dim price10 As ListViewItem.ListViewSubItem = LY.A(NY.A(row10), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row10), XV.W(14080))), EZA.A(IBA.A(Global.A.V.L.QS)))), XV.W(14084)))))
+            Dim price10 As ListViewItem.ListViewSubItem = LY.A(NY.A(row10), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row10), XV.W(14080))), EZA.A(IBA.A(Global.A.V.L.QS)))), XV.W(14084)))))
             Dim cost11 As ListViewItem.ListViewSubItem = LY.A(NY.A(row11), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(FOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14088))))
             Dim unitCost11 As ListViewItem.ListViewSubItem = LY.A(NY.A(row11), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row11), XV.W(14092)))) / XV.V(14096)), XV.W(14104))))
             Dim extendedCost11 As ListViewItem.ListViewSubItem = LY.A(NY.A(row11), UZA.A(YY.A(EK.A(PK.A(NY.A(row11), XV.W(14108)))) * XV.V(14112)))
-            Dim price11 As ListViewItem.ListViewSubItem = LY.A(NY.A(row11), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row11), XV.W(14120))), EZA.A(NBA.A(Global.A.V.L.QS)))), XV.W(14124)))))
+            Dim price11 As ListViewItem.ListViewSubItem = LY.A(NY.A(row11), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row11), XV.W(14120))), EZA.A(NBA.A(Global.A.V.L.QS)))), XV.W(14124)))))
             Dim cost12 As ListViewItem.ListViewSubItem = LY.A(NY.A(row12), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(IOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14128))))
             Dim unitCost12 As ListViewItem.ListViewSubItem = LY.A(NY.A(row12), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row12), XV.W(14132)))) / XV.V(14136)), XV.W(14144))))
             Dim extendedCost12 As ListViewItem.ListViewSubItem = LY.A(NY.A(row12), UZA.A(YY.A(EK.A(PK.A(NY.A(row12), XV.W(14148)))) * XV.V(14152)))
-            Dim price12 As ListViewItem.ListViewSubItem = LY.A(NY.A(row12), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row12), XV.W(14160))), EZA.A(LBA.A(Global.A.V.L.QS)))), XV.W(14164)))))
+            Dim price12 As ListViewItem.ListViewSubItem = LY.A(NY.A(row12), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row12), XV.W(14160))), EZA.A(LBA.A(Global.A.V.L.QS)))), XV.W(14164)))))
             Dim cost13 As ListViewItem.ListViewSubItem = LY.A(NY.A(row13), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(NOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14168))))
             Dim unitCost13 As ListViewItem.ListViewSubItem = LY.A(NY.A(row13), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row13), XV.W(14172)))) / XV.V(14176)), XV.W(14184))))
             Dim extendedCost13 As ListViewItem.ListViewSubItem = LY.A(NY.A(row13), UZA.A(YY.A(EK.A(PK.A(NY.A(row13), XV.W(14188)))) * XV.V(14192)))
-            Dim price13 As ListViewItem.ListViewSubItem = LY.A(NY.A(row13), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row13), XV.W(14200))), EZA.A(OBA.A(Global.A.V.L.QS)))), XV.W(14204)))))
+            Dim price13 As ListViewItem.ListViewSubItem = LY.A(NY.A(row13), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row13), XV.W(14200))), EZA.A(OBA.A(Global.A.V.L.QS)))), XV.W(14204)))))
             Dim cost14 As ListViewItem.ListViewSubItem = LY.A(NY.A(row14), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(LOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14208))))
             Dim unitCost14 As ListViewItem.ListViewSubItem = LY.A(NY.A(row14), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row14), XV.W(14212)))) / XV.V(14216)), XV.W(14224))))
             Dim extendedCost14 As ListViewItem.ListViewSubItem = LY.A(NY.A(row14), UZA.A(YY.A(EK.A(PK.A(NY.A(row14), XV.W(14228)))) * XV.V(14232)))
-            Dim price14 As ListViewItem.ListViewSubItem = LY.A(NY.A(row14), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row14), XV.W(14240))), EZA.A(ZBA.A(Global.A.V.L.QS)))), XV.W(14244)))))
+            Dim price14 As ListViewItem.ListViewSubItem = LY.A(NY.A(row14), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row14), XV.W(14240))), EZA.A(ZBA.A(Global.A.V.L.QS)))), XV.W(14244)))))
             Dim cost15 As ListViewItem.ListViewSubItem = LY.A(NY.A(row15), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(OOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14248))))
             Dim unitCost15 As ListViewItem.ListViewSubItem = LY.A(NY.A(row15), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row15), XV.W(14252)))) / XV.V(14256)), XV.W(14264))))
             Dim extendedCost15 As ListViewItem.ListViewSubItem = LY.A(NY.A(row15), UZA.A(YY.A(EK.A(PK.A(NY.A(row15), XV.W(14268)))) * XV.V(14272)))
-            Dim price15 As ListViewItem.ListViewSubItem = LY.A(NY.A(row15), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row15), XV.W(14280))), EZA.A(VBA.A(Global.A.V.L.QS)))), XV.W(14284)))))
+            Dim price15 As ListViewItem.ListViewSubItem = LY.A(NY.A(row15), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row15), XV.W(14280))), EZA.A(VBA.A(Global.A.V.L.QS)))), XV.W(14284)))))
             Dim cost16 As ListViewItem.ListViewSubItem = LY.A(NY.A(row16), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(ZOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14288))))
             Dim unitCost16 As ListViewItem.ListViewSubItem = LY.A(NY.A(row16), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row16), XV.W(14292)))) / XV.V(14296)), XV.W(14304))))
             Dim extendedCost16 As ListViewItem.ListViewSubItem = LY.A(NY.A(row16), UZA.A(YY.A(EK.A(PK.A(NY.A(row16), XV.W(14308)))) * XV.V(14312)))
-            Dim price16 As ListViewItem.ListViewSubItem = LY.A(NY.A(row16), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row16), XV.W(14320))), EZA.A(MBA.A(Global.A.V.L.QS)))), XV.W(14324)))))
+            Dim price16 As ListViewItem.ListViewSubItem = LY.A(NY.A(row16), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row16), XV.W(14320))), EZA.A(MBA.A(Global.A.V.L.QS)))), XV.W(14324)))))
             Dim cost17 As ListViewItem.ListViewSubItem = LY.A(NY.A(row17), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(VOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14328))))
             Dim unitCost17 As ListViewItem.ListViewSubItem = LY.A(NY.A(row17), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row17), XV.W(14332)))) / XV.V(14336)), XV.W(14344))))
             Dim extendedCost17 As ListViewItem.ListViewSubItem = LY.A(NY.A(row17), UZA.A(YY.A(EK.A(PK.A(NY.A(row17), XV.W(14348)))) * XV.V(14352)))
-            Dim price17 As ListViewItem.ListViewSubItem = LY.A(NY.A(row17), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row17), XV.W(14360))), EZA.A(QBA.A(Global.A.V.L.QS)))), XV.W(14364)))))
+            Dim price17 As ListViewItem.ListViewSubItem = LY.A(NY.A(row17), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row17), XV.W(14360))), EZA.A(QBA.A(Global.A.V.L.QS)))), XV.W(14364)))))
             Dim cost18 As ListViewItem.ListViewSubItem = LY.A(NY.A(row18), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(MOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14368))))
             Dim unitCost18 As ListViewItem.ListViewSubItem = LY.A(NY.A(row18), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row18), XV.W(14372)))) / XV.V(14376)), XV.W(14384))))
             Dim extendedCost18 As ListViewItem.ListViewSubItem = LY.A(NY.A(row18), UZA.A(YY.A(EK.A(PK.A(NY.A(row18), XV.W(14388)))) * XV.V(14392)))
-            Dim price18 As ListViewItem.ListViewSubItem = LY.A(NY.A(row18), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row18), XV.W(14400))), EZA.A(SBA.A(Global.A.V.L.QS)))), XV.W(14404)))))
+            Dim price18 As ListViewItem.ListViewSubItem = LY.A(NY.A(row18), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row18), XV.W(14400))), EZA.A(SBA.A(Global.A.V.L.QS)))), XV.W(14404)))))
             Dim cost19 As ListViewItem.ListViewSubItem = LY.A(NY.A(row19), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(QOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14408))))
             Dim unitCost19 As ListViewItem.ListViewSubItem = LY.A(NY.A(row19), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row19), XV.W(14412)))) / XV.V(14416)), XV.W(14424))))
             Dim extendedCost19 As ListViewItem.ListViewSubItem = LY.A(NY.A(row19), UZA.A(YY.A(EK.A(PK.A(NY.A(row19), XV.W(14428)))) * XV.V(14432)))
-            Dim price19 As ListViewItem.ListViewSubItem = LY.A(NY.A(row19), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row19), XV.W(14440))), EZA.A(WBA.A(Global.A.V.L.QS)))), XV.W(14444)))))
+            Dim price19 As ListViewItem.ListViewSubItem = LY.A(NY.A(row19), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row19), XV.W(14440))), EZA.A(WBA.A(Global.A.V.L.QS)))), XV.W(14444)))))
             Dim cost20 As ListViewItem.ListViewSubItem = LY.A(NY.A(row20), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(SOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14448))))
             Dim unitCost20 As ListViewItem.ListViewSubItem = LY.A(NY.A(row20), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row20), XV.W(14452)))) / XV.V(14456)), XV.W(14464))))
             Dim extendedCost20 As ListViewItem.ListViewSubItem = LY.A(NY.A(row20), UZA.A(YY.A(EK.A(PK.A(NY.A(row20), XV.W(14468)))) * XV.V(14472)))
-            Dim price20 As ListViewItem.ListViewSubItem = LY.A(NY.A(row20), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row20), XV.W(14480))), EZA.A(ABA.A(Global.A.V.L.QS)))), XV.W(14484)))))
+            Dim price20 As ListViewItem.ListViewSubItem = LY.A(NY.A(row20), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row20), XV.W(14480))), EZA.A(ABA.A(Global.A.V.L.QS)))), XV.W(14484)))))
             Dim cost21 As ListViewItem.ListViewSubItem = LY.A(NY.A(row21), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(WOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14488))))
             Dim unitCost21 As ListViewItem.ListViewSubItem = LY.A(NY.A(row21), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row21), XV.W(14492)))) / XV.V(14496)), XV.W(14504))))
             Dim extendedCost21 As ListViewItem.ListViewSubItem = LY.A(NY.A(row21), UZA.A(YY.A(EK.A(PK.A(NY.A(row21), XV.W(14508)))) * XV.V(14512)))
-            Dim price21 As ListViewItem.ListViewSubItem = LY.A(NY.A(row21), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row21), XV.W(14520))), EZA.A(CBA.A(Global.A.V.L.QS)))), XV.W(14524)))))
+            Dim price21 As ListViewItem.ListViewSubItem = LY.A(NY.A(row21), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row21), XV.W(14520))), EZA.A(CBA.A(Global.A.V.L.QS)))), XV.W(14524)))))
             Dim cost22 As ListViewItem.ListViewSubItem = LY.A(NY.A(row22), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(AOA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14528))))
             Dim unitCost22 As ListViewItem.ListViewSubItem = LY.A(NY.A(row22), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row22), XV.W(14532)))) / XV.V(14536)), XV.W(14544))))
             Dim extendedCost22 As ListViewItem.ListViewSubItem = LY.A(NY.A(row22), UZA.A(YY.A(EK.A(PK.A(NY.A(row22), XV.W(14548)))) * XV.V(14552)))
-            Dim price22 As ListViewItem.ListViewSubItem = LY.A(NY.A(row22), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row22), XV.W(14560))), EZA.A(XDA.A(Global.A.V.L.QS)))), XV.W(14564)))))
+            Dim price22 As ListViewItem.ListViewSubItem = LY.A(NY.A(row22), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row22), XV.W(14560))), EZA.A(XDA.A(Global.A.V.L.QS)))), XV.W(14564)))))
             Dim cost23 As ListViewItem.ListViewSubItem = LY.A(NY.A(row23), UZA.A(OV.SA(GZA.A(TZA.A(XZA.A(EZA.A(ASA.A(Global.A.V.L.WS)), KY.A(COA.A(Global.A.V.L.OQ))), TY.A(PZA.A(Global.A.V.L.OQ)))), XV.W(14568))))
             Dim unitCost23 As ListViewItem.ListViewSubItem = LY.A(NY.A(row23), UZA.A(OV.SA(CDec(YY.A(EK.A(PK.A(NY.A(row23), XV.W(14572)))) / XV.V(14576)), XV.W(14584))))
             Dim extendedCost23 As ListViewItem.ListViewSubItem = LY.A(NY.A(row23), UZA.A(YY.A(EK.A(PK.A(NY.A(row23), XV.W(14588)))) * XV.V(14592)))
-            Dim price23 As ListViewItem.ListViewSubItem = LY.A(NY.A(row23), TK.A(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row23), XV.W(14600))), EZA.A(PDA.A(Global.A.V.L.QS)))), XV.W(14604)))))
+            Dim price23 As ListViewItem.ListViewSubItem = LY.A(NY.A(row23), String.Concat(pricePrefix, UZA.A(OV.SA(GZA.A(XZA.A(EK.A(PK.A(NY.A(row23), XV.W(14600))), EZA.A(PDA.A(Global.A.V.L.QS)))), XV.W(14604)))))
 
             ' Each of the four totals adds one value from every one of the twenty-four rows,
             ' split over two partial sums and the final expression. A new row has to go into
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class D
             Dim fourthPrefix As String = pricePrefix
             Dim fourthSumA As Double = YY.A(EK.A(PK.A(NY.A(row0), XV.W(14908)))) + YY.A(EK.A(PK.A(NY.A(row1), XV.W(14912)))) + YY.A(EK.A(PK.A(NY.A(row2), XV.W(14916)))) + YY.A(EK.A(PK.A(NY.A(row3), XV.W(14920)))) + YY.A(EK.A(PK.A(NY.A(row4), XV.W(14924)))) + YY.A(EK.A(PK.A(NY.A(row5), XV.W(14928)))) + YY.A(EK.A(PK.A(NY.A(row6), XV.W(14932)))) + YY.A(EK.A(PK.A(NY.A(row7), XV.W(14936)))) + YY.A(EK.A(PK.A(NY.A(row8), XV.W(14940))))
             Dim fourthSumB As Double = fourthSumA + YY.A(EK.A(PK.A(NY.A(row9), XV.W(14944)))) + YY.A(EK.A(PK.A(NY.A(row10), XV.W(14948)))) + YY.A(EK.A(PK.A(NY.A(row11), XV.W(14952)))) + YY.A(EK.A(PK.A(NY.A(row12), XV.W(14956)))) + YY.A(EK.A(PK.A(NY.A(row13), XV.W(14960)))) + YY.A(EK.A(PK.A(NY.A(row14), XV.W(14964)))) + YY.A(EK.A(PK.A(NY.A(row15), XV.W(14968)))) + YY.A(EK.A(PK.A(NY.A(row16), XV.W(14972))))
-            Dim fourthTotal As ListViewItem.ListViewSubItem = LY.A(fourthTotals, TK.A(fourthPrefix, UZA.A(OV.SA(CDec(fourthSumB + YY.A(EK.A(PK.A(NY.A(row17), XV.W(14976)))) + YY.A(EK.A(PK.A(NY.A(row18), XV.W(14980)))) + YY.A(EK.A(PK.A(NY.A(row19), XV.W(14984)))) + YY.A(EK.A(PK.A(NY.A(row20), XV.W(14988)))) + YY.A(EK.A(PK.A(NY.A(row21), XV.W(14992)))) + YY.A(EK.A(PK.A(NY.A(row22), XV.W(14996)))) + YY.A(EK.A(PK.A(NY.A(row23), XV.W(15000))))), XV.W(15004)))))
+            Dim fourthTotal As ListViewItem.ListViewSubItem = LY.A(fourthTotals, String.Concat(fourthPrefix, UZA.A(OV.SA(CDec(fourthSumB + YY.A(EK.A(PK.A(NY.A(row17), XV.W(14976)))) + YY.A(EK.A(PK.A(NY.A(row18), XV.W(14980)))) + YY.A(EK.A(PK.A(NY.A(row19), XV.W(14984)))) + YY.A(EK.A(PK.A(NY.A(row20), XV.W(14988)))) + YY.A(EK.A(PK.A(NY.A(row21), XV.W(14992)))) + YY.A(EK.A(PK.A(NY.A(row22), XV.W(14996)))) + YY.A(EK.A(PK.A(NY.A(row23), XV.W(15000))))), XV.W(15004)))))
 
             ' These form values depend on each other, because later lines read NIA, DIA, WIA
             ' and QIA back through HDA.A after HFA.A has been called on them. NIA must come
@@ -428,10 +428,10 @@ Partial Public NotInheritable Class D
                                     If DY.A(itemListText, String.Empty, XV.W(15384) <> 0) = 0 Then
                                         itemListText = JL.A(listedItem)
                                     Else
-                                        itemListText = JL.A(YL.A(TK.A(itemListText, PV.A(18966)), listedItem))
+                                        itemListText = JL.A(YL.A(String.Concat(itemListText, PV.A(18966)), listedItem))
                                     End If
                                 ElseIf remaining <> itemCount Then
-                                    itemListText = JL.A(YL.A(TK.A(itemListText, PV.A(18977)), listedItem))
+                                    itemListText = JL.A(YL.A(String.Concat(itemListText, PV.A(18977)), listedItem))
                                 End If
                                 ' remaining counts down once per item, whichever branch ran.
                                 remaining = remaining - XV.W(15388)
@@ -452,11 +452,11 @@ Partial Public NotInheritable Class D
                     ' handler. DBConcurrencyException derives from Exception, so placed after
                     ' it this handler could never run.
                     Utilities.LogError(PV.A(19183), concurrencyError)
-                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(15404), MsgBoxStyle), Nothing)
+                    MsgBox(String.Concat(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(15404), MsgBoxStyle), Nothing)
                     Exit Sub
                 Catch saveError As System.Exception
                     Utilities.LogError(PV.A(19667), saveError)
-                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(15408), MsgBoxStyle), Nothing)
+                    MsgBox(String.Concat(PV.A(19768), PO.A(saveError)), CType(XV.W(15408), MsgBoxStyle), Nothing)
                     ' Both kinds of save failure end the method here.
                     Exit Sub
                 End Try
@@ -713,9 +713,9 @@ Partial Public NotInheritable Class D
                                         ElseIf remainingCount = belowCount Then
                                             belowCostText = JL.A(belowItem)
                                         ElseIf remainingCount = XV.W(16008) Then
-                                            belowCostText = JL.A(YL.A(TK.A(belowCostText, PV.A(18966)), belowItem))
+                                            belowCostText = JL.A(YL.A(String.Concat(belowCostText, PV.A(18966)), belowItem))
                                         ElseIf remainingCount <> belowCount Then
-                                            belowCostText = JL.A(YL.A(TK.A(belowCostText, PV.A(18977)), belowItem))
+                                            belowCostText = JL.A(YL.A(String.Concat(belowCostText, PV.A(18977)), belowItem))
                                         End If
                                         remainingCount = remainingCount - XV.W(16012)
                                     Next
@@ -753,11 +753,11 @@ Partial Public NotInheritable Class D
                     ' The concurrency handler stays ahead of the general Exception handler for
                     ' the same reason as in the first save.
                     Utilities.LogError(PV.A(19183), concurrencyError)
-                    MsgBox(TK.A(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(16044), MsgBoxStyle), Nothing)
+                    MsgBox(String.Concat(PV.A(19333), PO.A(concurrencyError)), CType(XV.W(16044), MsgBoxStyle), Nothing)
                     Exit Sub
                 Catch saveError As System.Exception
                     Utilities.LogError(PV.A(19667), saveError)
-                    MsgBox(TK.A(PV.A(19768), PO.A(saveError)), CType(XV.W(16048), MsgBoxStyle), Nothing)
+                    MsgBox(String.Concat(PV.A(19768), PO.A(saveError)), CType(XV.W(16048), MsgBoxStyle), Nothing)
                     Exit Sub
                 End Try
             End If
@@ -765,7 +765,7 @@ Partial Public NotInheritable Class D
             ' This catches anything thrown outside the two save blocks, passes it to OV.QA and
             ' shows one message. Nothing is saved on this path.
             Utilities.LogError(PV.A(20295), ex)
-            MsgBox(TK.A(PV.A(20368), PO.A(ex)), CType(XV.W(16052), MsgBoxStyle), Nothing)
+            MsgBox(String.Concat(PV.A(20368), PO.A(ex)), CType(XV.W(16052), MsgBoxStyle), Nothing)
         End Try
     End Sub
 End Class

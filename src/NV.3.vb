@@ -51,7 +51,7 @@ Partial Public NotInheritable Class NV
             If FZW.A() Then
                 Try
                     ' The Using block disposes the key even when the write throws.
-                    Using key As RegistryKey = ZUF.A(Registry.LocalMachine, TK.A(PV.A(306072), keyName), CType(XV.W(182976), RegistryKeyPermissionCheck))
+                    Using key As RegistryKey = ZUF.A(Registry.LocalMachine, String.Concat(PV.A(306072), keyName), CType(XV.W(182976), RegistryKeyPermissionCheck))
                         VUF.A(key, valueName, value, CType(XV.W(182980), RegistryValueKind))
                     End Using
                 Catch ex As Exception
@@ -62,11 +62,11 @@ Partial Public NotInheritable Class NV
         ' This runs whatever the machine-wide outcome was, so the current-user copy is written
         ' even if the first write was skipped or failed.
         Try
-            Using key As RegistryKey = ZUF.A(Registry.CurrentUser, TK.A(PV.A(306212), keyName), CType(XV.W(182988), RegistryKeyPermissionCheck))
+            Using key As RegistryKey = ZUF.A(Registry.CurrentUser, String.Concat(PV.A(306212), keyName), CType(XV.W(182988), RegistryKeyPermissionCheck))
                 VUF.A(key, valueName, value, CType(XV.W(182992), RegistryValueKind))
             End Using
         Catch ex2 As Exception
-            Dim msgBoxResult2 As MsgBoxResult = HO.A(TK.A(PV.A(306327), PO.A(ex2)), CType(XV.W(182996), MsgBoxStyle), Nothing)
+            Dim msgBoxResult2 As MsgBoxResult = HO.A(String.Concat(PV.A(306327), PO.A(ex2)), CType(XV.W(182996), MsgBoxStyle), Nothing)
         End Try
     End Sub
 

@@ -39,13 +39,6 @@ Friend NotInheritable Class IDS
     End Function
 End Class
 
-''' <summary>String.Concat of two values.</summary>
-Friend NotInheritable Class TK
-    Friend Shared Function A(ByVal first As Object, ByVal second As Object) As String
-        Return String.Concat(first, second)
-    End Function
-End Class
-
 ''' <summary>Environment.GetFolderPath of a special folder.</summary>
 Friend NotInheritable Class XXM
     Friend Shared Function A(ByVal folder As Integer) As String

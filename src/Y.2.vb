@@ -131,7 +131,7 @@ Partial Public NotInheritable Class Y
                 preview.PrintPreview()
             Catch ex As Exception
                 Utilities.LogError(PV.A(20722), ex)
-                HO.A(TK.A(PV.A(20803), PO.A(ex)), CType(XV.W(7632), MsgBoxStyle), Nothing)
+                HO.A(String.Concat(PV.A(20803), PO.A(ex)), CType(XV.W(7632), MsgBoxStyle), Nothing)
             End Try
         Else
             HO.A(PV.A(20939), CType(XV.W(7636), MsgBoxStyle), Nothing)
@@ -204,10 +204,10 @@ Partial Public NotInheritable Class Y
                     Dim firstSheet As Object = WNA.A(SNA.A(xlWorkBook), XV.W(7780))
                     Dim sheetMember As String = PV.A(21244)
                     Dim sheetArguments As Object() = BSJ.C(XV.W(7784))
-                    sheetArguments(XV.W(7788)) = TK.A(PV.A(21253), TY.A(SD.A(Global.A.V.L.OQ)))
+                    sheetArguments(XV.W(7788)) = String.Concat(PV.A(21253), TY.A(SD.A(Global.A.V.L.OQ)))
                     ANA.A(firstSheet, Nothing, sheetMember, sheetArguments, Nothing, Nothing, XV.W(7792) <> 0, XV.W(7796) <> 0)
 
-                    HLA.A(BLA.A(xlWorkSheet, PV.A(21266)), TK.A(PV.A(21253), TY.A(SD.A(Global.A.V.L.OQ))))
+                    HLA.A(BLA.A(xlWorkSheet, PV.A(21266)), String.Concat(PV.A(21253), TY.A(SD.A(Global.A.V.L.OQ))))
                     CNA.A(PLA.A(BLA.A(xlWorkSheet, PV.A(21266))), PV.A(21271))
                     XLA.A(PLA.A(BLA.A(xlWorkSheet, PV.A(21266))), XV.W(7800))
                     ELA.A(PLA.A(BLA.A(xlWorkSheet, PV.A(21266))), (XV.W(7804) <> 0))
@@ -432,7 +432,7 @@ Partial Public NotInheritable Class Y
                             Return
                         End If
                         Utilities.LogError(PV.A(22480), ex)
-                        HO.A(TK.A(PV.A(22551), PO.A(ex)), CType(XV.W(8324), MsgBoxStyle), Nothing)
+                        HO.A(String.Concat(PV.A(22551), PO.A(ex)), CType(XV.W(8324), MsgBoxStyle), Nothing)
                         ILA.A(xlWorkBook)
                         NLA.A(xlApp)
                         NCA.W(Me, ICA.A())
@@ -444,7 +444,7 @@ Partial Public NotInheritable Class Y
                     NCA.W(Me, ICA.A())
 
                 Catch ex As Exception
-                    HO.A(TK.A(PV.A(22658), PO.A(ex)), CType(XV.W(8328), MsgBoxStyle), Nothing)
+                    HO.A(String.Concat(PV.A(22658), PO.A(ex)), CType(XV.W(8328), MsgBoxStyle), Nothing)
                     If xlWorkBook IsNot Nothing Then ILA.A(xlWorkBook)
                     If xlApp IsNot Nothing Then NLA.A(xlApp)
                     NCA.W(Me, ICA.A())
