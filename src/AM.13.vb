@@ -61,12 +61,12 @@ Partial Public NotInheritable Class AM
     End Sub
 
     Private Sub ShowHelpDialog(sender As Object, e As EventArgs)
-        ' keepForm decides whether the Finally block calls MDQ.S on V.L.KQ. The Finally block runs
+        ' keepForm decides whether the Finally block calls Dispose on V.L.KQ. The Finally block runs
         ' after the Return in Try and after either Catch, so it sees keepForm as left by whichever
         ' path ran. The FormatException branch reassigns keepForm before Finally reads it.
         Dim keepForm As Boolean = XV.W(124016) <> 0
         Try
-            Dim result As DialogResult = Global.A.ZLA.A(V.L.KQ, Me)
+            Dim result As DialogResult = V.L.KQ.ShowDialog(Me)
             Return
         Catch ex As InvalidOperationException
             ' Only an InvalidOperationException whose message equals this fixed text gets this
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class AM
             Return
         Finally
             If Not keepForm Then
-                MDQ.S(V.L.KQ)
+                V.L.KQ.Dispose()
             End If
             keepForm = XV.W(124028) <> 0
         End Try
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class AM
 
     Private Sub ShowLicensedDialog(sender As Object, e As EventArgs)
         ' Every path inside this If ends in Return, so the message below is shown only when QOA is
-        ' false. V.L.LQ goes to MDQ.S even if showing it throws.
+        ' false. V.L.LQ goes to Dispose even if showing it throws.
         If Me.QOA Then
             Try
                 Dim result As DialogResult = V.L.LQ.ShowDialog()
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class AM
                 End If
                 Return
             Finally
-                MDQ.S(V.L.LQ)
+                V.L.LQ.Dispose()
             End Try
         End If
         Dim message As MsgBoxResult = HO.A(PV.A(216836), CType(XV.W(124040), MsgBoxStyle), Nothing)
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class AM
                     End Try
                 Else
                     Try
-                        Dim result As DialogResult = Global.A.ZLA.A(V.L.SS, Me)
+                        Dim result As DialogResult = V.L.SS.ShowDialog(Me)
                     Catch ex As InvalidOperationException
                         If EO.A(PO.A(ex), PV.A(211331)) Then
                             Dim answer As MsgBoxResult = HO.A(ALN.A(), CType(XV.W(124064), MsgBoxStyle), Nothing)
@@ -276,20 +276,20 @@ Partial Public NotInheritable Class AM
     End Sub
 
     Private Sub ShowPreferences(sender As Object, e As EventArgs)
-        ' A new instance is created on each call and passed to MDQ.S in Finally, even if showing
+        ' A new instance is created on each call and passed to Dispose in Finally, even if showing
         ' it throws.
         Dim preferences As WA = New WA()
         Try
-            Dim result As DialogResult = Global.A.ZLA.A(preferences, Me)
+            Dim result As DialogResult = preferences.ShowDialog(Me)
         Finally
-            MDQ.S(preferences)
+            preferences.Dispose()
         End Try
     End Sub
 
     Private Sub ShowLayoutDialog(sender As Object, e As EventArgs) Handles ProgramOptionsToolStripMenuItem.Click
         Dim result As DialogResult = V.L.TQ.ShowDialog()
-        ' V.L.TQ goes to MDQ.S as soon as the dialog returns, before FIA is read.
-        MDQ.S(V.L.TQ)
+        ' V.L.TQ goes to Dispose as soon as the dialog returns, before FIA is read.
+        V.L.TQ.Dispose()
         ' Both branches set the values applied through UK, BK, RK, DK and BI. Only this branch
         ' also sets a size through GK and calls ApplyDpiScaling.
         If Me.FIA Then

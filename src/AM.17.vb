@@ -84,29 +84,29 @@ Partial Public NotInheritable Class AM
 
     ''' <summary>
     ''' Unlike the three mark-info handlers, this one shows the V.L.EQ entry without passing it to
-    ''' MDQ.S.
+    ''' Dispose.
     ''' </summary>
     Private Sub global_HidePadlock(sender As Object, e As EventArgs)
         Dim result As DialogResult = V.L.EQ.ShowDialog()
     End Sub
 
     ''' <summary>
-    ''' Each mark-info handler shows its V.L entry and then hands the same key to MDQ.S, so the two
+    ''' Each mark-info handler shows its V.L entry and then hands the same key to Dispose, so the two
     ''' keys must stay matched.
     ''' </summary>
     Private Sub global_ShowRecoilExdMarkInfo(sender As Object, e As EventArgs)
         Dim result As DialogResult = V.L.MQ.ShowDialog()
-        MDQ.S(V.L.MQ)
+        V.L.MQ.Dispose()
     End Sub
 
     Private Sub global_ShowRecoilMarkInfo(sender As Object, e As EventArgs)
         Dim result As DialogResult = V.L.UQ.ShowDialog()
-        MDQ.S(V.L.UQ)
+        V.L.UQ.Dispose()
     End Sub
 
     Private Sub global_ShowPadlockMarkInfo(sender As Object, e As EventArgs)
         Dim result As DialogResult = V.L.CM.ShowDialog()
-        MDQ.S(V.L.CM)
+        V.L.CM.Dispose()
     End Sub
 
     ''' <summary>

@@ -210,7 +210,7 @@ Partial Public NotInheritable Class AM
                     QNA += Global.A.XV.W(132300)
                     If Global.A.OV.I(QNA, Global.A.XV.W(132304)) Then
                         Global.A.V.L.WQ.ShowDialog()
-                        MDQ.S(Global.A.V.L.WQ)
+                        Global.A.V.L.WQ.Dispose()
                     End If
                     ' A stored count of 0 marks the first run. PVA, set here, is acted on near
                     ' the end of this method.
@@ -401,7 +401,7 @@ Partial Public NotInheritable Class AM
                     QNA += Global.A.XV.W(132468)
                     If Global.A.OV.I(QNA, Global.A.XV.W(132472)) Then
                         Global.A.V.L.WQ.ShowDialog()
-                        MDQ.S(Global.A.V.L.WQ)
+                        Global.A.V.L.WQ.Dispose()
                     End If
                     If DMA Then
                         JJV.S(Me, CType(Global.A.XV.W(132476), FormWindowState))
@@ -915,7 +915,7 @@ Partial Public NotInheritable Class AM
         End If
         FNA = Global.A.XV.W(133000) <> 0
         If Global.A.UO.A(PVA) Then
-            Global.A.ZLA.A(Global.A.V.L.NM, Me)
+            Global.A.V.L.NM.ShowDialog(Me)
         End If
 
         Dim checkDate As Date

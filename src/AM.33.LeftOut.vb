@@ -20,9 +20,9 @@ Partial Public NotInheritable Class AM
                 MsgBox(DAW.VGIsOverCapacity, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Nothing)
             End If
         Finally
-            ' MDQ.S runs whether the dialog returned, was cancelled or threw. Only
+            ' Dispose runs whether the dialog returned, was cancelled or threw. Only
             ' InvalidOperationException is caught, so other exceptions propagate after this runs.
-            MDQ.S(V.L.DS)
+            V.L.DS.Dispose()
         End Try
     End Sub
 

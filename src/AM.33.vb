@@ -16,9 +16,9 @@ Partial Public NotInheritable Class AM
     Private Sub MenuNewClick(ByVal sender As Object, ByVal e As EventArgs) Handles NewRecipeToolStripMenuItem.Click, NewRecipeToolStripMenuItem1.Click
         'Performs the New Session Methods
         Dim result As DialogResult = V.L.QM.ShowDialog(Me)
-        ' MDQ.S runs after the dialog closes, whatever it returned. It is skipped if ShowDialog
+        ' Dispose runs after the dialog closes, whatever it returned. It is skipped if ShowDialog
         ' throws.
-        MDQ.S(V.L.QM)
+        V.L.QM.Dispose()
     End Sub
 
     ' <summary>

@@ -334,7 +334,7 @@ Partial Public NotInheritable Class AM
     Private Sub ShowOptions_Click(sender As Object, e As EventArgs)
         ' myResult is never read, so the outcome of ZLA.A has no effect on what this handler
         ' does.
-        Dim myResult As DialogResult = Global.A.ZLA.A(Global.A.V.L.US, Me)
+        Dim myResult As DialogResult = Global.A.V.L.US.ShowDialog(Me)
     End Sub
 
     Private Sub CopyFolderContents(sourceFolder As String, targetFolder As String)

@@ -83,9 +83,9 @@ Partial Public NotInheritable Class AM
         If Global.A.DY.A(Global.A.AFW.A(Global.A.OV.L()), Global.A.PV.A(237454), Global.A.XV.W(152168) <> 0) = 0 Then
 
             Try
-                Dim dlg As DialogResult = Global.A.ZLA.A(Global.A.V.L.FQ, Me)
+                Dim dlg As DialogResult = Global.A.V.L.FQ.ShowDialog(Me)
             Finally
-                MDQ.S(Global.A.V.L.FQ)
+                Global.A.V.L.FQ.Dispose()
             End Try
 
             Exit Sub
@@ -118,12 +118,12 @@ Partial Public NotInheritable Class AM
 
                     ElseIf Global.A.JX.A(lgc) = LicenseStatus.Valid Then
 
-                        ' MDQ.S runs in Finally, so it follows the FQ window on every path, as in
+                        ' Dispose runs in Finally, so it follows the FQ window on every path, as in
                         ' the branches above.
                         Try
-                            Dim dlg As DialogResult = Global.A.ZLA.A(Global.A.V.L.FQ, Me)
+                            Dim dlg As DialogResult = Global.A.V.L.FQ.ShowDialog(Me)
                         Finally
-                            MDQ.S(Global.A.V.L.FQ)
+                            Global.A.V.L.FQ.Dispose()
                         End Try
 
                     Else
@@ -134,9 +134,9 @@ Partial Public NotInheritable Class AM
 
                     If QWM.A(lgc, Global.A.XV.W(152240), Global.A.XV.W(152244) <> 0) Then
                         Try
-                            Dim dlg As DialogResult = Global.A.ZLA.A(Global.A.V.L.FQ, Me)
+                            Dim dlg As DialogResult = Global.A.V.L.FQ.ShowDialog(Me)
                         Finally
-                            MDQ.S(Global.A.V.L.FQ)
+                            Global.A.V.L.FQ.Dispose()
                         End Try
                     Else
                         Dim gh3 As DialogResult = Global.A.V.L.YQ.ShowDialog()
@@ -157,14 +157,14 @@ Partial Public NotInheritable Class AM
     End Sub
 
     ''' <summary>
-    ''' MDQ.S runs even if showing the ZM window throws.
+    ''' Dispose runs even if showing the ZM window throws.
     ''' </summary>
     Private Sub AboutToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem1.Click
         Try
-            Dim dlg As DialogResult = Global.A.ZLA.A(Global.A.V.L.ZM, Me)
+            Dim dlg As DialogResult = Global.A.V.L.ZM.ShowDialog(Me)
 
         Finally
-            MDQ.S(Global.A.V.L.ZM)
+            Global.A.V.L.ZM.Dispose()
         End Try
 
     End Sub

@@ -11,16 +11,16 @@ Partial Public NotInheritable Class AM
         Select Case JX.A(license)
             Case LogicNP.CryptoLicensing.LicenseStatus.Valid
                 ' With ZFA set, the window opens only when the DY.A comparison of the MLA.A value
-                ' with the stored setting returns 0. Otherwise a message is shown, MDQ.S runs and
+                ' with the stored setting returns 0. Otherwise a message is shown, Dispose runs and
                 ' the sub exits without opening anything.
                 If Me.ZFA = True Then
                     Dim namesAreEquivalent As System.Windows.Forms.DialogResult
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
                     Dim settingValue As Object = BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing)
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152640) <> 0) = 0) Then
-                        ' MDQ.S runs on UCO.A(Me) whichever way the comparison goes, before the
+                        ' Dispose runs on UCO.A(Me) whichever way the comparison goes, before the
                         ' window opens or the sub exits.
-                        Call MDQ.S(UCO.A(Me))
+                        Call UCO.A(Me).Dispose()
                         If LLA.A(V.L.[IS]) Then
                             Try
                                 OLA.A(V.L.[IS])
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class AM
                             Try
                                 ' ZLA.A takes this form as owner and returns a DialogResult. The
                                 ' other branch opens the window through OLA.A instead.
-                                Dim shownResult As System.Windows.Forms.DialogResult = ZLA.A(V.L.[IS], Me)
+                                Dim shownResult As System.Windows.Forms.DialogResult = V.L.[IS].ShowDialog(Me)
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class AM
                     Else
                         Dim answer As MsgBoxResult
                         answer = HO.A(PV.A(211354), XV.W(152652), Nothing)
-                        Call MDQ.S(UCO.A(Me))
+                        Call UCO.A(Me).Dispose()
                         Exit Sub
                     End If
                 Else
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class AM
                         End Try
                     Else
                         Try
-                            Dim shownResult As System.Windows.Forms.DialogResult = ZLA.A(V.L.[IS], Me)
+                            Dim shownResult As System.Windows.Forms.DialogResult = V.L.[IS].ShowDialog(Me)
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class AM
                     namesAreEquivalent = Global.A.VLA.A(UCO.A(Me))
                     Dim settingValue As Object = BHW.A(QHW.A(V.bf), PV.A(53325), PV.A(53422), Nothing)
                     If (DY.A(Global.A.MLA.A(UCO.A(Me)), OV.J(JL.A(settingValue), PV.A(42738)), XV.W(152616) <> 0) = 0) Then
-                        Call MDQ.S(UCO.A(Me))
+                        Call UCO.A(Me).Dispose()
                         If LLA.A(V.L.[IS]) Then
                             Try
                                 OLA.A(V.L.[IS])
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class AM
                             End Try
                         Else
                             Try
-                                Dim shownResult As System.Windows.Forms.DialogResult = ZLA.A(V.L.[IS], Me)
+                                Dim shownResult As System.Windows.Forms.DialogResult = V.L.[IS].ShowDialog(Me)
                             Catch ioExc As System.InvalidOperationException
                                 Dim answer As MsgBoxResult
                                 If EO.A(PO.A(ioExc), PV.A(211331)) Then
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class AM
                     Else
                         Dim answer As MsgBoxResult
                         answer = HO.A(PV.A(211354), XV.W(152628), Nothing)
-                        Call MDQ.S(UCO.A(Me))
+                        Call UCO.A(Me).Dispose()
                         Exit Sub
                     End If
                 Else
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class AM
                         End Try
                     Else
                         Try
-                            Dim shownResult As System.Windows.Forms.DialogResult = ZLA.A(V.L.[IS], Me)
+                            Dim shownResult As System.Windows.Forms.DialogResult = V.L.[IS].ShowDialog(Me)
                         Catch ioExc As System.InvalidOperationException
                             Dim answer As MsgBoxResult
                             If EO.A(PO.A(ioExc), PV.A(211331)) Then
@@ -540,13 +540,13 @@ Partial Public NotInheritable Class AM
                             answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                         End If
                     Finally
-                        ' The Finally makes MDQ.S run on V.L.NS whether or not the open succeeds.
+                        ' The Finally makes Dispose run on V.L.NS whether or not the open succeeds.
                         ' It also runs for exception types the Catch does not handle.
-                        MDQ.S(V.L.NS)
+                        V.L.NS.Dispose()
                     End Try
                 Else
                     Try
-                        Dim shownResult As System.Windows.Forms.DialogResult = ZLA.A(V.L.NS, Me)
+                        Dim shownResult As System.Windows.Forms.DialogResult = V.L.NS.ShowDialog(Me)
                     Catch ioExc As System.InvalidOperationException
                         Dim answer As MsgBoxResult
 
@@ -556,7 +556,7 @@ Partial Public NotInheritable Class AM
                             answer = HO.A(PO.A(ioExc), MsgBoxStyle.Critical, Nothing)
                         End If
                     Finally
-                        MDQ.S(V.L.NS)
+                        V.L.NS.Dispose()
                     End Try
                 End If
             ' Here this status only shows a message and opens no window, in contrast to CKW.

@@ -12,7 +12,7 @@ Partial Class AM
             Global.A.T.ExceptionObject = AON.A(e)
 
             ' The form itself is passed along with V.L.YS.
-            Dim result As DialogResult = Global.A.ZLA.A(Global.A.V.L.YS, Me)
+            Dim result As DialogResult = Global.A.V.L.YS.ShowDialog(Me)
         End If
 
 

@@ -53,27 +53,27 @@ Partial Public NotInheritable Class AM
     End Property
 
     ''' <summary>
-    ''' Each of these four handlers shows the same V.L member as a dialog and then passes it to MDQ.S. Keep both
+    ''' Each of these four handlers shows the same V.L member as a dialog and then passes it to Dispose. Keep both
     ''' calls on the same member and in this order so each menu entry stays tied to one preset.
     ''' </summary>
     Private Sub opnALLC1Mat_Click(sender As Object, e As EventArgs)
         Dim rslt = V.L.XW.ShowDialog()
-        MDQ.S(V.L.XW)
+        V.L.XW.Dispose()
     End Sub
 
     Private Sub opnALLCMAT_Click(sender As Object, e As EventArgs)
         Dim rslt = V.L.CS.ShowDialog()
-        MDQ.S(V.L.CS)
+        V.L.CS.Dispose()
     End Sub
 
     Private Sub PG20VG80MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Dim rslt = V.L.FS.ShowDialog()
-        MDQ.S(V.L.FS)
+        V.L.FS.Dispose()
     End Sub
 
     Private Sub PG50VG50MG6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Dim rslt = V.L.JS.ShowDialog()
-        MDQ.S(V.L.JS)
+        V.L.JS.Dispose()
     End Sub
 
 End Class

@@ -149,7 +149,7 @@ Partial Public NotInheritable Class NV
     End Function
 
     ''' <summary>
-    ''' An exception from the first call is swallowed so it cannot stop the form closing. MDQ.S runs
+    ''' An exception from the first call is swallowed so it cannot stop the form closing. Dispose runs
     ''' either way.
     ''' </summary>
     Private Sub CV(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class NV
             FUF.A(ZZF.A(Me))
         Catch ex As Exception
         End Try
-        MDQ.S(ZZF.A(Me))
+        ZZF.A(Me).Dispose()
     End Sub
 
     ''' <summary>

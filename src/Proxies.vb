@@ -67,20 +67,6 @@ Friend NotInheritable Class AON
     End Function
 End Class
 
-''' <summary>Form.ShowDialog(owner).</summary>
-Friend NotInheritable Class ZLA
-    Friend Shared Function A(ByVal window As Form, ByVal owner As IWin32Window) As DialogResult
-        Return window.ShowDialog(owner)
-    End Function
-End Class
-
-''' <summary>IDisposable.Dispose.</summary>
-Friend NotInheritable Class MDQ
-    Friend Shared Sub S(ByVal target As IDisposable)
-        target.Dispose()
-    End Sub
-End Class
-
 ''' <summary>DateTime.Ticks.</summary>
 Friend NotInheritable Class AUQ
     Friend Shared Function A(ByVal value As DateTime) As Long

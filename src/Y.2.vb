@@ -116,11 +116,11 @@ Partial Public NotInheritable Class Y
             Return
         End If
         QLA.W(Me)
-        ZLA.A(Global.A.V.L.SS, Global.A.V.L.OQ)
+        Global.A.V.L.SS.ShowDialog(Global.A.V.L.OQ)
     End Sub
 
     Private Sub OpenFilter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ZLA.A(Global.A.V.L.HS, Me)
+        Global.A.V.L.HS.ShowDialog(Me)
     End Sub
 
     Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintProductionSlipToolStripMenuItem.Click
