@@ -420,43 +420,43 @@ Partial Public NotInheritable Class AM
         Dim strTemp As String
         ' The Boolean passed here is the writable flag of the open call. Reading needs no write
         ' access.
-        Using rkShaperRaterRoot As Microsoft.Win32.RegistryKey = _RegistryProvider.GetKey(Microsoft.Win32.Registry.CurrentUser, _TextProvider.GetText(53629), _NumberProvider.GetInt32(138512) <> 0)
-            Dim iSlices As Integer = _RegistryProvider.GetSubKeyCount(rkShaperRaterRoot)
-            ' The subkey count is widened to Double before dividing, so the quotient keeps its
-            ' fraction instead of being truncated to an integer.
-            Dim dblInterval As Double = _MathProvider.ToDouble(_MathProvider.Widen(iSlices)) / _NumberProvider.GetDouble(138516)
-            ' Subkey names are read once. Keys added or removed after this line are not seen by the
-            ' loop.
-            Dim strSubKeyNames As String() = _RegistryProvider.GetSubKeyNames(rkShaperRaterRoot)
-            ' The upper bound is the last index of the name array, so an empty key runs the loop zero
-            ' times and adds no items.
-            For iCount As Integer = _NumberProvider.GetInt32(138524) To CInt(_ArrayProvider.Length(strSubKeyNames)) - 1 Step _NumberProvider.GetInt32(138528)
-                Dim strCustomer As String = strSubKeyNames(iCount)
-                ' Only subkeys whose name equals this one text produce a menu item. All other subkeys
-                ' are skipped.
-                If _StringProvider.AreEqual(strCustomer, _TextProvider.GetText(52780)) Then
-                    ' The text is read as a value on the root key whose name equals the subkey name.
-                    ' It is not read from inside the subkey.
-                    strTemp = CStr(_RegistryProvider.GetValue(rkShaperRaterRoot, strCustomer))
+        Dim rkShaperRaterRoot As Microsoft.Win32.RegistryKey = _RegistryProvider.GetKey(Microsoft.Win32.Registry.CurrentUser, _TextProvider.GetText(53629), _NumberProvider.GetInt32(138512) <> 0)
+        Dim iSlices As Integer = _RegistryProvider.GetSubKeyCount(rkShaperRaterRoot)
+        ' The subkey count is widened to Double before dividing, so the quotient keeps its
+        ' fraction instead of being truncated to an integer.
+        Dim dblInterval As Double = _MathProvider.ToDouble(_MathProvider.Widen(iSlices)) / _NumberProvider.GetDouble(138516)
+        ' Subkey names are read once. Keys added or removed after this line are not seen by the
+        ' loop.
+        Dim strSubKeyNames As String() = _RegistryProvider.GetSubKeyNames(rkShaperRaterRoot)
+        ' The upper bound is the last index of the name array, so an empty key runs the loop zero
+        ' times and adds no items.
+        For iCount As Integer = _NumberProvider.GetInt32(138524) To CInt(_ArrayProvider.Length(strSubKeyNames)) - 1 Step _NumberProvider.GetInt32(138528)
+            Dim strCustomer As String = strSubKeyNames(iCount)
+            ' Only subkeys whose name equals this one text produce a menu item. All other subkeys
+            ' are skipped.
+            If _StringProvider.AreEqual(strCustomer, _TextProvider.GetText(52780)) Then
+                ' The text is read as a value on the root key whose name equals the subkey name.
+                ' It is not read from inside the subkey.
+                strTemp = CStr(_RegistryProvider.GetValue(rkShaperRaterRoot, strCustomer))
 
-                    Dim mnuProductionName As New System.Windows.Forms.ToolStripMenuItem
-                    _MenuItemProvider.SetText(mnuProductionName, strTemp)
-                    ' The tooltip repeats the item text, so long names stay readable when the menu
-                    ' trims them.
-                    _MenuItemProvider.SetToolTipText(mnuProductionName, strTemp)
+                Dim mnuProductionName As New System.Windows.Forms.ToolStripMenuItem
+                _MenuItemProvider.SetText(mnuProductionName, strTemp)
+                ' The tooltip repeats the item text, so long names stay readable when the menu
+                ' trims them.
+                _MenuItemProvider.SetToolTipText(mnuProductionName, strTemp)
 
-                    Dim mnuItem As System.Windows.Forms.ToolStripMenuItem = mnuProductionName
+                Dim mnuItem As System.Windows.Forms.ToolStripMenuItem = mnuProductionName
 
-                    ' Every generated item shares one Click handler. That handler has to tell items
-                    ' apart through the sender.
-                    AddHandler mnuItem.Click, AddressOf Me.ProductionMenuItem_Click
+                ' Every generated item shares one Click handler. That handler has to tell items
+                ' apart through the sender.
+                AddHandler mnuItem.Click, AddressOf Me.ProductionMenuItem_Click
 
-                    ' The returned index is kept but not needed. Items appear in the order of the
-                    ' subkey name array.
-                    Dim intIndex As Integer = _CollectionProvider.Add(_MenuItemProvider.GetDropDownItems(Me.mnuProductions), mnuItem)
-                End If
-            Next
-        End Using
+                ' The returned index is kept but not needed. Items appear in the order of the
+                ' subkey name array.
+                Dim intIndex As Integer = _CollectionProvider.Add(_MenuItemProvider.GetDropDownItems(Me.mnuProductions), mnuItem)
+            End If
+        Next
+        If rkShaperRaterRoot IsNot Nothing Then rkShaperRaterRoot.Close()
     End Sub
 
     Private Sub NotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -15,6 +15,7 @@ Partial Public NotInheritable Class BQ
         ' CurrentReport is late-bound; Nothing compares as False here, so the message branch runs.
         If Me.CurrentReport = True Then
 
+            Dim writer As StreamWriter = Nothing
             Try
 
                 Me.SaveReportDialog.Filter = nA()
@@ -23,7 +24,7 @@ Partial Public NotInheritable Class BQ
                 If saveResult <> DialogResult.OK Then Exit Sub
 
                 ' False overwrites any existing file rather than appending.
-                Using writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Me.SaveReportDialog.FileName, False)
+                writer = My.Computer.FileSystem.OpenTextFileWriter(Me.SaveReportDialog.FileName, False)
 
                 writer.WriteLine(EX())
                 writer.WriteLine(yW())
@@ -118,11 +119,12 @@ Partial Public NotInheritable Class BQ
                 writer.WriteLine(lB() & Me.ChckBoxTempPower.Text)
 
                 writer.Close()
-                End Using
 
             Catch ex As Exception
                 ErrorLog.Write(ex.Message, ex)
                 Dim st2 As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                If writer IsNot Nothing Then writer.Close()
             End Try
         Else
             Dim st2 As MsgBoxResult = MsgBox(dJ(), MsgBoxStyle.Information)

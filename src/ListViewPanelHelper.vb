@@ -44,10 +44,10 @@ Public NotInheritable Class ListViewPanelHelper
 
         Using p As Windows.Forms.PrintPreviewDialog = New Windows.Forms.PrintPreviewDialog
 
-        p.Document = Me.pd
-        p.WindowState = FormWindowState.Maximized
+            p.Document = Me.pd
+            p.WindowState = FormWindowState.Maximized
 
-        Dim dr As Windows.Forms.DialogResult = p.ShowDialog()
+            Dim dr As Windows.Forms.DialogResult = p.ShowDialog()
 
         End Using
 

@@ -58,12 +58,12 @@ Public NotInheritable Class ListViewPrinter
     Public Sub ShowPreview(ByVal copies As Int32)
 
         Using tx As New PrintPreviewDialog
-        tx.Document = Me.pd
-        tx.WindowState = FormWindowState.Maximized
+            tx.Document = Me.pd
+            tx.WindowState = FormWindowState.Maximized
 
-        ' Showing the preview raises BeginPrint and PrintPage, so segments are recomputed each
-        ' time the document is rendered.
-        Dim r As DialogResult = tx.ShowDialog()
+            ' Showing the preview raises BeginPrint and PrintPage, so segments are recomputed each
+            ' time the document is rendered.
+            Dim r As DialogResult = tx.ShowDialog()
         End Using
 
     End Sub
@@ -243,7 +243,9 @@ Public NotInheritable Class ListViewPrinter
         format.Alignment = StringAlignment.Near
         format.LineAlignment = StringAlignment.Near
 
-        Using printFont As New Font("Microsoft Sans Serif", 9.25F), titleFont As New Font("Microsoft Sans Serif", 11), boldFont As New Font("Microsoft Sans Serif", 9.25F, FontStyle.Bold)
+        Dim printFont As New Font("Microsoft Sans Serif", 9.25F)
+        Dim titleFont As New Font("Microsoft Sans Serif", 11)
+        Dim boldFont As New Font("Microsoft Sans Serif", 9.25F, FontStyle.Bold)
 
         ' The title area is as wide as the first segment's columns on every page.
         titleArea = New Rectangle(Me.printLocation, New Size(Me.sourceList.Columns.Cast(Of ColumnHeader)().Skip(Me.segments(0).FirstColumn).Take(Me.segments(0).ColumnCount).Sum(Function(header) header.Width), Me.titleHeight))
@@ -358,6 +360,9 @@ Public NotInheritable Class ListViewPrinter
                 startSegment = segment + 1
                 e.HasMorePages = True
                 format.Dispose()
+                printFont.Dispose()
+                titleFont.Dispose()
+                boldFont.Dispose()
 
                 Exit Sub
 
@@ -367,8 +372,10 @@ Public NotInheritable Class ListViewPrinter
 
         Next
 
-        End Using
         format.Dispose()
+        printFont.Dispose()
+        titleFont.Dispose()
+        boldFont.Dispose()
 
     End Sub
 
