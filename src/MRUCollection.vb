@@ -327,8 +327,8 @@ Public NotInheritable Class MRUCollection
 #Region "Relative Paths"
     ''' <summary>
     ''' Converts between an absolute path and one stored relative to the local user data folder.
-    ''' Paths are split only on backslashes. When the first parts (the drives) differ, the
-    ''' result is an empty string, and that empty string is what gets saved.
+    ''' Paths are split only on backslashes. When the first parts (the drives) differ, the path
+    ''' is kept as it is, and a full path is read back unchanged.
     ''' </summary>
     Private Function ConvertPath(ByVal strPath As String, Optional ByVal toRelative As Boolean = True) As String
         Dim res As String = ""
@@ -337,10 +337,12 @@ Public NotInheritable Class MRUCollection
             Dim curPathParts As String() = strPath.Split("\"c)
             Dim rootParts As String() = commonPathRoot.Split("\"c)
             If curPathParts(0) <> rootParts(0) Then
-                Return res
+                Return strPath
             End If
             Dim curPart As Integer
-            For curPart = 1 To Math.Min(curPathParts.Length, rootParts.Length) - 1
+            ' The root's last part is never counted as matched, so a path inside the root keeps
+            ' that part after no markers and is read back below it.
+            For curPart = 1 To Math.Min(curPathParts.Length, rootParts.Length - 1) - 1
                 If curPathParts(curPart) <> rootParts(curPart) Then
                     Exit For
                 End If
@@ -353,9 +355,9 @@ Public NotInheritable Class MRUCollection
             Next
             res = res & String.Join(My.Resources.s.EQ_PathSeparator, curPathParts, curPart, curPathParts.Length - curPart)
         Else
-            ' The reverse direction adds one more marker before combining with the root.
-            ' GetFullPath then resolves the result to an absolute path.
-            res = Path.GetFullPath(Path.Combine(commonPathRoot, My.Resources.s.EQ_resResString & strPath))
+            ' The reverse direction adds one more marker before combining with the root; a full
+            ' path replaces both. GetFullPath then resolves the result to an absolute path.
+            res = Path.GetFullPath(Path.Combine(commonPathRoot, My.Resources.s.EQ_resResString, strPath))
         End If
         Return res
     End Function

@@ -58,6 +58,15 @@ Public Class RecentFilesTests
 
         Assert.Equal({"a.rcp", "c.rcp", "b.rcp"}.Select(Function(n) Path.Combine(_folder, n)).ToArray(), Shown(loaded))
         Assert.Equal(Shown(saved), Shown(loaded))
+
+        ' Relative paths on: a path that shares no drive with the data folder comes back whole.
+        mru.UseRelativePaths = True
+        mru.Persist()
+        Dim relative As New ToolStripMenuItem("Recent")
+        Dim relativeList = NewList(relative)
+        relativeList.UseRelativePaths = True
+        relativeList.Load()
+        Assert.Equal(Shown(saved), Shown(relative))
     End Sub
 
     <Fact>
