@@ -408,8 +408,8 @@ Partial Public NotInheritable Class AM
     End Sub
 
     Private Sub CheckForUpdates()
-        ' The running version, built from Major, Minor and Build, is what the downloaded file is
-        ' compared against and looked up by.
+        ' The running version, built from Major, Minor and Build, is the key the notes are looked
+        ' up by. The latest version is compared with the running one part by part, as a Version.
         Dim currentVersion As String = CStr(My.Application.Info.Version.Major) & "" & CStr(My.Application.Info.Version.Minor) & "" & CStr(My.Application.Info.Version.Build)
         Try
             Dim client As New TimeoutWebClient()
@@ -434,7 +434,8 @@ Partial Public NotInheritable Class AM
                     End If
                 End If
             End If
-            If LatestVersion > currentVersion Then
+            Dim latest As Version = Nothing
+            If Version.TryParse(LatestVersion, latest) AndAlso latest > My.Application.Info.Version Then
                 client.DownloadFile(New Uri(""), CStr(AppDataFolder & ""))
                 Dim result As DialogResult = My.Forms.UpdateForm.ShowDialog(Me)
                 ' Disposing the default instance makes the next My.Forms access create a fresh

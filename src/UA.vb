@@ -150,10 +150,9 @@ Public NotInheritable Class UA
                 CurDensityBox.Text = CStr(ConvertedDensity)
             End If
 
-            ' CDec throws on a null PG or VG value. The name, manufacturer and percent are already
-            ' written by then, and the dialog stays open.
-            CurrUnit = CDec(Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("PGPct"))
-            CurrDensity = CDec(Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("VGPct"))
+            ' A null PG or VG value counts as zero, like a null Percent above.
+            CurrUnit = CDec(If(IsDBNull(Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("PGPct")), 0, Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("PGPct")))
+            CurrDensity = CDec(If(IsDBNull(Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("VGPct")), 0, Me.InvDBDataset1.Tables("IngredientsInventory").Rows(RowHandle).Item("VGPct")))
 
             ' A zero leaves the box's existing text as it was.
             If CurrUnit = 0 Then
