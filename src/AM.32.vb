@@ -155,8 +155,9 @@ Partial Public NotInheritable Class AM
                         Me.BFA = True
                         Exit Sub
                     End If
-                    ' After each entry is drawn, DFA points at the next one.
-                    Me.DFA = Row + 1
+                    ' After each entry is drawn, DFA holds it, which the +1 at the start of the
+                    ' next page turns into the next entry.
+                    Me.DFA = Row
                 Next
 
                 ' When CLA is set, the notes are skipped entirely.
@@ -206,10 +207,10 @@ Partial Public NotInheritable Class AM
                         e.HasMorePages = False
                         Me.TFA = True
                         Me.UFA = ""
-                        ' GFA keeps the size of the last notes chunk, and RowY becomes its
-                        ' height plus 20.
-                        Me.GFA = e.Graphics.MeasureString(PrintedNotes, AZA)
-                        RowY = Me.GFA.Height + 20.0F
+                        ' GFA keeps the size of the last notes chunk as drawn, and RowY moves
+                        ' to 20 below its bottom.
+                        Me.GFA = e.Graphics.MeasureString(PrintedNotes, AZA, NotesSize, NotesFormat)
+                        RowY = CInt(NotesRect.Top + Me.GFA.Height + 20.0F)
                     End If
                 End If
 
@@ -428,8 +429,8 @@ Partial Public NotInheritable Class AM
                         e.HasMorePages = False
                         Me.TFA = True
                         Me.UFA = ""
-                        Me.GFA = e.Graphics.MeasureString(PrintedNotes, AZA)
-                        RowY = Me.GFA.Height + 20.0F
+                        Me.GFA = e.Graphics.MeasureString(PrintedNotes, AZA, NotesSize, NotesFormat)
+                        RowY = CInt(NotesRect.Top + Me.GFA.Height + 20.0F)
                     End If
                 End If
 
