@@ -481,7 +481,8 @@ Public NotInheritable Class AA
         Dim doc As NetOffice.WordApi.Document = New NetOffice.WordApi.Document()
         Try
             Me.Cursor = Cursors.WaitCursor
-            If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ' The dialog is shown on the window's own thread, as a dialog needs.
+            If CType(Me.Invoke(New Func(Of DialogResult)(AddressOf dlg.ShowDialog)), DialogResult) = System.Windows.Forms.DialogResult.OK Then
                 ' LFA 0 or 1 reads SalesList.doc from AM.UOA, and any other value reads it from
                 ' AM.NFA.
                 If My.Forms.AM.LFA = 0 Or My.Forms.AM.LFA = 1 Then
