@@ -760,14 +760,18 @@ Public NotInheritable Class InventoryForm
                     Dim CSVColumn_Vendor As DataColumn = NewDataTable.Columns.Add("Vendor", Type.GetType("System.String"))
                     Dim CSVColumn_Notes As DataColumn = NewDataTable.Columns.Add("Notes", Type.GetType("System.String"))
                     Me.ImportCSV(0, sFile, NewDataTable)
+                    Dim firstImported As Integer = InvDBDataset1.IngredientsInventory.Count
                     InvDBDataset1.IngredientsInventory.Merge(NewDataTable, False, MissingSchemaAction.Add)
                     Dim baseFound As Boolean = False
                     ' Imported rows named Nicotine, PG, VG or Water, in any case, are not kept
                     ' as new rows. Their AmountAvailable is copied onto table rows 0, 1, 2 and
                     ' 3 respectively, and the imported row is deleted. This relies on the base
-                    ' ingredients sitting at those four positions in that order.
-                    For pass As Integer = 0 To 3
-                        Dim rowIndex As Integer = 4
+                    ' ingredients sitting at those four positions in that order. The first four
+                    ' imported rows, where an export puts them, are checked last to first, so
+                    ' a delete moves only rows already checked; once one matched, every
+                    ' imported row is checked below.
+                    For pass As Integer = Math.Min(3, NewDataTable.Rows.Count - 1) To 0 Step -1
+                        Dim rowIndex As Integer = firstImported + pass
                         Dim importedName As Object = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("IngredientName")
                         Dim removeRow As Boolean = False
                         If UCase(CStr(importedName)) = "NICOTINE" Then
@@ -796,18 +800,19 @@ Public NotInheritable Class InventoryForm
                         removeRow = False
                     Next
                     If baseFound Then
+                        ' matchIndex counts the imported rows deleted so far: each delete moves the
+                        ' later rows up one place.
                         Dim matchIndex As Integer = 0
-                        For j As Integer = 0 To InvDBDataset1.IngredientsInventory.Count
+                        For j As Integer = firstImported To InvDBDataset1.IngredientsInventory.Count - 1
                             Dim rowIndex As Integer = j
                             If matchIndex = 0 Then
                                 rowIndex = j
                             Else
-                                rowIndex = matchIndex
+                                rowIndex = j - matchIndex
                             End If
                             Dim importedName As Object = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("IngredientName")
                             Dim removeRow As Boolean = False
                             If UCase(CStr(importedName)) = "NICOTINE" Then
-                                matchIndex = j
                                 InvDBDataset1.Tables("IngredientsInventory").Rows(0)("AmountAvailable") = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("AmountAvailable")
                                 removeRow = True
                             End If
@@ -825,6 +830,7 @@ Public NotInheritable Class InventoryForm
                             End If
                             If removeRow Then
                                 InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex).Delete()
+                                matchIndex = matchIndex + 1
                             End If
                             removeRow = False
                         Next
@@ -908,13 +914,14 @@ Public NotInheritable Class InventoryForm
                     Dim CSVColumn_Expiration As DataColumn = NewDataTable.Columns.Add("Expiration", Type.GetType("System.String"))
                     Dim CSVColumn_Notes As DataColumn = NewDataTable.Columns.Add("Notes", Type.GetType("System.String"))
                     Me.ImportCSV(2, sFile, NewDataTable)
+                    Dim firstImported As Integer = InvDBDataset1.IngredientsInventory.Count
                     InvDBDataset1.IngredientsInventory.Merge(NewDataTable, False, MissingSchemaAction.Add)
                     Dim baseFound As Boolean = False
                     ' Same base-ingredient mapping as the 12-field import. Nicotine, PG, VG
                     ' and Water feed their AmountAvailable into table rows 0 to 3 and are then
                     ' deleted.
-                    For pass As Integer = 0 To 3
-                        Dim rowIndex As Integer = 4
+                    For pass As Integer = Math.Min(3, NewDataTable.Rows.Count - 1) To 0 Step -1
+                        Dim rowIndex As Integer = firstImported + pass
                         Dim importedName As Object = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("IngredientName")
                         Dim removeRow As Boolean = False
                         If UCase(CStr(importedName)) = "NICOTINE" Then
@@ -943,18 +950,19 @@ Public NotInheritable Class InventoryForm
                         removeRow = False
                     Next
                     If baseFound Then
+                        ' matchIndex counts the imported rows deleted so far: each delete moves the
+                        ' later rows up one place.
                         Dim matchIndex As Integer = 0
-                        For j As Integer = 0 To InvDBDataset1.IngredientsInventory.Count
+                        For j As Integer = firstImported To InvDBDataset1.IngredientsInventory.Count - 1
                             Dim rowIndex As Integer = j
                             If matchIndex = 0 Then
                                 rowIndex = j
                             Else
-                                rowIndex = matchIndex
+                                rowIndex = j - matchIndex
                             End If
                             Dim importedName As Object = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("IngredientName")
                             Dim removeRow As Boolean = False
                             If UCase(CStr(importedName)) = "NICOTINE" Then
-                                matchIndex = j
                                 InvDBDataset1.Tables("IngredientsInventory").Rows(0)("AmountAvailable") = InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex)("AmountAvailable")
                                 removeRow = True
                             End If
@@ -972,6 +980,7 @@ Public NotInheritable Class InventoryForm
                             End If
                             If removeRow Then
                                 InvDBDataset1.Tables("IngredientsInventory").Rows(rowIndex).Delete()
+                                matchIndex = matchIndex + 1
                             End If
                             removeRow = False
                         Next
