@@ -92,7 +92,7 @@ Public NotInheritable Class TS
         Dim num3 As Boolean = False
         Dim num4 As Boolean = False
 
-        ListView1.Items.Clear()
+        Me.Invoke(New MethodInvoker(Sub() ListView1.Items.Clear()))
 
         Dim list1 As List(Of String) = FindAllFiles(fbd1.SelectedPath)
 
@@ -241,7 +241,7 @@ Public NotInheritable Class TS
 
                                 ' A row is a hit when any one term matches, not all of them.
                                 If num1 = True Or num2 = True Or num3 = True Or num4 = True Then
-                                    Dim itm As ListViewItem = ListView1.Items.Add(nme1)
+                                    Dim itm As New ListViewItem(nme1)
                                     ' The "\" prefix is stripped again with Substring(1) when a
                                     ' hit is opened. Both sides must change together.
                                     itm.ToolTipText = "\" & fl1
@@ -266,6 +266,7 @@ Public NotInheritable Class TS
                                     Else
                                         itm.SubItems.Add("Mis")
                                     End If
+                                    Me.Invoke(New MethodInvoker(Sub() ListView1.Items.Add(itm)))
                                 End If
 
                                 ' Flags are cleared after every row, so each data row is judged
@@ -275,7 +276,7 @@ Public NotInheritable Class TS
                                 num2 = False
                                 num3 = False
                                 num4 = False
-                                count.Text = "Total file: " & Total
+                                Me.Invoke(New MethodInvoker(Sub() count.Text = "Total file: " & Total))
                             Next
                         End If
                     End If
@@ -398,7 +399,7 @@ Public NotInheritable Class TS
                                     ' These items get no tooltip. Opening one rebuilds the path
                                     ' from fbd1.SelectedPath, chosen by subfolder's state at click
                                     ' time, not at search time.
-                                    Dim itm As ListViewItem = ListView1.Items.Add(deleteTempFiles.Name)
+                                    Dim itm As New ListViewItem(deleteTempFiles.Name)
                                     Total += 1
                                     If num1 = True Then
                                         itm.SubItems.Add("Match")
@@ -420,6 +421,7 @@ Public NotInheritable Class TS
                                     Else
                                         itm.SubItems.Add("Mis")
                                     End If
+                                    Me.Invoke(New MethodInvoker(Sub() ListView1.Items.Add(itm)))
 
                                 End If
 
@@ -428,7 +430,7 @@ Public NotInheritable Class TS
                                 num3 = False
                                 num4 = False
 
-                                count.Text = "Total file: " & Total
+                                Me.Invoke(New MethodInvoker(Sub() count.Text = "Total file: " & Total))
                             Next
 
                         End If
@@ -456,9 +458,11 @@ Public NotInheritable Class TS
                         Exit Sub
                     End If
                 Case Else
-                    pb1.Style = ProgressBarStyle.Continuous
-                    pb1.Value = 0
-                    pb1.Minimum = 0
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    pb1.Style = ProgressBarStyle.Continuous
+                                                    pb1.Value = 0
+                                                    pb1.Minimum = 0
+                                                End Sub))
                     Utilities.LogError("Heat_Seeker.vb", ex)
                     Dim out = MsgBox(Rml("DOFMSG1") & ex.Message, MsgBoxStyle.Critical)
             End Select
@@ -466,15 +470,17 @@ Public NotInheritable Class TS
 
         ' This placeholder row is recognised by its text when an item is selected, and is not
         ' opened.
-        If ListView1.Items.Count = 0 Then
-            Dim itm As ListViewItem = ListView1.Items.Add(Rml("NMCS"))
-        End If
+        Me.Invoke(New MethodInvoker(Sub()
+                                        If ListView1.Items.Count = 0 Then
+                                            Dim itm As ListViewItem = ListView1.Items.Add(Rml("NMCS"))
+                                        End If
 
-        pb1.Style = ProgressBarStyle.Continuous
-        pb1.Value = 0
-        pb1.Minimum = 0
-        lblSearch.Text = Rml("SFCML")
-        Button1.Text = ""
+                                        pb1.Style = ProgressBarStyle.Continuous
+                                        pb1.Value = 0
+                                        pb1.Minimum = 0
+                                        lblSearch.Text = Rml("SFCML")
+                                        Button1.Text = ""
+                                    End Sub))
     End Sub
 
     ''' <summary>
@@ -490,8 +496,8 @@ Public NotInheritable Class TS
     End Sub
 
     Private Sub TS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The search thread updates the list, labels and progress bar directly, which this setting
-        ' allows.
+        ' The search thread reads the terms, dates and options straight from their controls, which
+        ' this setting allows. Its changes to the list, labels and progress bar go through Invoke.
         CheckForIllegalCrossThreadCalls = False
         pb1.Minimum = 0
         pb1.Value = 0
@@ -630,9 +636,11 @@ Public NotInheritable Class TS
                         TypeOf ex Is PathTooLongException,
                         TypeOf ex Is Reflection.AmbiguousMatchException
                     Case Else
-                        pb1.Style = ProgressBarStyle.Continuous
-                        pb1.Value = 0
-                        pb1.Minimum = 0
+                        Me.Invoke(New MethodInvoker(Sub()
+                                                        pb1.Style = ProgressBarStyle.Continuous
+                                                        pb1.Value = 0
+                                                        pb1.Minimum = 0
+                                                    End Sub))
                         Utilities.LogError("Heat_Seeker.vb", ex)
                         Dim out As Object = MsgBox(Rml("DOFMSG1") & ex.Message, MsgBoxStyle.Critical)
                 End Select
