@@ -505,6 +505,16 @@ Public NotInheritable Class TS
         Me.CancelButton = Button3
     End Sub
 
+    ''' <summary>
+    ''' Do_Search changes the controls through Invoke, which needs this window, so a search still
+    ''' running when the window closes is stopped here as Button1 stops it.
+    ''' </summary>
+    Private Sub TS_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If Button1.Text = Rml("HSD") Then
+            Button1_Click(Button1, EventArgs.Empty)
+        End If
+    End Sub
+
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
