@@ -66,4 +66,49 @@ Public Class MiscWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FileSearchChangesItsLabelsOnTheWindowsThread()
+        Dim folder = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        WriteSearchFile(Path.Combine(folder, "cream.xml"), "Ripe Strawberry")
+        WriteSearchFile(Path.Combine(folder, "jam.xml"), "Strawberry Jam")
+        Common.Globals.MainFolder = New DirectoryInfo(folder)
+        Common.Globals.CurrentFile = Path.Combine(folder, "recipe.jg")
+        Using f As New TS()
+            f.Show()
+            Using closer As New Timer With {.Interval = 200}
+                AddHandler closer.Tick, Sub()
+                                            For Each other As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                If other IsNot f Then other.Close()
+                                            Next
+                                        End Sub
+                closer.Start()
+                f.Button2.PerformClick()
+            End Using
+            ' The search runs on its own thread; the count, the status line and the button must still
+            ' change on the window's thread.
+            Dim changedOn As New List(Of Integer)
+            For Each c As Control In {f.count, f.lblSearch, f.Button1}
+                AddHandler c.TextChanged, Sub()
+                                              SyncLock changedOn
+                                                  changedOn.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                              End SyncLock
+                                          End Sub
+            Next
+            f.TextBox1.Text = "strawberry"
+            f.Button1.PerformClick()
+            Dim until = Date.Now.AddSeconds(20)
+            Do Until f.lblSearch.Text = "Search complete." OrElse Date.Now > until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.Equal({"cream.xml", "jam.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray())
+            Assert.Equal("Total file: 2", f.count.Text)
+            SyncLock changedOn
+                Assert.All(changedOn, Sub(id) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, id))
+            End SyncLock
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
 End Class
