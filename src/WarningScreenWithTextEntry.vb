@@ -50,8 +50,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     Private Sub WarningScreenWithTextEntry_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        ' Must stay ahead of any background reload, because the worker touches grid and grid2
-        ' directly.
+        ' The setting is process-wide and stays as it was. This form's background reload does not
+        ' need it: it changes the tables and the grids through Invoke, on the UI thread.
         Control.CheckForIllegalCrossThreadCalls = False
         ' Escape and the form's cancel action route to Button5, which closes the form.
         Me.CancelButton = Button5
@@ -804,17 +804,19 @@ Public NotInheritable Class WarningScreenWithTextEntry
     ''' <summary>
     ''' Runs on the BackgroundWorker thread. Both adapters have ClearBeforeFill = True, so each Fill
     ''' empties its table before reloading it, and any edits not yet saved with F5/F6 are dropped.
+    ''' The tables are bound to grid and grid2, so the Fills and the grid calls run on the UI thread
+    ''' through Invoke, which passes any exception back here to the Catch.
     ''' </summary>
     Private Sub BkgndNetworkUpdateData(sender As Object, e As DoWorkEventArgs) Handles NetworkUpdateDataset.DoWork
         Try
-            Dim dataRows As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
-            Dim costRows As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
-            ' These grid calls from the worker thread depend on Shown having set
-            ' CheckForIllegalCrossThreadCalls to False before the timer runs.
-            grid.RefreshDataSource()
-            grid2.RefreshDataSource()
-            grid.Refresh()
-            grid2.Refresh()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Dim dataRows As Integer = Me.JuiceDataTableAdapter.Fill(Me.JLDataSet.JuiceData)
+                                            Dim costRows As Integer = Me.JuiceCostsTableAdapter.Fill(Me.JLDataSet.JuiceCosts)
+                                            grid.RefreshDataSource()
+                                            grid2.RefreshDataSource()
+                                            grid.Refresh()
+                                            grid2.Refresh()
+                                        End Sub))
         Catch ex As Exception
             MsgBox("Error Message in 'Server latest data download': " & ex.ToString(), MsgBoxStyle.Critical)
         End Try
