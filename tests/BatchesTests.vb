@@ -61,6 +61,38 @@ Public Class BatchesTests
     End Sub
 
     ''' <summary>
+    ''' The timer that starts the network reload reads the main window's settings, which can't be had
+    ''' here, so the reload is started as the timer starts it, after another user added batch B-8.
+    ''' </summary>
+    <Fact>
+    Public Sub TheNetworkReloadRefillsTheLedgerOnTheWindowsThread()
+        Dim window As WarningScreenWithTextEntry = WindowOnOneBatch()
+        window.JuiceCostsTableAdapter.Connection = New VistaDBConnection(window.JuiceDataTableAdapter.Connection.ConnectionString)
+        Dim batches As New JuiceDataTableAdapter()
+        batches.Connection = New VistaDBConnection(window.JuiceDataTableAdapter.Connection.ConnectionString)
+        Dim data As New JLDataSet()
+        batches.Fill(data.JuiceData)
+        data.JuiceData.AddJuiceDataRow("B-8", "Pear", #3/5/2024#, "500", "50", "Ann", "Bob", "N-1", "PV-2", "W-3", "F-4", "warm", False)
+        batches.Update(data.JuiceData)
+        ' The table is bound to the grid, so the reload must change it on the window's thread.
+        Dim clearedOn As New List(Of Integer)
+        AddHandler window.JLDataSet.JuiceData.TableCleared, Sub() clearedOn.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        Dim shown As List(Of String) = Answer(Sub()
+                                                  window.NetworkUpdateDataset.RunWorkerAsync()
+                                                  Dim until = Date.Now.AddSeconds(20)
+                                                  Do While window.NetworkUpdateDataset.IsBusy AndAlso Date.Now < until
+                                                      Application.DoEvents()
+                                                      Threading.Thread.Sleep(10)
+                                                  Loop
+                                                  Application.DoEvents()
+                                              End Sub)
+        Assert.Empty(shown)
+        Assert.Equal({"B-7", "B-8"}, Enumerable.Range(0, window.GridView1.RowCount).Select(Function(i) CStr(window.GridView1.GetRowCellValue(i, window.colBatchNumber))).OrderBy(Function(b) b))
+        Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, clearedOn)
+        window.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Runs an action, answering what it shows: a message box with Yes where it has one, else it is
     ''' closed; the file dialog with the file name. Returns the texts of the message boxes.
     ''' </summary>
