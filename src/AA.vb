@@ -76,9 +76,8 @@ Public NotInheritable Class AA
     End Function
 
     Private Sub AA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Both background workers touch form controls off the UI thread: the refresh worker calls
-        ' grid.RefreshDataSource and the print worker sets Cursor. This switches off the
-        ' cross-thread check that would otherwise throw there.
+        ' The print worker sets Cursor off the UI thread. This switches off the cross-thread check
+        ' that would otherwise throw there.
         CheckForIllegalCrossThreadCalls = False
         ' Escape runs Button5_Click, which stops the refresh timer before closing.
         Me.CancelButton = Button5
@@ -547,9 +546,12 @@ Public NotInheritable Class AA
 
     Private Sub NetworkUpdateDataset_DoWork(sender As Object, e As DoWorkEventArgs) Handles NetworkUpdateDataset.DoWork
         Try
-            JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
-            grid.RefreshDataSource()
-            grid.Refresh()
+            ' The table is bound to the grid, so the reload changes both on the window's thread.
+            Me.Invoke(New MethodInvoker(Sub()
+                                            JuiceSalesTableAdapter.Fill(JlSales1.JuiceSales)
+                                            grid.RefreshDataSource()
+                                            grid.Refresh()
+                                        End Sub))
         Catch ex As Exception
             ' Runs on the worker thread. Each failed reload shows a box, and the timer keeps
             ' scheduling reloads.

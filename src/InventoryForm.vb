@@ -1097,9 +1097,12 @@ Public NotInheritable Class InventoryForm
             ' those whose primary key it reads again. Rows removed from the file are not
             ' dropped.
             Me.IngredientsInventoryTableAdapter1.ClearBeforeFill = False
-            Dim filled As Integer = Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
-            InvGrid.RefreshDataSource()
-            InvGrid.Refresh()
+            ' The table is bound to the grid, so the reload changes both on the window's thread.
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Dim filled As Integer = Me.IngredientsInventoryTableAdapter1.Fill(Me.InvDBDataset1.IngredientsInventory)
+                                            InvGrid.RefreshDataSource()
+                                            InvGrid.Refresh()
+                                        End Sub))
         Catch ex As Exception
             Dim refreshResult As MsgBoxResult = MsgBox("The inventory could not be refreshed: " & ex.ToString, MsgBoxStyle.Critical, Application.ProductName)
         End Try

@@ -77,19 +77,22 @@ Public Class BatchesTests
         ' The table is bound to the grid, so the reload must change it on the window's thread.
         Dim clearedOn As New List(Of Integer)
         AddHandler window.JLDataSet.JuiceData.TableCleared, Sub() clearedOn.Add(Threading.Thread.CurrentThread.ManagedThreadId)
-        Dim shown As List(Of String) = Answer(Sub()
-                                                  window.NetworkUpdateDataset.RunWorkerAsync()
-                                                  Dim until = Date.Now.AddSeconds(20)
-                                                  Do While window.NetworkUpdateDataset.IsBusy AndAlso Date.Now < until
-                                                      Application.DoEvents()
-                                                      Threading.Thread.Sleep(10)
-                                                  Loop
-                                                  Application.DoEvents()
-                                              End Sub)
+        Dim shown As List(Of String) = Answer(Sub() RunWorker(window.NetworkUpdateDataset))
         Assert.Empty(shown)
         Assert.Equal({"B-7", "B-8"}, Enumerable.Range(0, window.GridView1.RowCount).Select(Function(i) CStr(window.GridView1.GetRowCellValue(i, window.colBatchNumber))).OrderBy(Function(b) b))
         Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, clearedOn)
         window.Dispose()
+    End Sub
+
+    ''' <summary>Runs a window's worker as its timer does, keeping the window's thread going until it ends.</summary>
+    Friend Shared Sub RunWorker(worker As ComponentModel.BackgroundWorker)
+        worker.RunWorkerAsync()
+        Dim until = Date.Now.AddSeconds(20)
+        Do While worker.IsBusy AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Application.DoEvents()
     End Sub
 
     ''' <summary>

@@ -55,6 +55,16 @@ Public Class SalesTests
         Assert.StartsWith("Mango,3,B-8,", File.ReadAllLines(_folder & "sales.csv")(1))
     End Sub
 
+    ''' <summary>The network reload, started as its timer starts it, refills the bound table on the window's thread.</summary>
+    <Fact>
+    Public Sub TheNetworkReloadRefillsTheSalesOnTheWindowsThread()
+        Dim clearedOn As New List(Of Integer)
+        AddHandler _window.JlSales1.JuiceSales.TableCleared, Sub() clearedOn.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        BatchesTests.RunWorker(_window.NetworkUpdateDataset)
+        Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, clearedOn)
+        Assert.Equal(2, _window.GridView1.RowCount)
+    End Sub
+
     <Fact>
     Public Sub InsertTimePutsTheTimeInTheFocusedCell()
         _window.ActiveControl = _window.grid
