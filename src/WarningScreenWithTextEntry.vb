@@ -50,8 +50,8 @@ Public NotInheritable Class WarningScreenWithTextEntry
     End Sub
 
     Private Sub WarningScreenWithTextEntry_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        ' The setting is process-wide and stays as it was. This form's background reload does not
-        ' need it: it changes the tables and the grids through Invoke, on the UI thread.
+        ' The setting is process-wide. This form's reload no longer needs it: it changes the tables
+        ' and grids through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
         ' Escape and the form's cancel action route to Button5, which closes the form.
         Me.CancelButton = Button5

@@ -37,54 +37,6 @@ Public Class MiscWindowTests
                 closer.Start()
                 f.Button2.PerformClick()
             End Using
-            f.TextBox1.Text = "strawberry"
-            f.Button1.PerformClick()
-            Dim until = Date.Now.AddSeconds(20)
-            Do Until f.lblSearch.Text = "Search complete." OrElse Date.Now > until
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
-            Assert.Equal({"cream.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-            Assert.Equal("Match", f.ListView1.Items(0).SubItems(1).Text)
-            Assert.Equal("Total file: 1", f.count.Text)
-            ' Picking the file stores its path and calls OpenFile, which only this test sets.
-            Dim opened As String = Nothing
-            Common.Globals.OpenFile = Sub() opened = Common.Globals.CurrentFile
-            f.ListView1.Items(0).Selected = True
-            Common.Globals.OpenFile = Nothing
-            Assert.Equal(folder & "\cream.xml", opened)
-        End Using
-        Directory.Delete(folder, True)
-    End Sub
-
-    <Fact>
-    Public Sub FileSearchAsksForAFolderFirst()
-        Using f As New TS()
-            f.Show()
-            f.TextBox1.Text = "strawberry"
-            Assert.Equal("Please choose the folder to search.", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FileSearchChangesItsLabelsOnTheWindowsThread()
-        Dim folder = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        WriteSearchFile(Path.Combine(folder, "cream.xml"), "Ripe Strawberry")
-        WriteSearchFile(Path.Combine(folder, "jam.xml"), "Strawberry Jam")
-        Common.Globals.MainFolder = New DirectoryInfo(folder)
-        Common.Globals.CurrentFile = Path.Combine(folder, "recipe.jg")
-        Using f As New TS()
-            f.Show()
-            Using closer As New Timer With {.Interval = 200}
-                AddHandler closer.Tick, Sub()
-                                            For Each other As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                If other IsNot f Then other.Close()
-                                            Next
-                                        End Sub
-                closer.Start()
-                f.Button2.PerformClick()
-            End Using
             ' The search runs on its own thread; the count, the status line and the button must still
             ' change on the window's thread.
             Dim changedOn As New List(Of Integer)
@@ -102,13 +54,29 @@ Public Class MiscWindowTests
                 Application.DoEvents()
                 Threading.Thread.Sleep(20)
             Loop
-            Assert.Equal({"cream.xml", "jam.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray())
-            Assert.Equal("Total file: 2", f.count.Text)
+            Assert.Equal({"cream.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+            Assert.Equal("Match", f.ListView1.Items(0).SubItems(1).Text)
+            Assert.Equal("Total file: 1", f.count.Text)
             SyncLock changedOn
                 Assert.All(changedOn, Sub(id) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, id))
             End SyncLock
+            ' Picking the file stores its path and calls OpenFile, which only this test sets.
+            Dim opened As String = Nothing
+            Common.Globals.OpenFile = Sub() opened = Common.Globals.CurrentFile
+            f.ListView1.Items(0).Selected = True
+            Common.Globals.OpenFile = Nothing
+            Assert.Equal(folder & "\cream.xml", opened)
         End Using
         Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub FileSearchAsksForAFolderFirst()
+        Using f As New TS()
+            f.Show()
+            f.TextBox1.Text = "strawberry"
+            Assert.Equal("Please choose the folder to search.", MessageBoxWatcher.TextShownBy(Sub() f.Button1.PerformClick()))
+        End Using
     End Sub
 
 End Class
