@@ -497,7 +497,6 @@ Public NotInheritable Class AA
                 Next
                 doc.Close()
                 doc = Nothing
-                wordApp.Quit()
                 Me.Cursor = Cursors.Default
             End If
             Exit Sub
@@ -506,6 +505,8 @@ Public NotInheritable Class AA
             Me.Cursor = Cursors.Default
             Exit Sub
         Finally
+            ' Word is quit however the job ends, cancelled or failed too, which closes its document.
+            wordApp.Quit()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

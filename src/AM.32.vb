@@ -184,7 +184,7 @@ Partial Public NotInheritable Class AM
                         End If
                         Dim NotesFormat As New StringFormat()
                         Dim NotesFont As Font = AZA
-                        Dim NotesRect As New RectangleF(e.MarginBounds.Left + 10.0F, RowY + 10.0F, e.MarginBounds.Right - 20.0F, e.MarginBounds.Bottom - RowY - 10.0F)
+                        Dim NotesRect As New RectangleF(e.MarginBounds.Left + 10.0F, RowY + 10.0F, e.MarginBounds.Width - 20.0F, e.MarginBounds.Bottom - RowY - 10.0F)
                         ' The measuring area is one line shorter than the drawing area, which
                         ' leaves a spare line below the measured text. A 300-high area with a
                         ' 15-high font is measured as 285.
@@ -286,11 +286,11 @@ Partial Public NotInheritable Class AM
                             Exit Sub
                         End If
                     Catch ex As Exception
-                        ' Failures while loading or drawing pictures are logged and shown.
-                        ' Exit Sub skips the reset, so the paging state stays as it was.
+                        ' Failures while loading or drawing pictures are logged and shown. No
+                        ' more pages follow, and the reset below readies the next print.
                         OV.QA("Error while printing the page.", ex)
                         MsgBox("Printing failed: " & ex.Message, MsgBoxStyle.Critical)
-                        Exit Sub
+                        Exit Select
                     End Try
                 End If
 
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class AM
                         End If
                         Dim NotesFormat As New StringFormat()
                         Dim NotesFont As Font = AZA
-                        Dim NotesRect As New RectangleF(e.MarginBounds.Left + 10.0F, RowY + 10.0F, e.MarginBounds.Right - 20.0F, e.MarginBounds.Bottom - RowY - 10.0F)
+                        Dim NotesRect As New RectangleF(e.MarginBounds.Left + 10.0F, RowY + 10.0F, e.MarginBounds.Width - 20.0F, e.MarginBounds.Bottom - RowY - 10.0F)
                         Dim NotesSize As New SizeF(NotesRect.Width, NotesRect.Height - NotesFont.GetHeight(e.Graphics))
                         NotesFormat.Trimming = StringTrimming.Word
                         Dim LinesFilled As Integer
@@ -494,7 +494,7 @@ Partial Public NotInheritable Class AM
                     Catch ex As Exception
                         OV.QA("Error while printing the page.", ex)
                         MsgBox("Printing failed: " & ex.Message, MsgBoxStyle.Critical)
-                        Exit Sub
+                        Exit Select
                     End Try
                 End If
 

@@ -636,12 +636,14 @@ Public NotInheritable Class InventoryForm
                             ' Fields are positional. Field 0 becomes IngredientName, 1
                             ' Manufacturer, 2 VGPct, 3 PGPct, and so on in the column order
                             ' InputTable was built with; IID is supplied separately. Blank
-                            ' fields 1 to 3 are passed as Nothing, which the row stores as
-                            ' DBNull.
+                            ' fields 1 to 4 are passed as Nothing, which the row stores as
+                            ' DBNull, and a blank field 7, LastUsedOn, gets "Never" as a new
+                            ' row does.
                             If CurrentLine(1) = "" Then CurrentLine(1) = Nothing
                             If CurrentLine(2) = "" Then CurrentLine(2) = Nothing
                             If CurrentLine(3) = "" Then CurrentLine(3) = Nothing
-                            If Trim(CurrentLine(4)) = "" Then CurrentLine(4) = "Never"
+                            If CurrentLine(4) = "" Then CurrentLine(4) = Nothing
+                            If Trim(CurrentLine(7)) = "" Then CurrentLine(7) = "Never"
                             'Remember, the first entry in the array should be column 0.
                             Dim addedRow As DataRow = InputTable.Rows.Add(New Object() {i, CurrentLine(0), CurrentLine(1), CurrentLine(2), CurrentLine(3), CurrentLine(4), CurrentLine(5), CurrentLine(6), CurrentLine(7), CurrentLine(8), CurrentLine(9), CurrentLine(10), CurrentLine(11)})
                         Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -688,7 +690,8 @@ Public NotInheritable Class InventoryForm
                             If CurrentLine(1) = "" Then CurrentLine(1) = Nothing
                             If CurrentLine(2) = "" Then CurrentLine(2) = Nothing
                             If CurrentLine(3) = "" Then CurrentLine(3) = Nothing
-                            If Trim(CurrentLine(4)) = "" Then CurrentLine(4) = "Never"
+                            If CurrentLine(4) = "" Then CurrentLine(4) = Nothing
+                            If Trim(CurrentLine(7)) = "" Then CurrentLine(7) = "Never"
                             'Remember, the first entry in the array should be column 0.
                             Dim addedRow As DataRow = InputTable.Rows.Add(New Object() {i, CurrentLine(0), CurrentLine(1), CurrentLine(2), CurrentLine(3), CurrentLine(4), CurrentLine(5), CurrentLine(6), CurrentLine(7), CurrentLine(8), CurrentLine(9), CurrentLine(10), CurrentLine(11), CurrentLine(12), CurrentLine(13), CurrentLine(14)})
                         Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException

@@ -273,9 +273,9 @@ Public NotInheritable Class SM
                 Chart.ChartGroups(0).ShowOutline = True
             Case "Pie"
                 Chart.ChartGroups(0).ChartType = C1.Win.C1Chart.Chart2DTypeEnum.Pie
-                ' Only label 0 turns radial; labels 1 to 4 stay North. It needs the labels that
-                ' Load creates.
-                Chart.ChartLabels.LabelsCollection(0).Compass = C1.Win.C1Chart.LabelCompassEnum.Radial
+                ' Only label 0 turns radial; labels 1 to 4 stay North. Load creates the labels
+                ' only when chart 1's values parse.
+                If Chart.ChartLabels.LabelsCollection.Count > 0 Then Chart.ChartLabels.LabelsCollection(0).Compass = C1.Win.C1Chart.LabelCompassEnum.Radial
                 Chart.ChartGroups(0).ShowOutline = False
         End Select
     End Sub

@@ -96,7 +96,7 @@ Public NotInheritable Class TS
 
         Dim list1 As List(Of String) = FindAllFiles(fbd1.SelectedPath)
 
-        ' Any exception leaves this Try, so one bad file ends the scan of every file after it.
+        ' Any exception that a file's own read doesn't take leaves this Try and ends the scan.
         Try
 
             If subfolder.Checked = True Then
@@ -138,16 +138,22 @@ Public NotInheritable Class TS
                         Dim rm As XmlReadMode
                         ' The reader neither processes a DTD nor fetches external resources while
                         ' the file is read.
-                        Using reader As XmlReader = XmlReader.Create(file, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Ignore, .XmlResolver = Nothing})
-                            rm = ds.ReadXml(reader)
-                        End Using
-                        ' Files in any other namespace are skipped without a message. Only Sheet1
-                        ' files carry the extra columns.
-                        If ds.Namespace = "www.vendor.example/TS/Sheet1" Or ds.Namespace = "www.vendor.example/TS" Or ds.Namespace = "www.vendor.example/TS/Dict" Then
+                        ' A file that can't be read as XML is skipped, as the next line skips
+                        ' one in another namespace.
+                        Try
+                            Using reader As XmlReader = XmlReader.Create(file, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Ignore, .XmlResolver = Nothing})
+                                rm = ds.ReadXml(reader)
+                            End Using
+                        Catch ex As XmlException
+                            Continue For
+                        End Try
+                        ' Files in any other namespace, or with no Data table, are skipped without
+                        ' a message. Only Sheet1 files carry the extra columns.
+                        If (ds.Namespace = "www.vendor.example/TS/Sheet1" Or ds.Namespace = "www.vendor.example/TS" Or ds.Namespace = "www.vendor.example/TS/Dict") AndAlso ds.Tables.Contains("Data") Then
 
-                            ' The "Data" table and every column named below must exist. A missing
-                            ' column raises ArgumentException, which the Catch swallows without a
-                            ' message, and the search then stops for all remaining files.
+                            ' Every column named below must exist. A missing column raises
+                            ' ArgumentException, which the Catch swallows without a message, and
+                            ' the search then stops for all remaining files.
                             For Each dr As DataRow In ds.Tables("Data").Rows
                                 Dim value1 As Object = dr("w")
                                 Dim value2 As Object = dr("w:rsidR")
@@ -309,10 +315,14 @@ Public NotInheritable Class TS
                         End If
                         Dim ds As DataSet = New DataSet
                         Dim rm As XmlReadMode
-                        Using reader As XmlReader = XmlReader.Create(fbd1.SelectedPath & "\" & deleteTempFiles.Name, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Ignore, .XmlResolver = Nothing})
-                            rm = ds.ReadXml(reader)
-                        End Using
-                        If ds.Namespace = "www.vendor.example/TS/Sheet1" Or ds.Namespace = "www.vendor.example/TS" Or ds.Namespace = "www.vendor.example/TS/Dict" Then
+                        Try
+                            Using reader As XmlReader = XmlReader.Create(fbd1.SelectedPath & "\" & deleteTempFiles.Name, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Ignore, .XmlResolver = Nothing})
+                                rm = ds.ReadXml(reader)
+                            End Using
+                        Catch ex As XmlException
+                            Continue For
+                        End Try
+                        If (ds.Namespace = "www.vendor.example/TS/Sheet1" Or ds.Namespace = "www.vendor.example/TS" Or ds.Namespace = "www.vendor.example/TS/Dict") AndAlso ds.Tables.Contains("Data") Then
 
                             For Each dr As DataRow In ds.Tables("Data").Rows
                                 Dim value1 As Object = dr("w")
@@ -573,7 +583,7 @@ Public NotInheritable Class TS
     End Sub
 
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged
-        If Me.ListView1.Items.Count > 0 Then
+        If Me.ListView1.SelectedItems.Count > 0 Then
             ' The placeholder row added when nothing matched is not opened.
             If ListView1.SelectedItems(0).Text <> Rml("NMCS") Then
                 If subfolder.Checked Then

@@ -143,7 +143,7 @@ Public NotInheritable Class WA
         Else
             Try
                 If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\DalleTec\Shaper Rater", "DBFilesFolder", Nothing) IsNot Nothing Then
-                    My.Computer.Registry.CurrentUser.DeleteValue("SOFTWARE\DalleTec\Shaper Rater\DBFilesFolder", False)
+                    My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\DalleTec\Shaper Rater", True).DeleteValue("DBFilesFolder", False)
                 End If
             Catch ex As Exception
             End Try

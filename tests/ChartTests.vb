@@ -77,6 +77,9 @@ Public Class ChartTests
             Assert.StartsWith("There was a problem plotting the chart." & vbCrLf & vbCrLf & "Error Message:  ", shown)
             Assert.Equal(0.0, f.Chart.ChartGroups.Group0.ChartData.SeriesList(4).Y(0))
             Assert.Equal(20.0, f.OtherChart.ChartGroups.Group0.ChartData.SeriesList(19).Y(0))
+            ' Chart 1 has no labels then, and Pie still changes its type.
+            f.ComboBoxPie.SelectedItem = "Pie"
+            Assert.Equal(C1.Win.C1Chart.Chart2DTypeEnum.Pie, f.Chart.ChartGroups(0).ChartType)
         End Using
     End Sub
 

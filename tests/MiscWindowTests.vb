@@ -23,6 +23,9 @@ Public Class MiscWindowTests
         Directory.CreateDirectory(folder)
         WriteSearchFile(Path.Combine(folder, "peach.xml"), "Peach")
         WriteSearchFile(Path.Combine(folder, "cream.xml"), "Ripe Strawberry")
+        ' A file that isn't XML, and one in the search's namespace with no Data table, are passed by.
+        File.WriteAllText(Path.Combine(folder, "list.txt"), "strawberry, cream")
+        File.WriteAllText(Path.Combine(folder, "other.xml"), "<Document xmlns=""www.vendor.example/TS""><Other>strawberry</Other></Document>")
         Common.Globals.MainFolder = New DirectoryInfo(folder)
         Common.Globals.CurrentFile = Path.Combine(folder, "recipe.jg")
         Using f As New TS()
@@ -47,13 +50,24 @@ Public Class MiscWindowTests
                                               End SyncLock
                                           End Sub
             Next
-            f.TextBox1.Text = "strawberry"
-            f.Button1.PerformClick()
-            Dim until = Date.Now.AddSeconds(20)
-            Do Until f.lblSearch.Text = "Search complete." OrElse Date.Now > until
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
+            ' A search that finds nothing lists a row that says so, which can be selected and then
+            ' cleared.
+            For Each term In {"lemon", "strawberry"}
+                f.lblSearch.Text = ""
+                f.TextBox1.Text = term
+                f.Button1.PerformClick()
+                Dim until = Date.Now.AddSeconds(20)
+                Do Until f.lblSearch.Text = "Search complete." OrElse Date.Now > until
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                Loop
+                Assert.Equal("Search complete.", f.lblSearch.Text)
+                If term = "lemon" Then
+                    Assert.Equal({"No matching file was found."}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                    f.ListView1.Items(0).Selected = True
+                    f.ListView1.SelectedItems.Clear()
+                End If
+            Next
             Assert.Equal({"cream.xml"}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
             Assert.Equal("Match", f.ListView1.Items(0).SubItems(1).Text)
             Assert.Equal("Total file: 1", f.count.Text)
