@@ -52,20 +52,20 @@ Partial Public NotInheritable Class AM
                 End If
                 Dim TitleSize As SizeF = e.Graphics.MeasureString(Me.TextBox18.Text, AZA)
                 Dim LeftJustX As Single = e.MarginBounds.Left + 10.0F
-                e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left + 5.0F, e.MarginBounds.Top + 5.0F, e.MarginBounds.Right - 10.0F, e.MarginBounds.Bottom - 10.0F)
+                e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left + 5.0F, e.MarginBounds.Top + 5.0F, e.MarginBounds.Width - 10.0F, e.MarginBounds.Height - 10.0F)
 
                 ' A title measured wider than Y is word-wrapped and centred in a boxed band 40
                 ' units high at y = 20. Otherwise it is drawn on one line above a rule at y =
                 ' 60.
                 If TitleSize.Width > Y Then
-                    Dim TitleBounds As New Rectangle(CInt(LeftJustX), 20, CInt(e.MarginBounds.Right - 20.0F), 40)
+                    Dim TitleBounds As New Rectangle(CInt(LeftJustX), 20, CInt(e.MarginBounds.Width - 20.0F), 40)
                     Dim TitleFlags As TextFormatFlags = TextFormatFlags.HorizontalCenter Or TextFormatFlags.WordBreak
                     Using TitleFont As New Font(FontName, 14.0F, FontStyle.Bold)
                         TextRenderer.DrawText(e.Graphics, TitleText, AZA, TitleBounds, Color.Black, TitleFlags)
                     End Using
                     e.Graphics.DrawRectangle(Pens.Black, Rectangle.Round(TitleBounds))
                 Else
-                    e.Graphics.DrawRectangle(Pens.Black, LeftJustX, 60.0F, e.MarginBounds.Right - 20.0F, 2.0F)
+                    e.Graphics.DrawRectangle(Pens.Black, LeftJustX, 60.0F, e.MarginBounds.Width - 20.0F, 2.0F)
                     Using TitleFont As New Font(FontName, 14.0F, FontStyle.Bold)
                         ' This centres on half the margin width, with no left-margin offset:
                         ' with a width of 650 and a title 200 wide, TitleX is 225. The
@@ -305,17 +305,17 @@ Partial Public NotInheritable Class AM
                 End If
                 Dim TitleSize As SizeF = e.Graphics.MeasureString(Me.TextBox18.Text, AZA)
                 Dim LeftJustX As Single = e.MarginBounds.Left + 10.0F
-                e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left + 5.0F, e.MarginBounds.Top + 5.0F, e.MarginBounds.Right - 10.0F, e.MarginBounds.Bottom - 10.0F)
+                e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left + 5.0F, e.MarginBounds.Top + 5.0F, e.MarginBounds.Width - 10.0F, e.MarginBounds.Height - 10.0F)
 
                 If TitleSize.Width > Y Then
-                    Dim TitleBounds As New Rectangle(CInt(LeftJustX), 20, CInt(e.MarginBounds.Right - 20.0F), 40)
+                    Dim TitleBounds As New Rectangle(CInt(LeftJustX), 20, CInt(e.MarginBounds.Width - 20.0F), 40)
                     Dim TitleFlags As TextFormatFlags = TextFormatFlags.HorizontalCenter Or TextFormatFlags.WordBreak
                     Using TitleFont As New Font(FontName, 14.0F, FontStyle.Bold)
                         TextRenderer.DrawText(e.Graphics, TitleText, AZA, TitleBounds, Color.Black, TitleFlags)
                     End Using
                     e.Graphics.DrawRectangle(Pens.Black, Rectangle.Round(TitleBounds))
                 Else
-                    e.Graphics.DrawRectangle(Pens.Black, LeftJustX, 60.0F, e.MarginBounds.Right - 20.0F, 2.0F)
+                    e.Graphics.DrawRectangle(Pens.Black, LeftJustX, 60.0F, e.MarginBounds.Width - 20.0F, 2.0F)
                     Using TitleFont As New Font(FontName, 14.0F, FontStyle.Bold)
                         Dim TitleX As Single = Convert.ToSingle(e.MarginBounds.Width / 2 - e.Graphics.MeasureString(TitleText, TitleFont).Width / 2.0F)
                         e.Graphics.DrawString(TitleText, TitleFont, Brushes.Black, TitleX, 30.0F)
