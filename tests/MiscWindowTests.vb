@@ -53,7 +53,6 @@ Public Class MiscWindowTests
             ' A search that finds nothing lists a row that says so, which can be selected and then
             ' cleared.
             For Each term In {"lemon", "strawberry"}
-                f.lblSearch.Text = ""
                 f.TextBox1.Text = term
                 f.Button1.PerformClick()
                 Dim until = Date.Now.AddSeconds(20)
